@@ -1,0 +1,74 @@
+Imports xHawkEyeClient.mdlCommon
+Imports xHawkEyeStructures.mdlStructures
+Imports UTIL.mdlLog
+Imports xHawkeyeClientUtil.mdlConverters
+Namespace xHawkEyeClient
+Partial Public Class frmdevx2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+#Region "---> Variables"
+#End Region
+
+#Region "---> Form Events"
+    Private Sub GridView2_RowStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs)
+        Try
+            If m_ReportView = eReportViewType.TradeWiseDetailedSummary Then
+                Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
+                ' Group rows have negative handles and no quantity cell of their own, so they keep
+                ' default styling.
+                If e.RowHandle >= 0 Then
+                    Dim category As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("Net_Qty"))
+                    ' This converts the display text, not the cell value, so empty or non-numeric
+                    ' text throws, goes to the catch, and the row keeps its default colour.
+                    If CType(category, Double) < 0 Then
+                        e.Appearance.ForeColor = Color.Red
+                        ' These options belong to all of GridView2, not this row, so the first
+                        ' negative row turns off alternate shading for every row, and nothing here
+                        ' turns it back on.
+                        GridView2.OptionsView.EnableAppearanceEvenRow = False
+                        GridView2.OptionsView.EnableAppearanceOddRow = False
+                    Else
+                        e.Appearance.ForeColor = Color.Black
+                    End If
+                    
+                End If
+            End If
+            ' Same rule as above, but this layout names the column NetQty.
+            If m_ReportView = eReportViewType.TradeWiseEntryExitSationary Then
+                Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
+                If e.RowHandle >= 0 Then
+                    Dim category As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("NetQty"))
+                    If CType(category, Double) < 0 Then
+                        e.Appearance.ForeColor = Color.Red
+                        GridView2.OptionsView.EnableAppearanceEvenRow = False
+                        GridView2.OptionsView.EnableAppearanceOddRow = False
+                    Else
+                        e.Appearance.ForeColor = Color.Black
+                    End If
+                    
+                End If
+            End If
+            If m_ReportView = eReportViewType.EntityNetLiveTotalHorizontd Then
+                Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
+                If e.RowHandle >= 0 Then
+                    Dim category As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("NetQty"))
+                    If CType(category, Double) < 0 Then
+                        e.Appearance.ForeColor = Color.Red
+                        GridView2.OptionsView.EnableAppearanceEvenRow = False
+                        GridView2.OptionsView.EnableAppearanceOddRow = False
+                    Else
+                        ' Only this layout shows non-negative rows in blue.
+                        e.Appearance.ForeColor = Color.Blue
+                    End If
+
+                End If
+            End If
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod)
+        End Try
+    End Sub
+#End Region
+
+End Class
+End Namespace

@@ -1,0 +1,54 @@
+Partial Class frmChart
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents csmOpt_Period05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Period10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Period15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Period30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Period60 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Periodnn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Sep3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents csmOpt_ShowStudies As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Studies As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_MovAvg As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_BollBand As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Sep7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents csmOpt_ATR As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_WilliamsR As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_RSI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_ROC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_MFI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Sep7a As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents csmOpt_OnBalVol As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Sep7b As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents csmOpt_Stochastics As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_MACD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Momentum As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Sep4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents csmOpt_ShowVolume As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_ShowBest5BO As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Sep5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents csmOpt_ShowTickList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_XAxis As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_LeftXAxis As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_RightXAxis As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_ShowLines As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_TrendLines As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_DrawTL As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_DeleteTL As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_ClearTL As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_GridLines As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_ShowVGrid As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_ShowHGrid As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Zoom As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_ZoomPlus As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_ZoomMinus As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_ZoomReset As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Sep6a As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents csmOpt_ZoomIn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csmOpt_Sep6b As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents csmOpt_ZoomUnzoom As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents picStatus As System.Windows.Forms.PictureBox
+    Friend WithEvents csmOpt_Sep6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents picTime As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,13 @@
+#!/usr/bin/env bash
+# Runs every test assembly under tests/ with xunit.runner.console under Mono, in a virtual display.
+set -eu
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+dlls=()
+for proj in */*.vbproj; do
+  name=$(basename "$proj" .vbproj)
+  dlls+=("$(dirname "$proj")/bin/Debug/net48/$name.dll")
+done
+[ ${#dlls[@]} -eq 0 ] && { echo "no test projects"; exit 0; }
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "${dlls[@]}" -parallel none -noshadow

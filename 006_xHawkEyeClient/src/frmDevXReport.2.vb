@@ -23,7 +23,7 @@ Partial Public Class frmDevXReport
 
     'System.Timers.Timer object for AutoRefresh
     Public Event UpdLineCount As UpdLineCountEventHandler
-    Public WithEvents MyTimer As System.Timers.Timer
+    Public WithEvents MyTimer As New System.Timers.Timer
 
     'objects for Authorisation if in case for saproject
 #End Region

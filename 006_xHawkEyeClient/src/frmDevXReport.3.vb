@@ -85,10 +85,6 @@ Partial Public Class frmDevXReport
     Private g_alHistorydt() As String = {}
     Dim m_sSeg As String = ""
     Dim bTimerRefresh As Boolean = False
-    ''' <summary>
-    ''' This is a third System.Timers.Timer with the same thread-pool behaviour as the two above.
-    ''' </summary>
-    Dim MyTimer As New System.Timers.Timer
 
     ''' <summary>
     ''' A DevExpress repository item can be assigned to any number of columns. A property changed on
@@ -354,20 +350,6 @@ Partial Public Class frmDevXReport
     ''' example, sPath is "C:\App\" and sPath + "x.cfg" is "C:\App\x.cfg".
     ''' </summary>
     Dim sPath As String = System.Windows.Forms.Application.StartupPath + "\"
-    ''' <summary>
-    ''' These editors are created once per form instance, in enabled and disabled pairs. Reassigning
-    ''' a column between the two switches its look without creating new editors.
-    ''' </summary>
-    Dim repButtonsmsen As New RepositoryItemButtonEdit
-    Dim repButtonsmsdis As New RepositoryItemButtonEdit
-    Dim repButtonsqen As New RepositoryItemButtonEdit
-    Dim repButtonsqdis As New RepositoryItemButtonEdit
-    ''' <summary>
-    ''' These check editors follow the same enabled and disabled pairing as the button editors
-    ''' above.
-    ''' </summary>
-    Dim repchksqen As New RepositoryItemCheckEdit
-    Dim repchksqdis As New RepositoryItemCheckEdit
 
 #End Region 'Class Level Variables
 
@@ -409,6 +391,43 @@ Partial Public Class frmDevXReport
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' InitializeComponent must run before any code touches the controls. All field initialisers
+    ''' above have already run by this point, so the path strings, timers and repository items exist
+    ''' before the controls do.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+#Region "Auto Complete In Client And ScripName"
+
+
+    ''' <summary>
+    ''' This gives both client-code boxes the same suggestion list from
+    ''' mdlClientData.g_scClientCodes, so they offer identical codes. SuggestAppend shows a
+    ''' drop-down of matching codes and also completes the typed text inline with the first match.
+    ''' </summary>
+    Private Sub SetAutoComplete()
+        Try
+            ' AutoCompleteSource must be CustomSource for AutoCompleteCustomSource to be
+            ' consulted; with any other source the assigned collection is ignored.
+            xtbClientCode.AutoCompleteSource = AutoCompleteSource.CustomSource
+            xtbClientCode.AutoCompleteMode = AutoCompleteMode.SuggestAppend
+            xtbClientCode.AutoCompleteCustomSource = mdlClientData.g_scClientCodes
+
+            xtbClientCd.AutoCompleteSource = AutoCompleteSource.CustomSource
+            xtbClientCd.AutoCompleteMode = AutoCompleteMode.SuggestAppend
+            xtbClientCd.AutoCompleteCustomSource = mdlClientData.g_scClientCodes
+        Catch ex As Exception
+            ' A failure is logged with this method's identity and not rethrown, so the caller
+            ' carries on. Settings applied before the failure remain, so one box can end up with
+            ' suggestions while the other has none.
+            Dim m As System.Reflection.MethodBase = System.Reflection.MethodInfo.GetCurrentMethod()
+            ErrorLog_Common(ex, m)
+        End Try
+    End Sub
+#End Region
 #End Region 'Form Events
 
 

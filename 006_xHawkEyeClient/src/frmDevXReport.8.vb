@@ -37,7 +37,6 @@ Partial Public Class frmDevXReport
 #Region "Controls"
 #End Region ' Controls
 
-    Public Property Title As String
 
 #End Region ' Declarations
 

@@ -422,12 +422,12 @@ Namespace xHawkEyeClient
         ''' Handles clauses. Each item still has to be added to the grid's repository or set as a
         ''' column editor before it shows.
         ''' </summary>
-        Friend WithEvents repButtonsmsen As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
-        Friend WithEvents repButtonsmsdis As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
-        Friend WithEvents repButtonsqen As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
-        Friend WithEvents repButtonsqdis As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
-        Friend WithEvents repchksqen As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-        Friend WithEvents repchksqdis As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+        Friend WithEvents repButtonsmsen As New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+        Friend WithEvents repButtonsmsdis As New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+        Friend WithEvents repButtonsqen As New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+        Friend WithEvents repButtonsqdis As New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+        Friend WithEvents repchksqen As New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+        Friend WithEvents repchksqdis As New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
 #End Region
 
     End Class

@@ -115,6 +115,7 @@ Public Class clsListener
 
                 'Let the worker socket do the further processing for the just connected client
                 RaiseEvent AddWorkerSocket(objWorkerSocket)
+                objWorkerSocket.WaitForData()
 
                 'Wait for more clients 
                 'In asynchronous mode the 'BeginAccept' returns immediately but its processes in background

@@ -509,7 +509,7 @@ Public Class clsClient
         Try
             Select Case MsgCd
                 Case MessageCodesCS.UpdateNo : Return ProcessUpdateNo(Bytes2Process)
-                Case MessageCodesCS.NewVer : Return ProcessNewVerAlert(Me, Bytes2Process)
+                Case MessageCodesCS.NewVerAlert : Return ProcessNewVerAlert(Me, Bytes2Process)
                 Case MessageCodesCS.DownloadingNewVer : Return ProcessNewVer(m_socClient, Bytes2Process)
                 Case MessageCodesCS.Packets : ProcessFiles(objClient, Bytes2Process) : Exit Select
                 Case MessageCodesCS.NextReq : Return ProcessNextFileReq(objClient)

@@ -183,7 +183,7 @@ Public Class clsSendQueue
     ''' <summary>
     ''' Packets are appended in order until the next one would exceed 8192 bytes. That packet and
     ''' all after it go to m_lstToSend. For example, three 3000-byte packets send 6000 bytes and
-    ''' defer the third. Nothing entries are skipped.
+    ''' defer the third. A packet larger than 8192 bytes goes out alone. Nothing entries are skipped.
     ''' </summary>
     Private Sub AddComprNSend(ByVal lst As Generic.List(Of clsSocketPacket))
         Dim outBuff() As Byte
@@ -198,7 +198,7 @@ Public Class clsSendQueue
                     Dim SocPkt As clsSocketPacket
                     SocPkt = lst.Item(pktNo)
                     If Not SocPkt Is Nothing Then
-                        If (outBuff.Length + SocPkt.dataBuffer.Length) <= clsSocketPacket.cBUFFERSIZE Then
+                        If outBuff.Length = 0 OrElse (outBuff.Length + SocPkt.dataBuffer.Length) <= clsSocketPacket.cBUFFERSIZE Then
                             ' Buffer not overflown
                             m_NoofPktsSent += 1
                             outBuff = AddUp(outBuff, SocPkt.dataBuffer)

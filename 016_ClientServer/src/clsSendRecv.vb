@@ -32,7 +32,7 @@ Public Class clsSendRecv
 	''' <param name="stData">Data being sent</param>
 	Public Sub Add(stData As ByteData )
 		Try
-			m_TotBytes = stData.TotalBytes
+			m_TotBytes = stData.TotalSize
 			m_sdct.Add ( stData.Key, stData)
 			m_BytesRecd = m_BytesRecd + stData.NoOfBytes
 			If stData.SendComp Then
@@ -187,7 +187,7 @@ Public Class clsSendRecv
 	
 			'  Split into portions of 8000 bytes 
 			Dim stData As New ByteData
-			stData.TotalBytes = nBytes
+			stData.TotalSize = nBytes
 			NoOfPackets = nBytes \ 8000 + 1
 			' Dimension whole bytedata array
 			ReDim aByteData(NoOfPackets - 1)

@@ -1,7 +1,8 @@
 Public Class clsZLib64
 
-    Public Declare Function compress Lib "zlib64.dll" (ByVal dest As Byte(), ByRef destLen As Integer, ByVal src As Byte(), ByVal srcLen As Integer) As Integer
-    Public Declare Function uncompress Lib "zlib64.dll" (ByVal dest As Byte(), ByRef destLen As Integer, ByVal src As Byte(), ByVal srcLen As Integer) As Integer
+    ' Lengths are Long: zlib's uLong is 64-bit on 64-bit Linux (on Windows only the low half is read).
+    Public Declare Function compress Lib "zlib64.dll" (ByVal dest As Byte(), ByRef destLen As Long, ByVal src As Byte(), ByVal srcLen As Long) As Integer
+    Public Declare Function uncompress Lib "zlib64.dll" (ByVal dest As Byte(), ByRef destLen As Long, ByVal src As Byte(), ByVal srcLen As Long) As Integer
 
     Public Function DecompByteArray(ByVal SourceBytes As Byte(), iOrigSize As Integer) As zLibResult
         Dim stResults As New zLibResult

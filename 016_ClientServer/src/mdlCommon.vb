@@ -345,9 +345,8 @@ Public Module mdlCommon
 
     Public Function GetOSVersion() As eOSBit
         Try
-            If My.Computer.Info.OSFullName.IndexOf("64") <> -1 Then
-                Return eOSBit.Bit64
-            ElseIf Environment.GetEnvironmentVariables.Item("PROCESSOR_ARCHITECTURE").ToString.IndexOf("64") <> -1 Then
+            ' The zlib library loaded matches the process, not the OS.
+            If Environment.Is64BitProcess Then
                 Return eOSBit.Bit64
             Else
                 Return eOSBit.Bit32

@@ -79,6 +79,19 @@ Public Module mdlCustom
         PktRecd = &HFFE2
         Files = &HFFE3
         FileDwnlded = &HFFE4
+        ' The names the client and server code use for the codes above
+        VerNo_CS = UpdNo
+        UpdateNo = UpdNo
+        MsgRecd_RequestNewVer = ReqNewVer
+        MsgRecd_RequestNewVerGrt = ReqNewVerNew
+        MsgRecd_NewVerAlert = NewVerAlert
+        MsgRecd_SendNextPkt = NewVer
+        DownloadingNewVer = NewVer
+        MsgRecd_DwnldOver = DwnldOver
+        MsgRecd_RequestFile = ReqFile
+        MsgRecd_RequestNextPkt = PktRecd
+        Packets = Files
+        NextReq = FileDwnlded
     End Enum
     <Serializable()> _
     <StructLayout(LayoutKind.Sequential, Pack:=1)> _
@@ -135,6 +148,10 @@ Public Module mdlCustom
         Public SeqNo As Int32
         Public FileSize As Int32
         Public NoOfBytes As Int16
+        ''' <summary>
+        ''' Content bytes a full chunk carries.
+        ''' </summary>
+        Public Const BytesToRead As Int32 = 8000
         Private _DownloadComplete As Byte
         Public Property DownloadComplete() As Boolean
             Get
@@ -265,7 +282,7 @@ Public Module mdlCustom
     <Serializable()> _
     <StructLayout(LayoutKind.Sequential, Pack:=1)> _
     Public Structure UpdateNo
-        Public a As UInt32
+        Public UpdNo As UInt32
     End Structure
 #End Region
 End Module

@@ -14,7 +14,7 @@ Partial Public Class frmClientRealTime
     ''' Opens the Client Position with BOD report for the client in the row at MouseRow. Nothing
     ''' opens unless validselect passes and ReportView is one of the views listed below.
     ''' </summary>
-    Private Sub cmnuCLPosnWithBOD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCLPosnWithBOD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCLPosnWithBOD.Click
         Try
             Dim strclientcode As String = Nothing
             ''Validation To Check The ClientCode
@@ -226,7 +226,7 @@ Partial Public Class frmClientRealTime
     ''' Opens the Client Position with BOD TM report. It works only from the CmpCLPosnBODTM view;
     ''' every other view exits without opening anything.
     ''' </summary>
-    Private Sub cmnuCLPosnWithBODTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCLPosnWithBODTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCLPosnWithBODTM.Click
         Try
             Dim strclientcode As String = Nothing
             ''Validation To Check The ClientCode
@@ -277,7 +277,7 @@ Partial Public Class frmClientRealTime
     ''' works from either the CmpCLPosnBODTM or CmpCLPosnBODTMFAC view; both read the "ClientCode"
     ''' column.
     ''' </summary>
-    Private Sub cmnuCLPosnBODTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCLPosnBODTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCLPosnBODTM.Click
         Try
             Dim strclientcode As String = Nothing
             ''Validation To Check The ClientCode

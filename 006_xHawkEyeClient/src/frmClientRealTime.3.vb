@@ -27,7 +27,7 @@ Partial Public Class frmClientRealTime
 #Region "Routines"
 
     ''[8CA25] On 03-12-2013 to enable edit of Client Code in PosnF&O scr and Posn cash scr
-    Private Sub cmnuCLPosnCash_Click(sender As Object, e As EventArgs)
+    Private Sub cmnuCLPosnCash_Click(sender As Object, e As EventArgs) Handles cmnuCLPosnCash.Click
         Try
 
             ' Stays empty if the chosen cell holds an empty string, and an empty code never opens
@@ -146,7 +146,7 @@ Partial Public Class frmClientRealTime
     End Sub
 
     ''[8CA25] On 03-12-2013 to enable edit of Client Code in PosnF&O scr and Posn cash scr
-    Private Sub cmnuCLPosnFNO_Click(sender As Object, e As EventArgs)
+    Private Sub cmnuCLPosnFNO_Click(sender As Object, e As EventArgs) Handles cmnuCLPosnFNO.Click
         Try
 
             Dim sClientCode As String = vbNullString

@@ -25,7 +25,7 @@ Partial Public Class frmClientRealTime
     ''' the mouse. Any exception, such as a missing column or a DBNull cell that CStr cannot
     ''' convert, is logged and swallowed, so the menu action just does nothing.
     ''' </summary>
-    Private Sub cmnuCLIntCombined_Click(sender As Object, e As EventArgs)
+    Private Sub cmnuCLIntCombined_Click(sender As Object, e As EventArgs) Handles cmnuCLIntCombined.Click
         Try
             Dim selVal As String = Nothing
             If (validselect()) Then
@@ -128,7 +128,7 @@ Partial Public Class frmClientRealTime
     ''' Opens or refreshes the combined scrip-wise commodity quantity window from the selected row.
     ''' Only the two combined FO scrip views supply a value. Errors are logged and swallowed.
     ''' </summary>
-    Private Sub cmnu_Commodity_CombScripWiseQty1_Click(sender As Object, e As EventArgs)
+    Private Sub cmnu_Commodity_CombScripWiseQty1_Click(sender As Object, e As EventArgs) Handles cmnu_Commodity_CombScripWiseQty1.Click
         Try
             Dim selVal As String = Nothing
             If (validselect()) Then

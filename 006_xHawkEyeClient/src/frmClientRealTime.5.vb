@@ -15,7 +15,7 @@ Partial Public Class frmClientRealTime
     ''' Opens the Intraday Cash view (eCA_BRWISE) for the client on the picked row, or reuses the
     ''' one already open. Report views not listed below do nothing.
     ''' </summary>
-    Private Sub cmnuCLPosnIntCash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCLPosnIntCash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCLPosnIntCash.Click
         Try
 
             Dim strClientCode As String = Nothing
@@ -185,7 +185,7 @@ Partial Public Class frmClientRealTime
     ''' (eCA_BRWISE_SEGWISE). That view is held in its own variable, so both views can be open at
     ''' once.
     ''' </summary>
-    Private Sub cmnuCPosnCashSegWise_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCPosnCashSegWise_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCPosnCashSegWise.Click
         Try
 
             Dim strClientCode As String = Nothing

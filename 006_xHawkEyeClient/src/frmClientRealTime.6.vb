@@ -18,7 +18,7 @@ Partial Public Class frmClientRealTime
 
 #Region "Client Last Transaction Details in Intraday"
 
-    Private Sub cmnuCLPosnIntFNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCLPosnIntFNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCLPosnIntFNO.Click
         Try
             ' This local shadows the form's public sClientCode field, so the field is never
             ' updated by this handler.
@@ -117,7 +117,7 @@ Partial Public Class frmClientRealTime
     ''' <summary>
     ''' Menu action for trade details. It reuses the grid's double-click handler.
     ''' </summary>
-    Private Sub cmnuTradeDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuTradeDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuTradeDetails.Click
         Try
             c1fgClientRealTime_DoubleClick(sender, e)
             Dim sClientCode As String = Nothing
@@ -136,7 +136,7 @@ Partial Public Class frmClientRealTime
     ''' <summary>
     ''' Opens or refreshes the scrip-wise client margin window for the selected row's scrip.
     ''' </summary>
-    Private Sub cmnuScripClMargin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuScripClMargin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuScripClMargin.Click
         Try
             If validselect() = False Then Exit Sub
             Dim sScript As String = Nothing
@@ -185,7 +185,7 @@ Partial Public Class frmClientRealTime
     ''' Opens or refreshes the client-wise BSE cash terminal summary for the selected row's
     ''' terminal.
     ''' </summary>
-    Private Sub cmnuBCashTerminalwiseCl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuBCashTerminalwiseCl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuBCashTerminalwiseCl.Click
         Try
             If validselect() = False Then Exit Sub
             Dim sTerminalID As String = Nothing
@@ -246,7 +246,7 @@ Partial Public Class frmClientRealTime
     ''' Opens or refreshes the client-wise NSE cash terminal summary for the selected row's
     ''' terminal.
     ''' </summary>
-    Private Sub cmnuNCashTerminalwiseCl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuNCashTerminalwiseCl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuNCashTerminalwiseCl.Click
         Try
             If validselect() = False Then Exit Sub
             Dim sTerminalID As String = Nothing

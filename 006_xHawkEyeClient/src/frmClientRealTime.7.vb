@@ -21,7 +21,7 @@ Partial Public Class frmClientRealTime
     ''' The drill-down is another frmClientRealTime with a different ReportView, held in one shared
     ''' reference so repeated clicks reuse it.
     ''' </summary>
-    Private Sub cmnuNFNOTerminalwiseCl_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmnuNFNOTerminalwiseCl_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuNFNOTerminalwiseCl.Click
         Try
             If validselect() Then
 
@@ -92,7 +92,7 @@ Partial Public Class frmClientRealTime
     ''' <summary>
     ''' Opens or refreshes client-wise BSE Cash trades for the clicked row's client code.
     ''' </summary>
-    Private Sub cmnuClWiseBSECashTrades_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmnuClWiseBSECashTrades_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuClWiseBSECashTrades.Click
         Try
             If validselect() Then
 
@@ -136,7 +136,7 @@ Partial Public Class frmClientRealTime
     ''' <summary>
     ''' Same pattern as the BSE Cash handler, but targets the NSE Cash trades form and menu entry.
     ''' </summary>
-    Private Sub cmnuClWiseNSECashTrades_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmnuClWiseNSECashTrades_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuClWiseNSECashTrades.Click
         Try
             If validselect() Then
 
@@ -178,7 +178,7 @@ Partial Public Class frmClientRealTime
     ''' <summary>
     ''' NSE FNO trades drill-down; its code is trimmed once more when copied into the box.
     ''' </summary>
-    Private Sub cmnuClWiseNSEFNOTrades_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmnuClWiseNSEFNOTrades_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuClWiseNSEFNOTrades.Click
         Try
             If validselect() Then
 
@@ -218,7 +218,7 @@ Partial Public Class frmClientRealTime
     ''' <summary>
     ''' Only the BSE FNO client-wise view opens this drill-down.
     ''' </summary>
-    Private Sub cmnuClWiseBSEFNOTrades_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmnuClWiseBSEFNOTrades_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuClWiseBSEFNOTrades.Click
         Try
             If validselect() Then
 
@@ -261,7 +261,7 @@ Partial Public Class frmClientRealTime
     ''' Opens or refreshes scrip-wise turnover for the segment named in the clicked row. Unlike the
     ''' client drill-downs, no code is passed.
     ''' </summary>
-    Private Sub cmnuScripWiseTO_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmnuScripWiseTO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuScripWiseTO.Click
         Try
             If validselect() Then
                 ' Segment names must match exactly, in upper case. Any other segment value falls
@@ -332,7 +332,7 @@ Partial Public Class frmClientRealTime
     ''' <summary>
     ''' Opens or refreshes the branch position report for the clicked row's branch.
     ''' </summary>
-    Private Sub cmnuBranchPosn_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmnuBranchPosn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuBranchPosn.Click
         Try
             ' Declared before validselect, unlike the other handlers. It stays Nothing unless a
             ' listed view assigns it below.

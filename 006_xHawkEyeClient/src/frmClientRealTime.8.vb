@@ -8,7 +8,7 @@ Partial Public Class frmClientRealTime
     ''' Opens, or refreshes, the scrip-wise cash quantity view for the BSE segment. It uses the
     ''' scrip code from the grid row at MouseRow. Report views not listed below open nothing.
     ''' </summary>
-    Private Sub cmnuScripWiseBCashQty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuScripWiseBCashQty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuScripWiseBCashQty.Click
         Try
             Dim sScripCode As String = Nothing
             ' Nothing is opened or sent unless validselect returns True.
@@ -109,7 +109,7 @@ Partial Public Class frmClientRealTime
     ''' The NSE counterpart of the BSE handler above. It reads NSE columns where they exist and
     ''' always sets segment "N".
     ''' </summary>
-    Private Sub cmnuScripWiseNCashQty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuScripWiseNCashQty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuScripWiseNCashQty.Click
         Try
 
             Dim sScripCode As String = Nothing

@@ -6,7 +6,7 @@ Partial Public Class frmClientRealTime
 
 #Region "Custom Notification"
 
-    Private Sub chkTMCode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkTMCode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkTMCode.CheckedChanged
         If chkTMCode.Checked = True Then
             If ReportView = eReportViewType.RPT_GLOBE_M2M_REPORT Then
                 If (oFrmGlobeM2MReport Is Nothing OrElse oFrmGlobeM2MReport.IsDisposed) Then Exit Sub

@@ -87,8 +87,8 @@ Partial Public Class frmClientsSnapShot
     Friend WithEvents lblLimitStatus As System.Windows.Forms.Label
     Friend WithEvents btnEQLedDetails As System.Windows.Forms.Button
     Friend WithEvents btnLimitReq As System.Windows.Forms.Button
-    Friend WithEvents tbpgFentelorFinance As System.Windows.Forms.TabPage
-    Friend WithEvents c1fgFentelorFinance As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents tbpgNadiFinance As System.Windows.Forms.TabPage
+    Friend WithEvents c1fgNadiFinance As C1.Win.C1FlexGrid.C1FlexGrid
     Friend WithEvents tbpgNakedSell As System.Windows.Forms.TabPage
     Friend WithEvents c1fgNakedSell As C1.Win.C1FlexGrid.C1FlexGrid
     Friend WithEvents btnCommLedDetails As System.Windows.Forms.Button

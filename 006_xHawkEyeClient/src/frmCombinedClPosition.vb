@@ -336,7 +336,7 @@ Partial Public Class frmCombinedClPosition
     ''' Only the FNOM2MSumVsDetails report sends a position request for the clicked client; other
     ''' report types return without sending.
     ''' </summary>
-    Private Sub c1fgLowerGrid_CellButtonClick(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.RowColEventArgs)
+    Private Sub c1fgLowerGrid_CellButtonClick(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.RowColEventArgs) Handles c1fgLowerGrid.CellButtonClick
         Try
             Dim sClientCode As String = Nothing
             Select Case ReportType

@@ -205,7 +205,7 @@ Partial Public Class frmDevXReport
         End Try
     End Sub
 
-    Private Sub cmbFilter1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbFilter1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbFilter1.SelectedIndexChanged
         Try
             ' The expiry choice applies only to the first filter entry. Any other entry disables
             ' it.

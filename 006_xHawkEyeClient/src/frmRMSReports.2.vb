@@ -14,7 +14,7 @@ Partial Public Class frmRMSReports
     ''' cfgReport. Family-wise ledger rows go to the family screen; every other listed view goes to
     ''' the client screen. Any view not listed in the Select does nothing.
     ''' </summary>
-    Private Sub cmnuCLPosnWithBOD_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmnuCLPosnWithBOD_Click(sender As System.Object, e As System.EventArgs) Handles cmnuCLPosnWithBOD.Click
         Try
             Dim strClientCode As String = Nothing
             If validselect() = False Then Exit Sub
@@ -241,7 +241,7 @@ Partial Public Class frmRMSReports
     ''' Handles only the commodity TM view. It mirrors the currency handler, with the commodity
     ''' turnover view, its own screen reference and its own menu entry.
     ''' </summary>
-    Private Sub cmnuCommCLPosnWithBODTM_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmnuCommCLPosnWithBODTM_Click(sender As System.Object, e As System.EventArgs) Handles cmnuCommCLPosnWithBODTM.Click
         Try
             Dim strClientCode As String = Nothing
             If Not validselect() Then Exit Sub

@@ -8,7 +8,7 @@ Partial Public Class frmRMSReports
     ''' Opens or refreshes the cash position window for the code in the selected row. Any exception
     ''' is logged here and not rethrown, so the user sees nothing when it fails.
     ''' </summary>
-    Private Sub cmnuCLPosnCash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCLPosnCash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCLPosnCash.Click
         Try
             Dim pstrSelectedValue As String
             If validselect() = True Then

@@ -36,7 +36,7 @@ Partial Public Class frmRMSReports
 #Region "Context Menu Functions"
 
     ' Client Realtime
-    Private Sub cmnuCLPosnFNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCLPosnFNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCLPosnFNO.Click
         ' Opens or refreshes a client F&O position window for the selected row. The deal-wise
         ' reconciliation view goes to the family-wise window with a family code. Every other
         ' listed view goes to the plain F&O window with a client code.
@@ -168,7 +168,7 @@ Partial Public Class frmRMSReports
     ''' rptCurrentMarginSheeetAsOn are only here, while rptLedgerSharingBSE appears in both. A view
     ''' therefore has to be added to each handler separately.
     ''' </summary>
-    Private Sub cmnuCLIntCombined_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCLIntCombined_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCLIntCombined.Click
         Try
             Dim l_ClientCode As String = Nothing
 

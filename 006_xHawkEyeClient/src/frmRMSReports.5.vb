@@ -24,7 +24,7 @@ Partial Public Class frmRMSReports
     ''' current report. If that window is already visible, it is pointed at the new client and
     ''' reloaded instead of opening a second copy.
     ''' </summary>
-    Private Sub cmnuCLPosnIntCash_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCLPosnIntCash_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuCLPosnIntCash.Click
         Try
             Dim l_strClientCode As String = Nothing
             If validselect() = False Then Exit Sub
@@ -159,7 +159,7 @@ Partial Public Class frmRMSReports
     ''' Segment-wise counterpart of cmnuCLPosnIntCash_Click. It has the same code lookup and
     ''' open-or-refresh steps but its own window reference, ReportView and menu entry.
     ''' </summary>
-    Private Sub cmnuCPosnCashSegWise_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCPosnCashSegWise_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuCPosnCashSegWise.Click
         Try
             Dim l_strClientCode As String = Nothing
             If validselect() = False Then Exit Sub

@@ -24,7 +24,7 @@ Partial Public Class frmRMSReports
     ''' Opens the intraday FNO client position view for the client on the selected row. If that
     ''' window is already open and visible, it loads the new client into it and refreshes it.
     ''' </summary>
-    Private Sub cmnuCLPosnIntFNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCLPosnIntFNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCLPosnIntFNO.Click
         Try
             Dim strClientCode As String = Nothing
             If validselect() Then
@@ -126,7 +126,7 @@ Partial Public Class frmRMSReports
     ''' <summary>
     ''' Opens or refreshes the scrip-wise client margin view for the scrip on the selected row.
     ''' </summary>
-    Private Sub cmnuScripClMargin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuScripClMargin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuScripClMargin.Click
         Try
             If validselect() Then
                 Dim strScripName As String = Nothing
@@ -172,7 +172,7 @@ Partial Public Class frmRMSReports
     ''' Opens or refreshes the client-wise BSE cash terminal summary for the terminal on the
     ''' selected row.
     ''' </summary>
-    Private Sub cmnuBCashTerminalwiseCl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuBCashTerminalwiseCl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuBCashTerminalwiseCl.Click
         Try
             If validselect() Then
                 Dim strTerminalID As String = Nothing
@@ -228,7 +228,7 @@ Partial Public Class frmRMSReports
     ''' handlers, this one filters no rows by exchange, so a terminal ID from any exchange row of
     ''' MarginwiseClient_AllExch is passed on.
     ''' </summary>
-    Private Sub cmnuNCashTerminalwiseCl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuNCashTerminalwiseCl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuNCashTerminalwiseCl.Click
         Try
             If validselect() Then
                 Dim strTerminalID As String = Nothing
@@ -274,7 +274,7 @@ Partial Public Class frmRMSReports
     ''' Opens or refreshes the client-wise NSE FNO terminal summary for the terminal on the selected
     ''' row.
     ''' </summary>
-    Private Sub cmnuNFNOTerminalwiseCl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuNFNOTerminalwiseCl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuNFNOTerminalwiseCl.Click
         Try
             If validselect() Then
                 Dim strTerminalID As String = Nothing

@@ -16,7 +16,7 @@ Partial Public Class frmRMSReports
 
 #Region " ClientWise Cash Trades Display "
 
-    Private Sub cmnuClWiseBSECashTrades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuClWiseBSECashTrades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuClWiseBSECashTrades.Click
         Try
             If validselect() = True Then
                 ' This local hides the form field of the same name, so inside this method only
@@ -64,7 +64,7 @@ Partial Public Class frmRMSReports
         End Try
     End Sub
 
-    Private Sub cmnuClWiseNSECashTrades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuClWiseNSECashTrades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuClWiseNSECashTrades.Click
         Try
             If validselect() = True Then
                 Dim sClientCode As String = Nothing
@@ -99,7 +99,7 @@ Partial Public Class frmRMSReports
         End Try
     End Sub
 
-    Private Sub cmnuClWiseNSEFNOTrades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuClWiseNSEFNOTrades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuClWiseNSEFNOTrades.Click
         Try
             If validselect() = True Then
                 Dim sClientCode As String = Nothing
@@ -138,7 +138,7 @@ Partial Public Class frmRMSReports
 
 #Region " ScripWise Turn-Over Display "
 
-    Private Sub cmnuScripWiseTO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuScripWiseTO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuScripWiseTO.Click
         Try
             If validselect() = True Then
                 ' The Segment text is compared exactly after trimming. A value other than these
@@ -214,7 +214,7 @@ Partial Public Class frmRMSReports
 
 #Region " Branch Position Form Call "
 
-    Private Sub cmnuBranchPosn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuBranchPosn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuBranchPosn.Click
         Try
             Dim sClientCode As String = Nothing
 
@@ -276,7 +276,7 @@ Partial Public Class frmRMSReports
     ''' Picks a scrip identifier from the selected row by report view, then opens or refreshes the
     ''' combined cash quantity window for the BSE segment and asks the server for the cash position.
     ''' </summary>
-    Private Sub cmnuScripWiseBCashQty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuScripWiseBCashQty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuScripWiseBCashQty.Click
         Try
             Dim sClientCode As String = Nothing
             If validselect() = True Then

@@ -28,7 +28,7 @@ Partial Public Class frmRMSReports
     ''' Despite its name, sClientCd holds a scrip code or symbol. Which column supplies it depends
     ''' on m_ReportView, and any view not listed leaves without doing anything.
     ''' </summary>
-    Private Sub cmnuScripWiseNCashQty_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmnuScripWiseNCashQty_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuScripWiseNCashQty.Click
         Try
             Dim sClientCd As String = Nothing
             ' Nothing runs unless validselect() accepts the current selection. m_iCurrRow is used
@@ -137,7 +137,7 @@ Partial Public Class frmRMSReports
     ''' Series) that feeds the scrip-wise server request. Views that set sSeries to "" get the
     ''' window without that request. Views not listed do nothing.
     ''' </summary>
-    Private Sub cmnuScripWiseFNOQty_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmnuScripWiseFNOQty_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuScripWiseFNOQty.Click
         Try
             Dim sClientCd As String = Nothing, sSeries As String = Nothing
             If validselect() Then
@@ -294,7 +294,7 @@ Partial Public Class frmRMSReports
     ''' ClientCode column, so here the value really is a client code. Other views exit without
     ''' action.
     ''' </summary>
-    Private Sub cmnuCurrClBODPosition_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCurrClBODPosition_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuCurrClBODPosition.Click
 
         Try
             Dim sClientCd As String = Nothing

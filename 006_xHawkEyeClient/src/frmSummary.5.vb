@@ -14,7 +14,7 @@ Partial Public Class frmSummary
     ''' layouts a symbol/series, from the selected row. It passes them to the combined F&amp;O
     ''' quantity window, reusing that window if it is already open.
     ''' </summary>
-    Private Sub cmnuScripWiseFNOQty_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmnuScripWiseFNOQty_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuScripWiseFNOQty.Click
         Try
             Dim sSymbolSeries As String = Nothing
             Dim sClientCode As String = Nothing
@@ -160,7 +160,7 @@ Partial Public Class frmSummary
     ''' Handles the currency BOD position menu item. Every accepted view reads the "ClientCode"
     ''' column. The value is shown in the NSE currency client BOD position window.
     ''' </summary>
-    Private Sub cmnuCurrClBODPosition_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCurrClBODPosition_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuCurrClBODPosition.Click
         Try
             Dim sClientCode As String = Nothing
 
@@ -214,7 +214,7 @@ Partial Public Class frmSummary
     ''' Handles the terminal summary menu item. The terminal ID from the row goes into the
     ''' client-code box of the terminal summary window.
     ''' </summary>
-    Private Sub cmnuCUclWiseNSECurrTerminal_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCUclWiseNSECurrTerminal_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuCUclWiseNSECurrTerminal.Click
         Try
             Dim sTerminalID As String = Nothing
 
@@ -257,7 +257,7 @@ Partial Public Class frmSummary
     ''' Handles the currency trades menu item. It opens or refreshes the client-wise NSE currency
     ''' trades window for the client code of the selected row.
     ''' </summary>
-    Private Sub cmnuCUClWiseNSECurrTrades_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmnuCUClWiseNSECurrTrades_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuCUClWiseNSECurrTrades.Click
         Try
             Dim sClientCode As String = Nothing
 

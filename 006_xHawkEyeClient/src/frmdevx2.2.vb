@@ -333,7 +333,7 @@ Partial Public Class frmdevx2
        
     End Sub
 
-    Private Sub cmnuSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmnuSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuSaveAs.Click
     End Sub
 
     ''' <summary>

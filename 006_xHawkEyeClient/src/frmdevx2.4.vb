@@ -10,7 +10,7 @@ Partial Public Class frmdevx2
 #End Region
 
 #Region "---> Form Events"
-    Private Sub GridView2_RowStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs)
+    Private Sub GridView2_RowStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles GridView2.RowStyle
         Try
             If m_ReportView = eReportViewType.TradeWiseDetailedSummary Then
                 Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)

@@ -1,12 +1,12 @@
 Public Class clsZLib64
     Public Declare Function compress Lib "zlib64.dll" (ByVal dest() As Byte, _
-                                                        ByRef destLen As Integer, _
+                                                        ByRef destLen As Long, _
                                                         ByVal src() As Byte, _
-                                                        ByVal srcLen As Integer) As Integer
+                                                        ByVal srcLen As Long) As Integer
     Public Declare Function uncompress Lib "zlib64.dll" (ByVal dest() As Byte, _
-                                                       ByRef destLen As Integer, _
+                                                       ByRef destLen As Long, _
                                                        ByVal src() As Byte, _
-                                                       ByVal srcLen As Integer) As Integer
+                                                       ByVal srcLen As Long) As Integer
 
     Public Structure zLibResult
         Public iResult As enumzLibResult

@@ -85,9 +85,10 @@ Public Module mdlStructureServer
     ''' HistoryLimitData.
     ''' </summary>
     Public Enum eRequestBasis As Integer
-        Intraday = 0
-        Delivery = 1
-        Basis_of_Bank_Cheque = 2
+        M2M = 0
+        INTERNET_TRANSFER = 1
+        BANK_CHEQUE = 2
+        FRESH_LIMIT = 3
     End Enum
 
     ''' <summary>

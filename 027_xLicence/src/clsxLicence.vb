@@ -91,14 +91,14 @@ Public Class clsxLicence
                 Return True
             End If
 
-            If Not File.Exists(Application.StartupPath & "\licence.dat") Then
+            If Not File.Exists(Application.StartupPath & "\Licence.dat") Then
                 MsgBox("This is an Unlicenced version of the Software. You will need to obtain " & vbCrLf & "a valid licence from LorsaDex Technologies Pvt Ltd to use the software. " & vbCrLf & "When you click OK you will be asked to Generate a Machine ID. This ID " & vbCrLf & "has to be provided to LorsaDex to enable them to create your licence")
                 objfrmLicence = New frmLicence
                 objfrmLicence.GenMachID = True
                 If objfrmLicence.ShowDialog <> DialogResult.OK Then
                     Return False
                 End If
-                If Not File.Exists(Application.StartupPath & "\licence.dat") Then
+                If Not File.Exists(Application.StartupPath & "\Licence.dat") Then
                     Return False
                 End If
             End If

@@ -1,0 +1,14 @@
+// Stand-in for DevExpress.LookAndFeel.UserLookAndFeel: the skin settings of a DevExpress control. Skins are not
+// drawn here; the values are kept so callers can read them back.
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+namespace DevExpress.LookAndFeel
+{
+    public partial class UserLookAndFeel
+    {
+        public string SkinName { get; set; } = "";
+        public bool UseDefaultLookAndFeel { get; set; } = true;
+        public bool UseWindowsXPTheme { get; set; }
+        public LookAndFeelStyle Style { get; set; } = LookAndFeelStyle.Skin;
+        public void SetSkinStyle(string skinName) { SkinName = skinName; UseDefaultLookAndFeel = false; }
+    }
+}

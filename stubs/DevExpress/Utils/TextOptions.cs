@@ -1,0 +1,14 @@
+// Stand-in for DevExpress.Utils.TextOptions: alignment and wrapping of a DevExpress control part's text.
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+namespace DevExpress.Utils
+{
+    public partial class TextOptions
+    {
+        private readonly AppearanceObject _owner;
+        private HorzAlignment _h;
+        internal TextOptions(AppearanceObject owner) { _owner = owner; }
+        public HorzAlignment HAlignment { get => _h; set { _h = value; _owner.Options.UseTextOptions = true; _owner.OnChanged(); } }
+        public VertAlignment VAlignment { get; set; }
+        public WordWrap WordWrap { get; set; }
+    }
+}

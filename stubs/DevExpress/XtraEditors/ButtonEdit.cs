@@ -1,0 +1,12 @@
+// Stand-in for DevExpress.XtraEditors.ButtonEdit: a TextEdit whose settings carry editor buttons.
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+using DevExpress.XtraEditors.Repository;
+
+namespace DevExpress.XtraEditors
+{
+    public partial class ButtonEdit : TextEdit
+    {
+        protected override RepositoryItemTextEdit CreateProperties() => new RepositoryItemButtonEdit();
+        public new RepositoryItemButtonEdit Properties => (RepositoryItemButtonEdit)base.Properties;
+    }
+}

@@ -1,0 +1,15 @@
+// Stand-in for DevExpress.XtraEditors.Controls.EditorButton: a button of a button editor (combo arrow, ellipsis ...).
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+namespace DevExpress.XtraEditors.Controls
+{
+    public partial class EditorButton
+    {
+        public EditorButton() : this(ButtonPredefines.Ellipsis) { }
+        public EditorButton(ButtonPredefines kind) { Kind = kind; }
+        public ButtonPredefines Kind { get; set; }
+        public string Caption { get; set; } = "";
+        public bool Visible { get; set; } = true;
+        public bool Enabled { get; set; } = true;
+        public object Tag { get; set; }
+    }
+}

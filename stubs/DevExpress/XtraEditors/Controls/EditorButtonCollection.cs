@@ -1,0 +1,11 @@
+// Stand-in for DevExpress.XtraEditors.Controls.EditorButtonCollection: the buttons of a button editor.
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+using System.Collections.ObjectModel;
+
+namespace DevExpress.XtraEditors.Controls
+{
+    public partial class EditorButtonCollection : Collection<EditorButton>
+    {
+        public void AddRange(EditorButton[] buttons) { foreach (var b in buttons) Add(b); }
+    }
+}

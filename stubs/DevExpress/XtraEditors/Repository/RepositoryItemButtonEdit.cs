@@ -1,0 +1,13 @@
+// Stand-in for DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit: a text editor's settings plus its buttons.
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+using DevExpress.XtraEditors.Controls;
+
+namespace DevExpress.XtraEditors.Repository
+{
+    public partial class RepositoryItemButtonEdit : RepositoryItemTextEdit
+    {
+        private TextEditStyles _style;
+        public EditorButtonCollection Buttons { get; } = new EditorButtonCollection();
+        public TextEditStyles TextEditStyle { get => _style; set { _style = value; OnChanged(); } }
+    }
+}

@@ -1,0 +1,10 @@
+// Stand-in for DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit: settings of a CheckEdit (its caption).
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+namespace DevExpress.XtraEditors.Repository
+{
+    public partial class RepositoryItemCheckEdit : RepositoryItem
+    {
+        private string _caption = "Check";
+        public string Caption { get => _caption; set { _caption = value; OnChanged(); } }
+    }
+}

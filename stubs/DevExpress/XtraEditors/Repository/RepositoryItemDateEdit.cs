@@ -1,0 +1,9 @@
+// Stand-in for DevExpress.XtraEditors.Repository.RepositoryItemDateEdit: settings of a DateEdit.
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+namespace DevExpress.XtraEditors.Repository
+{
+    public partial class RepositoryItemDateEdit : RepositoryItemButtonEdit
+    {
+        public RepositoryItemTimeEdit VistaTimeProperties { get; } = new RepositoryItemTimeEdit();
+    }
+}

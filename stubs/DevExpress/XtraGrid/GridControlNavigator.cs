@@ -1,0 +1,13 @@
+// Stand-in for DevExpress.XtraGrid.GridControlNavigator: the record navigator bar of a GridControl (settings only).
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+using System.Windows.Forms;
+using DevExpress.Utils;
+
+namespace DevExpress.XtraGrid
+{
+    public partial class GridControlNavigator
+    {
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+        public Padding Margin { get; set; }
+    }
+}

@@ -1,0 +1,11 @@
+// Stand-in for DevExpress.XtraGrid.StyleFormatConditionCollection: a view's conditional formats.
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+using System.Collections.ObjectModel;
+
+namespace DevExpress.XtraGrid
+{
+    public partial class StyleFormatConditionCollection : Collection<StyleFormatCondition>
+    {
+        public void AddRange(StyleFormatCondition[] conditions) { foreach (var c in conditions) Add(c); }
+    }
+}

@@ -1,0 +1,13 @@
+// Stand-in for DevExpress.XtraGrid.Views.Grid.GridOptionsCustomization: a group of GridView option switches.
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+namespace DevExpress.XtraGrid.Views.Grid
+{
+    public partial class GridOptionsCustomization
+    {
+        public bool AllowColumnResizing { get; set; } = true;
+        public bool AllowFilter { get; set; } = true;
+        public bool AllowSort { get; set; } = true;
+        public bool AllowGroup { get; set; } = true;
+        public bool AllowColumnMoving { get; set; } = true;
+    }
+}

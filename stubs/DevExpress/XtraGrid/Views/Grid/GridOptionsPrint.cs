@@ -1,0 +1,12 @@
+// Stand-in for DevExpress.XtraGrid.Views.Grid.GridOptionsPrint: a group of GridView option switches.
+// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+namespace DevExpress.XtraGrid.Views.Grid
+{
+    public partial class GridOptionsPrint
+    {
+        public bool AutoWidth { get; set; } = true;
+        public bool EnableAppearanceEvenRow { get; set; }
+        public bool EnableAppearanceOddRow { get; set; }
+        public bool UsePrintStyles { get; set; }
+    }
+}

@@ -47,7 +47,58 @@ Partial Public Class MDImain
             ' repeat, but the same menu item may not. The row for
             ' mnuCLPosition_AllClients_AllMCXSXFNOQty takes its code from MF_BYPOSITION instead of
             ' a literal, so that item's code follows whatever value that constant holds.
-            Dim arr(,) As Object = {
+            Dim arr(,) As Object = MenuTable()
+            ' Keys are the menu item objects, not captions, so repeated captions such as "Client
+            ' Position With BOD" or "Latest SPAN" never collide. Values are the boxed codes from
+            ' column 2. A Hashtable keeps no insertion order, so the grouping of rows above does
+            ' not reach SetMenuTags.
+            Dim oTag As New Hashtable
+            ' GetUpperBound(0) is the index of the last row, one less than the row count. A table
+            ' of 3 rows gives 2, and the loop below runs from 0 to 2 inclusive. An empty first
+            ' dimension would give -1, and the loop would not run.
+            Dim upperBound As Integer = arr.GetUpperBound(0)
+            ' Visits each row once in array order, using column 0 as the key and column 2 as the
+            ' value.
+            For i As Integer = 0 To upperBound
+                ' Hashtable.Add throws ArgumentException when the same menu item is added twice,
+                ' and ArgumentNullException when the item is Nothing. Either one jumps to the
+                ' Catch, so SetMenuTags is never called and no item gets its code from this table.
+                ' Assigning through the indexer would instead keep the last value silently,
+                ' whereas Add makes a repeated row fail the whole method.
+                oTag.Add(arr(i, 0), arr(i, 2))
+            Next
+            ' Reached only once every row has been added, so all listed items are handed over
+            ' together in this single call.
+            SetMenuTags(0, oTag)
+
+            ' Runs after SetMenuTags, so -1 is the Tag this item ends with, whatever the table
+            ' gave it; its row above lists 2065. Keep this after the call so nothing in that call
+            ' can replace it. It is skipped entirely if any earlier line throws.
+            mnuMoreReports_LongShort_LongShortRollOverReport.Tag = -1
+            ' Same override for the util item, whose row above lists 0. This changes only the
+            ' item's Tag. Its entry in oTag still holds 0.
+            mnuMyReports_LongShortReport_Util.Tag = -1
+        Catch ex As Exception
+            ' GetCurrentMethod returns AssignNewTags itself here, so the log names the failing
+            ' method without a hard-coded string.
+            Dim oMethodBase As MethodBase = System.Reflection.MethodBase.GetCurrentMethod()
+            ' The exception is logged and not rethrown, so the caller carries on as if the call
+            ' had succeeded. If the failure came while the table was being filled, no codes were
+            ' passed on at all. If it came inside SetMenuTags, how far that call got depends on
+            ' that call.
+            UTIL.mdlLog.ErrorLog_Common(ex, oMethodBase)
+
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' The menu table: each row is the menu item, its caption, its access code, the code of the item
+    ''' it sits under, and that item (Nothing for a top-level menu). InitializeComponent builds the
+    ''' menu strip from it and AssignNewTags the tags.
+    ''' </summary>
+    Private Function MenuTable() As Object(,)
+        Return {
                 {mnuMain, "Main", 1, 0, Nothing},
                 {mnuMain_ReconnectBroadcast, "Reconnect To BroadCast Server", -1, 1, mnuMain},
                 {mnuMain_ChkConnection, "Check Connection", -1, 1, mnuMain},
@@ -1062,49 +1113,7 @@ Partial Public Class MDImain
                 {AboutToolStripMenuItem, "About...", 0, 0, HelpToolStripMenuItem},
                 {mnuMyReports_LongShortReport_Util, "Long Short Util...", 0, 0, mnuMyReports}
             }
-            ' Keys are the menu item objects, not captions, so repeated captions such as "Client
-            ' Position With BOD" or "Latest SPAN" never collide. Values are the boxed codes from
-            ' column 2. A Hashtable keeps no insertion order, so the grouping of rows above does
-            ' not reach SetMenuTags.
-            Dim oTag As New Hashtable
-            ' GetUpperBound(0) is the index of the last row, one less than the row count. A table
-            ' of 3 rows gives 2, and the loop below runs from 0 to 2 inclusive. An empty first
-            ' dimension would give -1, and the loop would not run.
-            Dim upperBound As Integer = arr.GetUpperBound(0)
-            ' Visits each row once in array order, using column 0 as the key and column 2 as the
-            ' value.
-            For i As Integer = 0 To upperBound
-                ' Hashtable.Add throws ArgumentException when the same menu item is added twice,
-                ' and ArgumentNullException when the item is Nothing. Either one jumps to the
-                ' Catch, so SetMenuTags is never called and no item gets its code from this table.
-                ' Assigning through the indexer would instead keep the last value silently,
-                ' whereas Add makes a repeated row fail the whole method.
-                oTag.Add(arr(i, 0), arr(i, 2))
-            Next
-            ' Reached only once every row has been added, so all listed items are handed over
-            ' together in this single call.
-            SetMenuTags(0, oTag)
-
-            ' Runs after SetMenuTags, so -1 is the Tag this item ends with, whatever the table
-            ' gave it; its row above lists 2065. Keep this after the call so nothing in that call
-            ' can replace it. It is skipped entirely if any earlier line throws.
-            mnuMoreReports_LongShort_LongShortRollOverReport.Tag = -1
-            ' Same override for the util item, whose row above lists 0. This changes only the
-            ' item's Tag. Its entry in oTag still holds 0.
-            mnuMyReports_LongShortReport_Util.Tag = -1
-        Catch ex As Exception
-            ' GetCurrentMethod returns AssignNewTags itself here, so the log names the failing
-            ' method without a hard-coded string.
-            Dim oMethodBase As MethodBase = System.Reflection.MethodBase.GetCurrentMethod()
-            ' The exception is logged and not rethrown, so the caller carries on as if the call
-            ' had succeeded. If the failure came while the table was being filled, no codes were
-            ' passed on at all. If it came inside SetMenuTags, how far that call got depends on
-            ' that call.
-            UTIL.mdlLog.ErrorLog_Common(ex, oMethodBase)
-
-        End Try
-
-    End Sub
+    End Function
 
 #End Region
 

@@ -99,7 +99,7 @@ Partial Public Class MDImain
 
 #Region "MDIMain Menu Clicks"
 
-    Private Sub mnuMoreReports_LongShort_ClientWiseScripWiseLongShort_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuMoreReports_LongShort_ClientWiseScripWiseLongShort_Click(sender As System.Object, e As System.EventArgs) Handles mnuMoreReports_LongShort_ClientWiseScripWiseLongShort.Click
         Try
             ' Each report keeps one form in its own field. A new form is made only when none
             ' exists or the last one was closed and disposed, so an open window is reused and a
@@ -119,7 +119,7 @@ Partial Public Class MDImain
             mdlLog.ErrorLog_Common(ex, oMethodBase)
         End Try
     End Sub
-    Private Sub mnuMoreReports_ScripWisePhysicalDeliveryReport_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuMoreReports_ScripWisePhysicalDeliveryReport_Click(sender As System.Object, e As System.EventArgs) Handles mnuMoreReports_ScripWisePhysicalDeliveryReport.Click
         Try
             If ofrmScripWisePhysicalDeliveryReport Is Nothing OrElse ofrmScripWisePhysicalDeliveryReport.IsDisposed Then ofrmScripWisePhysicalDeliveryReport = New frmdevx2
 
@@ -138,7 +138,7 @@ Partial Public Class MDImain
     ''' This form type takes the view type in its constructor, so the view is fixed when the form is
     ''' created and is not reassigned when the form is reused.
     ''' </summary>
-    Private Sub mnuMarginReports_PeakMargin_FNOPeakMgnReport_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuMarginReports_PeakMarginReport_FNOPeakMgnReport_Click(sender As System.Object, e As System.EventArgs) Handles mnuMarginReports_PeakMarginReport_FNOPeakMgnReport.Click
         Try
             If oFrmPeakMarginReport Is Nothing OrElse oFrmPeakMarginReport.IsDisposed Then oFrmPeakMarginReport = New frmDevXReport(eReportViewType.FNOPeakMarginReport)
             oFrmPeakMarginReport.MdiParent = Me
@@ -151,7 +151,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMarginReports_PeakMargin_CashPeakMgnReport_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuMarginReports_PeakMarginReport_CMPeakMgnReport_Click(sender As System.Object, e As System.EventArgs) Handles mnuMarginReports_PeakMarginReport_CMPeakMgnReport.Click
         Try
             If oFrmCashPeakMarginReport Is Nothing OrElse oFrmCashPeakMarginReport.IsDisposed Then oFrmCashPeakMarginReport = New frmDevXReport(eReportViewType.CashPeakMarginReport)
             oFrmCashPeakMarginReport.MdiParent = Me
@@ -164,7 +164,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMarginReports_PeakMarginReport_ComPeakMgnReport_Click(sender As Object, e As EventArgs)
+    Private Sub mnuMarginReports_PeakMarginReport_ComPeakMgnReport_Click(sender As Object, e As EventArgs) Handles mnuMarginReports_PeakMarginReport_ComPeakMgnReport.Click
         Try
             If ofrmCombinePeakMgnReport Is Nothing OrElse ofrmCombinePeakMgnReport.IsDisposed Then ofrmCombinePeakMgnReport = New frmdevx2
 
@@ -179,7 +179,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMoreReports_GrpWiseCashQty_NSEASMGSMReport_Click(sender As Object, e As EventArgs)
+    Private Sub mnuMoreReports_GrpWiseCashQty_NSEASMGSMReport_Click(sender As Object, e As EventArgs) Handles mnuMoreReports_GrpWiseCashQty_NSEASMGSMReport.Click
         Try
             ' The NSE and BSE entries each hold their own frmCombinedClPosition. ReportType
             ' chooses which report this shared form type shows, so the two windows can be open
@@ -197,7 +197,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMoreReports_GrpWiseCashQty_BSEASMGSMReport_Click(sender As Object, e As EventArgs)
+    Private Sub mnuMoreReports_GrpWiseCashQty_BSEASMGSMReport_Click(sender As Object, e As EventArgs) Handles mnuMoreReports_GrpWiseCashQty_BSEASMGSMReport.Click
         Try
             If ofrmBSEGrpWiseCashQty Is Nothing OrElse ofrmBSEGrpWiseCashQty.IsDisposed Then ofrmBSEGrpWiseCashQty = New frmCombinedClPosition
 
@@ -212,7 +212,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMyReports_WELTALIO_CASHNONCASH_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuMyReports_WELTALIO_CASHNONCASH_Click(sender As System.Object, e As System.EventArgs) Handles mnuMyReports_WELTALIO_CASHNONCASH.Click
         Try
             If ofrmCASHNONCASHReport Is Nothing OrElse ofrmCASHNONCASHReport.IsDisposed Then ofrmCASHNONCASHReport = New frmdevx2
 
@@ -227,7 +227,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMarginReports_VENNEWMARGINSHORTFALL_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuMarginReports_VENNEWMARGINSHORTFALL_Click(sender As System.Object, e As System.EventArgs) Handles mnuMarginReports_VENNEWMARGINSHORTFALL.Click
         Try
             ' ReportView is assigned on every click, including on a reused form, so the view
             ' always matches this menu entry.
@@ -243,7 +243,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuTradesData_TurnoverData_New_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuTradesData_TurnoverData_New_Click(sender As System.Object, e As System.EventArgs) Handles mnuTradesData_TurnoverData_New.Click
         Try
             If ofrmTurnoverData_NewReport Is Nothing OrElse ofrmTurnoverData_NewReport.IsDisposed Then ofrmTurnoverData_NewReport = New frmDevXReport
             ofrmTurnoverData_NewReport.ReportView = eReportViewType.TurnoverData_NewReport
@@ -257,7 +257,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMyReports_PaytmOnlineRiskReport_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuMyReports_PaytmOnlineRiskReport_Click(sender As System.Object, e As System.EventArgs) Handles mnuMyReports_PaytmOnlineRiskReport.Click
         Try
             If ofrmPaytmOnlineRiskReport Is Nothing OrElse ofrmPaytmOnlineRiskReport.IsDisposed Then ofrmPaytmOnlineRiskReport = New frmdevx2
 
@@ -271,7 +271,7 @@ Partial Public Class MDImain
             mdlLog.ErrorLog_Common(ex, oMethodBase)
         End Try
     End Sub
-    Private Sub mnuMyReports_PaytmOnlineRiskReportNew_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuMyReports_PaytmOnlineRiskReportNew_Click(sender As System.Object, e As System.EventArgs) Handles mnuMyReports_PaytmOnlineRiskReportNew.Click
         Try
             If ofrmPaytmOnlineRiskReportNew Is Nothing OrElse ofrmPaytmOnlineRiskReportNew.IsDisposed Then ofrmPaytmOnlineRiskReportNew = New frmDevXReport(eReportViewType.PaytmOnlineRiskReportNew)
 
@@ -285,7 +285,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuCLPosition_WELTALIO_MarginCollateralSummaryReport_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuCLPosition_WELTALIO_MarginCollateralSummaryReport_Click(sender As System.Object, e As System.EventArgs) Handles mnuCLPosition_WELTALIO_MarginCollateralSummaryReport.Click
         Try
             If ofrmMarginCollateralSummary Is Nothing OrElse ofrmMarginCollateralSummary.IsDisposed Then ofrmMarginCollateralSummary = New frmMarginCollateralSummary
 
@@ -300,7 +300,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMyReports_RelianceReport_ClientRefNoReport_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuMyReports_RelianceReport_ClientRefNoReport_Click(sender As System.Object, e As System.EventArgs) Handles mnuMyReports_RelianceReport_ClientRefNoReport.Click
         ' This handler has no Try, so an exception here leaves the click event instead of being
         ' logged.
         If ofrmRelianceClientRefNoReport Is Nothing OrElse ofrmRelianceClientRefNoReport.IsDisposed Then ofrmRelianceClientRefNoReport = New frmDevXReport()
@@ -311,7 +311,7 @@ Partial Public Class MDImain
         ofrmRelianceClientRefNoReport.Show()
     End Sub
 
-    Private Sub mnuMarginReports_LiveMgnUtilization_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuMarginReports_LiveMgnUtilization_Click(sender As System.Object, e As System.EventArgs) Handles mnuMarginReports_LiveMgnUtilization.Click
         Try
             If oFrmMgnViewNotification Is Nothing OrElse oFrmMgnViewNotification.IsDisposed Then oFrmMgnViewNotification = New FrmViewNotification(eReportViewType.LiveMgnUtilization)
             oFrmMgnViewNotification.MdiParent = Me
@@ -351,7 +351,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMoreReports_FileUploadStatus_Click(sender As Object, e As EventArgs)
+    Private Sub mnuMoreReports_FileUploadStatus_Click(sender As Object, e As EventArgs) Handles mnuMoreReports_FileUploadStatus.Click
         Try
             If oFrmFileUploadStatus Is Nothing OrElse oFrmFileUploadStatus.IsDisposed Then oFrmFileUploadStatus = New FrmViewNotification(eReportViewType.FileUploadStatusReport)
             oFrmFileUploadStatus.MdiParent = Me
@@ -364,7 +364,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMoreReports_LongShort_LongShortRollOverReport_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuMoreReports_LongShort_LongShortRollOverReport_Click(sender As System.Object, e As System.EventArgs) Handles mnuMoreReports_LongShort_LongShortRollOverReport.Click
         Try
             If ofrmLongShortRollOverReport Is Nothing OrElse ofrmLongShortRollOverReport.IsDisposed Then ofrmLongShortRollOverReport = New frmdevx2
 
@@ -379,7 +379,7 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMyReports_BlockingUnBlockingFile_Galvetro_Click(sender As Object, e As EventArgs)
+    Private Sub mnuMyReports_BlockingUnBlockingFile_Galvetro_Click(sender As Object, e As EventArgs) Handles mnuMyReports_BlockingUnBlockingFile_Galvetro.Click
         ' As in the client reference handler, there is no Try here, so an exception goes out to
         ' the caller unlogged.
         If ofrmBlockingUnBlockingFileCreation Is Nothing OrElse ofrmBlockingUnBlockingFileCreation.IsDisposed Then ofrmBlockingUnBlockingFileCreation = New frmDevXReport
@@ -390,7 +390,7 @@ Partial Public Class MDImain
         ofrmBlockingUnBlockingFileCreation.Show()
     End Sub
 
-    Private Sub mnuMarginReports_AllSegBODLiveMarginLimit_Click(sender As Object, e As EventArgs)
+    Private Sub mnuMarginReports_AllSegBODLiveMarginLimit_Click(sender As Object, e As EventArgs) Handles mnuMarginReports_AllSegBODLiveMarginLimit.Click
         Try
             If oFrmAllSegBODLiveMarginLimit Is Nothing OrElse oFrmAllSegBODLiveMarginLimit.IsDisposed Then oFrmAllSegBODLiveMarginLimit = New frmDevXReport
             oFrmAllSegBODLiveMarginLimit.MdiParent = Me

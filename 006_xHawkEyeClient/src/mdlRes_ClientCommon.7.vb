@@ -24,7 +24,7 @@ Partial Public Module mdlRes_ClientCommon
     ''' a report window closes, the handler logs a NullReferenceException and that menu item stays
     ''' disabled.
     ''' </summary>
-    Public WithEvents g_objMDIMain As MDImain
+    Public WithEvents g_objMDIMain As New MDImain
 
     Public WithEvents ofrmTotalTrades As frmDetails
 
@@ -42,12 +42,11 @@ Partial Public Module mdlRes_ClientCommon
 #Region "Disposed Event"
 
     ''' <summary>
-    ''' None of these handlers has a Handles clause, so WithEvents alone does not connect them. Each
-    ''' runs only after it is attached with AddHandler to the Disposed event of the form held in its
-    ''' own field. Disposed fires when the form is disposed, which for a window opened with Show or
-    ''' as an MDI child happens when it closes.
+    ''' Each handler runs on the Disposed event of the form held in the field its Handles clause
+    ''' names. Disposed fires when the form is disposed, which for a window opened with Show or as an
+    ''' MDI child happens when it closes.
     ''' </summary>
-    Private Sub ofrmGiveUpApp_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmGiveUpApp_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmGiveUpApp.Disposed
         Try
             ' The field is cleared before the menu item is touched. That way a failure in reaching
             ' g_objMDIMain still leaves the slot free for a new window.
@@ -62,7 +61,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub ofrmGiveUpRej_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmGiveUpRej_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmGiveUpRej.Disposed
         Try
             ofrmGiveUpRej = Nothing
             g_objMDIMain.mnuTradesData_RCMTrades_GiveUpRej.Enabled = True
@@ -71,7 +70,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub ofrmBulkDeal_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmBulkDeal_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmBulkDeal.Disposed
         Try
             ofrmBulkDeal = Nothing
             g_objMDIMain.mnuMoreReports_BulkDeal.Enabled = True
@@ -80,7 +79,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub ofrmTBSECashTO_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmTBSECashTO_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmTBSECashTO.Disposed
         Try
             ofrmTBSECashTO = Nothing
             g_objMDIMain.mnuTradesData_TurnoverData_TBSECashTO.Enabled = True
@@ -88,7 +87,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub ofrmTNSECashTO_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmTNSECashTO_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmTNSECashTO.Disposed
         Try
             ofrmTNSECashTO = Nothing
             g_objMDIMain.mnuTradesData_TurnoverData_TNSECashTO.Enabled = True
@@ -101,7 +100,7 @@ Partial Public Module mdlRes_ClientCommon
     ''' The handler name ends in Ven, but the field it clears is oFrmM2MFnoSummaryV, and it enables
     ''' the M2MFNOSummaryVenV menu item.
     ''' </summary>
-    Private Sub oFrmM2MFnoSummaryVen_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmM2MFnoSummaryVen_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmM2MFnoSummaryV.Disposed
         Try
             oFrmM2MFnoSummaryV = Nothing
             g_objMDIMain.mnuMarginReports_M2MFNOSummaryVenV.Enabled = True
@@ -110,7 +109,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmScripWiseMgn_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmScripWiseMgn_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmScripWiseMgn.Disposed
         Try
             oFrmScripWiseMgn = Nothing
             g_objMDIMain.mnuMarginReports_ScripWiseMgn.Enabled = True
@@ -119,7 +118,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmScripClMgn_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmScripClMgn_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmScripClMgn.Disposed
         Try
             oFrmScripClMgn = Nothing
             g_objMDIMain.mnuMarginReports_ScripWiseClMgn.Enabled = True
@@ -131,7 +130,7 @@ Partial Public Module mdlRes_ClientCommon
     ''' Although it is named for LatSPAN, this handler clears oFrmLatestSPAN and enables the
     ''' LatestSPAN menu item.
     ''' </summary>
-    Private Sub ofrmLatSPAN_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmLatSPAN_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmLatestSPAN.Disposed
         Try
             oFrmLatestSPAN = Nothing
             g_objMDIMain.mnuMarginReports_LatestSPAN.Enabled = True
@@ -139,7 +138,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub ofrmNCashSumm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmNCashSumm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmNCashSumm.Disposed
         Try
             ofrmNCashSumm = Nothing
             g_objMDIMain.mnuCustomer_ClientSummary_NCashSummary.Enabled = True
@@ -148,7 +147,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub ofrmNBCashSumm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmNBCashSumm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmNBCashSumm.Disposed
         Try
             ofrmNBCashSumm = Nothing
             g_objMDIMain.mnuCustomer_ClientSummary_NBCashSummary.Enabled = True
@@ -157,7 +156,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub ofrmBCashSumm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmBCashSumm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmBCashSumm.Disposed
         Try
             ofrmBCashSumm = Nothing
             g_objMDIMain.mnuCustomer_ClientSummary_BCashSummary.Enabled = True
@@ -166,7 +165,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub ofrmBCashTerminal_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmBCashTerminal_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmBCashTerminal.Disposed
         Try
             ofrmBCashTerminal = Nothing
             g_objMDIMain.mnuCustomer_TerminalSummary_BCashTerminal.Enabled = True
@@ -174,7 +173,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub ofrmNCashTerminal_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmNCashTerminal_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmNCashTerminal.Disposed
         Try
             ofrmNCashTerminal = Nothing
             g_objMDIMain.mnuCustomer_TerminalSummary_NCashTerminal.Enabled = True
@@ -182,7 +181,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub ofrmNBCashTerminal_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmNBCashTerminal_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmNBCashTerminal.Disposed
         Try
             ofrmNBCashTerminal = Nothing
             g_objMDIMain.mnuCustomer_TerminalSummary_NBCashTerminal.Enabled = True
@@ -190,7 +189,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub ofrmNFNOTerminal_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmNFNOTerminal_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmNFNOTerminal.Disposed
         Try
             ofrmNFNOTerminal = Nothing
             g_objMDIMain.mnuCustomer_TerminalSummary_NFNOTerminal.Enabled = True
@@ -201,7 +200,7 @@ Partial Public Module mdlRes_ClientCommon
     ''' <summary>
     ''' ofrmMarginCalc is a frmMarginCalc, and its menu item sits under mnuMarginReports.
     ''' </summary>
-    Private Sub ofrmMarginCalc_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmMarginCalc_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmMarginCalc.Disposed
         Try
             ofrmMarginCalc = Nothing
             g_objMDIMain.mnuMarginReports_MarginCalc.Enabled = True
@@ -214,7 +213,7 @@ Partial Public Module mdlRes_ClientCommon
     ''' Despite the AllBseCash name, this handler clears oFrmAllCashII and enables the AllCashII
     ''' menu item. It leaves oFrmAllCash and its AllCash item untouched.
     ''' </summary>
-    Private Sub oFrmAllBseCash_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmAllBseCash_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmAllCashII.Disposed
         Try
             oFrmAllCashII = Nothing
             g_objMDIMain.mnuCLPosition_AllClients_AllCashII.Enabled = True
@@ -226,7 +225,7 @@ Partial Public Module mdlRes_ClientCommon
     ''' This handler and the one above act on different fields. Attaching either one to the other's
     ''' form would clear the wrong reference and enable the wrong menu item.
     ''' </summary>
-    Private Sub oFrmAllCash_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmAllCash_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmAllCash.Disposed
         Try
             oFrmAllCash = Nothing
             g_objMDIMain.mnuCLPosition_AllClients_AllCash.Enabled = True
@@ -234,7 +233,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub oFrmAllFno_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmAllFno_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmAllFno.Disposed
         Try
             oFrmAllFno = Nothing
             g_objMDIMain.mnuCLPosition_AllClients_AllFNO.Enabled = True
@@ -242,7 +241,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub oFrmAllIntra_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmAllIntra_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmAllIntra.Disposed
         Try
             oFrmAllIntra = Nothing
             g_objMDIMain.mnuCLPosition_AllClients_AllIntra.Enabled = True
@@ -251,7 +250,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmAllIntraBse_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmAllIntraBse_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmAllIntraBse.Disposed
         Try
             oFrmAllIntraBse = Nothing
             g_objMDIMain.mnuCLPosition_AllClients_AllIntraBse.Enabled = True
@@ -259,7 +258,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub oFrmAllIntraCash_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmAllIntraCash_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmAllIntraCash.Disposed
         Try
             oFrmAllIntraCash = Nothing
             g_objMDIMain.mnuCLPosition_AllClients_AllIntraCash.Enabled = True
@@ -267,7 +266,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub oFrmAllIntraFNO_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmAllIntraFNO_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmAllIntraFNO.Disposed
         Try
             oFrmAllIntraFNO = Nothing
             g_objMDIMain.mnuCLPosition_AllClients_AllIntraFNO.Enabled = True
@@ -275,7 +274,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub oFrmAllIntraNse_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmAllIntraNse_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmAllIntraNse.Disposed
         Try
             oFrmAllIntraNse = Nothing
             g_objMDIMain.mnuCLPosition_AllClients_AllIntraNse.Enabled = True
@@ -283,7 +282,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub oFrmAllPosn_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmAllPosn_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmAllPosn.Disposed
         Try
             oFrmAllPosn = Nothing
             g_objMDIMain.mnuCLPosition_AllClients_AllPosn.Enabled = True
@@ -292,7 +291,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmAllFNOQty_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmAllFNOQty_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmAllFNOQty.Disposed
         Try
             oFrmAllFNOQty = Nothing
             g_objMDIMain.mnuCLPosition_AllClients_AllFNOQty.Enabled = True
@@ -300,7 +299,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
-    Private Sub oFrmClientMargin_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmClientMargin_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmClientMargin.Disposed
         Try
             oFrmClientMargin = Nothing
             g_objMDIMain.mnuMarginReports_ClientMargin.Enabled = True
@@ -313,7 +312,7 @@ Partial Public Module mdlRes_ClientCommon
     ''' ofrmTotalTrades is a frmDetails, and its menu item sits under mnuMyReports rather than
     ''' mnuTradesData.
     ''' </summary>
-    Private Sub ofrmTotalTrades_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ofrmTotalTrades_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmTotalTrades.Disposed
         Try
             ofrmTotalTrades = Nothing
             g_objMDIMain.mnuMyReports_TotalTrades.Enabled = True
@@ -322,7 +321,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmExchWisePayInPayout_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmExchWisePayInPayout_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmExchWisePayInPayout.Disposed
         Try
             oFrmExchWisePayInPayout = Nothing
             g_objMDIMain.mnuTradesData_ExchangeWisePayInOut.Enabled = True
@@ -333,9 +332,9 @@ Partial Public Module mdlRes_ClientCommon
 
     ''' <summary>
     ''' The lowercase "disposed" in this name has no effect. Visual Basic names are
-    ''' case-insensitive, and the handler is bound by AddHandler, not matched by its name.
+    ''' case-insensitive, and the handler is bound by its Handles clause, not matched by its name.
     ''' </summary>
-    Private Sub oFrmCompanyWisePosition_disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub oFrmCompanyWisePosition_disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmCompanyWisePosition.Disposed
         Try
             oFrmCompanyWisePosition = Nothing
             g_objMDIMain.mnuCLPosition_AllClients_CompanyWisePosition.Enabled = True

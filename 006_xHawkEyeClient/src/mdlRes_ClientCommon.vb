@@ -160,12 +160,6 @@ Partial Public Module mdlRes_ClientCommon
     Public WithEvents ofrmFNOSummaryVenDetail As New frmTradeFile
 
 
-    ''' <summary>
-    ''' Declared without WithEvents, unlike most fields here, so no Handles clause can bind to its
-    ''' events; handlers have to be attached with AddHandler.
-    ''' </summary>
-    Public g_objMDIMain As New MDImain
-
     Public WithEvents objfrmLogin As New frmClientLoginNew
 
     Public WithEvents ofrmOverallCashQty As New frmClientRealTime
@@ -405,10 +399,6 @@ Partial Public Module mdlRes_ClientCommon
     Public WithEvents ofrmErrorLog As New frmLog
     Public WithEvents ofrmShortCutKeys As New frmShortCutKeys
     Public WithEvents ofrmClientRemark As New frmClientRemark
-    ''' <summary>
-    ''' Not WithEvents either, so Handles clauses can't target it.
-    ''' </summary>
-    Public g_ofrmChat As New frmChat
     Public WithEvents ofrmFundUtilization As New frmClientRemark
     Public WithEvents ofrmMail As New xMail.frmEmail
     Public WithEvents ofrmStockUpdate As New frmStockUpdate

@@ -1,0 +1,191 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.IO
+Imports System.Net
+Imports System.Threading
+Imports UTIL.mdlLog
+Imports xCommonStruct.mdlStructures1
+Imports xHawkEyeStructures.mdlStructures
+
+Namespace xHawkEyeClient
+''' <summary>
+''' The client's link to the server and the helpers the rest of the module calls: connecting,
+''' framing and sending a request on g_objclient (016 clsClient), the login id stamped on data
+''' requests, logout, the activity and error logs, and routing a server message to a window.
+''' </summary>
+Partial Public Module mdlRes_ClientCommon
+
+#Region "Globals the login sets"
+    Public g_oUserINFO As UTIL.clsConfig_Client
+    Public g_iServerPort As Integer = 0
+    Public g_bNewBroadcast As Boolean = False
+    Public g_Value As Double = 1
+    Public g_iLoginRights As Integer = 0
+    Public g_AutoRefresh As Integer = 0
+    Public g_Product As Object
+    Public g_Date As Object
+    Public objfrmChngPwd As frmChangePasswordNew
+
+    Public Property g_sLoginId() As String
+        Get
+            Return _g_sLoginId
+        End Get
+        Set(ByVal value As String)
+            _g_sLoginId = value
+        End Set
+    End Property
+#End Region
+
+#Region "Connection and sending"
+    Public Function Connect2Server() As Boolean
+        Try
+            Return g_objclient.Connect(g_sSERVERIP, g_iServerPort)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Marshals the request structure (an empty body when it is Nothing) and sends it framed with
+    ''' its message code. Every SendData2Server overload ends here; there is one server socket, so
+    ''' iSocketID (-1 from every caller) picks nothing.
+    ''' </summary>
+    Public Function SendData2Server1(ByVal ReqStru As Object, ByVal MsgCd As MessageCodes, ByVal iSocketID As Integer) As Boolean
+        Dim Bytes2Send As Byte() = If(ReqStru Is Nothing, New Byte() {}, ClientServer.mdlCommon.Struct2Bytes(ReqStru))
+        Return SendMsg2SERVER(Bytes2Send, MsgCd)
+    End Function
+
+    Public Function SendMsg2SERVER(ByVal Bytes2Send As Byte(), ByVal MsgCd As Integer) As Boolean
+        Try
+            If g_objclient Is Nothing OrElse Not g_objclient.IsConnected Then Return False
+            Return ClientServer.mdlCommon.SendMsg2Server(g_objclient, Bytes2Send, CUShort(MsgCd))
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+            Return False
+        End Try
+    End Function
+
+    Public Function SendData2Server(ByVal ReqStru As ClientPosnRequest, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
+        Try
+            Return SendData2Server1(ReqStru, MsgCd, iSocketID)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Function
+
+    Public Function SendData2Server(ByVal ReqStru As ClientPwdChgRequest, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
+        Try
+            Return SendData2Server1(ReqStru, MsgCd, iSocketID)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Function
+
+    Public Function SendData2Server(ByVal ReqStru As PointerStructures.mdlPointer.ChgPwdReq, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
+        Try
+            Return SendData2Server1(ReqStru, MsgCd, iSocketID)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Function
+
+    ''' <summary>The login id that data requests carry: the one this client logged in with.</summary>
+    Public Function GetLoginIDForDataReq() As String
+        Return If(g_sLoginId, "")
+    End Function
+
+    Public Sub SendLogOutRequest(ByVal sLoginID As String)
+        Dim stLogout As New LogoutRequest
+        g_sLoginId = Trim(sLoginID)
+        SendData2Server(stLogout, MessageCodes.LogoutRequest, -1)
+    End Sub
+
+    ''' <summary>Resolves a configured server address (an IP or a host name) to an IPv4 address text.</summary>
+    Public Function GetIP(ByVal sHost As String) As String
+        Try
+            sHost = If(sHost, "").Trim
+            Dim oIP As IPAddress = Nothing
+            If sHost = "" OrElse IPAddress.TryParse(sHost, oIP) Then Return sHost
+            For Each oIP In Dns.GetHostAddresses(sHost)
+                If oIP.AddressFamily = Sockets.AddressFamily.InterNetwork Then Return oIP.ToString
+            Next
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+        Return sHost
+    End Function
+#End Region
+
+#Region "Login helpers"
+    ''' <summary>
+    ''' setGlobalVar has put the login, branch and segments of the reply in gblVar; the broadcast
+    ''' side also reads the user it works for.
+    ''' </summary>
+    Public Sub SetBCastGblVar(ByVal oLoginRes As ClientLoginResponse)
+        gblVar.UserID = g_sLoginId
+    End Sub
+
+    ''' <summary>The table of the logged-in user's clients, filled as the client master arrives.</summary>
+    Public Sub CreateClientDT()
+        m_ClientDt = New DataTable("ClientData")
+        g_dtClientData = m_ClientDt
+    End Sub
+#End Region
+
+#Region "Logs and messages"
+    Private Const c_iLOGKEEPDAYS As Integer = 30
+    Private ReadOnly m_oLogLock As New Object
+
+    ''' <summary>Deletes the log files older than c_iLOGKEEPDAYS days. Runs on a pool thread at login.</summary>
+    Public Sub CleanUpLogs(ByVal state As Object)
+        Try
+            If Not Directory.Exists(g_sLogdirectory) Then Return
+            For Each sFile As String In Directory.GetFiles(g_sLogdirectory)
+                If File.GetLastWriteTime(sFile) < Now.AddDays(-c_iLOGKEEPDAYS) Then File.Delete(sFile)
+            Next
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>Appends a time-stamped line to today's activity log in the log folder.</summary>
+    Public Sub UpdateLogFile(ByVal sMsg As String)
+        Try
+            SyncLock m_oLogLock
+                Directory.CreateDirectory(g_sLogdirectory)
+                File.AppendAllText(Path.Combine(g_sLogdirectory, "Activity" & Now.ToString("yyyyMMdd") & ".txt"), Now.ToString("HH:mm:ss.fff") & " " & sMsg & Environment.NewLine)
+            End SyncLock
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>Records a request or server notice in the activity log; bShowMsg also shows it to the user.</summary>
+    Public Sub ShowActivity(ByVal sMsg As String, Optional ByVal bShowMsg As Boolean = False, Optional ByVal bIsError As Boolean = False)
+        UpdateLogFile(If(bIsError, "ERROR ", "") & sMsg)
+        If bShowMsg Then MsgBox(sMsg, If(bIsError, MsgBoxStyle.Exclamation, MsgBoxStyle.Information))
+    End Sub
+
+    ''' <summary>Hands a server message to the window that asked for it; a window not open drops it.</summary>
+    Public Sub ShowErrMsg(ByVal oForm As Object, ByVal sMsg As String)
+        Try
+            If oForm IsNot Nothing AndAlso Not oForm.IsDisposed Then oForm.ShowErrMsg(sMsg)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Public Sub ShowMsgWnd(ByVal sMsg As String)
+        MsgBox(sMsg, MsgBoxStyle.Information)
+    End Sub
+
+    ''' <summary>Ends a Pointer login that waited on a password change: its login window closes.</summary>
+    Public Sub OnLoginDone()
+        If g_ofrmLogin IsNot Nothing AndAlso Not g_ofrmLogin.IsDisposed Then g_ofrmLogin.Close()
+    End Sub
+#End Region
+
+End Module
+End Namespace

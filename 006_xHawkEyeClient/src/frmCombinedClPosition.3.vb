@@ -1,0 +1,202 @@
+Namespace xHawkEyeClient
+Partial Public Class frmCombinedClPosition
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>The segment of the client position the window asks for ("N", "B", ...).</summary>
+    Public sSegment As String = ""
+    Private m_sTitle As String = ""
+    Private m_ReportType As eReportType
+    ' Net quantity styles of the lower grid rows: short positions (negative) and long ones.
+    Private m_ShortStyle As C1.Win.C1FlexGrid.CellStyle
+    Private m_LongStyle As C1.Win.C1FlexGrid.CellStyle
+
+#Region "Properties the openers set"
+    ''' <summary>The window caption; the request and populate steps append their state to it.</summary>
+    Public Property Title() As String
+        Get
+            Return m_sTitle
+        End Get
+        Set(ByVal value As String)
+            m_sTitle = value
+            Me.Text = value
+        End Set
+    End Property
+
+    ''' <summary>Which combined report this window shows.</summary>
+    Public Property ReportType() As eReportType
+        Get
+            Return m_ReportType
+        End Get
+        Set(ByVal value As eReportType)
+            m_ReportType = value
+        End Set
+    End Property
+#End Region
+
+#Region "Requests"
+    ''' <summary>
+    ''' Asks for the position of the client (sClientCd, or the client code box) in the window's
+    ''' segment; the drill-down callers add the scrip-wise request of the lower grid.
+    ''' </summary>
+    Public Sub SendReportRequest()
+        Try
+            Dim sClient As String = If(String.IsNullOrEmpty(sClientCd), xtbClientCode.Text, sClientCd).Trim
+            xtbClientCode.Text = sClient
+            UpdateTitleStartRequest()
+            Dim objReq As New ClientPosnRequest
+            objReq.ClientCode = sClient
+            objReq.LoginID = GetLoginIDForDataReq().Trim
+            objReq.Segment = sSegment
+            SendData2Server(objReq, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST, -1)
+            ShowActivity(Now.TimeOfDay.ToString & ": " & Title & " Request :: " & sClient, False, False)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>The client request of the drill-downs: the same client position request.</summary>
+    Public Sub SendClientRequest()
+        SendReportRequest()
+    End Sub
+
+    Private Sub btnRetrieve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetrieve.Click
+        sClientCd = xtbClientCode.Text.Trim
+        SendReportRequest()
+    End Sub
+
+    Private Sub cmnuRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuRefresh.Click
+        SendReportRequest()
+    End Sub
+#End Region
+
+#Region "Title states"
+    Public Sub UpdateTitleStartRequest()
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf UpdateTitleStartRequest))
+            Exit Sub
+        End If
+        Me.Text = Title & " : Data Requested.... "
+        Me.Cursor = Cursors.WaitCursor
+    End Sub
+
+    Public Sub UpdateTitlePopulatingData()
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf UpdateTitlePopulatingData))
+            Exit Sub
+        End If
+        Me.Text = Title & " : Populating Data.... "
+        Me.Cursor = Cursors.WaitCursor
+    End Sub
+
+    Public Sub UpdateTitlePopulateDone()
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf UpdateTitlePopulateDone))
+            Exit Sub
+        End If
+        Me.Text = Title
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    Public Sub ShowDivideDone()
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf ShowDivideDone))
+            Exit Sub
+        End If
+        Me.Text = Title & " :  Figures In '" & g_iAmtDivideFactor & "'"
+        Me.Cursor = Cursors.Default
+    End Sub
+#End Region
+
+#Region "Lower grid helpers"
+    ''' <summary>Short (negative) net quantities in red, long ones in the grid's colour.</summary>
+    Private Function ApplyStyle(ByVal oNetQty As Object) As C1.Win.C1FlexGrid.CellStyle
+        If m_ShortStyle Is Nothing Then
+            m_ShortStyle = c1fgLowerGrid.Styles.Add("ShortQty")
+            m_ShortStyle.ForeColor = Color.Red
+            m_LongStyle = c1fgLowerGrid.Styles.Add("LongQty")
+            m_LongStyle.ForeColor = Color.Blue
+        End If
+        Dim dQty As Double = 0
+        Double.TryParse(Convert.ToString(oNetQty), dQty)
+        Return If(dQty < 0, m_ShortStyle, m_LongStyle)
+    End Function
+
+    ''' <summary>A total row under the lower grid's numeric columns.</summary>
+    Private Sub DispTotals()
+        With c1fgLowerGrid
+            If .Rows.Count <= .Rows.Fixed Then Exit Sub
+            Dim oTotal As C1.Win.C1FlexGrid.Row = .Rows.Add()
+            Dim iLast As Integer = .Rows.Count - 1
+            .Item(iLast, .Cols.Fixed) = "Total"
+            For iCol As Integer = .Cols.Fixed + 1 To .Cols.Count - 1
+                Dim dSum As Double = 0, bNum As Boolean = False
+                For iRow As Integer = .Rows.Fixed To iLast - 1
+                    Dim dVal As Double
+                    If .Item(iRow, iCol) IsNot Nothing AndAlso Not TypeOf .Item(iRow, iCol) Is String _
+                       AndAlso Double.TryParse(Convert.ToString(.Item(iRow, iCol)), dVal) Then
+                        dSum += dVal
+                        bNum = True
+                    End If
+                Next
+                If bNum Then .Item(iLast, iCol) = dSum
+            Next
+        End With
+    End Sub
+
+    ''' <summary>After a refresh the lower grid is sorted again on the column the user sorted.</summary>
+    Private Sub sortafterrefresh(ByVal iCols As Integer)
+        Try
+            With c1fgLowerGrid
+                If .SortColumn IsNot Nothing AndAlso .SortColumn.Index < .Cols.Count Then
+                    .Sort(C1.Win.C1FlexGrid.SortFlags.Ascending, .SortColumn.Index)
+                End If
+            End With
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+#End Region
+
+#Region "Table replies"
+    ''' <summary>A table reply shown in the upper grid, read-only, columns sized to the data.</summary>
+    Public Sub PopulateUpperTable(ByVal dtNew As DataTable)
+        If Me.InvokeRequired Then
+            Me.Invoke(New Action(Of DataTable)(AddressOf PopulateUpperTable), dtNew)
+            Exit Sub
+        End If
+        Try
+            c1fgUpperGrid.DataSource = dtNew
+            c1fgUpperGrid.AllowEditing = False
+            c1fgUpperGrid.AutoSizeCols()
+            UpdateTitlePopulateDone()
+            ShowActivity(Now.TimeOfDay.ToString & ": Data Complete --> " & Title, False, False)
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Public Sub PopulateParamRequest(ByVal dtNew As DataTable)
+        PopulateUpperTable(dtNew)
+    End Sub
+
+    Public Sub PopulateScripProdet(ByVal dtNew As DataTable)
+        PopulateUpperTable(dtNew)
+    End Sub
+
+    ''' <summary>The arbitrage report file reply: its first table in the upper grid, the second (if any) in the lower.</summary>
+    Public Sub PopulateArbitrageReport1File(ByVal dsNew As DataSet)
+        If dsNew Is Nothing OrElse dsNew.Tables.Count = 0 Then Exit Sub
+        PopulateUpperTable(dsNew.Tables(0))
+        If dsNew.Tables.Count > 1 Then
+            If Me.InvokeRequired Then
+                Me.Invoke(New Action(Of DataTable)(Sub(dt) c1fgLowerGrid.DataSource = dt), dsNew.Tables(1))
+            Else
+                c1fgLowerGrid.DataSource = dsNew.Tables(1)
+            End If
+        End If
+    End Sub
+#End Region
+
+End Class
+End Namespace

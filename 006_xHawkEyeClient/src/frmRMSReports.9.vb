@@ -1,0 +1,50 @@
+Namespace xHawkEyeClient
+Partial Public Class frmRMSReports
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>A report window opened for one report view (the drill-down menus).</summary>
+    Public Sub New(ByVal oReportView As eReportViewType)
+        Me.New()
+        m_ReportView = oReportView
+        cfgReport.Tag = oReportView.ToString
+    End Sub
+
+    ''' <summary>The window caption.</summary>
+    Public Property Title() As String
+        Get
+            Return m_sTitle
+        End Get
+        Set(ByVal value As String)
+            m_sTitle = value
+            Me.Text = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Asks the server for the position of the client in the client code box, for this report
+    ''' view.
+    ''' </summary>
+    Public Sub SendClientReq2Server()
+        Try
+            Dim objReq As New ClientPosnRequest
+            objReq.ClientCode = xtbClientCode.Text.Trim
+            objReq.LoginID = GetLoginIDForDataReq().Trim
+            Me.Text = Title & " : Data Requested.... "
+            SendData2Server(objReq, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST, -1)
+            ShowActivity(Now.TimeOfDay.ToString & ": " & Title & " Request :: " & objReq.ClientCode, False, False)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub btnRetrive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetrive.Click
+        SendClientReq2Server()
+    End Sub
+
+End Class
+End Namespace

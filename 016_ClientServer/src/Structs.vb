@@ -20,9 +20,3 @@ Public Structure MSG_HEADERCOMP
     Public MsgCompLen As UInt16
     Public MsgLen As UInt16
 End Structure
-
-Public Enum eOSBit As Short
-    None = 0
-    Bit32 = 1
-    Bit64 = 2
-End Enum

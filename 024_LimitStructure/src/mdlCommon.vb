@@ -75,9 +75,10 @@ Public Module mdlCommon
         End Try
     End Function
 
-    Public Enum eOSBit
-        Bit32
-        Bit64
+    Public Enum eOSBit As Short
+        None = 0
+        Bit32 = 1
+        Bit64 = 2
     End Enum
 
     Public Function GetBytes2Process(ByRef BytesRecd() As Byte, ByVal stCompMsgHdr As mdlStructureServer.ComprMsgHdr, ByVal oCurrOSBit As eOSBit) As Byte()

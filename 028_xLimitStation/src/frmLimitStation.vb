@@ -128,35 +128,35 @@ Public Class frmLimitStation
                 LimitReq.ReqLimit.M2MLimitCash = Conv2Sng(xtbLimitAmount.Text.Trim)
             End If
             LimitReq.BranchRemarks = xtbBranchRemarks.Text.Trim
-            LimitReq.Status = eStatus.STILLWAIT_FORAPPROVAL
+            LimitReq.Status = eStatus.Pending
             LimitReq.RequestedBy = gblVar.UserID
             LimitReq.GroupID = g_objLimitReqs.GetGroupID(LimitReq.ClientCode)
-            ' A client whose limit is closed always gets a CLOSED request, whatever the amount or
+            ' A client whose limit is closed always gets a SendTOHo request, whatever the amount or
             ' the login's cap.
             If g_objLimitReqs.IsClCdLimitClosed(cmbClientCode.Text.Trim) Then
-                LimitReq.LimitReqType = eLimitReqType.CLOSED
+                LimitReq.LimitReqType = eLimitReqType.SendTOHo
             Else
                 Dim LoginIDWiseTotalLimitAmt As Long = GetLoginIDWiseLimitUpdatedAmt()
                 ' A return of -1 is treated as no cap: the request is approved directly in the
                 ' current user's name and the amount is not compared.
                 If LoginIDWiseTotalLimitAmt = -1 Then
-                    LimitReq.LimitReqType = eLimitReqType.DIRECT_APPROVAL
+                    LimitReq.LimitReqType = eLimitReqType.DirectUpdate
                     LimitReq.ApprovedBy = gblVar.UserID.Trim
                 ElseIf radEquity.Checked Then
-                    ' A request above the amount still open to this login is marked CLOSED rather
-                    ' than refused. For example, 100000 left and 150000 asked gives CLOSED, while
-                    ' exactly 100000 asked still gets DIRECT_APPROVAL.
+                    ' A request above the amount still open to this login is marked SendTOHo rather
+                    ' than refused. For example, 100000 left and 150000 asked gives SendTOHo, while
+                    ' exactly 100000 asked still gets DirectUpdate.
                     If LoginIDWiseTotalLimitAmt < LimitReq.ReqLimit.M2MLimitCash Then
-                        LimitReq.LimitReqType = eLimitReqType.CLOSED
+                        LimitReq.LimitReqType = eLimitReqType.SendTOHo
                     Else
-                        LimitReq.LimitReqType = eLimitReqType.DIRECT_APPROVAL
+                        LimitReq.LimitReqType = eLimitReqType.DirectUpdate
                         LimitReq.ApprovedBy = gblVar.UserID.Trim
                     End If
                 Else
                     If LoginIDWiseTotalLimitAmt < LimitReq.ReqLimit.M2MlimitFno Then
-                        LimitReq.LimitReqType = eLimitReqType.CLOSED
+                        LimitReq.LimitReqType = eLimitReqType.SendTOHo
                     Else
-                        LimitReq.LimitReqType = eLimitReqType.DIRECT_APPROVAL
+                        LimitReq.LimitReqType = eLimitReqType.DirectUpdate
                         LimitReq.ApprovedBy = gblVar.UserID.Trim
                     End If
                 End If
@@ -165,14 +165,14 @@ Public Class frmLimitStation
             ' request is directly approved. For example, a maximum of 200000 and a request of
             ' 50000 gives 250000; otherwise it stays 200000.
             If radEquity.Checked Then
-                If LimitReq.LimitReqType = eLimitReqType.DIRECT_APPROVAL Then
+                If LimitReq.LimitReqType = eLimitReqType.DirectUpdate Then
                     LimitReq.ReqLimit.MarginValue = g_objLimitReqs.GetMaxM2MLimitCash(LimitReq.ClientCode) + LimitReq.ReqLimit.M2MLimitCash
                 Else
                     LimitReq.ReqLimit.MarginValue = g_objLimitReqs.GetMaxM2MLimitCash(LimitReq.ClientCode)
                 End If
 
             Else
-                If LimitReq.LimitReqType = eLimitReqType.DIRECT_APPROVAL Then
+                If LimitReq.LimitReqType = eLimitReqType.DirectUpdate Then
                     LimitReq.ReqLimit.MarginValue = g_objLimitReqs.GetMaxM2MlimitFno(LimitReq.ClientCode) + LimitReq.ReqLimit.M2MlimitFno
                 Else
                     LimitReq.ReqLimit.MarginValue = g_objLimitReqs.GetMaxM2MlimitFno(LimitReq.ClientCode)
@@ -188,7 +188,7 @@ Public Class frmLimitStation
             g_objLimitReqs.AddLimitReq(LimitReq.ClientCode, LimitReq.ClientReqID, oChqImgReq)
             ' Only the request structure goes to the server here; the image bytes stay in the
             ' local store.
-            If SendData2Server(Struct2Bytes(LimitReq), MessageCodes.NEW_FRESH_REQUEST) Then
+            If SendData2Server(Struct2Bytes(LimitReq), MessageCodes.NewLimit) Then
                 MsgBox("Request sent to server")
             Else
                 MsgBox("Error sending Request sent to server")
@@ -331,7 +331,7 @@ Public Class frmLimitStation
             Dim oChequeImageReq As New ViewChqImageReq
             oChequeImageReq.DocketNo = iReqId
             g_objMDIMain.ShowActivity("Request for Limit Cancel Request")
-            If Not SendData2Server(Struct2Bytes(oChequeImageReq), MessageCodes.REQ_LIMIT_CANCEL_REQUEST) Then
+            If Not SendData2Server(Struct2Bytes(oChequeImageReq), MessageCodes.CancelAddLimitReq) Then
                 MsgBox("Error in sending Limit Cancel Request")
             End If
         Catch ex As Exception
@@ -352,7 +352,7 @@ Public Class frmLimitStation
                     Dim ochqImgReq As New ViewChqImageReq
                     ochqImgReq.DocketNo = rowSelected("ReqID")
                     g_objMDIMain.ShowActivity("Request For View Cheque Image")
-                    If Not SendData2Server(Struct2Bytes(ochqImgReq), MessageCodes.VIEW_LIMIT_CHQIMG_REQ) Then
+                    If Not SendData2Server(Struct2Bytes(ochqImgReq), MessageCodes.ImageView) Then
                         MsgBox("Error in sending View Cheque Image  Request")
                     End If
                 Else
@@ -492,7 +492,7 @@ Public Class frmLimitStation
         Try
             Dim objBankInfoReq As New ClientBankInfoReq
             objBankInfoReq.ClientCode = cmbClientCode.SelectedItem.ToString
-            If Not SendData2Server(Struct2Bytes(objBankInfoReq), MessageCodes.REQ_CLIENT_BANK_INFO) Then
+            If Not SendData2Server(Struct2Bytes(objBankInfoReq), MessageCodes.BankDetails) Then
                 MsgBox("Error in sending Get Bank Details Request")
             End If
         Catch ex As Exception
@@ -598,7 +598,7 @@ Public Class frmLimitStation
         Try
 
             gr.Style = cfgParams.Styles("MorningLimit")
-            gr("Status") = eStatus.IN_MORNING_LIMIT.ToString
+            gr("Status") = eStatus.MorningLimit.ToString
             gr("CashBuy") = stInitLimit.InitLimit.CashBuy
             gr("CashSell") = stInitLimit.InitLimit.CashSell
             gr("M2MLimitCash") = stInitLimit.InitLimit.M2MLimitCash
@@ -626,7 +626,7 @@ Public Class frmLimitStation
     Private Sub PopulateParamGrid(ByVal stReqLimit As ReqLimitData, ByVal gr As C1.Win.C1FlexGrid.Row)
         Try
             If stReqLimit.Status.ToString = eStatus.APPROVED.ToString Then gr.Style = cfgParams.Styles("Approved")
-            If stReqLimit.Status.ToString = eStatus.PARTLY_APPROVED.ToString Then gr.Style = cfgParams.Styles("PartlyApproved")
+            If stReqLimit.Status.ToString = eStatus.PartlyApproved.ToString Then gr.Style = cfgParams.Styles("PartlyApproved")
             If stReqLimit.Status.ToString = eStatus.REJECTED.ToString Then gr.Style = cfgParams.Styles("Rejected")
             If stReqLimit.Segment.Trim = "C" Then
                 gr("segment") = "Commodity"
@@ -677,7 +677,7 @@ Public Class frmLimitStation
     Private Sub PopulateParamGrid1(ByVal stReqLimit As ReqLimitData, ByVal gr As C1.Win.C1FlexGrid.Row)
         Try
             If stReqLimit.Status.ToString = eStatus.APPROVED.ToString Then gr.Style = cfgParams.Styles("Approved")
-            If stReqLimit.Status.ToString = eStatus.PARTLY_APPROVED.ToString Then gr.Style = cfgParams.Styles("PartlyApproved")
+            If stReqLimit.Status.ToString = eStatus.PartlyApproved.ToString Then gr.Style = cfgParams.Styles("PartlyApproved")
             If stReqLimit.Status.ToString = eStatus.REJECTED.ToString Then gr.Style = cfgParams.Styles("Rejected")
             If stReqLimit.Segment.Trim = "C" Then
                 gr("segment") = "Commodity"
@@ -935,7 +935,7 @@ Public Class frmLimitStation
                 ' The row is updated only if it is found and its client is still the one selected.
                 If irowNo <> -1 AndAlso cmbClientCode.SelectedItem.ToString = stLimitReq.ClientCode.ToString Then
                     If stLimitReq.status.ToString = eStatus.APPROVED.ToString Then cfgParams.Rows(irowNo).Style = cfgParams.Styles("Approved")
-                    If stLimitReq.status.ToString = eStatus.PARTLY_APPROVED.ToString Then cfgParams.Rows(irowNo).Style = cfgParams.Styles("PartlyApproved")
+                    If stLimitReq.status.ToString = eStatus.PartlyApproved.ToString Then cfgParams.Rows(irowNo).Style = cfgParams.Styles("PartlyApproved")
                     If stLimitReq.status.ToString = eStatus.REJECTED.ToString Then cfgParams.Rows(irowNo).Style = cfgParams.Styles("Rejected")
                     If stLimitReq.Segment = "C" Then
                         cfgParams.Rows(irowNo)("AppM2M") = stLimitReq.AppLimit.M2MlimitFno + g_objLimitReqs.GetAppMarginFNO(stLimitReq.ClientCode.Trim)

@@ -122,7 +122,7 @@ Public Class frmReqApproveByHo
             structReqData.ApprovedBy = gblVar.UserID.Trim
           
             structReqData.GroupID = g_objLimitReqs.GetGroupID(cmbClientCode.SelectedItem.ToString.Trim)
-            If (SendData2Server(Struct2Bytes(structReqData), MessageCodes.REQ_CL_LIMIT) = True) Then
+            If (SendData2Server(Struct2Bytes(structReqData), MessageCodes.BothReqApproveByHo) = True) Then
                 MsgBox("Request sent to server")
             Else
                 MsgBox("Error sending Request sent to server")

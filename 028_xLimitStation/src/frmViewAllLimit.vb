@@ -90,7 +90,7 @@ Public Class frmViewAllLimit
                     Dim stVwChqImgReq As New mdlStructureServer.ViewChqImageReq
                     stVwChqImgReq.DocketNo = objRow.Item("ReqID")
                     g_objMDIMain.ShowActivity("Request For View Cheque Image")
-                    If SendData2Server(Struct2Bytes(stVwChqImgReq), mdlStructureServer.MessageCodes.ViewChqImageReq) = False Then
+                    If SendData2Server(Struct2Bytes(stVwChqImgReq), mdlStructureServer.MessageCodes.ImageView) = False Then
                         MsgBox("Error in sending View Cheque Image  Request")
                         ' The activity text already says the request was issued, so a failed send
                         ' is reported and the handler stops.
@@ -230,7 +230,7 @@ Public Class frmViewAllLimit
                     ' status. With every box unchecked, every row is hidden. The comparison works
                     ' because PopulateParamGrid writes Status.ToString(), so both sides are enum
                     ' names.
-                    .Visible = ((((.Item("Status").ToString() = eStatus.PENDING.ToString()) AndAlso blIsPending) OrElse ((.Item("Status").ToString() = eStatus.APPROVED.ToString()) AndAlso blIsApproved) OrElse ((.Item("Status").ToString() = eStatus.PARTAPP.ToString()) AndAlso blIsPartlyApproved) OrElse ((.Item("Status").ToString() = eStatus.REJECTED.ToString()) AndAlso blIsRejected)))
+                    .Visible = ((((.Item("Status").ToString() = eStatus.PENDING.ToString()) AndAlso blIsPending) OrElse ((.Item("Status").ToString() = eStatus.APPROVED.ToString()) AndAlso blIsApproved) OrElse ((.Item("Status").ToString() = eStatus.PartlyApproved.ToString()) AndAlso blIsPartlyApproved) OrElse ((.Item("Status").ToString() = eStatus.REJECTED.ToString()) AndAlso blIsRejected)))
                 End With
             Next
         Catch ex As Exception
@@ -273,7 +273,7 @@ Public Class frmViewAllLimit
                 gr.Style = cfgViewAllLimit.Styles("Approved")
             End If
 
-            If stReqLimit.Status.ToString() = eStatus.PARTAPP.ToString() Then
+            If stReqLimit.Status.ToString() = eStatus.PartlyApproved.ToString() Then
                 gr.Style = cfgViewAllLimit.Styles("PartlyApproved")
             End If
 
@@ -341,7 +341,7 @@ Public Class frmViewAllLimit
                 gr.Style = cfgViewAllLimit.Styles("Approved")
             End If
 
-            If stReqLimit.Status.ToString() = eStatus.PARTAPP.ToString() Then
+            If stReqLimit.Status.ToString() = eStatus.PartlyApproved.ToString() Then
                 gr.Style = cfgViewAllLimit.Styles("PartlyApproved")
             End If
 
@@ -405,7 +405,7 @@ Public Class frmViewAllLimit
                     Dim stVwChqImgReq As New mdlStructureServer.ViewChqImageReq
                     stVwChqImgReq.DocketNo = objRow.Item("ReqID")
                     g_objMDIMain.ShowActivity("Request For View Cheque Image")
-                    If SendData2Server(Struct2Bytes(stVwChqImgReq), mdlStructureServer.MessageCodes.ViewChqImageReq) = False Then
+                    If SendData2Server(Struct2Bytes(stVwChqImgReq), mdlStructureServer.MessageCodes.ImageView) = False Then
                         MsgBox("Error in sending View Cheque Image  Request")
                         Exit Sub
                     End If
@@ -465,7 +465,7 @@ Public Class frmViewAllLimit
                         If stLimitReq.status.ToString() = eStatus.APPROVED.ToString() Then
                             .Rows(iIndex).Style = .Styles("Approved")
                         End If
-                        If stLimitReq.status.ToString() = eStatus.PARTAPP.ToString() Then
+                        If stLimitReq.status.ToString() = eStatus.PartlyApproved.ToString() Then
                             .Rows(iIndex).Style = .Styles("PartlyApproved")
                         End If
                         If stLimitReq.status.ToString() = eStatus.REJECTED.ToString() Then
@@ -488,7 +488,7 @@ Public Class frmViewAllLimit
                         If stLimitReq.status.ToString() = eStatus.APPROVED.ToString() Then
                             .Rows(iIndex1).Style = cfgViewAllLimit.Styles("Approved")
                         End If
-                        If stLimitReq.status.ToString() = eStatus.PARTAPP.ToString() Then
+                        If stLimitReq.status.ToString() = eStatus.PartlyApproved.ToString() Then
                             .Rows(iIndex1).Style = cfgViewAllLimit.Styles("PartlyApproved")
                         End If
                         If stLimitReq.status.ToString() = eStatus.REJECTED.ToString() Then

@@ -20,7 +20,7 @@ Public Module mdlClientCommon
       m_ReportType = value
     End Set
   End Property
-  Private Sub g_objclient_OnError(ByVal ex As System.Exception) Handles g_objclient.OnError
+  Private Sub g_objclient_OnError(ByVal ex As System.Exception, ByVal AuxMsg As String) Handles g_objclient.OnError
 
     End Sub
 
@@ -62,7 +62,7 @@ Public Module mdlClientCommon
     ''' </summary>
     Private cfdBytes() As Byte
 
-    Private Sub ProcessDataPackets(ByVal BytesRecd() As Byte, ByVal oCurrOSBit As ClientServer.eOSBit)
+    Private Sub ProcessDataPackets(ByVal BytesRecd() As Byte, ByVal oCurrOSBit As eOSBit)
         Try
             Dim ok As Byte()
             ok = BytesRecd
@@ -277,7 +277,7 @@ Public Module mdlClientCommon
     ''' <summary>
     ''' Returns False when framing yields Nothing or when sending throws. The error is only logged.
     ''' </summary>
-    Public Function SendData(ByVal oData2Send As Object, ByVal MsgCode As MessageCodes, ByVal oCurrOSBit As ClientServer.eOSBit) As Boolean
+    Public Function SendData(ByVal oData2Send As Object, ByVal MsgCode As MessageCodes, ByVal oCurrOSBit As eOSBit) As Boolean
         Dim bytes2Send() As Byte
 
         Try
@@ -306,7 +306,7 @@ Public Module mdlClientCommon
                     Dim objResp As New ChangePasswordResponse
                     g_ofrmChangePassword.OnResponse(Bytes2Struct(Bytes2Process, objResp.GetType))
                 Case 14004
-                    ProcessUserMenuResponse(Bytes2Process)
+                    ProcessUsrMenuResponse(Bytes2Process)
                 Case 14022
                     ProccesXtbToEnableResponse(Bytes2Process)
                 Case 14027
@@ -380,22 +380,12 @@ Public Module mdlClientCommon
         End Try
     End Sub
     ''' <summary>
-    ''' If neither check finds "64", g_oCurrOSBit keeps its current value. The value is passed when
-    ''' decoding incoming packets and when framing outgoing ones.
+    ''' The zlib library loaded matches the process, not the OS, so the process's bitness decides.
+    ''' The value is passed when decoding incoming packets and when framing outgoing ones.
     ''' </summary>
     Public Sub SetOSVersion()
         Try
-            ' The OS name is checked first. The processor architecture variable (for example
-            ' "AMD64") is used only when the name does not contain "64".
-            If My.Computer.Info.OSFullName.IndexOf("64") <> -1 Then
-                g_oCurrOSBit = eOSBit.bit64
-            Else
-                ' If the variable is absent, Item returns Nothing and ToString throws. The
-                ' exception is logged and the value stays unchanged.
-                If Environment.GetEnvironmentVariables().Item("PROCESSOR_ARCHITECTURE").ToString.IndexOf("64") <> -1 Then
-                    g_oCurrOSBit = eOSBit.bit64
-                End If
-            End If
+            g_oCurrOSBit = If(Environment.Is64BitProcess, eOSBit.Bit64, eOSBit.Bit32)
         Catch ex As Exception
             ErrorLog(ex)
         End Try

@@ -20,7 +20,7 @@ Module mdlRequests
                 .LastLoginDt = gblVar.LastLoginDt
             End With
 
-            SendData2Server(Struct2Bytes(objReqLogin), MessageCodes.MSG_CLIENTLOGIN)
+            SendData2Server(Struct2Bytes(objReqLogin), MessageCodes.Login)
 
         Catch ex As Exception
             ErrorLog(ex)
@@ -36,7 +36,7 @@ Module mdlRequests
                 .ClientCode = gblVar.UserID
             End With
 
-            SendData2Server(Struct2Bytes(objClientCode), LimitStructure.mdlStructureServer.MessageCodes.MSG_CLIENTLOGOFF)
+            SendData2Server(Struct2Bytes(objClientCode), LimitStructure.mdlStructureServer.MessageCodes.LogOff)
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -51,7 +51,7 @@ Module mdlRequests
                 .MsgLen = DataPayLoad.Length()
             End With
 
-            If (g_oCurrOSBit = eOSBit.Invalid) Then SetOSVersion()
+            If (g_oCurrOSBit = eOSBit.None) Then SetOSVersion()
             Dim bytSubscribeData() As Byte = CompressData(AddUp(Struct2Bytes(objMsgHdr), DataPayLoad), g_oCurrOSBit)
 
             If g_objclient.IsConnected Then

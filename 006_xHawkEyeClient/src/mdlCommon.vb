@@ -230,7 +230,7 @@ Namespace xHawkEyeClient
         Public g_dtdorlalixdualreportlowwerdt As DataTable             ''//Global dt cash from bhav copy
         Public g_dtScripmaster As DataTable                           'global scrip master data table for scrip 
         Public g_dtAR4Data As DataTable                               '//Global DataTable For AR4 Data
-        Public g_objScripMaster As clsScripMaster                     '//Global Objects For Scrip Details
+        Public g_objScripMaster As New clsScripMaster                 '//Global Objects For Scrip Details
         ''' <summary>
         ''' These ArrayLists hold Object items with no type check. Concurrent reads and writes on
         ''' one ArrayList are not synchronized. All of them are Nothing until created.

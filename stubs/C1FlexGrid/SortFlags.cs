@@ -1,0 +1,5 @@
+// Stand-in for the enum C1.Win.C1FlexGrid.SortFlags (ComponentOne FlexGrid).
+namespace C1.Win.C1FlexGrid
+{
+    [System.Flags] public enum SortFlags { None = 0, Ascending = 1, Descending = 2, AsDisplayed = 4, IgnoreCase = 8, UseColSort = 16 }
+}

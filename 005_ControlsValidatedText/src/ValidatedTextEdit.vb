@@ -2,7 +2,12 @@ Imports System
 Imports System.ComponentModel
 Imports System.Text.RegularExpressions
 
-Public Class ValidatedTextEdit
+Namespace Global.xtb
+
+''' <summary>
+''' The validated text box the parts call xtb.xtb. Partial: other files add to it.
+''' </summary>
+Partial Public Class xtb
     Inherits DevExpress.XtraEditors.TextEdit
 
     Public Enum eDataType As Short
@@ -24,12 +29,85 @@ Public Class ValidatedTextEdit
         GST = 16
         CIN = 17
         Mixed = 18
+        ' Names the callers use for the same kinds of field.
+        Text = Mixed
+        All = Mixed
+        AllCharacters = Mixed
+        AllCharactersPlusForwardSlash = Mixed
+        AllChars = Mixed
+        AllCharsWithSpace = Mixed
+        AnyString = Mixed
+        DT_ANY = Mixed
+        DT_CHR = Mixed
+        DT_STR = Mixed
+        GeneralText = Mixed
+        StringData = Mixed
+        StringType = Mixed
+        ValidatedText = Mixed
+        XTBChar = Mixed
+        eCharacter = Mixed
+        eWord = Mixed
+        vchar = Mixed
+        xString = Mixed
+        xt_String = Mixed
+        xxChar = Mixed
+        AlphaNumeric_Space = Mixed
+        AlphaNumericCharacter = AlphaNumeric
+        AlphaNumericType = AlphaNumeric
+        Alphabets = AlphaOnly
+        [Decimal] = Numeric
+        Number = Numeric
+        NumberField = Numeric
+        NumericAny = Numeric
+        NumericType = Numeric
+        NUMERIC_DN = Numeric
+        NUMERIC_FN = Numeric
+        eCurrency = Numeric
+        eNumber = Numeric
+        xxNumeric = Numeric
+        DT_INT = DigitsOnly
+        Integar = DigitsOnly
+        [Integer] = DigitsOnly
+        Numeric_Int = DigitsOnly
+        eInteger = DigitsOnly
+        [Date] = Dates
+        EMailType = eMail
+        EmailField = eMail
+        EmailID = eMail
+        PasswordType = Password
     End Enum
 
     Public Enum eCaseType
         Mixed = 0
         UPPER = 1
         Proper = 2
+        ' Names the callers use for the same cases.
+        None = Mixed
+        NoCase = Mixed
+        NoSet = Mixed
+        Normal = Mixed
+        Normal_Text = Mixed
+        ePassThru = Mixed
+        xNone = Mixed
+        xxNormal = Mixed
+        IntegerType = Mixed
+        Numeric = Mixed
+        AllCharacters = Mixed
+        UpperCase = UPPER
+        All_CAPS = UPPER
+        eUpper = UPPER
+        LowerCase = 3
+        LowerAll = LowerCase
+        AllCharactersLower = LowerCase
+        eLower = LowerCase
+        ProperCase = Proper
+        PropCase = Proper
+        PropperCase = Proper
+        Title = Proper
+        eTitle = Proper
+        Sentence = Proper
+        eSentence = Proper
+        LowerAllProper = Proper
     End Enum
 
 #Region "Datatypes and Private variables"
@@ -129,13 +207,12 @@ Public Class ValidatedTextEdit
     Public Required As Boolean = True
     Public [ReadOnly] As Boolean = False
     Public TabOnReturnKey As Boolean = True
-    Public TextAlign As HorizontalAlignment = System.Windows.Forms.HorizontalAlignment.Right
+    Public TextAlign As System.Windows.Forms.HorizontalAlignment = System.Windows.Forms.HorizontalAlignment.Right
     Public ValidData As Boolean = False
     Public DefaultPwdValidation As Boolean = False
     Public PasswordChar As String = "*"
     Public ValidKeysData As String = Nothing
     Public BorderStyle As BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-    Public DataType As eDataType
     Public ScrollBars As ScrollBars = System.Windows.Forms.ScrollBars.Both
     Public Font As Font = New System.Drawing.Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
     Public AcceptsReturn As Boolean = True
@@ -218,7 +295,7 @@ Public Class ValidatedTextEdit
         End Set
     End Property
 #Region "Properties"
-    Public Property DataType1() As eDataType
+    Public Property DataType() As eDataType
         Get
             Return m_DataType
         End Get
@@ -277,6 +354,15 @@ Public Class ValidatedTextEdit
             If m_DataType = eDataType.Numeric Or m_DataType = eDataType.DigitsOnly Or m_DataType = eDataType.Dates Then
                 Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
             End If
+        End Set
+    End Property
+    ''' <summary>The same value as DataType (one caller sets it under this name).</summary>
+    Public Property DataType1() As eDataType
+        Get
+            Return DataType
+        End Get
+        Set(ByVal Value As eDataType)
+            DataType = Value
         End Set
     End Property
     Public Property FieldName() As String
@@ -530,3 +616,5 @@ Public Class ValidatedTextEdit
     End Sub
 
 End Class
+
+End Namespace

@@ -1,9 +1,11 @@
 Imports DevExpress
+Namespace Global.xtb
+
 ''' <summary>
-''' Multi-line DevExpress editor that shows a hint while empty, limits typing by DataType1 and
+''' Multi-line DevExpress editor that shows a hint while empty, limits typing by DataType and
 ''' colours required, read-only and disabled states.
 ''' </summary>
-Public Class xtbTextArea
+Partial Public Class xtbTextArea
     Inherits DevExpress.XtraEditors.MemoEdit
     Public Overloads Property Multiline() As Boolean
         Get
@@ -23,6 +25,7 @@ Public Class xtbTextArea
         Mixed = 0
         UPPER = 1
         Proper = 2
+        None = Mixed
     End Enum
 
     ''' <summary>
@@ -47,6 +50,7 @@ Public Class xtbTextArea
         GST = 16
         CIN = 17
         Mixed = 18
+        Text = Mixed
     End Enum
     ''' <summary>
     ''' The back colour is set again from the enabled state on every assignment.
@@ -96,7 +100,7 @@ Public Class xtbTextArea
     End Property
 
     Private m_DataType As eDataType
-    Public Overloads Property DataType1() As eDataType
+    Public Overloads Property DataType() As eDataType
         Get
             Return m_DataType
         End Get
@@ -514,7 +518,6 @@ Public Class xtbTextArea
 
     Private _Multiline As Boolean = True
     Public BorderStyle As System.Windows.Forms.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-    Public DataType As eDataType
     Public ScrollBars As System.Windows.Forms.ScrollBars = System.Windows.Forms.ScrollBars.Both
     Public Font As System.Drawing.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Public AcceptsReturn As Boolean = True
@@ -523,3 +526,5 @@ Public Class xtbTextArea
     Public AutoCompleteSource As System.Windows.Forms.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
     Public AutoCompleteCustomSource As System.Windows.Forms.AutoCompleteStringCollection = Nothing
 End Class
+
+End Namespace

@@ -65,6 +65,9 @@ Public Module mdlCommon
         Try
             Dim iSize As Integer = Marshal.SizeOf(MyType)
             Dim p As IntPtr = Marshal.AllocHGlobal(iSize)
+            ' A string field never set (Nothing) is skipped by the marshaller; the buffer is cleared
+            ' first so it goes out as zeros rather than whatever the memory held.
+            Marshal.Copy(New Byte(iSize - 1) {}, 0, p, iSize)
             Marshal.StructureToPtr(MyType, p, False)
             Dim aBytes As Byte() = New Byte(iSize - 1) {}
             Marshal.Copy(p, aBytes, 0, iSize)

@@ -9,6 +9,9 @@ Public Module mdlCommon
 
             iLen = Marshal.SizeOf(MyType)
             iPtr = Marshal.AllocHGlobal(iLen)
+            ' A string field never set (Nothing) is skipped by the marshaller; the buffer is cleared
+            ' first so it goes out as zeros rather than whatever the memory held.
+            Marshal.Copy(New Byte(iLen - 1) {}, 0, iPtr, iLen)
             Marshal.StructureToPtr(MyType, iPtr, False)
             ReDim bytePtr(iLen - 1)
             Marshal.Copy(iPtr, bytePtr, 0, iLen)

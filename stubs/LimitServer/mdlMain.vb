@@ -10,7 +10,7 @@ Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
 
-Module mdlMain
+Public Module mdlMain
     Public g_oData As clsLimitData
     Public g_sDataDir As String
     Public g_alSessions As New ArrayList

@@ -1,0 +1,60 @@
+''' <summary>The rules of the station's day store, clsLimitReqs.</summary>
+Public Class LimitReqsTests
+
+    Private Function Morning(ByVal sClient As String, ByVal sngM2MCash As Single, ByVal sLimitClosed As String) As ArrayList
+        Dim st As New InitLimits
+        ReDim st.Data(InitLimits.cNoOfRecs - 1)
+        st.Data(0).ClientCode = sClient
+        st.Data(0).LimitClosed = sLimitClosed
+        st.Data(0).InitLimit.M2MLimitCash = sngM2MCash
+        Return New ArrayList From {st}
+    End Function
+
+    Private Function Req(ByVal sClient As String, ByVal iReqID As Integer, ByVal sSeg As String, ByVal sngAmt As Single, ByVal eSt As eStatus, ByVal sBy As String, ByVal iAppTime As Long) As ReqLimitData
+        Dim st As New ReqLimitData
+        st.ClientCode = sClient : st.ClientReqID = iReqID : st.Segment = sSeg : st.Status = eSt
+        st.RequestedBy = sBy : st.ApprovedBy = sBy : st.iAppDateTime = iAppTime
+        If sSeg = "C" Then st.ReqLimit.M2MlimitFno = sngAmt : st.AppLimit.M2MlimitFno = sngAmt Else st.ReqLimit.M2MLimitCash = sngAmt : st.AppLimit.M2MLimitCash = sngAmt
+        Return st
+    End Function
+
+    <Fact>
+    Public Sub MaxLimitIsTheLatestApprovalElseTheMorningLimit()
+        Dim o As New clsLimitReqs
+        o.AddInitialLimit(Morning("C1", 1000, ""))
+        Assert.Equal(1000.0F, o.GetMaxM2MLimitCash("C1"))
+        o.AddLimitReq(Req("C1", 5, "E", 50000, eStatus.Approved, "u1", 100))
+        o.AddLimitReq(Req("C1", 6, "E", 20000, eStatus.Approved, "u1", 200))
+        ' The later approval counts, though it is the smaller one.
+        Assert.Equal(20000.0F, o.GetMaxM2MLimitCash("C1"))
+    End Sub
+
+    <Fact>
+    Public Sub DayApprovedAmountCountsOnlyOwnApprovalsBySegment()
+        Dim o As New clsLimitReqs
+        o.AddInitialLimit(Morning("C1", 0, ""))
+        mdlCommon.gblVar.UserID = "u1"
+        o.AddLimitReq(Req("C1", 1, "E", 1000, eStatus.Approved, "u1", 10))
+        o.AddLimitReq(Req("C1", 2, "C", 300, eStatus.Approved, "u1", 11))
+        o.AddLimitReq(Req("C1", 3, "E", 5000, eStatus.Pending, "u1", 0))
+        o.AddLimitReq(Req("C1", 4, "E", 7000, eStatus.Approved, "u2", 12))
+        Assert.Equal(1300L, o.GetDayAppAmt())
+        ' The overload for a named login adds the cash amount of every segment.
+        Assert.Equal(1000L, o.GetDayAppAmt("u1"))
+    End Sub
+
+    <Fact>
+    Public Sub ImageAttachedBeforeTheRequestIsKeptAndClosedLimitIsLC()
+        Dim o As New clsLimitReqs
+        o.AddInitialLimit(Morning("C1", 0, "LC"))
+        o.AddInitialLimit(Morning("C2", 0, ""))
+        Assert.True(o.IsClCdLimitClosed("C1"))
+        Assert.False(o.IsClCdLimitClosed("C2"))
+        o.AddChequeImage("C1", 9, New Byte() {1, 2, 3}, "chq.bmp")
+        o.AddLimitReq(Req("C1", 9, "E", 10, eStatus.Pending, "u1", 0))
+        Assert.Equal(New Byte() {1, 2, 3}, o.GetChqImage("C1", 9))
+        Assert.Equal(-1, o.GetNewReqID("nobody"))
+        Dim iNew As Integer = o.GetNewReqID("C1")
+        Assert.False(o.GetLimitReqs("C1").Contains(iNew))
+    End Sub
+End Class

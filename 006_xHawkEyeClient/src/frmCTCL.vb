@@ -141,5 +141,9 @@ Partial Public Class frmCTCL
     Friend WithEvents btnDisplay As System.Windows.Forms.Button
 #End Region
 
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
 End Class
 End Namespace

@@ -76,5 +76,9 @@ Partial Public Class frmWithdrawlfrmDP
     Friend WithEvents btnClose As System.Windows.Forms.Button
 #End Region
 
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
 End Class
 End Namespace

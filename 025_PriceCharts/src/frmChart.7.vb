@@ -542,15 +542,6 @@ Partial Public Class frmChart
     
 
 #End Region
-    ''' <summary>
-    ''' This is the index of the first bar drawn. Every study array is read from it, so it must lie
-    ''' within each array's bounds.
-    ''' </summary>
-    Public Property StartDataPoint() As Integer
-    ''' <summary>
-    ''' Only its difference from StartDataPoint is used when drawing, to size the horizontal slots.
-    ''' </summary>
-    Public Property EndDataPoint() As Integer
 
     
 End Class

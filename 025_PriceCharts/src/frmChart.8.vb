@@ -27,14 +27,6 @@ Partial Public Class frmChart
         Dim Data(,) As Single
         Dim Posn As Short
     End Structure
-    Public Structure stChartAdjData
-        Dim High As Single
-        Dim Low As Single
-        Dim Prop As Single
-        Dim Vol As Long
-        Dim PropVol As Single
-        Dim XAxisGap As Single
-    End Structure
     ''' <summary>
     ''' One bar: date/time, open, high, low, close and volume.
     ''' </summary>

@@ -67,6 +67,10 @@ Partial Public Class frmChart
             m_ChartType = Value
         End Set
     End Property
+    ''' <summary>
+    ''' This is the index of the first bar drawn. Every study array is read from it, so it must lie
+    ''' within each array's bounds.
+    ''' </summary>
     Public Property StartDataPoint() As Integer
         Get
             Return m_iStartDataPoint
@@ -76,6 +80,9 @@ Partial Public Class frmChart
             m_iStartDataPoint = Value
         End Set
     End Property
+    ''' <summary>
+    ''' Only its difference from StartDataPoint is used when drawing, to size the horizontal slots.
+    ''' </summary>
     Public Property EndDataPoint() As Integer
         Get
             Return m_iEndDataPoint

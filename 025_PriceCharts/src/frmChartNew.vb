@@ -17,7 +17,7 @@ Partial Public Class frmChart
 
 #Region "Declarations and Types"
 
-    Private objSW As New ClassLibrary.clsStopWatch
+    Private objSW As ClassLibrary.clsStopWatch
 
     ''' <summary>
     ''' This instance is created with the form and never replaced here. Because it is WithEvents,
@@ -89,11 +89,17 @@ Partial Public Class frmChart
 #End Region
 
     ''' <summary>
-    ''' Field initializers run before this body, so objSW, oFrmChartProperties and objBL already
-    ''' exist when InitializeComponent starts. The controls are Nothing until InitializeComponent
+    ''' Field initializers run before this body, so oFrmChartProperties and objBL already
+    ''' exist when InitializeComponent starts. The stopwatch reads Kernel32's performance counter;
+    ''' where that library is missing (Mono on Linux) the form opens without it. The controls are Nothing until InitializeComponent
     ''' has run, so no code may touch them before that call.
     ''' </summary>
     Public Sub New()
+        Try
+            objSW = New ClassLibrary.clsStopWatch
+        Catch ex As Exception
+            ErrorLog(ex)
+        End Try
         InitializeComponent()
     End Sub
 

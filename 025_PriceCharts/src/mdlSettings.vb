@@ -46,7 +46,11 @@ Public Module mdlSettings
         Dim Posn As Short
     End Structure
     Public Structure stStudies
-        Dim MA() As stMA
+        ''' <summary>
+        ''' Settings never fill it, so it is saved as one empty slot; a field with no size cannot be
+        ''' read back from the saved bytes under Mono.
+        ''' </summary>
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Dim MA() As stMA
         Dim BollBand As stBollBand
         Dim ATR, WillR, RSI, ROC, MFI As stGenStudy
         Dim MACD As stMACD

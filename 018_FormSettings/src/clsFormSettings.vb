@@ -261,9 +261,8 @@ Public Class clsFormSettings
             Else
                 MyBase.OnMove(sender, e)
                 If Not (Me.ParentForm Is Nothing) AndAlso Me.ParentForm.WindowState = FormWindowState.Normal Then
-                    ' Writes m_Location back through the Location property, which recomputes the
-                    ' location-empty flag. This happens only while the form is in Normal state.
-                    Me.Location = m_Location
+                    ' Keeps the form's new location (only while the form is in Normal state).
+                    Me.Location = Me.ParentForm.Location
                 End If
             End If
 

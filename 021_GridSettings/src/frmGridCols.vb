@@ -28,6 +28,7 @@ Public Class frmGridCols
         End Get
         Set(ByVal value As String)
             m_sUserID = value
+            m_objSettings.UserId = value
         End Set
     End Property
 #End Region
@@ -39,8 +40,7 @@ Public Class frmGridCols
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
         m_objSettings.ParentForm = Me
-        ' m_sUserID is still Nothing here, because UserID can only be assigned after the
-        ' constructor returns.
+        ' UserID, set after the constructor returns, passes the user on as well.
         m_objSettings.UserId = m_sUserID
         m_objSettings.CloseOnEscapeKey = True
         ' Add any initialization after the InitializeComponent() call.

@@ -28,6 +28,7 @@ Public Class frmGridSettings
     Public Property UserID() As String
         Set(ByVal Value As String)
             m_sUserId = Value
+            m_objSettings.UserId = Value
         End Set
         Get
             Return m_sUserId

@@ -82,5 +82,12 @@ Partial Public Class frmClientRealTime
         End Try
     End Sub
 
+    ''' <summary>True when the drill-down row (MouseRow) is a data row of c1fgClientRealTime; otherwise the user is told to pick one.</summary>
+    Private Function validselect() As Boolean
+        If MouseRow >= c1fgClientRealTime.Rows.Fixed AndAlso MouseRow < c1fgClientRealTime.Rows.Count Then Return True
+        MessageBox.Show(Me, "Select a row first.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Return False
+    End Function
+
 End Class
 End Namespace

@@ -46,5 +46,12 @@ Partial Public Class frmRMSReports
         SendClientReq2Server()
     End Sub
 
+    ''' <summary>True when the drill-down row (m_iCurrRow) is a data row of cfgReport; otherwise the user is told to pick one.</summary>
+    Private Function validselect() As Boolean
+        If m_iCurrRow >= cfgReport.Rows.Fixed AndAlso m_iCurrRow < cfgReport.Rows.Count Then Return True
+        MessageBox.Show(Me, "Select a row first.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Return False
+    End Function
+
 End Class
 End Namespace

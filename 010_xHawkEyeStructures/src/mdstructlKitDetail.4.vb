@@ -27,7 +27,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=10)> Public _ClientCode() As Byte
         Property ClientCode() As String
             Get
-                ClientCode = mdlCommon.Byte2String(_ClientCode)
+                ClientCode = ClassLibrary.mdlCommon.Byte2String(_ClientCode)
             End Get
             Set(ByVal value As String)
                 ' PadRight(11) makes the string at least 11 characters long, so Remove(10) always
@@ -45,7 +45,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=30)> Public _ClientName() As Byte
         Property ClientName() As String
             Get
-                ClientName = mdlCommon.Byte2String(_ClientName)
+                ClientName = ClassLibrary.mdlCommon.Byte2String(_ClientName)
             End Get
             Set(ByVal value As String)
                 _ClientName = System.Text.Encoding.ASCII.GetBytes(value.PadRight(31).Remove(30))
@@ -55,7 +55,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=4)> Public _BranchCode() As Byte
         Property BranchCode() As String
             Get
-                BranchCode = mdlCommon.Byte2String(_BranchCode)
+                BranchCode = ClassLibrary.mdlCommon.Byte2String(_BranchCode)
             End Get
             Set(ByVal value As String)
                 _BranchCode = System.Text.Encoding.ASCII.GetBytes(value.PadRight(5).Remove(4))
@@ -65,7 +65,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=10)> Public _TerminalCode() As Byte
         Property TerminalCode() As String
             Get
-                TerminalCode = mdlCommon.Byte2String(_TerminalCode)
+                TerminalCode = ClassLibrary.mdlCommon.Byte2String(_TerminalCode)
             End Get
             Set(ByVal value As String)
                 _TerminalCode = System.Text.Encoding.ASCII.GetBytes(value.PadRight(11).Remove(10))
@@ -75,7 +75,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=10)> Public _FamilyCode() As Byte
         Property FamilyCode() As String
             Get
-                FamilyCode = mdlCommon.Byte2String(_FamilyCode)
+                FamilyCode = ClassLibrary.mdlCommon.Byte2String(_FamilyCode)
             End Get
             Set(ByVal value As String)
                 _FamilyCode = System.Text.Encoding.ASCII.GetBytes(value.PadRight(11).Remove(10))
@@ -85,7 +85,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=10)> Public _DealerCode() As Byte
         Property DealerCode() As String
             Get
-                DealerCode = mdlCommon.Byte2String(_DealerCode)
+                DealerCode = ClassLibrary.mdlCommon.Byte2String(_DealerCode)
             End Get
             Set(ByVal value As String)
                 _DealerCode = System.Text.Encoding.ASCII.GetBytes(value.PadRight(11).Remove(10))
@@ -95,7 +95,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=10)> Public _TeamLeaderCode() As Byte
         Property TeamLeaderCode() As String
             Get
-                TeamLeaderCode = mdlCommon.Byte2String(_TeamLeaderCode)
+                TeamLeaderCode = ClassLibrary.mdlCommon.Byte2String(_TeamLeaderCode)
             End Get
             Set(ByVal value As String)
                 _TeamLeaderCode = System.Text.Encoding.ASCII.GetBytes(value.PadRight(11).Remove(10))
@@ -105,7 +105,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=10)> Public _IntroducerCode() As Byte
         Property IntroducerCode() As String
             Get
-                IntroducerCode = mdlCommon.Byte2String(_IntroducerCode)
+                IntroducerCode = ClassLibrary.mdlCommon.Byte2String(_IntroducerCode)
             End Get
             Set(ByVal value As String)
                 _IntroducerCode = System.Text.Encoding.ASCII.GetBytes(value.PadRight(11).Remove(10))
@@ -115,7 +115,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _ActiveFlag() As Byte
         Property ActiveFlag() As String
             Get
-                ActiveFlag = mdlCommon.Byte2String(_ActiveFlag)
+                ActiveFlag = ClassLibrary.mdlCommon.Byte2String(_ActiveFlag)
             End Get
             Set(ByVal value As String)
                 ' Flag setters keep only the first character. "YES" becomes "Y", and an empty
@@ -131,7 +131,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _1SideBrokerage() As Byte
         Property OneSideBrokerage() As String
             Get
-                OneSideBrokerage = mdlCommon.Byte2String(_1SideBrokerage)
+                OneSideBrokerage = ClassLibrary.mdlCommon.Byte2String(_1SideBrokerage)
             End Get
             Set(ByVal value As String)
                 _1SideBrokerage = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -145,7 +145,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _DeliveryBrokerage() As Byte
         Property DeliveryBrokerage() As String
             Get
-                DeliveryBrokerage = mdlCommon.Byte2String(_DeliveryBrokerage)
+                DeliveryBrokerage = ClassLibrary.mdlCommon.Byte2String(_DeliveryBrokerage)
             End Get
             Set(ByVal value As String)
                 _DeliveryBrokerage = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -155,7 +155,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _InternetTradingClient() As Byte
         Property InternetTradingClient() As String
             Get
-                InternetTradingClient = mdlCommon.Byte2String(_InternetTradingClient)
+                InternetTradingClient = ClassLibrary.mdlCommon.Byte2String(_InternetTradingClient)
             End Get
             Set(ByVal value As String)
                 _InternetTradingClient = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -165,7 +165,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _ServiceTax() As Byte
         Property ServiceTax() As String
             Get
-                ServiceTax = mdlCommon.Byte2String(_ServiceTax)
+                ServiceTax = ClassLibrary.mdlCommon.Byte2String(_ServiceTax)
             End Get
             Set(ByVal value As String)
                 _ServiceTax = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -175,7 +175,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _SpanMargin() As Byte
         Property SpanMargin() As String
             Get
-                SpanMargin = mdlCommon.Byte2String(_SpanMargin)
+                SpanMargin = ClassLibrary.mdlCommon.Byte2String(_SpanMargin)
             End Get
             Set(ByVal value As String)
                 _SpanMargin = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -185,7 +185,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _MTMMargin() As Byte
         Property MTMMargin() As String
             Get
-                MTMMargin = mdlCommon.Byte2String(_MTMMargin)
+                MTMMargin = ClassLibrary.mdlCommon.Byte2String(_MTMMargin)
             End Get
             Set(ByVal value As String)
                 _MTMMargin = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -195,7 +195,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _ChargeTOverTax() As Byte
         Property ChargeTOverTax() As String
             Get
-                ChargeTOverTax = mdlCommon.Byte2String(_ChargeTOverTax)
+                ChargeTOverTax = ClassLibrary.mdlCommon.Byte2String(_ChargeTOverTax)
             End Get
             Set(ByVal value As String)
                 _ChargeTOverTax = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -205,7 +205,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _ChargeOtherTaxes() As Byte
         Property ChargeOtherTaxes() As String
             Get
-                ChargeOtherTaxes = mdlCommon.Byte2String(_ChargeOtherTaxes)
+                ChargeOtherTaxes = ClassLibrary.mdlCommon.Byte2String(_ChargeOtherTaxes)
             End Get
             Set(ByVal value As String)
                 _ChargeOtherTaxes = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -215,7 +215,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _ChargeStampCharges() As Byte
         Property ChargeStampCharges() As String
             Get
-                ChargeStampCharges = mdlCommon.Byte2String(_ChargeStampCharges)
+                ChargeStampCharges = ClassLibrary.mdlCommon.Byte2String(_ChargeStampCharges)
             End Get
             Set(ByVal value As String)
                 _ChargeStampCharges = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -225,7 +225,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _ChargeTOverBrokerage() As Byte
         Property ChargeTOverBrokerage() As String
             Get
-                ChargeTOverBrokerage = mdlCommon.Byte2String(_ChargeTOverBrokerage)
+                ChargeTOverBrokerage = ClassLibrary.mdlCommon.Byte2String(_ChargeTOverBrokerage)
             End Get
             Set(ByVal value As String)
                 _ChargeTOverBrokerage = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -244,7 +244,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _ChargeVolatilityMargin() As Byte
         Property ChargeVolatilityMargin() As String
             Get
-                ChargeVolatilityMargin = mdlCommon.Byte2String(_ChargeVolatilityMargin)
+                ChargeVolatilityMargin = ClassLibrary.mdlCommon.Byte2String(_ChargeVolatilityMargin)
             End Get
             Set(ByVal value As String)
                 _ChargeVolatilityMargin = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -254,7 +254,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _EnableExchangeMarginRules() As Byte
         Property EnableExchangeMarginRules() As String
             Get
-                EnableExchangeMarginRules = mdlCommon.Byte2String(_EnableExchangeMarginRules)
+                EnableExchangeMarginRules = ClassLibrary.mdlCommon.Byte2String(_EnableExchangeMarginRules)
             End Get
             Set(ByVal value As String)
                 _EnableExchangeMarginRules = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -264,7 +264,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _DerivativesNetRates() As Byte
         Property DerivativesNetRates() As String
             Get
-                DerivativesNetRates = mdlCommon.Byte2String(_DerivativesNetRates)
+                DerivativesNetRates = ClassLibrary.mdlCommon.Byte2String(_DerivativesNetRates)
             End Get
             Set(ByVal value As String)
                 _DerivativesNetRates = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -274,7 +274,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=1)> Public _EConfirmation() As Byte
         Property EConfirmation() As String
             Get
-                EConfirmation = mdlCommon.Byte2String(_EConfirmation)
+                EConfirmation = ClassLibrary.mdlCommon.Byte2String(_EConfirmation)
             End Get
             Set(ByVal value As String)
                 _EConfirmation = System.Text.Encoding.ASCII.GetBytes(value.PadRight(2).Remove(1))
@@ -288,7 +288,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=10)> Public _AccountOpeningDate() As Byte
         Property AccountOpeningDate() As String
             Get
-                AccountOpeningDate = mdlCommon.Byte2String(_AccountOpeningDate)
+                AccountOpeningDate = ClassLibrary.mdlCommon.Byte2String(_AccountOpeningDate)
             End Get
             Set(ByVal value As String)
                 _AccountOpeningDate = System.Text.Encoding.ASCII.GetBytes(value.PadRight(11).Remove(10))
@@ -306,7 +306,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=10)> Public _Prefix() As Byte
         Property Prefix() As String
             Get
-                Prefix = mdlCommon.Byte2String(_Prefix)
+                Prefix = ClassLibrary.mdlCommon.Byte2String(_Prefix)
             End Get
             Set(ByVal value As String)
                 _Prefix = System.Text.Encoding.ASCII.GetBytes(value.PadRight(11).Remove(10))
@@ -316,7 +316,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=45)> Public _AddressLine1() As Byte
         Property AddressLine1() As String
             Get
-                AddressLine1 = mdlCommon.Byte2String(_AddressLine1)
+                AddressLine1 = ClassLibrary.mdlCommon.Byte2String(_AddressLine1)
             End Get
             Set(ByVal value As String)
                 ' Address text longer than 45 characters is cut to 45. Shorter text is padded with
@@ -329,7 +329,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=45)> Public _AddressLine3() As Byte
         Property AddressLine3() As String
             Get
-                AddressLine3 = mdlCommon.Byte2String(_AddressLine3)
+                AddressLine3 = ClassLibrary.mdlCommon.Byte2String(_AddressLine3)
             End Get
             Set(ByVal value As String)
                 _AddressLine3 = System.Text.Encoding.ASCII.GetBytes(value.PadRight(46).Remove(45))

@@ -36,4 +36,18 @@ Public Module Custom
         BSECurrFO = 28
         ANY = 99
     End Enum
+
+    ''' <summary>
+    ''' The segments the login may view, as value/description pairs (value the ExchSegment, text
+    ''' its name) for the segment combos.
+    ''' </summary>
+    Public Function GetAllSegmentsAllowed(ByVal gblVar As mdlCommon.GlobalVars) As Object()
+        Dim lst As New List(Of Object)
+        For Each seg As ExchSegment In [Enum].GetValues(GetType(ExchSegment))
+            If seg <> ExchSegment.ALL AndAlso seg <> ExchSegment.ANY AndAlso gblVar.Permit(mdlCommon.TradingExchange.Enm_NSE, seg) Then
+                lst.Add(New clsValDescPair(seg, seg.ToString))
+            End If
+        Next
+        Return lst.ToArray
+    End Function
 End Module

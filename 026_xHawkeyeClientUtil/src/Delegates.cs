@@ -1,8 +1,8 @@
 using System;
 using System.Data;
-using xHawkEyeStructures.mdlStructures;
-using ClassLibrary.mdlStructure;
-using xCommonStruct.mdlStructures1;
+using static xHawkEyeStructures.mdlStructures;
+using static ClassLibrary.mdlStructure;
+using static xCommonStruct.mdlStructures1;
 
 namespace xHawkeyeClientUtil
 {

@@ -1,6 +1,7 @@
 using System;
 using System.Data;
 using ClassLibrary;
+using mdlCommon = ClassLibrary.mdlCommon;
 using System.Windows.Forms;
 using DevExpress.XtraGrid.Views.Grid;
 using DevExpress.XtraGrid;

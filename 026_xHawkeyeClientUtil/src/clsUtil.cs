@@ -4,6 +4,7 @@ using System.Windows.Forms;
 using System.Text.RegularExpressions;
 using UTIL;
 using ClassLibrary;
+using mdlCommon = ClassLibrary.mdlCommon;
 using DevExpress.XtraEditors;
 using DevExpress.XtraGrid.Views.Grid;
 using System.Reflection;

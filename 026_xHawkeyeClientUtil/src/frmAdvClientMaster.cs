@@ -2,8 +2,7 @@ using System;
 using System.Data;
 using System.Windows.Forms;
 using ClassLibrary;
-using DevExpress.XtraGrid.Views.BandedGrid;
-using DevExpress.XtraGrid.Views.Layout;
+using mdlCommon = ClassLibrary.mdlCommon;
 using xHawkEyeStructures;
 using DevExpress.XtraGrid;
 namespace xHawkeyeClientUtil
@@ -164,6 +163,7 @@ namespace xHawkeyeClientUtil
 			oAdvClientMasterRequest.MarginAlert = mdlCommon.Conv2Sng(txtMarginAlert.Text);
 			oAdvClientMasterRequest.ConsiderinMarginUtilisation = cmbMarginUtil.Text;
 			oAdvClientMasterRequest.MTMAlert = mdlCommon.Conv2Sng(txtMTMAlert.Text);
+			oAdvClientMasterRequest.PositionLimitAlert = mdlCommon.Conv2Sng(txtPosnLimAlert.Text);
 			oAdvClientMasterRequest.MarginMode = cmbMarginMode.Text;
 			oAdvClientMasterRequest.AdditionalMarginMode = cmbAddMarginMode.Text;
 			oAdvClientMasterRequest.AddtionalMargin = mdlCommon.Conv2Sng(txtAddMargin.Text);
@@ -297,6 +297,7 @@ namespace xHawkeyeClientUtil
 					txtMarginAlert.Text = (oAdvClientMasterRequest.MarginAlert).ToString();
 					cmbMarginUtil.Text = oAdvClientMasterRequest.ConsiderinMarginUtilisation;
 					txtMTMAlert.Text = (oAdvClientMasterRequest.MTMAlert).ToString();
+					txtPosnLimAlert.Text = (oAdvClientMasterRequest.PositionLimitAlert).ToString();
 					cmbMarginMode.Text = oAdvClientMasterRequest.MarginMode;
 					cmbAddMarginMode.Text = oAdvClientMasterRequest.AdditionalMarginMode;
 					txtAddMargin.Text = (oAdvClientMasterRequest.AddtionalMargin).ToString();

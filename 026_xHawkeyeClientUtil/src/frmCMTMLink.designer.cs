@@ -7,8 +7,6 @@ using DevExpress.XtraEditors;
 using DevExpress.XtraGrid.Views.Grid;
 namespace xHawkeyeClientUtil
 {
-    public delegate void DgDataReq1();
-
 
     public partial class frmCMTMLink : DevExpress.XtraEditors.XtraForm
     {

@@ -100,7 +100,7 @@ namespace xHawkeyeClientUtil
         {
             try
             {
-                if (m_AMDFlag == xHawkEyeStructures.mdlStructures.eAMDFlag.AMDAdd)
+                if (m_AMDFlag == xHawkEyeStructures.mdlStructures.eAMDFlag.Add)
                 {
                     this.btnAdd.Text = "Add";
                 }

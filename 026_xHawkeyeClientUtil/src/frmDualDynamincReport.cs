@@ -11,25 +11,18 @@ using DevExpress.XtraGrid.Columns;
 using DevExpress.XtraGrid.Views.Grid;
 using DevExpress.XtraEditors.Repository;
 using GridSettings;
-using xCommonStruct.Custom;
+using static xCommonStruct.Custom;
 using ClassLibrary;
+using mdlCommon = ClassLibrary.mdlCommon;
 using xCommonStruct;
-using xCommonStruct.mdlStructures1;
+using static xCommonStruct.mdlStructures1;
 using xHawkEyeStructures;
-using xHawkEyeStructures.mdlStructures;
+using static xHawkEyeStructures.mdlStructures;
 using System.Timers;
 using UTIL;
 
 namespace xHawkeyeClientUtil
 {
-    /// <summary>
-    /// The signatures of the events this window raises toward its host.
-    /// </summary>
-    public delegate void DgReportReq(ClientDataNEW ReqStru, xCommonStruct.mdlStructures1.MessageCodes msgCode,string ReportTitle="");
-    public delegate void DgReportdtReq(DataTable dt, xCommonStruct.mdlStructures1.MessageCodes msgCode);
-    public delegate void DgShowActivity(string sMsg);
-    public delegate void DgOpenForm();
-    public delegate void DgOpenForm1(DataRow dr);
     public partial class frmDualDynamincReport : DevExpress.XtraEditors.XtraForm
     {
         #region "Declarations "

@@ -337,7 +337,7 @@ namespace xHawkeyeClientUtil
             int decimalplace = 2;
             int amttype = 1;
             frmColumn ofrm = new frmColumn();
-            ofrm.AMDFlag = xHawkEyeStructures.mdlStructures.eAMDFlag.ADD;
+            ofrm.AMDFlag = xHawkEyeStructures.mdlStructures.eAMDFlag.Add;
             if (ofrm.ShowDialog() == DialogResult.OK)
             {
                 colname = ofrm.ColName;
@@ -473,7 +473,7 @@ namespace xHawkeyeClientUtil
                 co2decimalplace = decimalplace;
                 co2amttype = amttype;
                 ofrm.ColName = colname;
-                ofrm.AMDFlag = xHawkEyeStructures.mdlStructures.eAMDFlag.MODIFY;
+                ofrm.AMDFlag = xHawkEyeStructures.mdlStructures.eAMDFlag.Modify;
                 ofrm.ColHeader = colheader;
                 ofrm.DataType = coltype;
                 ofrm.DecimalPlaces = decimalplace;

@@ -5,7 +5,7 @@ using System.Linq;
 using System.Windows.Forms;
 using ClassLibrary;
 using DevExpress.XtraEditors;
-using xHawkEyeStructures.mdlStructures;
+using static xHawkEyeStructures.mdlStructures;
 
 namespace xHawkeyeClientUtil
 {
@@ -228,7 +228,8 @@ namespace xHawkeyeClientUtil
 			request.AMDFlag = eAMDFlag.BrowseAndFill;
 			request.Code = xtbExchMemberID.Text;
 			request.Name = sExchName;
-			request.iDate = mdlCommon.Conv2Int(mdlCommon.D2N(DateTime.ParseExact(sDate, "yyyyMMdd", System.Globalization.DateTimeFormatInfo.InvariantInfo)));
+			// A member row carries no date.
+			if (sDate != "") request.iDate = mdlCommon.Conv2Int(mdlCommon.D2N(DateTime.ParseExact(sDate, "yyyyMMdd", System.Globalization.DateTimeFormatInfo.InvariantInfo)));
 			DataReq(request);
 		}
 

@@ -5,14 +5,12 @@ using System.Data;
 using System.Drawing;
 using System.Windows.Forms;
 using DevExpress.XtraEditors;
-using DevExpress.XtraEditors.Drawing;
-using DevExpress.XtraEditors.ViewInfo;
 using DevExpress.XtraGrid;
 using DevExpress.XtraGrid.Columns;
 using DevExpress.XtraGrid.Views.Grid;
-using xHawkEyeStructures.mdlStructures;
+using static xHawkEyeStructures.mdlStructures;
 using ClassLibrary;
-using xCommonStruct.Custom;
+using static xCommonStruct.Custom;
 
 
 namespace xHawkeyeClientUtil
@@ -76,7 +74,7 @@ namespace xHawkeyeClientUtil
         {
             try
             {
-                if (this.MasterData == eMasterData.ClientMaster)
+                if (this.MasterData == eMasterData.ClientMaster || this.MasterData == eMasterData.Client)
                 {
                     // Reads the focused row, not the clicked point. The column names must match
                     // the supplied table, or the lookup throws, is logged and the form stays open.
@@ -87,7 +85,7 @@ namespace xHawkeyeClientUtil
                     DataReq(strClientCode, "", strClientName, "");
                     this.Close();
                 }
-                else if (this.MasterData == eMasterData.TMMaster)
+                else if (this.MasterData == eMasterData.TMMaster || this.MasterData == eMasterData.ExchMember)
                 {
                     string strTMCode = this.GridView1.GetDataRow(GridView1.FocusedRowHandle)["Tmcode"].ToString();
                     string strSegment = this.GridView1.GetDataRow(GridView1.FocusedRowHandle)["segment"].ToString();
@@ -130,7 +128,7 @@ namespace xHawkeyeClientUtil
                     this.Close();
 
                 }
-                else if (this.MasterData == eMasterData.HolidayMaster)
+                else if (this.MasterData == eMasterData.HolidayMaster || this.MasterData == eMasterData.Holiday)
                 {
                     // Holidays fill the second argument, and their segment text is passed without
                     // numeric conversion.

@@ -27,9 +27,9 @@ Public Module mdlAutoUpdateServer
                     Dim alVersions As ArrayList
 
                     For i = 0 To arrFiles.Length - 1
-                        ' Only the name after the last backslash is kept, so the list is keyed and
-                        ' sorted by file name. Subfolders are not searched.
-                        sFileName = arrFiles(i).Substring(arrFiles(i).LastIndexOf("\") + 1)
+                        ' Only the file name is kept, so the list is keyed and sorted by file name.
+                        ' Subfolders are not searched.
+                        sFileName = Path.GetFileName(arrFiles(i))
                         ' Each entry holds two items: the file version first, then the last-write
                         ' time. Files without version data give Nothing here.
                         alVersions = New ArrayList

@@ -111,7 +111,10 @@ Public Class clsMail
         End Try
     End Sub
 
-    Public Sub SendMail()
+    ''' <summary>
+    ''' True once the server took the message; on failure the reason is shown and False returned.
+    ''' </summary>
+    Public Function SendMail() As Boolean
         Try
             Dim oMailMessage As New MailMessage()
             With oMailMessage
@@ -143,22 +146,31 @@ Public Class clsMail
                 .Body = m_sBody
                 .Priority = MailPriority.High
                 .IsBodyHtml = True
-                Dim sAttachments As String() = m_sAttachment.Split(";"c)
-                For Each ATT As String In sAttachments
-                    If ATT <> "" Then
-                        .Attachments.Add(New Attachment(ATT.Trim()))
-                    End If
-                Next
+                ' No attachment (Nothing or "") sends the mail without one.
+                If m_sAttachment <> "" Then
+                    Dim sAttachments As String() = m_sAttachment.Split(";"c)
+                    For Each ATT As String In sAttachments
+                        If ATT <> "" Then
+                            .Attachments.Add(New Attachment(ATT.Trim()))
+                        End If
+                    Next
+                End If
             End With
             Dim oSMTPClient As New SmtpClient(m_sSMTPHost)
-            ' Authenticates with the logged-on Windows user's credentials.
-            oSMTPClient.UseDefaultCredentials = True
+            ' Authenticates with the logged-on Windows user's credentials. Where there are none to
+            ' give (Mono has no Windows logon), the mail goes to the server without them.
+            Try
+                oSMTPClient.UseDefaultCredentials = True
+            Catch exCred As NotImplementedException
+            End Try
             oSMTPClient.Send(oMailMessage)
+            Return True
         Catch ex As Exception
             ' Send failures are shown to the user in a message box rather than written by
             ' ErrorLog.
             MsgBox(ex.Message)
         End Try
-    End Sub
+        Return False
+    End Function
 #End Region
 End Class

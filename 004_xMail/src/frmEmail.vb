@@ -37,15 +37,19 @@ Public Class frmEmail
     Private Sub btnSend_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSend.Click
         ' Any failure in building or sending is logged and shown only as a generic message.
         Try
-            ' m_Attachment is passed as is, so it is Nothing when never set.
+            ' m_Attachment is passed as is, so it is Nothing when never set (the mail then goes
+            ' without one).
             Dim objMail As New clsMail(m_HttpHost, XtbFrom.Text, XtbTo.Text, XtbSubject.Text, XtbBody.Text, "", "", m_Attachment)
-            objMail.SendMail()
-            MsgBox(" Mail sent successfully ")
+            ' SendMail has already shown why a mail was not sent.
+            If objMail.SendMail() Then MsgBox(" Mail sent successfully ")
         Catch ex As Exception
             Call ErrorLog(ex)
             MsgBox(" Error in sending mail")
         End Try
     End Sub
 
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
 
 End Class

@@ -791,7 +791,7 @@ namespace xHawkeyeClientUtil
                                     // Any other source throws here, and the exception is logged.
                                     DataView dvBA = ((DataView)(grdCtrlRMSReport.DataSource));
                                     dtBeforeAutoSave = dvBA.ToTable();
-                                    UTIL.clsSaveExcel oExcel = new UTIL.clsSaveExcel();
+                                    clsSaveAs oExcel = new clsSaveAs();
                                     bool Stat = UTIL.mdlCommon.GenCSVFile(dtBeforeAutoSave, m_FilePath, false, false);
                                     mdlCommon.ErrorLog("step11");
                                 }

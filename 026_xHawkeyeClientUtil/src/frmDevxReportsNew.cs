@@ -113,7 +113,7 @@ namespace xHawkeyeClientUtil
         {
             this.InitializeComponent();
 
-            GridSettings.clsFormSettings obj = new GridSettings.clsFormSettings();
+            FormSettings.clsFormSettings obj = new FormSettings.clsFormSettings();
             obj.ParentForm = this;
             obj.FormName = this.Name;
             obj.UserId = sLoginID;
@@ -1873,7 +1873,7 @@ namespace xHawkeyeClientUtil
             this.xtbClientCode.AutoCorrectDates = true;
             this.xtbClientCode.BackColor = System.Drawing.Color.FromArgb(191, 227, 247);
             this.xtbClientCode.BorderStyle1 = 1;
-            this.xtbClientCode.CaseType = xtb.xtb.eCaseType.Upper;
+            this.xtbClientCode.CaseType = xtb.xtb.eCaseType.UPPER;
             this.xtbClientCode.DataType = xtb.xtb.eDataType.AlphaNumeric;
             this.xtbClientCode.DateMask = "dd/mm/yyyy";
             this.xtbClientCode.DecimalPlaces = 0;

@@ -173,12 +173,14 @@ namespace xHawkeyeClientUtil
             this.cmnuUpperGrid_GridSettings_Hide.Name = "cmnuUpperGrid_GridSettings_Hide";
             this.cmnuUpperGrid_GridSettings_Hide.Size = new System.Drawing.Size(189, 26);
             this.cmnuUpperGrid_GridSettings_Hide.Text = "Hide Columns";
+            this.cmnuUpperGrid_GridSettings_Hide.Click += new System.EventHandler(this.cmnuLHide_Click);
             // 
             // cmnuUpperGrid_GridSettings_Unhide
             // 
             this.cmnuUpperGrid_GridSettings_Unhide.Name = "cmnuUpperGrid_GridSettings_Unhide";
             this.cmnuUpperGrid_GridSettings_Unhide.Size = new System.Drawing.Size(189, 26);
             this.cmnuUpperGrid_GridSettings_Unhide.Text = "Unhide Columns";
+            this.cmnuUpperGrid_GridSettings_Unhide.Click += new System.EventHandler(this.cmnuLUnhide_Click);
             // 
             // cmnuUpperGrid_SaveAs
             // 
@@ -685,12 +687,14 @@ namespace xHawkeyeClientUtil
             this.cmnuLowerGrid_GridSettings_Hide.Name = "cmnuLowerGrid_GridSettings_Hide";
             this.cmnuLowerGrid_GridSettings_Hide.Size = new System.Drawing.Size(189, 26);
             this.cmnuLowerGrid_GridSettings_Hide.Text = "Hide Columns";
+            this.cmnuLowerGrid_GridSettings_Hide.Click += new System.EventHandler(this.cmnuLHide_Click);
             // 
             // cmnuLowerGrid_GridSettings_Unhide
             // 
             this.cmnuLowerGrid_GridSettings_Unhide.Name = "cmnuLowerGrid_GridSettings_Unhide";
             this.cmnuLowerGrid_GridSettings_Unhide.Size = new System.Drawing.Size(189, 26);
             this.cmnuLowerGrid_GridSettings_Unhide.Text = "Unhide Columns";
+            this.cmnuLowerGrid_GridSettings_Unhide.Click += new System.EventHandler(this.cmnuLUnhide_Click);
             // 
             // cmnuLowerGrid_SaveAs
             // 
@@ -721,18 +725,21 @@ namespace xHawkeyeClientUtil
             this.cmnuLowerGrid_VerticalView.Size = new System.Drawing.Size(153, 22);
             this.cmnuLowerGrid_VerticalView.Text = "Vertical View";
             this.cmnuLowerGrid_VerticalView.Visible = false;
+            this.cmnuLowerGrid_VerticalView.Click += new System.EventHandler(this.cmnulowerGrid_VerticalView_Click);
             // 
             // cmnuLowerGrid_AddCol
             // 
             this.cmnuLowerGrid_AddCol.Name = "cmnuLowerGrid_AddCol";
             this.cmnuLowerGrid_AddCol.Size = new System.Drawing.Size(153, 22);
             this.cmnuLowerGrid_AddCol.Text = "Add Column";
+            this.cmnuLowerGrid_AddCol.Click += new System.EventHandler(this.cmnuLowerGrid_AddCol_Click);
             // 
             // cmnuLowerGrid_EditCol
             // 
             this.cmnuLowerGrid_EditCol.Name = "cmnuLowerGrid_EditCol";
             this.cmnuLowerGrid_EditCol.Size = new System.Drawing.Size(153, 22);
             this.cmnuLowerGrid_EditCol.Text = "Edit Column";
+            this.cmnuLowerGrid_EditCol.Click += new System.EventHandler(this.cmnulowerGrid_EditCol_Click);
             // 
             // toolStripSeparator1
             // 

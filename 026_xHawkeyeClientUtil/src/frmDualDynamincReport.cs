@@ -63,7 +63,7 @@ namespace xHawkeyeClientUtil
                                                     , int iReportNo)
         {
             InitializeComponent();
-            clsFormSettings Settings = new clsFormSettings();
+            FormSettings.clsFormSettings Settings = new FormSettings.clsFormSettings();
             Settings.ParentForm = this;
             Settings.FormName = this.Name;
             Settings.UserId = sLoginID;

@@ -116,6 +116,7 @@ namespace xHawkeyeClientUtil
             this.btnPause.Size = new System.Drawing.Size(54, 28);
             this.btnPause.TabIndex = 78;
             this.btnPause.Text = "Pause";
+            this.btnPause.Click += new System.EventHandler(this.btnPause_Click);
             // 
             // pnlFilter1
             // 
@@ -181,12 +182,14 @@ namespace xHawkeyeClientUtil
             this.cmnuLHide.Name = "cmnuLHide";
             this.cmnuLHide.Size = new System.Drawing.Size(189, 26);
             this.cmnuLHide.Text = "Hide Columns";
+            this.cmnuLHide.Click += new System.EventHandler(this.cmnuLHide_Click);
             // 
             // cmnuLUnhide
             // 
             this.cmnuLUnhide.Name = "cmnuLUnhide";
             this.cmnuLUnhide.Size = new System.Drawing.Size(189, 26);
             this.cmnuLUnhide.Text = "Unhide Columns";
+            this.cmnuLUnhide.Click += new System.EventHandler(this.cmnuLUnhide_Click);
             // 
             // cmnuSaveAs
             // 

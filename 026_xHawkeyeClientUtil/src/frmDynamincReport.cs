@@ -559,6 +559,16 @@ namespace xHawkeyeClientUtil
             }
         }
 
+        /// <summary>
+        /// Stops the auto-refresh timer; a second click starts it again.
+        /// </summary>
+        private void btnPause_Click(object sender, EventArgs e)
+        {
+            if (m_objTimer == null) return;
+            m_objTimer.Enabled = !m_objTimer.Enabled;
+            btnPause.Text = m_objTimer.Enabled ? "Pause" : "Resume";
+        }
+
         private void SetAutoRefresh()
         {
             try

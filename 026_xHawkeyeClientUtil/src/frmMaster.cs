@@ -165,6 +165,11 @@ namespace xHawkeyeClientUtil
 			}
 		}
 
+		private void btnClose_Click(object sender, EventArgs e)
+		{
+			Close();
+		}
+
 		private void btnBrowse_Click(object sender, EventArgs e)
 		{
 			try

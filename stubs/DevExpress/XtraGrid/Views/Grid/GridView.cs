@@ -79,6 +79,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 g.Scroll += (s, e) => GridControl.Footer.Invalidate();
                 g.ColumnWidthChanged += (s, e) => { if (!_building && e.Column.Tag is GridColumn c) c.Width = e.Column.Width; GridControl.Footer.Invalidate(); };
                 GridControl.Footer.Paint += PaintFooter;
+                g.Paint += (s, e) => { if (OptionsView.ShowFooter) GridControl.Footer.Invalidate(); };
             }
             Bind();
         }
@@ -95,11 +96,11 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (g == null || GridControl.MainView != this) return;
             if (Columns.Count == 0 && DataSource != null && OptionsBehavior.AutoPopulateColumns) PopulateColumns();
             g.AutoGenerateColumns = false;
+            UpdateFieldTypes();
             BuildColumns();
             var source = DataSource;
             if (!ReferenceEquals(g.DataSource, source)) g.DataSource = source;
-            else (g.BindingContext?[source] as CurrencyManager)?.Refresh();
-            UpdateFieldTypes();
+            else if (source != null) (g.BindingContext?[source] as CurrencyManager)?.Refresh();
             ApplyAppearance();
             UpdateFooter();
         }
@@ -126,6 +127,8 @@ namespace DevExpress.XtraGrid.Views.Grid
                     string f = c.DisplayFormat.FormatString ?? "";
                     if (f.StartsWith("{0:") && f.EndsWith("}")) f = f.Substring(3, f.Length - 4);
                     if (f.Length > 0 && c.DisplayFormat.FormatType != FormatType.None) dc.DefaultCellStyle.Format = f;
+                    if (IsNumeric(c.ColumnType) && c.AppearanceCell.TextOptions.HAlignment == HorzAlignment.Default)
+                        dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight;
                     if (c.AppearanceCell.Options.UseTextOptions || c.AppearanceCell.TextOptions.HAlignment == HorzAlignment.Far)
                         dc.DefaultCellStyle.Alignment = c.AppearanceCell.TextOptions.HAlignment == HorzAlignment.Far ? DataGridViewContentAlignment.MiddleRight
                             : c.AppearanceCell.TextOptions.HAlignment == HorzAlignment.Center ? DataGridViewContentAlignment.MiddleCenter : DataGridViewContentAlignment.MiddleLeft;
@@ -160,6 +163,12 @@ namespace DevExpress.XtraGrid.Views.Grid
             }
             finally { _building = false; }
             BuildColumns();
+        }
+
+        private static bool IsNumeric(Type t)
+        {
+            t = Nullable.GetUnderlyingType(t) ?? t;
+            return t == typeof(int) || t == typeof(long) || t == typeof(short) || t == typeof(decimal) || t == typeof(double) || t == typeof(float) || t == typeof(byte);
         }
 
         private PropertyDescriptorCollection FieldDescriptors()
@@ -305,6 +314,12 @@ namespace DevExpress.XtraGrid.Views.Grid
         /// <summary>Recomputes every column's footer total over the rows shown.</summary>
         public void UpdateFooter()
         {
+            ComputeSummaries();
+            GridControl?.Footer.Invalidate();
+        }
+
+        private void ComputeSummaries()
+        {
             foreach (var c in Columns)
             {
                 var si = c.SummaryItem;
@@ -321,13 +336,13 @@ namespace DevExpress.XtraGrid.Views.Grid
                     case SummaryItemType.Average: si.SummaryValue = nums.Count > 0 ? (object)nums.Average() : null; break;
                 }
             }
-            GridControl?.Footer.Invalidate();
         }
 
         private void PaintFooter(object sender, PaintEventArgs e)
         {
             var g = Dgv;
             if (g == null || GridControl.MainView != this) return;
+            ComputeSummaries();
             foreach (DataGridViewColumn dc in g.Columns)
             {
                 if (!(dc.Tag is GridColumn c) || !dc.Visible) continue;

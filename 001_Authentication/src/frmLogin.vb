@@ -69,8 +69,8 @@ Public Class frmLogin
                 g_sEncPwd = sEncPwd
                 oRetVal = AuthenticateUser(xtbUserName.Text, sEncPwd, 1)
 
-                If oRetVal.Success Then
-                    Dim oLoginAuth As LoginAuth = oRetVal.RetObj
+                If oRetVal.bStatus Then
+                    Dim oLoginAuth As LoginAuth = oRetVal.oRetObject
 
                     If oLoginAuth.LoginResult = eLoginResult.ChgPwd Then
                         RaiseEvent ChangePasswordRequired(xtbUserName.Text, sEncPwd, oRetVal.Msg)
@@ -104,15 +104,15 @@ Public Class frmLogin
                         Dim oLoginAuth As New LoginAuth
                         oLoginAuth.LoginStatus = CInt(DBLOader.Rows(0)("StatusCd"))
                         oLoginAuth.LoginResult = CInt(DBLOader.Rows(0)("Action2Perform"))
-                        oRetVal.RetObj = oLoginAuth
-                        oRetVal.Success = oLoginAuth.LoginResult <> eLoginResult.Failure
+                        oRetVal.oRetObject = oLoginAuth
+                        oRetVal.bStatus = oLoginAuth.LoginResult <> eLoginResult.Failure
                         If oLoginAuth.LoginStatus <> eLoginStatus.AllowLogin Then oRetVal.Msg = DBLOader.Rows(0)("remarks").ToString
                     Else
                         oRetVal.Msg = ""
-                        oRetVal.Success = False
+                        oRetVal.bStatus = False
                     End If
                 Else
-                    oRetVal.Success = False
+                    oRetVal.bStatus = False
                 End If
             End With
 

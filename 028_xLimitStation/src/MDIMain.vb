@@ -18,7 +18,8 @@ Public Class MDIMain
     Public Sub New()
         Me.Text = "xLimitStation"
         Me.IsMdiContainer = True
-        Me.WindowState = FormWindowState.Maximized
+        Me.StartPosition = FormStartPosition.Manual
+        Me.Bounds = Screen.PrimaryScreen.WorkingArea
         Dim mnuMain As New MenuStrip
         Dim mnuLimit As New ToolStripMenuItem("&Limit")
         mnuLimit.DropDownItems.AddRange(New ToolStripItem() {mnuLimit_New, mnuViewAllLimit, mnuRequestAndApprove})

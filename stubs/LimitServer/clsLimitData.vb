@@ -223,6 +223,9 @@ Public Class clsLimitData
                     r.Status = eStatus.Rejected
                     r.AppLimit = New LimitData
                 End If
+                ' The station asked with MarginValue at the client's current maximum; what head office
+                ' grants is added to it.
+                r.AppLimit.MarginValue = r.ReqLimit.MarginValue + sngApp
                 r.ApprovedBy = sBy
                 r.HORemarks = sRemarks
                 r.iAppDateTime = D2N(Now)
@@ -234,7 +237,6 @@ Public Class clsLimitData
                 stUpd.status = r.Status
                 stUpd.iAppDateTime = r.iAppDateTime
                 stUpd.AppLimit = r.AppLimit
-                stUpd.AppLimit.MarginValue = r.ReqLimit.MarginValue - sngAsked + sngApp
                 stUpd.Segment = r.Segment
                 stUpd.ClientCode = r.ClientCode
                 stUpd.ApproveBy = sBy

@@ -66,6 +66,9 @@ Public Class frmStudies
         isValidData = isStudiedValidate()
         If (isValidData) Then
             bValidate = True
+            ' Set again here: Mono raises FormClosing as soon as the button sets DialogResult,
+            ' before this handler, and clears it when that first close is cancelled.
+            Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         End If
     End Sub
@@ -79,6 +82,7 @@ Public Class frmStudies
                     cboType.SelectedIndex = 0
                 End If
             End If
+            Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         End If
     End Sub

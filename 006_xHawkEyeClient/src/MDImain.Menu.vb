@@ -20,13 +20,6 @@ Partial Public Class MDImain
     Private Delegate Sub dgMessage(ByVal sMsg As String)
     Private Delegate Sub dgBytes(ByVal bytesRecd() As Byte)
 
-    Private oFrmPeakMarginReport As frmDevXReport
-    Private oFrmCashPeakMarginReport As frmDevXReport
-    Private ofrmPaytmOnlineRiskReportNew As frmDevXReport
-    Private oFrmAllSegBODLiveMarginLimit As frmDevXReport
-    Private oFrmMgnViewNotification As FrmViewNotification
-    Private oFrmFileUploadStatus As FrmViewNotification
-
     ''' <summary>Form name to the menu item that opened it, given back its Enabled when the form closes.</summary>
     Private m_htFormMenu As New Hashtable
 

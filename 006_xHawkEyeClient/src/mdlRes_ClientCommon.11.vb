@@ -25,11 +25,11 @@ Partial Public Module mdlRes_ClientCommon
     Public WithEvents ofrmCommodityMarginNew As frmDevxReportsNew
 
 #Region "NCDEX => OMM-OI => Client-Wise => Msg Events Tb"
-    Private Sub oFrmOMM_OI_ClientWiseNew_NCDEX_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub oFrmOMM_OI_ClientWiseNew_NCDEX_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles oFrmOMM_OI_ClientWiseNew_NCDEX.FormClosed
         ' Lets the user open this window again from its menu item once it has closed.
         g_objMDIMain.mnuCMTMUtils_CPReports_NCDEX_OMM_OI_ClientWise.Enabled = True
     End Sub
-    Private Sub oFrmOMM_OI_ClientWiseNew_NCDEX_ReqportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String)
+    Private Sub oFrmOMM_OI_ClientWiseNew_NCDEX_ReqportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOMM_OI_ClientWiseNew_NCDEX.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -50,12 +50,12 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmOMM_OI_ClientWiseNew_NCDEX_ShowActivity(ByVal Msg As String)
+    Private Sub oFrmOMM_OI_ClientWiseNew_NCDEX_ShowActivity(ByVal Msg As String) Handles oFrmOMM_OI_ClientWiseNew_NCDEX.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 #End Region
 #Region "MCX CM => Trans & TM Utils => MCX-OMM-CP-Approve & Reconciliation"
-    Private Sub ofrmTradeReconcileNew_DataReconcile(ByVal dt As System.Data.DataTable, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes)
+    Private Sub ofrmTradeReconcileNew_DataReconcile(ByVal dt As System.Data.DataTable, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes) Handles ofrmTradeReconcileNew.DataReconcile
         Try
 
             ' The table goes out with ReportCode 0, so the message code doubles as the report
@@ -69,11 +69,11 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub ofrmTradeReconcileNew_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub ofrmTradeReconcileNew_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles ofrmTradeReconcileNew.FormClosed
         g_objMDIMain.mnuCMTMUtils_Transactions_MCX_TradeReconcile.Enabled = True
     End Sub
 
-    Private Sub ofrmTradeReconcileNew_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String)
+    Private Sub ofrmTradeReconcileNew_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles ofrmTradeReconcileNew.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -86,7 +86,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub ofrmTradeReconcileNew_ShowActivity(ByVal Msg As String)
+    Private Sub ofrmTradeReconcileNew_ShowActivity(ByVal Msg As String) Handles ofrmTradeReconcileNew.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
     Private Sub ofrmCPApproval_DataReconcile(ByVal dt As System.Data.DataTable, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes) Handles ofrmCPApproval.DataReconcile
@@ -242,11 +242,11 @@ Partial Public Module mdlRes_ClientCommon
 
 #Region "NSECOMM => Commodity =>NSE COMMODITY->LAtestSPAN"
 
-    Private Sub ofrmNSECOMMLatestSPANnew_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub ofrmNSECOMMLatestSPANnew_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles ofrmNSECOMMLatestSPANnew.FormClosed
         g_objMDIMain.mnuCommodity_NseCommodity_LatestSPAN.Enabled = True
     End Sub
 
-    Private Sub ofrmNSECOMMLatestSPANnew_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String)
+    Private Sub ofrmNSECOMMLatestSPANnew_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles ofrmNSECOMMLatestSPANnew.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -265,18 +265,18 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub ofrmNSECOMMLatestSPANnew_ShowActivity(ByVal Msg As String)
+    Private Sub ofrmNSECOMMLatestSPANnew_ShowActivity(ByVal Msg As String) Handles ofrmNSECOMMLatestSPANnew.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 #End Region
 
 #Region "BSECOMM=>Commodity=>BSE COMMODITY->Latest SPAN"
 
-    Private Sub ofrmBSECOMMLatestSPANnew_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub ofrmBSECOMMLatestSPANnew_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles ofrmBSECOMMLatestSPANnew.FormClosed
         g_objMDIMain.mnuCommodity_BseCommodity_LatestSPAN.Enabled = True
     End Sub
 
-    Private Sub ofrmBSECOMMLatestSPANnew_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String)
+    Private Sub ofrmBSECOMMLatestSPANnew_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles ofrmBSECOMMLatestSPANnew.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -292,7 +292,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub ofrmBSECOMMLatestSPANnew_ShowActivity(ByVal Msg As String)
+    Private Sub ofrmBSECOMMLatestSPANnew_ShowActivity(ByVal Msg As String) Handles ofrmBSECOMMLatestSPANnew.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 #End Region
@@ -325,7 +325,7 @@ Partial Public Module mdlRes_ClientCommon
     End Sub
 #End Region
 #Region "NSECOMM => Online Monitoring -MSg Eventd TB"
-    Private Sub oFrmOnlineMonitorNew_NSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub oFrmOnlineMonitorNew_NSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles oFrmOnlineMonitorNew_NSEComm.FormClosed
         g_objMDIMain.mnuCMTMUtils_CPReports_NSECOMM_OnlineMonitoring.Enabled = True
     End Sub
 
@@ -388,7 +388,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, oPTracer)
         End Try
     End Sub
-    Private Sub oFrmOnlineMonitorNew_NSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String)
+    Private Sub oFrmOnlineMonitorNew_NSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOnlineMonitorNew_NSEComm.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -402,16 +402,16 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmOnlineMonitorNew_NSECOMM_ShowActivity(ByVal Msg As String)
+    Private Sub oFrmOnlineMonitorNew_NSECOMM_ShowActivity(ByVal Msg As String) Handles oFrmOnlineMonitorNew_NSEComm.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 #End Region
 
 #Region "NSECOMM => OMM-OI => TM-Wise -MSg Eventd TB"
-    Private Sub oFrmOMM_OI_TMNew_NSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub oFrmOMM_OI_TMNew_NSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles oFrmOMM_OI_TMNew_NSEComm.FormClosed
         g_objMDIMain.mnuCMTMUtils_CPReports_NSECOMM_OMM_OI_TM.Enabled = True
     End Sub
-    Private Sub oFrmOMM_OI_TMNew_NSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String)
+    Private Sub oFrmOMM_OI_TMNew_NSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOMM_OI_TMNew_NSEComm.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -425,14 +425,14 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmOMM_OI_TMNew_NSECOMM_ShowActivity(ByVal Msg As String)
+    Private Sub oFrmOMM_OI_TMNew_NSECOMM_ShowActivity(ByVal Msg As String) Handles oFrmOMM_OI_TMNew_NSEComm.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 #End Region
-    Private Sub oFrmOMM_OI_ClientWiseNew_NSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub oFrmOMM_OI_ClientWiseNew_NSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles oFrmOMM_OI_ClientWiseNew_NSEComm.FormClosed
         g_objMDIMain.mnuCMTMUtils_CPReports_NSECOMM_OMM_OI_ClientWise.Enabled = True
     End Sub
-    Private Sub oFrmOMM_OI_ClientWiseNew_NSECOMM_ReqportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String)
+    Private Sub oFrmOMM_OI_ClientWiseNew_NSECOMM_ReqportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOMM_OI_ClientWiseNew_NSEComm.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -446,12 +446,12 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, oPTracer)
         End Try
     End Sub
-    Private Sub oFrmOMM_OI_ClientWiseNew_NSECOMM_ShowActivity(ByVal Msg As String)
+    Private Sub oFrmOMM_OI_ClientWiseNew_NSECOMM_ShowActivity(ByVal Msg As String) Handles oFrmOMM_OI_ClientWiseNew_NSEComm.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 
 #Region "BSECOMM => Online Monitoring"
-    Private Sub oFrmOnlineMonitorNew_BSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub oFrmOnlineMonitorNew_BSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles oFrmOnlineMonitorNew_BSEComm.FormClosed
         g_objMDIMain.mnuCMTMUtils_CPReports_BSECOMM_OnlineMonitoring.Enabled = True
     End Sub
 
@@ -503,7 +503,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, oPTracer)
         End Try
     End Sub
-    Private Sub oFrmOnlineMonitorNew_BSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String)
+    Private Sub oFrmOnlineMonitorNew_BSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOnlineMonitorNew_BSEComm.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -517,13 +517,13 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmOnlineMonitorNew_BSECOMM_ShowActivity(ByVal Msg As String)
+    Private Sub oFrmOnlineMonitorNew_BSECOMM_ShowActivity(ByVal Msg As String) Handles oFrmOnlineMonitorNew_BSEComm.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 #End Region
 
 #Region "BSECOMM => OMM-OI => TM-Wise"
-    Private Sub oFrmOMM_OI_TMNew_BSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub oFrmOMM_OI_TMNew_BSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles oFrmOMM_OI_TMNew_BSEComm.FormClosed
         g_objMDIMain.mnuCMTMUtils_CPReports_BSECOMM_OMM_OI_TM.Enabled = True
     End Sub
 

@@ -36,7 +36,7 @@ Partial Public Module mdlRes_ClientCommon
 #Region "Private Routines"
 
 
-    Private Sub oFrmOMM_OI_TMNew_BSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String)
+    Private Sub oFrmOMM_OI_TMNew_BSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOMM_OI_TMNew_BSEComm.ReportReq
         Try
 
             Dim stReq As New ClientPosnRequest
@@ -55,16 +55,16 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmOMM_OI_TMNew_BSECOMM_ShowActivity(ByVal Msg As String)
+    Private Sub oFrmOMM_OI_TMNew_BSECOMM_ShowActivity(ByVal Msg As String) Handles oFrmOMM_OI_TMNew_BSEComm.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 
-    Private Sub oFrmOMM_OI_ClientWiseNew_BSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub oFrmOMM_OI_ClientWiseNew_BSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles oFrmOMM_OI_ClientWiseNew_BSEComm.FormClosed
         ' Re-enables the menu entry tied to this window once it closes.
         g_objMDIMain.mnuCMTMUtils_CPReports_BSECOMM_OMM_OI_ClientWise.Enabled = True
     End Sub
 
-    Private Sub oFrmOMM_OI_ClientWiseNew_BSECOMM_ReqportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String)
+    Private Sub oFrmOMM_OI_ClientWiseNew_BSECOMM_ReqportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOMM_OI_ClientWiseNew_BSEComm.ReportReq
         Try
 
             Dim stReq As New ClientPosnRequest
@@ -79,7 +79,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmOMM_OI_ClientWiseNew_BSECOMM_ShowActivity(ByVal Msg As String)
+    Private Sub oFrmOMM_OI_ClientWiseNew_BSECOMM_ShowActivity(ByVal Msg As String) Handles oFrmOMM_OI_ClientWiseNew_BSEComm.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 
@@ -110,12 +110,12 @@ Partial Public Module mdlRes_ClientCommon
 
     'PMLA
 
-    Private Sub oFrmPMLANew_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub oFrmPMLANew_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles oFrmPMLANew.FormClosed
         ' Re-enables the PMLA menu entry once its window closes.
         g_objMDIMain.mnuAMLA_PMLA.Enabled = True
     End Sub
 
-    Private Sub oFrmPMLANew_ReqportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String)
+    Private Sub oFrmPMLANew_ReqportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmPMLANew.ReportReq
         Try
 
             Dim stReq As New PMLASTR
@@ -135,7 +135,7 @@ Partial Public Module mdlRes_ClientCommon
     End Sub
 
 
-    Private Sub oFrmPMLANew_ShowActivity(ByVal Msg As String)
+    Private Sub oFrmPMLANew_ShowActivity(ByVal Msg As String) Handles oFrmPMLANew.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 
@@ -143,7 +143,7 @@ Partial Public Module mdlRes_ClientCommon
     ''' The data request and the save path both use this message code, so the code alone does not
     ''' tell a read from a save.
     ''' </summary>
-    Private Sub ofrmexchangemembermaster_DataReq(ByVal stReq As MasterRequest)
+    Private Sub ofrmexchangemembermaster_DataReq(ByVal stReq As MasterRequest) Handles ofrmExchangeMemberMaster.DataReq
         Try
             SendData2Server(stReq, mdlStructures1.MessageCodes.eUIReq_MasterDataMaintRequest_MC_ExchMemMaster, -1)
         Catch ex As Exception
@@ -152,7 +152,7 @@ Partial Public Module mdlRes_ClientCommon
 
     End Sub
 
-    Private Function ofrmexchangemembermaster_DataSave1(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse
+    Private Function ofrmexchangemembermaster_DataSave1(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse Handles ofrmExchangeMemberMaster.DataSave
         Try
             ' A send failure is logged here and not passed back to the form.
             SendData2Server(stReq, mdlStructures1.MessageCodes.eUIReq_MasterDataMaintRequest_MC_ExchMemMaster, -1)
@@ -165,7 +165,7 @@ Partial Public Module mdlRes_ClientCommon
     ''' Re-enables the Members menu entry once its window closes. Errors are logged rather than
     ''' raised into the close event.
     ''' </summary>
-    Private Sub ofrmexchangemembermaster_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub ofrmexchangemembermaster_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles ofrmExchangeMemberMaster.FormClosed
         Try
             g_objMDIMain.mnuCMTMUtils_Masters_Members.Enabled = True
         Catch ex As Exception
@@ -176,7 +176,7 @@ Partial Public Module mdlRes_ClientCommon
     ''' <summary>
     ''' The data request and the save path share this message code, as with the member master.
     ''' </summary>
-    Private Sub ofrmTenderMaster_DataReq(ByVal stReq As MasterRequest)
+    Private Sub ofrmTenderMaster_DataReq(ByVal stReq As MasterRequest) Handles ofrmTenderMaster.DataReq
         Try
             SendData2Server(stReq, mdlStructures1.MessageCodes.St_Tender_Master_MC_BSE_TRADING_UIReq, -1)
         Catch ex As Exception
@@ -185,7 +185,7 @@ Partial Public Module mdlRes_ClientCommon
 
     End Sub
 
-    Private Function ofrmTenderMaster_DataSave1(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse
+    Private Function ofrmTenderMaster_DataSave1(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse Handles ofrmTenderMaster.DataSave
         Try
             SendData2Server(stReq, mdlStructures1.MessageCodes.St_Tender_Master_MC_BSE_TRADING_UIReq, -1)
         Catch ex As Exception
@@ -193,7 +193,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Function
 
-    Private Sub ofrmTenderMaster_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub ofrmTenderMaster_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles ofrmTenderMaster.FormClosed
         Try
             g_objMDIMain.mnuCMTMUtils_Masters_Tender_Master.Enabled = True
         Catch ex As Exception
@@ -204,7 +204,7 @@ Partial Public Module mdlRes_ClientCommon
     ''' <summary>
     ''' The data request and the save path share this message code, as with the member master.
     ''' </summary>
-    Private Sub ofrmHolidayMaster_DataReq(ByVal stReq As MasterRequest)
+    Private Sub ofrmHolidayMaster_DataReq(ByVal stReq As MasterRequest) Handles ofrmHolidayMaster.DataReq
         Try
             SendData2Server(stReq, mdlStructures1.MessageCodes.St_Holiday_Master_MC_BSE_TRADING_UIReq, -1)
         Catch ex As Exception
@@ -213,7 +213,7 @@ Partial Public Module mdlRes_ClientCommon
 
     End Sub
 
-    Private Function ofrmHolidayMaster_DataSave1(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse
+    Private Function ofrmHolidayMaster_DataSave1(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse Handles ofrmHolidayMaster.DataSave
         Try
             SendData2Server(stReq, mdlStructures1.MessageCodes.St_Holiday_Master_MC_BSE_TRADING_UIReq, -1)
         Catch ex As Exception
@@ -221,7 +221,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Function
 
-    Private Sub ofrmHolidayMaster_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub ofrmHolidayMaster_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles ofrmHolidayMaster.FormClosed
         Try
             g_objMDIMain.mnuCMTMUtils_Masters_Holiday_Master.Enabled = True
         Catch ex As Exception

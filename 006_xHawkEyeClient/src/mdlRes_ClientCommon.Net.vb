@@ -23,6 +23,9 @@ Partial Public Module mdlRes_ClientCommon
     Public g_Value As Double = 1
     Public g_iLoginRights As Integer = 0
     Public g_AutoRefresh As Integer = 0
+    Public g_bAutoRefreshEnabled As Boolean = False
+    Public g_iAutoRefreshIntvl As Integer = 0
+    Public g_iAutoSaveIntvl As Integer = 0
     Public g_Product As Object
     Public g_Date As Object
     Public objfrmChngPwd As frmChangePasswordNew
@@ -91,9 +94,12 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Function
 
-    ''' <summary>The login id that data requests carry: the one this client logged in with.</summary>
-    Public Function GetLoginIDForDataReq() As String
-        Return If(g_sLoginId, "")
+    Public Function SendData2Server(ByVal ReqStru As PMLASTR, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
+        Try
+            Return SendData2Server1(ReqStru, MsgCd, iSocketID)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
     End Function
 
     Public Sub SendLogOutRequest(ByVal sLoginID As String)
@@ -157,21 +163,6 @@ Partial Public Module mdlRes_ClientCommon
                 Directory.CreateDirectory(g_sLogdirectory)
                 File.AppendAllText(Path.Combine(g_sLogdirectory, "Activity" & Now.ToString("yyyyMMdd") & ".txt"), Now.ToString("HH:mm:ss.fff") & " " & sMsg & Environment.NewLine)
             End SyncLock
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
-    End Sub
-
-    ''' <summary>Records a request or server notice in the activity log; bShowMsg also shows it to the user.</summary>
-    Public Sub ShowActivity(ByVal sMsg As String, Optional ByVal bShowMsg As Boolean = False, Optional ByVal bIsError As Boolean = False)
-        UpdateLogFile(If(bIsError, "ERROR ", "") & sMsg)
-        If bShowMsg Then MsgBox(sMsg, If(bIsError, MsgBoxStyle.Exclamation, MsgBoxStyle.Information))
-    End Sub
-
-    ''' <summary>Hands a server message to the window that asked for it; a window not open drops it.</summary>
-    Public Sub ShowErrMsg(ByVal oForm As Object, ByVal sMsg As String)
-        Try
-            If oForm IsNot Nothing AndAlso Not oForm.IsDisposed Then oForm.ShowErrMsg(sMsg)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try

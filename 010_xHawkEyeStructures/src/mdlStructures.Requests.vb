@@ -1056,6 +1056,378 @@ Partial Public Module mdlStructures
         End Property
     End Structure
 
+    ''' <summary>One trade pushed to the real-time window.</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure SingleTradeResponse
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _ClientCode() As Byte
+        Public Property ClientCode() As String
+            Get
+                Return Byte2String(_ClientCode)
+            End Get
+            Set(ByVal value As String)
+                _ClientCode = String2Byte(value, 20)
+            End Set
+        End Property
+    End Structure
+
+    ''' <summary>One client's margin shortfall row.</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure MarginShortFall_Data
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _ClientCode() As Byte
+        Public Property ClientCode() As String
+            Get
+                Return Byte2String(_ClientCode)
+            End Get
+            Set(ByVal value As String)
+                _ClientCode = String2Byte(value, 20)
+            End Set
+        End Property
+    End Structure
+
+
+    ''' <summary>One row of the all-segment M2M report.</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure AllSegmentM2MReport_Data
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _ClientCode() As Byte
+        Public Property ClientCode() As String
+            Get
+                Return Byte2String(_ClientCode)
+            End Get
+            Set(ByVal value As String)
+                _ClientCode = String2Byte(value, 20)
+            End Set
+        End Property
+    End Structure
+
+    ''' <summary>One row of the client/scrip portfolio report.</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure stGlobeClWiseScripWisePortfolioData
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _ClientCode() As Byte
+        Public Property ClientCode() As String
+            Get
+                Return Byte2String(_ClientCode)
+            End Get
+            Set(ByVal value As String)
+                _ClientCode = String2Byte(value, 20)
+            End Set
+        End Property
+    End Structure
+
+    ''' <summary>One row of the client/scrip VaR margin report.</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure stClientWiseScripWiseVarMgn
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _ClientCode() As Byte
+        Public Property ClientCode() As String
+            Get
+                Return Byte2String(_ClientCode)
+            End Get
+            Set(ByVal value As String)
+                _ClientCode = String2Byte(value, 20)
+            End Set
+        End Property
+    End Structure
+
+    ''' <summary>One row of the RMS snapshot.</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure stRMSSnapShot
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _ClientCode() As Byte
+        Public Property ClientCode() As String
+            Get
+                Return Byte2String(_ClientCode)
+            End Get
+            Set(ByVal value As String)
+                _ClientCode = String2Byte(value, 20)
+            End Set
+        End Property
+    End Structure
+
+
+    ''' <summary>One row of the M2M summary (M2MSummaryRes.M2MCFSummary).</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure stM2MCFSummaryData
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _clientCode() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=100)> Private _Clientname() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _BranchCode() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=50)> Private _BranchName() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _FamilyCode() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _Partner() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _Region() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=50)> Private _Scripname() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=30)> Private _SymbolSeries() As Byte
+        Public Expiry As Integer
+        Public BOD As Double
+        Public LastRate As Double
+        Public NetHold As Double
+        Public FNOPosn As Double
+        Public LedBal As Double
+        Public TDayBal As Double
+        Public TotalFunds As Double
+        Public CollateralPhy As Double
+        Public FDBG As Double
+        Public InitSMgn As Double
+        Public InitEMgn As Double
+        Public SPANHigh As Double
+        Public SPANLow As Double
+        Public NETM2M As Double
+        Public Current As Double
+        Public Utilperc As Double
+        Public Risk As Double
+        Public Hedge As Double
+        Public UnHedge As Double
+        Public Property clientCode() As String
+            Get
+                Return Byte2String(_clientCode)
+            End Get
+            Set(ByVal value As String)
+                _clientCode = String2Byte(value, 20)
+            End Set
+        End Property
+        Public Property Clientname() As String
+            Get
+                Return Byte2String(_Clientname)
+            End Get
+            Set(ByVal value As String)
+                _Clientname = String2Byte(value, 100)
+            End Set
+        End Property
+        Public Property BranchCode() As String
+            Get
+                Return Byte2String(_BranchCode)
+            End Get
+            Set(ByVal value As String)
+                _BranchCode = String2Byte(value, 20)
+            End Set
+        End Property
+        Public Property BranchName() As String
+            Get
+                Return Byte2String(_BranchName)
+            End Get
+            Set(ByVal value As String)
+                _BranchName = String2Byte(value, 50)
+            End Set
+        End Property
+        Public Property FamilyCode() As String
+            Get
+                Return Byte2String(_FamilyCode)
+            End Get
+            Set(ByVal value As String)
+                _FamilyCode = String2Byte(value, 20)
+            End Set
+        End Property
+        Public Property Partner() As String
+            Get
+                Return Byte2String(_Partner)
+            End Get
+            Set(ByVal value As String)
+                _Partner = String2Byte(value, 20)
+            End Set
+        End Property
+        Public Property Region() As String
+            Get
+                Return Byte2String(_Region)
+            End Get
+            Set(ByVal value As String)
+                _Region = String2Byte(value, 20)
+            End Set
+        End Property
+        Public Property Scripname() As String
+            Get
+                Return Byte2String(_Scripname)
+            End Get
+            Set(ByVal value As String)
+                _Scripname = String2Byte(value, 50)
+            End Set
+        End Property
+        Public Property SymbolSeries() As String
+            Get
+                Return Byte2String(_SymbolSeries)
+            End Get
+            Set(ByVal value As String)
+                _SymbolSeries = String2Byte(value, 30)
+            End Set
+        End Property
+    End Structure
+
+    ''' <summary>One position row of stClientPositionResponse.</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure stClientPosnRespRecord
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _CCode() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _NSEScripCode() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _Category() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=30)> Private _SymbolSeries() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=10)> Private _OptType() As Byte
+        Public Expiry As Integer
+        Public StrikePrice As Double
+        Public TokenNo As Integer
+        Public BOD As Long
+        Public Rate As Double
+        Public BuyQty As Long
+        Public BuyAvgRate As Double
+        Public SellQty As Long
+        Public SellAvgRate As Double
+        Public LastRate As Double
+        Public M2M As Double
+        Public SPANMgn As Double
+        Public ExpMgn As Double
+        Public AdditionExpMgn As Double
+        Public Property CCode() As String
+            Get
+                Return Byte2String(_CCode)
+            End Get
+            Set(ByVal value As String)
+                _CCode = String2Byte(value, 20)
+            End Set
+        End Property
+        Public Property NSEScripCode() As String
+            Get
+                Return Byte2String(_NSEScripCode)
+            End Get
+            Set(ByVal value As String)
+                _NSEScripCode = String2Byte(value, 20)
+            End Set
+        End Property
+        Public Property Category() As String
+            Get
+                Return Byte2String(_Category)
+            End Get
+            Set(ByVal value As String)
+                _Category = String2Byte(value, 20)
+            End Set
+        End Property
+        Public Property SymbolSeries() As String
+            Get
+                Return Byte2String(_SymbolSeries)
+            End Get
+            Set(ByVal value As String)
+                _SymbolSeries = String2Byte(value, 30)
+            End Set
+        End Property
+        Public Property OptType() As String
+            Get
+                Return Byte2String(_OptType)
+            End Get
+            Set(ByVal value As String)
+                _OptType = String2Byte(value, 10)
+            End Set
+        End Property
+    End Structure
+
+    ''' <summary>One client/scrip row of the long-short report (LongShortResponse.LSData).</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure stLongShortData
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _ClientCode() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _ScripCodeNSE() As Byte
+        Public LongFutures As Long
+        Public ShortFutures As Long
+        Public LongCall As Long
+        Public ShortCall As Long
+        Public LongPut As Long
+        Public ShortPut As Long
+        Public Net As Long
+        Public LongFuturesAmt As Double
+        Public ShortFuturesAmt As Double
+        Public LongCallAmt As Double
+        Public ShortCallAmt As Double
+        Public LongPutAmt As Double
+        Public ShortPutAmt As Double
+        Public NetAmt As Double
+        Public NoofClients As Integer
+        Public Property ClientCode() As String
+            Get
+                Return Byte2String(_ClientCode)
+            End Get
+            Set(ByVal value As String)
+                _ClientCode = String2Byte(value, 20)
+            End Set
+        End Property
+        Public Property ScripCodeNSE() As String
+            Get
+                Return Byte2String(_ScripCodeNSE)
+            End Get
+            Set(ByVal value As String)
+                _ScripCodeNSE = String2Byte(value, 20)
+            End Set
+        End Property
+    End Structure
+
+    ''' <summary>A message from the server to the user (shutdown notice).</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure stMessageAll
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=200)> Private _Msg() As Byte
+        Public Property Msg() As String
+            Get
+                Return Byte2String(_Msg)
+            End Get
+            Set(ByVal value As String)
+                _Msg = String2Byte(value, 200)
+            End Set
+        End Property
+    End Structure
+
+    ''' <summary>A report request by procedure: login, branch/report number and filter query.</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure PMLASTR
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _LoginID() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _BranchCode() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=500)> Private _QryStr() As Byte
+        Public Property LoginID() As String
+            Get
+                Return Byte2String(_LoginID)
+            End Get
+            Set(ByVal value As String)
+                _LoginID = String2Byte(value, 20)
+            End Set
+        End Property
+        Public Property BranchCode() As String
+            Get
+                Return Byte2String(_BranchCode)
+            End Get
+            Set(ByVal value As String)
+                _BranchCode = String2Byte(value, 20)
+            End Set
+        End Property
+        Public Property QryStr() As String
+            Get
+                Return Byte2String(_QryStr)
+            End Get
+            Set(ByVal value As String)
+                _QryStr = String2Byte(value, 500)
+            End Set
+        End Property
+    End Structure
+
+    ''' <summary>A request carrying only the login (day-end margin).</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure ClientReq
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _Loginid() As Byte
+        Public Property Loginid() As String
+            Get
+                Return Byte2String(_Loginid)
+            End Get
+            Set(ByVal value As String)
+                _Loginid = String2Byte(value, 20)
+            End Set
+        End Property
+    End Structure
+
+    ''' <summary>M2M summary reply: 100 rows a packet, then the count of packets still to come.</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure M2MSummaryRes
+        Public Const cNoOfRecs As Short = 100
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=cNoOfRecs)> Public M2MCFSummary() As stM2MCFSummaryData
+        Public PktCount As Integer
+    End Structure
+
+    ''' <summary>Client position reply for a branch: 100 rows a packet, then the packet count.</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure stClientPositionResponse
+        Public Const cNoOfRecs As Short = 100
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=20)> Private _BranchCode() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=cNoOfRecs)> Public stClientPosnRespData() As stClientPosnRespRecord
+        Public Pktcount As Integer
+        Public Property BranchCode() As String
+            Get
+                Return Byte2String(_BranchCode)
+            End Get
+            Set(ByVal value As String)
+                _BranchCode = String2Byte(value, 20)
+            End Set
+        End Property
+    End Structure
+
+    ''' <summary>Long-short reply: 100 rows a packet, then the packet count.</summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=2)> Public Structure LongShortResponse
+        Public Const cNoOfRecs As Short = 100
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=cNoOfRecs)> Public LSData() As stLongShortData
+        Public Pktcount As Integer
+    End Structure
+
     ''' <summary>Add/modify/select action of a master request.</summary>
     Public Enum eAMDFlag
         Add

@@ -10,7 +10,7 @@ Public Class frmBrowser
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        Dim oFrmSettings As New GridSettings.clsFormSettings
+        Dim oFrmSettings As New FormSettings.clsFormSettings
         With oFrmSettings
             .ParentForm = Me
             .FormName = Me.Name

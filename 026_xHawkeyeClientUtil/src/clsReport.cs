@@ -791,7 +791,7 @@ namespace xHawkeyeClientUtil
                                     // Any other source throws here, and the exception is logged.
                                     DataView dvBA = ((DataView)(grdCtrlRMSReport.DataSource));
                                     dtBeforeAutoSave = dvBA.ToTable();
-                                    clsSaveAs oExcel = new clsSaveAs();
+                                    UTIL.clsSaveExcel oExcel = new UTIL.clsSaveExcel();
                                     bool Stat = UTIL.mdlCommon.GenCSVFile(dtBeforeAutoSave, m_FilePath, false, false);
                                     mdlCommon.ErrorLog("step11");
                                 }

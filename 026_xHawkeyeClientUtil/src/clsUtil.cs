@@ -153,9 +153,8 @@ namespace xHawkeyeClientUtil
                             // and value.
                             string[] ss = d[6].ToString().Split(',');
                             object[] lst = new object[ss.Length];
-                            // When ControlValue is empty, the loop is skipped, so lst is left full
-                            // of nulls and selectedIndex stays 0.
-                            if (x.ControlValue != "")
+                            // Every option is listed; an empty ControlValue matches none, so
+                            // selectedIndex stays 0.
                             {
                                 string options;
                                 int j = 0;
@@ -175,7 +174,7 @@ namespace xHawkeyeClientUtil
 
                                     // Options are matched on the value part, not the description.
                                     // If several options match, the last one wins.
-                                    if (options == x.ControlValue)
+                                    if (x.ControlValue != "" && options == x.ControlValue)
                                     {
                                         x.selectedIndex = j;
                                     }

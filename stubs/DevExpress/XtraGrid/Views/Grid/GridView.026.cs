@@ -1,5 +1,5 @@
 // Part of the stand-in for DevExpress.XtraGrid.Views.Grid.GridView (added for 026_xHawkeyeClientUtil):
-// - layout: the columns (field, caption, shown or hidden and order, width, unbound type and expression, display
+// - layout: the columns (field, caption, shown or hidden and their order on screen, width, unbound type and expression, display
 //   format) written to and read from an XML file; a column of the layout that the view lacks is added;
 // - ShowUnboundExpressionEditor: a dialog where the user types a column's expression;
 // - exports that take options (xlsx, text with a separator).
@@ -19,12 +19,13 @@ namespace DevExpress.XtraGrid.Views.Grid
         public override void SaveLayoutToXml(string xmlFile, OptionsLayoutBase options)
         {
             var root = new XElement("GridViewLayout", new XAttribute("Name", Name ?? ""));
+            var shown = VisibleColumnsInOrder().ToList();   // the order on screen, columns the user dragged included
             foreach (var c in Columns)
                 root.Add(new XElement("Column",
                     new XAttribute("Name", c.Name ?? ""),
                     new XAttribute("FieldName", c.FieldName ?? ""),
                     new XAttribute("Caption", c.Caption ?? ""),
-                    new XAttribute("VisibleIndex", c.VisibleIndex),
+                    new XAttribute("VisibleIndex", shown.IndexOf(c)),
                     new XAttribute("Width", c.Width),
                     new XAttribute("UnboundType", c.UnboundType),
                     new XAttribute("UnboundExpression", c.UnboundExpression ?? ""),

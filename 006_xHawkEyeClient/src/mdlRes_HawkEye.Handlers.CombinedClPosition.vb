@@ -16,7 +16,7 @@ Partial Public Module mdlRes_HawkEye
             lstPackets.Add(stPacket)
             If Not IsNothing(ofrmArbitrageCurr3) Then ofrmArbitrageCurr3.DisplayCounter(stPacket.Pktcount)
             If stPacket.Pktcount = 0 Then
-                If Not IsNothing(ofrmArbitrageCurr3) Then ofrmArbitrageCurr3.PopulateUpperTable(Resp2Table(lstPackets))
+                If Not IsNothing(ofrmArbitrageCurr3) Then ofrmArbitrageCurr3.PopulateLowerTable(Resp2Table(lstPackets))
                 lstPackets.Clear()
             End If
         Catch ex As Exception
@@ -46,7 +46,7 @@ Partial Public Module mdlRes_HawkEye
             lstPackets.Add(stPacket)
             If Not IsNothing(ofrmArbitrageReport3) Then ofrmArbitrageReport3.DisplayCounter(stPacket.Pktcount)
             If stPacket.Pktcount = 0 Then
-                If Not IsNothing(ofrmArbitrageReport3) Then ofrmArbitrageReport3.PopulateUpperTable(Resp2Table(lstPackets))
+                If Not IsNothing(ofrmArbitrageReport3) Then ofrmArbitrageReport3.PopulateLowerTable(Resp2Table(lstPackets))
                 lstPackets.Clear()
             End If
         Catch ex As Exception
@@ -586,7 +586,7 @@ Partial Public Module mdlRes_HawkEye
             lstPackets.Add(stPacket)
             If Not IsNothing(ofrmCurrCrossTrades) Then ofrmCurrCrossTrades.DisplayCounter(stPacket.Pktcount)
             If stPacket.Pktcount = 0 Then
-                If Not IsNothing(ofrmCurrCrossTrades) Then ofrmCurrCrossTrades.PopulateUpperTable(Resp2Table(lstPackets))
+                If Not IsNothing(ofrmCurrCrossTrades) Then ofrmCurrCrossTrades.PopulateLowerTable(Resp2Table(lstPackets))
                 lstPackets.Clear()
             End If
         Catch ex As Exception
@@ -616,7 +616,7 @@ Partial Public Module mdlRes_HawkEye
             lstPackets.Add(stPacket)
             If Not IsNothing(ofrmCurrSelfTrades) Then ofrmCurrSelfTrades.DisplayCounter(stPacket.Pktcount)
             If stPacket.Pktcount = 0 Then
-                If Not IsNothing(ofrmCurrSelfTrades) Then ofrmCurrSelfTrades.PopulateUpperTable(Resp2Table(lstPackets))
+                If Not IsNothing(ofrmCurrSelfTrades) Then ofrmCurrSelfTrades.PopulateLowerTable(Resp2Table(lstPackets))
                 lstPackets.Clear()
             End If
         Catch ex As Exception
@@ -856,7 +856,7 @@ Partial Public Module mdlRes_HawkEye
             lstPackets.Add(stPacket)
             If Not IsNothing(ofrmGroupWiseArbitrageReport) Then ofrmGroupWiseArbitrageReport.DisplayCounter(stPacket.Pktcount)
             If stPacket.Pktcount = 0 Then
-                If Not IsNothing(ofrmGroupWiseArbitrageReport) Then ofrmGroupWiseArbitrageReport.PopulateUpperTable(Resp2Table(lstPackets))
+                If Not IsNothing(ofrmGroupWiseArbitrageReport) Then ofrmGroupWiseArbitrageReport.PopulateLowerTable(Resp2Table(lstPackets))
                 lstPackets.Clear()
             End If
         Catch ex As Exception

@@ -36,5 +36,33 @@ Partial Public Module mdlCommon
         End Try
     End Sub
 
+    Public Structure stPL
+        Public BkdPL As Double
+        Public MTMPL As Double
+    End Structure
+
+    ''' <summary>
+    ''' Booked and mark-to-market profit of one position row (BOD, Rate, BuyQty, BuyAvgRate, SellQty,
+    ''' SellAvgRate, LastRate) at average prices: the matched quantity is booked at the average sell
+    ''' less the average buy, the open quantity is marked at LastRate. bWithBOD counts the opening
+    ''' quantity at Rate; bAllAsMTM reports the whole profit as MTM.
+    ''' </summary>
+    Public Function CalcPLbyClType(ByVal oRow As C1.Win.C1FlexGrid.Row, ByVal bWithBOD As Boolean, ByVal bAllAsMTM As Boolean) As stPL
+        Dim oPL As New stPL
+        Dim dBOD As Double = If(bWithBOD, Val(oRow!BOD), 0), dRate As Double = Val(oRow!Rate)
+        Dim dBuyQty As Double = Val(oRow!BuyQty) + Math.Max(dBOD, 0)
+        Dim dSellQty As Double = Val(oRow!SellQty) + Math.Max(-dBOD, 0)
+        Dim dBuyAvg As Double = If(dBuyQty = 0, 0, (Val(oRow!BuyQty) * Val(oRow!BuyAvgRate) + Math.Max(dBOD, 0) * dRate) / dBuyQty)
+        Dim dSellAvg As Double = If(dSellQty = 0, 0, (Val(oRow!SellQty) * Val(oRow!SellAvgRate) + Math.Max(-dBOD, 0) * dRate) / dSellQty)
+        Dim dNet As Double = dBuyQty - dSellQty, dLast As Double = Val(oRow!LastRate)
+        oPL.BkdPL = Math.Min(dBuyQty, dSellQty) * (dSellAvg - dBuyAvg)
+        oPL.MTMPL = If(dNet > 0, dNet * (dLast - dBuyAvg), -dNet * (dSellAvg - dLast))
+        If bAllAsMTM Then
+            oPL.MTMPL += oPL.BkdPL
+            oPL.BkdPL = 0
+        End If
+        Return oPL
+    End Function
+
 End Module
 End Namespace

@@ -75,6 +75,7 @@ Partial Public Class xtb
         EmailField = eMail
         EmailID = eMail
         PasswordType = Password
+        dtString = Mixed
     End Enum
 
     Public Enum eCaseType
@@ -202,7 +203,6 @@ Partial Public Class xtb
     Public LostFocusColor As Color = Color.FromArgb(220, 240, 255)
     Public MaintainState As Boolean = True
     Public MustFillColor As Color = Color.FromArgb(191, 227, 247)
-    Public MaxLength As Integer = 5
     Public ValidKeys As String = ""
     Public Required As Boolean = True
     Public [ReadOnly] As Boolean = False
@@ -210,8 +210,7 @@ Partial Public Class xtb
     Public TextAlign As System.Windows.Forms.HorizontalAlignment = System.Windows.Forms.HorizontalAlignment.Right
     Public ValidData As Boolean = False
     Public DefaultPwdValidation As Boolean = False
-    Public PasswordChar As String = "*"
-    Public ValidKeysData As String = Nothing
+    Public ValidKeysData As String() = Nothing
     Public BorderStyle As BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
     Public ScrollBars As ScrollBars = System.Windows.Forms.ScrollBars.Both
     Public Font As Font = New System.Drawing.Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
@@ -235,6 +234,7 @@ Partial Public Class xtb
     End Sub
 
     Public Overloads Sub Clear()
+        Me.Text = String.Empty
     End Sub
 
     Public Sub AppendText(ByVal LogFile As String)
@@ -301,6 +301,7 @@ Partial Public Class xtb
         End Get
         Set(ByVal Value As eDataType)
             m_DataType = Value
+            m_bDataTypeSet = True
             ' Limits from an earlier data type are cleared first. MaxLength 0 lets the editor
             ' take text of any length until a case below sets it again.
             Properties.MaxLength = 0
@@ -356,13 +357,38 @@ Partial Public Class xtb
             End If
         End Set
     End Property
-    ''' <summary>The same value as DataType (one caller sets it under this name).</summary>
+    ''' <summary>
+    ''' The same value as DataType, under the name this control's own designer files write. A designer that writes
+    ''' both names (frmClientLoginNew's password box) was made for DataType: there DataType decides.
+    ''' </summary>
     Public Property DataType1() As eDataType
         Get
             Return DataType
         End Get
         Set(ByVal Value As eDataType)
+            If m_bDataTypeSet Then Return
             DataType = Value
+            m_bDataTypeSet = False
+        End Set
+    End Property
+    ''' <summary>True once DataType was set under its own name.</summary>
+    Private m_bDataTypeSet As Boolean
+    ''' <summary>Limit of the text's length (0: none); the editor's own limit.</summary>
+    Public Shadows Property MaxLength() As Integer
+        Get
+            Return Properties.MaxLength
+        End Get
+        Set(ByVal Value As Integer)
+            Properties.MaxLength = Value
+        End Set
+    End Property
+    ''' <summary>The character shown for each one typed ("" shows the text); the editor's own.</summary>
+    Public Shadows Property PasswordChar() As String
+        Get
+            Return If(Properties.PasswordChar = ChrW(0), "", CStr(Properties.PasswordChar))
+        End Get
+        Set(ByVal Value As String)
+            Properties.PasswordChar = If(String.IsNullOrEmpty(Value), ChrW(0), Value(0))
         End Set
     End Property
     Public Property FieldName() As String

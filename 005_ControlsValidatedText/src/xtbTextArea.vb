@@ -16,7 +16,7 @@ Partial Public Class xtbTextArea
         End Set
     End Property
     Public Overloads Sub [Clear]()
-
+        Me.Text = String.Empty
     End Sub
     Sub AppendText(ByVal LogFile As String)
 
@@ -51,6 +51,7 @@ Partial Public Class xtbTextArea
         CIN = 17
         Mixed = 18
         Text = Mixed
+        dtString = Mixed
     End Enum
     ''' <summary>
     ''' The back colour is set again from the enabled state on every assignment.
@@ -100,6 +101,15 @@ Partial Public Class xtbTextArea
     End Property
 
     Private m_DataType As eDataType
+    ''' <summary>The same value as DataType, under the name this control's own designer files write.</summary>
+    Public Property DataType1() As eDataType
+        Get
+            Return DataType
+        End Get
+        Set(ByVal Value As eDataType)
+            DataType = Value
+        End Set
+    End Property
     Public Overloads Property DataType() As eDataType
         Get
             Return m_DataType
@@ -513,7 +523,7 @@ Partial Public Class xtbTextArea
     Public TextAlign As System.Windows.Forms.HorizontalAlignment = HorizontalAlignment.Right
     Public ValidData As Boolean = True
     Public PasswordChar As String = "*"
-    Public ValidKeysData As String = Nothing
+    Public ValidKeysData As String() = Nothing
 #End Region
 
     Private _Multiline As Boolean = True

@@ -64,4 +64,23 @@ Public Class XtbRulesTests
         Assert.Equal("", y.ErrorText)
     End Sub
 
+    <Fact>
+    Public Sub PasswordBoxesHideAndTakeTheirCharacters()
+        ' The login's designer writes DataType = PasswordType, then DataType1 = NumericType, then PasswordChar.
+        Dim x As New TypedXtb()
+        x.DataType = xtb.xtb.eDataType.PasswordType
+        x.DataType1 = xtb.xtb.eDataType.NumericType
+        x.PasswordChar = "*"
+        Assert.Equal("", x.Type("Ab1!"))
+        Assert.Equal("*"c, x.Properties.PasswordChar)
+        ' The change-password boxes: free text hidden by PasswordChar alone; Clear empties them.
+        Dim y As New TypedXtb()
+        y.DataType = xtb.xtb.eDataType.xt_String
+        y.PasswordChar = "*"
+        y.Type("New pass 1")
+        Assert.Equal("*"c, y.Properties.PasswordChar)
+        y.Clear()
+        Assert.Equal("", y.Text)
+    End Sub
+
 End Class

@@ -54,6 +54,7 @@ Partial Class frmStudies
         Me.txtParam2_B.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.txtParam2_B.Size = New System.Drawing.Size(51, 20)
         Me.txtParam2_B.TabIndex = 16
+        Me.txtParam2_B.Text = "3"
         Me.txtParam2_B.Visible = False
         '
         'lblParam2_B
@@ -206,7 +207,7 @@ Partial Class frmStudies
         Me.txtShortN.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.txtShortN.Size = New System.Drawing.Size(51, 20)
         Me.txtShortN.TabIndex = 29
-        Me.txtShortN.Text = "26"
+        Me.txtShortN.Text = "12"
         '
         'lblLongN
         '
@@ -215,7 +216,7 @@ Partial Class frmStudies
         Me.lblLongN.Name = "lblLongN"
         Me.lblLongN.Size = New System.Drawing.Size(156, 13)
         Me.lblLongN.TabIndex = 14
-        Me.lblLongN.Text = "Moving Average Periods (Long)"
+        Me.lblLongN.Text = "Moving Average Periods (Short)"
         '
         'btnCancel_C
         '
@@ -244,7 +245,7 @@ Partial Class frmStudies
         Me.txtLongN.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.txtLongN.Size = New System.Drawing.Size(51, 20)
         Me.txtLongN.TabIndex = 28
-        Me.txtLongN.Text = "12"
+        Me.txtLongN.Text = "26"
         '
         'lblShortN
         '
@@ -253,7 +254,7 @@ Partial Class frmStudies
         Me.lblShortN.Name = "lblShortN"
         Me.lblShortN.Size = New System.Drawing.Size(157, 13)
         Me.lblShortN.TabIndex = 7
-        Me.lblShortN.Text = "Moving Average Periods (Short)"
+        Me.lblShortN.Text = "Moving Average Periods (Long)"
         '
         'pnlB
         '

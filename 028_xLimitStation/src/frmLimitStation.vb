@@ -44,7 +44,7 @@ Public Class frmLimitStation
 
     Public Sub New()
         InitializeComponent()
-        Dim objFormSetting As New GridSettings.clsFormSettings
+        Dim objFormSetting As New FormSettings.clsFormSettings
         With objFormSetting
             .ParentForm = Me
             .FormName = Me.Name

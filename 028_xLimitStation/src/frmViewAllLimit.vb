@@ -37,7 +37,7 @@ Public Class frmViewAllLimit
     Public Sub New()
         MyBase.New()
         InitializeComponent()
-        Dim objFormSettings As New clsFormSettings
+        Dim objFormSettings As New FormSettings.clsFormSettings
         objFormSettings.ParentForm = Me
         objFormSettings.FormName = Me.Name
 

@@ -70,7 +70,16 @@ Public Class frmMasterImport
                 iPos = i
 
                 If CBool(cfgImport.Rows(i).Item(cIMPORT)) = True Then
-
+                    Dim objData As clsUploadData = cfgImport.Rows(i).UserData
+                    objUploadFile = New clsUploadFile(g_sSpanConnStr, objData)
+                    If objUploadFile.FileToTable() Then
+                        ' The row that finished is unticked, so the next import run skips it.
+                        cfgImport.Rows.Item(iPos).Item(cIMPORT) = False
+                        RaiseEvent UploadedSuccessfully()
+                    Else
+                        UpdateStatus(objUploadFile.ErrMsg)
+                        RaiseEvent ErrorinUploading()
+                    End If
                 End If
             Next
             Me.Cursor = Cursors.Default
@@ -193,7 +202,7 @@ Public Class frmMasterImport
             ErrorLog(ex)
         End Try
     End Sub
-    Public Sub UpdateStatus(ByVal sStatus As String)
+    Public Sub UpdateStatus(ByVal sStatus As String) Handles objUploadFile.UpdateStatus
         Try
             ' These callbacks may run on another thread. Invoke is synchronous and runs the same
             ' method on the UI thread.

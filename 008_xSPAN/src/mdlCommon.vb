@@ -15,7 +15,9 @@ Public Module mdlCommon
 
     Public g_htNMTokens As Hashtable
     ''' <summary>
-    ''' Per-contract margin parameters.
+    ''' Per-contract margin parameters. The contract-details table holds entries under several key
+    ''' shapes: contract alone, contract_segment, contract_yyyyMM, contract_segment_yyyyMM, and
+    ''' contract followed by two expiries for spread rates.
     ''' </summary>
     Public Structure ContractDetails
         Dim Seg As ExchSegment
@@ -48,18 +50,18 @@ Public Module mdlCommon
         Dim Qty As Single
         Dim OrgPrice As Single
 
-        Dim OpenQty As Single
-        Dim HedgedQty As Single
+        Dim OpenQty As Single        ' OpenQty is residual position quantity with the same position (Long / short) and the same expiry
+        Dim HedgedQty As Single      ' HedgedQty is the hedged quantity with the opposite position and the same expiry
         Dim PreExpMgn As Single
-        Dim TenderMgn As Single
-        Dim AddlLongMgn As Single
-        Dim AddlShortMgn As Single
-        Dim SplLongMgn As Single
-        Dim SplShortMgn As Single
-        Dim IMSpread As Single
-        Dim HedgeOpts As String
-        Dim HedgeOptKeys As String
-        Dim HedgeOptMin As Single
+        Dim TenderMgn As Single      ' Tender Margin on the expiry
+        Dim AddlLongMgn As Single    ' Additional margin for the long positions
+        Dim AddlShortMgn As Single   ' Additional margin for the short positions
+        Dim SplLongMgn As Single     ' Settlement margin for the long positions
+        Dim SplShortMgn As Single    ' Settlement margin for the short positions
+        Dim IMSpread As Single       ' Interexpiry spread
+        Dim HedgeOpts As String      ' Part of logic for CalcIMSpreadCurr
+        Dim HedgeOptKeys As String   ' Part of logic for CalcIMSpreadCurr
+        Dim HedgeOptMin As Single    ' Part of logic for CalcIMSpreadCurr
         Dim ELMLongMgn As Single
         Dim ELMShortMgn As Single
         Dim DeliveryLongMgn As Double
@@ -92,6 +94,49 @@ Public Module mdlCommon
         Dim Concentrationmgn As Double
         Dim ForwardInitialmgn As Double
         Dim ForwardIncrementalmgn As Double
+        Dim Charges As Double
+        Dim PremCredit As Double
+        Public ReadOnly Property MgnExclPrem() As Double
+            Get
+                Return SPANMgn + ExpMgn + AddMgn + TenderMgn + SpecialMgn
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' A positive premium is a payable and passes through unchanged. A negative premium (a
+        ''' credit) is divided by the multiplier, so a credit is scaled the same way as the margin
+        ''' it sits beside. Example: OptPrem -6000 with multiplier 3 gives -2000, while OptPrem 6000
+        ''' stays 6000.
+        ''' </summary>
+        Public ReadOnly Property RevOptPrem(ByVal dblExpMult As Double) As Double
+            Get
+                If OptPrem < 0 Then Return OptPrem / dblExpMult     'This part brings the Opt Prem to the cash side
+                Return OptPrem
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' PremCredit gets the same treatment as RevOptPrem: only negative values are divided by
+        ''' the multiplier.
+        ''' </summary>
+        Public ReadOnly Property RevPremCredit(ByVal dblExpMult As Double) As Double
+            Get
+                If PremCredit < 0 Then Return PremCredit / dblExpMult
+                Return PremCredit
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Total margin for one side. The non-premium margin is divided by the exposure multiplier,
+        ''' then charges and the multiplier-adjusted premium are added. Example: MgnExclPrem 300000,
+        ''' dblExpMult 3, Charges 500, OptPrem 2000 gives 100000 + 500 + 2000 = 102500. dblExpMult
+        ''' must be nonzero. A Double divided by zero gives infinity rather than an error.
+        ''' </summary>
+        Default Public ReadOnly Property TotalMgn(ByVal dblExpMult As Double) As Double
+            Get
+                Return MgnExclPrem / dblExpMult + Charges + RevOptPrem(dblExpMult)
+            End Get
+        End Property
     End Structure
     ''' <summary>
     ''' One contract's risk array together with its price, delta and margin rates.
@@ -112,6 +157,7 @@ Public Module mdlCommon
         Dim InitialMargin As Single
         Dim ELMMarginLong As Single
         Dim ELMMarginShort As Single
+        Dim DeliveryMargin As Single
         Dim DeliveryLongMgn As Double
         Dim DeliveryShortMgn As Double
         Dim Preexpirymgn As Double
@@ -228,6 +274,30 @@ Public Module mdlCommon
             ErrorLog(ex)
         End Try
     End Function
+    ''' <summary>
+    ''' Saves a result table through a stored procedure that takes the whole table as one XML
+    ''' parameter (sParamName). Where the procedure returns the rows it inserted or updated, with
+    ''' their record IDs, dt is replaced by them. Returns False after logging any error.
+    ''' </summary>
+    Public Function SaveThruXML(ByRef dt As DataTable, ByVal sProcName As String, ByVal sParamName As String) As Boolean
+        Try
+            If dt Is Nothing Then Return False
+            If dt.TableName = "" Then dt.TableName = "Table"
+            Dim sw As New IO.StringWriter
+            dt.WriteXml(sw, XmlWriteMode.IgnoreSchema)
+
+            Dim objADO As New ClassLibrary.clsADO
+            objADO.BuildNewSQLCommand(sProcName)
+            objADO.AddParameterToSQLCommand(SqlDbType.NVarChar, sParamName, sw.ToString)
+            Dim dtRet As DataTable = objADO.GetDataTableFromSP(g_sSpanConnStr)
+            If Not dtRet Is Nothing AndAlso dtRet.Columns.Count > 0 Then dt = dtRet
+            Return True
+        Catch ex As Exception
+            ErrorLog(ex)
+            Return False
+        End Try
+    End Function
+
     Public Sub LoadRBIRefRate2Memory()
         Try
             Dim dtRBIRefRate As New DataTable

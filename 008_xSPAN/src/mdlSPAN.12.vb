@@ -172,9 +172,9 @@ Partial Public Module mdlSPAN
             Next
 
             For Each kvp As KeyValuePair(Of String, Double) In dMaturityNetting
-                AddLog(xHawkEyeStructures.Custom.ExchSegment.NSE_FO, sType, ".sngInterMonSpreads:" & dgrpIMS, False, False, "CalcInterMonSpreadNEW", False)
+                AddLog(xCommonStruct.Custom.ExchSegment.NSE_FO, sType, ".sngInterMonSpreads:" & dgrpIMS, False, False, "CalcInterMonSpreadNEW", False)
                 dgrpIMS += kvp.Value
-                AddLog(xHawkEyeStructures.Custom.ExchSegment.NSE_FO, sType, ".kvp.Value:" & kvp.Value, False, False, "CalcInterMonSpreadNEW", False)
+                AddLog(xCommonStruct.Custom.ExchSegment.NSE_FO, sType, ".kvp.Value:" & kvp.Value, False, False, "CalcInterMonSpreadNEW", False)
             Next
 
             'TFS-4164, TFS-4136, TFS-5427
@@ -191,7 +191,7 @@ Partial Public Module mdlSPAN
                 UDet = DirectCast(g_htUnderlyingDetails.Item(sKey.ToUpper), UnderlyingDetails)
                 sngMuliplier = UDet.PDE
             End If
-            AddLog(xHawkEyeStructures.Custom.ExchSegment.NSE_FO, sType, ".iLongs:" & iLongs & ".iShorts:" & iShorts, False, False, "CalcInterMonSpreadNEW", False)
+            AddLog(xCommonStruct.Custom.ExchSegment.NSE_FO, sType, ".iLongs:" & iLongs & ".iShorts:" & iShorts, False, False, "CalcInterMonSpreadNEW", False)
             sngIntraSpread = Math.Min(iLongs, iShorts * -1)
 
             'EQBAS-1269
@@ -205,7 +205,7 @@ Partial Public Module mdlSPAN
                 sKey = sContract
             End If
 
-            AddLog(xHawkEyeStructures.Custom.ExchSegment.NSE_FO, sType, "sKey1:" & sKey, False, False, "CalcInterMonSpreadNEW", False)
+            AddLog(xCommonStruct.Custom.ExchSegment.NSE_FO, sType, "sKey1:" & sKey, False, False, "CalcInterMonSpreadNEW", False)
 
             ' dgrpIMS only gates this loop; any netting makes it positive.
             If dgrpIMS > 0 Then
@@ -217,20 +217,20 @@ Partial Public Module mdlSPAN
                     sKey = sContract & kvp.Key
                     If g_htContractDetails.ContainsKey(sKey) Then 'TFS-5754
                         Dim ContDet As ContractDetails = DirectCast(g_htContractDetails.Item(sKey), ContractDetails)
-                        AddLog(xHawkEyeStructures.Custom.ExchSegment.NSE_FO, sType, "sKey:" & sKey & ",dIMS:" & dIMS & ",ContDet.IntraSpreads:" & _
+                        AddLog(xCommonStruct.Custom.ExchSegment.NSE_FO, sType, "sKey:" & sKey & ",dIMS:" & dIMS & ",ContDet.IntraSpreads:" & _
                                ContDet.IntraSpreads & ",sngMuliplier:" & sngMuliplier & ",kvp.Value:" & kvp.Value, False, False, "CalcInterMonSpreadNEW", False)
                         dIMS += ContDet.IntraSpreads * sngMuliplier * kvp.Value
                     Else
                         If g_htContractDetails.ContainsKey(sContract) Then 'TFS-5754
                             Dim ContDet As ContractDetails = DirectCast(g_htContractDetails.Item(sContract), ContractDetails)
-                            AddLog(xHawkEyeStructures.Custom.ExchSegment.NSE_FO, sType, "sContract:" & sContract & ",dIMS:" & dIMS & ",ContDet.IntraSpreads:" & _
+                            AddLog(xCommonStruct.Custom.ExchSegment.NSE_FO, sType, "sContract:" & sContract & ",dIMS:" & dIMS & ",ContDet.IntraSpreads:" & _
                                 ContDet.IntraSpreads & ",sngMuliplier:" & sngMuliplier & ",kvp.Value:" & kvp.Value, False, False, "CalcInterMonSpreadNEW", False)
                             dIMS += ContDet.IntraSpreads * sngMuliplier * kvp.Value
                         End If
                     End If
                 Next
             End If
-            AddLog(xHawkEyeStructures.Custom.ExchSegment.NSE_FO, sType, "sContract:" & sContract & ",dIMS:" & dIMS, False, False, "CalcInterMonSpreadNEW", False)
+            AddLog(xCommonStruct.Custom.ExchSegment.NSE_FO, sType, "sContract:" & sContract & ",dIMS:" & dIMS, False, False, "CalcInterMonSpreadNEW", False)
 
             CalcInterMonSpreadNEW = dIMS
         Catch ex As Exception

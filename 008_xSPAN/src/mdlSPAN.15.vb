@@ -13,9 +13,13 @@ Partial Public Module mdlSPAN
 #End Region
 
 #Region " Enums & Structures & Class"
+    ''' <summary>
+    ''' Cached per underlying by Underlying2Memory under the upper-cased, trimmed name plus "_NM".
+    ''' CalcInterMonSpread reads only PDE. Financial data relevant at the contract level.
+    ''' </summary>
     Public Structure UnderlyingDetails
-        Dim PDE As Single
-        Dim GND As Single
+        Dim PDE As Single 'Price Divide Exponent
+        Dim GND As Single 'Gross Notional Value
     End Structure
 
     Public Structure UnHedgedCalc

@@ -415,15 +415,6 @@ Partial Public Module mdlSPAN
     End Function
 
     ''' <summary>
-    ''' Cached per underlying by Underlying2Memory under the upper-cased, trimmed name plus "_NM".
-    ''' CalcInterMonSpread reads only PDE.
-    ''' </summary>
-    Structure UnderlyingDetails
-        Public PDE As Single
-        Public GND As Single
-    End Structure
-
-    ''' <summary>
     ''' The state argument is not read; the signature fits a timer or thread-pool callback.
     ''' </summary>
     Public Sub Underlying2Memory(ByVal state As Object)
@@ -530,13 +521,13 @@ Partial Public Module mdlSPAN
     ''' <summary>
     ''' Calculates and returns the SPAN & Exposure Margins for Single Client Single Contravt
     ''' </summary>
-    Public Function CalcSpanExpSingleClientCurr(ByVal dtSE As DataTable, ByVal sScripCol As String, ByVal sClCdCol As String, Optional bCalcSPAN As Boolean = True, Optional bLastRate4Exp As Boolean = False, Optional ByVal MsgCd As xHawkEyeStructures.mdlStructures.MessageCodes = xHawkEyeStructures.mdlStructures.MessageCodes.mtCMDelv8) As DataTable
+    Public Function CalcSpanExpSingleClientCurr(ByVal dtSE As DataTable, ByVal sScripCol As String, ByVal sClCdCol As String, Optional bCalcSPAN As Boolean = True, Optional bLastRate4Exp As Boolean = False, Optional ByVal MsgCd As xCommonStruct.mdlStructures1.MessageCodes = xCommonStruct.mdlStructures1.MessageCodes.mtCMDelv8) As DataTable
         Try
 
             Dim strType As String = "C"
             ' mtCMDelv8, the default, selects type X, and any other message code selects C. The
             ' type is passed to both margin calculations.
-            If MsgCd = xHawkEyeStructures.mdlStructures.MessageCodes.mtCMDelv8 Then
+            If MsgCd = xCommonStruct.mdlStructures1.MessageCodes.mtCMDelv8 Then
                 strType = "X"
             End If
             Dim _clsADO As New clsADO

@@ -27,7 +27,7 @@ Partial Public Module mdlSPAN
     'Function Name : CalcSpanExp
     'Created On    : 18-Feb-10
     '*****************************************************************************
-    Public Function CalcSpanExp(ByVal dt As DataTable, ByVal sScripCol As String, ByVal sClCdCol As String, ByVal SEG As Custom.ExchSegment, Optional ByVal bCalcSPAN As Boolean = True, Optional ByVal bLastRate4Exp As Boolean = False, Optional ByVal bFNO As Boolean = True, Optional ByVal bMCX As Boolean = False, Optional ByVal bGiveUpTrades As Boolean = False, Optional ByVal bTMTrades As Boolean = False, Optional ByVal bNseComm As Boolean = False, Optional ByVal bBseComm As Boolean = False) As DataTable
+    Public Function CalcSpanExp(ByVal dt As DataTable, ByVal sScripCol As String, ByVal sClCdCol As String, ByVal SEG As xCommonStruct.Custom.ExchSegment, Optional ByVal bCalcSPAN As Boolean = True, Optional ByVal bLastRate4Exp As Boolean = False, Optional ByVal bFNO As Boolean = True, Optional ByVal bMCX As Boolean = False, Optional ByVal bGiveUpTrades As Boolean = False, Optional ByVal bTMTrades As Boolean = False, Optional ByVal bNseComm As Boolean = False, Optional ByVal bBseComm As Boolean = False) As DataTable
         ' sStep collects the names of the steps reached so far. The catch block writes it out, so
         ' the error log shows how far the call got.
         Dim sStep As String = "Step1"

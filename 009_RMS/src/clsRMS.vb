@@ -650,7 +650,7 @@ Public Class clsRMS
     ''' <summary>
     ''' Nothing is returned when the call throws, unlike ChkMWPL, which gives an empty table.
     ''' </summary>
-    Public Function GetPendOrdValues(ByVal iToken As UInteger, ByVal sClCd As String, ByVal sOrdReqCd As String, ByVal Seg As Custom.ExchSegment) As DataTable
+    Public Function GetPendOrdValues(ByVal iToken As UInteger, ByVal sClCd As String, ByVal sOrdReqCd As String, ByVal Seg As xCommonStruct.Custom.ExchSegment) As DataTable
         Try
             Dim clsCmd As New ClassLibrary.clsADO
             clsCmd.BuildNewSQLCommand("PROC_RMSGetPendOrders")

@@ -148,57 +148,6 @@ Public Module mdlFNORMS
             ErrorLog(ex)
         End Try
     End Function
-    Public Structure FNOMargin
-        Public SPANMgn As Double
-        Public ExpMgn As Double
-        Public OptPrem As Double
-        Public AddMgn As Double
-        Public TenderMgn As Double
-        Public SpecialMgn As Double
-        Public Charges As Double
-        Public PremCredit As Double
-        Public ReadOnly Property MgnExclPrem() As Double
-            Get
-                Return SPANMgn + ExpMgn + AddMgn + TenderMgn + SpecialMgn
-            End Get
-        End Property
-
-        ''' <summary>
-        ''' A positive premium is a payable and passes through unchanged. A negative premium (a
-        ''' credit) is divided by the multiplier, so a credit is scaled the same way as the margin
-        ''' it sits beside. Example: OptPrem -6000 with multiplier 3 gives -2000, while OptPrem 6000
-        ''' stays 6000.
-        ''' </summary>
-        Public ReadOnly Property RevOptPrem(ByVal dblExpMult As Double) As Double
-            Get
-                If OptPrem < 0 Then Return OptPrem / dblExpMult     'This part brings the Opt Prem to the cash side
-                Return OptPrem
-            End Get
-        End Property
-
-        ''' <summary>
-        ''' PremCredit gets the same treatment as RevOptPrem: only negative values are divided by
-        ''' the multiplier.
-        ''' </summary>
-        Public ReadOnly Property RevPremCredit(ByVal dblExpMult As Double) As Double
-            Get
-                If PremCredit < 0 Then Return PremCredit / dblExpMult
-                Return PremCredit
-            End Get
-        End Property
-
-        ''' <summary>
-        ''' Total margin for one side. The non-premium margin is divided by the exposure multiplier,
-        ''' then charges and the multiplier-adjusted premium are added. Example: MgnExclPrem 300000,
-        ''' dblExpMult 3, Charges 500, OptPrem 2000 gives 100000 + 500 + 2000 = 102500. dblExpMult
-        ''' must be nonzero. A Double divided by zero gives infinity rather than an error.
-        ''' </summary>
-        Default Public ReadOnly Property TotalMgn(ByVal dblExpMult As Double) As Double
-            Get
-                Return MgnExclPrem / dblExpMult + Charges + RevOptPrem(dblExpMult)
-            End Get
-        End Property
-    End Structure
 
     '	Data structure to hold the pending and position margins
     Public Structure TotFNOMgn
@@ -239,27 +188,6 @@ Public Module mdlFNORMS
     End Structure
 #Region " RMS Client and Risk Arrays cache "
 
-    ''' <summary>
-    ''' The contract-details table holds entries under several key shapes: contract alone,
-    ''' contract_segment, contract_yyyyMM, contract_segment_yyyyMM, and contract followed by two
-    ''' expiries for spread rates.
-    ''' </summary>
-    Public Structure ContractDetails
-        Public Seg As ExchSegment
-        Public Contract As String
-        Public Expiries() As String
-        Public IntraSpreads As Single
-        Public SOM As Single
-        Public ExpMgn As Single
-        Public Price As Single
-        Public TenderMgn As Single
-        Public AddLong As Single
-        Public AddShort As Single
-        Public SpCashMarginLong As Single
-        Public SpCashMarginShort As Single
-        Public IMSpread As Double
-        Public AddExpMgn As Single
-    End Structure
 
     Private Enum DtOptions
         Trd = 0
@@ -270,80 +198,18 @@ Public Module mdlFNORMS
         ExpShort = 5
     End Enum
 
-    Public Structure HedgedExp
-        Public OrgQty As Single
-        Public Qty As Single
-        Public OrgPrice As Single
-        Public OpenQty As Single        ' OpenQty is residual position quantity with the same position (Long / short) and the same expiry
-        Public HedgedQty As Single      ' HedgedQty is the hedged quantity with the opposite position and the same expiry
-        Public TenderMgn As Single      ' Tender Margin on the expiry
-        Public AddlLongMgn As Single    ' Additional margin for the long positions
-        Public AddlShortMgn As Single   ' Additional margin for the short positions
-        Public SplLongMgn As Single     ' Settlement margin for the long positions
-        Public SplShortMgn As Single    ' Settlement margin for the short positions
-        Public IMSpread As Single       ' Interexpiry spread
-        Public HedgeOpts As String      ' Part of logic for CalcIMSpreadCurr
-        Public HedgeOptKeys As String   ' Part of logic for CalcIMSpreadCurr
-        Public HedgeOptMin As Single    ' Part of logic for CalcIMSpreadCurr
-    End Structure
 
-    Public Structure RAD
-        Public ContDesc As String
-        Public Delta As Single
-        Public ANOV As Single
-        Public RA() As Single
-        Public Price As Single
-        Public NCDEXExpMgn As Single
-        Public AddLong As Single
-        Public AddShort As Single
-        Public AddPreExpiryMargin As Single
-        Public TenderMgn As Single
-        Public SpCashMarginLong As Single
-        Public SpCashMarginShort As Single
-        Public InitialMargin As Single
-        Public ELMMarginLong As Single
-        Public ELMMarginShort As Single
-        Public DeliveryMargin As Single
-        ''' <summary>
-        ''' RA always gets 16 elements (0 to 15) whatever iLen is, matching the 16 scenario totals
-        ''' the SPAN functions keep.
-        ''' </summary>
-        Public Sub New(ByVal iLen As Integer)
-            ReDim RA(15)
-        End Sub
-    End Structure
 
     Private Structure PremProdChg
         Public OnTrd As Double
         Public OnPendLong As Double
         Public OnPendShort As Double
     End Structure
-    Public Structure SPANExp
-        Public SPANMgn As Double
-        Public ExpMgn As Double
-    End Structure
     Public Structure SPANItems
         Public SPAN As Double
         Public ANOV As Double
     End Structure
-    Public Structure StrikePrices
-        Public ContDesc As String
-        Public StrikePrice() As Single
-    End Structure
-    Public Structure UnHedgedCalc
-        Public Contract As String
-        Public Qty As Single
-        Public EquivQty As Single
-        Public QtyHedged As Single
-        Public QtyOpen As Single
-        Public SPANMgn As Double
-    End Structure
 
-    ''Financial Data relevant at the Contract level
-    Public Structure UnderlyingDetails
-        Public PDE As Single 'Price Divide Exponent
-        Public GND As Single 'Gross Notional Value
-    End Structure
 #End Region
 
     ''' <summary>
@@ -2737,45 +2603,6 @@ Public Module mdlFNORMS
         End Try
     End Function
 
-    ''' <summary>
-    ''' The maximum starts at 0, so an empty or all-negative array gives 0. Example: {-5, -2} gives
-    ''' 0.
-    ''' </summary>
-    Public Function GetMax(ByVal aValues() As Double) As Double
-        Dim m_max As Double
-        Try
-            Dim iCtr As Integer
-            m_max = 0
-
-            For iCtr = 0 To aValues.Length - 1
-                If aValues(iCtr) > m_max Then
-                    m_max = aValues(iCtr)
-                End If
-            Next
-
-            Return m_max
-        Catch ex As Exception
-            ErrorLog(ex)
-        End Try
-    End Function
-    Public Function GetMax(ByVal aValues() As Single) As Single
-        Dim m_max As Single
-        Try
-            Dim iCtr As Integer
-            m_max = 0
-
-            For iCtr = 0 To aValues.Length - 1
-                If aValues(iCtr) > m_max Then
-                    m_max = aValues(iCtr)
-                End If
-            Next
-
-            Return m_max
-        Catch ex As Exception
-            ErrorLog(ex)
-        End Try
-
-    End Function
 
     ''' <summary>
     ''' Client types are cached by upper-cased client code. The cache is never cleared here, so a

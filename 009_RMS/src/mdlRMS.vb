@@ -224,7 +224,7 @@ Public Module mdlRMS
     End Structure
 
     Public Structure RMSErrParams
-        Public Seg As Custom.ExchSegment
+        Public Seg As xCommonStruct.Custom.ExchSegment
         Public MgnReqd As Double
         Public MgnAvlb As Double
         Public BuyVal As Double
@@ -261,7 +261,7 @@ Public Module mdlRMS
     End Structure
 
     Public Structure SpdOrdTrdCommon
-        Public MsgCd As mdlStructures.MessageCodes
+        Public MsgCd As xCommonStruct.mdlStructures1.MessageCodes
         Public ExchType As String
         Public Leg1BuySell As Short
         Public Leg2BuySell As Short

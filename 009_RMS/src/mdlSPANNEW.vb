@@ -16,13 +16,13 @@ Partial Public Module mdlSPANNEW
     ''' and exposure per run, and saves them through Proc_UpdateSPANExpMgnXML. Empty sClientCode,
     ''' zero iToken and ProdType None leave those filters off. Returns Nothing on any failure.
     ''' </summary>
-    Public Function CalcSpanExp(ByVal Seg As xHawkEyeStructures.Custom.ExchSegment, Optional ByVal bCalcSPAN As Boolean = True, Optional ByVal bLastRate4Exp As Boolean = False, Optional ByVal sClientCode As String = "", Optional ByVal iToken As UInt32 = 0, Optional ByVal ProdType As eProdType = eProdType.None, Optional ByVal SpanType As String = "") As DataTable
+    Public Function CalcSpanExp(ByVal Seg As xCommonStruct.Custom.ExchSegment, Optional ByVal bCalcSPAN As Boolean = True, Optional ByVal bLastRate4Exp As Boolean = False, Optional ByVal sClientCode As String = "", Optional ByVal iToken As UInt32 = 0, Optional ByVal ProdType As eProdType = eProdType.None, Optional ByVal SpanType As String = "") As DataTable
         Try
             ' '----------------------------------------------------------------------------__ 
             ' 'Module Name    : CalcSpanExp
             ' 'Type           : Function
             ' '----------------------------------------------------------------------------__ 
-            Dim oSpanRes As mdlFNORMS.FNOMargin
+            Dim oSpanRes As FNOMargin
 
             Dim oClientLoaderDb As New ClassLibrary.clsADO
             oClientLoaderDb.BuildNewSQLCommand("Proc_DataForSPANExpNEW")
@@ -75,8 +75,8 @@ Partial Public Module mdlSPANNEW
                         Seg = xHawkEyeStructures.Custom.GetSegment(drDelete("Exch").ToString, drDelete("ExchType").ToString)
                         drSC("Segment") = Seg
                         If bCalcSPAN Then
-                            If Seg = xHawkEyeStructures.Custom.ExchSegment.MCD_FO Then
-                                oSpanRes = New mdlFNORMS.FNOMargin
+                            If Seg = xCommonStruct.Custom.ExchSegment.MCD_FO Then
+                                oSpanRes = New FNOMargin
                                 oSpanRes = mdlFNORMS.CalcMCXSPANNew(dtPosInput)
                                 oSpanRes.OptPrem = 0
                                 ' Margins are divided by the group's ExpMult, read from its first
@@ -96,7 +96,7 @@ Partial Public Module mdlSPANNEW
                             drSC("ExpMult") = iMult
                         End If
                         ' MCD_FO positions get no exposure margin.
-                        If Seg <> xHawkEyeStructures.Custom.ExchSegment.MCD_FO Then
+                        If Seg <> xCommonStruct.Custom.ExchSegment.MCD_FO Then
                             drSC("ExposureMgn") = (mdlFNORMS.CalcExp(dtPosInput, Seg, bLastRate4Exp) / iMult)
                         Else
                             drSC("ExposureMgn") = 0
@@ -129,8 +129,8 @@ Partial Public Module mdlSPANNEW
                 Seg = xHawkEyeStructures.Custom.GetSegment(drDelete("Exch").ToString, drDelete("ExchType").ToString)
                 drSC("Segment") = Seg
                 If bCalcSPAN Then
-                    If Seg = xHawkEyeStructures.Custom.ExchSegment.MCD_FO Then
-                        Dim MCXSPANRes As New mdlFNORMS.FNOMargin
+                    If Seg = xCommonStruct.Custom.ExchSegment.MCD_FO Then
+                        Dim MCXSPANRes As New FNOMargin
                         MCXSPANRes = mdlFNORMS.CalcMCXSPANNew(dtPosInput)
                         drSC("SpanMgn") = (MCXSPANRes.SPANMgn / iMult)
                         drSC("TendMgn") = (MCXSPANRes.TenderMgn / iMult)
@@ -145,7 +145,7 @@ Partial Public Module mdlSPANNEW
                     drSC("SpanMgn") = 0
                     drSC("ExpMult") = iMult
                 End If
-                If Seg <> xHawkEyeStructures.Custom.ExchSegment.MCD_FO Then
+                If Seg <> xCommonStruct.Custom.ExchSegment.MCD_FO Then
                     drSC("ExposureMgn") = (mdlFNORMS.CalcExp(dtPosInput, Seg, bLastRate4Exp) / iMult)
                 Else
                     drSC("ExposureMgn") = 0
@@ -169,7 +169,7 @@ Partial Public Module mdlSPANNEW
     ''' For every contract in the segment's risk arrays, computes SPAN and exposure for one market
     ''' lot long and one short, then replaces the exchange's rows in SPANExpPerContract.
     ''' </summary>
-    Public Sub CalcSPANExpEachContract(ByVal Seg As xHawkEyeStructures.Custom.ExchSegment)
+    Public Sub CalcSPANExpEachContract(ByVal Seg As xCommonStruct.Custom.ExchSegment)
         Try
             ' '----------------------------------------------------------------------------__ 
             ' 'Module Name    : CalcSPANExpEachContract
@@ -239,7 +239,7 @@ Partial Public Module mdlSPANNEW
     ''' contract. It reads the "contract" column, uses the passed Seg for every group, does not
     ''' save, and returns Nothing on failure.
     ''' </summary>
-    Public Function CalcSpanExpSingleClient(ByVal dtSE As DataTable, ByVal sScripCol As String, ByVal sClCdCol As String, ByVal Seg As xHawkEyeStructures.Custom.ExchSegment, Optional ByVal bCalcSPAN As Boolean = True, Optional ByVal bLastRate4Exp As Boolean = False) As DataTable
+    Public Function CalcSpanExpSingleClient(ByVal dtSE As DataTable, ByVal sScripCol As String, ByVal sClCdCol As String, ByVal Seg As xCommonStruct.Custom.ExchSegment, Optional ByVal bCalcSPAN As Boolean = True, Optional ByVal bLastRate4Exp As Boolean = False) As DataTable
         Try
             ' '----------------------------------------------------------------------------__ 
             ' 'Module Name    : CalcSpanExpSingleClient
@@ -331,7 +331,7 @@ Partial Public Module mdlSPANNEW
     ''' one-sided long option books and floored by the short-option minimum, plus net option value.
     ''' Returns 0 on any error.
     ''' </summary>
-    Private Function CalcSPAN1(ByVal dt As DataTable, ByVal seg As xHawkEyeStructures.Custom.ExchSegment) As Double
+    Private Function CalcSPAN1(ByVal dt As DataTable, ByVal seg As xCommonStruct.Custom.ExchSegment) As Double
         Try
             Dim dblSPAN, dblIMSpread, dblITM, dblANOV, dblExp As Double
             Dim sArrayName, sContract As String
@@ -348,7 +348,7 @@ Partial Public Module mdlSPANNEW
             Dim SellFlag As Boolean = False
             Dim SellVal, BuyVal As Integer
             Dim objSOM As ContractDetails
-            Dim objRA As mdlFNORMS.RAD
+            Dim objRA As RAD
             Dim sTProber As String
             sContract = ""
             For Index As Integer = 0 To dt.Rows.Count - 1
@@ -431,7 +431,7 @@ Partial Public Module mdlSPANNEW
             ' Math.Round rounds exact halves to even by default, so adding 0.001 first pushes
             ' halves up: a worst loss of 2.5 becomes 3 rather than 2.
             dblSPAN = Math.Round(GetMax(ARArray) + 0.001, 0)
-            If seg = xHawkEyeStructures.Custom.ExchSegment.NCDX_FO Then
+            If seg = xCommonStruct.Custom.ExchSegment.NCDX_FO Then
                 ' The NCDEX spread needs at least two rows; CalcIMSpreadNCDEX reads row 0
                 ' unconditionally.
                 If dt.Rows.Count > 1 Then
@@ -491,7 +491,7 @@ Partial Public Module mdlSPANNEW
             Dim sContract, sExpiry, sStrike As String
             Dim sngStrike As Single
             Dim iOption As String
-            Dim seg As xHawkEyeStructures.Custom.ExchSegment
+            Dim seg As xCommonStruct.Custom.ExchSegment
             Dim OpenLongQty, OpenShortQty As Integer
             Dim HedgedExp As HedgedExp
             Dim sKey, sArrayName As String
@@ -518,7 +518,7 @@ Partial Public Module mdlSPANNEW
                 iQty = dt.Rows(Index)("Qty")
                 seg = xHawkEyeStructures.Custom.GetSegment(dt.Rows(Index)("Exch").ToString.Trim, dt.Rows(Index)("ExchType").ToString.Trim)
                 Select Case seg
-                    Case xHawkEyeStructures.Custom.ExchSegment.NSE_CD
+                    Case xCommonStruct.Custom.ExchSegment.NSE_CD
                         sKey = sContract
 
                     Case Else
@@ -540,7 +540,7 @@ Partial Public Module mdlSPANNEW
                 End If
 
                 If fltExpMgn = 0 Then fltExpMgn = 0.03
-                If seg = xHawkEyeStructures.Custom.ExchSegment.MCD_FO Then
+                If seg = xCommonStruct.Custom.ExchSegment.MCD_FO Then
                     fltExpMgn = 0
                 End If
 
@@ -681,7 +681,7 @@ Partial Public Module mdlSPANNEW
             Dim htHedged As New SortedList
             Dim dtExpiry As Date
             Dim sExpiryYYYYMM As String
-            Dim seg As xHawkEyeStructures.Custom.ExchSegment = xHawkEyeStructures.Custom.ExchSegment.NSE_CD
+            Dim seg As xCommonStruct.Custom.ExchSegment = xCommonStruct.Custom.ExchSegment.NSE_CD
             Dim iExpiryMonthSpread As Integer = 2
             dt.DefaultView.Sort = String.Format("{0} {1}", "OptType", "ASC")
             dt = dt.DefaultView.ToTable
@@ -690,7 +690,7 @@ Partial Public Module mdlSPANNEW
                 iOption = dt.Rows(Index)("OptType").ToString.Trim
                 seg = xHawkEyeStructures.Custom.GetSegment(dt.Rows(Index)("Exch").ToString.Trim, dt.Rows(Index)("ExchType").ToString.Trim)
                 Select Case seg
-                    Case xHawkEyeStructures.Custom.ExchSegment.NSE_CD, xHawkEyeStructures.Custom.ExchSegment.BSE_CD
+                    Case xCommonStruct.Custom.ExchSegment.NSE_CD, xCommonStruct.Custom.ExchSegment.BSE_CD
                         sExpiryYYYYMM = ""
                         iExpiryMonthSpread = 3
                     Case Else
@@ -712,7 +712,7 @@ Partial Public Module mdlSPANNEW
 
                 iQty = dt.Rows(Index)("Qty")
                 Select Case seg
-                    Case xHawkEyeStructures.Custom.ExchSegment.NSE_CD, xHawkEyeStructures.Custom.ExchSegment.BSE_CD
+                    Case xCommonStruct.Custom.ExchSegment.NSE_CD, xCommonStruct.Custom.ExchSegment.BSE_CD
                         ' Currency derivatives look rates up by contract alone. Others use
                         ' contract + "_" + yyyyMM, matching the keys UpdateExposureMargin builds.
                         sKey = sContract
@@ -736,7 +736,7 @@ Partial Public Module mdlSPANNEW
                 End If
 
                 If fltExpMgn = 0 Then fltExpMgn = 0.03
-                If seg = xHawkEyeStructures.Custom.ExchSegment.MCD_FO Then
+                If seg = xCommonStruct.Custom.ExchSegment.MCD_FO Then
                     fltExpMgn = 0
                 End If
 
@@ -797,7 +797,7 @@ Partial Public Module mdlSPANNEW
             Next
             ' Uses the segment and option type of the last row after the OptType sort. It runs
             ' before futures exposure is added, so only the option part is tripled.
-            If seg = xHawkEyeStructures.Custom.ExchSegment.BSE_CD AndAlso (iOption = "C" OrElse iOption = "P") Then
+            If seg = xCommonStruct.Custom.ExchSegment.BSE_CD AndAlso (iOption = "C" OrElse iOption = "P") Then
                 dblExp = dblExp * 3
             End If
             If htHedged.Count > 0 Then
@@ -856,7 +856,7 @@ Partial Public Module mdlSPANNEW
             End If
             ' Applies to the whole result, option and futures parts alike, and depends on the last
             ' row's segment.
-            If seg = xHawkEyeStructures.Custom.ExchSegment.BSE_CD Then
+            If seg = xCommonStruct.Custom.ExchSegment.BSE_CD Then
                 dblExp = dblExp * 1000
             End If
             Return Math.Round(dblExp, 4)
@@ -1172,7 +1172,7 @@ Partial Public Module mdlSPANNEW
     'Exposure: Populate from Span
     '------------------------------------------------------------------------------------------------------__ 
 
-    Public Function UpdatePS03SPANExp(ByVal Seg As xHawkEyeStructures.Custom.ExchSegment) As Boolean
+    Public Function UpdatePS03SPANExp(ByVal Seg As xCommonStruct.Custom.ExchSegment) As Boolean
         Try
             ' '----------------------------------------------------------------------------__ 
             ' 'Module Name    : UpdatePS03SPANExp

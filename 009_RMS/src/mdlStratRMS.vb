@@ -23,7 +23,7 @@ Public Module mdlStratRMS
         Dim MgnReqd As Double
         Dim MgnAvlb As Double
         Dim NIFTYCirLimit As Single
-        Dim Seg As xHawkEyeStructures.Custom.ExchSegment
+        Dim Seg As xCommonStruct.Custom.ExchSegment
         Dim EBS As eEBS
         Dim BroCli As String
         ''' <summary>

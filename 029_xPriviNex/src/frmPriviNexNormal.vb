@@ -25,6 +25,14 @@ Public Class frmPriviNexNormal
     End Property
 
 #End Region
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Try
+            Close()
+        Catch ex As Exception
+            ErrorLog(ex)
+        End Try
+    End Sub
+
 #Region " Create Normal MaalFodo File "
 
     Private Sub btnMaalFodo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMaalFodo.Click

@@ -52,3 +52,13 @@ Namespace xHawkEyeClient.ScripMaster
         End Sub
     End Class
 End Namespace
+
+Namespace xHawkEyeClient
+    ''' <summary>The Pointer (PriviNex) login's globals: who is logged in and whether a password change is pending.</summary>
+    Public Structure GlobalVar
+        Public UserID As String
+        Public Password As String
+        Public Pin As String
+        Public PwdChgReq As Boolean
+    End Structure
+End Namespace

@@ -427,8 +427,8 @@ Public Class frmClientLoginNew
 
             ''Moved here from ProcessIncrMasterDownload Response since response not being received in case of no incremental data
 
-            For seg As xCommonStruct.Custom.ExchSegment = TradingExchanges.NSE_CM To TradingExchanges.MCXCDS_FO
-                If gblVar.Permit(TradingExchange.Enm_NSE, seg) Then
+            For Each seg As xCommonStruct.Custom.ExchSegment In [Enum].GetValues(GetType(xCommonStruct.Custom.ExchSegment))
+                If gblVar.Permit(xCommonStruct.mdlCommon.TradingExchange.Enm_NSE, seg) Then
                     g_objScripMaster.DwnldStatus(seg) = ScripMaster.eDwnldStatus.dsNotDone
                 End If
             Next

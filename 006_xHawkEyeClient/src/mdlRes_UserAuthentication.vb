@@ -24,13 +24,13 @@ Public Module mdlRes_UserAuthentication
                 Case MessageCodes.MSGCODE_CLIENT_PASSWORDCHANGE_RESPONSE
                     objfrmChngPwd.OnResponse(Bytes2Struct(Bytes2Process, (New ClientPwdChgResponse).GetType))
                     g_LastKeyPressAt = Now
-                Case USER_DETAIL_RESPONSE
+                Case MessageCodes.UserDetails
                     processUserDetailsResponse(Bytes2Process)
                     g_LastKeyPressAt = Now
                 ' This is the only handled reply that does not refresh g_LastKeyPressAt.
                 Case MessageCodes.MSGCODE_SRVR_PERFORMSHUTDOWN
                     ProcessPerformShutdownResponse(Bytes2Process)
-                Case EMAIL_DETAILS
+                Case MessageCodes.EmailDetails
                     ProcessEmailDetails(Bytes2Process)
                     g_LastKeyPressAt = Now
             End Select

@@ -200,7 +200,11 @@ namespace C1.Win.C1FlexGrid
                     }
                     else
                         DrawText(g, GetDataDisplay(r, c), st, fore, rect, v);
-                    if (cursor && !fixedCell && ColList[c].ComboList == "..." && (ShowButtons == ShowButtonsEnum.Always || ShowButtons == ShowButtonsEnum.WithFocus || ShowButtons == ShowButtonsEnum.WhenEditing))
+                    if (fixedCell && ShowSort && c == _sortCol && r == Rows.Fixed - 1)
+                        DrawGlyph(g, rect, _sortOrder == SortFlags.Descending ? 2 : 0);
+                    if (fixedCell && ShowCursor && r == _row && r >= Rows.Fixed && c == Cols.Fixed - 1)
+                        DrawGlyph(g, rect, 1);
+                    if (cursor && !fixedCell && ComboListAt(r, c) == "..." && ShowButtons != ShowButtonsEnum.Never)
                         ControlPaint.DrawButton(g, CellButtonRect(rect), ButtonState.Normal);
                     if (st.Border.Width > 0)
                         using (var pen = new Pen(fixedCell ? SystemColors.ControlDark : Color.FromArgb(Math.Max((int)st.Border.Color.A, 60), st.Border.Color), st.Border.Width))
@@ -213,6 +217,23 @@ namespace C1.Win.C1FlexGrid
                 }
             }
             g.Restore(state);
+        }
+
+        /// <summary>A small triangle at the right of a header cell: 0 up (ascending), 1 right (cursor row), 2 down.</summary>
+        private static void DrawGlyph(Graphics g, Rectangle cell, int dir)
+        {
+            float x = cell.Right - 10, y = cell.Top + cell.Height / 2f;
+            var pts = dir == 0 ? new[] { new PointF(x - 4, y + 2), new PointF(x + 4, y + 2), new PointF(x, y - 3) }
+                : dir == 2 ? new[] { new PointF(x - 4, y - 2), new PointF(x + 4, y - 2), new PointF(x, y + 3) }
+                : new[] { new PointF(x - 2, y - 4), new PointF(x - 2, y + 4), new PointF(x + 3, y) };
+            g.FillPolygon(SystemBrushes.ControlText, pts);
+        }
+
+        /// <summary>The drop-down list of a cell: its row's when the row has one, else its column's.</summary>
+        private string ComboListAt(int row, int col)
+        {
+            string rowList = row >= 0 && row < RowList.Count ? RowList[row].ComboList : "";
+            return string.IsNullOrEmpty(rowList) ? ColList[col].ComboList : rowList;
         }
 
         private static Rectangle CellButtonRect(Rectangle cell) => new Rectangle(cell.Right - 18, cell.Top + 1, 16, cell.Height - 3);
@@ -254,7 +275,7 @@ namespace C1.Win.C1FlexGrid
             _downRow = r; _downCol = c;
             if (r < Rows.Fixed) return; // header: sort on mouse up
             if (c < Cols.Fixed) { Select(r, Cols.Fixed, r, Cols.Count - 1, false); return; }
-            if (r == _row && c == _col && ColList[c].ComboList == "..." && CellButtonRect(GetCellRect(r, c)).Contains(e.Location)) { RaiseCellButtonClick(r, c); return; }
+            if (r == _row && c == _col && ComboListAt(r, c) == "..." && CellButtonRect(GetCellRect(r, c)).Contains(e.Location)) { RaiseCellButtonClick(r, c); return; }
             if ((ModifierKeys & Keys.Shift) != 0 && _row >= 0 && SelectionMode != SelectionModeEnum.Cell && SelectionMode != SelectionModeEnum.Row) { RowSel = r; ColSel = c; }
             else Select(r, c, false);
             object v = GetData(r, c);
@@ -363,7 +384,7 @@ namespace C1.Win.C1FlexGrid
             ShowCell(row, col);
             var rect = GetCellRect(row, col);
             object v = GetData(row, col);
-            string list = ColList[col].ComboList;
+            string list = ComboListAt(row, col);
             Control ed;
             if (!string.IsNullOrEmpty(list) && list != "...")
             {

@@ -254,10 +254,17 @@ namespace C1.Win.C1FlexGrid
             if (e.Cancel) return;
             if (!e.Handled) Sort(e.Order, col);
             _sortCol = col; _sortOrder = e.Order;
+            Invalidate();
             AfterSort?.Invoke(this, e);
         }
         private int _sortCol = -1;
         private SortFlags _sortOrder;
+        /// <summary>The column the user last sorted by a header click, or Nothing.</summary>
+        public Column SortColumn => _sortCol >= 0 && _sortCol < Cols.Count ? Cols[_sortCol] : null;
+        /// <summary>Whether the sorted column's header shows the sort direction.</summary>
+        public bool ShowSort { get; set; } = true;
+        /// <summary>Whether the row header of the cursor row shows a marker.</summary>
+        public bool ShowCursor { get; set; }
 
         internal void RaiseCellButtonClick(int row, int col) => CellButtonClick?.Invoke(this, new RowColEventArgs(row, col));
         internal void RaiseAfterResizeColumn(int col) => AfterResizeColumn?.Invoke(this, new RowColEventArgs(-1, col));

@@ -21,5 +21,12 @@ namespace C1.Win.C1FlexGrid
         public object this[string colName] { get => Grid.GetData(Index, Grid.Cols.IndexOf(colName)); set => Grid.SetData(Index, Grid.Cols.IndexOf(colName), value); }
 
         public void Clear() { Cells.Clear(); Grid?.Invalidate(); }
+        /// <summary>Clears the row's contents, styles (the row's own and its cells') and/or user data.</summary>
+        public void Clear(ClearFlags flags)
+        {
+            if ((flags & ClearFlags.Style) != 0) Style = null;
+            if ((flags & ClearFlags.UserData) != 0) UserData = null;
+            if (Grid != null && Grid.Cols.Count > 0) Grid.GetCellRange(Index, 0, Index, Grid.Cols.Count - 1).Clear(flags);
+        }
     }
 }

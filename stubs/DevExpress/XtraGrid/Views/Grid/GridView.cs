@@ -37,6 +37,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         public GridOptionsSelection OptionsSelection { get; } = new GridOptionsSelection();
         public GridOptionsView OptionsView { get; } = new GridOptionsView();
         public StyleFormatConditionCollection FormatConditions { get; } = new StyleFormatConditionCollection();
+        public GridGroupSummaryItemCollection GroupSummary { get; } = new GridGroupSummaryItemCollection();
         public ScrollVisibility HorzScrollVisibility { get; set; } = ScrollVisibility.Auto;
         public ScrollVisibility VertScrollVisibility { get; set; } = ScrollVisibility.Auto;
         public GroupFooterShowMode GroupFooterShowMode { get; set; }
@@ -46,6 +47,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         public bool ActiveFilterEnabled { get; set; } = true;
 
         public event FocusedRowChangedEventHandler FocusedRowChanged;
+        /// <summary>Raised as each row is drawn: the handler sets the row's colours and font in e.Appearance.</summary>
+        public event RowStyleEventHandler RowStyle;
         public event EventHandler Click;
         public event EventHandler DoubleClick;
         public event MouseEventHandler MouseDown;
@@ -86,6 +89,8 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         protected internal override void OnDataSourceChanged() => Bind();
         public override void RefreshData() => Bind();
+        /// <summary>Restores the whole layout saved by SaveLayoutToXml.</summary>
+        public void RestoreLayoutFromXml(string xmlFile) => RestoreLayoutFromXml(xmlFile, OptionsLayoutBase.FullLayout);
         public override void EndInit() => Bind();
 
         internal void OnColumnsChanged() { if (!_building) BuildColumns(); }
@@ -147,14 +152,17 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
 
         /// <summary>Makes one column per field of the data source (DataTable columns or the list items' properties).</summary>
-        public void PopulateColumns()
+        public void PopulateColumns() => PopulateColumns(DataSource);
+
+        /// <summary>Makes one column per field of the given data source (none for an object without fields).</summary>
+        public void PopulateColumns(object dataSource)
         {
             _building = true;
             try
             {
                 Columns.Clear();
                 int i = 0;
-                foreach (PropertyDescriptor pd in FieldDescriptors())
+                foreach (PropertyDescriptor pd in FieldDescriptors(dataSource))
                 {
                     var c = new GridColumn { FieldName = pd.Name, Name = "col" + pd.Name, ColumnType = pd.PropertyType };
                     Columns.Add(c);
@@ -171,13 +179,15 @@ namespace DevExpress.XtraGrid.Views.Grid
             return t == typeof(int) || t == typeof(long) || t == typeof(short) || t == typeof(decimal) || t == typeof(double) || t == typeof(float) || t == typeof(byte);
         }
 
-        private PropertyDescriptorCollection FieldDescriptors()
+        private PropertyDescriptorCollection FieldDescriptors() => FieldDescriptors(DataSource);
+
+        private static PropertyDescriptorCollection FieldDescriptors(object ds)
         {
-            object ds = DataSource;
             if (ds is DataSet set && set.Tables.Count > 0) ds = set.Tables[0];
             if (ds is IListSource ls) ds = ls.GetList();
             if (ds is ITypedList tl) return tl.GetItemProperties(null);
-            if (ds is IList list && list.Count > 0 && list[0] != null) return TypeDescriptor.GetProperties(list[0]);
+            if (ds is IList list) return list.Count > 0 && list[0] != null ? TypeDescriptor.GetProperties(list[0]) : new PropertyDescriptorCollection(null);
+            if (ds != null) return TypeDescriptor.GetProperties(ds);
             return new PropertyDescriptorCollection(null);
         }
 
@@ -299,7 +309,16 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         private void OnCellFormatting(object sender, DataGridViewCellFormattingEventArgs e)
         {
-            if (FormatConditions.Count == 0 || e.RowIndex < 0 || e.ColumnIndex < 0) return;
+            if (e.RowIndex < 0 || e.ColumnIndex < 0) return;
+            if (RowStyle != null)
+            {
+                var rs = new RowStyleEventArgs(e.RowIndex);
+                RowStyle(this, rs);
+                if (rs.Appearance.Options.UseBackColor) e.CellStyle.BackColor = Color.FromArgb(255, rs.Appearance.BackColor);
+                if (rs.Appearance.Options.UseForeColor) e.CellStyle.ForeColor = rs.Appearance.ForeColor;
+                if (rs.Appearance.Options.UseFont) e.CellStyle.Font = rs.Appearance.Font;
+            }
+            if (FormatConditions.Count == 0) return;
             var col = Dgv.Columns[e.ColumnIndex].Tag as GridColumn;
             foreach (var fc in FormatConditions)
             {

@@ -56,7 +56,6 @@ Public Class frmRemoveStudies
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         Try
             Dim bScroll As Boolean = False
-            Dim frm As New frmChart
 
             Dim aPosn() As Short = GetExistingPosn()
             For Each obj As Object In lstStudies.CheckedItems

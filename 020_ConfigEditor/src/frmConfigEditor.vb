@@ -27,9 +27,9 @@ Public Class frmConfigEditor
         Dim sStartPath As String = Application.StartupPath
         ' Both grid assemblies must sit beside the executable. If either is missing, the list and
         ' text-box panel is used instead.
-        m_bLoadGrid = File.Exists(sStartPath & "\C1.Common.dll")
+        m_bLoadGrid = File.Exists(Path.Combine(sStartPath, "C1.Common.dll"))
         m_bLoadGrid = m_bLoadGrid AndAlso _
-                    File.Exists(sStartPath & "\C1.Win.C1FlexGrid.dll")
+                    File.Exists(Path.Combine(sStartPath, "C1.Win.C1FlexGrid.dll"))
 
         ' In grid mode the file is loaded later, in AfterFormLoad. In list mode LoadOther loads it
         ' immediately, so any file dialog opens while the form is still being constructed.
@@ -180,9 +180,10 @@ Public Class frmConfigEditor
     End Sub
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
-            ' A True result is handled as a new entry. Otherwise the selected list entry is
+            ' A name not yet in the file makes a new entry. Otherwise the selected list entry is
             ' updated in place.
-            If m_objPV.WriteValue(Me.txtItem.Text, Me.txtValue.Text) Then
+            Dim bNew As Boolean = Not m_objPV.VariableExists(Me.txtItem.Text)
+            If m_objPV.WriteValue(Me.txtItem.Text, Me.txtValue.Text) AndAlso bNew Then
                 ' Inserting at Count - 1 keeps the <<New>> placeholder as the last entry.
                 lstItems.Items.Insert(lstItems.Items.Count - 1, New clsValDescPair(Me.txtValue.Text, Me.txtItem.Text))
                 lstItems.Refresh()
@@ -451,9 +452,9 @@ Public Class frmConfigEditor
                 sFile = GetNewFile()
                 m_objPV = New clsPersistValues(sFile)
             End If
-            ' The title shows the text after the last backslash plus the row count, for example
+            ' The title shows the file's name plus the row count, for example
             ' "app.cfg - No of Recs : 12".
-            Me.Text = sFile.Substring(sFile.LastIndexOf("\") + 1) & " - No of Recs : " & m_objPV.DataValues.Tables(0).Rows.Count
+            Me.Text = Path.GetFileName(sFile) & " - No of Recs : " & m_objPV.DataValues.Tables(0).Rows.Count
         Catch ex As Exception
             ErrorLog(ex, "")
         End Try

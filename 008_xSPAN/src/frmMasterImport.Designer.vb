@@ -73,7 +73,7 @@ Partial Class frmMasterImport
         'cfgImport
         '
         Me.cfgImport.BorderStyle = C1.Win.C1FlexGrid.Util.BaseControls.BorderStyleEnum.FixedSingle
-        Me.cfgImport.ColumnInfo = "10,0,0,0,0,90,Columns:"
+        Me.cfgImport.ColumnInfo = "3,0,0,0,0,90,Columns:0{Name:""Import"";Caption:""Import"";DataType:System.Boolean;Width:50;}" & vbTab & "1{Name:""FileType"";Caption:""File Type"";AllowEditing:False;Width:120;}" & vbTab & "2{Name:""FileName"";Caption:""File Name"";Width:250;}"
         Me.cfgImport.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cfgImport.Location = New System.Drawing.Point(12, 33)
         Me.cfgImport.Name = "cfgImport"

@@ -3278,7 +3278,7 @@ Public Module mdlStructures1
         <Description("MARTET_WIDE_POSN_LIMIT_NEW")> MARTET_WIDE_POSN_LIMIT_NEW = 21038
         <Description("Max_Mgn_Utilization")> Max_Mgn_Utilization = 21039
         <Description("MC_DRV")> MC_DRV = 21040
-        <Description("MC_FNOCollateralReportNEW")> MC_FNOCollateralReportNEW = 21041
+        <Description("MC_FNOCollateralReportNEW")> MC_FNOCollateralReportNEW = 759
         <Description("MC_PMLANEW")> MC_PMLANEW = 21042
         <Description("MC_PMLANEW_LOWER")> MC_PMLANEW_LOWER = 21043
         <Description("MC_PMLANEW_UPPER")> MC_PMLANEW_UPPER = 21044

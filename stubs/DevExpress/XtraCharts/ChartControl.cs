@@ -132,8 +132,15 @@ namespace DevExpress.XtraCharts
                 var rect = new RectangleF(pc.X - r, pc.Y - r, 2 * r, 2 * r);
                 using (var path = new GraphicsPath())
                 {
-                    if (sweep >= 359.99f) path.AddEllipse(rect); else path.AddPie(rect.X, rect.Y, rect.Width, rect.Height, start, sweep);
-                    if (hole > 0) path.AddEllipse(pc.X - hole, pc.Y - hole, 2 * hole, 2 * hole);
+                    if (hole > 0)
+                    {
+                        // a ring sector: the outer arc forwards, the inner arc back
+                        path.AddArc(rect, start, Math.Min(sweep, 359.99f));
+                        path.AddArc(pc.X - hole, pc.Y - hole, 2 * hole, 2 * hole, start + Math.Min(sweep, 359.99f), -Math.Min(sweep, 359.99f));
+                        path.CloseFigure();
+                    }
+                    else if (sweep >= 359.99f) path.AddEllipse(rect);
+                    else path.AddPie(rect.X, rect.Y, rect.Width, rect.Height, start, sweep);
                     var color = Palette[k % Palette.Length];
                     using (Brush b = view.PieFillStyle.FillMode == FillMode3D.Gradient
                         ? (Brush)new LinearGradientBrush(rect, ControlPaint.Light(color), ControlPaint.Dark(color, 0.1f), LinearGradientMode.ForwardDiagonal)

@@ -72,6 +72,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                     if (now != prev) { int p = prev; prev = now; FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(p, now)); }
                 };
                 g.CellFormatting += OnCellFormatting;
+                g.CellContentClick += OnCellContentClick;
                 g.Click += (s, e) => Click?.Invoke(this, e);
                 g.DoubleClick += (s, e) => DoubleClick?.Invoke(this, e);
                 g.MouseDown += (s, e) => MouseDown?.Invoke(this, e);
@@ -114,13 +115,16 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             var g = Dgv;
             if (g == null) return;
+            ApplyUnboundColumns();
             _building = true;
             try
             {
                 g.Columns.Clear();
                 foreach (var c in Columns.Where(x => x.Visible).OrderBy(x => x.VisibleIndex))
                 {
-                    DataGridViewColumn dc = c.ColumnEdit is RepositoryItemCheckEdit ? (DataGridViewColumn)new DataGridViewCheckBoxColumn() : new DataGridViewTextBoxColumn();
+                    DataGridViewColumn dc = c.ColumnEdit is RepositoryItemCheckEdit ? new DataGridViewCheckBoxColumn()
+                        : c.ColumnEdit is RepositoryItemButtonEdit ? new DataGridViewButtonColumn { FlatStyle = FlatStyle.Popup }
+                        : (DataGridViewColumn)new DataGridViewTextBoxColumn();
                     dc.Name = string.IsNullOrEmpty(c.Name) ? c.FieldName : c.Name;
                     dc.DataPropertyName = c.FieldName;
                     dc.HeaderText = c.Caption;
@@ -305,6 +309,58 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (Appearance.Empty.Options.UseBackColor && !Appearance.Empty.BackColor.IsEmpty) g.BackgroundColor = Color.FromArgb(255, Appearance.Empty.BackColor);
             if (Appearance.FooterPanel.Options.UseBackColor) GridControl.Footer.BackColor = Color.FromArgb(255, Appearance.FooterPanel.BackColor);
             if (Appearance.FooterPanel.Options.UseForeColor) GridControl.Footer.ForeColor = Appearance.FooterPanel.ForeColor;
+        }
+
+        /// <summary>
+        /// Columns with an UnboundExpression (e.g. "[Qty] * [Rate]") that the data table lacks become computed columns of
+        /// the table (DataColumn.Expression, of the column's UnboundType), so every row shows its result.
+        /// </summary>
+        private void ApplyUnboundColumns()
+        {
+            object ds = DataSource;
+            var table = ds as DataTable ?? (ds as DataView)?.Table ?? ((ds as DataSet)?.Tables.Count > 0 ? ((DataSet)ds).Tables[0] : null);
+            if (table == null) return;
+            foreach (var c in Columns)
+            {
+                if (c.UnboundType == UnboundColumnType.Bound || string.IsNullOrEmpty(c.FieldName)) continue;
+                var dcol = table.Columns[c.FieldName];
+                if (dcol != null && string.IsNullOrEmpty(dcol.Expression)) continue;   // a real data column
+                if (string.IsNullOrEmpty(c.UnboundExpression)) { if (dcol != null) table.Columns.Remove(dcol); continue; }
+                try
+                {
+                    if (dcol == null) table.Columns.Add(c.FieldName, UnboundClrType(c.UnboundType), c.UnboundExpression);
+                    else if (dcol.Expression != c.UnboundExpression) dcol.Expression = c.UnboundExpression;
+                }
+                catch (Exception ex) when (ex is EvaluateException || ex is SyntaxErrorException || ex is InvalidCastException || ex is ArgumentException)
+                {
+                    MessageBox.Show(c.Caption + ": " + ex.Message, "Expression", MessageBoxButtons.OK, MessageBoxIcon.Warning);
+                }
+            }
+        }
+
+        private static Type UnboundClrType(UnboundColumnType t)
+        {
+            switch (t)
+            {
+                case UnboundColumnType.Integer: return typeof(int);
+                case UnboundColumnType.Decimal: return typeof(decimal);
+                case UnboundColumnType.DateTime: return typeof(DateTime);
+                case UnboundColumnType.Boolean: return typeof(bool);
+                case UnboundColumnType.String: return typeof(string);
+                default: return typeof(object);
+            }
+        }
+
+        /// <summary>A click on a button cell focuses its row and raises the column's button editor Click (sender: a ButtonEdit
+        /// holding the cell's text).</summary>
+        private void OnCellContentClick(object sender, DataGridViewCellEventArgs e)
+        {
+            if (e.RowIndex < 0 || e.ColumnIndex < 0) return;
+            if (!(Dgv.Columns[e.ColumnIndex].Tag is GridColumn col) || !(col.ColumnEdit is RepositoryItemButtonEdit rb)) return;
+            Dgv.CurrentCell = Dgv.Rows[e.RowIndex].Cells[e.ColumnIndex];
+            var editor = new DevExpress.XtraEditors.ButtonEdit { Name = "" };
+            editor.Text = Convert.ToString(Dgv.Rows[e.RowIndex].Cells[e.ColumnIndex].FormattedValue);
+            rb.RaiseClick(editor);
         }
 
         private void OnCellFormatting(object sender, DataGridViewCellFormattingEventArgs e)

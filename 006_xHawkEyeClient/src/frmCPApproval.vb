@@ -21,6 +21,11 @@ Public Class frmCPApproval
         PopulateData(dt)
     End Sub
 
+    ''' <summary>The reconcile status table the server returns.</summary>
+    Public Sub PopulateStatus(ByVal dt As DataTable)
+        PopulateData(dt)
+    End Sub
+
     ''' <summary>
     ''' Writes the table the server returns for export to a CSV file the user picks.
     ''' </summary>

@@ -89,5 +89,151 @@ Partial Public Class frmClientRealTime
         Return False
     End Function
 
+#Region "Table replies"
+    ' Column of the client code in the M2M report grid (the total row's caption goes there).
+    Private Enum eGlobeM2MReport
+        ClientCode = 0
+    End Enum
+
+    ''' <summary>
+    ''' Shows a server reply table in the report grid (read-only, columns sized to the data), with
+    ''' the row count in the status bar.
+    ''' </summary>
+    Public Sub PopulateDtData(ByVal dtNew As DataTable)
+        If Me.InvokeRequired Then
+            Me.Invoke(New Action(Of DataTable)(AddressOf PopulateDtData), dtNew)
+            Exit Sub
+        End If
+        Try
+            c1fgClientRealTime.DataSource = dtNew
+            c1fgClientRealTime.AllowEditing = False
+            c1fgClientRealTime.AutoSizeCols()
+            If g_bCanReq4Data = False Then g_bCanReq4Data = True
+            tlpTotalRows.Text = CStr(c1fgClientRealTime.Rows.Count - c1fgClientRealTime.Rows.Fixed)
+            UpdateTitlePopulateDone()
+            ShowActivity(Now.TimeOfDay.ToString() & ": Data Complete --> " & Me.Title, False, False)
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The caption shows how many packets of a paged reply are still to come; zero restores the
+    ''' plain title.
+    ''' </summary>
+    Public Sub DisplayCounter(ByVal iPktcount As Integer)
+        Try
+            If Me.InvokeRequired Then
+                Me.Invoke(New Action(Of Integer)(AddressOf DisplayCounter), iPktcount)
+            ElseIf iPktcount = 0 Then
+                Me.Text = Title
+            Else
+                Me.Text = Title & "::- Data Remaining :" & CStr(iPktcount) & " Packets."
+            End If
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The server has no more risky clients of this level (temporary ban lifted): their rows
+    ''' (Risk column) leave the grid.
+    ''' </summary>
+    Public Sub ClearRiskyClient(ByVal sRisk As String)
+        If Me.InvokeRequired Then
+            Me.Invoke(New Action(Of String)(AddressOf ClearRiskyClient), sRisk)
+            Exit Sub
+        End If
+        Try
+            Dim dtRisk As DataTable = TryCast(c1fgClientRealTime.DataSource, DataTable)
+            If dtRisk Is Nothing OrElse Not dtRisk.Columns.Contains("Risk") Then Exit Sub
+            For Each oRow As DataRow In dtRisk.Select()
+                If String.Equals(Convert.ToString(oRow("Risk")), sRisk, StringComparison.OrdinalIgnoreCase) Then dtRisk.Rows.Remove(oRow)
+            Next
+            tlpTotalRows.Text = CStr(c1fgClientRealTime.Rows.Count - c1fgClientRealTime.Rows.Fixed)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>A server error for this report: the wait state ends and the message is shown.</summary>
+    Public Sub ShowErrMsg(ByVal sErrMsg As String)
+        Try
+            If Me.InvokeRequired Then
+                Me.Invoke(New dg_ShowErrMsg(AddressOf ShowErrMsg), sErrMsg)
+                Exit Sub
+            End If
+            Me.Cursor = Cursors.Default
+            Me.Text = Title
+            MessageBox.Show(Me, sErrMsg, Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+#End Region
+
+#Region "Report requests"
+    ''' <summary>
+    ''' The request of the report view: the client of the window (or all clients), sent with the
+    ''' message code named like the view. A view the server has no such code for is noted in the
+    ''' activity log and nothing is sent.
+    ''' </summary>
+    Private Sub SendViewRequest(Optional ByVal iDataWithZero As Integer = 0)
+        Try
+            Dim oCode As xCommonStruct.mdlStructures1.MessageCodes
+            If Not [Enum].TryParse(m_ReportView.ToString, oCode) Then
+                Me.Cursor = Cursors.Default
+                ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " : no server request for this report", False, False)
+                Exit Sub
+            End If
+            Dim objReq As New ClientPosnRequest
+            objReq.LoginID = GetLoginIDForDataReq().Trim
+            objReq.ClientCode = If(sClientCode, "").Trim
+            objReq.DataWithZero = iDataWithZero
+            UpdateTitleStartRequest()
+            SendData2Server(objReq, oCode, -1)
+            ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " Request", False, False)
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>The request with or without the zero rows, as the show-all box says.</summary>
+    Private Sub ShowAllCheckChanged()
+        SendViewRequest(If(chkShowAll.Checked, 1, 0))
+    End Sub
+
+    Private Sub SendRequestforReport()
+        SendViewRequest()
+    End Sub
+
+    Private Sub MarginReportsDataRequest()
+        SendViewRequest()
+    End Sub
+
+    Private Sub TradesDataRequest()
+        SendViewRequest()
+    End Sub
+
+    Private Sub RCMTradesDataRequest()
+        SendViewRequest()
+    End Sub
+
+    Private Sub ClientDataRequest()
+        SendViewRequest()
+    End Sub
+
+    Private Sub MoreReportsDataRequest()
+        SendViewRequest()
+    End Sub
+
+    ''' <summary>The user's own reports window (view MyReports) asks for its report here.</summary>
+    Private Sub SendRequest4MyReports()
+        If m_ReportView = eReportViewType.MyReports Then SendViewRequest()
+    End Sub
+#End Region
+
 End Class
 End Namespace

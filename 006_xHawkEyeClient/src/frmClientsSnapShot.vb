@@ -164,7 +164,7 @@ Partial Public Class frmClientsSnapShot
     ''' This array is Nothing until it is assigned, so indexing it or reading its Length before then
     ''' throws a NullReferenceException.
     ''' </summary>
-    Private m_objGridSetting() As clsGridSettings
+    Private m_objGridSetting() As GridSettings.clsGridSettings
     Private m_ReportView As eCSSReportViewType
     Private m_iPreRefreshCol As Integer
     Private m_iPreRefreshRow As Integer

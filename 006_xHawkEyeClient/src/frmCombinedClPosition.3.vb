@@ -198,5 +198,43 @@ Partial Public Class frmCombinedClPosition
     End Sub
 #End Region
 
+#Region "Detail replies"
+    ''' <summary>A detail reply table shown in the lower grid, read-only, with a total row.</summary>
+    Public Sub PopulateLowerTable(ByVal dtNew As DataTable)
+        If Me.InvokeRequired Then
+            Me.Invoke(New Action(Of DataTable)(AddressOf PopulateLowerTable), dtNew)
+            Exit Sub
+        End If
+        Try
+            c1fgLowerGrid.DataSource = dtNew
+            c1fgLowerGrid.AllowEditing = False
+            c1fgLowerGrid.AutoSizeCols()
+            UpdateTitlePopulateDone()
+            ShowActivity(Now.TimeOfDay.ToString & ": Data Complete --> " & Title, False, False)
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The caption shows how many packets of a paged reply are still to come; zero restores the
+    ''' plain title.
+    ''' </summary>
+    Public Sub DisplayCounter(ByVal iPktcount As Integer)
+        Try
+            If Me.InvokeRequired Then
+                Me.Invoke(New Action(Of Integer)(AddressOf DisplayCounter), iPktcount)
+            ElseIf iPktcount = 0 Then
+                Me.Text = Title
+            Else
+                Me.Text = Title & "::- Data Remaining :" & CStr(iPktcount) & " Packets."
+            End If
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+#End Region
+
 End Class
 End Namespace

@@ -1,3 +1,5 @@
+Imports UTIL
+Imports ClassLibrary.mdlCommon
 Imports System.Threading
 Imports System.Data.SqlClient
 Imports xHawkEyeClient.clsBroadcast

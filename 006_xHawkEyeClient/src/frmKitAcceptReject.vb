@@ -106,6 +106,8 @@ Partial Public Class frmKitAcceptReject
     Friend WithEvents lblCriteriaForRejection As System.Windows.Forms.Label
     Friend WithEvents pnlDocDetails As System.Windows.Forms.Panel
     Friend WithEvents chkCerReg As System.Windows.Forms.CheckBox
+    ' The designer sets this box up but has no line creating it.
+    Friend WithEvents chkCallerenCheque As New System.Windows.Forms.CheckBox
     Friend WithEvents chkITR As System.Windows.Forms.CheckBox
     Friend WithEvents pnlAddressProof As System.Windows.Forms.Panel
     Friend WithEvents chkRationCard As System.Windows.Forms.CheckBox

@@ -18,6 +18,9 @@ Partial Public Class frmLimitApproval
         End Try
     End Sub
 
+    ' The verified state: a filter choice and the caption of its label.
+    Private Const cCHECKED As String = "Verified"
+
 #Region "Controls the designer creates"
     Private components As System.ComponentModel.IContainer
     Friend WithEvents c1fgLimitRequest As C1.Win.C1FlexGrid.C1FlexGrid

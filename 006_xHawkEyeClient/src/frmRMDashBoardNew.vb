@@ -18,6 +18,9 @@ Partial Public Class frmRMDashBoardNew
         End Try
     End Sub
 
+    ' Name of the turnover grid (as on the other dashboards).
+    Private Const cTurnOverCr As String = "Turnover"
+
 #Region "Controls the designer creates"
     Private components As System.ComponentModel.IContainer
 #End Region

@@ -10,7 +10,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.Utils.Paint
 Imports DevExpress.Utils
 Imports ClientServer.clsCientServerMain
-Imports xHawkEyeClient.xHawkEyeStructures
+Imports xHawkEyeStructures
 Imports ClassLibrary
 Imports C1.C1Excel
 

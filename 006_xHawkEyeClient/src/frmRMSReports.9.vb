@@ -53,5 +53,44 @@ Partial Public Class frmRMSReports
         Return False
     End Function
 
+    ''' <summary>
+    ''' Shows a server reply table in the report grid (read-only, columns sized to the data).
+    ''' </summary>
+    Public Sub PopulateDtData(ByVal dtNew As DataTable)
+        If Me.InvokeRequired Then
+            Me.Invoke(New Action(Of DataTable)(AddressOf PopulateDtData), dtNew)
+            Exit Sub
+        End If
+        Try
+            cfgReport.DataSource = dtNew
+            cfgReport.AllowEditing = False
+            cfgReport.AutoSizeCols()
+            Me.Text = Title
+            Me.Cursor = Cursors.Default
+            ShowActivity(Now.TimeOfDay.ToString() & ": Data Complete --> " & Title, False, False)
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The caption shows how many packets of a paged reply are still to come; zero restores the
+    ''' plain title.
+    ''' </summary>
+    Public Sub DisplayCounter(ByVal iPktcount As Integer)
+        Try
+            If Me.InvokeRequired Then
+                Me.Invoke(New Action(Of Integer)(AddressOf DisplayCounter), iPktcount)
+            ElseIf iPktcount = 0 Then
+                Me.Text = Title
+            Else
+                Me.Text = Title & "::- Data Remaining :" & CStr(iPktcount) & " Packets."
+            End If
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
 End Class
 End Namespace

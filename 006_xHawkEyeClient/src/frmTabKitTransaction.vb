@@ -26,6 +26,8 @@ Partial Public Class frmTabKitTransaction
     ''' </summary>
     Friend WithEvents chklstReject As System.Windows.Forms.CheckedListBox
     Friend WithEvents chkHUF As System.Windows.Forms.CheckBox
+    ' The designer sets this box up but has no line creating it.
+    Friend WithEvents chkCallerenCheque As New System.Windows.Forms.CheckBox
     Friend WithEvents chkPartner As System.Windows.Forms.CheckBox
     Friend WithEvents chkResolution As System.Windows.Forms.CheckBox
     Friend WithEvents chkList As System.Windows.Forms.CheckBox

@@ -18,6 +18,11 @@ Partial Public Class frmWithdrawlfrmDP
         End Try
     End Sub
 
+    ' Label captions the designer reads.
+    Private Const cNETMGN As String = "Net Margin"
+    Private Const cPRODATE As String = "Process Date"
+    Private Const cBRNAME As String = "Branch Name"
+
 #Region "Controls the designer creates"
     Private components As System.ComponentModel.IContainer
     Friend WithEvents cmbbankNames As System.Windows.Forms.ComboBox

@@ -58,6 +58,18 @@ Partial Public Class frmdevx2
         End Try
     End Sub
 
+    ''' <summary>A numeric display format on one column; a column the report lacks is skipped.</summary>
+    Private Sub FormatDevXCol(ByVal Col As DevExpress.XtraGrid.Columns.GridColumn, ByVal sFormat As String)
+        Try
+            If Not IsNothing(Col) Then
+                Col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+                Col.DisplayFormat.FormatString = sFormat
+            End If
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
     ''' <summary>The column layout the user saved for this report (a layout file under Output Files).</summary>
     Private Sub RestoreLayoutXML(ByVal sLayoutPath As String)
         Try

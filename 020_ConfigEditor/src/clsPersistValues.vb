@@ -49,7 +49,7 @@ Public Class clsPersistValues
                 ReadEncrypted()
                 Return
             End If
-            ErrorLog(exp, "")
+            ErrorLogNew(exp, "")
         End Try
     End Sub
 
@@ -65,7 +65,7 @@ Public Class clsPersistValues
             m_dsPV.Clear()
             m_dsPV.ReadXml(sr)
         Catch exp As Exception
-            ErrorLog(exp, "")
+            ErrorLogNew(exp, "")
         End Try
     End Sub
 
@@ -79,7 +79,7 @@ Public Class clsPersistValues
             End If
             SaveToFile(m_sFileName)
         Catch exp As Exception
-            ErrorLog(exp, "")
+            ErrorLogNew(exp, "")
         End Try
     End Sub
 
@@ -89,7 +89,7 @@ Public Class clsPersistValues
             m_sFileName = sFile
             m_dsPV.WriteXml(m_sFileName)
         Catch exp As Exception
-            ErrorLog(exp, "")
+            ErrorLogNew(exp, "")
         End Try
     End Sub
 
@@ -108,7 +108,7 @@ Public Class clsPersistValues
             ' m_bEncrypted, so later SaveToFile calls keep encrypting.
             ReadEncrypted()
         Catch exp As Exception
-            ErrorLog(exp, "")
+            ErrorLogNew(exp, "")
         End Try
     End Sub
 
@@ -168,7 +168,7 @@ Public Class clsPersistValues
         Try
             Return File.Exists(m_sFileName)
         Catch exp As Exception
-            ErrorLog(exp, "")
+            ErrorLogNew(exp, "")
         End Try
     End Function
 

@@ -80,7 +80,7 @@ Public Class frmConfigEditor
                 End If
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
     Private Sub cfgConfig_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cfgConfig.SizeChanged
@@ -91,7 +91,7 @@ Public Class frmConfigEditor
                 Me.cfgConfig.Cols.Item(cITEM).Width = CInt(Me.cfgConfig.Width * 0.35)
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
     Private Sub cfgConfig_ValidateEdit(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.ValidateEditEventArgs) Handles cfgConfig.ValidateEdit
@@ -141,7 +141,7 @@ Public Class frmConfigEditor
                 m_bDirty = True
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
     Private Sub frmConfigEditor_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -167,7 +167,7 @@ Public Class frmConfigEditor
                 End If
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -175,7 +175,7 @@ Public Class frmConfigEditor
         Try
             Me.Close()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -195,7 +195,7 @@ Public Class frmConfigEditor
             lstItems.SelectedIndex = -1
             m_objPV.SaveToFile(False)
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
     Private Sub pnlLstItems_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlLstItems.Paint
@@ -206,7 +206,7 @@ Public Class frmConfigEditor
                 g.DrawRectangle(New Pen(Color.FromArgb(255, 204, 0)), 0, 0, Me.lstItems.Width + 1, Me.lstItems.Height + 2)
             End Using
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
     Private Sub lstItems_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstItems.KeyDown
@@ -223,7 +223,7 @@ Public Class frmConfigEditor
                 End If
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
     Private Sub lstItems_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstItems.SelectedIndexChanged
@@ -243,7 +243,7 @@ Public Class frmConfigEditor
                 Me.txtValue.Text = ""
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
     Private Sub txtItem_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtItem.TextChanged, txtValue.TextChanged
@@ -252,7 +252,7 @@ Public Class frmConfigEditor
             ' trimming.
             Me.btnSave.Enabled = (Me.txtItem.Text.Trim.Length > 0 AndAlso Me.txtValue.Text.Trim.Length > 0)
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
     Private Sub txtItem_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtItem.Validated
@@ -265,7 +265,7 @@ Public Class frmConfigEditor
                 Me.txtValue.Text = CType(Me.lstItems.Items(iIndex), clsValDescPair).Value.ToString
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -375,7 +375,7 @@ Public Class frmConfigEditor
 
             m_objGS.ApplySettings()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -417,7 +417,7 @@ Public Class frmConfigEditor
             Me.pnlGrid.Visible = True
             Me.pnlOther.Visible = False
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 #End Region
@@ -430,7 +430,7 @@ Public Class frmConfigEditor
             LoadFile()
             PopulateControls()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 #End Region
@@ -456,7 +456,7 @@ Public Class frmConfigEditor
             ' "app.cfg - No of Recs : 12".
             Me.Text = Path.GetFileName(sFile) & " - No of Recs : " & m_objPV.DataValues.Tables(0).Rows.Count
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
     Private Sub PopulateGrid()
@@ -479,7 +479,7 @@ Public Class frmConfigEditor
                 Me.cfgConfig.Rows.Count = Me.cfgConfig.Rows.Fixed
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
     Private Sub PopulateControls()
@@ -497,7 +497,7 @@ Public Class frmConfigEditor
                 lstItems.Items.Clear()
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -511,7 +511,7 @@ Public Class frmConfigEditor
                 Return objFileDlg.FileName
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
         Return String.Empty
     End Function
@@ -525,7 +525,7 @@ Public Class frmConfigEditor
                 End If
             Next
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
         Return -1
     End Function
@@ -539,7 +539,7 @@ Public Class frmConfigEditor
                 End If
             Next
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
         Return -1
     End Function

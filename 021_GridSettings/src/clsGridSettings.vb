@@ -146,7 +146,7 @@ Partial Public Class clsGridSettings
             End If
             HasData = False
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
         Return False
     End Function
@@ -174,7 +174,7 @@ Partial Public Class clsGridSettings
             fw.Serialize2File(aFile, sFileName)
             Return True
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
             Return False
         End Try
     End Function
@@ -194,7 +194,7 @@ Partial Public Class clsGridSettings
                 End If
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
         Return False
     End Function
@@ -205,7 +205,7 @@ Partial Public Class clsGridSettings
             If Grid Is Nothing OrElse NoOfCols = 0 Then Exit Sub
             ApplySettings2Grid(Grid, Me)
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -243,7 +243,7 @@ Partial Public Class clsGridSettings
                 ResizingEnum = .AllowResizing
             End With
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 

@@ -50,7 +50,7 @@ Public Class clsSaveGrid
                 End If
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -71,7 +71,7 @@ Public Class clsSaveGrid
                 Grid.SaveGrid(sFile, C1.Win.C1FlexGrid.FileFormatEnum.TextComma, C1.Win.C1FlexGrid.FileFlags.IncludeFixedCells)
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 

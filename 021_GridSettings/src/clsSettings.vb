@@ -73,7 +73,7 @@ Public Class clsSettings
     Public Overridable Sub OnResize(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -116,14 +116,14 @@ Public Class clsSettings
             End With
 
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
     Public Overridable Sub OnMove(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -131,7 +131,7 @@ Public Class clsSettings
         Try
             WriteSettings()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -161,7 +161,7 @@ Public Class clsSettings
             RaiseEvent AfterFormLoad()
 
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -173,7 +173,7 @@ Public Class clsSettings
                 End If
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -214,7 +214,7 @@ Public Class clsSettings
             Dim iIndex As Integer = sFileName.LastIndexOf("\") + 1
             Return sFileName.Substring(0, iIndex) & m_sUserId & "\" & sFileName.Substring(iIndex)
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
             Return String.Empty
         End Try
 
@@ -242,7 +242,7 @@ Public Class clsSettings
                 Return Nothing
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
             Return Nothing
         Finally
             If Not fs Is Nothing Then
@@ -265,7 +265,7 @@ Public Class clsSettings
                 Next
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
 
     End Sub
@@ -301,7 +301,7 @@ Public Class clsSettings
 
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
 
     End Sub
@@ -319,7 +319,7 @@ Public Class clsSettings
 
             objPV.SaveToFile(False)
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
 
     End Sub
@@ -356,7 +356,7 @@ Public Class clsSettings
 
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -393,7 +393,7 @@ Public Class clsSettings
 
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
 
     End Sub

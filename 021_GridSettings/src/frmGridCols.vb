@@ -71,7 +71,7 @@ Public Class frmGridCols
                 m_objSourceColDefn(nIndex).Visible = clstColumns.GetItemCheckState(nRow) = CheckState.Checked
             Next nRow
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -92,7 +92,7 @@ Public Class frmGridCols
                 clstColumns.SetItemChecked(nRow, bCheckState)
             Next nRow
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -111,7 +111,7 @@ Public Class frmGridCols
             Next nRow
             clstColumns.Focus()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -128,7 +128,7 @@ Public Class frmGridCols
                 End If
             Next nRow
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Function
 End Class

@@ -68,7 +68,7 @@ Public Class frmGridSettings
             m_objSettings.UserId = m_sUserId
 
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -80,7 +80,7 @@ Public Class frmGridSettings
             ApplySettings2Grid(c1fgGrid, m_GridSettings, False)
             btnApply.Enabled = False
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -91,7 +91,7 @@ Public Class frmGridSettings
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -100,7 +100,7 @@ Public Class frmGridSettings
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
             Me.Close()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -115,7 +115,7 @@ Public Class frmGridSettings
                 btnApply.Enabled = False
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -135,7 +135,7 @@ Public Class frmGridSettings
                 Close()
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -226,7 +226,7 @@ Public Class frmGridSettings
             btnApply.Enabled = m_bDirty
 
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -242,7 +242,7 @@ Public Class frmGridSettings
                 c1fgGrid.AllowResizing = resizing
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -264,7 +264,7 @@ Public Class frmGridSettings
                 End If
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -299,7 +299,7 @@ Public Class frmGridSettings
                 End With
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -308,7 +308,7 @@ Public Class frmGridSettings
             ' This runs however the form closes, including Cancel and Escape.
             m_objSettings.WriteSettings("")
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -321,7 +321,7 @@ Public Class frmGridSettings
             ' switch Apply on.
             btnApply.Enabled = False
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -357,7 +357,7 @@ Public Class frmGridSettings
 
             btnApply.Enabled = True
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -374,7 +374,7 @@ Public Class frmGridSettings
                 If chkPreview.Checked Then c1fgGrid.Styles.Normal.Border.Color = WithOpacity(CType(nudLineThickness.Value * 2.55, Integer), c1fgGrid.Styles.Normal.Border.Color)
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -385,7 +385,7 @@ Public Class frmGridSettings
                 If chkPreview.Checked Then c1fgGrid.Styles.Fixed.Border.Color = WithOpacity(CType(nudHdrLineThickness.Value * 2.55, Integer), c1fgGrid.Styles.Fixed.Border.Color)
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -400,7 +400,7 @@ Public Class frmGridSettings
             Color_Click(btnHeaderBackColor, e)
             btnHeaderBackColor.Focus()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -409,7 +409,7 @@ Public Class frmGridSettings
             Color_Click(btnHeaderForeColor, e)
             btnHeaderForeColor.Focus()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -418,7 +418,7 @@ Public Class frmGridSettings
             Color_Click(btnBodyBackColor, e)
             btnBodyBackColor.Focus()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -427,7 +427,7 @@ Public Class frmGridSettings
             Color_Click(btnBodyForeColor, e)
             btnBodyForeColor.Focus()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -436,7 +436,7 @@ Public Class frmGridSettings
             Color_Click(btnUpColor, e)
             btnUpColor.Focus()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -445,7 +445,7 @@ Public Class frmGridSettings
             Color_Click(btnDnColor, e)
             btnDnColor.Focus()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -454,7 +454,7 @@ Public Class frmGridSettings
             Color_Click(btnLineColor, e)
             btnLineColor.Focus()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -463,7 +463,7 @@ Public Class frmGridSettings
             Color_Click(btnHdrLineColor, e)
             btnHdrLineColor.Focus()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -472,7 +472,7 @@ Public Class frmGridSettings
             Color_Click(btnBodyBackColor_Alt, e)
             btnBodyBackColor_Alt.Focus()
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -502,7 +502,7 @@ Public Class frmGridSettings
 
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -563,7 +563,7 @@ Public Class frmGridSettings
             m_GridSettings.ShowColLine = chkColLines.Checked
             m_GridSettings.ShowRowLine = chkRowLines.Checked
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -617,7 +617,7 @@ Public Class frmGridSettings
                 chkRowLines.Checked = .ShowRowLine
             End With
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Sub
 
@@ -637,7 +637,7 @@ Public Class frmGridSettings
                 GetResizingIndex = 0
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Function
 
@@ -657,7 +657,7 @@ Public Class frmGridSettings
                 GetAllowResizingEnum = AllowResizingEnum.None
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Function
 
@@ -673,7 +673,7 @@ Public Class frmGridSettings
                 GetBorderDirEnum = BorderDirEnum.Both
             End If
         Catch ex As Exception
-            ErrorLog(ex, "")
+            ErrorLogNew(ex, "")
         End Try
     End Function
 

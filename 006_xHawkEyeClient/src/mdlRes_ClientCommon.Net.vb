@@ -26,6 +26,8 @@ Partial Public Module mdlRes_ClientCommon
     Public g_bAutoRefreshEnabled As Boolean = False
     Public g_iAutoRefreshIntvl As Integer = 0
     Public g_iAutoSaveIntvl As Integer = 0
+    ''' <summary>The NSE FNO expiries (as numbers) the expiry boxes list after their first entry.</summary>
+    Public g_scNFNOExpiries As New List(Of Long)
     Public g_Product As Object
     Public g_Date As Object
     Public objfrmChngPwd As frmChangePasswordNew
@@ -100,6 +102,20 @@ Partial Public Module mdlRes_ClientCommon
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
+    End Function
+
+    Public Function SendData2Server(ByVal ReqStru As ClientReq, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
+        Try
+            Return SendData2Server1(ReqStru, MsgCd, iSocketID)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Function
+
+    ''' <summary>A table goes to the server in pieces through SendDt2Server.</summary>
+    Public Function SendData2Server(ByVal dt As DataTable, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
+        SendDt2Server(dt, MsgCd)
+        Return True
     End Function
 
     Public Sub SendLogOutRequest(ByVal sLoginID As String)

@@ -206,6 +206,9 @@ Public Module mdlSettings
 
             'Get the pointer based on the structure size
             Dim hPtr As IntPtr = Marshal.AllocHGlobal(iSize)
+            ' Cleared first: Mono leaves padding and the empty MA slot as they were, and a stray
+            ' value there is read back as a string pointer at the next start.
+            Marshal.Copy(New Byte(iSize - 1) {}, 0, hPtr, iSize)
 
             'Copy to memory, pointed by our buffer, our struct
             Marshal.StructureToPtr(MyType, hPtr, False)

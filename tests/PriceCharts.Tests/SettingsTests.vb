@@ -1,0 +1,43 @@
+Imports System.Drawing
+Imports System.Runtime.InteropServices
+Imports PriceCharts
+Imports Xunit
+
+Public Class SettingsTests
+
+    <Fact>
+    Public Sub SavedSettingsBytes_ReadBackToTheSameSettings()
+        mdlSettings.Period = 5
+        mdlSettings.Posn = New mdlSettings.stPosn With {.Top = 10, .Left = 20, .Width = 800, .Height = 600, .ChartSptDist = 400, .VolSptDist = 110}
+        mdlSettings.Display = New mdlSettings.stDisplay With {.Volume = True, .RightAxis = True}
+        Dim studies As New mdlSettings.stStudies
+        studies.RSI.n = 14 : studies.RSI.Posn = 1
+        studies.Stoc.KPeriod = 13 : studies.Stoc.NPeriod = 3 : studies.Stoc.Posn = 2
+        mdlSettings.Studies = studies
+        Dim colors As New mdlSettings.stColor
+        colors.Background = Color.Black
+        colors.TickUp = Color.FromArgb(200, 1, 205, 2)
+        mdlSettings.ChartColor = colors
+
+        Dim saved() As Byte = mdlSettings.SetValues()
+        mdlSettings.Period = 0
+        mdlSettings.Posn = New mdlSettings.stPosn
+        mdlSettings.Studies = New mdlSettings.stStudies
+        mdlSettings.ChartColor = New mdlSettings.stColor
+        mdlSettings.GetValues(saved)
+
+        Assert.Equal(5S, mdlSettings.Period)
+        Assert.Equal(800, mdlSettings.Posn.Width)
+        Assert.Equal(110, mdlSettings.Posn.VolSptDist)
+        Assert.True(mdlSettings.Display.Volume)
+        Assert.Equal(14S, mdlSettings.Studies.RSI.n)
+        Assert.Equal(2S, mdlSettings.Studies.Stoc.Posn)
+        Assert.Equal(Color.FromArgb(200, 1, 205, 2).ToArgb(), mdlSettings.ChartColor.TickUp.ToArgb())
+        Assert.Equal(Color.Black.ToArgb(), mdlSettings.ChartColor.Background.ToArgb())
+        ' The empty moving-average slot is saved as zeros: anything else is read back as a string
+        ' pointer at the next start.
+        Dim iMA As Integer = CInt(Marshal.OffsetOf(GetType(mdlSettings.stSettings), "Studies")) + CInt(Marshal.OffsetOf(GetType(mdlSettings.stStudies), "MA"))
+        Assert.All(saved.Skip(iMA).Take(IntPtr.Size), Sub(b) Assert.Equal(0, b))
+    End Sub
+
+End Class

@@ -3,8 +3,8 @@
 set -eu
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
-# Mono 6.8's concurrent major collector corrupts its heap while the client builds its ~500 report windows; the plain one does not.
-export MONO_GC_PARAMS=major=marksweep
+# Mono 6.8's collector (concurrent major, small nursery) aborts while the client builds its ~500 report windows; these settings do not.
+export MONO_GC_PARAMS=major=marksweep,nursery-size=64m
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 dlls=()
 for proj in */*.vbproj; do

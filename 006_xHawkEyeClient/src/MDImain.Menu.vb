@@ -49,6 +49,27 @@ Partial Public Class MDImain
         Next
     End Sub
 
+    ''' <summary>Opens the password change as a child window; closing it gives the menu item back.</summary>
+    Private Sub mnuMain_ChangePassword_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMain_ChangePassword.Click
+        Try
+            If objfrmChngPwd Is Nothing OrElse objfrmChngPwd.IsDisposed Then objfrmChngPwd = New frmChangePasswordNew
+            objfrmChngPwd.MdiParent = Me
+            mnuMain_ChangePassword.Enabled = False
+            objfrmChngPwd.Show()
+        Catch ex As Exception
+            UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>Logs out; the server's answer (ProcessLogoutResponse) closes the window and the program.</summary>
+    Private Sub mnuMain_Exit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMain_Exit.Click
+        Try
+            If g_objclient.IsConnected Then SendLogOutRequest(g_sLoginId) Else Me.Close()
+        Catch ex As Exception
+            UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
     Public Sub Add2HT(ByVal sFormName As String, ByVal oMenu As Object)
         m_htFormMenu(sFormName) = oMenu
     End Sub
@@ -96,15 +117,26 @@ Partial Public Class MDImain
                 Me.Invoke(New dgChangeMenuCaption(AddressOf ChangeMenuCaption), New Object() {dt})
             Else
                 For Each oRow As DataRow In dt.Rows
-                    For Each oItem As ToolStripItem In MenuStrip1.Items.Find(oRow("MenuName").ToString.Trim, True)
-                        oItem.Text = oRow("Caption").ToString
-                    Next
+                    Dim oItem As ToolStripItem = FindMenuItem(MenuStrip1.Items, oRow("MenuName").ToString.Trim)
+                    If oItem IsNot Nothing Then oItem.Text = oRow("Caption").ToString
                 Next
             End If
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
     End Sub
+
+    ''' <summary>The menu item of that name at any depth (Mono's Items.Find does not look into the drop-downs).</summary>
+    Private Function FindMenuItem(ByVal oItems As ToolStripItemCollection, ByVal sName As String) As ToolStripItem
+        For Each oItem As ToolStripItem In oItems
+            If oItem.Name = sName Then Return oItem
+            If TypeOf oItem Is ToolStripMenuItem Then
+                Dim oFound As ToolStripItem = FindMenuItem(DirectCast(oItem, ToolStripMenuItem).DropDownItems, sName)
+                If oFound IsNot Nothing Then Return oFound
+            End If
+        Next
+        Return Nothing
+    End Function
 
     ''' <summary>A dynamic report's data goes to the open dynamic report windows; each takes only its own report code.</summary>
     Public Sub populateDynamicReport(ByVal dt As DataTable, ByVal MsgCode As MessageCodes, ByVal iReportCode As Integer)

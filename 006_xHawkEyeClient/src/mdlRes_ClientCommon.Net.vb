@@ -43,8 +43,12 @@ Partial Public Module mdlRes_ClientCommon
 #End Region
 
 #Region "Connection and sending"
+    ''' <summary>The login window's thread, where the server's replies are handled.</summary>
+    Private m_oUIContext As SynchronizationContext
+
     Public Function Connect2Server() As Boolean
         Try
+            m_oUIContext = SynchronizationContext.Current
             Return g_objclient.Connect(g_sSERVERIP, g_iServerPort)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
@@ -138,6 +142,69 @@ Partial Public Module mdlRes_ClientCommon
         End Try
         Return sHost
     End Function
+#End Region
+
+#Region "Receiving"
+    Private Sub g_objclient_SocketConnected() Handles g_objclient.SocketConnected
+        g_bServerConnected = True
+        objfrmLogin.ServerConnAccepted()
+    End Sub
+
+    Private Sub g_objclient_ServerSocketNotAvailable() Handles g_objclient.ServerSocketNotAvailable
+        objfrmLogin.ServerNotAvailable()
+    End Sub
+
+    Private Sub g_objclient_SocketDisconnected() Handles g_objclient.SocketDisconnected
+        g_bServerConnected = False
+        UpdateLogFile("Server disconnected")
+    End Sub
+
+    Private Sub g_objclient_OnError(ByVal ex As Exception, ByVal AuxMsg As String) Handles g_objclient.OnError
+        ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+    End Sub
+
+    ''' <summary>Each de-framed reply goes to ProcessData on the windows' thread, in the order it came.</summary>
+    Private Sub g_objclient_ProcessDataPacket(ByVal Bytes2Process() As Byte, ByVal MsgCd As UShort) Handles g_objclient.ProcessDataPacket
+        If m_oUIContext Is Nothing Then
+            ProcessData(Bytes2Process, CType(MsgCd, MessageCodes))
+        Else
+            m_oUIContext.Post(Sub(o) ProcessData(Bytes2Process, CType(MsgCd, MessageCodes)), Nothing)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Routes one server reply by its message code: login, logout, password and shutdown replies to
+    ''' ProcessDataUserAuthentication, the Pointer replies to ProcessPointerRes, the masters to
+    ''' ProcessMaster, the menu captions to ProcessMenuNamesResponse, error messages to
+    ''' PerformErrorAction, every other (report) reply to ProcessDataHawkEye.
+    ''' </summary>
+    Public Sub ProcessData(ByVal Bytes2Process() As Byte, ByVal iMsgCode As MessageCodes)
+        Try
+            Select Case iMsgCode
+                Case MessageCodes.MSGCODE_CLIENT_LOGIN_RESPONSE, MessageCodes.MSGCODE_CLIENT_LOGOUT_RESPONSE,
+                     MessageCodes.MSGCODE_CLIENT_PASSWORDCHANGE_RESPONSE, MessageCodes.UserDetails,
+                     MessageCodes.MSGCODE_SRVR_PERFORMSHUTDOWN, MessageCodes.EmailDetails
+                    ProcessDataUserAuthentication(Bytes2Process, iMsgCode)
+                Case MessageCodes.SP_LOGIN_RES, MessageCodes.SP_CHGPWD_RES
+                    ProcessPointerRes(Bytes2Process, iMsgCode)
+                Case MessageCodes.CLIENTMASTER, MessageCodes.CLIENTMASTERSPAN, MessageCodes.CLIENTMASTEREXPOSURE,
+                     MessageCodes.CLIENTMTM, MessageCodes.CLIENTPOSITIONLIMIT, MessageCodes.CLIENTMTMCMLINK,
+                     MessageCodes.NONSTOCKDATAREQ, MessageCodes.EXCHANGEMASTER, MessageCodes.HOLIDAYMASTER,
+                     MessageCodes.TENDERMASTER, MessageCodes.ADDCLIENTPOSITIONLIMIT
+                    ProcessMaster(Bytes2Process, iMsgCode)
+                Case MessageCodes.MenuNames
+                    ProcessMenuNamesResponse(Bytes2Process)
+                Case MessageCodes.ErrorMsg
+                    PerformErrorAction(CType(ClientServer.mdlCommon.Bytes2Struct(Bytes2Process, GetType(ErrorMessage)), ErrorMessage))
+                Case MessageCodes.GeneralError
+                    PerformErrorAction(CType(ClientServer.mdlCommon.Bytes2Struct(Bytes2Process, GetType(GeneralError)), GeneralError))
+                Case Else
+                    ProcessDataHawkEye(Bytes2Process, iMsgCode)
+            End Select
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
 #End Region
 
 #Region "Login helpers"

@@ -339,6 +339,26 @@ namespace xHawkeyeClientUtil
         }
 
         /// <summary>
+        /// Hide/Unhide Columns: the grid's columns go to the GridSettings column dialog, and the
+        /// ticks it leaves decide which columns stay visible.
+        /// </summary>
+        public static void HideUnhideColumns(GridView gv, frmGridCols.eAction Action)
+        {
+            clsGridSettings.ColDefn[] cols = new clsGridSettings.ColDefn[gv.Columns.Count];
+            for (int i = 0; i < cols.Length; i++)
+            {
+                cols[i].Name = gv.Columns[i].FieldName;
+                cols[i].Caption = gv.Columns[i].Caption;
+                cols[i].Visible = gv.Columns[i].Visible;
+                cols[i].Position = i + 1;
+            }
+            frmGridCols ofrm = new frmGridCols(ref cols);
+            ofrm.Action = Action;
+            ofrm.ShowDialog();
+            for (int i = 0; i < cols.Length; i++) gv.Columns[i].Visible = cols[i].Visible;
+        }
+
+        /// <summary>
         /// The struct is wrapped in an ArrayList because the constructor reads it back as element 0
         /// of a list.
         /// </summary>

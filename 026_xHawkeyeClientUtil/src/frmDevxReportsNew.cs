@@ -331,6 +331,16 @@ namespace xHawkeyeClientUtil
             ReqndOpenForm((int)MessageCodes.CLIENT_REPORT_COMB_MARGIN);
         }
 
+        private void cmnuLHide_Click(object sender, System.EventArgs e)
+        {
+            clsReport.HideUnhideColumns(GridView1, frmGridCols.eAction.HideColumns);
+        }
+
+        private void cmnuLUnhide_Click(object sender, System.EventArgs e)
+        {
+            clsReport.HideUnhideColumns(GridView1, frmGridCols.eAction.ShowColumns);
+        }
+
         private void cmnuRefresh_Click(object sender, System.EventArgs e)
         {
 
@@ -2113,12 +2123,14 @@ namespace xHawkeyeClientUtil
             this.cmnuLHide.Name = "cmnuLHide";
             this.cmnuLHide.Size = new System.Drawing.Size(150, 22);
             this.cmnuLHide.Text = "Hide Columns";
+            this.cmnuLHide.Click += new System.EventHandler(this.cmnuLHide_Click);
             // 
             // cmnuLUnhide
             // 
             this.cmnuLUnhide.Name = "cmnuLUnhide";
             this.cmnuLUnhide.Size = new System.Drawing.Size(150, 22);
             this.cmnuLUnhide.Text = "Unhide Columns";
+            this.cmnuLUnhide.Click += new System.EventHandler(this.cmnuLUnhide_Click);
             // 
             // cmnuSaveAs
             // 

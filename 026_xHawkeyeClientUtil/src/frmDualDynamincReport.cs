@@ -333,9 +333,11 @@ namespace xHawkeyeClientUtil
         }
         private void cmnuLHide_Click(object sender, EventArgs e)
         {
+            clsReport.HideUnhideColumns(sender == cmnuUpperGrid_GridSettings_Hide ? gvUpperGrid : gvLowerGrid, frmGridCols.eAction.HideColumns);
         }
         private void cmnuLUnhide_Click(object sender, EventArgs e)
         {
+            clsReport.HideUnhideColumns(sender == cmnuUpperGrid_GridSettings_Unhide ? gvUpperGrid : gvLowerGrid, frmGridCols.eAction.ShowColumns);
         }
         
         #region "Private Methods"

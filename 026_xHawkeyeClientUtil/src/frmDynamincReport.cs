@@ -329,6 +329,7 @@ namespace xHawkeyeClientUtil
 
         private void cmnuLHide_Click(object sender, EventArgs e)
         {
+            clsReport.HideUnhideColumns(gvJobs, GridSettings.frmGridCols.eAction.HideColumns);
         }
 
         private void cmnuAddCol_Click(object sender, EventArgs e)
@@ -423,6 +424,7 @@ namespace xHawkeyeClientUtil
 
         private void cmnuLUnhide_Click(object sender, EventArgs e)
         {
+            clsReport.HideUnhideColumns(gvJobs, GridSettings.frmGridCols.eAction.ShowColumns);
         }
 
         private void cmnuVerticalView_Click(object sender, EventArgs e)

@@ -88,4 +88,30 @@ Public Class ReportLayoutTests
             Directory.Delete(Path.Combine(Application.StartupPath, m_sLogin), True)
         End Try
     End Sub
+
+    ''' <summary>Hide Columns: the column dialog lists the grid's columns ticked as shown; a column unticked there is hidden.</summary>
+    <Fact>
+    Public Sub HideColumnsDialogHidesTheUntickedColumn()
+        Dim frm As New Form()
+        Dim gv As GridView = NewGrid(frm)
+        Dim listed As New List(Of String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim dlg As Form = Application.OpenForms.OfType(Of GridSettings.frmGridCols)().FirstOrDefault()
+                               If dlg Is Nothing Then Return
+                               t.Stop()
+                               Dim lst As CheckedListBox = CType(dlg.Controls.Find("clstColumns", True)(0), CheckedListBox)
+                               For n As Integer = 0 To lst.Items.Count - 1
+                                   listed.Add(lst.Items(n).ToString() & "=" & lst.GetItemChecked(n).ToString())
+                               Next
+                               lst.SetItemChecked(lst.Items.IndexOf("Qty"), False)
+                               CType(dlg.Controls.Find("btnOK", True)(0), Button).PerformClick()
+                           End Sub
+        t.Start()
+        clsReport.HideUnhideColumns(gv, GridSettings.frmGridCols.eAction.HideColumns)
+        frm.Dispose()
+        Assert.Equal({"Client=True", "Qty=True", "Rate=True"}, listed.ToArray())
+        Assert.False(gv.Columns("Qty").Visible)
+        Assert.True(gv.Columns("Client").Visible And gv.Columns("Rate").Visible)
+    End Sub
 End Class

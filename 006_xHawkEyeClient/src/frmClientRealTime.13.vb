@@ -84,9 +84,7 @@ Partial Public Class frmClientRealTime
 
     ''' <summary>True when the drill-down row (MouseRow) is a data row of c1fgClientRealTime; otherwise the user is told to pick one.</summary>
     Private Function validselect() As Boolean
-        If MouseRow >= c1fgClientRealTime.Rows.Fixed AndAlso MouseRow < c1fgClientRealTime.Rows.Count Then Return True
-        MessageBox.Show(Me, "Select a row first.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Return False
+        Return IsDataRowPicked(Me, c1fgClientRealTime, MouseRow)
     End Function
 
 #Region "Table replies"
@@ -100,22 +98,12 @@ Partial Public Class frmClientRealTime
     ''' the row count in the status bar.
     ''' </summary>
     Public Sub PopulateDtData(ByVal dtNew As DataTable)
-        If Me.InvokeRequired Then
-            Me.Invoke(New Action(Of DataTable)(AddressOf PopulateDtData), dtNew)
-            Exit Sub
-        End If
-        Try
-            c1fgClientRealTime.DataSource = dtNew
-            c1fgClientRealTime.AllowEditing = False
-            c1fgClientRealTime.AutoSizeCols()
-            If g_bCanReq4Data = False Then g_bCanReq4Data = True
-            tlpTotalRows.Text = CStr(c1fgClientRealTime.Rows.Count - c1fgClientRealTime.Rows.Fixed)
-            UpdateTitlePopulateDone()
-            ShowActivity(Now.TimeOfDay.ToString() & ": Data Complete --> " & Me.Title, False, False)
-        Catch ex As Exception
-            Me.Cursor = Cursors.Default
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowTableInFlexGrid(Me, c1fgClientRealTime, dtNew, Title,
+            Sub()
+                If g_bCanReq4Data = False Then g_bCanReq4Data = True
+                tlpTotalRows.Text = CStr(c1fgClientRealTime.Rows.Count - c1fgClientRealTime.Rows.Fixed)
+                UpdateTitlePopulateDone()
+            End Sub)
     End Sub
 
     ''' <summary>
@@ -123,17 +111,7 @@ Partial Public Class frmClientRealTime
     ''' plain title.
     ''' </summary>
     Public Sub DisplayCounter(ByVal iPktcount As Integer)
-        Try
-            If Me.InvokeRequired Then
-                Me.Invoke(New Action(Of Integer)(AddressOf DisplayCounter), iPktcount)
-            ElseIf iPktcount = 0 Then
-                Me.Text = Title
-            Else
-                Me.Text = Title & "::- Data Remaining :" & CStr(iPktcount) & " Packets."
-            End If
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowPacketsLeft(Me, Title, iPktcount)
     End Sub
 
     ''' <summary>
@@ -159,17 +137,7 @@ Partial Public Class frmClientRealTime
 
     ''' <summary>A server error for this report: the wait state ends and the message is shown.</summary>
     Public Sub ShowErrMsg(ByVal sErrMsg As String)
-        Try
-            If Me.InvokeRequired Then
-                Me.Invoke(New dg_ShowErrMsg(AddressOf ShowErrMsg), sErrMsg)
-                Exit Sub
-            End If
-            Me.Cursor = Cursors.Default
-            Me.Text = Title
-            MessageBox.Show(Me, sErrMsg, Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowReportError(Me, Title, sErrMsg)
     End Sub
 #End Region
 
@@ -187,12 +155,8 @@ Partial Public Class frmClientRealTime
                 ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " : no server request for this report", False, False)
                 Exit Sub
             End If
-            Dim objReq As New ClientPosnRequest
-            objReq.LoginID = GetLoginIDForDataReq().Trim
-            objReq.ClientCode = If(sClientCode, "").Trim
-            objReq.DataWithZero = iDataWithZero
             UpdateTitleStartRequest()
-            SendData2Server(objReq, oCode, -1)
+            SendClientPosnRequest(If(sClientCode, "").Trim, oCode, , iDataWithZero)
             ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " Request", False, False)
         Catch ex As Exception
             Me.Cursor = Cursors.Default

@@ -43,11 +43,7 @@ Partial Public Class frmCombinedClPosition
             Dim sClient As String = If(String.IsNullOrEmpty(sClientCd), xtbClientCode.Text, sClientCd).Trim
             xtbClientCode.Text = sClient
             UpdateTitleStartRequest()
-            Dim objReq As New ClientPosnRequest
-            objReq.ClientCode = sClient
-            objReq.LoginID = GetLoginIDForDataReq().Trim
-            objReq.Segment = sSegment
-            SendData2Server(objReq, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST, -1)
+            SendClientPosnRequest(sClient, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST, sSegment)
             ShowActivity(Now.TimeOfDay.ToString & ": " & Title & " Request :: " & sClient, False, False)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
@@ -71,39 +67,19 @@ Partial Public Class frmCombinedClPosition
 
 #Region "Title states"
     Public Sub UpdateTitleStartRequest()
-        If Me.InvokeRequired Then
-            Me.Invoke(New MethodInvoker(AddressOf UpdateTitleStartRequest))
-            Exit Sub
-        End If
-        Me.Text = Title & " : Data Requested.... "
-        Me.Cursor = Cursors.WaitCursor
+        ShowCaption(Me, Title & " : Data Requested.... ", Cursors.WaitCursor)
     End Sub
 
     Public Sub UpdateTitlePopulatingData()
-        If Me.InvokeRequired Then
-            Me.Invoke(New MethodInvoker(AddressOf UpdateTitlePopulatingData))
-            Exit Sub
-        End If
-        Me.Text = Title & " : Populating Data.... "
-        Me.Cursor = Cursors.WaitCursor
+        ShowCaption(Me, Title & " : Populating Data.... ", Cursors.WaitCursor)
     End Sub
 
     Public Sub UpdateTitlePopulateDone()
-        If Me.InvokeRequired Then
-            Me.Invoke(New MethodInvoker(AddressOf UpdateTitlePopulateDone))
-            Exit Sub
-        End If
-        Me.Text = Title
-        Me.Cursor = Cursors.Default
+        ShowCaption(Me, Title, Cursors.Default)
     End Sub
 
     Public Sub ShowDivideDone()
-        If Me.InvokeRequired Then
-            Me.Invoke(New MethodInvoker(AddressOf ShowDivideDone))
-            Exit Sub
-        End If
-        Me.Text = Title & " :  Figures In '" & g_iAmtDivideFactor & "'"
-        Me.Cursor = Cursors.Default
+        ShowCaption(Me, Title & " :  Figures In '" & g_iAmtDivideFactor & "'", Cursors.Default)
     End Sub
 #End Region
 
@@ -160,20 +136,7 @@ Partial Public Class frmCombinedClPosition
 #Region "Table replies"
     ''' <summary>A table reply shown in the upper grid, read-only, columns sized to the data.</summary>
     Public Sub PopulateUpperTable(ByVal dtNew As DataTable)
-        If Me.InvokeRequired Then
-            Me.Invoke(New Action(Of DataTable)(AddressOf PopulateUpperTable), dtNew)
-            Exit Sub
-        End If
-        Try
-            c1fgUpperGrid.DataSource = dtNew
-            c1fgUpperGrid.AllowEditing = False
-            c1fgUpperGrid.AutoSizeCols()
-            UpdateTitlePopulateDone()
-            ShowActivity(Now.TimeOfDay.ToString & ": Data Complete --> " & Title, False, False)
-        Catch ex As Exception
-            Me.Cursor = Cursors.Default
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowTableInFlexGrid(Me, c1fgUpperGrid, dtNew, Title, AddressOf UpdateTitlePopulateDone)
     End Sub
 
     Public Sub PopulateParamRequest(ByVal dtNew As DataTable)
@@ -201,20 +164,7 @@ Partial Public Class frmCombinedClPosition
 #Region "Detail replies"
     ''' <summary>A detail reply table shown in the lower grid, read-only, with a total row.</summary>
     Public Sub PopulateLowerTable(ByVal dtNew As DataTable)
-        If Me.InvokeRequired Then
-            Me.Invoke(New Action(Of DataTable)(AddressOf PopulateLowerTable), dtNew)
-            Exit Sub
-        End If
-        Try
-            c1fgLowerGrid.DataSource = dtNew
-            c1fgLowerGrid.AllowEditing = False
-            c1fgLowerGrid.AutoSizeCols()
-            UpdateTitlePopulateDone()
-            ShowActivity(Now.TimeOfDay.ToString & ": Data Complete --> " & Title, False, False)
-        Catch ex As Exception
-            Me.Cursor = Cursors.Default
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowTableInFlexGrid(Me, c1fgLowerGrid, dtNew, Title, AddressOf UpdateTitlePopulateDone)
     End Sub
 
     ''' <summary>
@@ -222,17 +172,7 @@ Partial Public Class frmCombinedClPosition
     ''' plain title.
     ''' </summary>
     Public Sub DisplayCounter(ByVal iPktcount As Integer)
-        Try
-            If Me.InvokeRequired Then
-                Me.Invoke(New Action(Of Integer)(AddressOf DisplayCounter), iPktcount)
-            ElseIf iPktcount = 0 Then
-                Me.Text = Title
-            Else
-                Me.Text = Title & "::- Data Remaining :" & CStr(iPktcount) & " Packets."
-            End If
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowPacketsLeft(Me, Title, iPktcount)
     End Sub
 #End Region
 

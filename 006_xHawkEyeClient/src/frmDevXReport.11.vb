@@ -20,14 +20,7 @@ Partial Public Class frmDevXReport
             If g_bCanReq4Data Then g_Timer.Enabled = g_bCanReq4Data
             m_bEnableAutoRefresh = True
 
-            grdCtrlRMSReport.DataSource = Nothing
-            grdCtrlRMSReport.DataSource = dtNew
-
-            GridView1.OptionsView.ColumnAutoWidth = False
-            GridView1.OptionsView.ShowFooter = True
-            For iCol As Integer = 0 To GridView1.Columns.Count - 1
-                GridView1.Columns(iCol).OptionsColumn.AllowEdit = False
-            Next
+            BindReportGrid(grdCtrlRMSReport, GridView1, dtNew)
 
             If Not m_bRefresh Then RestoreLayout(ReportLayoutPath)
             m_bRefresh = False
@@ -188,17 +181,7 @@ Partial Public Class frmDevXReport
     ''' plain title.
     ''' </summary>
     Public Sub DisplayCounter(ByVal iPktcount As Integer)
-        Try
-            If Me.InvokeRequired Then
-                Me.Invoke(New dgDisplayCounter(AddressOf DisplayCounter), iPktcount)
-            ElseIf iPktcount = 0 Then
-                Me.Text = Title
-            Else
-                Me.Text = Title & "::- Data Remaining :" & CStr(iPktcount) & " Packets."
-            End If
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowPacketsLeft(Me, Title, iPktcount)
     End Sub
 
     ''' <summary>
@@ -221,18 +204,7 @@ Partial Public Class frmDevXReport
     ''' A server error for this report: the wait state ends and the message is shown.
     ''' </summary>
     Public Sub ShowErrMsg(ByVal sMsg As String)
-        Try
-            If Me.InvokeRequired Then
-                Me.Invoke(New Action(Of String)(AddressOf ShowErrMsg), sMsg)
-                Exit Sub
-            End If
-            Me.Cursor = Cursors.Default
-            Me.Text = Title
-            stlActivity.Text = sMsg
-            MessageBox.Show(Me, sMsg, Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowReportError(Me, Title, sMsg, stlActivity)
     End Sub
 #End Region
 

@@ -4,61 +4,32 @@ Partial Public Class frmDevXReport
 
 #Region "Title states"
     Public Sub UpdateTitleStartRequest()
-        If Me.InvokeRequired Then
-            Me.Invoke(New MethodInvoker(AddressOf UpdateTitleStartRequest))
-            Exit Sub
-        End If
-        Me.Text = Title & " : Data Requested.... "
-        Me.Cursor = Cursors.WaitCursor
+        ShowCaption(Me, Title & " : Data Requested.... ", Cursors.WaitCursor)
     End Sub
 
     Public Sub UpdateTitlePopulatingData()
-        If Me.InvokeRequired Then
-            Me.Invoke(New MethodInvoker(AddressOf UpdateTitlePopulatingData))
-            Exit Sub
-        End If
-        Me.Text = Title & " : Populating Data.... "
-        Me.Cursor = Cursors.WaitCursor
+        ShowCaption(Me, Title & " : Populating Data.... ", Cursors.WaitCursor)
     End Sub
 
     Public Sub UpdateTitlePopulateDone()
-        If Me.InvokeRequired Then
-            Me.Invoke(New MethodInvoker(AddressOf UpdateTitlePopulateDone))
-            Exit Sub
-        End If
-        Me.Text = Title & " Refreshed at " & Now.ToString("dd-MMM-yyyy hh:mm:ss")
-        Me.Cursor = Cursors.Default
+        ShowCaption(Me, Title & " Refreshed at " & Now.ToString("dd-MMM-yyyy hh:mm:ss"), Cursors.Default)
     End Sub
 #End Region
 
 #Region "Grid look"
     ''' <summary>The green picture shows auto refresh on, the red one off.</summary>
     Private Sub ShowEnableAutoRefresh()
-        PictrBoxGrefresh.Visible = m_bEnableAutoRefresh AndAlso g_Timer.Enabled
-        PictrBoxRefresh.Visible = Not PictrBoxGrefresh.Visible
+        ShowAutoRefreshState(PictrBoxGrefresh, PictrBoxRefresh, m_bEnableAutoRefresh, g_Timer)
     End Sub
 
     ''' <summary>The column layout the user saved for this report (a layout file under Output Files).</summary>
     Private Sub RestoreLayout(ByVal sLayoutPath As String)
-        Try
-            If IO.File.Exists(sLayoutPath & ".xml") Then GridView1.RestoreLayoutFromXml(sLayoutPath & ".xml")
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        RestoreGridLayout(GridView1, sLayoutPath)
     End Sub
 
     ''' <summary>Footer sums under the numeric columns.</summary>
     Private Sub ShowColumnSummary(ByVal sName As String)
-        Try
-            For Each oCol As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
-                If IsNumericColumn(oCol) Then
-                    oCol.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
-                    oCol.SummaryItem.DisplayFormat = "{0:n2}"
-                End If
-            Next
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowNumericColumnSums(grdCtrlRMSReport, GridView1)
     End Sub
 
     ''' <summary>Sums of the numeric columns in each group row as well.</summary>
@@ -66,7 +37,7 @@ Partial Public Class frmDevXReport
         Try
             GridView1.GroupSummary.Clear()
             For Each oCol As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
-                If IsNumericColumn(oCol) Then GridView1.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, oCol.FieldName, oCol, "{0:n2}")
+                If IsNumericGridColumn(grdCtrlRMSReport, oCol) Then GridView1.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, oCol.FieldName, oCol, "{0:n2}")
             Next
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
@@ -77,7 +48,7 @@ Partial Public Class frmDevXReport
     Private Sub FormatColumnDevXCol(ByVal sName As String)
         Try
             For Each oCol As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
-                Dim oType As Type = ColumnType(oCol)
+                Dim oType As Type = GridColumnType(grdCtrlRMSReport, oCol)
                 If oType Is GetType(Double) OrElse oType Is GetType(Decimal) OrElse oType Is GetType(Single) Then
                     FormatDevXCol(oCol, g_AMTFORMAT)
                 ElseIf oType Is GetType(Integer) OrElse oType Is GetType(Long) OrElse oType Is GetType(Short) Then
@@ -94,17 +65,6 @@ Partial Public Class frmDevXReport
         GridView1.RefreshData()
     End Sub
 
-    Private Function ColumnType(ByVal oCol As DevExpress.XtraGrid.Columns.GridColumn) As Type
-        Dim dtSrc As DataTable = TryCast(grdCtrlRMSReport.DataSource, DataTable)
-        If dtSrc Is Nothing OrElse Not dtSrc.Columns.Contains(oCol.FieldName) Then Return GetType(String)
-        Return dtSrc.Columns(oCol.FieldName).DataType
-    End Function
-
-    Private Function IsNumericColumn(ByVal oCol As DevExpress.XtraGrid.Columns.GridColumn) As Boolean
-        Dim oType As Type = ColumnType(oCol)
-        Return oType Is GetType(Double) OrElse oType Is GetType(Decimal) OrElse oType Is GetType(Single) _
-            OrElse oType Is GetType(Integer) OrElse oType Is GetType(Long) OrElse oType Is GetType(Short)
-    End Function
 #End Region
 
 #Region "Activity"
@@ -132,12 +92,8 @@ Partial Public Class frmDevXReport
         Try
             Dim oCode As xCommonStruct.mdlStructures1.MessageCodes
             If Not [Enum].TryParse(m_ReportView.ToString, oCode) Then Exit Sub
-            Dim objReq As New ClientPosnRequest
-            objReq.LoginID = GetLoginIDForDataReq().Trim
-            objReq.ClientCode = xtbClientCode.Text.Trim
-            objReq.Segment = m_sSeg
             UpdateTitleStartRequest()
-            SendData2Server(objReq, oCode, -1)
+            SendClientPosnRequest(xtbClientCode.Text.Trim, oCode, m_sSeg)
             ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " Request", False, False)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
@@ -148,10 +104,7 @@ Partial Public Class frmDevXReport
     Private Sub SendClientReq2Serv()
         Try
             If xtbClientCode.Text.Trim = "" Then Exit Sub
-            Dim objReq As New ClientPosnRequest
-            objReq.LoginID = GetLoginIDForDataReq().Trim
-            objReq.ClientCode = xtbClientCode.Text.Trim
-            SendData2Server(objReq, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST, -1)
+            SendClientPosnRequest(xtbClientCode.Text.Trim, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try

@@ -31,12 +31,9 @@ Partial Public Class frmRMSReports
     ''' </summary>
     Public Sub SendClientReq2Server()
         Try
-            Dim objReq As New ClientPosnRequest
-            objReq.ClientCode = xtbClientCode.Text.Trim
-            objReq.LoginID = GetLoginIDForDataReq().Trim
             Me.Text = Title & " : Data Requested.... "
-            SendData2Server(objReq, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST, -1)
-            ShowActivity(Now.TimeOfDay.ToString & ": " & Title & " Request :: " & objReq.ClientCode, False, False)
+            SendClientPosnRequest(xtbClientCode.Text.Trim, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST)
+            ShowActivity(Now.TimeOfDay.ToString & ": " & Title & " Request :: " & xtbClientCode.Text.Trim, False, False)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
@@ -48,30 +45,14 @@ Partial Public Class frmRMSReports
 
     ''' <summary>True when the drill-down row (m_iCurrRow) is a data row of cfgReport; otherwise the user is told to pick one.</summary>
     Private Function validselect() As Boolean
-        If m_iCurrRow >= cfgReport.Rows.Fixed AndAlso m_iCurrRow < cfgReport.Rows.Count Then Return True
-        MessageBox.Show(Me, "Select a row first.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Return False
+        Return IsDataRowPicked(Me, cfgReport, m_iCurrRow)
     End Function
 
     ''' <summary>
     ''' Shows a server reply table in the report grid (read-only, columns sized to the data).
     ''' </summary>
     Public Sub PopulateDtData(ByVal dtNew As DataTable)
-        If Me.InvokeRequired Then
-            Me.Invoke(New Action(Of DataTable)(AddressOf PopulateDtData), dtNew)
-            Exit Sub
-        End If
-        Try
-            cfgReport.DataSource = dtNew
-            cfgReport.AllowEditing = False
-            cfgReport.AutoSizeCols()
-            Me.Text = Title
-            Me.Cursor = Cursors.Default
-            ShowActivity(Now.TimeOfDay.ToString() & ": Data Complete --> " & Title, False, False)
-        Catch ex As Exception
-            Me.Cursor = Cursors.Default
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowTableInFlexGrid(Me, cfgReport, dtNew, Title, Sub() ShowCaption(Me, Title, Cursors.Default))
     End Sub
 
     ''' <summary>
@@ -79,17 +60,7 @@ Partial Public Class frmRMSReports
     ''' plain title.
     ''' </summary>
     Public Sub DisplayCounter(ByVal iPktcount As Integer)
-        Try
-            If Me.InvokeRequired Then
-                Me.Invoke(New Action(Of Integer)(AddressOf DisplayCounter), iPktcount)
-            ElseIf iPktcount = 0 Then
-                Me.Text = Title
-            Else
-                Me.Text = Title & "::- Data Remaining :" & CStr(iPktcount) & " Packets."
-            End If
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowPacketsLeft(Me, Title, iPktcount)
     End Sub
 
 End Class

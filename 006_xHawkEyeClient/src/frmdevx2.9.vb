@@ -38,17 +38,7 @@ Partial Public Class frmdevx2
     ''' plain title.
     ''' </summary>
     Public Sub DisplayCounter(ByVal iPktcount As Integer)
-        Try
-            If Me.InvokeRequired Then
-                Me.Invoke(New dgDisplayCounter(AddressOf DisplayCounter), iPktcount)
-            ElseIf iPktcount = 0 Then
-                Me.Text = Title
-            Else
-                Me.Text = Title & "::- Data Remaining :" & CStr(iPktcount) & " Packets."
-            End If
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowPacketsLeft(Me, Title, iPktcount)
     End Sub
 
     ''' <summary>
@@ -68,17 +58,7 @@ Partial Public Class frmdevx2
     End Sub
 
     Public Sub ShowErrMsg(ByVal sErrMsg As String)
-        Try
-            If Me.InvokeRequired Then
-                Me.Invoke(New dg_ShowErrMsg(AddressOf ShowErrMsg), sErrMsg)
-                Exit Sub
-            End If
-            Me.Cursor = Cursors.Default
-            Me.Text = Title
-            MessageBox.Show(Me, sErrMsg, Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        ShowReportError(Me, Title, sErrMsg)
     End Sub
 #End Region
 
@@ -93,7 +73,7 @@ Partial Public Class frmdevx2
         End If
         Try
             m_dt = dtNew
-            BindGrid(GridControl1, GridView1, dtNew)
+            BindReportGrid(GridControl1, GridView1, dtNew)
             If g_bCanReq4Data = False Then g_bCanReq4Data = True
             UpdateTitlePopulateDone()
             ShowActivity(Now.TimeOfDay.ToString & ": Data Complete --> " & Title, False, False)
@@ -112,23 +92,13 @@ Partial Public Class frmdevx2
             Exit Sub
         End If
         Try
-            BindGrid(GridControl2, GridView2, dtNew)
+            BindReportGrid(GridControl2, GridView2, dtNew)
             UpdateTitlePopulateDone()
             ShowActivity(Now.TimeOfDay.ToString & ": Data Complete --> " & Title & " Details", False, False)
         Catch ex As Exception
             Cursor = Cursors.Default
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
-    End Sub
-
-    Private Sub BindGrid(ByVal grd As DevExpress.XtraGrid.GridControl, ByVal gv As DevExpress.XtraGrid.Views.Grid.GridView, ByVal dtNew As DataTable)
-        grd.DataSource = Nothing
-        grd.DataSource = dtNew
-        gv.OptionsView.ColumnAutoWidth = False
-        gv.OptionsView.ShowFooter = True
-        For iCol As Integer = 0 To gv.Columns.Count - 1
-            gv.Columns(iCol).OptionsColumn.AllowEdit = False
-        Next
     End Sub
 
     ''' <summary>

@@ -76,44 +76,33 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Function
 
-    Public Function SendData2Server(ByVal ReqStru As ClientPosnRequest, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
+    ' The typed overloads below send through here; a request that fails to marshal is logged and not sent.
+    Private Function SendStruct2Server(ByVal ReqStru As Object, ByVal MsgCd As MessageCodes, ByVal iSocketID As Integer) As Boolean
         Try
             Return SendData2Server1(ReqStru, MsgCd, iSocketID)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
+    End Function
+
+    Public Function SendData2Server(ByVal ReqStru As ClientPosnRequest, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
+        Return SendStruct2Server(ReqStru, MsgCd, iSocketID)
     End Function
 
     Public Function SendData2Server(ByVal ReqStru As ClientPwdChgRequest, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
-        Try
-            Return SendData2Server1(ReqStru, MsgCd, iSocketID)
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        Return SendStruct2Server(ReqStru, MsgCd, iSocketID)
     End Function
 
     Public Function SendData2Server(ByVal ReqStru As PointerStructures.mdlPointer.ChgPwdReq, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
-        Try
-            Return SendData2Server1(ReqStru, MsgCd, iSocketID)
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        Return SendStruct2Server(ReqStru, MsgCd, iSocketID)
     End Function
 
     Public Function SendData2Server(ByVal ReqStru As PMLASTR, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
-        Try
-            Return SendData2Server1(ReqStru, MsgCd, iSocketID)
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        Return SendStruct2Server(ReqStru, MsgCd, iSocketID)
     End Function
 
     Public Function SendData2Server(ByVal ReqStru As ClientReq, ByVal MsgCd As MessageCodes, Optional ByVal iSocketID As Integer = -1) As Boolean
-        Try
-            Return SendData2Server1(ReqStru, MsgCd, iSocketID)
-        Catch ex As Exception
-            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
-        End Try
+        Return SendStruct2Server(ReqStru, MsgCd, iSocketID)
     End Function
 
     ''' <summary>A table goes to the server in pieces through SendDt2Server.</summary>

@@ -22,10 +22,11 @@ Partial Public Module mdlRes_HawkEye
 
     ''' <summary>
     ''' One packet of a paged reply for the handler mbHandler: its packets gather until the one with
-    ''' Pktcount 0, then their rows (Resp2Table) go to the window's sPopulate method. A packet that
-    ''' does not decode counts as an empty one, as CType of Nothing to the structure gave before.
+    ''' Pktcount 0, then their rows (Resp2Table) go to the window's sPopulate method, or, with
+    ''' bPacketList, the gathered packets themselves. A packet that does not decode counts as an
+    ''' empty one, as CType of Nothing to the structure gave before.
     ''' </summary>
-    Private Sub ShowReply(ByVal bytes2Process() As Byte, ByVal tPacket As Type, ByVal oForm As Object, ByVal sPopulate As String, ByVal mbHandler As MethodBase)
+    Private Sub ShowReply(ByVal bytes2Process() As Byte, ByVal tPacket As Type, ByVal oForm As Object, ByVal sPopulate As String, ByVal mbHandler As MethodBase, Optional ByVal bPacketList As Boolean = False)
         Try
             If Not m_dicReplyPackets.ContainsKey(mbHandler.Name) Then m_dicReplyPackets(mbHandler.Name) = New ArrayList
             Dim lstPackets As ArrayList = m_dicReplyPackets(mbHandler.Name)
@@ -33,7 +34,7 @@ Partial Public Module mdlRes_HawkEye
             lstPackets.Add(stPacket)
             If Not IsNothing(oForm) Then oForm.DisplayCounter(stPacket.Pktcount)
             If stPacket.Pktcount = 0 Then
-                If Not IsNothing(oForm) Then CallByName(oForm, sPopulate, CallType.Method, Resp2Table(lstPackets))
+                If Not IsNothing(oForm) Then CallByName(oForm, sPopulate, CallType.Method, If(bPacketList, lstPackets, Resp2Table(lstPackets)))
                 lstPackets.Clear()
             End If
         Catch ex As Exception
@@ -888,33 +889,11 @@ Partial Public Module mdlRes_HawkEye
     End Sub
 
     Private Sub ProcessPhysicalDelivery(ByVal bytes2Process() As Byte)
-        Try
-            Static lstPackets As New ArrayList
-            Dim stPacket As M2MSummaryRes = CType(Bytes2Struct(bytes2Process, GetType(M2MSummaryRes)), M2MSummaryRes)
-            lstPackets.Add(stPacket)
-            If Not IsNothing(oFrmPhysicalDelivery) Then oFrmPhysicalDelivery.DisplayCounter(stPacket.Pktcount)
-            If stPacket.Pktcount = 0 Then
-                If Not IsNothing(oFrmPhysicalDelivery) Then oFrmPhysicalDelivery.PopulatePhysicalDelivery(lstPackets)
-                lstPackets.Clear()
-            End If
-        Catch ex As Exception
-            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
-        End Try
+        ShowReply(bytes2Process, GetType(M2MSummaryRes), oFrmPhysicalDelivery, "PopulatePhysicalDelivery", MethodBase.GetCurrentMethod(), True)
     End Sub
 
     Private Sub ProcessPhysicalDeliveryDetails(ByVal bytes2Process() As Byte)
-        Try
-            Static lstPackets As New ArrayList
-            Dim stPacket As stClientPositionResponse = CType(Bytes2Struct(bytes2Process, GetType(stClientPositionResponse)), stClientPositionResponse)
-            lstPackets.Add(stPacket)
-            If Not IsNothing(oFrmPhysicalDelivery) Then oFrmPhysicalDelivery.DisplayCounter(stPacket.Pktcount)
-            If stPacket.Pktcount = 0 Then
-                If Not IsNothing(oFrmPhysicalDelivery) Then oFrmPhysicalDelivery.PopulatePhysicalDeliveryDetails(lstPackets)
-                lstPackets.Clear()
-            End If
-        Catch ex As Exception
-            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
-        End Try
+        ShowReply(bytes2Process, GetType(stClientPositionResponse), oFrmPhysicalDelivery, "PopulatePhysicalDeliveryDetails", MethodBase.GetCurrentMethod(), True)
     End Sub
 
     Private Sub ProcessPledgeReportI(ByVal bytes2Process() As Byte)
@@ -1132,18 +1111,7 @@ Partial Public Module mdlRes_HawkEye
     End Sub
 
     Private Sub ProcessClientWiseScripWiseLongShortResponse(ByVal bytes2Process() As Byte)
-        Try
-            Static lstPackets As New ArrayList
-            Dim stPacket As LongShortResponse = CType(Bytes2Struct(bytes2Process, GetType(LongShortResponse)), LongShortResponse)
-            lstPackets.Add(stPacket)
-            If Not IsNothing(ofrmClientWiseScripWiseLongShort) Then ofrmClientWiseScripWiseLongShort.DisplayCounter(stPacket.Pktcount)
-            If stPacket.Pktcount = 0 Then
-                If Not IsNothing(ofrmClientWiseScripWiseLongShort) Then ofrmClientWiseScripWiseLongShort.PopulateClientWiseScripWiseLongShort(lstPackets)
-                lstPackets.Clear()
-            End If
-        Catch ex As Exception
-            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
-        End Try
+        ShowReply(bytes2Process, GetType(LongShortResponse), ofrmClientWiseScripWiseLongShort, "PopulateClientWiseScripWiseLongShort", MethodBase.GetCurrentMethod(), True)
     End Sub
 
     Private Sub ProcessClientWiseScripWiseVarMgn(ByVal bytes2Process() As Byte)

@@ -20,7 +20,12 @@ Public Class RoundTripTests
         For Each sFile As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data"))
             File.Copy(sFile, Path.Combine(sData, Path.GetFileName(sFile)))
         Next
-        Dim oServer As New Thread(Sub() LimitServer.mdlMain.Main(New String() {"14199", sData}))
+        ' A port no other run holds.
+        Dim oProbe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        oProbe.Start()
+        Dim iPort As Integer = CType(oProbe.LocalEndpoint, Net.IPEndPoint).Port
+        oProbe.Stop()
+        Dim oServer As New Thread(Sub() LimitServer.mdlMain.Main(New String() {iPort.ToString, sData}))
         oServer.IsBackground = True
         oServer.Start()
         Thread.Sleep(500)
@@ -29,7 +34,7 @@ Public Class RoundTripTests
         g_objfrmLogin = New frmLogin
         gblVar.UserID = "br01"
         gblVar.Password = "br01"
-        g_objclient.Connect("127.0.0.1", 14199, False)
+        g_objclient.Connect("127.0.0.1", iPort, False)
         ' Login, then the morning limits of the branch's clients and the login's cap arrive.
         Assert.True(WaitFor(Function() g_objLimitReqs.GetClientName("C1002") <> "" AndAlso GetLoginIDWiseLimitAmt() = 100000))
         Assert.Equal("", g_objLimitReqs.GetClientName("C2001"))

@@ -12,4 +12,4 @@ for proj in */*.vbproj; do
   dlls+=("$(dirname "$proj")/bin/Debug/net48/$name.dll")
 done
 [ ${#dlls[@]} -eq 0 ] && { echo "no test projects"; exit 0; }
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "${dlls[@]}" -parallel none -noshadow
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "${dlls[@]}" -parallel none -noshadow < /dev/null

@@ -62,6 +62,7 @@ Public Class RoundTripTests
         Assert.Equal(eStatus.Pending, stBack.Status)
         Assert.Equal(150000.0F, stBack.ReqLimit.M2MLimitCash)
         Assert.Contains("|C1002|E|150000|INTERNET_TRANSFER|Pending|SendTOHo|br01|", File.ReadAllText(Path.Combine(sData, "requests.txt")))
+        g_Exit = True           ' as the station does when it closes: no reconnect prompt
         g_objclient.Disconnect("test over")
     End Sub
 End Class

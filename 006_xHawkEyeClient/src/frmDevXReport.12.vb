@@ -78,6 +78,20 @@ Partial Public Class frmDevXReport
     End Sub
 #End Region
 
+#Region "Window events"
+    ' The window asks for the report of its view as it opens, with the column layout the user saved.
+    Private Sub frmDevXReport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Try
+            SetSegBasedonReports()
+            RestoreLayout(ReportLayoutPath)
+            ShowEnableAutoRefresh()
+            SendReq4ReportsRefresh()
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+#End Region
+
 #Region "Requests"
     ''' <summary>Before a refresh the columns take the amount and number formats again.</summary>
     Private Sub SetDataFormat()

@@ -2270,6 +2270,7 @@ Public Module mdlStructures1
         <Description("ClientWiseScripWiseLongShort")> ClientWiseScripWiseLongShort = 19498
         <Description("ClientWiseScripWiseLongShortDetails")> ClientWiseScripWiseLongShortDetails = 19499
         <Description("PeakMarginReportNew")> PeakMarginReportNew = 19500
+        <Description("FNOPeakMarginReport")> FNOPeakMarginReport = 19500
         <Description("CombinedReportDetails3")> CombinedReportDetails3 = 19501
         <Description("CASHNONCASHREPORT")> CASHNONCASHREPORT = 19502
         <Description("CASHNONCASHREPORTDETAILS")> CASHNONCASHREPORTDETAILS = 19503

@@ -144,43 +144,17 @@ Public Class clsServerData
         Return dt
     End Function
 
-    ''' <summary>
-    ''' The report file for a request code: reports\&lt;code&gt;.csv or reports\&lt;MessageCodes name&gt;.csv,
-    ''' as a table (a column whose every value is a number is numeric); Nothing when there is none.
-    ''' </summary>
-    Public Function GetReport(ByVal iCode As MessageCodes) As DataTable
-        Dim sFile As String = Path.Combine(Path.Combine(m_sDir, "reports"), CInt(iCode) & ".csv")
-        If Not File.Exists(sFile) Then sFile = Path.Combine(Path.Combine(m_sDir, "reports"), iCode.ToString & ".csv")
-        If Not File.Exists(sFile) Then Return Nothing
-        Dim asLines As String()
+    ''' <summary>The report files (data\reports\*.txt) that answer a request code, read afresh each time.</summary>
+    Public Function GetReports(ByVal iCode As MessageCodes) As List(Of clsReportFile)
+        Dim lstFiles As New List(Of clsReportFile)
+        Dim sDir As String = Path.Combine(m_sDir, "reports")
+        If Not Directory.Exists(sDir) Then Return lstFiles
         SyncLock m_oLock
-            asLines = File.ReadAllLines(sFile)
+            For Each sFile As String In Directory.GetFiles(sDir, "*.txt")
+                Dim oFile As New clsReportFile(sFile)
+                If oFile.RequestCodes.Contains(CInt(iCode)) Then lstFiles.Add(oFile)
+            Next
         End SyncLock
-        Dim dt As New DataTable(iCode.ToString)
-        If asLines.Length = 0 Then Return dt
-        Dim asCols As String() = asLines(0).Split(","c)
-        Dim lstRows As New List(Of String())
-        For i As Integer = 1 To asLines.Length - 1
-            If asLines(i).Trim <> "" Then lstRows.Add(asLines(i).Split(","c))
-        Next
-        For c As Integer = 0 To asCols.Length - 1
-            Dim bNumeric As Boolean = lstRows.Count > 0
-            For Each asRow As String() In lstRows
-                If c >= asRow.Length OrElse Not Double.TryParse(asRow(c), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, Nothing) Then bNumeric = False
-            Next
-            dt.Columns.Add(asCols(c).Trim, If(bNumeric, GetType(Double), GetType(String)))
-        Next
-        For Each asRow As String() In lstRows
-            Dim oRow As DataRow = dt.NewRow
-            For c As Integer = 0 To Math.Min(asCols.Length, asRow.Length) - 1
-                If dt.Columns(c).DataType Is GetType(Double) Then
-                    oRow(c) = Double.Parse(asRow(c), Globalization.CultureInfo.InvariantCulture)
-                Else
-                    oRow(c) = asRow(c).Trim
-                End If
-            Next
-            dt.Rows.Add(oRow)
-        Next
-        Return dt
+        Return lstFiles
     End Function
 End Class

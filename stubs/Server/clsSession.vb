@@ -129,45 +129,38 @@ Public Class clsSession
     End Sub
 
     ''' <summary>
-    ''' A report request (ClientDataNEW or ClientPosnRequest) is answered with reports\&lt;code&gt;.csv,
-    ''' narrowed to the client code, segment and (for a branch login) branch the request and login
-    ''' name, where the file has such a column. Without a file it gets an ErrorMessage.
+    ''' A report request is answered by every report file of data\reports that names its code: each
+    ''' reply of the file, as a table or as paged packets, from the file's rows narrowed to the client,
+    ''' segment and dates the request names and to a branch login's branch. A request no file names
+    ''' gets an ErrorMessage.
     ''' </summary>
     Private Sub OnReportRequest(ByVal iCode As MessageCodes, ByVal abData() As Byte)
-        Dim sClient As String = "", oSeg As xCommonStruct.Custom.ExchSegment = xCommonStruct.Custom.ExchSegment.ALL, iReportNo As Integer = 0
-        If abData.Length = Marshal.SizeOf(GetType(ClientDataNEW)) Then
-            Dim st As ClientDataNEW = CType(Read(abData, GetType(ClientDataNEW)), ClientDataNEW)
-            sClient = st.ClientCode : oSeg = st.Segment : iReportNo = st.ReportNo
-        ElseIf abData.Length = Marshal.SizeOf(GetType(ClientPosnRequest)) Then
-            Dim st As ClientPosnRequest = CType(Read(abData, GetType(ClientPosnRequest)), ClientPosnRequest)
-            sClient = st.ClientCode : oSeg = st.Seg
-        Else
-            Log("not served: " & iCode.ToString)
-            Exit Sub
-        End If
         Dim oUser As Dictionary(Of String, String) = g_oData.GetUser(LoginID)
         If oUser Is Nothing Then Log("report refused: not logged in") : Exit Sub
-        Dim dt As DataTable = g_oData.GetReport(iCode)
-        If dt Is Nothing Then
-            Dim stErr As New ErrorMessage
+        Dim oReq As New clsRequest(abData)
+        Dim lstFiles As List(Of clsReportFile) = g_oData.GetReports(iCode)
+        If lstFiles.Count = 0 Then
+            Dim stErr As ErrorMessage = CType(clsReportFile.Blank(GetType(ErrorMessage)), ErrorMessage)
             stErr.MsgCd = iCode
-            stErr.ReportNo = iReportNo
-            stErr.seg = oSeg
+            stErr.ReportNo = oReq.ReportNo
             stErr.ErrorMessage = "No data held for " & iCode.ToString
             Log(stErr.ErrorMessage)
             Send(stErr, MessageCodes.ErrorMsg)
             Exit Sub
         End If
-        Dim lstFilter As New List(Of String)
-        If sClient <> "" AndAlso dt.Columns.Contains("ClientCode") Then lstFilter.Add("ClientCode = '" & sClient.Replace("'", "''") & "'")
-        If oSeg <> xCommonStruct.Custom.ExchSegment.ALL AndAlso oSeg <> xCommonStruct.Custom.ExchSegment.ANY AndAlso dt.Columns.Contains("Segment") Then lstFilter.Add("Segment = '" & oSeg.ToString & "'")
-        If oUser("IsHO") <> "1" AndAlso dt.Columns.Contains("BranchCode") Then lstFilter.Add("BranchCode = '" & oUser("BranchID").Replace("'", "''") & "'")
-        If lstFilter.Count > 0 Then
-            dt.DefaultView.RowFilter = String.Join(" AND ", lstFilter.ToArray)
-            dt = dt.DefaultView.ToTable(dt.TableName)
-        End If
-        Log(iCode.ToString & ": " & dt.Rows.Count & " rows")
-        SendTable(dt, iCode, If(iReportNo <> 0, iReportNo, CInt(iCode)))
+        For Each oFile As clsReportFile In lstFiles
+            For Each oReply As clsReportFile.clsReply In oFile.Replies
+                Dim lstRows As List(Of String()) = clsReportFile.Narrow(oReply, oReq, oUser)
+                Log(oFile.Name & ": reply " & oReply.Code & ", " & lstRows.Count & " rows" & If(oReq.ClientCode <> "", " of " & oReq.ClientCode, ""))
+                If oReply.IsTable Then
+                    SendTable(clsReportFile.ToTable(oFile.Name, oReply.Columns, lstRows), CType(oReply.Code, MessageCodes), If(oReq.ReportNo <> 0, oReq.ReportNo, oReply.Code))
+                Else
+                    For Each oPacket As Object In clsReportFile.ToPackets(oReply.StructName, oReply.Columns, lstRows)
+                        Send(oPacket, CType(oReply.Code, MessageCodes))
+                    Next
+                End If
+            Next
+        Next
     End Sub
 
     Public Sub Send(ByVal oStruct As Object, ByVal iCode As MessageCodes)

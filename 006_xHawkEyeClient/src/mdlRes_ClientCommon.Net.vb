@@ -141,11 +141,18 @@ Partial Public Module mdlRes_ClientCommon
 
     Private Sub g_objclient_ServerSocketNotAvailable() Handles g_objclient.ServerSocketNotAvailable
         objfrmLogin.ServerNotAvailable()
+        If m_oUIContext IsNot Nothing Then m_oUIContext.Post(AddressOf EnableReconnect, Nothing)
     End Sub
 
     Private Sub g_objclient_SocketDisconnected() Handles g_objclient.SocketDisconnected
         g_bServerConnected = False
         UpdateLogFile("Server disconnected")
+        If m_oUIContext IsNot Nothing Then m_oUIContext.Post(AddressOf EnableReconnect, Nothing)
+    End Sub
+
+    ''' <summary>The link is down: Main › Reconnect comes back (the login disables it while connected).</summary>
+    Private Sub EnableReconnect(ByVal state As Object)
+        If g_objMDIMain IsNot Nothing AndAlso Not g_objMDIMain.IsDisposed Then g_objMDIMain.mnuMain_ReconnectToRiskPertServer.Enabled = True
     End Sub
 
     Private Sub g_objclient_OnError(ByVal ex As Exception, ByVal AuxMsg As String) Handles g_objclient.OnError

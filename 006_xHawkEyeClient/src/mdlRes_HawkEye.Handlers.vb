@@ -9,14 +9,18 @@ Partial Public Module mdlRes_HawkEye
 
     ''' <summary>
     ''' Second stop of every reply ProcessDataHawkEye routes: the table-packed (combined) report
-    ''' replies go to ProcessDTNew, which unpacks them and fills their window. Other codes were
-    ''' handled, or dropped, by the Select of ProcessDataHawkEye.
+    ''' replies go to ProcessDTNew, which unpacks them and fills their window, the commodity latest
+    ''' SPAN tables to their own handlers. Other codes were handled, or dropped, by the Select of
+    ''' ProcessDataHawkEye.
     ''' </summary>
     Private Sub CombinedReportHawkEye(ByVal Bytes2Process() As Byte, ByVal iMsgCode As MessageCodes)
         Select Case iMsgCode
             Case MessageCodes.MC_RaldavelNBFCReportNew, MessageCodes.MC_RaldavelNBFCReportNew1, MessageCodes.MC_PMLANEW,
                  MessageCodes.MC_PMLANEW_UPPER, MessageCodes.MC_PMLANEW_UPPER_FND, MessageCodes.MC_PMLANEW_LOWER
                 ProcessDTNew(Bytes2Process, iMsgCode)
+            Case MessageCodes.NCDEXLatestSPANNEW : ProcessNCDEXLATESTSPANResponseNew(Bytes2Process)
+            Case MessageCodes.BSECOMMLatestSPANNEW : ProcessBSECOMMLATESTSPANResponseNew(Bytes2Process)
+            Case MessageCodes.MCXLatestSPANNEW : ProcessMCXLATESTSPANResponseNew(Bytes2Process)
         End Select
     End Sub
 

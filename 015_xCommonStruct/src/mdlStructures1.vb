@@ -277,7 +277,9 @@ Public Module mdlStructures1
         <Description("Margin Calc Client")> MarginCalc = &HB5
         <Description("Latest SPAN")> LatestSPAN = &HB6
         <Description("Scrip Wise Client Margin")> ScripWiseClientMargin = &HB7
+        <Description("ScripClientWiseMgn")> ScripClientWiseMgn = 183
         <Description("Scrip Wise Margin")> ScripWiseMargin = &HB8
+        <Description("ScripWiseMgn")> ScripWiseMgn = 184
         <Description("M2M FNO Summary III")> FNOM2MSummaryIII = &HB9
         <Description("M2M FNO Summary III Detail")> M2MFNOSummaryVenDet = &HBA
         <Description("M2M FNO Summary II")> M2MFNOSummaryII = &HBB
@@ -291,6 +293,7 @@ Public Module mdlStructures1
         <Description("Clients Margin History Details")> MgnHistoryDetails = &HC2
         <Description("Client Details")> FNOM2MSummaryVDetail = &HC3
         <Description("M2M FNO Summary V")> FNOM2MSummaryV = &HC5
+        <Description("FNOM2MSumVsDetails")> FNOM2MSumVsDetails = 197
         <Description("Client Wise Scrip Summary")> ClientWiseScripMargin = &HC6
         ''' <summary>
         ''' RiskyClientReq and RiskyClientReqRemove are both &amp;HC8 = 200. A receiver that
@@ -306,6 +309,7 @@ Public Module mdlStructures1
         <Description("")> ClientRealTimeRiskResponseFlag = &HCA
         <Description("")> RiskyLWClientRes = &HCB
         <Description("Branch Wise Net Margin")> NetMarginBranchWise = &HCC
+        <Description("NetPositionBranchWise")> NetPositionBranchWise = 204
         <Description("Net Margin All Branch")> NetMarginAllBranchWise = &HCE
         <Description("M2M Report")> XM2MReport = &HCF
         <Description("Branch Obligation")> BrObligationUni = &HD0
@@ -449,8 +453,10 @@ Public Module mdlStructures1
         <Description("")> CombinedClPositionBODCash = &H1C3
         <Description("")> CombinedClPositionBODFNO = &H1C4
         <Description("")> CombinedFNOQty = &H1C5
+        <Description("ScripWiseReportNFNO")> ScripWiseReportNFNO = 453
         <Description("")> CombinedFNOQtyDetails = &H1C6
         <Description("")> CombinedCashQty = &H1C7
+        <Description("ScripWiseReportNCash")> ScripWiseReportNCash = 455
         <Description("Combined Scrip Wise Cash Qty")> CombinedCashQtyDetails = &H1C8
         <Description("")> ArbitrageReport3 = &H1CA
         <Description("")> ArbitrageReport3Details = &H1CB
@@ -851,6 +857,7 @@ Public Module mdlStructures1
         <Description("Client BOD Position")> ClientPositionWithBODTM = &H3A4
         <Description("Currency Client Position TM Report")> CurrClPosnBODTM = &H3A5
         <Description("Commodity Client Position TM Report")> CommClPosnBODTM = &H3A6
+        <Description("Commodity_ClientPositionTurnoverWithBOD_TM")> Commodity_ClientPositionTurnoverWithBOD_TM = 934
         <Description("ClientWise ScripWise Port Folio")> ClWiseScripWisePortFolio = &H3A7
         <Description("Risk Monitoring Comparison")> RiskMonitoringComparison = &H3A8
         <Description("Risk Report")> RiskReport = &H3A9

@@ -134,9 +134,13 @@ Partial Public Module mdlRes_ClientCommon
 #End Region
 
 #Region "Receiving"
+    ''' <summary>
+    ''' The login goes out from the windows' thread: after a reconnect the login window is already
+    ''' closed and cannot marshal the call itself.
+    ''' </summary>
     Private Sub g_objclient_SocketConnected() Handles g_objclient.SocketConnected
         g_bServerConnected = True
-        objfrmLogin.ServerConnAccepted()
+        If m_oUIContext Is Nothing Then objfrmLogin.ServerConnAccepted() Else m_oUIContext.Post(Sub(o) objfrmLogin.ServerConnAccepted(), Nothing)
     End Sub
 
     Private Sub g_objclient_ServerSocketNotAvailable() Handles g_objclient.ServerSocketNotAvailable

@@ -74,6 +74,36 @@ Public Class StartTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ReconnectComesBackWhenTheServerDropsAndLogsTheSameUserInAgain()
+        m_oUi.Run(
+            Sub()
+                If objfrmLogin.IsDisposed Then objfrmLogin = New frmClientLoginNew
+                objfrmLogin.Show()
+                SetText(objfrmLogin, "xtbLogin", "ho1")
+                SetText(objfrmLogin, "xtbPassword", "demo@123")
+                g_sSERVERIP = "127.0.0.1"
+                g_iServerPort = m_oUi.Port
+                Server.mdlMain.g_oData.SetUserValue("ho1", "LastLogin", "")
+                Assert.True(Connect2Server())
+                Assert.Equal("Do you want to keep this machine as your Main machine?Y/N", m_oUi.NextMessage())
+                m_oUi.WaitFor(Function() Server.mdlMain.g_oData.GetUser("ho1")("LastLogin") <> "" AndAlso objfrmLogin.IsDisposed)
+                Dim oReconnect As ToolStripItem = DirectCast(g_objMDIMain.MainMenuStrip.Items("mnuMain"), ToolStripMenuItem).DropDownItems("mnuMain_ReconnectToRiskPertServer")
+                Assert.False(oReconnect.Enabled)
+
+                Server.mdlMain.StopServer()
+                m_oUi.WaitFor(Function() oReconnect.Enabled)
+                Assert.True(Server.mdlMain.StartServer(m_oUi.Port, m_oUi.DataDir))
+                Server.mdlMain.g_oData.SetUserValue("ho1", "LastLogin", "")
+                oReconnect.PerformClick()
+                Assert.False(oReconnect.Enabled)
+                m_oUi.WaitFor(Function() Server.mdlMain.g_oData.GetUser("ho1")("LastLogin") <> "")
+                Assert.Equal("ho1", g_sLoginId)
+                Assert.False(oReconnect.Enabled)
+                objfrmLogin = New frmClientLoginNew
+            End Sub)
+    End Sub
+
     Private Shared Sub SetText(ByVal oForm As Form, ByVal sControl As String, ByVal sText As String)
         oForm.Controls.Find(sControl, True)(0).Text = sText
     End Sub
@@ -93,12 +123,14 @@ Public Class StartTests
         Implements IDisposable
 
         Public ReadOnly Port As Integer
+        Public ReadOnly DataDir As String
         Private ReadOnly m_oThread As Thread
         Private m_oControl As Control
         Private ReadOnly m_qMessages As New Queue(Of String)
 
         Public Sub New()
             Dim sData As String = Path.Combine(Path.GetTempPath(), "hawksrv" & Guid.NewGuid.ToString("N"))
+            DataDir = sData
             Dim sShipped As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data")
             For Each sFile As String In Directory.GetFiles(sShipped, "*", SearchOption.AllDirectories)
                 Dim sTo As String = Path.Combine(sData, sFile.Substring(sShipped.Length + 1))

@@ -112,6 +112,7 @@ Partial Public Class MDImain
             ' The menu item is disabled so a second click cannot open the same report again while
             ' this instance is in use.
             mnuMoreReports_LongShort_ClientWiseScripWiseLongShort.Enabled = False
+            Add2HT(ofrmClientWiseScripWiseLongShort, sender)
             ofrmClientWiseScripWiseLongShort.Title = "Client Wise Scrip Wise Long-Short"
             ofrmClientWiseScripWiseLongShort.Show()
         Catch ex As Exception
@@ -126,6 +127,7 @@ Partial Public Class MDImain
             ofrmScripWisePhysicalDeliveryReport.MdiParent = Me
             ofrmScripWisePhysicalDeliveryReport.ReportView = eReportViewType.ScripWisePhysicalDeliveryDetails
             mnuMoreReports_ScripWisePhysicalDeliveryReport.Enabled = False
+            Add2HT(ofrmScripWisePhysicalDeliveryReport, sender)
             ofrmScripWisePhysicalDeliveryReport.Title = "Scrip Wise Physical Delivery"
             ofrmScripWisePhysicalDeliveryReport.Show()
         Catch ex As Exception
@@ -171,6 +173,7 @@ Partial Public Class MDImain
             ofrmCombinePeakMgnReport.MdiParent = Me
             ofrmCombinePeakMgnReport.ReportView = eReportViewType.CombinePeakMarginReport
             mnuMarginReports_PeakMarginReport_ComPeakMgnReport.Enabled = False
+            Add2HT(ofrmCombinePeakMgnReport, sender)
             ofrmCombinePeakMgnReport.Title = "Combine Peak Margin Report"
             ofrmCombinePeakMgnReport.Show()
         Catch ex As Exception
@@ -190,7 +193,9 @@ Partial Public Class MDImain
             ofrmNSEASMGSMReport.ReportType = eReportType.NseAsmGsmReport
             ofrmNSEASMGSMReport.Title = "Combine ASM-GSM Report"
             mnuMoreReports_GrpWiseCashQty_NSEASMGSMReport.Enabled = False
+            Add2HT(ofrmNSEASMGSMReport, sender)
             ofrmNSEASMGSMReport.Show()
+            ofrmNSEASMGSMReport.SendReportRequest()
         Catch ex As Exception
             Dim oMethodBase As System.Reflection.MethodBase = System.Reflection.MethodBase.GetCurrentMethod
             mdlLog.ErrorLog_Common(ex, oMethodBase)
@@ -205,7 +210,9 @@ Partial Public Class MDImain
             ofrmBSEGrpWiseCashQty.ReportType = eReportType.BseGroupWiseCashQty
             ofrmBSEGrpWiseCashQty.Title = "BSE Group Wise Cash Qty"
             mnuMoreReports_GrpWiseCashQty_BSEASMGSMReport.Enabled = False
+            Add2HT(ofrmBSEGrpWiseCashQty, sender)
             ofrmBSEGrpWiseCashQty.Show()
+            ofrmBSEGrpWiseCashQty.SendReportRequest()
         Catch ex As Exception
             Dim oMethodBase As System.Reflection.MethodBase = System.Reflection.MethodBase.GetCurrentMethod
             mdlLog.ErrorLog_Common(ex, oMethodBase)
@@ -219,6 +226,7 @@ Partial Public Class MDImain
             ofrmCASHNONCASHReport.MdiParent = Me
             ofrmCASHNONCASHReport.ReportView = eReportViewType.CASHNONCASHReport
             mnuMyReports_WELTALIO_CASHNONCASH.Enabled = False
+            Add2HT(ofrmCASHNONCASHReport, sender)
             ofrmCASHNONCASHReport.Title = "CASH -NON CASH REPORT"
             ofrmCASHNONCASHReport.Show()
         Catch ex As Exception
@@ -264,6 +272,7 @@ Partial Public Class MDImain
             ofrmPaytmOnlineRiskReport.MdiParent = Me
             ofrmPaytmOnlineRiskReport.ReportView = eReportViewType.PaytmOnlineRiskReport
             mnuMyReports_PaytmOnlineRiskReport.Enabled = False
+            Add2HT(ofrmPaytmOnlineRiskReport, sender)
             ofrmPaytmOnlineRiskReport.Title = "Paytm Online Risk Report"
             ofrmPaytmOnlineRiskReport.Show()
         Catch ex As Exception
@@ -292,6 +301,7 @@ Partial Public Class MDImain
             ofrmMarginCollateralSummary.MdiParent = Me
             ofrmMarginCollateralSummary.ReportView = eReportType.MarginCollateralSummaryReport
             mnuCLPosition_WELTALIO_MarginCollateralSummaryReport.Enabled = False
+            Add2HT(ofrmMarginCollateralSummary, sender)
             ofrmMarginCollateralSummary.Title = "Margin & Collateral Summary Report"
             ofrmMarginCollateralSummary.Show()
         Catch ex As Exception
@@ -319,7 +329,7 @@ Partial Public Class MDImain
             mnuMarginReports_LiveMgnUtilization.Enabled = False
             ' Only the menu click passes its sender to Add2HT; the automatic open below does not
             ' make this call.
-            Add2HT(oFrmMgnViewNotification.Name, sender)
+            Add2HT(oFrmMgnViewNotification, sender)
             oFrmMgnViewNotification.Show()
         Catch ex As Exception
             Dim oMethodBase As System.Reflection.MethodBase = System.Reflection.MethodBase.GetCurrentMethod
@@ -356,6 +366,7 @@ Partial Public Class MDImain
             If oFrmFileUploadStatus Is Nothing OrElse oFrmFileUploadStatus.IsDisposed Then oFrmFileUploadStatus = New FrmViewNotification(eReportViewType.FileUploadStatusReport)
             oFrmFileUploadStatus.MdiParent = Me
             mnuMoreReports_FileUploadStatus.Enabled = False
+            Add2HT(oFrmFileUploadStatus, sender)
             oFrmFileUploadStatus.Title = "File Status Report"
             oFrmFileUploadStatus.Show()
         Catch ex As Exception
@@ -371,6 +382,7 @@ Partial Public Class MDImain
             ofrmLongShortRollOverReport.MdiParent = Me
             ofrmLongShortRollOverReport.ReportView = eReportViewType.LongShortRollOverReport
             mnuMoreReports_LongShort_LongShortRollOverReport.Enabled = False
+            Add2HT(ofrmLongShortRollOverReport, sender)
             ofrmLongShortRollOverReport.Title = "Long Short Roll Over Report"
             ofrmLongShortRollOverReport.Show()
         Catch ex As Exception

@@ -20,7 +20,7 @@ Partial Public Class MDImain
     Private Delegate Sub dgMessage(ByVal sMsg As String)
     Private Delegate Sub dgBytes(ByVal bytesRecd() As Byte)
 
-    ''' <summary>Form name to the menu item that opened it, given back its Enabled when the form closes.</summary>
+    ''' <summary>Form (or form name) to the menu item that opened it, given back its Enabled when the form closes.</summary>
     Private m_htFormMenu As New Hashtable
 
     Public Sub New()
@@ -70,12 +70,14 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Public Sub Add2HT(ByVal sFormName As String, ByVal oMenu As Object)
-        m_htFormMenu(sFormName) = oMenu
+    ''' <summary>Notes the menu item that opened a form (the form itself, or its name where it is the only one so named).</summary>
+    Public Sub Add2HT(ByVal oForm As Object, ByVal oMenu As Object)
+        m_htFormMenu(oForm) = oMenu
     End Sub
 
     Private Sub MdiChildRemoved(ByVal sender As Object, ByVal e As ControlEventArgs)
-        Dim oMenu As ToolStripItem = TryCast(m_htFormMenu(e.Control.Name), ToolStripItem)
+        Dim oMenu As ToolStripItem = TryCast(If(m_htFormMenu(e.Control), m_htFormMenu(e.Control.Name)), ToolStripItem)
+        m_htFormMenu.Remove(e.Control)
         If oMenu IsNot Nothing Then oMenu.Enabled = True
     End Sub
 

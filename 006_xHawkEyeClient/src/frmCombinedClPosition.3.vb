@@ -35,15 +35,18 @@ Partial Public Class frmCombinedClPosition
 
 #Region "Requests"
     ''' <summary>
-    ''' Asks for the position of the client (sClientCd, or the client code box) in the window's
+    ''' Asks for the report of the window's type (the MessageCodes member named like it, else the
+    ''' client position) for the client (sClientCd, or the client code box) in the window's
     ''' segment; the drill-down callers add the scrip-wise request of the lower grid.
     ''' </summary>
     Public Sub SendReportRequest()
         Try
             Dim sClient As String = If(String.IsNullOrEmpty(sClientCd), xtbClientCode.Text, sClientCd).Trim
+            Dim oCode As xCommonStruct.mdlStructures1.MessageCodes
+            If Not [Enum].TryParse(m_ReportType.ToString, True, oCode) Then oCode = xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST
             xtbClientCode.Text = sClient
             UpdateTitleStartRequest()
-            SendClientPosnRequest(sClient, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST, sSegment)
+            SendClientPosnRequest(sClient, oCode, sSegment)
             ShowActivity(Now.TimeOfDay.ToString & ": " & Title & " Request :: " & sClient, False, False)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
@@ -173,6 +176,10 @@ Partial Public Class frmCombinedClPosition
     ''' </summary>
     Public Sub DisplayCounter(ByVal iPktcount As Integer)
         ShowPacketsLeft(Me, Title, iPktcount)
+    End Sub
+
+    Public Sub ShowErrMsg(ByVal sErrMsg As String)
+        ShowReportError(Me, Title, sErrMsg)
     End Sub
 #End Region
 

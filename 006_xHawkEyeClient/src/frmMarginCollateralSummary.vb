@@ -7,12 +7,18 @@ Public Class frmMarginCollateralSummary
     Inherits frmdevx2
 
     Public Sub PopulateMarginCollateralSummaryReport(ByVal alSummary As ArrayList)
-        PopulateUpperGrid(RecordsToTable(alSummary))
+        PopulateUpperGrid(Resp2Table(alSummary))
     End Sub
 
     Public Sub PopulateMarginCollateralSummaryReport1(ByVal alDetails As ArrayList)
-        PopulateLowerGrid(RecordsToTable(alDetails))
+        PopulateLowerGrid(Resp2Table(alDetails))
     End Sub
+
+    ''' <summary>The window's report is the margin collateral summary (its upper and lower replies).</summary>
+    Protected Overrides Function RequestCode(ByRef oCode As MessageCodes) As Boolean
+        oCode = MessageCodes.MarginCollateralSummary
+        Return True
+    End Function
 
 End Class
 End Namespace

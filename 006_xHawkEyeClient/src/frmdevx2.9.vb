@@ -74,6 +74,7 @@ Partial Public Class frmdevx2
         Try
             m_dt = dtNew
             BindReportGrid(GridControl1, GridView1, dtNew)
+            ShowNumericColumnSums(GridControl1, GridView1)
             If g_bCanReq4Data = False Then g_bCanReq4Data = True
             UpdateTitlePopulateDone()
             ShowActivity(Now.TimeOfDay.ToString & ": Data Complete --> " & Title, False, False)
@@ -93,6 +94,7 @@ Partial Public Class frmdevx2
         End If
         Try
             BindReportGrid(GridControl2, GridView2, dtNew)
+            ShowNumericColumnSums(GridControl2, GridView2)
             UpdateTitlePopulateDone()
             ShowActivity(Now.TimeOfDay.ToString & ": Data Complete --> " & Title & " Details", False, False)
         Catch ex As Exception
@@ -101,64 +103,6 @@ Partial Public Class frmdevx2
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Turns a paged reply (a list of response records) into a table: one row per record, or,
-    ''' where a record carries an array of row records (e.g. stposData), one row per filled
-    ''' element. Columns are the records' public fields.
-    ''' </summary>
-    Public Shared Function RecordsToTable(ByVal alRecords As ArrayList) As DataTable
-        Dim dtOut As New DataTable
-        If alRecords Is Nothing Then Return dtOut
-        Dim lRows As New List(Of Object)
-        For Each oRec As Object In alRecords
-            If oRec Is Nothing Then Continue For
-            Dim oArr As Array = Nothing
-            For Each fi As Reflection.FieldInfo In oRec.GetType.GetFields
-                If fi.FieldType.IsArray AndAlso fi.FieldType.GetElementType IsNot Nothing _
-                   AndAlso Not fi.FieldType.GetElementType.IsPrimitive _
-                   AndAlso fi.FieldType.GetElementType IsNot GetType(String) Then
-                    oArr = TryCast(fi.GetValue(oRec), Array)
-                    Exit For
-                End If
-            Next
-            If oArr Is Nothing Then
-                lRows.Add(oRec)
-            Else
-                For Each oItem As Object In oArr
-                    If oItem IsNot Nothing AndAlso FirstText(oItem) <> "" Then lRows.Add(oItem)
-                Next
-            End If
-        Next
-        If lRows.Count = 0 Then Return dtOut
-        Dim oFields As Reflection.FieldInfo() = lRows(0).GetType.GetFields
-        For Each fi As Reflection.FieldInfo In oFields
-            If fi.FieldType.IsArray AndAlso fi.FieldType IsNot GetType(Char()) Then Continue For
-            Dim tCol As Type = fi.FieldType
-            If tCol Is GetType(Char()) OrElse Not (tCol.IsPrimitive OrElse tCol Is GetType(Decimal) OrElse tCol Is GetType(Date)) Then tCol = GetType(String)
-            dtOut.Columns.Add(fi.Name, tCol)
-        Next
-        For Each oItem As Object In lRows
-            Dim oRow As DataRow = dtOut.NewRow
-            For Each oCol As DataColumn In dtOut.Columns
-                Dim oVal As Object = oItem.GetType.GetField(oCol.ColumnName).GetValue(oItem)
-                If TypeOf oVal Is Char() Then oVal = New String(CType(oVal, Char())).TrimEnd(ChrW(0)).Trim
-                If oCol.DataType Is GetType(String) Then oVal = If(oVal Is Nothing, "", oVal.ToString.Trim)
-                oRow(oCol) = oVal
-            Next
-            dtOut.Rows.Add(oRow)
-        Next
-        Return dtOut
-    End Function
-
-    ' The first text field of a row record, to skip the unused (blank) elements of a fixed array.
-    Private Shared Function FirstText(ByVal oItem As Object) As String
-        For Each fi As Reflection.FieldInfo In oItem.GetType.GetFields
-            Dim oVal As Object = fi.GetValue(oItem)
-            If TypeOf oVal Is String Then Return CStr(oVal).Trim
-            If TypeOf oVal Is Char() Then Return New String(CType(oVal, Char())).TrimEnd(ChrW(0)).Trim
-        Next
-        Return "x"
-    End Function
 #End Region
 
 #Region "Named dual reports"

@@ -1026,7 +1026,7 @@ Partial Public Module mdlRes_ClientCommon
                mdlCommon.ShowErrMsg(ofrmIlliquidScripsummary, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.SCRIPMISMATCH
                mdlCommon.ShowErrMsg(ofrmTradesDifference, oErrorMessage.ErrorMessage.Trim)
-            Case MessageCodes.BSEBRGRPWISECASHQTY, MessageCodes.BSEBRWISECASHQTY, MessageCodes.BSEGRPWISECASHQTY
+            Case MessageCodes.BSEBRGRPWISECASHQTY, MessageCodes.BSEBRWISECASHQTY, MessageCodes.BSEGRPWISECASHQTY, MessageCodes.BSEGroupWiseCashQty
                mdlCommon.ShowErrMsg(ofrmBSEGrpWiseCashQty, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.BrwiseLedgerBalHistory_NseCash, MessageCodes.BrwiseLedgerBalHistory_BseCash, MessageCodes.BrwiseLedgerBalHistory_NseFno
                mdlCommon.ShowErrMsg(ofrmBrWiseLedBalHistory, oErrorMessage.ErrorMessage.Trim)
@@ -1619,6 +1619,10 @@ Partial Public Module mdlRes_ClientCommon
             ' mixed in one Case list, so a gap such as 19498 to 19503 is not included.
             Case 19495 To 19497, 19504
                ShowErrMsg(ofrmNSEASMGSMReport, oErrorMessage.ErrorMessage.Trim)
+            Case MessageCodes.ClientWiseScripWiseLongShort, MessageCodes.ClientWiseScripWiseLongShortDetails
+               ShowErrMsg(ofrmClientWiseScripWiseLongShort, oErrorMessage.ErrorMessage.Trim)
+            Case MessageCodes.ScripWisePhysicalDeliveryReport, MessageCodes.ScripWisePhysicalDeliveryReportDetails
+               ShowErrMsg(ofrmScripWisePhysicalDeliveryReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.PeakMarginReport
                ShowErrMsg(oFrmPeakMarginReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.CashPeakMarginReport
@@ -1653,7 +1657,7 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmFileUploadStatus, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ViewNotification
                ShowErrMsg(oFrmViewNotification, oErrorMessage.ErrorMessage.Trim)
-            Case MessageCodes.MarginLimitNotification
+            Case MessageCodes.MarginLimitNotification, MessageCodes.MarginUtilizationReport
                ShowErrMsg(oFrmMgnViewNotification, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.LongShortRollOverReportCurrency
                ' The currency variant shares ofrmLongShortRollOverReport with

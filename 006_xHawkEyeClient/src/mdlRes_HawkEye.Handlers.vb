@@ -49,7 +49,7 @@ Partial Public Module mdlRes_HawkEye
     ''' the record. A packet without such an array is one row itself. Records whose values are all
     ''' empty or zero are the unused slots of a fixed-size packet and are left out.
     ''' </summary>
-    Private Function Resp2Table(ByVal alPackets As ArrayList) As DataTable
+    Friend Function Resp2Table(ByVal alPackets As ArrayList) As DataTable
         Dim dt As New DataTable
         For Each oPacket As Object In alPackets
             Dim aRecs As Array = Nothing

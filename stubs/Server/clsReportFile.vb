@@ -142,7 +142,11 @@ Public Class clsReportFile
         Throw New ArgumentException("no structure " & sName)
     End Function
 
-    ''' <summary>A boxed structure whose fixed-size arrays (and those of its records) are all allocated.</summary>
+    ''' <summary>
+    ''' A boxed structure whose fixed-size arrays (and those of its records) are all allocated. Boxes are
+    ''' held as ValueType here and below: Visual Basic copies the box an Object variable holds, so fields
+    ''' set by reflection through one would be lost.
+    ''' </summary>
     Public Shared Function Blank(ByVal t As Type) As Object
         Dim o As ValueType = CType(Activator.CreateInstance(t), ValueType)
         For Each fi As FieldInfo In t.GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)

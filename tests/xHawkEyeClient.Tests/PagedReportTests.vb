@@ -7,8 +7,8 @@ Imports System.Reflection
 ''' for its report as it opens and shows the rows of the stand-in's packets; a report the stand-in holds
 ''' nothing for shows the server's message.
 ''' </summary>
+<Collection("Client")>
 Public Class PagedReportTests
-    Implements IClassFixture(Of StartTests.UiThread)
 
     Private ReadOnly m_oUi As StartTests.UiThread
 
@@ -20,8 +20,7 @@ Public Class PagedReportTests
     Public Sub LongShortReportShowsItsRowsAndAReportWithoutDataShowsTheServersMessage()
         m_oUi.Run(
             Sub()
-                If objfrmLogin.IsDisposed Then objfrmLogin = New frmClientLoginNew
-                If g_objMDIMain.IsDisposed Then g_objMDIMain = New MDImain
+                FreshStart()
                 objfrmLogin.Show()
                 objfrmLogin.Controls.Find("xtbLogin", True)(0).Text = "ho1"
                 objfrmLogin.Controls.Find("xtbPassword", True)(0).Text = "demo@123"
@@ -46,6 +45,15 @@ Public Class PagedReportTests
                 File.Delete(Path.Combine(sDataDir, "reports", "ScripWisePhysicalDelivery.txt"))
                 Item("mnuMoreReports_ScripWisePhysicalDeliveryReport").PerformClick()
                 Assert.StartsWith("No data held for ", m_oUi.NextMessage())
+                FreshStart()
             End Sub)
+    End Sub
+
+    ''' <summary>The client as it starts, whatever a test before left: no connection, a new login and main window.</summary>
+    Private Shared Sub FreshStart()
+        g_objclient.Disconnect("test over")
+        g_objMDIMain.Dispose()
+        g_objMDIMain = New MDImain
+        objfrmLogin = New frmClientLoginNew
     End Sub
 End Class

@@ -11,8 +11,8 @@ Imports System.Reflection
 ''' The client's windows live on one thread with a message loop (UiThread); the message boxes they show
 ''' are read and answered (Yes) by a timer on that thread.
 ''' </summary>
+<Collection("Client")>
 Public Class StartTests
-    Implements IClassFixture(Of StartTests.UiThread)
 
     Private ReadOnly m_oUi As UiThread
 
@@ -84,6 +84,12 @@ Public Class StartTests
         SetText(oForm, "xtbConfirmPwd", sNew)
         DirectCast(oForm.Controls.Find("btnDone", True)(0), Button).PerformClick()
     End Sub
+
+    ''' <summary>The client's test classes share one UiThread: the client's windows and connection are the program's globals.</summary>
+    <CollectionDefinition("Client")>
+    Public Class ClientCollection
+        Implements ICollectionFixture(Of UiThread)
+    End Class
 
     ''' <summary>
     ''' A thread with a message loop for the client's windows, the server stand-in on a free port with a

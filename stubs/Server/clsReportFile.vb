@@ -110,17 +110,17 @@ Public Class clsReportFile
         Dim tPacket As Type = FindStructure(sStruct)
         Dim fiRecs As FieldInfo = Array.Find(tPacket.GetFields(BindingFlags.Public Or BindingFlags.Instance),
             Function(f) f.FieldType.IsArray AndAlso f.FieldType.GetElementType.IsValueType AndAlso Not f.FieldType.GetElementType.IsPrimitive AndAlso Not f.FieldType.GetElementType.IsEnum)
-        Dim iPerPacket As Integer = If(fiRecs Is Nothing, 1, fiRecs.GetCustomAttribute(Of MarshalAsAttribute)().SizeConst)
+        Dim iPerPacket As Integer = If(fiRecs Is Nothing, 1, CType(fiRecs.GetValue(Blank(tPacket)), Array).Length)
         Dim iPackets As Integer = Math.Max(1, CInt(Math.Ceiling(lstRows.Count / iPerPacket)))
         Dim lstPackets As New List(Of Object)
         For p As Integer = 0 To iPackets - 1
-            Dim oPacket As Object = Blank(tPacket)
+            Dim oPacket As ValueType = CType(Blank(tPacket), ValueType)
             Dim lstChunk As List(Of String()) = lstRows.GetRange(p * iPerPacket, Math.Min(iPerPacket, lstRows.Count - p * iPerPacket))
             If lstChunk.Count > 0 Then Fill(oPacket, asColumns, lstChunk(0))
             If fiRecs IsNot Nothing Then
                 Dim aRecs As Array = CType(fiRecs.GetValue(oPacket), Array)
                 For r As Integer = 0 To lstChunk.Count - 1
-                    Dim oRec As Object = aRecs.GetValue(r)
+                    Dim oRec As ValueType = CType(aRecs.GetValue(r), ValueType)
                     Fill(oRec, asColumns, lstChunk(r))
                     aRecs.SetValue(oRec, r)
                 Next
@@ -142,29 +142,13 @@ Public Class clsReportFile
         Throw New ArgumentException("no structure " & sName)
     End Function
 
-    ''' <summary>A boxed structure whose fixed-size arrays (and those of its records) are all allocated.</summary>
+    ''' <summary>A boxed structure read from zeros, so the marshaller allocates its fixed-size arrays (and its records').</summary>
     Public Shared Function Blank(ByVal t As Type) As Object
-        Dim o As Object = Activator.CreateInstance(t)
-        For Each fi As FieldInfo In t.GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
-            Dim oAttr As MarshalAsAttribute = fi.GetCustomAttribute(Of MarshalAsAttribute)()
-            If fi.FieldType.IsArray AndAlso oAttr IsNot Nothing AndAlso oAttr.SizeConst > 0 Then
-                Dim tElem As Type = fi.FieldType.GetElementType
-                Dim a As Array = Array.CreateInstance(tElem, oAttr.SizeConst)
-                If tElem.IsValueType AndAlso Not tElem.IsPrimitive AndAlso Not tElem.IsEnum Then
-                    For i As Integer = 0 To a.Length - 1
-                        a.SetValue(Blank(tElem), i)
-                    Next
-                End If
-                fi.SetValue(o, a)
-            ElseIf fi.FieldType.IsValueType AndAlso Not fi.FieldType.IsPrimitive AndAlso Not fi.FieldType.IsEnum AndAlso fi.FieldType IsNot GetType(Decimal) AndAlso fi.FieldType IsNot GetType(Date) Then
-                fi.SetValue(o, Blank(fi.FieldType))
-            End If
-        Next
-        Return o
+        Return ClientServer.mdlCommon.Bytes2Struct(New Byte(Marshal.SizeOf(t) - 1) {}, t)
     End Function
 
-    ''' <summary>Each column whose name is a public field or property of the boxed structure sets it.</summary>
-    Private Shared Sub Fill(ByVal oStruct As Object, ByVal asColumns As String(), ByVal asRow As String())
+    ''' <summary>Each column whose name is a public field or property of the boxed structure sets it (ValueType, so Visual Basic does not copy the box).</summary>
+    Private Shared Sub Fill(ByVal oStruct As ValueType, ByVal asColumns As String(), ByVal asRow As String())
         For c As Integer = 0 To asColumns.Length - 1
             Dim sCol As String = asColumns(c)
             Dim mi As MemberInfo = Array.Find(oStruct.GetType.GetMembers(BindingFlags.Public Or BindingFlags.Instance),
@@ -174,7 +158,7 @@ Public Class clsReportFile
     End Sub
 
     ''' <summary>Sets a member from its text: numbers, yes/no flags, enum names, and dates (a date in a whole-number member is its seconds since 1980).</summary>
-    Private Shared Sub SetMember(ByVal oStruct As Object, ByVal mi As MemberInfo, ByVal sValue As String)
+    Private Shared Sub SetMember(ByVal oStruct As ValueType, ByVal mi As MemberInfo, ByVal sValue As String)
         Dim t As Type = If(TypeOf mi Is FieldInfo, CType(mi, FieldInfo).FieldType, CType(mi, PropertyInfo).PropertyType)
         Dim oValue As Object
         Dim dtValue As Date

@@ -86,9 +86,76 @@ Partial Public Class frmDevXReport
             RestoreLayout(ReportLayoutPath)
             ShowEnableAutoRefresh()
             SendReq4ReportsRefresh()
+            ' Auto refresh: the login's setting turns it on, the config's value gives its seconds.
+            If g_AutoRefresh = 1 AndAlso g_oUserINFO IsNot Nothing AndAlso g_oUserINFO.AutoRefreshVal > 0 Then
+                MyTimer.SynchronizingObject = Me
+                MyTimer.Interval = g_oUserINFO.AutoRefreshVal * 1000
+                MyTimer.Start()
+            End If
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
+    End Sub
+
+    ''' <summary>The timers stop and the column layout of a filled grid is kept for the next opening.</summary>
+    Private Sub frmDevXReport_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            MyTimer.Stop()
+            StopAutoRefresh()
+            StopAutoSave()
+            If GridView1.RowCount = 0 Then Exit Sub
+            IO.Directory.CreateDirectory(System.Windows.Forms.Application.StartupPath & "\Output Files")
+            GridView1.SaveLayoutToXml(ReportLayoutPath & ".xml", DevExpress.Utils.OptionsLayoutBase.FullLayout)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>F5 asks for the report again (the Refresh command's key).</summary>
+    Private Sub frmDevXReport_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F5 Then SendReq4ReportsRefresh() : e.Handled = True
+    End Sub
+#End Region
+
+#Region "Drill-downs"
+    ''' <summary>
+    ''' Opens the report window of the field for the client of the focused row, or asks the open one
+    ''' again for that client. With no row or no client code nothing happens.
+    ''' </summary>
+    Private Sub OpenClientReport(ByRef oForm As frmDevXReport, ByVal oView As eReportViewType, ByVal sTitle As String)
+        Try
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
+            Dim oRow As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
+            If oRow Is Nothing OrElse Not oRow.Table.Columns.Contains("ClientCode") Then Exit Sub
+            Dim sClient As String = oRow("ClientCode").ToString.Trim
+            If sClient = "" Then Exit Sub
+            If oForm Is Nothing OrElse oForm.IsDisposed Then
+                oForm = New frmDevXReport(oView)
+                oForm.MdiParent = g_objMDIMain
+                oForm.Title = sTitle
+            End If
+            oForm.xtbClientCode.Text = sClient
+            If oForm.Visible Then oForm.SendReq4ReportsRefresh() Else oForm.Show()
+            oForm.BringToFront()
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub cmnuCLPosnMCX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCLPosnMCX.Click
+        OpenClientReport(ofrmMCXClpositionWithBODNew, eReportViewType.MCXClpositionWithBODNew, "MCX Client Position With BOD")
+    End Sub
+
+    Private Sub cmnuCLPosnSX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuCLPosnSX.Click
+        OpenClientReport(ofrmNSESXClpositionWithBODNew, eReportViewType.NSESXClpositionWithBODNew, "NSE-SX Client Position With BOD")
+    End Sub
+
+    Private Sub CmnuCashCollReportNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmnuCashCollReportNew.Click
+        OpenClientReport(ofrmCashCollateralRepNew, eReportViewType.CashCollateralReportNew, "Cash Collateral Report NEW")
+    End Sub
+
+    Private Sub cmnuClientDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuClientDetails.Click
+        OpenClientReport(ofrmclientDetails, eReportViewType.ClientDetails, "Client Details")
     End Sub
 #End Region
 
@@ -132,7 +199,7 @@ Partial Public Class frmDevXReport
         SendReq2Serv()
     End Sub
 
-    Public Sub btnRetrive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetrive.Click
+    Public Sub btnRetrive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetrive.Click, cmnuRefresh.Click
         SendReq4ReportsRefresh()
     End Sub
 #End Region

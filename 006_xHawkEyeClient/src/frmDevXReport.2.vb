@@ -246,7 +246,7 @@ Partial Public Class frmDevXReport
         End Try
     End Sub
 
-    Private Sub RefreshReports(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs)
+    Private Sub RefreshReports(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs) Handles MyTimer.Elapsed
         Try
 
             Debug.Print(ReportView.ToString)

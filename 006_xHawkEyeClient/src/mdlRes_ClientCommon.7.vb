@@ -61,6 +61,27 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The frmDevXReport windows that MDImain's report handlers open give their menu item back as
+    ''' they close; the field is cleared so the next click makes a new window.
+    ''' </summary>
+    Private Sub ofrmDevXReportMenu_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles oFrmPeakMarginReport.Disposed, oFrmCashPeakMarginReport.Disposed, ofrmVENMARGINSHORTFALLNEWReport.Disposed, ofrmTurnoverData_NewReport.Disposed, ofrmPaytmOnlineRiskReportNew.Disposed, ofrmRelianceClientRefNoReport.Disposed, ofrmBlockingUnBlockingFileCreation.Disposed, oFrmAllSegBODLiveMarginLimit.Disposed
+        Try
+            With g_objMDIMain
+                If sender Is oFrmPeakMarginReport Then oFrmPeakMarginReport = Nothing : .mnuMarginReports_PeakMarginReport_FNOPeakMgnReport.Enabled = True
+                If sender Is oFrmCashPeakMarginReport Then oFrmCashPeakMarginReport = Nothing : .mnuMarginReports_PeakMarginReport_CMPeakMgnReport.Enabled = True
+                If sender Is ofrmVENMARGINSHORTFALLNEWReport Then ofrmVENMARGINSHORTFALLNEWReport = Nothing : .mnuMarginReports_VENNEWMARGINSHORTFALL.Enabled = True
+                If sender Is ofrmTurnoverData_NewReport Then ofrmTurnoverData_NewReport = Nothing : .mnuTradesData_TurnoverData_New.Enabled = True
+                If sender Is ofrmPaytmOnlineRiskReportNew Then ofrmPaytmOnlineRiskReportNew = Nothing : .mnuMyReports_PaytmOnlineRiskReportNew.Enabled = True
+                If sender Is ofrmRelianceClientRefNoReport Then ofrmRelianceClientRefNoReport = Nothing : .mnuMyReports_RelianceReport_ClientRefNoReport.Enabled = True
+                If sender Is ofrmBlockingUnBlockingFileCreation Then ofrmBlockingUnBlockingFileCreation = Nothing : .mnuMyReports_BlockingUnBlockingFile_Galvetro.Enabled = True
+                If sender Is oFrmAllSegBODLiveMarginLimit Then oFrmAllSegBODLiveMarginLimit = Nothing : .mnuMarginReports_AllSegBODLiveMarginLimit.Enabled = True
+            End With
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
     Private Sub ofrmGiveUpRej_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmGiveUpRej.Disposed
         Try
             ofrmGiveUpRej = Nothing

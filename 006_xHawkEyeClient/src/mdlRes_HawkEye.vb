@@ -3228,6 +3228,11 @@ Partial Module mdlRes_HawkEye
                         Call ProcessClientWiseScripWiseLongShortDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
+                Case 19482
+                    If ofrmclientDetails IsNot Nothing Then
+                        Call ProcessClientDetails(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
                 Case 19500
                     If oFrmPeakMarginReport IsNot Nothing Then
                         Call ProcessPeakMarginReport(Bytes2Process)

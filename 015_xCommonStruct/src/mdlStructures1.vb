@@ -1836,8 +1836,10 @@ Public Module mdlStructures1
         <Description("")> EntityBanScrip = 19100
         <Description("Surveillance Data")> SurveillanceData = 19101
         <Description("")> MCXClPosnWithBODNew = 19102
+        <Description("MCXClpositionWithBODNew")> MCXClpositionWithBODNew = 19102
         <Description("")> NCDEXClPosnWithBODNew = 19103
         <Description("NSE-SX Client Position Report")> NSESXClPosnWithBODNew = 19104
+        <Description("NSESXClpositionWithBODNew")> NSESXClpositionWithBODNew = 19104
         <Description("")> MCXSXClPosnWithBODNew = 19105
         <Description("Financial Obligation")> FinancialObligation = 19106
         <Description("Security Obligation")> SecurityObligation = 19107
@@ -2276,6 +2278,7 @@ Public Module mdlStructures1
         <Description("CASHNONCASHREPORTDETAILS")> CASHNONCASHREPORTDETAILS = 19503
         <Description("SegmentASMGSMReport")> SegmentASMGSMReport = 19504
         <Description("VenMarginShortFallNew")> VenMarginShortFallNew = 19505
+        <Description("DorlalixMarginShortFallNewReport")> DorlalixMarginShortFallNewReport = 19505
         <Description("TurnOverNewReport")> TurnOverNewReport = 19506
         <Description("PaytmOnlineRiskReport")> PaytmOnlineRiskReport = 19507
         <Description("PaytmOnlineRiskReportDetails")> PaytmOnlineRiskReportDetails = 19508
@@ -2296,8 +2299,10 @@ Public Module mdlStructures1
         <Description("LongShortRollOverReportDetailsRequrest")> LongShortRollOverReportDetails = 19523
         <Description("LongShortRollOverReportTagging")> LongShortRollOverReportTagging = 19524
         <Description("BlockingUnBlockingFileCreation")> BlockingUnBlockingFileCreation = 19525
+        <Description("BlockingUnBlockingFileGalvetro")> BlockingUnBlockingFileGalvetro = 19525
         <Description("BlockingUnBlockingFileCreationOnServer")> BlockingUnBlockingFileCreationOnServer = 19526
         <Description("AllSegBODLiveMarginLimit")> AllSegBODLiveMarginLimit = 19527
+        <Description("ABODLiveMrgLimit")> ABODLiveMrgLimit = 19527
         <Description("AllSegBODLiveMarginLimitUpdate")> AllSegBODLiveMarginLimitUpdate = 19528
         <Description("BCAST_MWFIXEDFull")> BCAST_MWFIXEDFull = 30001
         <Description("BCAST_MWDYNAMICFull")> BCAST_MWDYNAMICFull = 30002

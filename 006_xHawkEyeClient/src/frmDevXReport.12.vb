@@ -83,6 +83,7 @@ Partial Public Class frmDevXReport
     Private Sub frmDevXReport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             SetSegBasedonReports()
+            grdCtrlRMSReport.ContextMenuStrip = cmnuDevXReport
             RestoreLayout(ReportLayoutPath)
             ShowEnableAutoRefresh()
             SendReq4ReportsRefresh()
@@ -114,6 +115,30 @@ Partial Public Class frmDevXReport
     ''' <summary>F5 asks for the report again (the Refresh command's key).</summary>
     Private Sub frmDevXReport_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then SendReq4ReportsRefresh() : e.Handled = True
+    End Sub
+#End Region
+
+#Region "Save As"
+    ''' <summary>
+    ''' Save As: the grid's rows go to a file named after the report and the day, beside the saved
+    ''' layouts (Output Files), and the user is told where. An empty grid saves nothing.
+    ''' </summary>
+    Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSaveCSV.Click, mnuSaveExcel.Click, mnuSaveTxt.Click
+        Try
+            If GridView1.RowCount = 0 Then Exit Sub
+            Dim sFile As String = ReportLayoutPath & "_" & Now.ToString("ddMMMyyyy") & If(sender Is mnuSaveCSV, ".csv", If(sender Is mnuSaveExcel, ".xls", ".txt"))
+            IO.Directory.CreateDirectory(System.Windows.Forms.Application.StartupPath & "\Output Files")
+            If sender Is mnuSaveCSV Then
+                GridView1.ExportToCsv(sFile)
+            ElseIf sender Is mnuSaveExcel Then
+                GridView1.ExportToXls(sFile)
+            Else
+                GridView1.ExportToText(sFile)
+            End If
+            MessageBox.Show(Me, "File Created On :" & sFile, "xHawkeye Client", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
     End Sub
 #End Region
 

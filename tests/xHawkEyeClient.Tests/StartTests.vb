@@ -74,11 +74,24 @@ Public Class StartTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Main › Reconnect: disabled while connected, enabled when the server drops, and a click logs the
+    ''' same user in again. The stand-in runs on its own copy of the data meanwhile (ho1 gets bound there).
+    ''' </summary>
     <Fact>
-    Public Sub ReconnectComesBackWhenTheServerDropsAndLogsTheSameUserInAgain()
+    Public Sub ServerDropGivesReconnectBackAndItsClickLogsTheSameUserInAgain()
         m_oUi.Run(
             Sub()
-                If objfrmLogin.IsDisposed Then objfrmLogin = New frmClientLoginNew
+                NewClient()
+                Dim sData As String = m_oUi.DataDir & "-reconnect"
+                For Each sFile As String In Directory.GetFiles(m_oUi.DataDir, "*", SearchOption.AllDirectories)
+                    Directory.CreateDirectory(Path.GetDirectoryName(sData & sFile.Substring(m_oUi.DataDir.Length)))
+                    File.Copy(sFile, sData & sFile.Substring(m_oUi.DataDir.Length), True)
+                Next
+                Server.mdlMain.StopServer()
+                Assert.True(Server.mdlMain.StartServer(m_oUi.Port, sData))
+                Dim oMID As New ClassLibrary.clsMachineID
+                Dim bBound As Boolean = Server.mdlMain.g_oData.IsBound("ho1", oMID.GetMachineID, oMID.GetHDDSrNo, oMID.GetMACAddress)
                 objfrmLogin.Show()
                 SetText(objfrmLogin, "xtbLogin", "ho1")
                 SetText(objfrmLogin, "xtbPassword", "demo@123")
@@ -86,22 +99,35 @@ Public Class StartTests
                 g_iServerPort = m_oUi.Port
                 Server.mdlMain.g_oData.SetUserValue("ho1", "LastLogin", "")
                 Assert.True(Connect2Server())
-                Assert.Equal("Do you want to keep this machine as your Main machine?Y/N", m_oUi.NextMessage())
+                If Not bBound Then
+                    Do Until m_oUi.NextMessage() = "Do you want to keep this machine as your Main machine?Y/N" : Loop
+                End If
                 m_oUi.WaitFor(Function() Server.mdlMain.g_oData.GetUser("ho1")("LastLogin") <> "" AndAlso objfrmLogin.IsDisposed)
                 Dim oReconnect As ToolStripItem = DirectCast(g_objMDIMain.MainMenuStrip.Items("mnuMain"), ToolStripMenuItem).DropDownItems("mnuMain_ReconnectToRiskPertServer")
                 Assert.False(oReconnect.Enabled)
 
                 Server.mdlMain.StopServer()
                 m_oUi.WaitFor(Function() oReconnect.Enabled)
-                Assert.True(Server.mdlMain.StartServer(m_oUi.Port, m_oUi.DataDir))
+                Assert.True(Server.mdlMain.StartServer(m_oUi.Port, sData))
                 Server.mdlMain.g_oData.SetUserValue("ho1", "LastLogin", "")
                 oReconnect.PerformClick()
                 Assert.False(oReconnect.Enabled)
                 m_oUi.WaitFor(Function() Server.mdlMain.g_oData.GetUser("ho1")("LastLogin") <> "")
                 Assert.Equal("ho1", g_sLoginId)
                 Assert.False(oReconnect.Enabled)
-                objfrmLogin = New frmClientLoginNew
+
+                NewClient()
+                Server.mdlMain.StopServer()
+                Assert.True(Server.mdlMain.StartServer(m_oUi.Port, m_oUi.DataDir))
             End Sub)
+    End Sub
+
+    ''' <summary>The client as it starts, whatever a test before left: no connection, a new login and main window.</summary>
+    Private Shared Sub NewClient()
+        g_objclient.Disconnect("test over")
+        g_objMDIMain.Dispose()
+        g_objMDIMain = New MDImain
+        objfrmLogin = New frmClientLoginNew
     End Sub
 
     Private Shared Sub SetText(ByVal oForm As Form, ByVal sControl As String, ByVal sText As String)

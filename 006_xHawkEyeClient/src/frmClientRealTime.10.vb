@@ -466,10 +466,11 @@ Partial Public Class frmClientRealTime
                         ShowAllCheckChanged()
                     End If
 
-                ' Unlisted views send nothing here; only the cursor is reset before
-                ' SendRequest4MyReports runs.
+                ' Unlisted views send the message code named like the view (SendViewRequest);
+                ' MyReports is asked for by SendRequest4MyReports below.
+                Case eReportViewType.MyReports
                 Case Else
-                    Me.Cursor = Cursors.Default
+                    SendViewRequest()
 
             End Select
 

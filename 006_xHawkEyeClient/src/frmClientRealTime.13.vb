@@ -46,8 +46,25 @@ Partial Public Class frmClientRealTime
         End Try
     End Sub
 
-    Public Sub btnRetrive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetrive.Click
+    Public Sub btnRetrive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetrive.Click, cmnuRefresh.Click, tmrClRealTime.Tick
         PerformRetriveData()
+    End Sub
+
+    ''' <summary>
+    ''' As the window opens: the grid takes its menu (Refresh on F5, the drill-downs), the
+    ''' auto-refresh timer runs when the login has auto refresh on, and the report is asked for.
+    ''' </summary>
+    Private Sub frmClientRealTime_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Try
+            c1fgClientRealTime.ContextMenuStrip = cmnuClntRealTime
+            If g_bAutoRefreshEnabled AndAlso g_iAutoRefreshIntvl > 0 Then
+                tmrClRealTime.Interval = g_iAutoRefreshIntvl
+                tmrClRealTime.Start()
+            End If
+            PerformRetriveData()
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
     End Sub
 #End Region
 

@@ -26,21 +26,33 @@ Partial Public Class frmRMSReports
     End Property
 
     ''' <summary>
-    ''' Asks the server for the position of the client in the client code box, for this report
-    ''' view.
+    ''' Asks the server for the report of this view (the message code named like the view, else
+    ''' the client position request), for the client in the client code box.
     ''' </summary>
     Public Sub SendClientReq2Server()
         Try
+            Dim oCode As xCommonStruct.mdlStructures1.MessageCodes = xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST
+            [Enum].TryParse(m_ReportView.ToString, oCode)
             Me.Text = Title & " : Data Requested.... "
-            SendClientPosnRequest(xtbClientCode.Text.Trim, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST)
+            SendClientPosnRequest(xtbClientCode.Text.Trim, oCode)
             ShowActivity(Now.TimeOfDay.ToString & ": " & Title & " Request :: " & xtbClientCode.Text.Trim, False, False)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
 
-    Private Sub btnRetrive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetrive.Click
+    Private Sub btnRetrive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetrive.Click, cmnuRefresh.Click
         SendClientReq2Server()
+    End Sub
+
+    ''' <summary>As the window opens the grid takes its menu (Refresh, the drill-downs) and the report is asked for.</summary>
+    Private Sub frmRMSReports_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Try
+            cfgReport.ContextMenuStrip = cmnuClntRealTime
+            SendClientReq2Server()
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
     End Sub
 
     ''' <summary>True when the drill-down row (m_iCurrRow) is a data row of cfgReport; otherwise the user is told to pick one.</summary>

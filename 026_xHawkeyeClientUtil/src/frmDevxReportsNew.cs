@@ -258,8 +258,6 @@ namespace xHawkeyeClientUtil
                         this.pnlSpan.Visible = true;
                         this.pnlSpan.Controls.Clear();
                         ShowControls();
-                        if (m_ReqOnLoad)
-                            ReqData();
                         break;
 
                    default:
@@ -275,6 +273,11 @@ namespace xHawkeyeClientUtil
                 grpAutoRefresh.Visible = m_ShowAutoRefresh;
 
                 grpAutoSave.Visible = m_ShowAutoSave;
+
+                // A window opened with ReqOnLoad asks for its report at once, after its filter
+                // controls exist.
+                if (m_ReqOnLoad)
+                    ReqData();
             }
             catch (Exception ex)
             {

@@ -140,8 +140,8 @@ namespace xHawkeyeClientUtil
             try
             {
                 // The detail report is the first menu row whose parent is this report and whose
-                // reportGrid is 2. If none exists, m_iReportCode1 stays 0.
-                DataRow[] dtRow = m_menuDt.Select("Parentid=" + m_iReportCode.ToString() + " and reportGrid=2");
+                // reportGrid is 2. If none exists (or no menu table was given), m_iReportCode1 stays 0.
+                DataRow[] dtRow = m_menuDt.Columns.Contains("Parentid") ? m_menuDt.Select("Parentid=" + m_iReportCode.ToString() + " and reportGrid=2") : null;
                 if (dtRow != null && dtRow.Length != 0)
                     m_iReportCode1 = mdlCommon.Conv2Int(dtRow[0]["ReportCode"]);
                 // RestoreLayout creates oclsReport. Every step below reads its settings, so it

@@ -1,0 +1,49 @@
+Imports System.Windows.Forms
+
+''' <summary>
+''' A frmClientRealTime report opened through its menu item after a real login: the window asks for
+''' its report, shows the stand-in's rows, and closing it gives the item back.
+''' </summary>
+Public Class RealTimeReportTests
+    Implements IClassFixture(Of StartTests.UiThread)
+
+    Private ReadOnly m_oUi As StartTests.UiThread
+
+    Public Sub New(ByVal oUi As StartTests.UiThread)
+        m_oUi = oUi
+    End Sub
+
+    <Fact>
+    Public Sub BulkDealMenuOpensWindowWithItsRowsAndClosingGivesItemBack()
+        m_oUi.Run(
+            Sub()
+                If objfrmLogin.IsDisposed Then objfrmLogin = New frmClientLoginNew
+                If g_objMDIMain.IsDisposed Then g_objMDIMain = New MDImain
+                objfrmLogin.Show()
+                objfrmLogin.Controls.Find("xtbLogin", True)(0).Text = "ho1"
+                objfrmLogin.Controls.Find("xtbPassword", True)(0).Text = "demo@123"
+                g_sSERVERIP = "127.0.0.1"
+                g_iServerPort = m_oUi.Port
+                Assert.True(Connect2Server())
+                m_oUi.WaitFor(Function() g_objMDIMain.Visible)
+
+                Dim oItem As ToolStripItem = MenuItem(g_objMDIMain.MainMenuStrip.Items, "mnuMoreReports_BulkDeal")
+                oItem.PerformClick()
+                Dim grd As C1.Win.C1FlexGrid.C1FlexGrid = CType(ofrmBulkDeal.Controls.Find("c1fgClientRealTime", True)(0), C1.Win.C1FlexGrid.C1FlexGrid)
+                m_oUi.WaitFor(Function() grd.Rows.Count - grd.Rows.Fixed = 3)
+                Assert.Equal("Bulk Deal", ofrmBulkDeal.Text)
+                Assert.False(oItem.Enabled)
+                ofrmBulkDeal.Close()
+                m_oUi.WaitFor(Function() oItem.Enabled)
+            End Sub)
+    End Sub
+
+    Private Shared Function MenuItem(ByVal oItems As ToolStripItemCollection, ByVal sName As String) As ToolStripItem
+        For Each oItem As ToolStripMenuItem In oItems.OfType(Of ToolStripMenuItem)()
+            If oItem.Name = sName Then Return oItem
+            Dim oFound As ToolStripItem = MenuItem(oItem.DropDownItems, sName)
+            If oFound IsNot Nothing Then Return oFound
+        Next
+        Return Nothing
+    End Function
+End Class

@@ -4,8 +4,8 @@ Imports System.Windows.Forms
 ''' A frmClientRealTime report opened through its menu item after a real login: the window asks for
 ''' its report, shows the stand-in's rows, and closing it gives the item back.
 ''' </summary>
+<Collection("client")>
 Public Class RealTimeReportTests
-    Implements IClassFixture(Of StartTests.UiThread)
 
     Private ReadOnly m_oUi As StartTests.UiThread
 
@@ -17,14 +17,14 @@ Public Class RealTimeReportTests
     Public Sub BulkDealMenuOpensWindowWithItsRowsAndClosingGivesItemBack()
         m_oUi.Run(
             Sub()
-                If objfrmLogin.IsDisposed Then objfrmLogin = New frmClientLoginNew
-                If g_objMDIMain.IsDisposed Then g_objMDIMain = New MDImain
+                LoggedOut()
                 objfrmLogin.Show()
                 objfrmLogin.Controls.Find("xtbLogin", True)(0).Text = "ho1"
                 objfrmLogin.Controls.Find("xtbPassword", True)(0).Text = "demo@123"
                 g_sSERVERIP = "127.0.0.1"
                 g_iServerPort = m_oUi.Port
                 Assert.True(Connect2Server())
+                Assert.Equal("Do you want to keep this machine as your Main machine?Y/N", m_oUi.NextMessage())
                 m_oUi.WaitFor(Function() g_objMDIMain.Visible)
 
                 Dim oItem As ToolStripItem = MenuItem(g_objMDIMain.MainMenuStrip.Items, "mnuMoreReports_BulkDeal")
@@ -35,7 +35,17 @@ Public Class RealTimeReportTests
                 Assert.False(oItem.Enabled)
                 ofrmBulkDeal.Close()
                 m_oUi.WaitFor(Function() oItem.Enabled)
+                LoggedOut()
             End Sub)
+    End Sub
+
+    ''' <summary>The client as before any login (the other tests of the run start from there).</summary>
+    Private Shared Sub LoggedOut()
+        If Not objfrmLogin.IsDisposed Then Exit Sub
+        g_objclient.Disconnect("next test")
+        g_objMDIMain.Dispose()
+        g_objMDIMain = New MDImain
+        objfrmLogin = New frmClientLoginNew
     End Sub
 
     Private Shared Function MenuItem(ByVal oItems As ToolStripItemCollection, ByVal sName As String) As ToolStripItem

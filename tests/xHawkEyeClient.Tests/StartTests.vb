@@ -11,8 +11,8 @@ Imports System.Reflection
 ''' The client's windows live on one thread with a message loop (UiThread); the message boxes they show
 ''' are read and answered (Yes) by a timer on that thread.
 ''' </summary>
+<Collection("client")>
 Public Class StartTests
-    Implements IClassFixture(Of StartTests.UiThread)
 
     Private ReadOnly m_oUi As UiThread
 
@@ -89,6 +89,12 @@ Public Class StartTests
     ''' A thread with a message loop for the client's windows, the server stand-in on a free port with a
     ''' copy of its data, and a timer that answers the message boxes, keeping their texts.
     ''' </summary>
+    ''' <summary>The one client of the test run: its classes share the windows' thread.</summary>
+    <CollectionDefinition("client")>
+    Public Class ClientCollection
+        Implements ICollectionFixture(Of UiThread)
+    End Class
+
     Public Class UiThread
         Implements IDisposable
 

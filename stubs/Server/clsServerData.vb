@@ -12,6 +12,12 @@ Public Class clsServerData
     Private m_tScrips As clsTextTable
     Private m_tCaptions As clsTextTable
 
+    Public ReadOnly Property DataDir As String
+        Get
+            Return m_sDir
+        End Get
+    End Property
+
     Public Sub New(ByVal sDir As String)
         m_sDir = sDir
         m_tUsers = New clsTextTable(Path.Combine(sDir, "users.txt"))

@@ -55,6 +55,8 @@ Public Class clsSession
                 st.LoginID = LoginID
                 LoginID = ""
                 Send(st, MessageCodes.MSGCODE_CLIENT_LOGOUT_RESPONSE)
+            Case clsRecordStore.Claim(iCode)
+                clsRecordStore.Answer(Me, iCode, abData)
             Case Else
                 OnReportRequest(iCode, abData)
         End Select

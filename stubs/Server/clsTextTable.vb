@@ -7,6 +7,12 @@ Public Class clsTextTable
     Private m_asColumns As String() = New String() {}
     Public ReadOnly Rows As New List(Of Dictionary(Of String, String))
 
+    Public ReadOnly Property Columns As String()
+        Get
+            Return Array.ConvertAll(m_asColumns, Function(s) s.Trim)
+        End Get
+    End Property
+
     Public Sub New(ByVal sFile As String)
         m_sFile = sFile
         If Not File.Exists(sFile) Then Exit Sub

@@ -17,6 +17,8 @@ Partial Public Module mdlRes_HawkEye
             Case MessageCodes.MC_RaldavelNBFCReportNew, MessageCodes.MC_RaldavelNBFCReportNew1, MessageCodes.MC_PMLANEW,
                  MessageCodes.MC_PMLANEW_UPPER, MessageCodes.MC_PMLANEW_UPPER_FND, MessageCodes.MC_PMLANEW_LOWER
                 ProcessDTNew(Bytes2Process, iMsgCode)
+            Case MessageCodes.KitStatusResponse, MessageCodes.ViewLimitRequestResp, MessageCodes.LoadPayOutResponse, MessageCodes.CTCLRefreshData
+                g_objMDIMain.ShowScreenReply(Bytes2Process, iMsgCode)
         End Select
     End Sub
 

@@ -6,6 +6,7 @@
 '                                  table's first row fill the columns of one row
 '   #@key <Column>                 a request naming an existing row's key updates that row's
 '                                  non-empty columns; a new row with no key gets the next number
+'   #@new <Column> <Value>         the value a new row's column takes when the request has none
 '   #@list <code> [...]            a request answered by the list alone
 '   #@reply <code>                 the list: the rows (a branch login's own branch only) as a table
 Imports System.Reflection
@@ -51,10 +52,12 @@ Public Class clsRecordStore
             Dim sFile As String = FindStore(iCode)
             Dim asLines As String() = File.ReadAllLines(sFile)
             Dim sKey As String = "", iReply As Integer = 0, sStruct As String = Nothing
+            Dim oNew As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
             For Each sLine As String In asLines
                 Dim asWords As String() = Words(sLine)
                 If asWords.Length < 2 Then Continue For
                 If asWords(0) = "#@key" Then sKey = asWords(1)
+                If asWords(0) = "#@new" Then oNew(asWords(1)) = String.Join(" ", asWords.Skip(2))
                 If asWords(0) = "#@reply" Then iReply = clsReportFile.CodeOf(asWords(1))
                 If asWords(0) = "#@save" AndAlso asWords.Length > 2 AndAlso clsReportFile.CodeOf(asWords(1)) = iCode Then sStruct = asWords(2)
             Next
@@ -62,7 +65,7 @@ Public Class clsRecordStore
             If sStruct IsNot Nothing Then
                 Dim oValues As Dictionary(Of String, String) = ReadRequest(oSession, sStruct, abData)
                 If oValues Is Nothing Then Exit Sub
-                SaveRow(oTable, oValues, sKey, oUser)
+                SaveRow(oTable, oValues, sKey, oUser, oNew)
                 Log(Path.GetFileNameWithoutExtension(sFile) & ": saved " & If(sKey <> "", sKey & " " & oValues(sKey), "a row"))
             End If
             Dim lstRows As New List(Of String())
@@ -119,9 +122,10 @@ Public Class clsRecordStore
 
     ''' <summary>
     ''' Adds the row, or updates the row of the same key with the request's non-empty values. The
-    ''' columns the request lacks take: Date today, LoginID the login, BranchCode its branch.
+    ''' columns the request lacks take: Date today, LoginID the login, BranchCode its branch, others
+    ''' the store's #@new value.
     ''' </summary>
-    Private Shared Sub SaveRow(ByVal oTable As clsTextTable, ByVal oValues As Dictionary(Of String, String), ByVal sKey As String, ByVal oUser As Dictionary(Of String, String))
+    Private Shared Sub SaveRow(ByVal oTable As clsTextTable, ByVal oValues As Dictionary(Of String, String), ByVal sKey As String, ByVal oUser As Dictionary(Of String, String), ByVal oNew As Dictionary(Of String, String))
         Dim oRow As Dictionary(Of String, String) = Nothing
         If sKey <> "" AndAlso oValues.ContainsKey(sKey) AndAlso oValues(sKey) <> "" Then oRow = oTable.Find(sKey, oValues(sKey))
         If oRow Is Nothing Then
@@ -130,6 +134,9 @@ Public Class clsRecordStore
             oValues("LoginID") = oUser("LoginID")
             If Not oValues.ContainsKey("BranchCode") OrElse oValues("BranchCode") = "" Then oValues("BranchCode") = oUser("BranchID")
             If Not oValues.ContainsKey("Date") OrElse oValues("Date") = "" Then oValues("Date") = Now.ToString("yyyy-MM-dd")
+            For Each sCol As String In oNew.Keys
+                If Not oValues.ContainsKey(sCol) OrElse oValues(sCol) = "" Then oValues(sCol) = oNew(sCol)
+            Next
         End If
         For Each sCol As String In oTable.Columns
             If oValues.ContainsKey(sCol) AndAlso oValues(sCol) <> "" Then oRow(sCol) = oValues(sCol)

@@ -13,9 +13,12 @@ Partial Public Class frmKitAcceptReject
         Me.Close()
     End Sub
 
-    ''' <summary>Asks for the kits to verify.</summary>
+    ''' <summary>Asks for the kits to verify; their grid, which the designer creates but places nowhere, goes below the tabs.</summary>
     Private Sub frmKitAcceptReject_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
+            C1FlexGrid1.Height = 150
+            C1FlexGrid1.Dock = DockStyle.Bottom
+            Me.Controls.Add(C1FlexGrid1)
             g_objMDIMain.SendScreenRequest(Me, New KitStatusRequest With {.RefNo = ""}, MessageCodes.KitStatusRequest, MessageCodes.KitStatusResponse)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
@@ -37,7 +40,7 @@ Partial Public Class frmKitAcceptReject
         End Try
     End Sub
 
-    ''' <summary>Verify: the kit of the reference no. (or of the picked row) shows its holder.</summary>
+    ''' <summary>Verify: the kit of the reference no. (or of the picked row) shows its holder, and Approve comes up.</summary>
     Private Sub btnView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnView.Click
         If Not HasRefNo() Then Exit Sub
         For r As Integer = C1FlexGrid1.Rows.Fixed To C1FlexGrid1.Rows.Count - 1
@@ -45,6 +48,7 @@ Partial Public Class frmKitAcceptReject
                 C1FlexGrid1.Row = r
                 xtbFirstName.Text = CStr(C1FlexGrid1(r, "FirstName"))
                 xtbPanNo.Text = CStr(C1FlexGrid1(r, "PanNo"))
+                btnApprove.Visible = True
                 Exit Sub
             End If
         Next

@@ -1,5 +1,4 @@
 Imports xCommonStruct.mdlStructures1
-Imports xHawkEyeStructures.mdstructlKitDetail
 
 Namespace xHawkEyeClient
 Partial Public Class frmTabKitTransaction
@@ -20,14 +19,14 @@ Partial Public Class frmTabKitTransaction
                 xtbFirstName.Focus()
                 Exit Sub
             End If
-            Dim stKit As New KitRequest
-            stKit.RefNo = xtbRefNo.Text.Trim
-            stKit.FirstName = xtbFirstName.Text.Trim
-            stKit.LastName = xtbLastName.Text.Trim
-            stKit.PanNo = xtbPanNo.Text.Trim
-            stKit.Loginid = g_sLoginId
-            m_sRefNO = stKit.RefNo
-            g_objMDIMain.SendScreenRequest(Me, stKit, MessageCodes.KitTransactionRequest, MessageCodes.KitStatusResponse)
+            ' A table, not 010's KitRequest: that structure holds a Date, which Mono cannot marshal.
+            Dim dtKit As New DataTable("Kit")
+            For Each sCol As String In New String() {"RefNo", "FirstName", "LastName", "PanNo"}
+                dtKit.Columns.Add(sCol)
+            Next
+            dtKit.Rows.Add(xtbRefNo.Text.Trim, xtbFirstName.Text.Trim, xtbLastName.Text.Trim, xtbPanNo.Text.Trim)
+            m_sRefNO = xtbRefNo.Text.Trim
+            g_objMDIMain.SendScreenRequest(Me, dtKit, MessageCodes.KitTransactionRequest, MessageCodes.KitStatusResponse)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try

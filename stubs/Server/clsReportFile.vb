@@ -110,7 +110,7 @@ Public Class clsReportFile
         Dim tPacket As Type = FindStructure(sStruct)
         Dim fiRecs As FieldInfo = Array.Find(tPacket.GetFields(BindingFlags.Public Or BindingFlags.Instance),
             Function(f) f.FieldType.IsArray AndAlso f.FieldType.GetElementType.IsValueType AndAlso Not f.FieldType.GetElementType.IsPrimitive AndAlso Not f.FieldType.GetElementType.IsEnum)
-        Dim iPerPacket As Integer = If(fiRecs Is Nothing, 1, fiRecs.GetCustomAttribute(Of MarshalAsAttribute)().SizeConst)
+        Dim iPerPacket As Integer = If(fiRecs Is Nothing, 1, CType(fiRecs.GetValue(Blank(tPacket)), Array).Length)
         Dim iPackets As Integer = Math.Max(1, CInt(Math.Ceiling(lstRows.Count / iPerPacket)))
         Dim lstPackets As New List(Of Object)
         For p As Integer = 0 To iPackets - 1
@@ -142,32 +142,12 @@ Public Class clsReportFile
         Throw New ArgumentException("no structure " & sName)
     End Function
 
-    ''' <summary>
-    ''' A boxed structure whose fixed-size arrays (and those of its records) are all allocated. Boxes
-    ''' are held as ValueType: Visual Basic copies a box held as Object when it is passed on, so the
-    ''' members set would be lost.
-    ''' </summary>
+    ''' <summary>A boxed structure read from zeros, so the marshaller allocates its fixed-size arrays (and its records').</summary>
     Public Shared Function Blank(ByVal t As Type) As Object
-        Dim o As ValueType = CType(Activator.CreateInstance(t), ValueType)
-        For Each fi As FieldInfo In t.GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
-            Dim oAttr As MarshalAsAttribute = fi.GetCustomAttribute(Of MarshalAsAttribute)()
-            If fi.FieldType.IsArray AndAlso oAttr IsNot Nothing AndAlso oAttr.SizeConst > 0 Then
-                Dim tElem As Type = fi.FieldType.GetElementType
-                Dim a As Array = Array.CreateInstance(tElem, oAttr.SizeConst)
-                If tElem.IsValueType AndAlso Not tElem.IsPrimitive AndAlso Not tElem.IsEnum Then
-                    For i As Integer = 0 To a.Length - 1
-                        a.SetValue(Blank(tElem), i)
-                    Next
-                End If
-                fi.SetValue(o, a)
-            ElseIf fi.FieldType.IsValueType AndAlso Not fi.FieldType.IsPrimitive AndAlso Not fi.FieldType.IsEnum AndAlso fi.FieldType IsNot GetType(Decimal) AndAlso fi.FieldType IsNot GetType(Date) Then
-                fi.SetValue(o, Blank(fi.FieldType))
-            End If
-        Next
-        Return o
+        Return ClientServer.mdlCommon.Bytes2Struct(New Byte(Marshal.SizeOf(t) - 1) {}, t)
     End Function
 
-    ''' <summary>Each column whose name is a public field or property of the boxed structure sets it.</summary>
+    ''' <summary>Each column whose name is a public field or property of the boxed structure sets it (ValueType, so Visual Basic does not copy the box).</summary>
     Private Shared Sub Fill(ByVal oStruct As ValueType, ByVal asColumns As String(), ByVal asRow As String())
         For c As Integer = 0 To asColumns.Length - 1
             Dim sCol As String = asColumns(c)

@@ -1,10 +1,13 @@
+Imports System.IO
+Imports System.Reflection
 Imports System.Windows.Forms
 
 ''' <summary>
 ''' A frmClientRealTime report opened through its menu item after a real login: the window asks for
-''' its report, shows the stand-in's rows, and closing it gives the item back.
+''' its report, shows the stand-in's rows, closing it gives the item back, and without data it shows the
+''' server's message.
 ''' </summary>
-<Collection("client")>
+<Collection("Client")>
 Public Class RealTimeReportTests
 
     Private ReadOnly m_oUi As StartTests.UiThread
@@ -24,7 +27,6 @@ Public Class RealTimeReportTests
                 g_sSERVERIP = "127.0.0.1"
                 g_iServerPort = m_oUi.Port
                 Assert.True(Connect2Server())
-                Assert.Equal("Do you want to keep this machine as your Main machine?Y/N", m_oUi.NextMessage())
                 m_oUi.WaitFor(Function() g_objMDIMain.Visible)
 
                 Dim oItem As ToolStripItem = MenuItem(g_objMDIMain.MainMenuStrip.Items, "mnuMoreReports_BulkDeal")
@@ -35,6 +37,14 @@ Public Class RealTimeReportTests
                 Assert.False(oItem.Enabled)
                 ofrmBulkDeal.Close()
                 m_oUi.WaitFor(Function() oItem.Enabled)
+
+                Dim sDataDir As String = CStr(GetType(Server.clsServerData).GetField("m_sDir", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Server.mdlMain.g_oData))
+                File.Delete(Path.Combine(sDataDir, "reports", "BulkDeal.txt"))
+                oItem.PerformClick()
+                Dim sMsg As String = m_oUi.NextMessage()
+                If sMsg.StartsWith("Do you want to keep this machine") Then sMsg = m_oUi.NextMessage()
+                Assert.Equal("No data held for BulkDeal", sMsg)
+                ofrmBulkDeal.Close()
                 LoggedOut()
             End Sub)
     End Sub

@@ -11,7 +11,7 @@ Imports System.Reflection
 ''' The client's windows live on one thread with a message loop (UiThread); the message boxes they show
 ''' are read and answered (Yes) by a timer on that thread.
 ''' </summary>
-<Collection("client")>
+<Collection("Client")>
 Public Class StartTests
 
     Private ReadOnly m_oUi As UiThread
@@ -85,16 +85,16 @@ Public Class StartTests
         DirectCast(oForm.Controls.Find("btnDone", True)(0), Button).PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' A thread with a message loop for the client's windows, the server stand-in on a free port with a
-    ''' copy of its data, and a timer that answers the message boxes, keeping their texts.
-    ''' </summary>
-    ''' <summary>The one client of the test run: its classes share the windows' thread.</summary>
-    <CollectionDefinition("client")>
+    ''' <summary>The client's test classes share one UiThread: the client's windows and connection are the program's globals.</summary>
+    <CollectionDefinition("Client")>
     Public Class ClientCollection
         Implements ICollectionFixture(Of UiThread)
     End Class
 
+    ''' <summary>
+    ''' A thread with a message loop for the client's windows, the server stand-in on a free port with a
+    ''' copy of its data, and a timer that answers the message boxes, keeping their texts.
+    ''' </summary>
     Public Class UiThread
         Implements IDisposable
 

@@ -154,18 +154,6 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuCLPosition_AllClients_CompanyWisePosition_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCLPosition_AllClients_CompanyWisePosition.Click
-        Try
-            If oFrmCompanyWisePosition Is Nothing OrElse oFrmCompanyWisePosition.IsDisposed Then oFrmCompanyWisePosition = New frmRMSReports(eReportViewType.CompanyWisePosition)
-            oFrmCompanyWisePosition.MdiParent = Me
-            mnuCLPosition_AllClients_CompanyWisePosition.Enabled = False
-            oFrmCompanyWisePosition.Title = "Company Wise Position"
-            oFrmCompanyWisePosition.Show()
-        Catch ex As Exception
-            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
-        End Try
-    End Sub
-
     Private Sub mnuMoreReports_CLPosnWithBODTM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMoreReports_CLPosnWithBODTM.Click
         Try
             If ofrmClientpositionWithBODTM Is Nothing OrElse ofrmClientpositionWithBODTM.IsDisposed Then ofrmClientpositionWithBODTM = New frmClientRealTime
@@ -348,6 +336,7 @@ Partial Public Class MDImain
             mnuMarginReports_M2MFNOSummaryVenV.Enabled = False
             oFrmM2MFnoSummaryV.Title = "FNO M2M Summary V"
             oFrmM2MFnoSummaryV.Show()
+            oFrmM2MFnoSummaryV.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -439,6 +428,7 @@ Partial Public Class MDImain
             ofrmCombinedCashQty.Title = "Combined Scrip Wise Cash Qty"
             Add2HT(ofrmCombinedCashQty, sender)
             ofrmCombinedCashQty.Show()
+            ofrmCombinedCashQty.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -453,6 +443,7 @@ Partial Public Class MDImain
             ofrmCombinedFNOQty.Title = "Combined Scrip Wise FNO Qty"
             Add2HT(ofrmCombinedFNOQty, sender)
             ofrmCombinedFNOQty.Show()
+            ofrmCombinedFNOQty.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -513,19 +504,6 @@ Partial Public Class MDImain
 #End Region
 
 #Region "Windows of 026"
-    ''' <summary>PMLA: the dual report asks for its report as it loads (ReqOnLoad); oFrmPMLANew_ReqportReq sends it.</summary>
-    Private Sub mnuAMLA_PMLA_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuAMLA_PMLA.Click
-        Try
-            If oFrmPMLANew Is Nothing OrElse oFrmPMLANew.IsDisposed Then oFrmPMLANew = New xHawkeyeClientUtil.frmDualDynamincReport(GetLoginIDForDataReq().Trim, eReportViewType.PMLA, MessageCodes.MC_PMLANEW, xCommonStruct.Custom.ExchSegment.ALL) With {.ReqOnLoad = True}
-            oFrmPMLANew.MdiParent = Me
-            mnuAMLA_PMLA.Enabled = False
-            oFrmPMLANew.Title = "PMLA"
-            oFrmPMLANew.Show()
-        Catch ex As Exception
-            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
-        End Try
-    End Sub
-
     ''' <summary>The exchange member master (entry screen); it asks for a member as its id is entered.</summary>
     Private Sub mnuCMTMUtils_Masters_Members_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCMTMUtils_Masters_Members.Click
         Try
@@ -540,13 +518,14 @@ Partial Public Class MDImain
     End Sub
 
     ''' <summary>
-    ''' The commodity latest SPAN windows: the window's request (Refresh) goes out through its
+    ''' The commodity latest SPAN windows ask as they open (ReqOnLoad) and on Refresh, through their
     ''' ReportReq handler in mdlRes_ClientCommon.11 with the code given here.
     ''' </summary>
     Private Sub mnuCommodity_NCDEX_LATESTSPAN_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_NCDEX_LATESTSPAN.Click
         Try
             If ofrmNCDEXLatestSPANnew Is Nothing OrElse ofrmNCDEXLatestSPANnew.IsDisposed Then ofrmNCDEXLatestSPANnew = New xHawkeyeClientUtil.frmDevxReportsNew(GetLoginIDForDataReq().Trim, eReportViewType.NCDEXLatestSPAN, MessageCodes.NCDEXLatestSPANNEW, xCommonStruct.Custom.ExchSegment.NCDEX)
             ofrmNCDEXLatestSPANnew.MdiParent = Me
+            ofrmNCDEXLatestSPANnew.ReqOnLoad = True
             mnuCommodity_NCDEX_LATESTSPAN.Enabled = False
             ofrmNCDEXLatestSPANnew.Title = "NCDEX Latest SPAN"
             ofrmNCDEXLatestSPANnew.Show()
@@ -559,6 +538,7 @@ Partial Public Class MDImain
         Try
             If ofrmMCXLatestSPANnew Is Nothing OrElse ofrmMCXLatestSPANnew.IsDisposed Then ofrmMCXLatestSPANnew = New xHawkeyeClientUtil.frmDevxReportsNew(GetLoginIDForDataReq().Trim, eReportViewType.MCXLatestSPAN, MessageCodes.MCXLatestSPANNEW, xCommonStruct.Custom.ExchSegment.MCX)
             ofrmMCXLatestSPANnew.MdiParent = Me
+            ofrmMCXLatestSPANnew.ReqOnLoad = True
             mnuCommodity_MCX_LATESTSPAN.Enabled = False
             ofrmMCXLatestSPANnew.Title = "MCX Latest SPAN"
             ofrmMCXLatestSPANnew.Show()
@@ -571,6 +551,7 @@ Partial Public Class MDImain
         Try
             If ofrmBSECOMMLatestSPANnew Is Nothing OrElse ofrmBSECOMMLatestSPANnew.IsDisposed Then ofrmBSECOMMLatestSPANnew = New xHawkeyeClientUtil.frmDevxReportsNew(GetLoginIDForDataReq().Trim, eReportViewType.BSECOMMLatestSpan, MessageCodes.BSECOMMLatestSPANNEW, xCommonStruct.Custom.ExchSegment.BSECOMM)
             ofrmBSECOMMLatestSPANnew.MdiParent = Me
+            ofrmBSECOMMLatestSPANnew.ReqOnLoad = True
             mnuCommodity_BseCommodity_LatestSPAN.Enabled = False
             ofrmBSECOMMLatestSPANnew.Title = "Latest SPAN"
             ofrmBSECOMMLatestSPANnew.Show()

@@ -21,6 +21,8 @@ Partial Public Module mdlRes_HawkEye
             Case MessageCodes.NCDEXLatestSPANNEW : ProcessNCDEXLATESTSPANResponseNew(Bytes2Process)
             Case MessageCodes.BSECOMMLatestSPANNEW : ProcessBSECOMMLATESTSPANResponseNew(Bytes2Process)
             Case MessageCodes.MCXLatestSPANNEW : ProcessMCXLATESTSPANResponseNew(Bytes2Process)
+            Case MessageCodes.KitStatusResponse, MessageCodes.ViewLimitRequestResp, MessageCodes.LoadPayOutResponse, MessageCodes.CTCLRefreshData
+                g_objMDIMain.ShowScreenReply(Bytes2Process, iMsgCode)
         End Select
     End Sub
 

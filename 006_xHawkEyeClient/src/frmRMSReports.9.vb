@@ -32,7 +32,7 @@ Partial Public Class frmRMSReports
     Public Sub SendClientReq2Server()
         Try
             Dim oCode As xCommonStruct.mdlStructures1.MessageCodes = xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST
-            [Enum].TryParse(m_ReportView.ToString, oCode)
+            If Not [Enum].TryParse(m_ReportView.ToString, oCode) Then oCode = xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST
             Me.Text = Title & " : Data Requested.... "
             SendClientPosnRequest(xtbClientCode.Text.Trim, oCode)
             ShowActivity(Now.TimeOfDay.ToString & ": " & Title & " Request :: " & xtbClientCode.Text.Trim, False, False)

@@ -19,13 +19,19 @@ Partial Public Class MDImain
     ''' <summary>Reply code to the screen whose request it answers.</summary>
     Private ReadOnly m_dictScreenReplies As New Dictionary(Of MessageCodes, Form)
 
-    ''' <summary>Shows the screen (a new one when it was closed) as a child; its menu item waits for it to close.</summary>
+    ''' <summary>
+    ''' Shows the screen (a new one when it was closed) as a child captioned as its menu item, which
+    ''' waits for this window to close; a window already open (another item's) is only brought up.
+    ''' </summary>
     Private Sub OpenScreen(Of T As {Form, New})(ByRef oForm As T, ByVal oMenu As ToolStripMenuItem)
         Try
             If oForm Is Nothing OrElse oForm.IsDisposed Then oForm = New T
-            oForm.MdiParent = Me
-            Add2HT(oForm.Name, oMenu)
-            oMenu.Enabled = False
+            If Not oForm.Visible Then
+                oForm.MdiParent = Me
+                oForm.Text = oMenu.Text
+                Add2HT(oForm, oMenu)
+                oMenu.Enabled = False
+            End If
             oForm.Show()
             oForm.Activate()
         Catch ex As Exception
@@ -64,18 +70,21 @@ Partial Public Class MDImain
     End Sub
 
     ''' <summary>Sends a screen's request (a structure, or a table of one row); its reply goes to the screen's PopulateData.</summary>
-    Public Sub SendScreenRequest(ByVal oForm As Form, ByVal oRequest As Object, ByVal iCode As MessageCodes, ByVal iReplyCode As MessageCodes)
-        m_dictScreenReplies(iReplyCode) = oForm
+    Public Sub SendScreenRequest(ByVal oForm As Form, ByVal oRequest As Object, ByVal iCode As MessageCodes, ByVal ParamArray aiReplyCodes() As MessageCodes)
+        For Each iReplyCode As MessageCodes In aiReplyCodes
+            m_dictScreenReplies(iReplyCode) = oForm
+        Next
         If TypeOf oRequest Is DataTable Then SendData2Server(CType(oRequest, DataTable), iCode) Else SendData2Server1(oRequest, iCode, -1)
     End Sub
 
-    ''' <summary>A table reply of an entry screen's request: once whole, to the screen's PopulateData.</summary>
+    ''' <summary>A table reply of an entry screen's request: once whole, named after its code, to the screen's PopulateData.</summary>
     Public Sub ShowScreenReply(ByVal Bytes2Process() As Byte, ByVal iMsgCode As MessageCodes)
         Try
             Dim oForm As Form = Nothing
             If Not m_dictScreenReplies.TryGetValue(iMsgCode, oForm) Then Exit Sub
             Dim stRet As stRetDataDt = ProcessDtData(Bytes2Process, eRetType.COMPRESS_FLAG_MC, MessageCodes.MC_DRV)
             If Not stRet.SendComp OrElse oForm.IsDisposed Then Exit Sub
+            stRet.dt.TableName = iMsgCode.ToString
             oForm.Invoke(New Action(Sub() CallByName(oForm, "PopulateData", CallType.Method, stRet.dt)))
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())

@@ -3,7 +3,6 @@ Namespace xHawkEyeClient
 ''' Types of the utility window (frmUtility): which utility entry the window is opened for.
 ''' </summary>
 Public Class clsUtilityStructures
-
     Public Enum eUtilityType
         Circulars
         ChequeRequest
@@ -11,7 +10,7 @@ Public Class clsUtilityStructures
         Journals
         AssetRegister
         CMS
+        Voucher
     End Enum
-
 End Class
 End Namespace

@@ -41,7 +41,7 @@ Partial Public Module mdlRes_ClientCommon
     Public WithEvents oFrmClientPosition As frmDevXReport
     Public WithEvents ofrmClientRT As frmClientRealTime
     Public WithEvents ofrmClientRTCOmm As frmClientRealTime
-    Public WithEvents ofrmClSnapShot As frmDevXReport
+    Public WithEvents ofrmClSnapShot As frmClientsSnapShot
     Public WithEvents oFrmClWiseScripWisePortfolioNew As frmDevXReport
     Public WithEvents oFrmCombinedClientLimit As frmDevXReport
     Public WithEvents oFrmCombinedClientOIV As frmDevXReport

@@ -17,7 +17,12 @@ Partial Public Module mdlRes_HawkEye
             Case MessageCodes.MC_RaldavelNBFCReportNew, MessageCodes.MC_RaldavelNBFCReportNew1, MessageCodes.MC_PMLANEW,
                  MessageCodes.MC_PMLANEW_UPPER, MessageCodes.MC_PMLANEW_UPPER_FND, MessageCodes.MC_PMLANEW_LOWER
                 ProcessDTNew(Bytes2Process, iMsgCode)
-            Case MessageCodes.KitStatusResponse, MessageCodes.ViewLimitRequestResp, MessageCodes.LoadPayOutResponse, MessageCodes.CTCLRefreshData
+            Case MessageCodes.KitStatusResponse, MessageCodes.ViewLimitRequestResp, MessageCodes.LoadPayOutResponse, MessageCodes.CTCLRefreshData,
+                 MessageCodes.CSS_ClPersonalDetResp, MessageCodes.CSS_ClientDetailResponse, MessageCodes.CSS_LedgerBalanceResp, MessageCodes.CSS_HoldingPosn,
+                 MessageCodes.CSS_ClientRTCashResp, MessageCodes.CSS_ClientRTFNOResp, MessageCodes.CSS_MCXClPosnwithBOD, MessageCodes.CSS_NCDEXclPosnwithBOD,
+                 MessageCodes.CSS_NSESX, MessageCodes.CSS_MCXSX, MessageCodes.CSS_ClientTradesResp, MessageCodes.CSS_NakedSell,
+                 MessageCodes.Util_PendingRespHO, MessageCodes.Util_SearchCircResp, MessageCodes.Util_PendingJVRespHO, MessageCodes.Util_PendingJoRespHO,
+                 MessageCodes.Util_PendingAssetResp, MessageCodes.Util_CMSPendingResp, MessageCodes.Util_GetUnCheckedVchrsResp
                 g_objMDIMain.ShowScreenReply(Bytes2Process, iMsgCode)
         End Select
     End Sub

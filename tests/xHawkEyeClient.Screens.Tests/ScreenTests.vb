@@ -4,7 +4,8 @@ Imports System.Windows.Forms
 
 ''' <summary>
 ''' The entry screens with rules of their own, opened from their menu items after a real login (ho1)
-''' against the server stand-in: kit punching and verification, limit approval, the Greek calculator.
+''' against the server stand-in: kit punching and verification, limit approval, the Greek calculator,
+''' the utility entries.
 ''' </summary>
 Public Class ScreenTests
     Implements IClassFixture(Of StartTests.UiThread)
@@ -108,6 +109,24 @@ Public Class ScreenTests
                 Assert.Equal("13.27", Member(oForm, "txtCT").Text)
                 Assert.Equal("3.75", Member(oForm, "txtPT").Text)
                 Assert.Equal("0.7257", Member(oForm, "txtDeltaC").Text)
+                oForm.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub JVEntryNeedsItsAmountAndClientThenIsSavedAsPending()
+        m_oUi.Run(
+            Sub()
+                Dim oForm As Form = OpenFromMenu("mnuUtilities_JV_Entry", "frmUtility")
+                Dim grd As C1.Win.C1FlexGrid.C1FlexGrid = DirectCast(Member(oForm, "c1fgUtility"), C1.Win.C1FlexGrid.C1FlexGrid)
+                m_oUi.WaitFor(Function() grd.Rows.Count - grd.Rows.Fixed = 2)
+                Click(oForm, "btnJVSave")
+                Assert.Equal("Enter Amount", m_oUi.NextMessage())
+                Member(oForm, "XtbJVAmt").Text = "2500"
+                Member(oForm, "XtbJVClientCode").Text = "C003"
+                Click(oForm, "btnJVSave")
+                Assert.Equal("JV Entry 3 saved: Pending", m_oUi.NextMessage())
+                Assert.Equal("C003", CStr(grd(grd.Rows.Count - 1, "ClientCode")))
                 oForm.Close()
             End Sub)
     End Sub

@@ -1836,9 +1836,13 @@ Public Module mdlStructures1
         <Description("")> EntityBanScrip = 19100
         <Description("Surveillance Data")> SurveillanceData = 19101
         <Description("")> MCXClPosnWithBODNew = 19102
+        <Description("MCXClpositionWithBODNew")> MCXClpositionWithBODNew = 19102
         <Description("")> NCDEXClPosnWithBODNew = 19103
+        <Description("NCDEXClpositionWithBODNew")> NCDEXClpositionWithBODNew = 19103
         <Description("NSE-SX Client Position Report")> NSESXClPosnWithBODNew = 19104
+        <Description("NSESXClpositionWithBODNew")> NSESXClpositionWithBODNew = 19104
         <Description("")> MCXSXClPosnWithBODNew = 19105
+        <Description("MCXSXClpositionWithBODNew")> MCXSXClpositionWithBODNew = 19105
         <Description("Financial Obligation")> FinancialObligation = 19106
         <Description("Security Obligation")> SecurityObligation = 19107
         <Description("NBFC Risk Report")> NBFCRiskReport = 19108
@@ -2097,7 +2101,9 @@ Public Module mdlStructures1
         <Description("CLPosnBODTMNew")> CLPosnBODTMNew = 19351
         <Description("NewPriviNex1")> NewPriviNexM2M1 = 19352
         <Description("MCX Live Margin")> MCXLiveMargin = 19353
+        <Description("MCXLiveMargins")> MCXLiveMargins = 19353
         <Description("NCDEX Live Margin")> NCDEXLiveMargin = 19354
+        <Description("NcdexLiveMargins")> NcdexLiveMargins = 19354
         <Description("OnlineMarginMonitor")> OnlineMarginMonitor = 19355
         <Description("ScripMarginClient")> ScripMarginClient = 19356
         <Description("ClientPosition")> ClientPosition = 19357

@@ -471,6 +471,7 @@ Public Module mdlStructures1
         <Description("BSE Group Wise Cash Qty Details")> BSEGroupWiseCashQtyDetails = &H1DC
         <Description("Client Ledger Balance History")> ClientledBalHistory = &H1DD
         <Description("Circuit Observation II")> CircuitObservationII = &H1DE
+        <Description("CircuitObservation2")> CircuitObservation2 = 478
         <Description("Circuit Observation II Details")> CircuitObservationIIDetails = &H1DF
         <Description("")> ClientBackOfficeDetails = &H1E0
         <Description("")> GetClientBOSegment = &H1E1
@@ -873,6 +874,7 @@ Public Module mdlStructures1
         <Description("Branch Wise MCX NCDEX Combined  TurnOver")> BranchWiseMCXNCDEXCommodityTurnOver = &H3BA
         <Description("")> MappedData = &H3BB
         <Description("")> ClientReport = &H3BC
+        <Description("RiskObservation")> RiskObservation = 956
         <Description("")> Ticker = &H3BD
         <Description("Risk Monitoring Summary")> RiskMonitoringSummary = &H3BE
         <Description("All Segment M2M Report")> AllSegmentM2MReport = &H3BF
@@ -2095,6 +2097,7 @@ Public Module mdlStructures1
         <Description("DebitClientTrading ")> DebitClientTrading = 19349
         <Description("DebitClientTradingDetails")> DebitClientTradingDetails = 19350
         <Description("CLPosnBODTMNew")> CLPosnBODTMNew = 19351
+        <Description("CmpCLPosnBODTMNEW")> CmpCLPosnBODTMNEW = 19351
         <Description("NewPriviNex1")> NewPriviNexM2M1 = 19352
         <Description("MCX Live Margin")> MCXLiveMargin = 19353
         <Description("NCDEX Live Margin")> NCDEXLiveMargin = 19354
@@ -2110,6 +2113,7 @@ Public Module mdlStructures1
         <Description("DownloadMTMFiles")> DownloadMTMFiles = 19364
         <Description("DownloadReverseFiles")> DownloadReverseFiles = 19365
         <Description("VenClientPosn")> VenClientPosn = 19366
+        <Description("VenClientPosition")> VenClientPosition = 19366
         <Description("AlertClientsFOTrade")> AlertClientsFOTrade = 19367
         <Description("NewMTMReport")> NewMTMReport = 19368
         <Description("VenScripConc")> VenScripConc = 19369

@@ -114,13 +114,13 @@ Public Class clsReportFile
         Dim iPackets As Integer = Math.Max(1, CInt(Math.Ceiling(lstRows.Count / iPerPacket)))
         Dim lstPackets As New List(Of Object)
         For p As Integer = 0 To iPackets - 1
-            Dim oPacket As Object = Blank(tPacket)
+            Dim oPacket As ValueType = Blank(tPacket)
             Dim lstChunk As List(Of String()) = lstRows.GetRange(p * iPerPacket, Math.Min(iPerPacket, lstRows.Count - p * iPerPacket))
             If lstChunk.Count > 0 Then Fill(oPacket, asColumns, lstChunk(0))
             If fiRecs IsNot Nothing Then
                 Dim aRecs As Array = CType(fiRecs.GetValue(oPacket), Array)
                 For r As Integer = 0 To lstChunk.Count - 1
-                    Dim oRec As Object = aRecs.GetValue(r)
+                    Dim oRec As ValueType = CType(aRecs.GetValue(r), ValueType)
                     Fill(oRec, asColumns, lstChunk(r))
                     aRecs.SetValue(oRec, r)
                 Next
@@ -143,8 +143,8 @@ Public Class clsReportFile
     End Function
 
     ''' <summary>A boxed structure whose fixed-size arrays (and those of its records) are all allocated.</summary>
-    Public Shared Function Blank(ByVal t As Type) As Object
-        Dim o As Object = Activator.CreateInstance(t)
+    Public Shared Function Blank(ByVal t As Type) As ValueType
+        Dim o As ValueType = CType(Activator.CreateInstance(t), ValueType)
         For Each fi As FieldInfo In t.GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
             Dim oAttr As MarshalAsAttribute = fi.GetCustomAttribute(Of MarshalAsAttribute)()
             If fi.FieldType.IsArray AndAlso oAttr IsNot Nothing AndAlso oAttr.SizeConst > 0 Then
@@ -164,7 +164,7 @@ Public Class clsReportFile
     End Function
 
     ''' <summary>Each column whose name is a public field or property of the boxed structure sets it.</summary>
-    Private Shared Sub Fill(ByVal oStruct As Object, ByVal asColumns As String(), ByVal asRow As String())
+    Private Shared Sub Fill(ByVal oStruct As ValueType, ByVal asColumns As String(), ByVal asRow As String())
         For c As Integer = 0 To asColumns.Length - 1
             Dim sCol As String = asColumns(c)
             Dim mi As MemberInfo = Array.Find(oStruct.GetType.GetMembers(BindingFlags.Public Or BindingFlags.Instance),
@@ -174,7 +174,7 @@ Public Class clsReportFile
     End Sub
 
     ''' <summary>Sets a member from its text: numbers, yes/no flags, enum names, and dates (a date in a whole-number member is its seconds since 1980).</summary>
-    Private Shared Sub SetMember(ByVal oStruct As Object, ByVal mi As MemberInfo, ByVal sValue As String)
+    Private Shared Sub SetMember(ByVal oStruct As ValueType, ByVal mi As MemberInfo, ByVal sValue As String)
         Dim t As Type = If(TypeOf mi Is FieldInfo, CType(mi, FieldInfo).FieldType, CType(mi, PropertyInfo).PropertyType)
         Dim oValue As Object
         Dim dtValue As Date

@@ -17,6 +17,8 @@ Partial Public Module mdlRes_HawkEye
             Case MessageCodes.MC_RaldavelNBFCReportNew, MessageCodes.MC_RaldavelNBFCReportNew1, MessageCodes.MC_PMLANEW,
                  MessageCodes.MC_PMLANEW_UPPER, MessageCodes.MC_PMLANEW_UPPER_FND, MessageCodes.MC_PMLANEW_LOWER
                 ProcessDTNew(Bytes2Process, iMsgCode)
+            Case MessageCodes.KitStatusResponse, MessageCodes.ViewLimitRequestResp, MessageCodes.LoadPayOutResponse, MessageCodes.CTCLRefreshData
+                g_objMDIMain.ShowScreenReply(Bytes2Process, iMsgCode)
         End Select
     End Sub
 
@@ -49,7 +51,7 @@ Partial Public Module mdlRes_HawkEye
     ''' the record. A packet without such an array is one row itself. Records whose values are all
     ''' empty or zero are the unused slots of a fixed-size packet and are left out.
     ''' </summary>
-    Private Function Resp2Table(ByVal alPackets As ArrayList) As DataTable
+    Friend Function Resp2Table(ByVal alPackets As ArrayList) As DataTable
         Dim dt As New DataTable
         For Each oPacket As Object In alPackets
             Dim aRecs As Array = Nothing

@@ -150,7 +150,7 @@ Partial Public Class frmClientRealTime
     Private Sub SendViewRequest(Optional ByVal iDataWithZero As Integer = 0)
         Try
             Dim oCode As xCommonStruct.mdlStructures1.MessageCodes
-            If Not [Enum].TryParse(m_ReportView.ToString, oCode) Then
+            If Not [Enum].TryParse(m_ReportView.ToString, True, oCode) Then
                 Me.Cursor = Cursors.Default
                 ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " : no server request for this report", False, False)
                 Exit Sub

@@ -1117,19 +1117,6 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuMoreReports_BulkDeal_Click(sender As System.Object, e As System.EventArgs) Handles mnuMoreReports_BulkDeal.Click
-        Try
-            If ofrmBulkDeal Is Nothing OrElse ofrmBulkDeal.IsDisposed Then ofrmBulkDeal = New frmClientRealTime
-            ofrmBulkDeal.MdiParent = Me
-            ofrmBulkDeal.ReportView = eReportViewType.BulkDeal
-            mnuMoreReports_BulkDeal.Enabled = False
-            ofrmBulkDeal.Title = mnuMoreReports_BulkDeal.Text
-            ofrmBulkDeal.Show()
-        Catch ex As Exception
-            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
-        End Try
-    End Sub
-
     Private Sub mnuMoreReports_CapitalManagement_Click(sender As System.Object, e As System.EventArgs) Handles mnuMoreReports_CapitalManagement.Click
         Try
             If ofrmCapitalManagement Is Nothing OrElse ofrmCapitalManagement.IsDisposed Then ofrmCapitalManagement = New frmDevXReport

@@ -353,13 +353,15 @@ Public Class clsClient
             Dim theSocPkt = New clsSocketPacket()
             theSocPkt.thisSocket = m_socClient
             theSocPkt.dataBuffer = BytesToSend
+            ' The flag is read and taken under the queue's lock, so a send completing on another
+            ' thread cannot free it between this packet's enqueue and the check.
+            Dim bSendNow As Boolean
             SyncLock m_bSendQueue
                 m_bSendQueue.Enqueue(theSocPkt)
-            End SyncLock
-            If m_bSendQueue.Count = 1 AndAlso m_bCanSend Then
+                bSendNow = m_bCanSend
                 m_bCanSend = False
-                DeQueueSendPkts()
-            End If
+            End SyncLock
+            If bSendNow Then DeQueueSendPkts()
             Return True
         Catch ex As ObjectDisposedException
             RaiseDisconnectEvent()
@@ -378,15 +380,13 @@ Public Class clsClient
     Private Sub DeQueueSendPkts()
         Dim BytesToSend As Byte() = {}
         Try
-            If m_bSendQueue.Count > 0 Then
-                Dim theSocPkt As clsSocketPacket
-                SyncLock m_bSendQueue
-                    theSocPkt = m_bSendQueue.Dequeue()
-                End SyncLock
+            Dim theSocPkt As clsSocketPacket = Nothing
+            SyncLock m_bSendQueue
+                If m_bSendQueue.Count > 0 Then theSocPkt = m_bSendQueue.Dequeue() Else m_bCanSend = True
+            End SyncLock
+            If theSocPkt IsNot Nothing Then
                 BytesToSend = theSocPkt.dataBuffer
                 m_socClient.BeginSend(BytesToSend, 0, BytesToSend.Length, SocketFlags.None, New AsyncCallback(AddressOf onSendComplete), theSocPkt)
-            Else
-                m_bCanSend = True
             End If
         Catch ex As ObjectDisposedException
             RaiseDisconnectEvent()

@@ -2365,6 +2365,123 @@ Partial Module mdlRes_HawkEye
                         Call ProcessSquareOfReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
+                ' CM/TM Utilities CP reports and transactions, and the combined commodity limit/OIV,
+                ' MTF and DGCX all-exchange reports: table replies named like their handlers.
+                Case MessageCodes.OnlineMonitor_MCX
+                    If oFrmOnlineMonitorNew_MCX IsNot Nothing Then
+                        Call ProcessOnlineMonitor_MCX(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.OmmOITMOIV_MCX
+                    If oFrmOMM_OI_TMNew_MCX IsNot Nothing Then
+                        Call ProcessOmmOITMOIV_MCX(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.OmmOIClientWise_MCX
+                    If oFrmOMM_OI_ClientWiseNew_MCX IsNot Nothing Then
+                        Call ProcessOMMOIClientWise_MCX(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.OnlineMonitor_NCDEX
+                    If oFrmOnlineMonitorNew_NCDEX IsNot Nothing Then
+                        Call ProcessOnlineMonitor_NCDEX(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.OmmOITMOIV_NCDEX
+                    If oFrmOMM_OI_TMNew_NCDEX IsNot Nothing Then
+                        Call ProcessOmmOITMOIV_NCDEX(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.OmmOIClientWise_NCDEX
+                    If oFrmOMM_OI_ClientWiseNew_NCDEX IsNot Nothing Then
+                        Call ProcessOMMOIClientWise_NCDEX(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.OnlineMonitor_NSEComm
+                    If oFrmOnlineMonitorNew_NSEComm IsNot Nothing Then
+                        Call ProcessOnlineMonitor_NSEComm(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.OmmOITMOIV_NSEComm
+                    If oFrmOMM_OI_TMNew_NSEComm IsNot Nothing Then
+                        Call ProcessOmmOITMOIV_NSEComm(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.OmmOIClientWise_NSEComm
+                    If oFrmOMM_OI_ClientWiseNew_NSEComm IsNot Nothing Then
+                        Call ProcessOMMOIClientWise_NSEComm(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.OnlineMonitor_BSEComm
+                    If oFrmOnlineMonitorNew_BSEComm IsNot Nothing Then
+                        Call ProcessOnlineMonitor_BSEComm(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.OmmOITMOIV_BSEComm
+                    If oFrmOMM_OI_TMNew_BSEComm IsNot Nothing Then
+                        Call ProcessOmmOITMOIV_BSEComm(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.OmmOIClientWise_BSEComm
+                    If oFrmOMM_OI_ClientWiseNew_BSEComm IsNot Nothing Then
+                        Call ProcessOMMOIClientWise_BSEComm(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.CommodityPosnApprovalReq
+                    If ofrmCPApproval IsNot Nothing Then
+                        Call ProcessCommodityPosnApprovalReq(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.CommodityMarginApprovalReq
+                    If ofrmCPApproval IsNot Nothing Then
+                        Call ProcessCommodityMarginApprovalReq(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.TradeReconcile
+                    If ofrmTradeReconcileNew IsNot Nothing Then
+                        Call ProcessTradeReconciliation(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.TradeReconcileStatus
+                    If ofrmTradeReconcileNew IsNot Nothing Then
+                        Call ProcessTradeReconciliationStatus(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.Alerts
+                    If ofrmAlertsGeneration IsNot Nothing Then
+                        Call ProcessamdAlerts(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.CombinedTMOIV
+                    If oFrmCombinedTMOIV IsNot Nothing Then
+                        Call ProcessCombinedTMOIVReport(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.CombinedClientOIV
+                    If oFrmCombinedClientOIV IsNot Nothing Then
+                        Call ProcessCombinedClientOIVReport(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.CombinedTMLimit
+                    If oFrmCombinedTMLimit IsNot Nothing Then
+                        Call ProcessCombinedTMLimitReport(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.CombinedClientLimit
+                    If oFrmCombinedClientLimit IsNot Nothing Then
+                        Call ProcessCombinedClientLimitReport(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.CommodityMTF
+                    If ofrmCommMTFReport IsNot Nothing Then
+                        Call ProcessCommMTFReport(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case MessageCodes.DGCXAllEXCHSummary
+                    If ofrmDGCXAllEXCHSummary IsNot Nothing Then
+                        Call ProcessDGCXAllEXCHSummary(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
 
                 Case 668
                     If ofrmBillDetails IsNot Nothing Then

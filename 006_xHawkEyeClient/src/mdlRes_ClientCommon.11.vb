@@ -29,7 +29,7 @@ Partial Public Module mdlRes_ClientCommon
         ' Lets the user open this window again from its menu item once it has closed.
         g_objMDIMain.mnuCMTMUtils_CPReports_NCDEX_OMM_OI_ClientWise.Enabled = True
     End Sub
-    Private Sub oFrmOMM_OI_ClientWiseNew_NCDEX_ReqportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOMM_OI_ClientWiseNew_NCDEX.ReportReq
+    Private Sub oFrmOMM_OI_ClientWiseNew_NCDEX_ReqportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOMM_OI_ClientWiseNew_NCDEX.ReportReq, oFrmOMM_OI_ClientWiseNew_MCX.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -50,7 +50,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmOMM_OI_ClientWiseNew_NCDEX_ShowActivity(ByVal Msg As String) Handles oFrmOMM_OI_ClientWiseNew_NCDEX.ShowActivity
+    Private Sub oFrmOMM_OI_ClientWiseNew_NCDEX_ShowActivity(ByVal Msg As String) Handles oFrmOMM_OI_ClientWiseNew_NCDEX.ShowActivity, oFrmOMM_OI_ClientWiseNew_MCX.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 #End Region
@@ -104,7 +104,7 @@ Partial Public Module mdlRes_ClientCommon
         g_objMDIMain.mnuCMTMUtils_Transactions_MCX_CPApprove.Enabled = True
     End Sub
 
-    Private Sub ofrmCPApproval_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles ofrmCPApproval.ReportReq
+    Private Sub ofrmCPApproval_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles ofrmCPApproval.ReportReq, ofrmNonStockUpdation.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -117,7 +117,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub ofrmCPApproval_ShowActivity(ByVal Msg As String) Handles ofrmCPApproval.ShowActivity
+    Private Sub ofrmCPApproval_ShowActivity(ByVal Msg As String) Handles ofrmCPApproval.ShowActivity, ofrmNonStockUpdation.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 
@@ -388,7 +388,7 @@ Partial Public Module mdlRes_ClientCommon
             ErrorLog_Common(ex, oPTracer)
         End Try
     End Sub
-    Private Sub oFrmOnlineMonitorNew_NSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOnlineMonitorNew_NSEComm.ReportReq
+    Private Sub oFrmOnlineMonitorNew_NSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOnlineMonitorNew_NSEComm.ReportReq, oFrmOnlineMonitorNew_MCX.ReportReq, oFrmOnlineMonitorNew_NCDEX.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -402,7 +402,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmOnlineMonitorNew_NSECOMM_ShowActivity(ByVal Msg As String) Handles oFrmOnlineMonitorNew_NSEComm.ShowActivity
+    Private Sub oFrmOnlineMonitorNew_NSECOMM_ShowActivity(ByVal Msg As String) Handles oFrmOnlineMonitorNew_NSEComm.ShowActivity, oFrmOnlineMonitorNew_MCX.ShowActivity, oFrmOnlineMonitorNew_NCDEX.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 #End Region
@@ -411,7 +411,7 @@ Partial Public Module mdlRes_ClientCommon
     Private Sub oFrmOMM_OI_TMNew_NSECOMM_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles oFrmOMM_OI_TMNew_NSEComm.FormClosed
         g_objMDIMain.mnuCMTMUtils_CPReports_NSECOMM_OMM_OI_TM.Enabled = True
     End Sub
-    Private Sub oFrmOMM_OI_TMNew_NSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOMM_OI_TMNew_NSEComm.ReportReq
+    Private Sub oFrmOMM_OI_TMNew_NSECOMM_ReportReq(ByVal ReqStru As ClientDataNEW, ByVal MsgCode As xCommonStruct.mdlStructures1.MessageCodes, ByVal ReportTitle As String) Handles oFrmOMM_OI_TMNew_NSEComm.ReportReq, oFrmOMM_OI_TMNew_MCX.ReportReq, oFrmOMM_OI_TMNew_NCDEX.ReportReq
         Try
             Dim objReqGridData As ClientPosnRequest
             objReqGridData = New ClientPosnRequest()
@@ -425,7 +425,7 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
-    Private Sub oFrmOMM_OI_TMNew_NSECOMM_ShowActivity(ByVal Msg As String) Handles oFrmOMM_OI_TMNew_NSEComm.ShowActivity
+    Private Sub oFrmOMM_OI_TMNew_NSECOMM_ShowActivity(ByVal Msg As String) Handles oFrmOMM_OI_TMNew_NSEComm.ShowActivity, oFrmOMM_OI_TMNew_MCX.ShowActivity, oFrmOMM_OI_TMNew_NCDEX.ShowActivity
         ShowActivity(Msg, False, False)
     End Sub
 #End Region

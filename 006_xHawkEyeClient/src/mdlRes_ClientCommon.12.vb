@@ -230,6 +230,34 @@ Partial Public Module mdlRes_ClientCommon
     End Sub
 
     ''' <summary>
+    ''' The client master's browse, edit and lookup requests; the reply (CLIENTMASTER) comes back
+    ''' through ProcessMaster.
+    ''' </summary>
+    Private Sub ofrmClientMaster_DataReq(ByVal stReq As ClientMasterRequest) Handles ofrmClientMaster.DataReq
+        Try
+            SendData2Server(stReq, mdlStructures1.MessageCodes.ClientMaster, -1)
+        Catch ex As Exception
+            Call ErrorLog_Common(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+        End Try
+    End Sub
+
+    Private Sub ofrmClientMaster_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles ofrmClientMaster.FormClosed
+        Try
+            g_objMDIMain.mnuCMTMUtils_Masters_ClientMaster.Enabled = True
+        Catch ex As Exception
+            Call ErrorLog_Common(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+        End Try
+    End Sub
+
+    Private Sub ofrmNonStockUpdation_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles ofrmNonStockUpdation.FormClosed
+        Try
+            g_objMDIMain.mnuCMTMUtils_Masters_NonStockUpdation.Enabled = True
+        Catch ex As Exception
+            Call ErrorLog_Common(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Returns 0 when version.bin is absent or when reading or converting it throws. The parameter
     ''' is not used.
     ''' </summary>

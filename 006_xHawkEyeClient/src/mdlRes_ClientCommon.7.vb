@@ -62,6 +62,19 @@ Partial Public Module mdlRes_ClientCommon
     End Sub
 
     ''' <summary>
+    ''' ofrmClientpositionWithBOD is the Client Position With BOD window that the drill-downs open
+    ''' with its menu item disabled; closing it gives the item back.
+    ''' </summary>
+    Private Sub ofrmClientpositionWithBOD_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ofrmClientpositionWithBOD.Disposed
+        Try
+            ofrmClientpositionWithBOD = Nothing
+            g_objMDIMain.mnuCLPosition_CLPosnWithBOD.Enabled = True
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodInfo.GetCurrentMethod)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The frmDevXReport windows that MDImain's report handlers open give their menu item back as
     ''' they close; the field is cleared so the next click makes a new window.
     ''' </summary>

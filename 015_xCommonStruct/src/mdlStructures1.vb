@@ -2188,6 +2188,7 @@ Public Module mdlStructures1
         <Description("CommodityMarginApprovalReq")> CommodityMarginApprovalReq = 50031
         <Description("TradeReconcileStatus")> TradeReconcileStatus = 50032
         <Description("Alerts")> Alerts = 50034
+        <Description("AlertsGeneration")> AlertsGeneration = 50034
         <Description("AlertSettings")> AlertSettings = 50035
         ''' <summary>
         ''' SaveReconcileQty = 20005 shares its value with PledgeHistDates.

@@ -161,7 +161,7 @@ Partial Public Class frmClientRealTime
 #Region "Report requests"
     ''' <summary>
     ''' The request of the report view: the client of the window (or all clients), sent with the
-    ''' message code named like the view. A view the server has no such code for is noted in the
+    ''' message code named like the view (letter case aside). A view the server has no such code for is noted in the
     ''' activity log and nothing is sent.
     ''' </summary>
     Private Sub SendViewRequest(Optional ByVal iDataWithZero As Integer = 0)

@@ -173,7 +173,7 @@ Partial Public Class frmClientRealTime
                 Exit Sub
             End If
             UpdateTitleStartRequest()
-            SendClientPosnRequest(If(sClientCode, "").Trim, oCode, , iDataWithZero)
+            SendClientPosnRequest(If(sClientCode, "").Trim, oCode, , iDataWithZero, Me)
             ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " Request", False, False)
         Catch ex As Exception
             Me.Cursor = Cursors.Default

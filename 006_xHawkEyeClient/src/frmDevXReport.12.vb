@@ -199,7 +199,7 @@ Partial Public Class frmDevXReport
             Dim oCode As xCommonStruct.mdlStructures1.MessageCodes
             If Not [Enum].TryParse(m_ReportView.ToString, True, oCode) Then Exit Sub
             UpdateTitleStartRequest()
-            SendClientPosnRequest(xtbClientCode.Text.Trim, oCode, m_sSeg)
+            SendClientPosnRequest(xtbClientCode.Text.Trim, oCode, m_sSeg, , Me)
             ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " Request", False, False)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())

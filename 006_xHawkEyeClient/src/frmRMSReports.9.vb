@@ -34,7 +34,7 @@ Partial Public Class frmRMSReports
             Dim oCode As xCommonStruct.mdlStructures1.MessageCodes = xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST
             If Not [Enum].TryParse(m_ReportView.ToString, oCode) Then oCode = xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST
             Me.Text = Title & " : Data Requested.... "
-            SendClientPosnRequest(xtbClientCode.Text.Trim, oCode)
+            SendClientPosnRequest(xtbClientCode.Text.Trim, oCode, , , Me)
             ShowActivity(Now.TimeOfDay.ToString & ": " & Title & " Request :: " & xtbClientCode.Text.Trim, False, False)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())

@@ -136,9 +136,11 @@ Public Module mdlReportDisplay
 
     ''' <summary>
     ''' Sends a client position request (the login of the data requests, the client, optionally
-    ''' the segment and the zero-rows flag) with the given message code.
+    ''' the segment and the zero-rows flag) with the given message code. A report window that asks
+    ''' (oAsker) gets the reply under that same code when no arm of ProcessDataHawkEye routes it.
     ''' </summary>
-    Public Sub SendClientPosnRequest(ByVal sClient As String, ByVal oCode As xCommonStruct.mdlStructures1.MessageCodes, Optional ByVal sSegment As String = Nothing, Optional ByVal iDataWithZero As Integer = 0)
+    Public Sub SendClientPosnRequest(ByVal sClient As String, ByVal oCode As xCommonStruct.mdlStructures1.MessageCodes, Optional ByVal sSegment As String = Nothing, Optional ByVal iDataWithZero As Integer = 0, Optional ByVal oAsker As Form = Nothing)
+        If oAsker IsNot Nothing Then RememberReportAsker(oCode, oAsker)
         Dim objReq As New ClientPosnRequest
         objReq.LoginID = GetLoginIDForDataReq().Trim
         objReq.ClientCode = sClient

@@ -37,10 +37,11 @@ Partial Public Module mdlRes_HawkEye
     ''' bPacketList, the gathered packets themselves. A packet that does not decode counts as an
     ''' empty one, as CType of Nothing to the structure gave before.
     ''' </summary>
-    Private Sub ShowReply(ByVal bytes2Process() As Byte, ByVal tPacket As Type, ByVal oForm As Object, ByVal sPopulate As String, ByVal mbHandler As MethodBase, Optional ByVal bPacketList As Boolean = False)
+    Private Sub ShowReply(ByVal bytes2Process() As Byte, ByVal tPacket As Type, ByVal oForm As Object, ByVal sPopulate As String, ByVal mbHandler As MethodBase, Optional ByVal bPacketList As Boolean = False, Optional ByVal sKey As String = Nothing)
         Try
-            If Not m_dicReplyPackets.ContainsKey(mbHandler.Name) Then m_dicReplyPackets(mbHandler.Name) = New ArrayList
-            Dim lstPackets As ArrayList = m_dicReplyPackets(mbHandler.Name)
+            sKey = If(sKey, mbHandler.Name)
+            If Not m_dicReplyPackets.ContainsKey(sKey) Then m_dicReplyPackets(sKey) = New ArrayList
+            Dim lstPackets As ArrayList = m_dicReplyPackets(sKey)
             Dim stPacket As Object = If(Bytes2Struct(bytes2Process, tPacket), Activator.CreateInstance(tPacket))
             lstPackets.Add(stPacket)
             If Not IsNothing(oForm) Then oForm.DisplayCounter(stPacket.Pktcount)
@@ -53,6 +54,28 @@ Partial Public Module mdlRes_HawkEye
         End Try
     End Sub
     Private ReadOnly m_dicReplyPackets As New Dictionary(Of String, ArrayList)
+
+    ''' <summary>The report window that last asked under each request code.</summary>
+    Private ReadOnly m_dicReportAskers As New Dictionary(Of MessageCodes, Form)
+
+    Public Sub RememberReportAsker(ByVal iCode As MessageCodes, ByVal oForm As Form)
+        SyncLock m_dicReportAskers
+            m_dicReportAskers(iCode) = oForm
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' A reply under a report window's own request code that no arm routes: its packets (the general
+    ''' position packet) go to the window that asked, while it is open.
+    ''' </summary>
+    Private Sub ShowAskersReply(ByVal bytes2Process() As Byte, ByVal iMsgCode As MessageCodes)
+        Dim oForm As Form = Nothing
+        SyncLock m_dicReportAskers
+            If Not m_dicReportAskers.TryGetValue(iMsgCode, oForm) Then Exit Sub
+        End SyncLock
+        If oForm.IsDisposed Then Exit Sub
+        ShowReply(bytes2Process, GetType(stUserPositionResponse), oForm, "PopulateDtData", MethodBase.GetCurrentMethod(), False, iMsgCode.ToString)
+    End Sub
 
     ''' <summary>
     ''' The rows of a paged reply as one table: each packet's record array (its first array field

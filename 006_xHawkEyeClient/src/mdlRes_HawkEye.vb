@@ -3464,9 +3464,10 @@ Partial Module mdlRes_HawkEye
                         Call ProcessClientRemarkSegments(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Codes not listed above do nothing here and do not update g_LastKeyPressAt. They
-                ' still fall through to CombinedReportHawkEye.
+                ' Codes not listed above do not update g_LastKeyPressAt. A report window that asked
+                ' under the code gets the reply; they still fall through to CombinedReportHawkEye.
                 Case Else
+                    Call ShowAskersReply(Bytes2Process, iMsgCode)
             End Select
             ' This runs once for every reply that gets through the Select without an exception.
             ' That includes unknown codes and replies whose window was closed. It receives the

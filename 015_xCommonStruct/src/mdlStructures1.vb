@@ -552,12 +552,15 @@ Public Module mdlStructures1
         <Description("Client ScripWise Equity")> JMClScripWiseEqtReport = &H225
         <Description("FNO M2M Summary")> KYNFNOM2MSummary = &H226
         <Description("NSE-SX Client Position Report")> CUClientPosnWithBOD = &H227
+        <Description("ClientRealTime_BODPositionNSECurr")> ClientRealTime_BODPositionNSECurr = &H227
         <Description("NSE-SX All Client Position Report")> CUAllClientBODPosn = &H228
+        <Description("NSECurrAllClientPosnWithBOD")> NSECurrAllClientPosnWithBOD = &H228
         <Description("")> CUAllClTrades = &H229
         <Description("")> CUTerminalWiseSummary = &H22A
         <Description("")> CUClWiseTerminalWiseSummary = &H22B
         <Description("")> CUNSECurrencySummary = &H22C
         <Description("")> CUClWiseNSECurrTrades = &H22D
+        <Description("ClientWiseTrades_NSECurr")> ClientWiseTrades_NSECurr = &H22D
         <Description("")> CUNSECurrencyM2MSummary = &H22E
         <Description("NSE-SX LATEST SPAN")> NSECurrencyLatestSpan = &H22F
         <Description("")> NSECurrFileDetails = &H230
@@ -651,7 +654,9 @@ Public Module mdlStructures1
         <Description("")> ClientIntraSummaryRes = &H25C
         <Description("")> ClientRTData = &H25D
         <Description("")> MCXClPosnwithBOD = &H25E
+        <Description("MCXClientPosnWithBOD")> MCXClientPosnWithBOD = &H25E
         <Description("")> MCXAllClBODPosn = &H25F
+        <Description("MCXAllClientBODPosn")> MCXAllClientBODPosn = &H25F
         <Description("")> MCXAllClTrades = &H260
         <Description("")> MCXTerminalWiseSummary = &H261
         <Description("")> MCXClWiseTerminalWiseSummary = &H262
@@ -764,7 +769,9 @@ Public Module mdlStructures1
         <Description("M2M Report New")> XM2MReportNew = 725
         ' *******SPOT***************'
         <Description("SPOT Client Position With BOD")> SPOTClPositionWithBOD = &H2D6
+        <Description("SPOTClientPositionWithBOD")> SPOTClientPositionWithBOD = &H2D6
         <Description("SPOT All Client Position With BOD")> SPOTAllClPositionWithBOD = &H2D7
+        <Description("SPOTAllClientPositionWithBOD")> SPOTAllClientPositionWithBOD = &H2D7
         <Description("")> SPOTClWiseTrades = &H2D8
         <Description("SPOT All Client Wise Trades")> SPOTAllTrades = &H2D9
         <Description("SPOT Client Wise Terminal Summary")> SPOTClWiseTerminalSummary = &H2DA
@@ -785,6 +792,7 @@ Public Module mdlStructures1
         <Description("ScripWise Data")> MarketWidePosnLimit1 = 739
         <Description("Position Limit Member Wise")> CurrMemberWisePosnLimit = 740
         <Description("Position Limit Contract Wise")> CurrContractWisePosnLimit = 741
+        <Description("CurrContactWisePosnLimit")> CurrContactWisePosnLimit = 741
         <Description("Arbitrage Report I SectorWise Detail")> ArbitrageReportISectorWiseDetails = 742
 
         <Description("Arbitrage Report I SectorWise")> ArbitrageReportISectorWise = &H2E7
@@ -831,7 +839,9 @@ Public Module mdlStructures1
         <Description("")> LastTradeTime = &H38A
         <Description("")> Percentage = &H38B
         <Description("Comm MCX M2M Summary")> CommMcxM2MSummary = &H38C
+        <Description("MCXComM2MSummary")> MCXComM2MSummary = &H38C
         <Description("Comm NCDEX M2M Summary")> CommNcdexM2MSummary = &H38D
+        <Description("NCDEXComM2MSummary")> NCDEXComM2MSummary = &H38D
         <Description("ArbitrageReportVII")> ArbitrageReportVII = &H38E
         <Description("Cash Collateral Detail Report")> CashCollateralDetail = &H38F
         <Description("Family Wise Margin Shortfall")> FamilyWiseMarginShortfall = &H390
@@ -840,7 +850,9 @@ Public Module mdlStructures1
         <Description("Trades BSE FNO")> TradesBSEFno = &H392
         <Description("BSE FNO Trades")> CustBDTrades = &H393
         <Description("ACE Client Position With BOD")> ACEClientPositionwithBODReport = &H394
+        <Description("ACEClientPositionwithBOD")> ACEClientPositionwithBOD = &H394
         <Description("ACE All Client Position With BOD")> ACEAllClientPositionwithBODReport = &H395
+        <Description("ACEAllClientBODPosn")> ACEAllClientBODPosn = &H395
         <Description("ACE Client Wise Trades")> ACEClWiseTrades = &H396
         <Description("ACE All Client Wise Trades")> ACEAllTrades = &H397
         <Description("ACE Client Wise Terminal Summary")> ACEClWiseTerminalSummary = &H398
@@ -1734,7 +1746,9 @@ Public Module mdlStructures1
         <Description("Dorlalix Summary")> DorlalixSummaryNew = 16113
         <Description("Dorlalix FNO M2M Summary")> DorlalixFNOM2MSummaryNew = 16114
         <Description("")> FamNseCUClientBODPosnNew = 16116
+        <Description("FamNSECurrClientPosnWithBODNew")> FamNSECurrClientPosnWithBODNew = 16116
         <Description("")> FamMCXCurrencyClBODPosn = 16117
+        <Description("FamMCXCurrClBODPosnwithBodNew")> FamMCXCurrClBODPosnwithBodNew = 16117
         <Description("")> FamMCXClPosnwithBOD = 16118
         <Description("")> UpdatePayoutRemarks = 17000
         ''' <summary>
@@ -1864,6 +1878,7 @@ Public Module mdlStructures1
         <Description("Dealer Trade Details Update")> DealerTradeDetailsUpdate = 19115
         <Description("Commodity RMS Report")> CommRMSReport = 19116
         <Description("")> DGCXClPosnWithBODNew = 19117
+        <Description("DGCXClientPosnBOD")> DGCXClientPosnBOD = 19117
         <Description("ALL DGCX Position New")> DGCXAllPosnNew = 19118
         <Description("")> CRMSNew = 19119
         <Description("")> ScripMovementReq = 19120
@@ -1981,6 +1996,7 @@ Public Module mdlStructures1
         <Description("Offline Orders update")> OfflineOrdersupdate = 19228
         <Description("ALL Position New")> AllPosnNew1 = 19229
         <Description("Comm DGCX M2M Summary")> CommDGCXM2MSummary = 19230
+        <Description("DGCXM2MSummary")> DGCXM2MSummary = 19230
         <Description("")> DGCXSummary = 19231
         <Description("Request Margin Difference Report")> margindifferencereport = 19232
         <Description("DGCX Summary Report")> DGCXSummarydetails = 19233
@@ -2084,6 +2100,7 @@ Public Module mdlStructures1
         <Description("JMClientRemark")> JMClientRemark = 19331
         <Description("CommScrips")> CommScrips = 19332
         <Description("CommodityTurnOver")> CommodityTurnOver = 19333
+        <Description("CommCombinedTurnOver")> CommCombinedTurnOver = 19333
         <Description("TradeBook")> TradeBook = 19334
         <Description("RiskHeaders")> RiskHeaders = 19335
         ''' <summary>
@@ -3032,6 +3049,7 @@ Public Module mdlStructures1
         <Description("DeliveryTurnoverReport")> DeliveryTurnoverReport = 20768
         <Description("DERIVATIVE_TRENDS")> DERIVATIVE_TRENDS = 20769
         <Description("DGCX_ALL_CLIENTPOSN_BOD")> DGCX_ALL_CLIENTPOSN_BOD = 20770
+        <Description("DGCXAllClientPosnBOD")> DGCXAllClientPosnBOD = 20770
         <Description("DGCX_SID_ALL_CLPOSN_WITH_BOD")> DGCX_SID_ALL_CLPOSN_WITH_BOD = 20771
         <Description("DGCXClientAllposition")> DGCXClientAllposition = 20772
         <Description("DGCXCLIENTBYCLIENTREPORT")> DGCXCLIENTBYCLIENTREPORT = 20773

@@ -13,6 +13,10 @@ Partial Public Class MDImain
         OpenScreen(ofrmClSnapShot, mnuCLPosition_ClientSnapShot)
     End Sub
 
+    Private Sub mnuCLPosition_DashBoard_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCLPosition_DashBoard.Click
+        OpenScreen(ofrmDashBoard, mnuCLPosition_DashBoard)
+    End Sub
+
     Private Sub mnuMarginReports_OptionITMOTM_OptionGreek_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMarginReports_OptionITMOTM_OptionGreek.Click
         OpenScreen(oFrmGreekCalculator, mnuMarginReports_OptionITMOTM_OptionGreek)
     End Sub

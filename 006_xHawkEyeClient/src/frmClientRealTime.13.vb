@@ -144,13 +144,13 @@ Partial Public Class frmClientRealTime
 #Region "Report requests"
     ''' <summary>
     ''' The request of the report view: the client of the window (or all clients), sent with the
-    ''' message code named like the view. A view the server has no such code for is noted in the
+    ''' message code named like the view (case aside). A view the server has no such code for is noted in the
     ''' activity log and nothing is sent.
     ''' </summary>
     Private Sub SendViewRequest(Optional ByVal iDataWithZero As Integer = 0)
         Try
             Dim oCode As xCommonStruct.mdlStructures1.MessageCodes
-            If Not [Enum].TryParse(m_ReportView.ToString, oCode) Then
+            If Not [Enum].TryParse(m_ReportView.ToString, True, oCode) Then
                 Me.Cursor = Cursors.Default
                 ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " : no server request for this report", False, False)
                 Exit Sub

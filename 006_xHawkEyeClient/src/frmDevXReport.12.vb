@@ -105,7 +105,7 @@ Partial Public Class frmDevXReport
     Private Sub SendReq2Serv()
         Try
             Dim oCode As xCommonStruct.mdlStructures1.MessageCodes
-            If Not [Enum].TryParse(m_ReportView.ToString, oCode) Then Exit Sub
+            If Not [Enum].TryParse(m_ReportView.ToString, True, oCode) Then Exit Sub
             UpdateTitleStartRequest()
             SendClientPosnRequest(xtbClientCode.Text.Trim, oCode, m_sSeg)
             ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " Request", False, False)

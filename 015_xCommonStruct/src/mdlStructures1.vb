@@ -337,6 +337,7 @@ Public Module mdlStructures1
         <Description("NSE Cash Trades")> CustNCTrades = &HE8
         <Description("NSE FNO Trades")> CustNDTrades = &HE9
         <Description("Overall Cash TurnOver")> CLwiseTOverCash = &HEA
+        <Description("CLwiseTOverOCash")> CLwiseTOverOCash = 234
         <Description("NSE FNO TurnOver")> CLwiseTOverFNO = &HEB
         <Description("Combined (Cash+FNO) TurnOver")> CLwiseTOverCombined = &HEC
         <Description("NSE FNO TurnOver")> TotalNSEFNOTO = &HED
@@ -832,6 +833,7 @@ Public Module mdlStructures1
 
         <Description("Trades BSE FNO")> TradesBSEFno = &H392
         <Description("BSE FNO Trades")> CustBDTrades = &H393
+        <Description("rptRT_CLBSEFNO_Current")> rptRT_CLBSEFNO_Current = 915
         <Description("ACE Client Position With BOD")> ACEClientPositionwithBODReport = &H394
         <Description("ACE All Client Position With BOD")> ACEAllClientPositionwithBODReport = &H395
         <Description("ACE Client Wise Trades")> ACEClWiseTrades = &H396
@@ -886,6 +888,7 @@ Public Module mdlStructures1
         <Description("Client Wise Uncovered Report")> ClientWiseUncoveredReport = &H3CA
         <Description("")> GetRemarks = &H3CB
         <Description("Branch Wise Or Zone Wise Uncovered Report")> BranchWiseOrZoneWiseUncoveredReport = &H3CC
+        <Description("BranchOrZoneWiseUncoveredReport")> BranchOrZoneWiseUncoveredReport = 972
         <Description("Client Wise Scrip Wise VaR Mgn")> ClientWiseScripWiseVarMgn = &H3CD
         <Description("Client Exposure Report")> ClientExposureReport = &H3CE
         <Description("Branch Wise Scrip Concentration Report")> BranchWiseScripConcentrationReport = &H3CF
@@ -1989,9 +1992,11 @@ Public Module mdlStructures1
         <Description("DorlalixDualReq")> DorlalixDualRequpper = 19249
         <Description("MarginShortfallReply")> MarginShortfallReply = 19250
         <Description("ChequeDetails")> ChequeDetails = 19251
+        <Description("ClientWiseChequeBounce")> ClientWiseChequeBounce = 19251
         <Description("SaveChequeDetails")> SaveChequeDetails = 19252
         <Description("VenDueReportClientCount")> VenDueReportClientCount = 19253
         <Description("BNPelnenorFNOM2MSummaryV")> BNPelnenorFNOM2MSummaryV = 19254
+        <Description("FnoM2MSummaryVNew")> FnoM2MSummaryVNew = 19254
         <Description("JalbevikClPosnWithBOD")> JalbevikClPosnWithBOD = 19255
         <Description("JalbevikAllClPosnWithBOD")> JalbevikAllClPosnWithBOD = 19256
         <Description("JalbevikSummary")> JalbevikSummary = 19257
@@ -2010,14 +2015,19 @@ Public Module mdlStructures1
         <Description("AddGreekPosn")> AddGreekPosn = 19270
         <Description("SLBM")> ClientPositionSLBM = 19271
         <Description("Trades SLBM")> TradesSLBM = 19272
+        <Description("SLBM_Trades")> SLBM_Trades = 19272
         <Description("TradesDataNew")> TradesDataNew = 19273
         <Description("Pledge Report III")> PledgeReportIII = 19274
         <Description("Pledge Report III details")> PledgeReportIIIDetails = 19275
         <Description("PledgeReportIV")> PledgeReportIV = 19276
         <Description("RelianceHoldingReport")> RelianceHoldingReport = 19277
+        <Description("RelHoldingReport")> RelHoldingReport = 19277
         <Description("RelianceCOReport")> RelianceCOReport = 19278
+        <Description("RelCOReport")> RelCOReport = 19278
         <Description("RelianceBOReport")> RelianceBOReport = 19279
+        <Description("RelBOReport")> RelBOReport = 19279
         <Description("ReliancePositionConversionReport")> ReliancePositionConversionReport = 19280
+        <Description("RelPositionConversionReport")> RelPositionConversionReport = 19280
         <Description("TickerSound")> TickerSound = 19281
         <Description("CustomerLastTrade")> CustomerLastTrade = 19282
         <Description("MTMReportSummary")> MTMReportSummary = 19283

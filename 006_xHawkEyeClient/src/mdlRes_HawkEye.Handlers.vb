@@ -9,14 +9,25 @@ Partial Public Module mdlRes_HawkEye
 
     ''' <summary>
     ''' Second stop of every reply ProcessDataHawkEye routes: the table-packed (combined) report
-    ''' replies go to ProcessDTNew, which unpacks them and fills their window. Other codes were
-    ''' handled, or dropped, by the Select of ProcessDataHawkEye.
+    ''' replies go to ProcessDTNew, which unpacks them and fills their window, the commodity latest
+    ''' SPAN tables to their own handlers. Other codes were handled, or dropped, by the Select of
+    ''' ProcessDataHawkEye.
     ''' </summary>
     Private Sub CombinedReportHawkEye(ByVal Bytes2Process() As Byte, ByVal iMsgCode As MessageCodes)
         Select Case iMsgCode
             Case MessageCodes.MC_RaldavelNBFCReportNew, MessageCodes.MC_RaldavelNBFCReportNew1, MessageCodes.MC_PMLANEW,
                  MessageCodes.MC_PMLANEW_UPPER, MessageCodes.MC_PMLANEW_UPPER_FND, MessageCodes.MC_PMLANEW_LOWER
                 ProcessDTNew(Bytes2Process, iMsgCode)
+            Case MessageCodes.NCDEXLatestSPANNEW : ProcessNCDEXLATESTSPANResponseNew(Bytes2Process)
+            Case MessageCodes.BSECOMMLatestSPANNEW : ProcessBSECOMMLATESTSPANResponseNew(Bytes2Process)
+            Case MessageCodes.MCXLatestSPANNEW : ProcessMCXLATESTSPANResponseNew(Bytes2Process)
+            Case MessageCodes.KitStatusResponse, MessageCodes.ViewLimitRequestResp, MessageCodes.LoadPayOutResponse, MessageCodes.CTCLRefreshData,
+                 MessageCodes.CSS_ClPersonalDetResp, MessageCodes.CSS_ClientDetailResponse, MessageCodes.CSS_LedgerBalanceResp, MessageCodes.CSS_HoldingPosn,
+                 MessageCodes.CSS_ClientRTCashResp, MessageCodes.CSS_ClientRTFNOResp, MessageCodes.CSS_MCXClPosnwithBOD, MessageCodes.CSS_NCDEXclPosnwithBOD,
+                 MessageCodes.CSS_NSESX, MessageCodes.CSS_MCXSX, MessageCodes.CSS_ClientTradesResp, MessageCodes.CSS_NakedSell,
+                 MessageCodes.Util_PendingRespHO, MessageCodes.Util_SearchCircResp, MessageCodes.Util_PendingJVRespHO, MessageCodes.Util_PendingJoRespHO,
+                 MessageCodes.Util_PendingAssetResp, MessageCodes.Util_CMSPendingResp, MessageCodes.Util_GetUnCheckedVchrsResp
+                g_objMDIMain.ShowScreenReply(Bytes2Process, iMsgCode)
         End Select
     End Sub
 
@@ -49,7 +60,7 @@ Partial Public Module mdlRes_HawkEye
     ''' the record. A packet without such an array is one row itself. Records whose values are all
     ''' empty or zero are the unused slots of a fixed-size packet and are left out.
     ''' </summary>
-    Private Function Resp2Table(ByVal alPackets As ArrayList) As DataTable
+    Friend Function Resp2Table(ByVal alPackets As ArrayList) As DataTable
         Dim dt As New DataTable
         For Each oPacket As Object In alPackets
             Dim aRecs As Array = Nothing

@@ -11,8 +11,8 @@ Imports System.Reflection
 ''' The client's windows live on one thread with a message loop (UiThread); the message boxes they show
 ''' are read and answered (Yes) by a timer on that thread.
 ''' </summary>
+<Collection("Client")>
 Public Class StartTests
-    Implements IClassFixture(Of StartTests.UiThread)
 
     Private ReadOnly m_oUi As UiThread
 
@@ -74,6 +74,62 @@ Public Class StartTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Main › Reconnect: disabled while connected, enabled when the server drops, and a click logs the
+    ''' same user in again. The stand-in runs on its own copy of the data meanwhile (ho1 gets bound there).
+    ''' </summary>
+    <Fact>
+    Public Sub ServerDropGivesReconnectBackAndItsClickLogsTheSameUserInAgain()
+        m_oUi.Run(
+            Sub()
+                NewClient()
+                Dim sData As String = m_oUi.DataDir & "-reconnect"
+                For Each sFile As String In Directory.GetFiles(m_oUi.DataDir, "*", SearchOption.AllDirectories)
+                    Directory.CreateDirectory(Path.GetDirectoryName(sData & sFile.Substring(m_oUi.DataDir.Length)))
+                    File.Copy(sFile, sData & sFile.Substring(m_oUi.DataDir.Length), True)
+                Next
+                Server.mdlMain.StopServer()
+                Assert.True(Server.mdlMain.StartServer(m_oUi.Port, sData))
+                Dim oMID As New ClassLibrary.clsMachineID
+                Dim bBound As Boolean = Server.mdlMain.g_oData.IsBound("ho1", oMID.GetMachineID, oMID.GetHDDSrNo, oMID.GetMACAddress)
+                objfrmLogin.Show()
+                SetText(objfrmLogin, "xtbLogin", "ho1")
+                SetText(objfrmLogin, "xtbPassword", "demo@123")
+                g_sSERVERIP = "127.0.0.1"
+                g_iServerPort = m_oUi.Port
+                Server.mdlMain.g_oData.SetUserValue("ho1", "LastLogin", "")
+                Assert.True(Connect2Server())
+                If Not bBound Then
+                    Do Until m_oUi.NextMessage() = "Do you want to keep this machine as your Main machine?Y/N" : Loop
+                End If
+                m_oUi.WaitFor(Function() Server.mdlMain.g_oData.GetUser("ho1")("LastLogin") <> "" AndAlso objfrmLogin.IsDisposed)
+                Dim oReconnect As ToolStripItem = DirectCast(g_objMDIMain.MainMenuStrip.Items("mnuMain"), ToolStripMenuItem).DropDownItems("mnuMain_ReconnectToRiskPertServer")
+                Assert.False(oReconnect.Enabled)
+
+                Server.mdlMain.StopServer()
+                m_oUi.WaitFor(Function() oReconnect.Enabled)
+                Assert.True(Server.mdlMain.StartServer(m_oUi.Port, sData))
+                Server.mdlMain.g_oData.SetUserValue("ho1", "LastLogin", "")
+                oReconnect.PerformClick()
+                Assert.False(oReconnect.Enabled)
+                m_oUi.WaitFor(Function() Server.mdlMain.g_oData.GetUser("ho1")("LastLogin") <> "")
+                Assert.Equal("ho1", g_sLoginId)
+                Assert.False(oReconnect.Enabled)
+
+                NewClient()
+                Server.mdlMain.StopServer()
+                Assert.True(Server.mdlMain.StartServer(m_oUi.Port, m_oUi.DataDir))
+            End Sub)
+    End Sub
+
+    ''' <summary>The client as it starts, whatever a test before left: no connection, a new login and main window.</summary>
+    Private Shared Sub NewClient()
+        g_objclient.Disconnect("test over")
+        g_objMDIMain.Dispose()
+        g_objMDIMain = New MDImain
+        objfrmLogin = New frmClientLoginNew
+    End Sub
+
     Private Shared Sub SetText(ByVal oForm As Form, ByVal sControl As String, ByVal sText As String)
         oForm.Controls.Find(sControl, True)(0).Text = sText
     End Sub
@@ -85,6 +141,12 @@ Public Class StartTests
         DirectCast(oForm.Controls.Find("btnDone", True)(0), Button).PerformClick()
     End Sub
 
+    ''' <summary>The client's test classes share one UiThread: the client's windows and connection are the program's globals.</summary>
+    <CollectionDefinition("Client")>
+    Public Class ClientCollection
+        Implements ICollectionFixture(Of UiThread)
+    End Class
+
     ''' <summary>
     ''' A thread with a message loop for the client's windows, the server stand-in on a free port with a
     ''' copy of its data, and a timer that answers the message boxes, keeping their texts.
@@ -93,12 +155,14 @@ Public Class StartTests
         Implements IDisposable
 
         Public ReadOnly Port As Integer
+        Public ReadOnly DataDir As String
         Private ReadOnly m_oThread As Thread
         Private m_oControl As Control
         Private ReadOnly m_qMessages As New Queue(Of String)
 
         Public Sub New()
             Dim sData As String = Path.Combine(Path.GetTempPath(), "hawksrv" & Guid.NewGuid.ToString("N"))
+            DataDir = sData
             Dim sShipped As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data")
             For Each sFile As String In Directory.GetFiles(sShipped, "*", SearchOption.AllDirectories)
                 Dim sTo As String = Path.Combine(sData, sFile.Substring(sShipped.Length + 1))

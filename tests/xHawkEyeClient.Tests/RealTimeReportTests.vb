@@ -1,0 +1,69 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' A frmClientRealTime report opened through its menu item after a real login: the window asks for
+''' its report, shows the stand-in's rows, closing it gives the item back, and without data it shows the
+''' server's message.
+''' </summary>
+<Collection("Client")>
+Public Class RealTimeReportTests
+
+    Private ReadOnly m_oUi As StartTests.UiThread
+
+    Public Sub New(ByVal oUi As StartTests.UiThread)
+        m_oUi = oUi
+    End Sub
+
+    <Fact>
+    Public Sub BulkDealMenuOpensWindowWithItsRowsAndClosingGivesItemBack()
+        m_oUi.Run(
+            Sub()
+                LoggedOut()
+                objfrmLogin.Show()
+                objfrmLogin.Controls.Find("xtbLogin", True)(0).Text = "ho1"
+                objfrmLogin.Controls.Find("xtbPassword", True)(0).Text = "demo@123"
+                g_sSERVERIP = "127.0.0.1"
+                g_iServerPort = m_oUi.Port
+                Assert.True(Connect2Server())
+                m_oUi.WaitFor(Function() g_objMDIMain.Visible)
+
+                Dim oItem As ToolStripItem = MenuItem(g_objMDIMain.MainMenuStrip.Items, "mnuMoreReports_BulkDeal")
+                oItem.PerformClick()
+                Dim grd As C1.Win.C1FlexGrid.C1FlexGrid = CType(ofrmBulkDeal.Controls.Find("c1fgClientRealTime", True)(0), C1.Win.C1FlexGrid.C1FlexGrid)
+                m_oUi.WaitFor(Function() grd.Rows.Count - grd.Rows.Fixed = 3)
+                Assert.Equal("Bulk Deal", ofrmBulkDeal.Text)
+                Assert.False(oItem.Enabled)
+                ofrmBulkDeal.Close()
+                m_oUi.WaitFor(Function() oItem.Enabled)
+
+                Dim sDataDir As String = CStr(GetType(Server.clsServerData).GetField("m_sDir", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Server.mdlMain.g_oData))
+                File.Delete(Path.Combine(sDataDir, "reports", "BulkDeal.txt"))
+                oItem.PerformClick()
+                Dim sMsg As String = m_oUi.NextMessage()
+                If sMsg.StartsWith("Do you want to keep this machine") Then sMsg = m_oUi.NextMessage()
+                Assert.Equal("No data held for BulkDeal", sMsg)
+                ofrmBulkDeal.Close()
+                LoggedOut()
+            End Sub)
+    End Sub
+
+    ''' <summary>The client as before any login (the other tests of the run start from there).</summary>
+    Private Shared Sub LoggedOut()
+        If Not objfrmLogin.IsDisposed Then Exit Sub
+        g_objclient.Disconnect("next test")
+        g_objMDIMain.Dispose()
+        g_objMDIMain = New MDImain
+        objfrmLogin = New frmClientLoginNew
+    End Sub
+
+    Private Shared Function MenuItem(ByVal oItems As ToolStripItemCollection, ByVal sName As String) As ToolStripItem
+        For Each oItem As ToolStripMenuItem In oItems.OfType(Of ToolStripMenuItem)()
+            If oItem.Name = sName Then Return oItem
+            Dim oFound As ToolStripItem = MenuItem(oItem.DropDownItems, sName)
+            If oFound IsNot Nothing Then Return oFound
+        Next
+        Return Nothing
+    End Function
+End Class

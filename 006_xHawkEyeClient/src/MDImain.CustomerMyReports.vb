@@ -56,7 +56,7 @@ Partial Public Class MDImain
 
     Private Sub mnuCustomer_BrWiseSummary_HeirarchyWise_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCustomer_BrWiseSummary_HeirarchyWise.Click
         Try
-            If oFrmBranchWiseSummary Is Nothing OrElse oFrmBranchWiseSummary.IsDisposed Then oFrmBranchWiseSummary = New frmDevXReport
+            If oFrmBranchWiseSummary Is Nothing OrElse oFrmBranchWiseSummary.IsDisposed Then oFrmBranchWiseSummary = New frmSummary
             oFrmBranchWiseSummary.MdiParent = Me
             oFrmBranchWiseSummary.ReportView = eReportViewType.BranchWiseSummary
             mnuCustomer_BrWiseSummary_HeirarchyWise.Enabled = False

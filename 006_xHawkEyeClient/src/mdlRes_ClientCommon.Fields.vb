@@ -27,7 +27,7 @@ Partial Public Module mdlRes_ClientCommon
     Public WithEvents oFrmAlvomexFNOM2MSummaryIII As frmDevXReport
     Public WithEvents oFrmAlvomexM2MReportIII As frmDevXReport
     Public WithEvents oFrmAlvomexM2MReportIIINew As frmDevXReport
-    Public WithEvents oFrmBranchWiseSummary As frmDevXReport
+    Public WithEvents oFrmBranchWiseSummary As frmSummary
     Public WithEvents oFrmBseCommAllClientPosnWithBodNew As frmDevXReport
     Public WithEvents ofrmBSECOMMLatestSPANnew As xHawkeyeClientUtil.frmDevxReportsNew
     Public WithEvents oFrmCashMarginDualReport As frmDevXReport

@@ -371,6 +371,7 @@ Partial Public Class MDImain
         Try
             If oFrmArbitrageReportISectorWise Is Nothing OrElse oFrmArbitrageReportISectorWise.IsDisposed Then oFrmArbitrageReportISectorWise = New frmCombinedClPosition
             oFrmArbitrageReportISectorWise.MdiParent = Me
+            oFrmArbitrageReportISectorWise.ReportType = eReportType.ArbitrageReportISectorWise
             mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise.Enabled = False
             oFrmArbitrageReportISectorWise.Title = mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise.Text
             oFrmArbitrageReportISectorWise.Name = mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise.Name
@@ -385,6 +386,7 @@ Partial Public Class MDImain
         Try
             If ofrmGroupWiseArbitrageReport Is Nothing OrElse ofrmGroupWiseArbitrageReport.IsDisposed Then ofrmGroupWiseArbitrageReport = New frmCombinedClPosition
             ofrmGroupWiseArbitrageReport.MdiParent = Me
+            ofrmGroupWiseArbitrageReport.ReportType = eReportType.GroupWiseArbitrageReportIII
             mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII.Enabled = False
             ofrmGroupWiseArbitrageReport.Title = mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII.Text
             ofrmGroupWiseArbitrageReport.Name = mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII.Name
@@ -841,6 +843,7 @@ Partial Public Class MDImain
         Try
             If oFrmM2MBSEFnoSummaryV Is Nothing OrElse oFrmM2MBSEFnoSummaryV.IsDisposed Then oFrmM2MBSEFnoSummaryV = New frmCombinedClPosition
             oFrmM2MBSEFnoSummaryV.MdiParent = Me
+            oFrmM2MBSEFnoSummaryV.ReportType = eReportType.FNOM2MBSEFnoSummaryV
             mnuMarginReports_M2MBSEFNOSummaryV.Enabled = False
             oFrmM2MBSEFnoSummaryV.Title = mnuMarginReports_M2MBSEFNOSummaryV.Text
             oFrmM2MBSEFnoSummaryV.Name = mnuMarginReports_M2MBSEFNOSummaryV.Name
@@ -870,6 +873,7 @@ Partial Public Class MDImain
         Try
             If oFrmMCXSXM2MFnoSummaryV Is Nothing OrElse oFrmMCXSXM2MFnoSummaryV.IsDisposed Then oFrmMCXSXM2MFnoSummaryV = New frmCombinedClPosition
             oFrmMCXSXM2MFnoSummaryV.MdiParent = Me
+            oFrmMCXSXM2MFnoSummaryV.ReportType = eReportType.MCXSXFnoM2MSummVSDet
             mnuMarginReports_MCXSXFNOM2MSummaryV.Enabled = False
             oFrmMCXSXM2MFnoSummaryV.Title = mnuMarginReports_MCXSXFNOM2MSummaryV.Text
             oFrmMCXSXM2MFnoSummaryV.Name = mnuMarginReports_MCXSXFNOM2MSummaryV.Name
@@ -1151,6 +1155,7 @@ Partial Public Class MDImain
         Try
             If ofrmCrossTrades Is Nothing OrElse ofrmCrossTrades.IsDisposed Then ofrmCrossTrades = New frmCombinedClPosition
             ofrmCrossTrades.MdiParent = Me
+            ofrmCrossTrades.ReportType = eReportType.CrossTrades
             mnuMoreReports_CrossTrades.Enabled = False
             ofrmCrossTrades.Title = mnuMoreReports_CrossTrades.Text
             ofrmCrossTrades.Name = mnuMoreReports_CrossTrades.Name
@@ -1165,6 +1170,7 @@ Partial Public Class MDImain
         Try
             If ofrmBrWiseLedBalHistory Is Nothing OrElse ofrmBrWiseLedBalHistory.IsDisposed Then ofrmBrWiseLedBalHistory = New frmCombinedClPosition
             ofrmBrWiseLedBalHistory.MdiParent = Me
+            ofrmBrWiseLedBalHistory.ReportType = eReportType.BrWiseLedBalHistory
             mnuMoreReports_HistoricalData_BrWiseLedBalHistory.Enabled = False
             ofrmBrWiseLedBalHistory.Title = mnuMoreReports_HistoricalData_BrWiseLedBalHistory.Text
             ofrmBrWiseLedBalHistory.Name = mnuMoreReports_HistoricalData_BrWiseLedBalHistory.Name
@@ -1404,6 +1410,7 @@ Partial Public Class MDImain
         Try
             If oFrmPhysicalDelivery Is Nothing OrElse oFrmPhysicalDelivery.IsDisposed Then oFrmPhysicalDelivery = New frmCombinedClPosition
             oFrmPhysicalDelivery.MdiParent = Me
+            oFrmPhysicalDelivery.ReportType = eReportType.PhysicalDelivery
             mnuMoreReports_PhysicalDelivery.Enabled = False
             oFrmPhysicalDelivery.Title = mnuMoreReports_PhysicalDelivery.Text
             oFrmPhysicalDelivery.Name = mnuMoreReports_PhysicalDelivery.Name
@@ -1448,6 +1455,7 @@ Partial Public Class MDImain
         Try
             If g_ofrmPledgeReportI Is Nothing OrElse g_ofrmPledgeReportI.IsDisposed Then g_ofrmPledgeReportI = New frmCombinedClPosition
             g_ofrmPledgeReportI.MdiParent = Me
+            g_ofrmPledgeReportI.ReportType = eReportType.PledgeReportI
             mnuMoreReports_PledgeUnpledge_PledgeAnalysysI.Enabled = False
             g_ofrmPledgeReportI.Title = mnuMoreReports_PledgeUnpledge_PledgeAnalysysI.Text
             g_ofrmPledgeReportI.Name = mnuMoreReports_PledgeUnpledge_PledgeAnalysysI.Name
@@ -1462,6 +1470,7 @@ Partial Public Class MDImain
         Try
             If g_ofrmPledgereportII Is Nothing OrElse g_ofrmPledgereportII.IsDisposed Then g_ofrmPledgereportII = New frmCombinedClPosition
             g_ofrmPledgereportII.MdiParent = Me
+            g_ofrmPledgereportII.ReportType = eReportType.PledgeReportII
             mnuMoreReports_PledgeUnpledge_PledgeAnalysysII.Enabled = False
             g_ofrmPledgereportII.Title = mnuMoreReports_PledgeUnpledge_PledgeAnalysysII.Text
             g_ofrmPledgereportII.Name = mnuMoreReports_PledgeUnpledge_PledgeAnalysysII.Name

@@ -1081,7 +1081,7 @@ Partial Public Module mdlRes_HawkEye
         ShowReply(bytes2Process, GetType(stClientExposureReportResponse), oFrmClientExposureReport, "PopulateDtData", MethodBase.GetCurrentMethod())
     End Sub
     Private Sub ProcessClientMargin(ByVal bytes2Process() As Byte)
-        ShowReply(bytes2Process, GetType(stUserPositionResponse), ofrmMarginCalc, "PopulateDtData", MethodBase.GetCurrentMethod())
+        ShowReply(bytes2Process, GetType(stUserPositionResponse), oFrmClientMargin, "PopulateDtData", MethodBase.GetCurrentMethod())
     End Sub
     Private Sub ProcessClientPositionBODAllSegmentsDataResponse(ByVal bytes2Process() As Byte)
         ShowReply(bytes2Process, GetType(stUserPositionResponse), ofrmClientpositionWithBODAllSegments, "PopulateDtData", MethodBase.GetCurrentMethod())

@@ -3056,6 +3056,36 @@ Partial Module mdlRes_HawkEye
                         Call ProcessParamResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
+                Case 19343
+                    If ofrmGlobalSurveillance IsNot Nothing Then
+                        Call ProcessGlobalSurvDetails(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case 19349
+                    If ofrmDebitClientTrading IsNot Nothing Then
+                        Call ProcessDebitClientTrading(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case 19350
+                    If ofrmDebitClientTrading IsNot Nothing Then
+                        Call ProcessDebitClientTradingDetails(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case 19361
+                    If ofrmNBFCReport IsNot Nothing Then
+                        Call ProcessNBFCReport(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case 19383
+                    If ofrmPledgeReportNew IsNot Nothing Then
+                        Call ProcessPledgeReportNew(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case 19384
+                    If ofrmPledgeReportNew IsNot Nothing Then
+                        Call ProcessPledgeReportNewDetails(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
 
                 Case 19366
                     If ofrmVenClientPosn IsNot Nothing Then

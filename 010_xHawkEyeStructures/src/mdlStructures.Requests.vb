@@ -1464,7 +1464,7 @@ Partial Public Module mdlStructures
         Inactive
     End Enum
 
-    ''' <summary>Layouts of the combined client position window.</summary>
+    ''' <summary>Layouts of the combined client position window; each asks for the MessageCodes member of its name.</summary>
     Public Enum eReportType
         ClienWiseReport
         ScripWise
@@ -1477,6 +1477,14 @@ Partial Public Module mdlStructures
         NseAsmGsmReport
         BseGroupWiseCashQty
         MarginCollateralSummaryReport
+        ArbitrageReportISectorWise
+        GroupWiseArbitrageReportIII
+        FNOM2MBSEFnoSummaryV
+        CrossTrades
+        BrWiseLedBalHistory
+        PhysicalDelivery
+        PledgeReportI
+        PledgeReportII
     End Enum
 
 End Module

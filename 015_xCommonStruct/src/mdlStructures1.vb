@@ -270,6 +270,7 @@ Public Module mdlStructures1
         <Description("Margin New Calc Client")> MarginCalcNew = &HAE
         <Description("Actual Margin Calc")> MarginActualCalcNew = &HAF
         <Description("")> AllClientsMargin = &HB0
+        <Description("ClientMargin")> ClientMargin = &HB0
         <Description("Actual Margin Calc")> MarginActualCalc = &HB1
         <Description("Strike Price Data")> MarginCalcStPrice = &HB2
         <Description("")> MarginCalcExpiry = &HB3
@@ -637,6 +638,7 @@ Public Module mdlStructures1
         <Description("Currency Market Wide Position Limit")> CurrMktWidePosnLimit = &H35A
         <Description("Client Wise Currency Market Wide Position Limit")> ClWiseCurrMktWidePosnLimit = &H35B
         <Description("")> grWiseArbitrageReportIII = &H35C
+        <Description("GroupWiseArbitrageReportIII")> GroupWiseArbitrageReportIII = &H35C
         <Description("")> grWiseArbitrageReportIIIDetails = &H35D
         <Description("")> ClientDetailsReq = &H258
         <Description("")> ClientDetailsRes = &H259
@@ -2092,6 +2094,7 @@ Public Module mdlStructures1
         <Description("OpenInterestAnalysis")> OpenInterestAnalysis = 19340
         <Description("ParamRequest")> ParamRequest = 19341
         <Description("GlobalServ")> GlobalServ = 19342
+        <Description("GlobalSurveillance")> GlobalSurveillance = 19342
         <Description("GlobalServDetails")> GlobalServDetails = 19343
         <Description("CommodityMTF")> CommodityMTF = 19344
         <Description("CombineMargin2")> CombineMargin2 = 19345

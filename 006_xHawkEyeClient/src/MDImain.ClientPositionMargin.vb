@@ -7,7 +7,8 @@ Namespace xHawkEyeClient
 ''' Client Position, AMLA, Pledge, Margin Reports, Market Statistics, More Reports and More Utilities
 ''' items of the main menu: each opens the report window kept in its mdlRes_ClientCommon field, with
 ''' its view and the item's caption as title, and keeps the item disabled until the window closes
-''' (the window's Disposed handler, or MdiChildRemoved through Add2HT, gives it back).
+''' (the window's Disposed handler, or MdiChildRemoved through Add2HT, gives it back). A combined
+''' client position window gets its report type instead of a view and asks once shown.
 ''' </summary>
 Partial Public Class MDImain
     Inherits DevExpress.XtraEditors.XtraForm
@@ -377,6 +378,7 @@ Partial Public Class MDImain
             oFrmArbitrageReportISectorWise.Name = mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise.Name
             Add2HT(oFrmArbitrageReportISectorWise.Name, mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise)
             oFrmArbitrageReportISectorWise.Show()
+            oFrmArbitrageReportISectorWise.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -392,6 +394,7 @@ Partial Public Class MDImain
             ofrmGroupWiseArbitrageReport.Name = mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII.Name
             Add2HT(ofrmGroupWiseArbitrageReport.Name, mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII)
             ofrmGroupWiseArbitrageReport.Show()
+            ofrmGroupWiseArbitrageReport.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -849,6 +852,7 @@ Partial Public Class MDImain
             oFrmM2MBSEFnoSummaryV.Name = mnuMarginReports_M2MBSEFNOSummaryV.Name
             Add2HT(oFrmM2MBSEFnoSummaryV.Name, mnuMarginReports_M2MBSEFNOSummaryV)
             oFrmM2MBSEFnoSummaryV.Show()
+            oFrmM2MBSEFnoSummaryV.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -879,6 +883,7 @@ Partial Public Class MDImain
             oFrmMCXSXM2MFnoSummaryV.Name = mnuMarginReports_MCXSXFNOM2MSummaryV.Name
             Add2HT(oFrmMCXSXM2MFnoSummaryV.Name, mnuMarginReports_MCXSXFNOM2MSummaryV)
             oFrmMCXSXM2MFnoSummaryV.Show()
+            oFrmMCXSXM2MFnoSummaryV.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1161,6 +1166,7 @@ Partial Public Class MDImain
             ofrmCrossTrades.Name = mnuMoreReports_CrossTrades.Name
             Add2HT(ofrmCrossTrades.Name, mnuMoreReports_CrossTrades)
             ofrmCrossTrades.Show()
+            ofrmCrossTrades.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1176,6 +1182,7 @@ Partial Public Class MDImain
             ofrmBrWiseLedBalHistory.Name = mnuMoreReports_HistoricalData_BrWiseLedBalHistory.Name
             Add2HT(ofrmBrWiseLedBalHistory.Name, mnuMoreReports_HistoricalData_BrWiseLedBalHistory)
             ofrmBrWiseLedBalHistory.Show()
+            ofrmBrWiseLedBalHistory.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1416,6 +1423,7 @@ Partial Public Class MDImain
             oFrmPhysicalDelivery.Name = mnuMoreReports_PhysicalDelivery.Name
             Add2HT(oFrmPhysicalDelivery.Name, mnuMoreReports_PhysicalDelivery)
             oFrmPhysicalDelivery.Show()
+            oFrmPhysicalDelivery.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1461,6 +1469,7 @@ Partial Public Class MDImain
             g_ofrmPledgeReportI.Name = mnuMoreReports_PledgeUnpledge_PledgeAnalysysI.Name
             Add2HT(g_ofrmPledgeReportI.Name, mnuMoreReports_PledgeUnpledge_PledgeAnalysysI)
             g_ofrmPledgeReportI.Show()
+            g_ofrmPledgeReportI.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1476,6 +1485,7 @@ Partial Public Class MDImain
             g_ofrmPledgereportII.Name = mnuMoreReports_PledgeUnpledge_PledgeAnalysysII.Name
             Add2HT(g_ofrmPledgereportII.Name, mnuMoreReports_PledgeUnpledge_PledgeAnalysysII)
             g_ofrmPledgereportII.Show()
+            g_ofrmPledgereportII.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try

@@ -2283,6 +2283,11 @@ Partial Module mdlRes_HawkEye
                         Call ProcessPledgeReportIIDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
+                Case 19243
+                    If ofrmScripDashboard IsNot Nothing Then
+                        Call ProcessScripDashboard(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
 
 
                 Case 19274

@@ -7,7 +7,8 @@ Namespace xHawkEyeClient
 ''' Client Position, AMLA, Pledge, Margin Reports, Market Statistics, More Reports and More Utilities
 ''' items of the main menu: each opens the report window kept in its mdlRes_ClientCommon field, with
 ''' its view and the item's caption as title, and keeps the item disabled until the window closes
-''' (the window's Disposed handler, or MdiChildRemoved through Add2HT, gives it back).
+''' (the window's Disposed handler, or MdiChildRemoved through Add2HT, gives it back). A combined
+''' client position window gets its report type instead of a view and asks once shown.
 ''' </summary>
 Partial Public Class MDImain
     Inherits DevExpress.XtraEditors.XtraForm
@@ -371,11 +372,13 @@ Partial Public Class MDImain
         Try
             If oFrmArbitrageReportISectorWise Is Nothing OrElse oFrmArbitrageReportISectorWise.IsDisposed Then oFrmArbitrageReportISectorWise = New frmCombinedClPosition
             oFrmArbitrageReportISectorWise.MdiParent = Me
+            oFrmArbitrageReportISectorWise.ReportType = eReportType.ArbitrageReportISectorWise
             mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise.Enabled = False
             oFrmArbitrageReportISectorWise.Title = mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise.Text
             oFrmArbitrageReportISectorWise.Name = mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise.Name
             Add2HT(oFrmArbitrageReportISectorWise.Name, mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise)
             oFrmArbitrageReportISectorWise.Show()
+            oFrmArbitrageReportISectorWise.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -385,11 +388,13 @@ Partial Public Class MDImain
         Try
             If ofrmGroupWiseArbitrageReport Is Nothing OrElse ofrmGroupWiseArbitrageReport.IsDisposed Then ofrmGroupWiseArbitrageReport = New frmCombinedClPosition
             ofrmGroupWiseArbitrageReport.MdiParent = Me
+            ofrmGroupWiseArbitrageReport.ReportType = eReportType.GroupWiseArbitrageReportIII
             mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII.Enabled = False
             ofrmGroupWiseArbitrageReport.Title = mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII.Text
             ofrmGroupWiseArbitrageReport.Name = mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII.Name
             Add2HT(ofrmGroupWiseArbitrageReport.Name, mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII)
             ofrmGroupWiseArbitrageReport.Show()
+            ofrmGroupWiseArbitrageReport.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -841,11 +846,13 @@ Partial Public Class MDImain
         Try
             If oFrmM2MBSEFnoSummaryV Is Nothing OrElse oFrmM2MBSEFnoSummaryV.IsDisposed Then oFrmM2MBSEFnoSummaryV = New frmCombinedClPosition
             oFrmM2MBSEFnoSummaryV.MdiParent = Me
+            oFrmM2MBSEFnoSummaryV.ReportType = eReportType.FNOM2MBSEFnoSummaryV
             mnuMarginReports_M2MBSEFNOSummaryV.Enabled = False
             oFrmM2MBSEFnoSummaryV.Title = mnuMarginReports_M2MBSEFNOSummaryV.Text
             oFrmM2MBSEFnoSummaryV.Name = mnuMarginReports_M2MBSEFNOSummaryV.Name
             Add2HT(oFrmM2MBSEFnoSummaryV.Name, mnuMarginReports_M2MBSEFNOSummaryV)
             oFrmM2MBSEFnoSummaryV.Show()
+            oFrmM2MBSEFnoSummaryV.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -870,11 +877,13 @@ Partial Public Class MDImain
         Try
             If oFrmMCXSXM2MFnoSummaryV Is Nothing OrElse oFrmMCXSXM2MFnoSummaryV.IsDisposed Then oFrmMCXSXM2MFnoSummaryV = New frmCombinedClPosition
             oFrmMCXSXM2MFnoSummaryV.MdiParent = Me
+            oFrmMCXSXM2MFnoSummaryV.ReportType = eReportType.MCXSXFnoM2MSummVSDet
             mnuMarginReports_MCXSXFNOM2MSummaryV.Enabled = False
             oFrmMCXSXM2MFnoSummaryV.Title = mnuMarginReports_MCXSXFNOM2MSummaryV.Text
             oFrmMCXSXM2MFnoSummaryV.Name = mnuMarginReports_MCXSXFNOM2MSummaryV.Name
             Add2HT(oFrmMCXSXM2MFnoSummaryV.Name, mnuMarginReports_MCXSXFNOM2MSummaryV)
             oFrmMCXSXM2MFnoSummaryV.Show()
+            oFrmMCXSXM2MFnoSummaryV.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1151,11 +1160,13 @@ Partial Public Class MDImain
         Try
             If ofrmCrossTrades Is Nothing OrElse ofrmCrossTrades.IsDisposed Then ofrmCrossTrades = New frmCombinedClPosition
             ofrmCrossTrades.MdiParent = Me
+            ofrmCrossTrades.ReportType = eReportType.CrossTrades
             mnuMoreReports_CrossTrades.Enabled = False
             ofrmCrossTrades.Title = mnuMoreReports_CrossTrades.Text
             ofrmCrossTrades.Name = mnuMoreReports_CrossTrades.Name
             Add2HT(ofrmCrossTrades.Name, mnuMoreReports_CrossTrades)
             ofrmCrossTrades.Show()
+            ofrmCrossTrades.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1165,11 +1176,13 @@ Partial Public Class MDImain
         Try
             If ofrmBrWiseLedBalHistory Is Nothing OrElse ofrmBrWiseLedBalHistory.IsDisposed Then ofrmBrWiseLedBalHistory = New frmCombinedClPosition
             ofrmBrWiseLedBalHistory.MdiParent = Me
+            ofrmBrWiseLedBalHistory.ReportType = eReportType.BrWiseLedBalHistory
             mnuMoreReports_HistoricalData_BrWiseLedBalHistory.Enabled = False
             ofrmBrWiseLedBalHistory.Title = mnuMoreReports_HistoricalData_BrWiseLedBalHistory.Text
             ofrmBrWiseLedBalHistory.Name = mnuMoreReports_HistoricalData_BrWiseLedBalHistory.Name
             Add2HT(ofrmBrWiseLedBalHistory.Name, mnuMoreReports_HistoricalData_BrWiseLedBalHistory)
             ofrmBrWiseLedBalHistory.Show()
+            ofrmBrWiseLedBalHistory.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1404,11 +1417,13 @@ Partial Public Class MDImain
         Try
             If oFrmPhysicalDelivery Is Nothing OrElse oFrmPhysicalDelivery.IsDisposed Then oFrmPhysicalDelivery = New frmCombinedClPosition
             oFrmPhysicalDelivery.MdiParent = Me
+            oFrmPhysicalDelivery.ReportType = eReportType.PhysicalDelivery
             mnuMoreReports_PhysicalDelivery.Enabled = False
             oFrmPhysicalDelivery.Title = mnuMoreReports_PhysicalDelivery.Text
             oFrmPhysicalDelivery.Name = mnuMoreReports_PhysicalDelivery.Name
             Add2HT(oFrmPhysicalDelivery.Name, mnuMoreReports_PhysicalDelivery)
             oFrmPhysicalDelivery.Show()
+            oFrmPhysicalDelivery.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1448,11 +1463,13 @@ Partial Public Class MDImain
         Try
             If g_ofrmPledgeReportI Is Nothing OrElse g_ofrmPledgeReportI.IsDisposed Then g_ofrmPledgeReportI = New frmCombinedClPosition
             g_ofrmPledgeReportI.MdiParent = Me
+            g_ofrmPledgeReportI.ReportType = eReportType.PledgeReportI
             mnuMoreReports_PledgeUnpledge_PledgeAnalysysI.Enabled = False
             g_ofrmPledgeReportI.Title = mnuMoreReports_PledgeUnpledge_PledgeAnalysysI.Text
             g_ofrmPledgeReportI.Name = mnuMoreReports_PledgeUnpledge_PledgeAnalysysI.Name
             Add2HT(g_ofrmPledgeReportI.Name, mnuMoreReports_PledgeUnpledge_PledgeAnalysysI)
             g_ofrmPledgeReportI.Show()
+            g_ofrmPledgeReportI.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1462,11 +1479,13 @@ Partial Public Class MDImain
         Try
             If g_ofrmPledgereportII Is Nothing OrElse g_ofrmPledgereportII.IsDisposed Then g_ofrmPledgereportII = New frmCombinedClPosition
             g_ofrmPledgereportII.MdiParent = Me
+            g_ofrmPledgereportII.ReportType = eReportType.PledgeReportII
             mnuMoreReports_PledgeUnpledge_PledgeAnalysysII.Enabled = False
             g_ofrmPledgereportII.Title = mnuMoreReports_PledgeUnpledge_PledgeAnalysysII.Text
             g_ofrmPledgereportII.Name = mnuMoreReports_PledgeUnpledge_PledgeAnalysysII.Name
             Add2HT(g_ofrmPledgereportII.Name, mnuMoreReports_PledgeUnpledge_PledgeAnalysysII)
             g_ofrmPledgereportII.Show()
+            g_ofrmPledgereportII.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try

@@ -349,8 +349,10 @@ Partial Public Class MDImain
     Private Sub mnuCommodity_CombineReport_Comm_CrossTrades_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_CombineReport_Comm_CrossTrades.Click
         Try
             If ofrmCommCrossTrades Is Nothing OrElse ofrmCommCrossTrades.IsDisposed Then ofrmCommCrossTrades = New frmCombinedClPosition
+            ofrmCommCrossTrades.ReportType = eReportType.CommCrossTrades
             ofrmCommCrossTrades.Title = "Commodity Cross Trades"
             ShowCommCurrReport(ofrmCommCrossTrades, mnuCommodity_CombineReport_Comm_CrossTrades)
+            ofrmCommCrossTrades.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -359,8 +361,10 @@ Partial Public Class MDImain
     Private Sub mnuCommodity_CombineReport_Comm_SelfTrades_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_CombineReport_Comm_SelfTrades.Click
         Try
             If ofrmCommSelfTrades Is Nothing OrElse ofrmCommSelfTrades.IsDisposed Then ofrmCommSelfTrades = New frmCombinedClPosition
+            ofrmCommSelfTrades.ReportType = eReportType.CommSelfTrades
             ofrmCommSelfTrades.Title = "Commodity Self Trades"
             ShowCommCurrReport(ofrmCommSelfTrades, mnuCommodity_CombineReport_Comm_SelfTrades)
+            ofrmCommSelfTrades.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -555,8 +559,10 @@ Partial Public Class MDImain
     Private Sub mnuCommodity_MCX_HistoryData_BrWiseLedBalHistory_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_MCX_HistoryData_BrWiseLedBalHistory.Click
         Try
             If ofrmMCXBrWiseLedBalHistory Is Nothing OrElse ofrmMCXBrWiseLedBalHistory.IsDisposed Then ofrmMCXBrWiseLedBalHistory = New frmCombinedClPosition
+            ofrmMCXBrWiseLedBalHistory.ReportType = eReportType.MCXBrWiseLedBalHistory
             ofrmMCXBrWiseLedBalHistory.Title = "Branch Wise Ledger Balance History"
             ShowCommCurrReport(ofrmMCXBrWiseLedBalHistory, mnuCommodity_MCX_HistoryData_BrWiseLedBalHistory)
+            ofrmMCXBrWiseLedBalHistory.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -737,8 +743,10 @@ Partial Public Class MDImain
     Private Sub mnuCommodity_NCDEX_NcdexHistoryData_BrWiseLedBalHistory_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_NCDEX_NcdexHistoryData_BrWiseLedBalHistory.Click
         Try
             If ofrmNCDEXBrWiseLedBalHistory Is Nothing OrElse ofrmNCDEXBrWiseLedBalHistory.IsDisposed Then ofrmNCDEXBrWiseLedBalHistory = New frmCombinedClPosition
+            ofrmNCDEXBrWiseLedBalHistory.ReportType = eReportType.NCDEXBrWiseLedBalHistory
             ofrmNCDEXBrWiseLedBalHistory.Title = "Branch Wise Ledger Balance History"
             ShowCommCurrReport(ofrmNCDEXBrWiseLedBalHistory, mnuCommodity_NCDEX_NcdexHistoryData_BrWiseLedBalHistory)
+            ofrmNCDEXBrWiseLedBalHistory.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -975,8 +983,10 @@ Partial Public Class MDImain
     Private Sub mnuCurrency_CombinedReports_NseBseSummary_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCurrency_CombinedReports_NseBseSummary.Click
         Try
             If ofrmNSEBSESummary Is Nothing OrElse ofrmNSEBSESummary.IsDisposed Then ofrmNSEBSESummary = New frmCombinedClPosition
+            ofrmNSEBSESummary.ReportType = eReportType.NSEBSESummary
             ofrmNSEBSESummary.Title = "NSE BSE Summary"
             ShowCommCurrReport(ofrmNSEBSESummary, mnuCurrency_CombinedReports_NseBseSummary)
+            ofrmNSEBSESummary.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1101,8 +1111,10 @@ Partial Public Class MDImain
     Private Sub mnuCurrency_MCXCurrency_HistoricalData_BrWiseLedBalHistory_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCurrency_MCXCurrency_HistoricalData_BrWiseLedBalHistory.Click
         Try
             If ofrmMCXCurrBrWiseLedBalHistory Is Nothing OrElse ofrmMCXCurrBrWiseLedBalHistory.IsDisposed Then ofrmMCXCurrBrWiseLedBalHistory = New frmCombinedClPosition
+            ofrmMCXCurrBrWiseLedBalHistory.ReportType = eReportType.MCXCurrBrWiseLedBalHistory
             ofrmMCXCurrBrWiseLedBalHistory.Title = "Branch Wise Ledger Balance History"
             ShowCommCurrReport(ofrmMCXCurrBrWiseLedBalHistory, mnuCurrency_MCXCurrency_HistoricalData_BrWiseLedBalHistory)
+            ofrmMCXCurrBrWiseLedBalHistory.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1230,8 +1242,10 @@ Partial Public Class MDImain
     Private Sub mnuCurrency_NSECurrency_HistoryData_BrWiseLedBalHistory_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCurrency_NSECurrency_HistoryData_BrWiseLedBalHistory.Click
         Try
             If ofrmCurrBrWiseLedBalHistory Is Nothing OrElse ofrmCurrBrWiseLedBalHistory.IsDisposed Then ofrmCurrBrWiseLedBalHistory = New frmCombinedClPosition
+            ofrmCurrBrWiseLedBalHistory.ReportType = eReportType.CurrBrWiseLedBalHistory
             ofrmCurrBrWiseLedBalHistory.Title = "Branch Wise Ledger Balance History"
             ShowCommCurrReport(ofrmCurrBrWiseLedBalHistory, mnuCurrency_NSECurrency_HistoryData_BrWiseLedBalHistory)
+            ofrmCurrBrWiseLedBalHistory.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try

@@ -30,11 +30,13 @@ Partial Public Class MDImain
         Try
             If ofrmBrWiseFNOM2MSummary Is Nothing OrElse ofrmBrWiseFNOM2MSummary.IsDisposed Then ofrmBrWiseFNOM2MSummary = New frmCombinedClPosition
             ofrmBrWiseFNOM2MSummary.MdiParent = Me
+            ofrmBrWiseFNOM2MSummary.ReportType = eReportType.BrWiseFNOM2MSummary
             mnuCustomer_BrWiseSummary_BrWiseFNOM2MSummary.Enabled = False
             ofrmBrWiseFNOM2MSummary.Title = mnuCustomer_BrWiseSummary_BrWiseFNOM2MSummary.Text
             ofrmBrWiseFNOM2MSummary.Name = "ofrmBrWiseFNOM2MSummary"
             Add2HT(ofrmBrWiseFNOM2MSummary.Name, sender)
             ofrmBrWiseFNOM2MSummary.Show()
+            ofrmBrWiseFNOM2MSummary.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -877,11 +879,13 @@ Partial Public Class MDImain
         Try
             If ofrmScripAnalysis Is Nothing OrElse ofrmScripAnalysis.IsDisposed Then ofrmScripAnalysis = New frmCombinedClPosition
             ofrmScripAnalysis.MdiParent = Me
+            ofrmScripAnalysis.ReportType = eReportType.ScripAnalysis
             mnuTradesData_ScripWiseData_ScripAnalysis.Enabled = False
             ofrmScripAnalysis.Title = mnuTradesData_ScripWiseData_ScripAnalysis.Text
             ofrmScripAnalysis.Name = "ofrmScripAnalysis"
             Add2HT(ofrmScripAnalysis.Name, sender)
             ofrmScripAnalysis.Show()
+            ofrmScripAnalysis.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try

@@ -1485,6 +1485,15 @@ Partial Public Module mdlStructures
         PhysicalDelivery
         PledgeReportI
         PledgeReportII
+        CommCrossTrades
+        CommSelfTrades
+        MCXBrWiseLedBalHistory
+        NCDEXBrWiseLedBalHistory
+        CurrBrWiseLedBalHistory
+        MCXCurrBrWiseLedBalHistory
+        NSEBSESummary
+        BrWiseFNOM2MSummary
+        ScripAnalysis
     End Enum
 
 End Module

@@ -210,10 +210,13 @@ Partial Public Module mdlRes_ClientCommon
 #Region "Login helpers"
     ''' <summary>
     ''' setGlobalVar has put the login, branch and segments of the reply in gblVar; the broadcast
-    ''' side also reads the user it works for.
+    ''' side also reads the user it works for. The report windows' auto refresh is on when the login
+    ''' allows it (g_AutoRefresh), every AUTOREFRESHVALUE seconds of the config.
     ''' </summary>
     Public Sub SetBCastGblVar(ByVal oLoginRes As ClientLoginResponse)
         gblVar.UserID = g_sLoginId
+        g_bAutoRefreshEnabled = (g_AutoRefresh = 1)
+        If g_oUserINFO IsNot Nothing Then g_iAutoRefreshIntvl = g_oUserINFO.AutoRefreshVal * 1000
     End Sub
 
     ''' <summary>The table of the logged-in user's clients, filled as the client master arrives.</summary>

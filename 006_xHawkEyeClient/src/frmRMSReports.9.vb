@@ -32,9 +32,9 @@ Partial Public Class frmRMSReports
     Public Sub SendClientReq2Server()
         Try
             Dim oCode As xCommonStruct.mdlStructures1.MessageCodes = xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST
-            [Enum].TryParse(m_ReportView.ToString, oCode)
+            If Not [Enum].TryParse(m_ReportView.ToString, oCode) Then oCode = xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST
             Me.Text = Title & " : Data Requested.... "
-            SendClientPosnRequest(xtbClientCode.Text.Trim, oCode)
+            SendClientPosnRequest(xtbClientCode.Text.Trim, oCode, , , Me)
             ShowActivity(Now.TimeOfDay.ToString & ": " & Title & " Request :: " & xtbClientCode.Text.Trim, False, False)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())

@@ -278,7 +278,9 @@ Public Module mdlStructures1
         <Description("Margin Calc Client")> MarginCalc = &HB5
         <Description("Latest SPAN")> LatestSPAN = &HB6
         <Description("Scrip Wise Client Margin")> ScripWiseClientMargin = &HB7
+        <Description("ScripClientWiseMgn")> ScripClientWiseMgn = 183
         <Description("Scrip Wise Margin")> ScripWiseMargin = &HB8
+        <Description("ScripWiseMgn")> ScripWiseMgn = 184
         <Description("M2M FNO Summary III")> FNOM2MSummaryIII = &HB9
         <Description("M2M FNO Summary III Detail")> M2MFNOSummaryVenDet = &HBA
         <Description("M2M FNO Summary II")> M2MFNOSummaryII = &HBB
@@ -292,6 +294,7 @@ Public Module mdlStructures1
         <Description("Clients Margin History Details")> MgnHistoryDetails = &HC2
         <Description("Client Details")> FNOM2MSummaryVDetail = &HC3
         <Description("M2M FNO Summary V")> FNOM2MSummaryV = &HC5
+        <Description("FNOM2MSumVsDetails")> FNOM2MSumVsDetails = 197
         <Description("Client Wise Scrip Summary")> ClientWiseScripMargin = &HC6
         ''' <summary>
         ''' RiskyClientReq and RiskyClientReqRemove are both &amp;HC8 = 200. A receiver that
@@ -307,6 +310,7 @@ Public Module mdlStructures1
         <Description("")> ClientRealTimeRiskResponseFlag = &HCA
         <Description("")> RiskyLWClientRes = &HCB
         <Description("Branch Wise Net Margin")> NetMarginBranchWise = &HCC
+        <Description("NetPositionBranchWise")> NetPositionBranchWise = 204
         <Description("Net Margin All Branch")> NetMarginAllBranchWise = &HCE
         <Description("M2M Report")> XM2MReport = &HCF
         <Description("Branch Obligation")> BrObligationUni = &HD0
@@ -338,6 +342,7 @@ Public Module mdlStructures1
         <Description("NSE Cash Trades")> CustNCTrades = &HE8
         <Description("NSE FNO Trades")> CustNDTrades = &HE9
         <Description("Overall Cash TurnOver")> CLwiseTOverCash = &HEA
+        <Description("CLwiseTOverOCash")> CLwiseTOverOCash = 234
         <Description("NSE FNO TurnOver")> CLwiseTOverFNO = &HEB
         <Description("Combined (Cash+FNO) TurnOver")> CLwiseTOverCombined = &HEC
         <Description("NSE FNO TurnOver")> TotalNSEFNOTO = &HED
@@ -450,8 +455,10 @@ Public Module mdlStructures1
         <Description("")> CombinedClPositionBODCash = &H1C3
         <Description("")> CombinedClPositionBODFNO = &H1C4
         <Description("")> CombinedFNOQty = &H1C5
+        <Description("ScripWiseReportNFNO")> ScripWiseReportNFNO = 453
         <Description("")> CombinedFNOQtyDetails = &H1C6
         <Description("")> CombinedCashQty = &H1C7
+        <Description("ScripWiseReportNCash")> ScripWiseReportNCash = 455
         <Description("Combined Scrip Wise Cash Qty")> CombinedCashQtyDetails = &H1C8
         <Description("")> ArbitrageReport3 = &H1CA
         <Description("")> ArbitrageReport3Details = &H1CB
@@ -547,12 +554,15 @@ Public Module mdlStructures1
         <Description("Client ScripWise Equity")> JMClScripWiseEqtReport = &H225
         <Description("FNO M2M Summary")> KYNFNOM2MSummary = &H226
         <Description("NSE-SX Client Position Report")> CUClientPosnWithBOD = &H227
+        <Description("ClientRealTime_BODPositionNSECurr")> ClientRealTime_BODPositionNSECurr = &H227
         <Description("NSE-SX All Client Position Report")> CUAllClientBODPosn = &H228
+        <Description("NSECurrAllClientPosnWithBOD")> NSECurrAllClientPosnWithBOD = &H228
         <Description("")> CUAllClTrades = &H229
         <Description("")> CUTerminalWiseSummary = &H22A
         <Description("")> CUClWiseTerminalWiseSummary = &H22B
         <Description("")> CUNSECurrencySummary = &H22C
         <Description("")> CUClWiseNSECurrTrades = &H22D
+        <Description("ClientWiseTrades_NSECurr")> ClientWiseTrades_NSECurr = &H22D
         <Description("")> CUNSECurrencyM2MSummary = &H22E
         <Description("NSE-SX LATEST SPAN")> NSECurrencyLatestSpan = &H22F
         <Description("")> NSECurrFileDetails = &H230
@@ -647,7 +657,9 @@ Public Module mdlStructures1
         <Description("")> ClientIntraSummaryRes = &H25C
         <Description("")> ClientRTData = &H25D
         <Description("")> MCXClPosnwithBOD = &H25E
+        <Description("MCXClientPosnWithBOD")> MCXClientPosnWithBOD = &H25E
         <Description("")> MCXAllClBODPosn = &H25F
+        <Description("MCXAllClientBODPosn")> MCXAllClientBODPosn = &H25F
         <Description("")> MCXAllClTrades = &H260
         <Description("")> MCXTerminalWiseSummary = &H261
         <Description("")> MCXClWiseTerminalWiseSummary = &H262
@@ -760,7 +772,9 @@ Public Module mdlStructures1
         <Description("M2M Report New")> XM2MReportNew = 725
         ' *******SPOT***************'
         <Description("SPOT Client Position With BOD")> SPOTClPositionWithBOD = &H2D6
+        <Description("SPOTClientPositionWithBOD")> SPOTClientPositionWithBOD = &H2D6
         <Description("SPOT All Client Position With BOD")> SPOTAllClPositionWithBOD = &H2D7
+        <Description("SPOTAllClientPositionWithBOD")> SPOTAllClientPositionWithBOD = &H2D7
         <Description("")> SPOTClWiseTrades = &H2D8
         <Description("SPOT All Client Wise Trades")> SPOTAllTrades = &H2D9
         <Description("SPOT Client Wise Terminal Summary")> SPOTClWiseTerminalSummary = &H2DA
@@ -781,6 +795,7 @@ Public Module mdlStructures1
         <Description("ScripWise Data")> MarketWidePosnLimit1 = 739
         <Description("Position Limit Member Wise")> CurrMemberWisePosnLimit = 740
         <Description("Position Limit Contract Wise")> CurrContractWisePosnLimit = 741
+        <Description("CurrContactWisePosnLimit")> CurrContactWisePosnLimit = 741
         <Description("Arbitrage Report I SectorWise Detail")> ArbitrageReportISectorWiseDetails = 742
 
         <Description("Arbitrage Report I SectorWise")> ArbitrageReportISectorWise = &H2E7
@@ -827,7 +842,9 @@ Public Module mdlStructures1
         <Description("")> LastTradeTime = &H38A
         <Description("")> Percentage = &H38B
         <Description("Comm MCX M2M Summary")> CommMcxM2MSummary = &H38C
+        <Description("MCXComM2MSummary")> MCXComM2MSummary = &H38C
         <Description("Comm NCDEX M2M Summary")> CommNcdexM2MSummary = &H38D
+        <Description("NCDEXComM2MSummary")> NCDEXComM2MSummary = &H38D
         <Description("ArbitrageReportVII")> ArbitrageReportVII = &H38E
         <Description("Cash Collateral Detail Report")> CashCollateralDetail = &H38F
         <Description("Family Wise Margin Shortfall")> FamilyWiseMarginShortfall = &H390
@@ -835,8 +852,11 @@ Public Module mdlStructures1
 
         <Description("Trades BSE FNO")> TradesBSEFno = &H392
         <Description("BSE FNO Trades")> CustBDTrades = &H393
+        <Description("rptRT_CLBSEFNO_Current")> rptRT_CLBSEFNO_Current = 915
         <Description("ACE Client Position With BOD")> ACEClientPositionwithBODReport = &H394
+        <Description("ACEClientPositionwithBOD")> ACEClientPositionwithBOD = &H394
         <Description("ACE All Client Position With BOD")> ACEAllClientPositionwithBODReport = &H395
+        <Description("ACEAllClientBODPosn")> ACEAllClientBODPosn = &H395
         <Description("ACE Client Wise Trades")> ACEClWiseTrades = &H396
         <Description("ACE All Client Wise Trades")> ACEAllTrades = &H397
         <Description("ACE Client Wise Terminal Summary")> ACEClWiseTerminalSummary = &H398
@@ -854,6 +874,7 @@ Public Module mdlStructures1
         <Description("Client BOD Position")> ClientPositionWithBODTM = &H3A4
         <Description("Currency Client Position TM Report")> CurrClPosnBODTM = &H3A5
         <Description("Commodity Client Position TM Report")> CommClPosnBODTM = &H3A6
+        <Description("Commodity_ClientPositionTurnoverWithBOD_TM")> Commodity_ClientPositionTurnoverWithBOD_TM = 934
         <Description("ClientWise ScripWise Port Folio")> ClWiseScripWisePortFolio = &H3A7
         <Description("Risk Monitoring Comparison")> RiskMonitoringComparison = &H3A8
         <Description("Risk Report")> RiskReport = &H3A9
@@ -890,6 +911,7 @@ Public Module mdlStructures1
         <Description("Client Wise Uncovered Report")> ClientWiseUncoveredReport = &H3CA
         <Description("")> GetRemarks = &H3CB
         <Description("Branch Wise Or Zone Wise Uncovered Report")> BranchWiseOrZoneWiseUncoveredReport = &H3CC
+        <Description("BranchOrZoneWiseUncoveredReport")> BranchOrZoneWiseUncoveredReport = 972
         <Description("Client Wise Scrip Wise VaR Mgn")> ClientWiseScripWiseVarMgn = &H3CD
         <Description("Client Exposure Report")> ClientExposureReport = &H3CE
         <Description("Branch Wise Scrip Concentration Report")> BranchWiseScripConcentrationReport = &H3CF
@@ -1729,7 +1751,9 @@ Public Module mdlStructures1
         <Description("Dorlalix Summary")> DorlalixSummaryNew = 16113
         <Description("Dorlalix FNO M2M Summary")> DorlalixFNOM2MSummaryNew = 16114
         <Description("")> FamNseCUClientBODPosnNew = 16116
+        <Description("FamNSECurrClientPosnWithBODNew")> FamNSECurrClientPosnWithBODNew = 16116
         <Description("")> FamMCXCurrencyClBODPosn = 16117
+        <Description("FamMCXCurrClBODPosnwithBodNew")> FamMCXCurrClBODPosnwithBodNew = 16117
         <Description("")> FamMCXClPosnwithBOD = 16118
         <Description("")> UpdatePayoutRemarks = 17000
         ''' <summary>
@@ -1859,6 +1883,7 @@ Public Module mdlStructures1
         <Description("Dealer Trade Details Update")> DealerTradeDetailsUpdate = 19115
         <Description("Commodity RMS Report")> CommRMSReport = 19116
         <Description("")> DGCXClPosnWithBODNew = 19117
+        <Description("DGCXClientPosnBOD")> DGCXClientPosnBOD = 19117
         <Description("ALL DGCX Position New")> DGCXAllPosnNew = 19118
         <Description("")> CRMSNew = 19119
         <Description("")> ScripMovementReq = 19120
@@ -1976,6 +2001,7 @@ Public Module mdlStructures1
         <Description("Offline Orders update")> OfflineOrdersupdate = 19228
         <Description("ALL Position New")> AllPosnNew1 = 19229
         <Description("Comm DGCX M2M Summary")> CommDGCXM2MSummary = 19230
+        <Description("DGCXM2MSummary")> DGCXM2MSummary = 19230
         <Description("")> DGCXSummary = 19231
         <Description("Request Margin Difference Report")> margindifferencereport = 19232
         <Description("DGCX Summary Report")> DGCXSummarydetails = 19233
@@ -1997,9 +2023,11 @@ Public Module mdlStructures1
         <Description("DorlalixDualReq")> DorlalixDualRequpper = 19249
         <Description("MarginShortfallReply")> MarginShortfallReply = 19250
         <Description("ChequeDetails")> ChequeDetails = 19251
+        <Description("ClientWiseChequeBounce")> ClientWiseChequeBounce = 19251
         <Description("SaveChequeDetails")> SaveChequeDetails = 19252
         <Description("VenDueReportClientCount")> VenDueReportClientCount = 19253
         <Description("BNPelnenorFNOM2MSummaryV")> BNPelnenorFNOM2MSummaryV = 19254
+        <Description("FnoM2MSummaryVNew")> FnoM2MSummaryVNew = 19254
         <Description("JalbevikClPosnWithBOD")> JalbevikClPosnWithBOD = 19255
         <Description("JalbevikAllClPosnWithBOD")> JalbevikAllClPosnWithBOD = 19256
         <Description("JalbevikSummary")> JalbevikSummary = 19257
@@ -2018,14 +2046,19 @@ Public Module mdlStructures1
         <Description("AddGreekPosn")> AddGreekPosn = 19270
         <Description("SLBM")> ClientPositionSLBM = 19271
         <Description("Trades SLBM")> TradesSLBM = 19272
+        <Description("SLBM_Trades")> SLBM_Trades = 19272
         <Description("TradesDataNew")> TradesDataNew = 19273
         <Description("Pledge Report III")> PledgeReportIII = 19274
         <Description("Pledge Report III details")> PledgeReportIIIDetails = 19275
         <Description("PledgeReportIV")> PledgeReportIV = 19276
         <Description("RelianceHoldingReport")> RelianceHoldingReport = 19277
+        <Description("RelHoldingReport")> RelHoldingReport = 19277
         <Description("RelianceCOReport")> RelianceCOReport = 19278
+        <Description("RelCOReport")> RelCOReport = 19278
         <Description("RelianceBOReport")> RelianceBOReport = 19279
+        <Description("RelBOReport")> RelBOReport = 19279
         <Description("ReliancePositionConversionReport")> ReliancePositionConversionReport = 19280
+        <Description("RelPositionConversionReport")> RelPositionConversionReport = 19280
         <Description("TickerSound")> TickerSound = 19281
         <Description("CustomerLastTrade")> CustomerLastTrade = 19282
         <Description("MTMReportSummary")> MTMReportSummary = 19283
@@ -2079,6 +2112,7 @@ Public Module mdlStructures1
         <Description("JMClientRemark")> JMClientRemark = 19331
         <Description("CommScrips")> CommScrips = 19332
         <Description("CommodityTurnOver")> CommodityTurnOver = 19333
+        <Description("CommCombinedTurnOver")> CommCombinedTurnOver = 19333
         <Description("TradeBook")> TradeBook = 19334
         <Description("RiskHeaders")> RiskHeaders = 19335
         ''' <summary>
@@ -2191,6 +2225,7 @@ Public Module mdlStructures1
         <Description("CommodityMarginApprovalReq")> CommodityMarginApprovalReq = 50031
         <Description("TradeReconcileStatus")> TradeReconcileStatus = 50032
         <Description("Alerts")> Alerts = 50034
+        <Description("AlertsGeneration")> AlertsGeneration = 50034
         <Description("AlertSettings")> AlertSettings = 50035
         ''' <summary>
         ''' SaveReconcileQty = 20005 shares its value with PledgeHistDates.
@@ -3027,6 +3062,7 @@ Public Module mdlStructures1
         <Description("DeliveryTurnoverReport")> DeliveryTurnoverReport = 20768
         <Description("DERIVATIVE_TRENDS")> DERIVATIVE_TRENDS = 20769
         <Description("DGCX_ALL_CLIENTPOSN_BOD")> DGCX_ALL_CLIENTPOSN_BOD = 20770
+        <Description("DGCXAllClientPosnBOD")> DGCXAllClientPosnBOD = 20770
         <Description("DGCX_SID_ALL_CLPOSN_WITH_BOD")> DGCX_SID_ALL_CLPOSN_WITH_BOD = 20771
         <Description("DGCXClientAllposition")> DGCXClientAllposition = 20772
         <Description("DGCXCLIENTBYCLIENTREPORT")> DGCXCLIENTBYCLIENTREPORT = 20773

@@ -382,6 +382,7 @@ Public Module mdlStructures1
         <Description("ALL Position")> AllPosn = &H114
         <Description("All Position Cash")> AllCash = &H115
         <Description("All Position Cash II")> AllCashII = &H116
+        <Description("AllBseCash")> AllBseCash = &H116
         <Description("All Position FNO")> AllFno = &H117
         <Description("All Position Intra")> AllIntra = &H118
         <Description("All Position Intra Cash")> AllIntraCash = &H119
@@ -743,6 +744,7 @@ Public Module mdlStructures1
         <Description("Investor Categorywise Turnover")> InvestorCategorywiseTurnover = &H2A8
         <Description("Trading  Highlights")> TradingHighlights = &H2A9
         <Description("Naked Short Sell")> VenNakedShortSell = &H2AA
+        <Description("VenNakedSell")> VenNakedSell = &H2AA
         <Description("Naked Short Sell")> VenShortSellSMSReport = &H2AB
         <Description("MTMFNOSUMMARY")> MTMFNOSUMMARY = &H2AC
         <Description("")> BCast4FNOMgn = &H2BD
@@ -1800,7 +1802,9 @@ Public Module mdlStructures1
         <Description("Client Details")> MCXSXFNOM2MSummaryVDetail = 18039
         <Description("MCX-SX M2M FNO Summary V")> MCXSXFNOM2MSummaryV = 18040
         <Description("MCX-SX FNO Scrip Wise Margin")> MCXSXFNOScripWiseMargin = 18041
+        <Description("MCXSXFNOScripWiseMgn")> MCXSXFNOScripWiseMgn = 18041
         <Description("MCX-SX FNO Scrip Wise Client Margin")> MCXSXFNOScripWiseClientMargin = 18042
+        <Description("MCXSXFNOScripClientWiseMgn")> MCXSXFNOScripClientWiseMgn = 18042
         <Description("MCX-SX FNO Latest SPAN")> MCXSXFNOLatestSPAN = 18043
         <Description("Trades BSE FNO")> TradesMCXSXFno = 18044
         <Description("Trades MCX-SX")> TradesMCXSXCash = 18045
@@ -1831,14 +1835,17 @@ Public Module mdlStructures1
         <Description("Branch Wise MCX-SX FNO Details")> BranchWiseMCXSXFNOSummaryDetails = 19067
         <Description("Branch Wise MCX-SX FNO Summary")> BranchWiseMCXSXFNOSummary = 19068
         <Description("")> MCXSXLongShortReport = 19069
+        <Description("MCXSXLongShort")> MCXSXLongShort = 19069
         <Description("MCX-SX Long Short Scrip")> MCXSXLongShortScrip = 19070
         <Description("Margin New MCX Currency Calc Client")> MarginCalcMCXCurrNew = 19071
         <Description("MCX Currency Margin Calc")> MarginActualCalcNewMCXCurr = 19072
         <Description("")> OurMktPositionMCXSXCash = 19073
         <Description("")> OurMktPositionMCXSXFNO = 19074
         <Description("")> TradedMCXSXIlliquidScrips = 19075
+        <Description("IlliquidScripsMCXSX")> IlliquidScripsMCXSX = 19075
         <Description("")> ALLMCXSXIlliquidScrips = 19076
         <Description("")> TradedBanScripsMCXSX = 19077
+        <Description("MCXSXBanScrips")> MCXSXBanScrips = 19077
         <Description("")> BanScripsMCXSX = 19078
         <Description("")> MCXSXBanScripsTrades = 19079
         <Description("")> MCXSXBanScripsummary = 19080

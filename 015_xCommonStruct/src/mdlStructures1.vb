@@ -635,7 +635,9 @@ Public Module mdlStructures1
         <Description("Exchange Debit Check")> GlobeExchDebtChkReportNew = &H351
         <Description("Currency M2M Summary New Report")> GlobeCurrencyM2MSummaryNew = &H352
         <Description("Consolidate Report New")> ConsoritumConsolidatedReportNEW = &H353
+        <Description("ConsortiumConsolidateReportNew")> ConsortiumConsolidateReportNew = &H353
         <Description("Cash Report")> JMAllSegmentSummaryReport = &H354
+        <Description("JMAllSegSummaryReport")> JMAllSegSummaryReport = &H354
         <Description("NCDEX Report")> BPTNCDEX = &H355
         <Description("Combined Summary")> GlobeExchangeWiseMargin = &H356
         <Description("Commodity Combined M2M")> CommodityCombinedM2M = &H357
@@ -2063,6 +2065,7 @@ Public Module mdlStructures1
         <Description("MTFLiveReport")> MTFLiveReport = 19300
         <Description("TradingWithoutMoney")> TradingWithoutMoney = 19301
         <Description("TwoThreeLegReport")> TwoThreeLeg = 19302
+        <Description("TwoThreeLegReport")> TwoThreeLegReport = 19302
         <Description("CombineMarginReport")> CombineMarginReport = 19303
         <Description("AGEINGReport")> AgeingNewReport = 19304
         <Description("AntimoneyLaundering")> AntimoneyLaundering = 19305

@@ -1464,7 +1464,7 @@ Partial Public Module mdlStructures
         Inactive
     End Enum
 
-    ''' <summary>Layouts of the combined client position window.</summary>
+    ''' <summary>Layouts of the combined client position window; each asks for the MessageCodes member of its name.</summary>
     Public Enum eReportType
         ClienWiseReport
         ScripWise
@@ -1477,6 +1477,23 @@ Partial Public Module mdlStructures
         NseAsmGsmReport
         BseGroupWiseCashQty
         MarginCollateralSummaryReport
+        ArbitrageReportISectorWise
+        GroupWiseArbitrageReportIII
+        FNOM2MBSEFnoSummaryV
+        CrossTrades
+        BrWiseLedBalHistory
+        PhysicalDelivery
+        PledgeReportI
+        PledgeReportII
+        CommCrossTrades
+        CommSelfTrades
+        MCXBrWiseLedBalHistory
+        NCDEXBrWiseLedBalHistory
+        CurrBrWiseLedBalHistory
+        MCXCurrBrWiseLedBalHistory
+        NSEBSESummary
+        BrWiseFNOM2MSummary
+        ScripAnalysis
     End Enum
 
 End Module

@@ -148,6 +148,8 @@ namespace xHawkeyeClientUtil
 						cmbTenderSeg.Properties.Items.AddRange(xCommonStruct.Custom.GetAllSegmentsAllowed(gblvar));
 						foreach (eClientStatus evalue in Enum.GetValues(typeof(eClientStatus)))
 							cmbTenderStatus.Properties.Items.Add(new ClassLibrary.clsValDescPair(evalue, evalue.ToString()));
+						foreach (eTenderType evalue in Enum.GetValues(typeof(eTenderType)))
+							cmbTenderType.Items.Add(new ClassLibrary.clsValDescPair(evalue, evalue.ToString()));
 						Height = pnlTender.Height + pnlTender.Top;
 						break;
 				}

@@ -7,6 +7,8 @@
 '   #@key <Column>                 a request naming an existing row's key updates that row's
 '                                  non-empty columns; a new row with no key gets the next number
 '   #@new <Column> <Value>         the value a new row's column takes when the request has none
+'   #@when <Member> <Value> [...]  a #@save request saves only when its member has one of the
+'                                  values (an enum member by name), else it is only listed
 '   #@list <code> [...]            a request answered by the list alone
 '   #@reply <code>                 the list: the rows (a branch login's own branch only) as a table
 Imports System.Reflection
@@ -51,7 +53,7 @@ Public Class clsRecordStore
         SyncLock m_oLock
             Dim sFile As String = FindStore(iCode)
             Dim asLines As String() = File.ReadAllLines(sFile)
-            Dim sKey As String = "", iReply As Integer = 0, sStruct As String = Nothing
+            Dim sKey As String = "", iReply As Integer = 0, sStruct As String = Nothing, asWhen As String() = Nothing
             Dim oNew As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
             For Each sLine As String In asLines
                 Dim asWords As String() = Words(sLine)
@@ -59,14 +61,17 @@ Public Class clsRecordStore
                 If asWords(0) = "#@key" Then sKey = asWords(1)
                 If asWords(0) = "#@new" Then oNew(asWords(1)) = String.Join(" ", asWords.Skip(2))
                 If asWords(0) = "#@reply" Then iReply = clsReportFile.CodeOf(asWords(1))
+                If asWords(0) = "#@when" Then asWhen = asWords.Skip(1).ToArray
                 If asWords(0) = "#@save" AndAlso asWords.Length > 2 AndAlso clsReportFile.CodeOf(asWords(1)) = iCode Then sStruct = asWords(2)
             Next
             Dim oTable As New clsTextTable(sFile)
             If sStruct IsNot Nothing Then
                 Dim oValues As Dictionary(Of String, String) = ReadRequest(oSession, sStruct, abData)
                 If oValues Is Nothing Then Exit Sub
-                SaveRow(oTable, oValues, sKey, oUser, oNew)
-                Log(Path.GetFileNameWithoutExtension(sFile) & ": saved " & If(sKey <> "", sKey & " " & oValues(sKey), "a row"))
+                If WhenMet(asWhen, sStruct, oValues) Then
+                    SaveRow(oTable, oValues, sKey, oUser, oNew)
+                    Log(Path.GetFileNameWithoutExtension(sFile) & ": saved " & If(sKey <> "", sKey & " " & oValues(sKey), "a row"))
+                End If
             End If
             Dim lstRows As New List(Of String())
             For Each oRow As Dictionary(Of String, String) In oTable.Rows
@@ -111,6 +116,15 @@ Public Class clsRecordStore
             End Try
         Next
         Return oValues
+    End Function
+
+    ''' <summary>Whether the request's #@when member (an enum member by its name) has one of the values; True without #@when.</summary>
+    Private Shared Function WhenMet(ByVal asWhen As String(), ByVal sStruct As String, ByVal oValues As Dictionary(Of String, String)) As Boolean
+        If asWhen Is Nothing Then Return True
+        Dim sValue As String = If(oValues.ContainsKey(asWhen(0)), oValues(asWhen(0)), "")
+        Dim fi As FieldInfo = If(sStruct.ToLower = "table", Nothing, clsReportFile.FindStructure(sStruct).GetField(asWhen(0)))
+        If fi IsNot Nothing AndAlso fi.FieldType.IsEnum AndAlso IsNumeric(sValue) Then sValue = [Enum].ToObject(fi.FieldType, CLng(sValue)).ToString
+        Return asWhen.Skip(1).Contains(sValue, StringComparer.OrdinalIgnoreCase)
     End Function
 
     Private Shared Function Text(ByVal o As Object) As String

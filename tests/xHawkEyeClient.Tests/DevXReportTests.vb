@@ -51,12 +51,7 @@ Partial Public Class StartTests
     ''' <summary>Logs in (once) and opens FNO Peak Margin Report from its menu item; its grid once filled.</summary>
     Private Function OpenFnoPeakMargin() As DevExpress.XtraGrid.GridControl
         If Not objfrmLogin.IsDisposed Then
-            objfrmLogin.Show()
-            SetText(objfrmLogin, "xtbLogin", "ho1")
-            SetText(objfrmLogin, "xtbPassword", "demo@123")
-            g_sSERVERIP = "127.0.0.1"
-            g_iServerPort = m_oUi.Port
-            Assert.True(Connect2Server())
+            m_oUi.StartLogin("ho1")
             Assert.Equal("Do you want to keep this machine as your Main machine?Y/N", m_oUi.NextMessage())
             m_oUi.WaitFor(Function() g_objMDIMain.Visible)
         End If

@@ -21,12 +21,7 @@ Public Class PagedReportTests
         m_oUi.Run(
             Sub()
                 FreshStart()
-                objfrmLogin.Show()
-                objfrmLogin.Controls.Find("xtbLogin", True)(0).Text = "ho1"
-                objfrmLogin.Controls.Find("xtbPassword", True)(0).Text = "demo@123"
-                g_sSERVERIP = "127.0.0.1"
-                g_iServerPort = m_oUi.Port
-                Assert.True(Connect2Server())
+                m_oUi.StartLogin("ho1")
                 Assert.Equal("Do you want to keep this machine as your Main machine?Y/N", m_oUi.NextMessage())
                 m_oUi.WaitFor(Function() g_objMDIMain.Visible)
                 Dim Item As Func(Of String, ToolStripItem) = Function(sName) GetType(MDImain).GetProperty(sName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(g_objMDIMain)

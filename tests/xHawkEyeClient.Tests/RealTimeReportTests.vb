@@ -21,12 +21,7 @@ Public Class RealTimeReportTests
         m_oUi.Run(
             Sub()
                 LoggedOut()
-                objfrmLogin.Show()
-                objfrmLogin.Controls.Find("xtbLogin", True)(0).Text = "ho1"
-                objfrmLogin.Controls.Find("xtbPassword", True)(0).Text = "demo@123"
-                g_sSERVERIP = "127.0.0.1"
-                g_iServerPort = m_oUi.Port
-                Assert.True(Connect2Server())
+                m_oUi.StartLogin("ho1")
                 m_oUi.WaitFor(Function() g_objMDIMain.Visible)
 
                 Dim oItem As ToolStripItem = MenuItem(g_objMDIMain.MainMenuStrip.Items, "mnuMoreReports_BulkDeal")

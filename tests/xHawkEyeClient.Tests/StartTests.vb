@@ -24,12 +24,7 @@ Public Class StartTests
     Public Sub WrongPasswordIsRefusedThenRightOneBindsOpensMainWindowAndForcedPasswordChangeKeepsItsRule()
         m_oUi.Run(
             Sub()
-                objfrmLogin.Show()
-                SetText(objfrmLogin, "xtbLogin", "br1")
-                SetText(objfrmLogin, "xtbPassword", "wrong@123")
-                g_sSERVERIP = "127.0.0.1"
-                g_iServerPort = m_oUi.Port
-                Assert.True(Connect2Server())
+                m_oUi.StartLogin("br1", "wrong@123")
                 Assert.Equal("Invalid password for br1", m_oUi.NextMessage())
                 Assert.False(objfrmLogin.IsDisposed)
 
@@ -92,13 +87,8 @@ Public Class StartTests
                 Assert.True(Server.mdlMain.StartServer(m_oUi.Port, sData))
                 Dim oMID As New ClassLibrary.clsMachineID
                 Dim bBound As Boolean = Server.mdlMain.g_oData.IsBound("ho1", oMID.GetMachineID, oMID.GetHDDSrNo, oMID.GetMACAddress)
-                objfrmLogin.Show()
-                SetText(objfrmLogin, "xtbLogin", "ho1")
-                SetText(objfrmLogin, "xtbPassword", "demo@123")
-                g_sSERVERIP = "127.0.0.1"
-                g_iServerPort = m_oUi.Port
                 Server.mdlMain.g_oData.SetUserValue("ho1", "LastLogin", "")
-                Assert.True(Connect2Server())
+                m_oUi.StartLogin("ho1")
                 If Not bBound Then
                     Do Until m_oUi.NextMessage() = "Do you want to keep this machine as your Main machine?Y/N" : Loop
                 End If
@@ -205,6 +195,16 @@ Public Class StartTests
                     End Try
                 End Sub))
             If exFailed IsNot Nothing Then Throw New Exception(exFailed.Message, exFailed)
+        End Sub
+
+        ''' <summary>Opens the login window, types the login and password and connects to the stand-in.</summary>
+        Public Sub StartLogin(ByVal sLogin As String, Optional ByVal sPassword As String = "demo@123")
+            objfrmLogin.Show()
+            objfrmLogin.Controls.Find("xtbLogin", True)(0).Text = sLogin
+            objfrmLogin.Controls.Find("xtbPassword", True)(0).Text = sPassword
+            g_sSERVERIP = "127.0.0.1"
+            g_iServerPort = Port
+            Assert.True(Connect2Server())
         End Sub
 
         ''' <summary>Lets the windows work until the condition holds (30 s at most).</summary>

@@ -20,8 +20,7 @@ Partial Public Class MDImain
             ofrmAgeing.ReportView = eReportViewType.AgeingReport
             mnuAMLA_AgeingData.Enabled = False
             ofrmAgeing.Title = mnuAMLA_AgeingData.Text
-            ofrmAgeing.Name = mnuAMLA_AgeingData.Name
-            Add2HT(ofrmAgeing.Name, mnuAMLA_AgeingData)
+            Add2HT(ofrmAgeing, mnuAMLA_AgeingData)
             ofrmAgeing.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -35,8 +34,7 @@ Partial Public Class MDImain
             ofrmAntimoneyLaundering.ReportView = eReportViewType.AntimoneyLaundering
             mnuAMLA_AntimoneyLaundering.Enabled = False
             ofrmAntimoneyLaundering.Title = mnuAMLA_AntimoneyLaundering.Text
-            ofrmAntimoneyLaundering.Name = mnuAMLA_AntimoneyLaundering.Name
-            Add2HT(ofrmAntimoneyLaundering.Name, mnuAMLA_AntimoneyLaundering)
+            Add2HT(ofrmAntimoneyLaundering, mnuAMLA_AntimoneyLaundering)
             ofrmAntimoneyLaundering.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -50,8 +48,7 @@ Partial Public Class MDImain
             ofrmDebitClientTrading.ReportView = eReportViewType.DebitClientTrading
             mnuAMLA_DebitClientTrading.Enabled = False
             ofrmDebitClientTrading.Title = mnuAMLA_DebitClientTrading.Text
-            ofrmDebitClientTrading.Name = mnuAMLA_DebitClientTrading.Name
-            Add2HT(ofrmDebitClientTrading.Name, mnuAMLA_DebitClientTrading)
+            Add2HT(ofrmDebitClientTrading, mnuAMLA_DebitClientTrading)
             ofrmDebitClientTrading.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -65,8 +62,7 @@ Partial Public Class MDImain
             ofrmGlobalSurveillance.ReportView = eReportViewType.GlobalSurveillance
             mnuAMLA_GlobalServ.Enabled = False
             ofrmGlobalSurveillance.Title = mnuAMLA_GlobalServ.Text
-            ofrmGlobalSurveillance.Name = mnuAMLA_GlobalServ.Name
-            Add2HT(ofrmGlobalSurveillance.Name, mnuAMLA_GlobalServ)
+            Add2HT(ofrmGlobalSurveillance, mnuAMLA_GlobalServ)
             ofrmGlobalSurveillance.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -80,8 +76,7 @@ Partial Public Class MDImain
             ofrmOpenInterestAnalysis.ReportView = eReportViewType.OpenInterestAnalysis
             mnuAMLA_OpenInterestAnalysis.Enabled = False
             ofrmOpenInterestAnalysis.Title = mnuAMLA_OpenInterestAnalysis.Text
-            ofrmOpenInterestAnalysis.Name = mnuAMLA_OpenInterestAnalysis.Name
-            Add2HT(ofrmOpenInterestAnalysis.Name, mnuAMLA_OpenInterestAnalysis)
+            Add2HT(ofrmOpenInterestAnalysis, mnuAMLA_OpenInterestAnalysis)
             ofrmOpenInterestAnalysis.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -95,8 +90,7 @@ Partial Public Class MDImain
             oFrmAgeingReport.ReportView = eReportViewType.RelianceAnalysis
             mnuAMLA_RelianceAnalysis.Enabled = False
             oFrmAgeingReport.Title = mnuAMLA_RelianceAnalysis.Text
-            oFrmAgeingReport.Name = mnuAMLA_RelianceAnalysis.Name
-            Add2HT(oFrmAgeingReport.Name, mnuAMLA_RelianceAnalysis)
+            Add2HT(oFrmAgeingReport, mnuAMLA_RelianceAnalysis)
             oFrmAgeingReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -110,8 +104,7 @@ Partial Public Class MDImain
             ofrmScripConcentAnalysis.ReportView = eReportViewType.ScripConcentAnalysis
             mnuAMLA_ScripConcentAnalysis.Enabled = False
             ofrmScripConcentAnalysis.Title = mnuAMLA_ScripConcentAnalysis.Text
-            ofrmScripConcentAnalysis.Name = mnuAMLA_ScripConcentAnalysis.Name
-            Add2HT(ofrmScripConcentAnalysis.Name, mnuAMLA_ScripConcentAnalysis)
+            Add2HT(ofrmScripConcentAnalysis, mnuAMLA_ScripConcentAnalysis)
             ofrmScripConcentAnalysis.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -177,8 +170,7 @@ Partial Public Class MDImain
             oFrmAllIntraMCXSXFNO.ReportView = eReportViewType.AllIntraMCXSXFNO
             mnuCLPosition_AllClients_AllIntaMCXSXFNO.Enabled = False
             oFrmAllIntraMCXSXFNO.Title = mnuCLPosition_AllClients_AllIntaMCXSXFNO.Text
-            oFrmAllIntraMCXSXFNO.Name = mnuCLPosition_AllClients_AllIntaMCXSXFNO.Name
-            Add2HT(oFrmAllIntraMCXSXFNO.Name, mnuCLPosition_AllClients_AllIntaMCXSXFNO)
+            Add2HT(oFrmAllIntraMCXSXFNO, mnuCLPosition_AllClients_AllIntaMCXSXFNO)
             oFrmAllIntraMCXSXFNO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -257,8 +249,7 @@ Partial Public Class MDImain
             oFrmAllMCXSXFno.ReportView = eReportViewType.AllMCXSXFno
             mnuCLPosition_AllClients_AllMCXSXFNO.Enabled = False
             oFrmAllMCXSXFno.Title = mnuCLPosition_AllClients_AllMCXSXFNO.Text
-            oFrmAllMCXSXFno.Name = mnuCLPosition_AllClients_AllMCXSXFNO.Name
-            Add2HT(oFrmAllMCXSXFno.Name, mnuCLPosition_AllClients_AllMCXSXFNO)
+            Add2HT(oFrmAllMCXSXFno, mnuCLPosition_AllClients_AllMCXSXFNO)
             oFrmAllMCXSXFno.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -272,8 +263,7 @@ Partial Public Class MDImain
             oFrmAllMCXSXFNOQty.ReportView = eReportViewType.AllMCXSXFnoQty
             mnuCLPosition_AllClients_AllMCXSXFNOQty.Enabled = False
             oFrmAllMCXSXFNOQty.Title = mnuCLPosition_AllClients_AllMCXSXFNOQty.Text
-            oFrmAllMCXSXFNOQty.Name = mnuCLPosition_AllClients_AllMCXSXFNOQty.Name
-            Add2HT(oFrmAllMCXSXFNOQty.Name, mnuCLPosition_AllClients_AllMCXSXFNOQty)
+            Add2HT(oFrmAllMCXSXFNOQty, mnuCLPosition_AllClients_AllMCXSXFNOQty)
             oFrmAllMCXSXFNOQty.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -300,8 +290,7 @@ Partial Public Class MDImain
             ofrmAllPosnNew.ReportView = eReportViewType.AllPosnNew
             mnuCLPosition_AllClients_AllPosnNew.Enabled = False
             ofrmAllPosnNew.Title = mnuCLPosition_AllClients_AllPosnNew.Text
-            ofrmAllPosnNew.Name = mnuCLPosition_AllClients_AllPosnNew.Name
-            Add2HT(ofrmAllPosnNew.Name, mnuCLPosition_AllClients_AllPosnNew)
+            Add2HT(ofrmAllPosnNew, mnuCLPosition_AllClients_AllPosnNew)
             ofrmAllPosnNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -315,8 +304,7 @@ Partial Public Class MDImain
             ofrmMappedClients.ReportView = eReportViewType.MappedClients
             mnuCLPosition_AllClients_MappedClients.Enabled = False
             ofrmMappedClients.Title = mnuCLPosition_AllClients_MappedClients.Text
-            ofrmMappedClients.Name = mnuCLPosition_AllClients_MappedClients.Name
-            Add2HT(ofrmMappedClients.Name, mnuCLPosition_AllClients_MappedClients)
+            Add2HT(ofrmMappedClients, mnuCLPosition_AllClients_MappedClients)
             ofrmMappedClients.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -330,8 +318,7 @@ Partial Public Class MDImain
             ofrmAllPosnNew1.ReportView = eReportViewType.AllPosnNew1
             mnuCLPosition_AllClients_allposnbodall.Enabled = False
             ofrmAllPosnNew1.Title = mnuCLPosition_AllClients_allposnbodall.Text
-            ofrmAllPosnNew1.Name = mnuCLPosition_AllClients_allposnbodall.Name
-            Add2HT(ofrmAllPosnNew1.Name, mnuCLPosition_AllClients_allposnbodall)
+            Add2HT(ofrmAllPosnNew1, mnuCLPosition_AllClients_allposnbodall)
             ofrmAllPosnNew1.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -345,8 +332,7 @@ Partial Public Class MDImain
             oFrmArbitrageReportVI.ReportView = eReportViewType.ArbitrageReportVI
             mnuCLPosition_ArbitrageReports_ArbitrageReport6.Enabled = False
             oFrmArbitrageReportVI.Title = mnuCLPosition_ArbitrageReports_ArbitrageReport6.Text
-            oFrmArbitrageReportVI.Name = mnuCLPosition_ArbitrageReports_ArbitrageReport6.Name
-            Add2HT(oFrmArbitrageReportVI.Name, mnuCLPosition_ArbitrageReports_ArbitrageReport6)
+            Add2HT(oFrmArbitrageReportVI, mnuCLPosition_ArbitrageReports_ArbitrageReport6)
             oFrmArbitrageReportVI.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -360,8 +346,7 @@ Partial Public Class MDImain
             oFrmArbitrageReportVII.ReportView = eReportViewType.ArbitrageReportVII
             mnuCLPosition_ArbitrageReports_ArbitrageReport7.Enabled = False
             oFrmArbitrageReportVII.Title = mnuCLPosition_ArbitrageReports_ArbitrageReport7.Text
-            oFrmArbitrageReportVII.Name = mnuCLPosition_ArbitrageReports_ArbitrageReport7.Name
-            Add2HT(oFrmArbitrageReportVII.Name, mnuCLPosition_ArbitrageReports_ArbitrageReport7)
+            Add2HT(oFrmArbitrageReportVII, mnuCLPosition_ArbitrageReports_ArbitrageReport7)
             oFrmArbitrageReportVII.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -375,8 +360,7 @@ Partial Public Class MDImain
             oFrmArbitrageReportISectorWise.ReportType = eReportType.ArbitrageReportISectorWise
             mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise.Enabled = False
             oFrmArbitrageReportISectorWise.Title = mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise.Text
-            oFrmArbitrageReportISectorWise.Name = mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise.Name
-            Add2HT(oFrmArbitrageReportISectorWise.Name, mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise)
+            Add2HT(oFrmArbitrageReportISectorWise, mnuCLPosition_ArbitrageReports_ArbitrageReportISectorWise)
             oFrmArbitrageReportISectorWise.Show()
             oFrmArbitrageReportISectorWise.SendReportRequest()
         Catch ex As Exception
@@ -391,8 +375,7 @@ Partial Public Class MDImain
             ofrmGroupWiseArbitrageReport.ReportType = eReportType.GroupWiseArbitrageReportIII
             mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII.Enabled = False
             ofrmGroupWiseArbitrageReport.Title = mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII.Text
-            ofrmGroupWiseArbitrageReport.Name = mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII.Name
-            Add2HT(ofrmGroupWiseArbitrageReport.Name, mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII)
+            Add2HT(ofrmGroupWiseArbitrageReport, mnuCLPosition_ArbitrageReports_GroupWiseArbitrageReportIII)
             ofrmGroupWiseArbitrageReport.Show()
             ofrmGroupWiseArbitrageReport.SendReportRequest()
         Catch ex As Exception
@@ -407,8 +390,7 @@ Partial Public Class MDImain
             oFrmTotalSecuritiesNewreport.ReportView = eReportViewType.TotalSecuritiesNewreport
             mnuCLPosition_ArbitrageReports_TotalSecuritiesNewreport.Enabled = False
             oFrmTotalSecuritiesNewreport.Title = mnuCLPosition_ArbitrageReports_TotalSecuritiesNewreport.Text
-            oFrmTotalSecuritiesNewreport.Name = mnuCLPosition_ArbitrageReports_TotalSecuritiesNewreport.Name
-            Add2HT(oFrmTotalSecuritiesNewreport.Name, mnuCLPosition_ArbitrageReports_TotalSecuritiesNewreport)
+            Add2HT(oFrmTotalSecuritiesNewreport, mnuCLPosition_ArbitrageReports_TotalSecuritiesNewreport)
             oFrmTotalSecuritiesNewreport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -422,8 +404,7 @@ Partial Public Class MDImain
             ofrmCLPosnBODTM.ReportView = eReportViewType.CmpCLPosnBODTMNEW
             mnuCLPosition_BODTM.Enabled = False
             ofrmCLPosnBODTM.Title = mnuCLPosition_BODTM.Text
-            ofrmCLPosnBODTM.Name = mnuCLPosition_BODTM.Name
-            Add2HT(ofrmCLPosnBODTM.Name, mnuCLPosition_BODTM)
+            Add2HT(ofrmCLPosnBODTM, mnuCLPosition_BODTM)
             ofrmCLPosnBODTM.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -437,8 +418,7 @@ Partial Public Class MDImain
             ofrmCashCollateralDetail.ReportView = eReportViewType.CashCollateralDetail
             mnuCLPosition_CashCollateralDetail.Enabled = False
             ofrmCashCollateralDetail.Title = mnuCLPosition_CashCollateralDetail.Text
-            ofrmCashCollateralDetail.Name = mnuCLPosition_CashCollateralDetail.Name
-            Add2HT(ofrmCashCollateralDetail.Name, mnuCLPosition_CashCollateralDetail)
+            Add2HT(ofrmCashCollateralDetail, mnuCLPosition_CashCollateralDetail)
             ofrmCashCollateralDetail.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -452,8 +432,7 @@ Partial Public Class MDImain
             ofrmCashHoldingDetail.ReportView = eReportViewType.CashHoldingDetail
             mnuCLPosition_CashHoldingDetail.Enabled = False
             ofrmCashHoldingDetail.Title = mnuCLPosition_CashHoldingDetail.Text
-            ofrmCashHoldingDetail.Name = mnuCLPosition_CashHoldingDetail.Name
-            Add2HT(ofrmCashHoldingDetail.Name, mnuCLPosition_CashHoldingDetail)
+            Add2HT(ofrmCashHoldingDetail, mnuCLPosition_CashHoldingDetail)
             ofrmCashHoldingDetail.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -467,8 +446,7 @@ Partial Public Class MDImain
             oFrmClientPosition.ReportView = eReportViewType.ClientPosition
             mnuCLPosition_ClientPosition.Enabled = False
             oFrmClientPosition.Title = mnuCLPosition_ClientPosition.Text
-            oFrmClientPosition.Name = mnuCLPosition_ClientPosition.Name
-            Add2HT(oFrmClientPosition.Name, mnuCLPosition_ClientPosition)
+            Add2HT(oFrmClientPosition, mnuCLPosition_ClientPosition)
             oFrmClientPosition.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -482,8 +460,7 @@ Partial Public Class MDImain
             ofrmClientpositionSLBM.ReportView = eReportViewType.ClientPositionSLBM
             mnuCLPosition_ClientPositionSLBM.Enabled = False
             ofrmClientpositionSLBM.Title = mnuCLPosition_ClientPositionSLBM.Text
-            ofrmClientpositionSLBM.Name = mnuCLPosition_ClientPositionSLBM.Name
-            Add2HT(ofrmClientpositionSLBM.Name, mnuCLPosition_ClientPositionSLBM)
+            Add2HT(ofrmClientpositionSLBM, mnuCLPosition_ClientPositionSLBM)
             ofrmClientpositionSLBM.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -496,8 +473,7 @@ Partial Public Class MDImain
             ofrmCombinedClientPosition.MdiParent = Me
             mnuCLPosition_CombinedBOD.Enabled = False
             ofrmCombinedClientPosition.Title = mnuCLPosition_CombinedBOD.Text
-            ofrmCombinedClientPosition.Name = mnuCLPosition_CombinedBOD.Name
-            Add2HT(ofrmCombinedClientPosition.Name, mnuCLPosition_CombinedBOD)
+            Add2HT(ofrmCombinedClientPosition, mnuCLPosition_CombinedBOD)
             ofrmCombinedClientPosition.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -511,8 +487,7 @@ Partial Public Class MDImain
             oFrmDealerWiseNetPosnReport.ReportView = eReportViewType.DealerWiseNetPosnReport
             mnuCLPosition_Dealer_AR_DealerWiseNetPosnReport.Enabled = False
             oFrmDealerWiseNetPosnReport.Title = mnuCLPosition_Dealer_AR_DealerWiseNetPosnReport.Text
-            oFrmDealerWiseNetPosnReport.Name = mnuCLPosition_Dealer_AR_DealerWiseNetPosnReport.Name
-            Add2HT(oFrmDealerWiseNetPosnReport.Name, mnuCLPosition_Dealer_AR_DealerWiseNetPosnReport)
+            Add2HT(oFrmDealerWiseNetPosnReport, mnuCLPosition_Dealer_AR_DealerWiseNetPosnReport)
             oFrmDealerWiseNetPosnReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -526,8 +501,7 @@ Partial Public Class MDImain
             ofrmNBFCAllPosn.ReportView = eReportViewType.NBFCAllPosn
             mnuCLPosition_FamilyReports_NBFCAllPosnNew.Enabled = False
             ofrmNBFCAllPosn.Title = mnuCLPosition_FamilyReports_NBFCAllPosnNew.Text
-            ofrmNBFCAllPosn.Name = mnuCLPosition_FamilyReports_NBFCAllPosnNew.Name
-            Add2HT(ofrmNBFCAllPosn.Name, mnuCLPosition_FamilyReports_NBFCAllPosnNew)
+            Add2HT(ofrmNBFCAllPosn, mnuCLPosition_FamilyReports_NBFCAllPosnNew)
             ofrmNBFCAllPosn.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -541,8 +515,7 @@ Partial Public Class MDImain
             ofrmClientpositionIntraMCXSXFNO.ReportView = eReportViewType.ClientPositionIntraMCXSXFNO
             mnuCLPosition_IntMCXSXFNO.Enabled = False
             ofrmClientpositionIntraMCXSXFNO.Title = mnuCLPosition_IntMCXSXFNO.Text
-            ofrmClientpositionIntraMCXSXFNO.Name = mnuCLPosition_IntMCXSXFNO.Name
-            Add2HT(ofrmClientpositionIntraMCXSXFNO.Name, mnuCLPosition_IntMCXSXFNO)
+            Add2HT(ofrmClientpositionIntraMCXSXFNO, mnuCLPosition_IntMCXSXFNO)
             ofrmClientpositionIntraMCXSXFNO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -556,8 +529,7 @@ Partial Public Class MDImain
             ofrmClientpositionMCXSXFNO.ReportView = eReportViewType.ClientPositionMCXSXFNO
             mnuCLPosition_MCXSXFNO.Enabled = False
             ofrmClientpositionMCXSXFNO.Title = mnuCLPosition_MCXSXFNO.Text
-            ofrmClientpositionMCXSXFNO.Name = mnuCLPosition_MCXSXFNO.Name
-            Add2HT(ofrmClientpositionMCXSXFNO.Name, mnuCLPosition_MCXSXFNO)
+            Add2HT(ofrmClientpositionMCXSXFNO, mnuCLPosition_MCXSXFNO)
             ofrmClientpositionMCXSXFNO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -570,8 +542,7 @@ Partial Public Class MDImain
             ofrmRMDashBoard.MdiParent = Me
             mnuCLPosition_RMDashBoard.Enabled = False
             ofrmRMDashBoard.Text = mnuCLPosition_RMDashBoard.Text
-            ofrmRMDashBoard.Name = mnuCLPosition_RMDashBoard.Name
-            Add2HT(ofrmRMDashBoard.Name, mnuCLPosition_RMDashBoard)
+            Add2HT(ofrmRMDashBoard, mnuCLPosition_RMDashBoard)
             ofrmRMDashBoard.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -585,8 +556,7 @@ Partial Public Class MDImain
             ofrmRiskObservation.ReportView = eReportViewType.RiskObservation
             mnuCLPosition_RiskObservation.Enabled = False
             ofrmRiskObservation.Title = mnuCLPosition_RiskObservation.Text
-            ofrmRiskObservation.Name = mnuCLPosition_RiskObservation.Name
-            Add2HT(ofrmRiskObservation.Name, mnuCLPosition_RiskObservation)
+            Add2HT(ofrmRiskObservation, mnuCLPosition_RiskObservation)
             ofrmRiskObservation.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -599,8 +569,7 @@ Partial Public Class MDImain
             ofrmScripDashboard.MdiParent = Me
             mnuCLPosition_ScripDashboard.Enabled = False
             ofrmScripDashboard.Title = mnuCLPosition_ScripDashboard.Text
-            ofrmScripDashboard.Name = mnuCLPosition_ScripDashboard.Name
-            Add2HT(ofrmScripDashboard.Name, mnuCLPosition_ScripDashboard)
+            Add2HT(ofrmScripDashboard, mnuCLPosition_ScripDashboard)
             ofrmScripDashboard.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -614,8 +583,7 @@ Partial Public Class MDImain
             oFrmScripwiseClientPosition.ReportView = eReportViewType.ScripwiseClientPosition
             mnuCLPosition_ScripwiseClientPosition.Enabled = False
             oFrmScripwiseClientPosition.Title = mnuCLPosition_ScripwiseClientPosition.Text
-            oFrmScripwiseClientPosition.Name = mnuCLPosition_ScripwiseClientPosition.Name
-            Add2HT(oFrmScripwiseClientPosition.Name, mnuCLPosition_ScripwiseClientPosition)
+            Add2HT(oFrmScripwiseClientPosition, mnuCLPosition_ScripwiseClientPosition)
             oFrmScripwiseClientPosition.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -628,8 +596,7 @@ Partial Public Class MDImain
             oFrmNakedShortMCXSXFNO.MdiParent = Me
             mnuCLPosition_ShortageReports_NakedShortMCXSXFNO.Enabled = False
             oFrmNakedShortMCXSXFNO.Title = mnuCLPosition_ShortageReports_NakedShortMCXSXFNO.Text
-            oFrmNakedShortMCXSXFNO.Name = mnuCLPosition_ShortageReports_NakedShortMCXSXFNO.Name
-            Add2HT(oFrmNakedShortMCXSXFNO.Name, mnuCLPosition_ShortageReports_NakedShortMCXSXFNO)
+            Add2HT(oFrmNakedShortMCXSXFNO, mnuCLPosition_ShortageReports_NakedShortMCXSXFNO)
             oFrmNakedShortMCXSXFNO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -643,8 +610,7 @@ Partial Public Class MDImain
             oFrmVenNakedSell.ReportView = eReportViewType.VenNakedSell
             mnuCLPosition_ShortageReports_Ven_NakedSell.Enabled = False
             oFrmVenNakedSell.Title = mnuCLPosition_ShortageReports_Ven_NakedSell.Text
-            oFrmVenNakedSell.Name = mnuCLPosition_ShortageReports_Ven_NakedSell.Name
-            Add2HT(oFrmVenNakedSell.Name, mnuCLPosition_ShortageReports_Ven_NakedSell)
+            Add2HT(oFrmVenNakedSell, mnuCLPosition_ShortageReports_Ven_NakedSell)
             oFrmVenNakedSell.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -658,8 +624,7 @@ Partial Public Class MDImain
             ofrmMgnMonitorClient.ReportView = eReportViewType.MgnMonitorClient
             mnuCLPosition_Syn_MgnMonitorClient.Enabled = False
             ofrmMgnMonitorClient.Title = mnuCLPosition_Syn_MgnMonitorClient.Text
-            ofrmMgnMonitorClient.Name = mnuCLPosition_Syn_MgnMonitorClient.Name
-            Add2HT(ofrmMgnMonitorClient.Name, mnuCLPosition_Syn_MgnMonitorClient)
+            Add2HT(ofrmMgnMonitorClient, mnuCLPosition_Syn_MgnMonitorClient)
             ofrmMgnMonitorClient.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -673,8 +638,7 @@ Partial Public Class MDImain
             ofrmVenClientPosn.ReportView = eReportViewType.VenClientPosition
             mnuCLPosition_VenClientPosn.Enabled = False
             ofrmVenClientPosn.Title = mnuCLPosition_VenClientPosn.Text
-            ofrmVenClientPosn.Name = mnuCLPosition_VenClientPosn.Name
-            Add2HT(ofrmVenClientPosn.Name, mnuCLPosition_VenClientPosn)
+            Add2HT(ofrmVenClientPosn, mnuCLPosition_VenClientPosn)
             ofrmVenClientPosn.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -688,8 +652,7 @@ Partial Public Class MDImain
             ofrmClientpositionWithBODAllSegments.ReportView = eReportViewType.ClientPositionWithBODAllSegments
             mnuCLPosition_WithBODAllSegments.Enabled = False
             ofrmClientpositionWithBODAllSegments.Title = mnuCLPosition_WithBODAllSegments.Text
-            ofrmClientpositionWithBODAllSegments.Name = mnuCLPosition_WithBODAllSegments.Name
-            Add2HT(ofrmClientpositionWithBODAllSegments.Name, mnuCLPosition_WithBODAllSegments)
+            Add2HT(ofrmClientpositionWithBODAllSegments, mnuCLPosition_WithBODAllSegments)
             ofrmClientpositionWithBODAllSegments.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -703,8 +666,7 @@ Partial Public Class MDImain
             ofrmRiskAnalysis.ReportView = eReportViewType.RiskAnalysis
             mnuCLPosition_riskanalysis.Enabled = False
             ofrmRiskAnalysis.Title = mnuCLPosition_riskanalysis.Text
-            ofrmRiskAnalysis.Name = mnuCLPosition_riskanalysis.Name
-            Add2HT(ofrmRiskAnalysis.Name, mnuCLPosition_riskanalysis)
+            Add2HT(ofrmRiskAnalysis, mnuCLPosition_riskanalysis)
             ofrmRiskAnalysis.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -718,8 +680,7 @@ Partial Public Class MDImain
             g_ofrmPledge1.ReportView = eReportViewType.Pledge1
             mnuPledge1.Enabled = False
             g_ofrmPledge1.Title = mnuPledge1.Text
-            g_ofrmPledge1.Name = mnuPledge1.Name
-            Add2HT(g_ofrmPledge1.Name, mnuPledge1)
+            Add2HT(g_ofrmPledge1, mnuPledge1)
             g_ofrmPledge1.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -732,8 +693,7 @@ Partial Public Class MDImain
             g_ofrmPledge2.MdiParent = Me
             mnuPledge2.Enabled = False
             g_ofrmPledge2.Title = mnuPledge2.Text
-            g_ofrmPledge2.Name = mnuPledge2.Name
-            Add2HT(g_ofrmPledge2.Name, mnuPledge2)
+            Add2HT(g_ofrmPledge2, mnuPledge2)
             g_ofrmPledge2.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -747,8 +707,7 @@ Partial Public Class MDImain
             oFrmBSEFNOLatestSPAN.ReportView = eReportViewType.BSEFNOLatestSPAN
             mnuMarginReports_BSEFNOLatestSpan.Enabled = False
             oFrmBSEFNOLatestSPAN.Title = mnuMarginReports_BSEFNOLatestSpan.Text
-            oFrmBSEFNOLatestSPAN.Name = mnuMarginReports_BSEFNOLatestSpan.Name
-            Add2HT(oFrmBSEFNOLatestSPAN.Name, mnuMarginReports_BSEFNOLatestSpan)
+            Add2HT(oFrmBSEFNOLatestSPAN, mnuMarginReports_BSEFNOLatestSpan)
             oFrmBSEFNOLatestSPAN.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -775,8 +734,7 @@ Partial Public Class MDImain
             oFrmClientWiseScripMargin.ReportView = eReportViewType.ClientWiseScripMargin
             mnuMarginReports_ClientWiseScripMargin.Enabled = False
             oFrmClientWiseScripMargin.Title = mnuMarginReports_ClientWiseScripMargin.Text
-            oFrmClientWiseScripMargin.Name = mnuMarginReports_ClientWiseScripMargin.Name
-            Add2HT(oFrmClientWiseScripMargin.Name, mnuMarginReports_ClientWiseScripMargin)
+            Add2HT(oFrmClientWiseScripMargin, mnuMarginReports_ClientWiseScripMargin)
             oFrmClientWiseScripMargin.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -789,8 +747,7 @@ Partial Public Class MDImain
             oFrmCombMgnMonitor.MdiParent = Me
             mnuMarginReports_CombMgnMonitor.Enabled = False
             oFrmCombMgnMonitor.Title = mnuMarginReports_CombMgnMonitor.Text
-            oFrmCombMgnMonitor.Name = mnuMarginReports_CombMgnMonitor.Name
-            Add2HT(oFrmCombMgnMonitor.Name, mnuMarginReports_CombMgnMonitor)
+            Add2HT(oFrmCombMgnMonitor, mnuMarginReports_CombMgnMonitor)
             oFrmCombMgnMonitor.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -804,8 +761,7 @@ Partial Public Class MDImain
             ofrmCombineMargin2.ReportView = eReportViewType.CombineMargin2
             mnuMarginReports_CombineMargin2.Enabled = False
             ofrmCombineMargin2.Title = mnuMarginReports_CombineMargin2.Text
-            ofrmCombineMargin2.Name = mnuMarginReports_CombineMargin2.Name
-            Add2HT(ofrmCombineMargin2.Name, mnuMarginReports_CombineMargin2)
+            Add2HT(ofrmCombineMargin2, mnuMarginReports_CombineMargin2)
             ofrmCombineMargin2.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -819,8 +775,7 @@ Partial Public Class MDImain
             oFrmCombineMarginReport.ReportView = eReportViewType.CombineMarginReport
             mnuMarginReports_CombineMarginReport.Enabled = False
             oFrmCombineMarginReport.Title = mnuMarginReports_CombineMarginReport.Text
-            oFrmCombineMarginReport.Name = mnuMarginReports_CombineMarginReport.Name
-            Add2HT(oFrmCombineMarginReport.Name, mnuMarginReports_CombineMarginReport)
+            Add2HT(oFrmCombineMarginReport, mnuMarginReports_CombineMarginReport)
             oFrmCombineMarginReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -834,8 +789,7 @@ Partial Public Class MDImain
             oFrmFNOBSEM2MSummaryIII.ReportView = eReportViewType.FNOBSEM2MSummaryIII
             mnuMarginReports_FnoBseM2MSummaryIII.Enabled = False
             oFrmFNOBSEM2MSummaryIII.Title = mnuMarginReports_FnoBseM2MSummaryIII.Text
-            oFrmFNOBSEM2MSummaryIII.Name = mnuMarginReports_FnoBseM2MSummaryIII.Name
-            Add2HT(oFrmFNOBSEM2MSummaryIII.Name, mnuMarginReports_FnoBseM2MSummaryIII)
+            Add2HT(oFrmFNOBSEM2MSummaryIII, mnuMarginReports_FnoBseM2MSummaryIII)
             oFrmFNOBSEM2MSummaryIII.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -849,8 +803,7 @@ Partial Public Class MDImain
             oFrmM2MBSEFnoSummaryV.ReportType = eReportType.FNOM2MBSEFnoSummaryV
             mnuMarginReports_M2MBSEFNOSummaryV.Enabled = False
             oFrmM2MBSEFnoSummaryV.Title = mnuMarginReports_M2MBSEFNOSummaryV.Text
-            oFrmM2MBSEFnoSummaryV.Name = mnuMarginReports_M2MBSEFNOSummaryV.Name
-            Add2HT(oFrmM2MBSEFnoSummaryV.Name, mnuMarginReports_M2MBSEFNOSummaryV)
+            Add2HT(oFrmM2MBSEFnoSummaryV, mnuMarginReports_M2MBSEFNOSummaryV)
             oFrmM2MBSEFnoSummaryV.Show()
             oFrmM2MBSEFnoSummaryV.SendReportRequest()
         Catch ex As Exception
@@ -865,8 +818,7 @@ Partial Public Class MDImain
             oFrmMCXSXFNOLatestSPAN.ReportView = eReportViewType.MCXSXFNOLatestSPAN
             mnuMarginReports_MCXSXFNOLatestSpan.Enabled = False
             oFrmMCXSXFNOLatestSPAN.Title = mnuMarginReports_MCXSXFNOLatestSpan.Text
-            oFrmMCXSXFNOLatestSPAN.Name = mnuMarginReports_MCXSXFNOLatestSpan.Name
-            Add2HT(oFrmMCXSXFNOLatestSPAN.Name, mnuMarginReports_MCXSXFNOLatestSpan)
+            Add2HT(oFrmMCXSXFNOLatestSPAN, mnuMarginReports_MCXSXFNOLatestSpan)
             oFrmMCXSXFNOLatestSPAN.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -880,8 +832,7 @@ Partial Public Class MDImain
             oFrmMCXSXM2MFnoSummaryV.ReportType = eReportType.MCXSXFnoM2MSummVSDet
             mnuMarginReports_MCXSXFNOM2MSummaryV.Enabled = False
             oFrmMCXSXM2MFnoSummaryV.Title = mnuMarginReports_MCXSXFNOM2MSummaryV.Text
-            oFrmMCXSXM2MFnoSummaryV.Name = mnuMarginReports_MCXSXFNOM2MSummaryV.Name
-            Add2HT(oFrmMCXSXM2MFnoSummaryV.Name, mnuMarginReports_MCXSXFNOM2MSummaryV)
+            Add2HT(oFrmMCXSXM2MFnoSummaryV, mnuMarginReports_MCXSXFNOM2MSummaryV)
             oFrmMCXSXM2MFnoSummaryV.Show()
             oFrmMCXSXM2MFnoSummaryV.SendReportRequest()
         Catch ex As Exception
@@ -896,8 +847,7 @@ Partial Public Class MDImain
             oFrmMCXSXFNOScripClMgn.ReportView = eReportViewType.MCXSXFNOScripClientWiseMgn
             mnuMarginReports_MCXSXFNOScripWiseClMgn.Enabled = False
             oFrmMCXSXFNOScripClMgn.Title = mnuMarginReports_MCXSXFNOScripWiseClMgn.Text
-            oFrmMCXSXFNOScripClMgn.Name = mnuMarginReports_MCXSXFNOScripWiseClMgn.Name
-            Add2HT(oFrmMCXSXFNOScripClMgn.Name, mnuMarginReports_MCXSXFNOScripWiseClMgn)
+            Add2HT(oFrmMCXSXFNOScripClMgn, mnuMarginReports_MCXSXFNOScripWiseClMgn)
             oFrmMCXSXFNOScripClMgn.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -911,8 +861,7 @@ Partial Public Class MDImain
             oFrmMCXSXFNOScripWiseMgn.ReportView = eReportViewType.MCXSXFNOScripWiseMgn
             mnuMarginReports_MCXSXFNOScripWiseMgn.Enabled = False
             oFrmMCXSXFNOScripWiseMgn.Title = mnuMarginReports_MCXSXFNOScripWiseMgn.Text
-            oFrmMCXSXFNOScripWiseMgn.Name = mnuMarginReports_MCXSXFNOScripWiseMgn.Name
-            Add2HT(oFrmMCXSXFNOScripWiseMgn.Name, mnuMarginReports_MCXSXFNOScripWiseMgn)
+            Add2HT(oFrmMCXSXFNOScripWiseMgn, mnuMarginReports_MCXSXFNOScripWiseMgn)
             oFrmMCXSXFNOScripWiseMgn.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -926,8 +875,7 @@ Partial Public Class MDImain
             oFrmMCXSXFNOM2MSummaryIII.ReportView = eReportViewType.MCXSXFNOM2MSummaryIII
             mnuMarginReports_MCXSXM2MFNOSummaryIII.Enabled = False
             oFrmMCXSXFNOM2MSummaryIII.Title = mnuMarginReports_MCXSXM2MFNOSummaryIII.Text
-            oFrmMCXSXFNOM2MSummaryIII.Name = mnuMarginReports_MCXSXM2MFNOSummaryIII.Name
-            Add2HT(oFrmMCXSXFNOM2MSummaryIII.Name, mnuMarginReports_MCXSXM2MFNOSummaryIII)
+            Add2HT(oFrmMCXSXFNOM2MSummaryIII, mnuMarginReports_MCXSXM2MFNOSummaryIII)
             oFrmMCXSXFNOM2MSummaryIII.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -953,8 +901,7 @@ Partial Public Class MDImain
             oFrmMarginShortfallNew.ReportView = eReportViewType.MarginShortfallNew
             mnuMarginReports_MarginShortFallNew.Enabled = False
             oFrmMarginShortfallNew.Title = mnuMarginReports_MarginShortFallNew.Text
-            oFrmMarginShortfallNew.Name = mnuMarginReports_MarginShortFallNew.Name
-            Add2HT(oFrmMarginShortfallNew.Name, mnuMarginReports_MarginShortFallNew)
+            Add2HT(oFrmMarginShortfallNew, mnuMarginReports_MarginShortFallNew)
             oFrmMarginShortfallNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -968,8 +915,7 @@ Partial Public Class MDImain
             oFrmMarginShortfall.ReportView = eReportViewType.MarginShortfall
             mnuMarginReports_MarginShortfall.Enabled = False
             oFrmMarginShortfall.Title = mnuMarginReports_MarginShortfall.Text
-            oFrmMarginShortfall.Name = mnuMarginReports_MarginShortfall.Name
-            Add2HT(oFrmMarginShortfall.Name, mnuMarginReports_MarginShortfall)
+            Add2HT(oFrmMarginShortfall, mnuMarginReports_MarginShortfall)
             oFrmMarginShortfall.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -983,8 +929,7 @@ Partial Public Class MDImain
             ofrmMTMReportSummary.ReportView = eReportViewType.MTMReportSummary
             mnuMarginReports_MtmReportSummary.Enabled = False
             ofrmMTMReportSummary.Title = mnuMarginReports_MtmReportSummary.Text
-            ofrmMTMReportSummary.Name = mnuMarginReports_MtmReportSummary.Name
-            Add2HT(ofrmMTMReportSummary.Name, mnuMarginReports_MtmReportSummary)
+            Add2HT(ofrmMTMReportSummary, mnuMarginReports_MtmReportSummary)
             ofrmMTMReportSummary.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -998,8 +943,7 @@ Partial Public Class MDImain
             oFrmNewMTMReport.ReportView = eReportViewType.NewMTMReport
             mnuMarginReports_NewMTMReport.Enabled = False
             oFrmNewMTMReport.Title = mnuMarginReports_NewMTMReport.Text
-            oFrmNewMTMReport.Name = mnuMarginReports_NewMTMReport.Name
-            Add2HT(oFrmNewMTMReport.Name, mnuMarginReports_NewMTMReport)
+            Add2HT(oFrmNewMTMReport, mnuMarginReports_NewMTMReport)
             oFrmNewMTMReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1013,8 +957,7 @@ Partial Public Class MDImain
             oFrmXM2MReportNew.ReportView = eReportViewType.XM2MReportNew
             mnuMarginReports_XM2MReportNew.Enabled = False
             oFrmXM2MReportNew.Title = mnuMarginReports_XM2MReportNew.Text
-            oFrmXM2MReportNew.Name = mnuMarginReports_XM2MReportNew.Name
-            Add2HT(oFrmXM2MReportNew.Name, mnuMarginReports_XM2MReportNew)
+            Add2HT(oFrmXM2MReportNew, mnuMarginReports_XM2MReportNew)
             oFrmXM2MReportNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1028,8 +971,7 @@ Partial Public Class MDImain
             oFrmFamilyWiseMarginShortfall.ReportView = eReportViewType.FamilyWiseMarginShortfall
             mnuMarginReports_uFamilyWiseMarginShortfall.Enabled = False
             oFrmFamilyWiseMarginShortfall.Title = mnuMarginReports_uFamilyWiseMarginShortfall.Text
-            oFrmFamilyWiseMarginShortfall.Name = mnuMarginReports_uFamilyWiseMarginShortfall.Name
-            Add2HT(oFrmFamilyWiseMarginShortfall.Name, mnuMarginReports_uFamilyWiseMarginShortfall)
+            Add2HT(oFrmFamilyWiseMarginShortfall, mnuMarginReports_uFamilyWiseMarginShortfall)
             oFrmFamilyWiseMarginShortfall.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1043,8 +985,7 @@ Partial Public Class MDImain
             oFrmDerivativesTrends.ReportView = eReportViewType.DerivativesTrends
             mnuMarketStatistics_DerivativesTrends.Enabled = False
             oFrmDerivativesTrends.Title = mnuMarketStatistics_DerivativesTrends.Text
-            oFrmDerivativesTrends.Name = mnuMarketStatistics_DerivativesTrends.Name
-            Add2HT(oFrmDerivativesTrends.Name, mnuMarketStatistics_DerivativesTrends)
+            Add2HT(oFrmDerivativesTrends, mnuMarketStatistics_DerivativesTrends)
             oFrmDerivativesTrends.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1058,8 +999,7 @@ Partial Public Class MDImain
             oFrmMarketTurnOver.ReportView = eReportViewType.MarketTurnOver
             mnuMarketStatistics_MarketTurnOver.Enabled = False
             oFrmMarketTurnOver.Title = mnuMarketStatistics_MarketTurnOver.Text
-            oFrmMarketTurnOver.Name = mnuMarketStatistics_MarketTurnOver.Name
-            Add2HT(oFrmMarketTurnOver.Name, mnuMarketStatistics_MarketTurnOver)
+            Add2HT(oFrmMarketTurnOver, mnuMarketStatistics_MarketTurnOver)
             oFrmMarketTurnOver.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1073,8 +1013,7 @@ Partial Public Class MDImain
             oFrmStockHighLow.ReportView = eReportViewType.StockHighLow
             mnuMarketStatistics_StockHighLow.Enabled = False
             oFrmStockHighLow.Title = mnuMarketStatistics_StockHighLow.Text
-            oFrmStockHighLow.Name = mnuMarketStatistics_StockHighLow.Name
-            Add2HT(oFrmStockHighLow.Name, mnuMarketStatistics_StockHighLow)
+            Add2HT(oFrmStockHighLow, mnuMarketStatistics_StockHighLow)
             oFrmStockHighLow.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1088,8 +1027,7 @@ Partial Public Class MDImain
             oFrmStockTrends.ReportView = eReportViewType.StockTrends
             mnuMarketStatistics_StockTrends.Enabled = False
             oFrmStockTrends.Title = mnuMarketStatistics_StockTrends.Text
-            oFrmStockTrends.Name = mnuMarketStatistics_StockTrends.Name
-            Add2HT(oFrmStockTrends.Name, mnuMarketStatistics_StockTrends)
+            Add2HT(oFrmStockTrends, mnuMarketStatistics_StockTrends)
             oFrmStockTrends.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1103,8 +1041,7 @@ Partial Public Class MDImain
             oFrmUnusualVolumeStocks.ReportView = eReportViewType.UnusualVolumeStocks
             mnuMarketStatistics_UnusualVolumeStocks.Enabled = False
             oFrmUnusualVolumeStocks.Title = mnuMarketStatistics_UnusualVolumeStocks.Text
-            oFrmUnusualVolumeStocks.Name = mnuMarketStatistics_UnusualVolumeStocks.Name
-            Add2HT(oFrmUnusualVolumeStocks.Name, mnuMarketStatistics_UnusualVolumeStocks)
+            Add2HT(oFrmUnusualVolumeStocks, mnuMarketStatistics_UnusualVolumeStocks)
             oFrmUnusualVolumeStocks.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1118,8 +1055,7 @@ Partial Public Class MDImain
             ofrmAllSegCombinedReport.ReportView = eReportViewType.AllSegCombinedReport
             mnuMoreReports_AllSegcombinedreport.Enabled = False
             ofrmAllSegCombinedReport.Title = mnuMoreReports_AllSegcombinedreport.Text
-            ofrmAllSegCombinedReport.Name = mnuMoreReports_AllSegcombinedreport.Name
-            Add2HT(ofrmAllSegCombinedReport.Name, mnuMoreReports_AllSegcombinedreport)
+            Add2HT(ofrmAllSegCombinedReport, mnuMoreReports_AllSegcombinedreport)
             ofrmAllSegCombinedReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1133,8 +1069,7 @@ Partial Public Class MDImain
             ofrmCapitalManagement.ReportView = eReportViewType.CapitalManagement
             mnuMoreReports_CapitalManagement.Enabled = False
             ofrmCapitalManagement.Title = mnuMoreReports_CapitalManagement.Text
-            ofrmCapitalManagement.Name = mnuMoreReports_CapitalManagement.Name
-            Add2HT(ofrmCapitalManagement.Name, mnuMoreReports_CapitalManagement)
+            Add2HT(ofrmCapitalManagement, mnuMoreReports_CapitalManagement)
             ofrmCapitalManagement.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1148,8 +1083,7 @@ Partial Public Class MDImain
             ofrmCircuitObservation2.ReportView = eReportViewType.CircuitObservation2
             mnuMoreReports_CircuitObservation_CircuitObservation2.Enabled = False
             ofrmCircuitObservation2.Title = mnuMoreReports_CircuitObservation_CircuitObservation2.Text
-            ofrmCircuitObservation2.Name = mnuMoreReports_CircuitObservation_CircuitObservation2.Name
-            Add2HT(ofrmCircuitObservation2.Name, mnuMoreReports_CircuitObservation_CircuitObservation2)
+            Add2HT(ofrmCircuitObservation2, mnuMoreReports_CircuitObservation_CircuitObservation2)
             ofrmCircuitObservation2.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1163,8 +1097,7 @@ Partial Public Class MDImain
             ofrmCrossTrades.ReportType = eReportType.CrossTrades
             mnuMoreReports_CrossTrades.Enabled = False
             ofrmCrossTrades.Title = mnuMoreReports_CrossTrades.Text
-            ofrmCrossTrades.Name = mnuMoreReports_CrossTrades.Name
-            Add2HT(ofrmCrossTrades.Name, mnuMoreReports_CrossTrades)
+            Add2HT(ofrmCrossTrades, mnuMoreReports_CrossTrades)
             ofrmCrossTrades.Show()
             ofrmCrossTrades.SendReportRequest()
         Catch ex As Exception
@@ -1179,8 +1112,7 @@ Partial Public Class MDImain
             ofrmBrWiseLedBalHistory.ReportType = eReportType.BrWiseLedBalHistory
             mnuMoreReports_HistoricalData_BrWiseLedBalHistory.Enabled = False
             ofrmBrWiseLedBalHistory.Title = mnuMoreReports_HistoricalData_BrWiseLedBalHistory.Text
-            ofrmBrWiseLedBalHistory.Name = mnuMoreReports_HistoricalData_BrWiseLedBalHistory.Name
-            Add2HT(ofrmBrWiseLedBalHistory.Name, mnuMoreReports_HistoricalData_BrWiseLedBalHistory)
+            Add2HT(ofrmBrWiseLedBalHistory, mnuMoreReports_HistoricalData_BrWiseLedBalHistory)
             ofrmBrWiseLedBalHistory.Show()
             ofrmBrWiseLedBalHistory.SendReportRequest()
         Catch ex As Exception
@@ -1195,8 +1127,7 @@ Partial Public Class MDImain
             ofrmClientLedBalHistory.ReportView = eReportViewType.ClientLedBalHistory
             mnuMoreReports_HistoricalData_ClientLedBalHistory.Enabled = False
             ofrmClientLedBalHistory.Title = mnuMoreReports_HistoricalData_ClientLedBalHistory.Text
-            ofrmClientLedBalHistory.Name = mnuMoreReports_HistoricalData_ClientLedBalHistory.Name
-            Add2HT(ofrmClientLedBalHistory.Name, mnuMoreReports_HistoricalData_ClientLedBalHistory)
+            Add2HT(ofrmClientLedBalHistory, mnuMoreReports_HistoricalData_ClientLedBalHistory)
             ofrmClientLedBalHistory.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1210,8 +1141,7 @@ Partial Public Class MDImain
             ofrmClientPosnHistory.ReportView = eReportViewType.ClientPosnHistory
             mnuMoreReports_HistoricalData_ClientPosnHistory.Enabled = False
             ofrmClientPosnHistory.Title = mnuMoreReports_HistoricalData_ClientPosnHistory.Text
-            ofrmClientPosnHistory.Name = mnuMoreReports_HistoricalData_ClientPosnHistory.Name
-            Add2HT(ofrmClientPosnHistory.Name, mnuMoreReports_HistoricalData_ClientPosnHistory)
+            Add2HT(ofrmClientPosnHistory, mnuMoreReports_HistoricalData_ClientPosnHistory)
             ofrmClientPosnHistory.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1225,8 +1155,7 @@ Partial Public Class MDImain
             ofrmIlliquidScripsMCXSX.ReportView = eReportViewType.IlliquidScripsMCXSX
             mnuMoreReports_IlliquidScrips_TradedMCXSX.Enabled = False
             ofrmIlliquidScripsMCXSX.Title = mnuMoreReports_IlliquidScrips_TradedMCXSX.Text
-            ofrmIlliquidScripsMCXSX.Name = mnuMoreReports_IlliquidScrips_TradedMCXSX.Name
-            Add2HT(ofrmIlliquidScripsMCXSX.Name, mnuMoreReports_IlliquidScrips_TradedMCXSX)
+            Add2HT(ofrmIlliquidScripsMCXSX, mnuMoreReports_IlliquidScrips_TradedMCXSX)
             ofrmIlliquidScripsMCXSX.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1240,8 +1169,7 @@ Partial Public Class MDImain
             oFrmLongShort.ReportView = eReportViewType.LongShort
             mnuMoreReports_LongShort_Client.Enabled = False
             oFrmLongShort.Title = mnuMoreReports_LongShort_Client.Text
-            oFrmLongShort.Name = mnuMoreReports_LongShort_Client.Name
-            Add2HT(oFrmLongShort.Name, mnuMoreReports_LongShort_Client)
+            Add2HT(oFrmLongShort, mnuMoreReports_LongShort_Client)
             oFrmLongShort.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1255,8 +1183,7 @@ Partial Public Class MDImain
             oFrmMCXSXLongShort.ReportView = eReportViewType.MCXSXLongShort
             mnuMoreReports_LongShort_MCXSXClient.Enabled = False
             oFrmMCXSXLongShort.Title = mnuMoreReports_LongShort_MCXSXClient.Text
-            oFrmMCXSXLongShort.Name = mnuMoreReports_LongShort_MCXSXClient.Name
-            Add2HT(oFrmMCXSXLongShort.Name, mnuMoreReports_LongShort_MCXSXClient)
+            Add2HT(oFrmMCXSXLongShort, mnuMoreReports_LongShort_MCXSXClient)
             oFrmMCXSXLongShort.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1270,8 +1197,7 @@ Partial Public Class MDImain
             oFrmMCXSXLongShortScrip.ReportView = eReportViewType.MCXSXLongShortScrip
             mnuMoreReports_LongShort_MCXSXScrips.Enabled = False
             oFrmMCXSXLongShortScrip.Title = mnuMoreReports_LongShort_MCXSXScrips.Text
-            oFrmMCXSXLongShortScrip.Name = mnuMoreReports_LongShort_MCXSXScrips.Name
-            Add2HT(oFrmMCXSXLongShortScrip.Name, mnuMoreReports_LongShort_MCXSXScrips)
+            Add2HT(oFrmMCXSXLongShortScrip, mnuMoreReports_LongShort_MCXSXScrips)
             oFrmMCXSXLongShortScrip.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1285,8 +1211,7 @@ Partial Public Class MDImain
             oFrmLongShortScrip.ReportView = eReportViewType.LongShortScrip
             mnuMoreReports_LongShort_Scrip.Enabled = False
             oFrmLongShortScrip.Title = mnuMoreReports_LongShort_Scrip.Text
-            oFrmLongShortScrip.Name = mnuMoreReports_LongShort_Scrip.Name
-            Add2HT(oFrmLongShortScrip.Name, mnuMoreReports_LongShort_Scrip)
+            Add2HT(oFrmLongShortScrip, mnuMoreReports_LongShort_Scrip)
             oFrmLongShortScrip.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1300,8 +1225,7 @@ Partial Public Class MDImain
             ofrmMCXSXBanScripsTrades.ReportView = eReportViewType.MCXSXBanScripsTrades
             mnuMoreReports_MCXSXFNOBanSecurities_MCXSX.Enabled = False
             ofrmMCXSXBanScripsTrades.Title = mnuMoreReports_MCXSXFNOBanSecurities_MCXSX.Text
-            ofrmMCXSXBanScripsTrades.Name = mnuMoreReports_MCXSXFNOBanSecurities_MCXSX.Name
-            Add2HT(ofrmMCXSXBanScripsTrades.Name, mnuMoreReports_MCXSXFNOBanSecurities_MCXSX)
+            Add2HT(ofrmMCXSXBanScripsTrades, mnuMoreReports_MCXSXFNOBanSecurities_MCXSX)
             ofrmMCXSXBanScripsTrades.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1315,8 +1239,7 @@ Partial Public Class MDImain
             ofrmMCXSXBanScripsummary.ReportView = eReportViewType.MCXSXBanScripsummary
             mnuMoreReports_MCXSXFNOBanSecurities_MCXSXSummary.Enabled = False
             ofrmMCXSXBanScripsummary.Title = mnuMoreReports_MCXSXFNOBanSecurities_MCXSXSummary.Text
-            ofrmMCXSXBanScripsummary.Name = mnuMoreReports_MCXSXFNOBanSecurities_MCXSXSummary.Name
-            Add2HT(ofrmMCXSXBanScripsummary.Name, mnuMoreReports_MCXSXFNOBanSecurities_MCXSXSummary)
+            Add2HT(ofrmMCXSXBanScripsummary, mnuMoreReports_MCXSXFNOBanSecurities_MCXSXSummary)
             ofrmMCXSXBanScripsummary.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1330,8 +1253,7 @@ Partial Public Class MDImain
             ofrmMCXSXBanScrips.ReportView = eReportViewType.MCXSXBanScrips
             mnuMoreReports_MCXSXFNOBanSecurities_MCXSXTraded.Enabled = False
             ofrmMCXSXBanScrips.Title = mnuMoreReports_MCXSXFNOBanSecurities_MCXSXTraded.Text
-            ofrmMCXSXBanScrips.Name = mnuMoreReports_MCXSXFNOBanSecurities_MCXSXTraded.Name
-            Add2HT(ofrmMCXSXBanScrips.Name, mnuMoreReports_MCXSXFNOBanSecurities_MCXSXTraded)
+            Add2HT(ofrmMCXSXBanScrips, mnuMoreReports_MCXSXFNOBanSecurities_MCXSXTraded)
             ofrmMCXSXBanScrips.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1345,8 +1267,7 @@ Partial Public Class MDImain
             ofrmNBFCReport.ReportView = eReportViewType.NBFCReport
             mnuMoreReports_NBFCReport.Enabled = False
             ofrmNBFCReport.Title = mnuMoreReports_NBFCReport.Text
-            ofrmNBFCReport.Name = mnuMoreReports_NBFCReport.Name
-            Add2HT(ofrmNBFCReport.Name, mnuMoreReports_NBFCReport)
+            Add2HT(ofrmNBFCReport, mnuMoreReports_NBFCReport)
             ofrmNBFCReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1360,8 +1281,7 @@ Partial Public Class MDImain
             oFrmOurMktPosnCash.ReportView = eReportViewType.OurMktPositionCash
             mnuMoreReports_OurMktPosn_Cash.Enabled = False
             oFrmOurMktPosnCash.Title = mnuMoreReports_OurMktPosn_Cash.Text
-            oFrmOurMktPosnCash.Name = mnuMoreReports_OurMktPosn_Cash.Name
-            Add2HT(oFrmOurMktPosnCash.Name, mnuMoreReports_OurMktPosn_Cash)
+            Add2HT(oFrmOurMktPosnCash, mnuMoreReports_OurMktPosn_Cash)
             oFrmOurMktPosnCash.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1375,8 +1295,7 @@ Partial Public Class MDImain
             oFrmOurMktPosnFNO.ReportView = eReportViewType.OurMktPositionFNO
             mnuMoreReports_OurMktPosn_FNO.Enabled = False
             oFrmOurMktPosnFNO.Title = mnuMoreReports_OurMktPosn_FNO.Text
-            oFrmOurMktPosnFNO.Name = mnuMoreReports_OurMktPosn_FNO.Name
-            Add2HT(oFrmOurMktPosnFNO.Name, mnuMoreReports_OurMktPosn_FNO)
+            Add2HT(oFrmOurMktPosnFNO, mnuMoreReports_OurMktPosn_FNO)
             oFrmOurMktPosnFNO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1390,8 +1309,7 @@ Partial Public Class MDImain
             oFrmOurMktPosnMCXSXCash.ReportView = eReportViewType.OurMktPositionMCXSXCash
             mnuMoreReports_OurMktPosn_MCXSXCash.Enabled = False
             oFrmOurMktPosnMCXSXCash.Title = mnuMoreReports_OurMktPosn_MCXSXCash.Text
-            oFrmOurMktPosnMCXSXCash.Name = mnuMoreReports_OurMktPosn_MCXSXCash.Name
-            Add2HT(oFrmOurMktPosnMCXSXCash.Name, mnuMoreReports_OurMktPosn_MCXSXCash)
+            Add2HT(oFrmOurMktPosnMCXSXCash, mnuMoreReports_OurMktPosn_MCXSXCash)
             oFrmOurMktPosnMCXSXCash.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1405,8 +1323,7 @@ Partial Public Class MDImain
             oFrmOurMktPosnMCXSXFNO.ReportView = eReportViewType.OurMktPositionMCXSXFNO
             mnuMoreReports_OurMktPosn_MCXSXFNO.Enabled = False
             oFrmOurMktPosnMCXSXFNO.Title = mnuMoreReports_OurMktPosn_MCXSXFNO.Text
-            oFrmOurMktPosnMCXSXFNO.Name = mnuMoreReports_OurMktPosn_MCXSXFNO.Name
-            Add2HT(oFrmOurMktPosnMCXSXFNO.Name, mnuMoreReports_OurMktPosn_MCXSXFNO)
+            Add2HT(oFrmOurMktPosnMCXSXFNO, mnuMoreReports_OurMktPosn_MCXSXFNO)
             oFrmOurMktPosnMCXSXFNO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1420,8 +1337,7 @@ Partial Public Class MDImain
             oFrmPhysicalDelivery.ReportType = eReportType.PhysicalDelivery
             mnuMoreReports_PhysicalDelivery.Enabled = False
             oFrmPhysicalDelivery.Title = mnuMoreReports_PhysicalDelivery.Text
-            oFrmPhysicalDelivery.Name = mnuMoreReports_PhysicalDelivery.Name
-            Add2HT(oFrmPhysicalDelivery.Name, mnuMoreReports_PhysicalDelivery)
+            Add2HT(oFrmPhysicalDelivery, mnuMoreReports_PhysicalDelivery)
             oFrmPhysicalDelivery.Show()
             oFrmPhysicalDelivery.SendReportRequest()
         Catch ex As Exception
@@ -1436,8 +1352,7 @@ Partial Public Class MDImain
             g_ofrmPledgereportIV.ReportView = eReportViewType.PledgeReportIV
             mnuMoreReports_PledgeUnpledge_PledgeAnalysisIV.Enabled = False
             g_ofrmPledgereportIV.Title = mnuMoreReports_PledgeUnpledge_PledgeAnalysisIV.Text
-            g_ofrmPledgereportIV.Name = mnuMoreReports_PledgeUnpledge_PledgeAnalysisIV.Name
-            Add2HT(g_ofrmPledgereportIV.Name, mnuMoreReports_PledgeUnpledge_PledgeAnalysisIV)
+            Add2HT(g_ofrmPledgereportIV, mnuMoreReports_PledgeUnpledge_PledgeAnalysisIV)
             g_ofrmPledgereportIV.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1451,8 +1366,7 @@ Partial Public Class MDImain
             g_ofrmPledgereportV.ReportView = eReportViewType.PledgeReportV
             mnuMoreReports_PledgeUnpledge_PledgeAnalysisV.Enabled = False
             g_ofrmPledgereportV.Title = mnuMoreReports_PledgeUnpledge_PledgeAnalysisV.Text
-            g_ofrmPledgereportV.Name = mnuMoreReports_PledgeUnpledge_PledgeAnalysisV.Name
-            Add2HT(g_ofrmPledgereportV.Name, mnuMoreReports_PledgeUnpledge_PledgeAnalysisV)
+            Add2HT(g_ofrmPledgereportV, mnuMoreReports_PledgeUnpledge_PledgeAnalysisV)
             g_ofrmPledgereportV.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1466,8 +1380,7 @@ Partial Public Class MDImain
             g_ofrmPledgeReportI.ReportType = eReportType.PledgeReportI
             mnuMoreReports_PledgeUnpledge_PledgeAnalysysI.Enabled = False
             g_ofrmPledgeReportI.Title = mnuMoreReports_PledgeUnpledge_PledgeAnalysysI.Text
-            g_ofrmPledgeReportI.Name = mnuMoreReports_PledgeUnpledge_PledgeAnalysysI.Name
-            Add2HT(g_ofrmPledgeReportI.Name, mnuMoreReports_PledgeUnpledge_PledgeAnalysysI)
+            Add2HT(g_ofrmPledgeReportI, mnuMoreReports_PledgeUnpledge_PledgeAnalysysI)
             g_ofrmPledgeReportI.Show()
             g_ofrmPledgeReportI.SendReportRequest()
         Catch ex As Exception
@@ -1482,8 +1395,7 @@ Partial Public Class MDImain
             g_ofrmPledgereportII.ReportType = eReportType.PledgeReportII
             mnuMoreReports_PledgeUnpledge_PledgeAnalysysII.Enabled = False
             g_ofrmPledgereportII.Title = mnuMoreReports_PledgeUnpledge_PledgeAnalysysII.Text
-            g_ofrmPledgereportII.Name = mnuMoreReports_PledgeUnpledge_PledgeAnalysysII.Name
-            Add2HT(g_ofrmPledgereportII.Name, mnuMoreReports_PledgeUnpledge_PledgeAnalysysII)
+            Add2HT(g_ofrmPledgereportII, mnuMoreReports_PledgeUnpledge_PledgeAnalysysII)
             g_ofrmPledgereportII.Show()
             g_ofrmPledgereportII.SendReportRequest()
         Catch ex As Exception
@@ -1498,8 +1410,7 @@ Partial Public Class MDImain
             oFrmPledgeHistory.ReportView = eReportViewType.PledgeHistory
             mnuMoreReports_PledgeUnpledge_PledgeHistory.Enabled = False
             oFrmPledgeHistory.Title = mnuMoreReports_PledgeUnpledge_PledgeHistory.Text
-            oFrmPledgeHistory.Name = mnuMoreReports_PledgeUnpledge_PledgeHistory.Name
-            Add2HT(oFrmPledgeHistory.Name, mnuMoreReports_PledgeUnpledge_PledgeHistory)
+            Add2HT(oFrmPledgeHistory, mnuMoreReports_PledgeUnpledge_PledgeHistory)
             oFrmPledgeHistory.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1513,8 +1424,7 @@ Partial Public Class MDImain
             g_ofrmPledgereport.ReportView = eReportViewType.PledgeReport
             mnuMoreReports_PledgeUnpledge_PledgeReport.Enabled = False
             g_ofrmPledgereport.Title = mnuMoreReports_PledgeUnpledge_PledgeReport.Text
-            g_ofrmPledgereport.Name = mnuMoreReports_PledgeUnpledge_PledgeReport.Name
-            Add2HT(g_ofrmPledgereport.Name, mnuMoreReports_PledgeUnpledge_PledgeReport)
+            Add2HT(g_ofrmPledgereport, mnuMoreReports_PledgeUnpledge_PledgeReport)
             g_ofrmPledgereport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1528,8 +1438,7 @@ Partial Public Class MDImain
             ofrmPledgeReportNew.ReportView = eReportViewType.PledgeNew
             mnuMoreReports_PledgeUnpledge_PledgeReportNew.Enabled = False
             ofrmPledgeReportNew.Title = mnuMoreReports_PledgeUnpledge_PledgeReportNew.Text
-            ofrmPledgeReportNew.Name = mnuMoreReports_PledgeUnpledge_PledgeReportNew.Name
-            Add2HT(ofrmPledgeReportNew.Name, mnuMoreReports_PledgeUnpledge_PledgeReportNew)
+            Add2HT(ofrmPledgeReportNew, mnuMoreReports_PledgeUnpledge_PledgeReportNew)
             ofrmPledgeReportNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1543,8 +1452,7 @@ Partial Public Class MDImain
             g_ofrmUnpledgereportI.ReportView = eReportViewType.UnPledgeReportI
             mnuMoreReports_PledgeUnpledge_UnpledgeI.Enabled = False
             g_ofrmUnpledgereportI.Title = mnuMoreReports_PledgeUnpledge_UnpledgeI.Text
-            g_ofrmUnpledgereportI.Name = mnuMoreReports_PledgeUnpledge_UnpledgeI.Name
-            Add2HT(g_ofrmUnpledgereportI.Name, mnuMoreReports_PledgeUnpledge_UnpledgeI)
+            Add2HT(g_ofrmUnpledgereportI, mnuMoreReports_PledgeUnpledge_UnpledgeI)
             g_ofrmUnpledgereportI.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1558,8 +1466,7 @@ Partial Public Class MDImain
             g_oFrmSquareOfReport.ReportView = eReportViewType.SquareOfReport
             mnuMoreReports_SquareOfReport.Enabled = False
             g_oFrmSquareOfReport.Title = mnuMoreReports_SquareOfReport.Text
-            g_oFrmSquareOfReport.Name = mnuMoreReports_SquareOfReport.Name
-            Add2HT(g_oFrmSquareOfReport.Name, mnuMoreReports_SquareOfReport)
+            Add2HT(g_oFrmSquareOfReport, mnuMoreReports_SquareOfReport)
             g_oFrmSquareOfReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1573,8 +1480,7 @@ Partial Public Class MDImain
             ofrmStakeReport.ReportView = eReportViewType.StakeReport
             mnuMoreReports_StakeReport.Enabled = False
             ofrmStakeReport.Title = mnuMoreReports_StakeReport.Text
-            ofrmStakeReport.Name = mnuMoreReports_StakeReport.Name
-            Add2HT(ofrmStakeReport.Name, mnuMoreReports_StakeReport)
+            Add2HT(ofrmStakeReport, mnuMoreReports_StakeReport)
             ofrmStakeReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1588,8 +1494,7 @@ Partial Public Class MDImain
             g_ofrmVarMarginBSE.ReportView = eReportViewType.VarMArginBSE
             mnuMoreReports_VarMargin_BSE.Enabled = False
             g_ofrmVarMarginBSE.Title = mnuMoreReports_VarMargin_BSE.Text
-            g_ofrmVarMarginBSE.Name = mnuMoreReports_VarMargin_BSE.Name
-            Add2HT(g_ofrmVarMarginBSE.Name, mnuMoreReports_VarMargin_BSE)
+            Add2HT(g_ofrmVarMarginBSE, mnuMoreReports_VarMargin_BSE)
             g_ofrmVarMarginBSE.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1603,8 +1508,7 @@ Partial Public Class MDImain
             g_ofrmVarMarginBSE_NSE.ReportView = eReportViewType.VarMargin
             mnuMoreReports_VarMargin_BSE_NSE.Enabled = False
             g_ofrmVarMarginBSE_NSE.Title = mnuMoreReports_VarMargin_BSE_NSE.Text
-            g_ofrmVarMarginBSE_NSE.Name = mnuMoreReports_VarMargin_BSE_NSE.Name
-            Add2HT(g_ofrmVarMarginBSE_NSE.Name, mnuMoreReports_VarMargin_BSE_NSE)
+            Add2HT(g_ofrmVarMarginBSE_NSE, mnuMoreReports_VarMargin_BSE_NSE)
             g_ofrmVarMarginBSE_NSE.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1618,8 +1522,7 @@ Partial Public Class MDImain
             g_ofrmVarMarginNSE.ReportView = eReportViewType.VarMarginNSE
             mnuMoreReports_VarMargin_NSE.Enabled = False
             g_ofrmVarMarginNSE.Title = mnuMoreReports_VarMargin_NSE.Text
-            g_ofrmVarMarginNSE.Name = mnuMoreReports_VarMargin_NSE.Name
-            Add2HT(g_ofrmVarMarginNSE.Name, mnuMoreReports_VarMargin_NSE)
+            Add2HT(g_ofrmVarMarginNSE, mnuMoreReports_VarMargin_NSE)
             g_ofrmVarMarginNSE.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1633,8 +1536,7 @@ Partial Public Class MDImain
             oFrmcliwntexchfo.ReportView = eReportViewType.ClPositionIntraCashSegWiseNewforho
             mnuMoreUtilities_ClientIntradayCashExchangeWiseNEWForHO.Enabled = False
             oFrmcliwntexchfo.Title = mnuMoreUtilities_ClientIntradayCashExchangeWiseNEWForHO.Text
-            oFrmcliwntexchfo.Name = mnuMoreUtilities_ClientIntradayCashExchangeWiseNEWForHO.Name
-            Add2HT(oFrmcliwntexchfo.Name, mnuMoreUtilities_ClientIntradayCashExchangeWiseNEWForHO)
+            Add2HT(oFrmcliwntexchfo, mnuMoreUtilities_ClientIntradayCashExchangeWiseNEWForHO)
             oFrmcliwntexchfo.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1648,8 +1550,7 @@ Partial Public Class MDImain
             g_ofrmOfflineOrders.ReportView = eReportViewType.OffLineOrders
             mnuMoreUtilities_MCXCOMMOFFLINEORDERS.Enabled = False
             g_ofrmOfflineOrders.Title = mnuMoreUtilities_MCXCOMMOFFLINEORDERS.Text
-            g_ofrmOfflineOrders.Name = mnuMoreUtilities_MCXCOMMOFFLINEORDERS.Name
-            Add2HT(g_ofrmOfflineOrders.Name, mnuMoreUtilities_MCXCOMMOFFLINEORDERS)
+            Add2HT(g_ofrmOfflineOrders, mnuMoreUtilities_MCXCOMMOFFLINEORDERS)
             g_ofrmOfflineOrders.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1663,8 +1564,7 @@ Partial Public Class MDImain
             ofrmDailyAlerts.ReportView = eReportViewType.DailyAlerts
             mnuMoreUtilities_mnudailyalerts.Enabled = False
             ofrmDailyAlerts.Title = mnuMoreUtilities_mnudailyalerts.Text
-            ofrmDailyAlerts.Name = mnuMoreUtilities_mnudailyalerts.Name
-            Add2HT(ofrmDailyAlerts.Name, mnuMoreUtilities_mnudailyalerts)
+            Add2HT(ofrmDailyAlerts, mnuMoreUtilities_mnudailyalerts)
             ofrmDailyAlerts.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())

@@ -16,9 +16,8 @@ Partial Public Class MDImain
     ''' </summary>
     Private Sub ShowCommCurrReport(ByVal oForm As Form, ByVal oItem As ToolStripMenuItem)
         oForm.MdiParent = Me
-        oForm.Name = oItem.Name
         oItem.Enabled = False
-        Add2HT(oForm.Name, oItem)
+        Add2HT(oForm, oItem)
         oForm.Show()
     End Sub
 

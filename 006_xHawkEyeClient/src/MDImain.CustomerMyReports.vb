@@ -18,8 +18,7 @@ Partial Public Class MDImain
             ofrmCustBDTrades.ReportView = eReportViewType.rptRT_CLBSEFNO_Current
             mnuCustomer_BDTrades.Enabled = False
             ofrmCustBDTrades.Title = mnuCustomer_BDTrades.Text
-            ofrmCustBDTrades.Name = "ofrmCustBDTrades"
-            Add2HT(ofrmCustBDTrades.Name, sender)
+            Add2HT(ofrmCustBDTrades, sender)
             ofrmCustBDTrades.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -33,8 +32,7 @@ Partial Public Class MDImain
             ofrmBrWiseFNOM2MSummary.ReportType = eReportType.BrWiseFNOM2MSummary
             mnuCustomer_BrWiseSummary_BrWiseFNOM2MSummary.Enabled = False
             ofrmBrWiseFNOM2MSummary.Title = mnuCustomer_BrWiseSummary_BrWiseFNOM2MSummary.Text
-            ofrmBrWiseFNOM2MSummary.Name = "ofrmBrWiseFNOM2MSummary"
-            Add2HT(ofrmBrWiseFNOM2MSummary.Name, sender)
+            Add2HT(ofrmBrWiseFNOM2MSummary, sender)
             ofrmBrWiseFNOM2MSummary.Show()
             ofrmBrWiseFNOM2MSummary.SendReportRequest()
         Catch ex As Exception
@@ -48,8 +46,7 @@ Partial Public Class MDImain
             ofrmBrWiseMCXSXFNOSummary.MdiParent = Me
             mnuCustomer_BrWiseSummary_BrWiseMCXSXFNOSummary.Enabled = False
             ofrmBrWiseMCXSXFNOSummary.Title = mnuCustomer_BrWiseSummary_BrWiseMCXSXFNOSummary.Text
-            ofrmBrWiseMCXSXFNOSummary.Name = "ofrmBrWiseMCXSXFNOSummary"
-            Add2HT(ofrmBrWiseMCXSXFNOSummary.Name, sender)
+            Add2HT(ofrmBrWiseMCXSXFNOSummary, sender)
             ofrmBrWiseMCXSXFNOSummary.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -63,8 +60,7 @@ Partial Public Class MDImain
             oFrmBranchWiseSummary.ReportView = eReportViewType.BranchWiseSummary
             mnuCustomer_BrWiseSummary_HeirarchyWise.Enabled = False
             oFrmBranchWiseSummary.Title = mnuCustomer_BrWiseSummary_HeirarchyWise.Text
-            oFrmBranchWiseSummary.Name = "oFrmBranchWiseSummary"
-            Add2HT(oFrmBranchWiseSummary.Name, sender)
+            Add2HT(oFrmBranchWiseSummary, sender)
             oFrmBranchWiseSummary.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -78,8 +74,7 @@ Partial Public Class MDImain
             oFrmClwiseTOverBCash.ReportView = eReportViewType.CLwiseTOverBCash
             mnuCustomer_ClWiseTOver_BCash.Enabled = False
             oFrmClwiseTOverBCash.Title = mnuCustomer_ClWiseTOver_BCash.Text
-            oFrmClwiseTOverBCash.Name = "oFrmClwiseTOverBCash"
-            Add2HT(oFrmClwiseTOverBCash.Name, sender)
+            Add2HT(oFrmClwiseTOverBCash, sender)
             oFrmClwiseTOverBCash.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -93,8 +88,7 @@ Partial Public Class MDImain
             oFrmClwiseTOverCash.ReportView = eReportViewType.CLwiseTOverOCash
             mnuCustomer_ClWiseTOver_Cash.Enabled = False
             oFrmClwiseTOverCash.Title = mnuCustomer_ClWiseTOver_Cash.Text
-            oFrmClwiseTOverCash.Name = "oFrmClwiseTOverCash"
-            Add2HT(oFrmClwiseTOverCash.Name, sender)
+            Add2HT(oFrmClwiseTOverCash, sender)
             oFrmClwiseTOverCash.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -108,8 +102,7 @@ Partial Public Class MDImain
             oFrmCLwiseTOverCombined.ReportView = eReportViewType.CLwiseTOverCombined
             mnuCustomer_ClWiseTOver_Combined.Enabled = False
             oFrmCLwiseTOverCombined.Title = mnuCustomer_ClWiseTOver_Combined.Text
-            oFrmCLwiseTOverCombined.Name = "oFrmCLwiseTOverCombined"
-            Add2HT(oFrmCLwiseTOverCombined.Name, sender)
+            Add2HT(oFrmCLwiseTOverCombined, sender)
             oFrmCLwiseTOverCombined.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -123,8 +116,7 @@ Partial Public Class MDImain
             oFrmCLwiseTOverFNO.ReportView = eReportViewType.CLwiseTOverFNO
             mnuCustomer_ClWiseTOver_FNO.Enabled = False
             oFrmCLwiseTOverFNO.Title = mnuCustomer_ClWiseTOver_FNO.Text
-            oFrmCLwiseTOverFNO.Name = "oFrmCLwiseTOverFNO"
-            Add2HT(oFrmCLwiseTOverFNO.Name, sender)
+            Add2HT(oFrmCLwiseTOverFNO, sender)
             oFrmCLwiseTOverFNO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -138,8 +130,7 @@ Partial Public Class MDImain
             oFrmClwiseTOverMCXSXCash.ReportView = eReportViewType.CLwiseTOverMCXSXCash
             mnuCustomer_ClWiseTOver_MCXSXCash.Enabled = False
             oFrmClwiseTOverMCXSXCash.Title = mnuCustomer_ClWiseTOver_MCXSXCash.Text
-            oFrmClwiseTOverMCXSXCash.Name = "oFrmClwiseTOverMCXSXCash"
-            Add2HT(oFrmClwiseTOverMCXSXCash.Name, sender)
+            Add2HT(oFrmClwiseTOverMCXSXCash, sender)
             oFrmClwiseTOverMCXSXCash.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -153,8 +144,7 @@ Partial Public Class MDImain
             oFrmCLwiseTOverMCXSXFNO.ReportView = eReportViewType.CLwiseTOverMCXSXFNO
             mnuCustomer_ClWiseTOver_MCXSXFNO.Enabled = False
             oFrmCLwiseTOverMCXSXFNO.Title = mnuCustomer_ClWiseTOver_MCXSXFNO.Text
-            oFrmCLwiseTOverMCXSXFNO.Name = "oFrmCLwiseTOverMCXSXFNO"
-            Add2HT(oFrmCLwiseTOverMCXSXFNO.Name, sender)
+            Add2HT(oFrmCLwiseTOverMCXSXFNO, sender)
             oFrmCLwiseTOverMCXSXFNO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -168,8 +158,7 @@ Partial Public Class MDImain
             oFrmClientBackOfficeDetails.ReportView = eReportViewType.ClientBackOfficeDetails
             mnuCustomer_ClientBackOffDetails.Enabled = False
             oFrmClientBackOfficeDetails.Title = mnuCustomer_ClientBackOffDetails.Text
-            oFrmClientBackOfficeDetails.Name = "oFrmClientBackOfficeDetails"
-            Add2HT(oFrmClientBackOfficeDetails.Name, sender)
+            Add2HT(oFrmClientBackOfficeDetails, sender)
             oFrmClientBackOfficeDetails.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -183,8 +172,7 @@ Partial Public Class MDImain
             ofrmCombinedSumm.ReportView = eReportViewType.CombinedClientSummary
             mnuCustomer_ClientSummary_CombinedSummary.Enabled = False
             ofrmCombinedSumm.Title = mnuCustomer_ClientSummary_CombinedSummary.Text
-            ofrmCombinedSumm.Name = "ofrmCombinedSumm"
-            Add2HT(ofrmCombinedSumm.Name, sender)
+            Add2HT(ofrmCombinedSumm, sender)
             ofrmCombinedSumm.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -198,8 +186,7 @@ Partial Public Class MDImain
             ofrmCombinedSummCashFONew.ReportView = eReportViewType.CombinedSummaryCashFO
             mnuCustomer_ClientSummary_CombinedSummary1.Enabled = False
             ofrmCombinedSummCashFONew.Title = mnuCustomer_ClientSummary_CombinedSummary1.Text
-            ofrmCombinedSummCashFONew.Name = "ofrmCombinedSummCashFONew"
-            Add2HT(ofrmCombinedSummCashFONew.Name, sender)
+            Add2HT(ofrmCombinedSummCashFONew, sender)
             ofrmCombinedSummCashFONew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -213,8 +200,7 @@ Partial Public Class MDImain
             ofrmNFNOSumm.ReportView = eReportViewType.NseFNOClientSummary
             mnuCustomer_ClientSummary_NFNOSummary.Enabled = False
             ofrmNFNOSumm.Title = mnuCustomer_ClientSummary_NFNOSummary.Text
-            ofrmNFNOSumm.Name = "ofrmNFNOSumm"
-            Add2HT(ofrmNFNOSumm.Name, sender)
+            Add2HT(ofrmNFNOSumm, sender)
             ofrmNFNOSumm.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -228,8 +214,7 @@ Partial Public Class MDImain
             ofrmNseFnoSummaryNew.ReportView = eReportViewType.NSEFnoSummaryNew
             mnuCustomer_ClientSummary_NseFnoSummaryNew.Enabled = False
             ofrmNseFnoSummaryNew.Title = mnuCustomer_ClientSummary_NseFnoSummaryNew.Text
-            ofrmNseFnoSummaryNew.Name = "ofrmNseFnoSummaryNew"
-            Add2HT(ofrmNseFnoSummaryNew.Name, sender)
+            Add2HT(ofrmNseFnoSummaryNew, sender)
             ofrmNseFnoSummaryNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -243,8 +228,7 @@ Partial Public Class MDImain
             ofrmOverallCashSummaryNew.ReportView = eReportViewType.OverallCashSummaryNew
             mnuCustomer_ClientSummary_OverallCashSummaryNew.Enabled = False
             ofrmOverallCashSummaryNew.Title = mnuCustomer_ClientSummary_OverallCashSummaryNew.Text
-            ofrmOverallCashSummaryNew.Name = "ofrmOverallCashSummaryNew"
-            Add2HT(ofrmOverallCashSummaryNew.Name, sender)
+            Add2HT(ofrmOverallCashSummaryNew, sender)
             ofrmOverallCashSummaryNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -258,8 +242,7 @@ Partial Public Class MDImain
             ofrmScripwiseCashSumm.ReportView = eReportViewType.ScripwiseCashSummary
             mnuCustomer_ClientSummary_ScripwiseCashSummary.Enabled = False
             ofrmScripwiseCashSumm.Title = mnuCustomer_ClientSummary_ScripwiseCashSummary.Text
-            ofrmScripwiseCashSumm.Name = "ofrmScripwiseCashSumm"
-            Add2HT(ofrmScripwiseCashSumm.Name, sender)
+            Add2HT(ofrmScripwiseCashSumm, sender)
             ofrmScripwiseCashSumm.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -273,8 +256,7 @@ Partial Public Class MDImain
             oFrmTMBSECashTO.ReportView = eReportViewType.TMBSECashTO
             mnuCustomer_Globe_TMTurnOverData_TMBSECashTO.Enabled = False
             oFrmTMBSECashTO.Title = mnuCustomer_Globe_TMTurnOverData_TMBSECashTO.Text
-            oFrmTMBSECashTO.Name = "oFrmTMBSECashTO"
-            Add2HT(oFrmTMBSECashTO.Name, sender)
+            Add2HT(oFrmTMBSECashTO, sender)
             oFrmTMBSECashTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -288,8 +270,7 @@ Partial Public Class MDImain
             oFrmTMCombinedTO.ReportView = eReportViewType.TMCombinedTO
             mnuCustomer_Globe_TMTurnOverData_TMCombinedTO.Enabled = False
             oFrmTMCombinedTO.Title = mnuCustomer_Globe_TMTurnOverData_TMCombinedTO.Text
-            oFrmTMCombinedTO.Name = "oFrmTMCombinedTO"
-            Add2HT(oFrmTMCombinedTO.Name, sender)
+            Add2HT(oFrmTMCombinedTO, sender)
             oFrmTMCombinedTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -303,8 +284,7 @@ Partial Public Class MDImain
             oFrmTMMCXCommTO.ReportView = eReportViewType.TMMCXCommTO
             mnuCustomer_Globe_TMTurnOverData_TMMCXCommTO.Enabled = False
             oFrmTMMCXCommTO.Title = mnuCustomer_Globe_TMTurnOverData_TMMCXCommTO.Text
-            oFrmTMMCXCommTO.Name = "oFrmTMMCXCommTO"
-            Add2HT(oFrmTMMCXCommTO.Name, sender)
+            Add2HT(oFrmTMMCXCommTO, sender)
             oFrmTMMCXCommTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -318,8 +298,7 @@ Partial Public Class MDImain
             oFrmTMMCXCurrTO.ReportView = eReportViewType.TMMCXCurrTO
             mnuCustomer_Globe_TMTurnOverData_TMMCXCurrTO.Enabled = False
             oFrmTMMCXCurrTO.Title = mnuCustomer_Globe_TMTurnOverData_TMMCXCurrTO.Text
-            oFrmTMMCXCurrTO.Name = "oFrmTMMCXCurrTO"
-            Add2HT(oFrmTMMCXCurrTO.Name, sender)
+            Add2HT(oFrmTMMCXCurrTO, sender)
             oFrmTMMCXCurrTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -333,8 +312,7 @@ Partial Public Class MDImain
             oFrmTMMCXSXCashTO.ReportView = eReportViewType.TMMCXSXCashTO
             mnuCustomer_Globe_TMTurnOverData_TMMCXSXCashTO.Enabled = False
             oFrmTMMCXSXCashTO.Title = mnuCustomer_Globe_TMTurnOverData_TMMCXSXCashTO.Text
-            oFrmTMMCXSXCashTO.Name = "oFrmTMMCXSXCashTO"
-            Add2HT(oFrmTMMCXSXCashTO.Name, sender)
+            Add2HT(oFrmTMMCXSXCashTO, sender)
             oFrmTMMCXSXCashTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -348,8 +326,7 @@ Partial Public Class MDImain
             oFrmTMMCXSXFNOTO.ReportView = eReportViewType.TMMCXSXFNOTO
             mnuCustomer_Globe_TMTurnOverData_TMMCXSXFNOTO.Enabled = False
             oFrmTMMCXSXFNOTO.Title = mnuCustomer_Globe_TMTurnOverData_TMMCXSXFNOTO.Text
-            oFrmTMMCXSXFNOTO.Name = "oFrmTMMCXSXFNOTO"
-            Add2HT(oFrmTMMCXSXFNOTO.Name, sender)
+            Add2HT(oFrmTMMCXSXFNOTO, sender)
             oFrmTMMCXSXFNOTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -363,8 +340,7 @@ Partial Public Class MDImain
             oFrmTMNCDEXCommTO.ReportView = eReportViewType.TMNCDEXCommTO
             mnuCustomer_Globe_TMTurnOverData_TMNCDEXCommTO.Enabled = False
             oFrmTMNCDEXCommTO.Title = mnuCustomer_Globe_TMTurnOverData_TMNCDEXCommTO.Text
-            oFrmTMNCDEXCommTO.Name = "oFrmTMNCDEXCommTO"
-            Add2HT(oFrmTMNCDEXCommTO.Name, sender)
+            Add2HT(oFrmTMNCDEXCommTO, sender)
             oFrmTMNCDEXCommTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -378,8 +354,7 @@ Partial Public Class MDImain
             oFrmTMNSECashTO.ReportView = eReportViewType.TMNSECashTO
             mnuCustomer_Globe_TMTurnOverData_TMNSECashTO.Enabled = False
             oFrmTMNSECashTO.Title = mnuCustomer_Globe_TMTurnOverData_TMNSECashTO.Text
-            oFrmTMNSECashTO.Name = "oFrmTMNSECashTO"
-            Add2HT(oFrmTMNSECashTO.Name, sender)
+            Add2HT(oFrmTMNSECashTO, sender)
             oFrmTMNSECashTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -393,8 +368,7 @@ Partial Public Class MDImain
             oFrmTMNSECurrTO.ReportView = eReportViewType.TMNSECurrTO
             mnuCustomer_Globe_TMTurnOverData_TMNSECurrTO.Enabled = False
             oFrmTMNSECurrTO.Title = mnuCustomer_Globe_TMTurnOverData_TMNSECurrTO.Text
-            oFrmTMNSECurrTO.Name = "oFrmTMNSECurrTO"
-            Add2HT(oFrmTMNSECurrTO.Name, sender)
+            Add2HT(oFrmTMNSECurrTO, sender)
             oFrmTMNSECurrTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -408,8 +382,7 @@ Partial Public Class MDImain
             oFrmTMNSEFNOTO.ReportView = eReportViewType.TMNSEFNOTO
             mnuCustomer_Globe_TMTurnOverData_TMNSEFNOTO.Enabled = False
             oFrmTMNSEFNOTO.Title = mnuCustomer_Globe_TMTurnOverData_TMNSEFNOTO.Text
-            oFrmTMNSEFNOTO.Name = "oFrmTMNSEFNOTO"
-            Add2HT(oFrmTMNSEFNOTO.Name, sender)
+            Add2HT(oFrmTMNSEFNOTO, sender)
             oFrmTMNSEFNOTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -423,8 +396,7 @@ Partial Public Class MDImain
             oFrmTMOverallCashTO.ReportView = eReportViewType.TMOverallCashTO
             mnuCustomer_Globe_TMTurnOverData_TMOverAllCashTO.Enabled = False
             oFrmTMOverallCashTO.Title = mnuCustomer_Globe_TMTurnOverData_TMOverAllCashTO.Text
-            oFrmTMOverallCashTO.Name = "oFrmTMOverallCashTO"
-            Add2HT(oFrmTMOverallCashTO.Name, sender)
+            Add2HT(oFrmTMOverallCashTO, sender)
             oFrmTMOverallCashTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -438,8 +410,7 @@ Partial Public Class MDImain
             oFrmGrpwiseTOverMCXSXCash.ReportView = eReportViewType.GrpwiseTOverMCXSXCash
             mnuCustomer_GrpWiseTOver_MCXSXCash.Enabled = False
             oFrmGrpwiseTOverMCXSXCash.Title = mnuCustomer_GrpWiseTOver_MCXSXCash.Text
-            oFrmGrpwiseTOverMCXSXCash.Name = "oFrmGrpwiseTOverMCXSXCash"
-            Add2HT(oFrmGrpwiseTOverMCXSXCash.Name, sender)
+            Add2HT(oFrmGrpwiseTOverMCXSXCash, sender)
             oFrmGrpwiseTOverMCXSXCash.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -453,8 +424,7 @@ Partial Public Class MDImain
             oFrmGrpwiseTOverMCXSXFNO.ReportView = eReportViewType.GrpwiseTOverMCXSXFNO
             mnuCustomer_GrpWiseTOver_MCXSXFNO.Enabled = False
             oFrmGrpwiseTOverMCXSXFNO.Title = mnuCustomer_GrpWiseTOver_MCXSXFNO.Text
-            oFrmGrpwiseTOverMCXSXFNO.Name = "oFrmGrpwiseTOverMCXSXFNO"
-            Add2HT(oFrmGrpwiseTOverMCXSXFNO.Name, sender)
+            Add2HT(oFrmGrpwiseTOverMCXSXFNO, sender)
             oFrmGrpwiseTOverMCXSXFNO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -468,8 +438,7 @@ Partial Public Class MDImain
             ofrmCustomerLastTrade.ReportView = eReportViewType.CustomerLastTrade
             mnuCustomer_LastTrade.Enabled = False
             ofrmCustomerLastTrade.Title = mnuCustomer_LastTrade.Text
-            ofrmCustomerLastTrade.Name = "ofrmCustomerLastTrade"
-            Add2HT(ofrmCustomerLastTrade.Name, sender)
+            Add2HT(ofrmCustomerLastTrade, sender)
             ofrmCustomerLastTrade.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -483,8 +452,7 @@ Partial Public Class MDImain
             ofrmCustMCXSXCashTrades.ReportView = eReportViewType.TradesMCXSXCash
             mnuCustomer_MCXSXCashTrades.Enabled = False
             ofrmCustMCXSXCashTrades.Title = mnuCustomer_MCXSXCashTrades.Text
-            ofrmCustMCXSXCashTrades.Name = "ofrmCustMCXSXCashTrades"
-            Add2HT(ofrmCustMCXSXCashTrades.Name, sender)
+            Add2HT(ofrmCustMCXSXCashTrades, sender)
             ofrmCustMCXSXCashTrades.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -498,8 +466,7 @@ Partial Public Class MDImain
             oFrmCustMCXSXFNOTrades.ReportView = eReportViewType.TradesMCXSXFNO
             mnuCustomer_MCXSXFNOTrades.Enabled = False
             oFrmCustMCXSXFNOTrades.Title = mnuCustomer_MCXSXFNOTrades.Text
-            oFrmCustMCXSXFNOTrades.Name = "oFrmCustMCXSXFNOTrades"
-            Add2HT(oFrmCustMCXSXFNOTrades.Name, sender)
+            Add2HT(oFrmCustMCXSXFNOTrades, sender)
             oFrmCustMCXSXFNOTrades.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -513,8 +480,7 @@ Partial Public Class MDImain
             ofrmCLWiseCFPL.ReportView = eReportViewType.CombinedCashPNL
             mnuCustomer_ProfitLoss_ClWiseCFPLReport.Enabled = False
             ofrmCLWiseCFPL.Title = mnuCustomer_ProfitLoss_ClWiseCFPLReport.Text
-            ofrmCLWiseCFPL.Name = "ofrmCLWiseCFPL"
-            Add2HT(ofrmCLWiseCFPL.Name, sender)
+            Add2HT(ofrmCLWiseCFPL, sender)
             ofrmCLWiseCFPL.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -528,8 +494,7 @@ Partial Public Class MDImain
             ofrmCLWiseCashPL.ReportView = eReportViewType.CashProfitLoss
             mnuCustomer_ProfitLoss_ClWiseCashPLReport.Enabled = False
             ofrmCLWiseCashPL.Title = mnuCustomer_ProfitLoss_ClWiseCashPLReport.Text
-            ofrmCLWiseCashPL.Name = "ofrmCLWiseCashPL"
-            Add2HT(ofrmCLWiseCashPL.Name, sender)
+            Add2HT(ofrmCLWiseCashPL, sender)
             ofrmCLWiseCashPL.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -543,8 +508,7 @@ Partial Public Class MDImain
             ofrmCLWiseFNOPL.ReportView = eReportViewType.FnoProfitLoss
             mnuCustomer_ProfitLoss_ClWiseFNOPLReport.Enabled = False
             ofrmCLWiseFNOPL.Title = mnuCustomer_ProfitLoss_ClWiseFNOPLReport.Text
-            ofrmCLWiseFNOPL.Name = "ofrmCLWiseFNOPL"
-            Add2HT(ofrmCLWiseFNOPL.Name, sender)
+            Add2HT(ofrmCLWiseFNOPL, sender)
             ofrmCLWiseFNOPL.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -558,8 +522,7 @@ Partial Public Class MDImain
             ofrmCLWiseBCashTerminal.ReportView = eReportViewType.CLWiseBCashTerminal
             mnuCustomer_TerminalSummary_CLWiseBCashTerminal.Enabled = False
             ofrmCLWiseBCashTerminal.Title = mnuCustomer_TerminalSummary_CLWiseBCashTerminal.Text
-            ofrmCLWiseBCashTerminal.Name = "ofrmCLWiseBCashTerminal"
-            Add2HT(ofrmCLWiseBCashTerminal.Name, sender)
+            Add2HT(ofrmCLWiseBCashTerminal, sender)
             ofrmCLWiseBCashTerminal.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -573,8 +536,7 @@ Partial Public Class MDImain
             ofrmCLWiseMCXSXCashTerminal.ReportView = eReportViewType.CLWiseMCXSXCashTerminal
             mnuCustomer_TerminalSummary_CLWiseMCXSXCashTerminal.Enabled = False
             ofrmCLWiseMCXSXCashTerminal.Title = mnuCustomer_TerminalSummary_CLWiseMCXSXCashTerminal.Text
-            ofrmCLWiseMCXSXCashTerminal.Name = "ofrmCLWiseMCXSXCashTerminal"
-            Add2HT(ofrmCLWiseMCXSXCashTerminal.Name, sender)
+            Add2HT(ofrmCLWiseMCXSXCashTerminal, sender)
             ofrmCLWiseMCXSXCashTerminal.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -588,8 +550,7 @@ Partial Public Class MDImain
             ofrmCLWiseMCXSXFNOTerminal.ReportView = eReportViewType.CLWiseMCXSXFNOTerminal
             mnuCustomer_TerminalSummary_CLWiseMCXSXFNOTerminal.Enabled = False
             ofrmCLWiseMCXSXFNOTerminal.Title = mnuCustomer_TerminalSummary_CLWiseMCXSXFNOTerminal.Text
-            ofrmCLWiseMCXSXFNOTerminal.Name = "ofrmCLWiseMCXSXFNOTerminal"
-            Add2HT(ofrmCLWiseMCXSXFNOTerminal.Name, sender)
+            Add2HT(ofrmCLWiseMCXSXFNOTerminal, sender)
             ofrmCLWiseMCXSXFNOTerminal.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -603,8 +564,7 @@ Partial Public Class MDImain
             ofrmCLWiseNCashTerminal.ReportView = eReportViewType.CLWiseNCashTerminal
             mnuCustomer_TerminalSummary_CLWiseNCashTerminal.Enabled = False
             ofrmCLWiseNCashTerminal.Title = mnuCustomer_TerminalSummary_CLWiseNCashTerminal.Text
-            ofrmCLWiseNCashTerminal.Name = "ofrmCLWiseNCashTerminal"
-            Add2HT(ofrmCLWiseNCashTerminal.Name, sender)
+            Add2HT(ofrmCLWiseNCashTerminal, sender)
             ofrmCLWiseNCashTerminal.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -618,8 +578,7 @@ Partial Public Class MDImain
             ofrmCLWiseNFNOTerminal.ReportView = eReportViewType.CLWiseNFNOTerminal
             mnuCustomer_TerminalSummary_CLWiseNFNOTerminal.Enabled = False
             ofrmCLWiseNFNOTerminal.Title = mnuCustomer_TerminalSummary_CLWiseNFNOTerminal.Text
-            ofrmCLWiseNFNOTerminal.Name = "ofrmCLWiseNFNOTerminal"
-            Add2HT(ofrmCLWiseNFNOTerminal.Name, sender)
+            Add2HT(ofrmCLWiseNFNOTerminal, sender)
             ofrmCLWiseNFNOTerminal.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -633,8 +592,7 @@ Partial Public Class MDImain
             ofrmCombinedTerminal.ReportView = eReportViewType.CombinedTerminal
             mnuCustomer_TerminalSummary_CombinedTerminal.Enabled = False
             ofrmCombinedTerminal.Title = mnuCustomer_TerminalSummary_CombinedTerminal.Text
-            ofrmCombinedTerminal.Name = "ofrmCombinedTerminal"
-            Add2HT(ofrmCombinedTerminal.Name, sender)
+            Add2HT(ofrmCombinedTerminal, sender)
             ofrmCombinedTerminal.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -648,8 +606,7 @@ Partial Public Class MDImain
             ofrmMCXSXCashTerminal.ReportView = eReportViewType.MCXSXCashTerminal
             mnuCustomer_TerminalSummary_MCXSXCashTerminal.Enabled = False
             ofrmMCXSXCashTerminal.Title = mnuCustomer_TerminalSummary_MCXSXCashTerminal.Text
-            ofrmMCXSXCashTerminal.Name = "ofrmMCXSXCashTerminal"
-            Add2HT(ofrmMCXSXCashTerminal.Name, sender)
+            Add2HT(ofrmMCXSXCashTerminal, sender)
             ofrmMCXSXCashTerminal.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -663,8 +620,7 @@ Partial Public Class MDImain
             ofrmMCXSXFNOTerminal.ReportView = eReportViewType.MCXSXFNOTerminal
             mnuCustomer_TerminalSummary_MCXSXFNOTerminal.Enabled = False
             ofrmMCXSXFNOTerminal.Title = mnuCustomer_TerminalSummary_MCXSXFNOTerminal.Text
-            ofrmMCXSXFNOTerminal.Name = "ofrmMCXSXFNOTerminal"
-            Add2HT(ofrmMCXSXFNOTerminal.Name, sender)
+            Add2HT(ofrmMCXSXFNOTerminal, sender)
             ofrmMCXSXFNOTerminal.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -717,8 +673,7 @@ Partial Public Class MDImain
             ofrmApprovedUnapproved.ReportView = eReportViewType.ApprovedUnapproved
             mnuTradesData_ApprovedUnapproved.Enabled = False
             ofrmApprovedUnapproved.Title = mnuTradesData_ApprovedUnapproved.Text
-            ofrmApprovedUnapproved.Name = "ofrmApprovedUnapproved"
-            Add2HT(ofrmApprovedUnapproved.Name, sender)
+            Add2HT(ofrmApprovedUnapproved, sender)
             ofrmApprovedUnapproved.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -732,8 +687,7 @@ Partial Public Class MDImain
             oFrmBseFNOTrades.ReportView = eReportViewType.TradesBseFNO
             mnuTradesData_BSEFno.Enabled = False
             oFrmBseFNOTrades.Title = mnuTradesData_BSEFno.Text
-            oFrmBseFNOTrades.Name = "oFrmBseFNOTrades"
-            Add2HT(oFrmBseFNOTrades.Name, sender)
+            Add2HT(oFrmBseFNOTrades, sender)
             oFrmBseFNOTrades.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -747,8 +701,7 @@ Partial Public Class MDImain
             oFrmMCXSXCashTrades.ReportView = eReportViewType.TradesMCXSXCash
             mnuTradesData_MCXSXCash.Enabled = False
             oFrmMCXSXCashTrades.Title = mnuTradesData_MCXSXCash.Text
-            oFrmMCXSXCashTrades.Name = "oFrmMCXSXCashTrades"
-            Add2HT(oFrmMCXSXCashTrades.Name, sender)
+            Add2HT(oFrmMCXSXCashTrades, sender)
             oFrmMCXSXCashTrades.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -762,8 +715,7 @@ Partial Public Class MDImain
             oFrmMCXSXFNOTrades.ReportView = eReportViewType.TradesMCXSXFNO
             mnuTradesData_MCXSXFNO.Enabled = False
             oFrmMCXSXFNOTrades.Title = mnuTradesData_MCXSXFNO.Text
-            oFrmMCXSXFNOTrades.Name = "oFrmMCXSXFNOTrades"
-            Add2HT(oFrmMCXSXFNOTrades.Name, sender)
+            Add2HT(oFrmMCXSXFNOTrades, sender)
             oFrmMCXSXFNOTrades.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -777,8 +729,7 @@ Partial Public Class MDImain
             ofrmClientWisePosnLimit.ReportView = eReportViewType.ClientWisePosnLimit
             mnuTradesData_Position_ClientWisePosnLimit.Enabled = False
             ofrmClientWisePosnLimit.Title = mnuTradesData_Position_ClientWisePosnLimit.Text
-            ofrmClientWisePosnLimit.Name = "ofrmClientWisePosnLimit"
-            Add2HT(ofrmClientWisePosnLimit.Name, sender)
+            Add2HT(ofrmClientWisePosnLimit, sender)
             ofrmClientWisePosnLimit.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -792,8 +743,7 @@ Partial Public Class MDImain
             ofrmTradingMemberPosnLimit.ReportView = eReportViewType.TradingMemberPosnLimit
             mnuTradesData_Position_TradingMemberLimit.Enabled = False
             ofrmTradingMemberPosnLimit.Title = mnuTradesData_Position_TradingMemberLimit.Text
-            ofrmTradingMemberPosnLimit.Name = "ofrmTradingMemberPosnLimit"
-            Add2HT(ofrmTradingMemberPosnLimit.Name, sender)
+            Add2HT(ofrmTradingMemberPosnLimit, sender)
             ofrmTradingMemberPosnLimit.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -807,8 +757,7 @@ Partial Public Class MDImain
             oFrmSLBMTrades.ReportView = eReportViewType.SLBM_Trades
             mnuTradesData_SLBM.Enabled = False
             oFrmSLBMTrades.Title = mnuTradesData_SLBM.Text
-            oFrmSLBMTrades.Name = "oFrmSLBMTrades"
-            Add2HT(oFrmSLBMTrades.Name, sender)
+            Add2HT(oFrmSLBMTrades, sender)
             oFrmSLBMTrades.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -822,8 +771,7 @@ Partial Public Class MDImain
             oFrmAllIntraQtyMCXSXCash.ReportView = eReportViewType.AllCLIntraQtyMCXSXCash
             mnuTradesData_ScripWiseData_ALLCLIntraQtyMCXSXCash.Enabled = False
             oFrmAllIntraQtyMCXSXCash.Title = mnuTradesData_ScripWiseData_ALLCLIntraQtyMCXSXCash.Text
-            oFrmAllIntraQtyMCXSXCash.Name = "oFrmAllIntraQtyMCXSXCash"
-            Add2HT(oFrmAllIntraQtyMCXSXCash.Name, sender)
+            Add2HT(oFrmAllIntraQtyMCXSXCash, sender)
             oFrmAllIntraQtyMCXSXCash.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -837,8 +785,7 @@ Partial Public Class MDImain
             oFrmAllIntraQtyMCXSXFNO.ReportView = eReportViewType.AllClIntraQtyMCXSXFNO
             mnuTradesData_ScripWiseData_ALLCLIntraQtyMCXSXFNO.Enabled = False
             oFrmAllIntraQtyMCXSXFNO.Title = mnuTradesData_ScripWiseData_ALLCLIntraQtyMCXSXFNO.Text
-            oFrmAllIntraQtyMCXSXFNO.Name = "oFrmAllIntraQtyMCXSXFNO"
-            Add2HT(oFrmAllIntraQtyMCXSXFNO.Name, sender)
+            Add2HT(oFrmAllIntraQtyMCXSXFNO, sender)
             oFrmAllIntraQtyMCXSXFNO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -852,8 +799,7 @@ Partial Public Class MDImain
             ofrmCombinedMCXSXCashQty.ReportType = eReportType.ScripWise
             mnuTradesData_ScripWiseData_CombinedScripWiseMCXSXCashQty.Enabled = False
             ofrmCombinedMCXSXCashQty.Title = mnuTradesData_ScripWiseData_CombinedScripWiseMCXSXCashQty.Text
-            ofrmCombinedMCXSXCashQty.Name = "ofrmCombinedMCXSXCashQty"
-            Add2HT(ofrmCombinedMCXSXCashQty.Name, sender)
+            Add2HT(ofrmCombinedMCXSXCashQty, sender)
             ofrmCombinedMCXSXCashQty.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -867,8 +813,7 @@ Partial Public Class MDImain
             ofrmCombinedMCXSXFNOQty.ReportType = eReportType.ScripWise
             mnuTradesData_ScripWiseData_CombinedScripWiseMCXSXFNOQty.Enabled = False
             ofrmCombinedMCXSXFNOQty.Title = mnuTradesData_ScripWiseData_CombinedScripWiseMCXSXFNOQty.Text
-            ofrmCombinedMCXSXFNOQty.Name = "ofrmCombinedMCXSXFNOQty"
-            Add2HT(ofrmCombinedMCXSXFNOQty.Name, sender)
+            Add2HT(ofrmCombinedMCXSXFNOQty, sender)
             ofrmCombinedMCXSXFNOQty.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -882,8 +827,7 @@ Partial Public Class MDImain
             ofrmScripAnalysis.ReportType = eReportType.ScripAnalysis
             mnuTradesData_ScripWiseData_ScripAnalysis.Enabled = False
             ofrmScripAnalysis.Title = mnuTradesData_ScripWiseData_ScripAnalysis.Text
-            ofrmScripAnalysis.Name = "ofrmScripAnalysis"
-            Add2HT(ofrmScripAnalysis.Name, sender)
+            Add2HT(ofrmScripAnalysis, sender)
             ofrmScripAnalysis.Show()
             ofrmScripAnalysis.SendReportRequest()
         Catch ex As Exception
@@ -898,8 +842,7 @@ Partial Public Class MDImain
             g_oFrmBranchwiseTurnOver.ReportView = eReportViewType.AllSegBranchWiseTO
             mnuTradesData_TurnoverData_BranchwiseTurnOver.Enabled = False
             g_oFrmBranchwiseTurnOver.Title = mnuTradesData_TurnoverData_BranchwiseTurnOver.Text
-            g_oFrmBranchwiseTurnOver.Name = "g_oFrmBranchwiseTurnOver"
-            Add2HT(g_oFrmBranchwiseTurnOver.Name, sender)
+            Add2HT(g_oFrmBranchwiseTurnOver, sender)
             g_oFrmBranchwiseTurnOver.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -913,8 +856,7 @@ Partial Public Class MDImain
             ofrmMCXSXCashTO.ReportView = eReportViewType.TotalMCXSXCashTO
             mnuTradesData_TurnoverData_MCXSXCashTO.Enabled = False
             ofrmMCXSXCashTO.Title = mnuTradesData_TurnoverData_MCXSXCashTO.Text
-            ofrmMCXSXCashTO.Name = "ofrmMCXSXCashTO"
-            Add2HT(ofrmMCXSXCashTO.Name, sender)
+            Add2HT(ofrmMCXSXCashTO, sender)
             ofrmMCXSXCashTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -928,8 +870,7 @@ Partial Public Class MDImain
             ofrmMCXSXFNOTO.ReportView = eReportViewType.TotalMCXSXFNOTO
             mnuTradesData_TurnoverData_MCXSXFNOTO.Enabled = False
             ofrmMCXSXFNOTO.Title = mnuTradesData_TurnoverData_MCXSXFNOTO.Text
-            ofrmMCXSXFNOTO.Name = "ofrmMCXSXFNOTO"
-            Add2HT(ofrmMCXSXFNOTO.Name, sender)
+            Add2HT(ofrmMCXSXFNOTO, sender)
             ofrmMCXSXFNOTO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -943,8 +884,7 @@ Partial Public Class MDImain
             oFrmALMFnoReport.ReportView = eReportViewType.FNOReport
             mnuMyReports_ALM_FNOReport.Enabled = False
             oFrmALMFnoReport.Title = mnuMyReports_ALM_FNOReport.Text
-            oFrmALMFnoReport.Name = "oFrmALMFnoReport"
-            Add2HT(oFrmALMFnoReport.Name, sender)
+            Add2HT(oFrmALMFnoReport, sender)
             oFrmALMFnoReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -958,8 +898,7 @@ Partial Public Class MDImain
             oFrmALMM2mReport.ReportView = eReportViewType.XM2MReport
             mnuMyReports_ALM_M2MReport.Enabled = False
             oFrmALMM2mReport.Title = mnuMyReports_ALM_M2MReport.Text
-            oFrmALMM2mReport.Name = "oFrmALMM2mReport"
-            Add2HT(oFrmALMM2mReport.Name, sender)
+            Add2HT(oFrmALMM2mReport, sender)
             oFrmALMM2mReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -973,8 +912,7 @@ Partial Public Class MDImain
             oFrmAllSegmentGrossMargin.ReportView = eReportViewType.AllSegmentGrossMargin
             mnuMyReports_AllSegmentGrossMargin.Enabled = False
             oFrmAllSegmentGrossMargin.Title = mnuMyReports_AllSegmentGrossMargin.Text
-            oFrmAllSegmentGrossMargin.Name = "oFrmAllSegmentGrossMargin"
-            Add2HT(oFrmAllSegmentGrossMargin.Name, sender)
+            Add2HT(oFrmAllSegmentGrossMargin, sender)
             oFrmAllSegmentGrossMargin.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -988,8 +926,7 @@ Partial Public Class MDImain
             oFrmAllSegmentM2MReport.ReportView = eReportViewType.AllSegmentM2MReport
             mnuMyReports_AllSegmentM2MReport.Enabled = False
             oFrmAllSegmentM2MReport.Title = mnuMyReports_AllSegmentM2MReport.Text
-            oFrmAllSegmentM2MReport.Name = "oFrmAllSegmentM2MReport"
-            Add2HT(oFrmAllSegmentM2MReport.Name, sender)
+            Add2HT(oFrmAllSegmentM2MReport, sender)
             oFrmAllSegmentM2MReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1003,8 +940,7 @@ Partial Public Class MDImain
             oFrmBranchORZoneWiseUncoveredReport.ReportView = eReportViewType.BranchOrZoneWiseUncoveredReport
             mnuMyReports_BranchORZoneWiseUncoveredReport.Enabled = False
             oFrmBranchORZoneWiseUncoveredReport.Title = mnuMyReports_BranchORZoneWiseUncoveredReport.Text
-            oFrmBranchORZoneWiseUncoveredReport.Name = "oFrmBranchORZoneWiseUncoveredReport"
-            Add2HT(oFrmBranchORZoneWiseUncoveredReport.Name, sender)
+            Add2HT(oFrmBranchORZoneWiseUncoveredReport, sender)
             oFrmBranchORZoneWiseUncoveredReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1018,8 +954,7 @@ Partial Public Class MDImain
             oFrmBranchWiseScripConcentrationReport.ReportView = eReportViewType.BranchWiseScripConcentrationReport
             mnuMyReports_BranchWiseScripConcentrationReport.Enabled = False
             oFrmBranchWiseScripConcentrationReport.Title = mnuMyReports_BranchWiseScripConcentrationReport.Text
-            oFrmBranchWiseScripConcentrationReport.Name = "oFrmBranchWiseScripConcentrationReport"
-            Add2HT(oFrmBranchWiseScripConcentrationReport.Name, sender)
+            Add2HT(oFrmBranchWiseScripConcentrationReport, sender)
             oFrmBranchWiseScripConcentrationReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1033,8 +968,7 @@ Partial Public Class MDImain
             oFrmCONConsolidatedReportNew.ReportView = eReportViewType.ConsortiumConsolidateReportNew
             mnuMyReports_CON_ConsolidateReportNEW.Enabled = False
             oFrmCONConsolidatedReportNew.Title = mnuMyReports_CON_ConsolidateReportNEW.Text
-            oFrmCONConsolidatedReportNew.Name = "oFrmCONConsolidatedReportNew"
-            Add2HT(oFrmCONConsolidatedReportNew.Name, sender)
+            Add2HT(oFrmCONConsolidatedReportNew, sender)
             oFrmCONConsolidatedReportNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1048,8 +982,7 @@ Partial Public Class MDImain
             oFrmChequeDetails.ReportView = eReportViewType.ClientWiseChequeBounce
             mnuMyReports_ChequeDetails.Enabled = False
             oFrmChequeDetails.Title = mnuMyReports_ChequeDetails.Text
-            oFrmChequeDetails.Name = "oFrmChequeDetails"
-            Add2HT(oFrmChequeDetails.Name, sender)
+            Add2HT(oFrmChequeDetails, sender)
             oFrmChequeDetails.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1063,8 +996,7 @@ Partial Public Class MDImain
             oFrmClientExposureReport.ReportView = eReportViewType.ClientExposureReport
             mnuMyReports_ClientExposureReport.Enabled = False
             oFrmClientExposureReport.Title = mnuMyReports_ClientExposureReport.Text
-            oFrmClientExposureReport.Name = "oFrmClientExposureReport"
-            Add2HT(oFrmClientExposureReport.Name, sender)
+            Add2HT(oFrmClientExposureReport, sender)
             oFrmClientExposureReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1078,8 +1010,7 @@ Partial Public Class MDImain
             oFrmClientWiseScripWiseVarMgn.ReportView = eReportViewType.ClientWiseScripWiseVarMgn
             mnuMyReports_ClientWiseScripWiseVarMgn.Enabled = False
             oFrmClientWiseScripWiseVarMgn.Title = mnuMyReports_ClientWiseScripWiseVarMgn.Text
-            oFrmClientWiseScripWiseVarMgn.Name = "oFrmClientWiseScripWiseVarMgn"
-            Add2HT(oFrmClientWiseScripWiseVarMgn.Name, sender)
+            Add2HT(oFrmClientWiseScripWiseVarMgn, sender)
             oFrmClientWiseScripWiseVarMgn.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1093,8 +1024,7 @@ Partial Public Class MDImain
             oFrmClientWiseUncoveredReport.ReportView = eReportViewType.ClientWiseUncoveredReport
             mnuMyReports_ClientWiseUncoveredReport.Enabled = False
             oFrmClientWiseUncoveredReport.Title = mnuMyReports_ClientWiseUncoveredReport.Text
-            oFrmClientWiseUncoveredReport.Name = "oFrmClientWiseUncoveredReport"
-            Add2HT(oFrmClientWiseUncoveredReport.Name, sender)
+            Add2HT(oFrmClientWiseUncoveredReport, sender)
             oFrmClientWiseUncoveredReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1108,8 +1038,7 @@ Partial Public Class MDImain
             ofrmCombinedSummNew.ReportView = eReportViewType.CombinedClientSummaryNew
             mnuMyReports_CombineCashFNOSummNew.Enabled = False
             ofrmCombinedSummNew.Title = mnuMyReports_CombineCashFNOSummNew.Text
-            ofrmCombinedSummNew.Name = "ofrmCombinedSummNew"
-            Add2HT(ofrmCombinedSummNew.Name, sender)
+            Add2HT(ofrmCombinedSummNew, sender)
             ofrmCombinedSummNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1123,8 +1052,7 @@ Partial Public Class MDImain
             oFrmConsortiumMarginReport.ReportView = eReportViewType.ConsortiumMarginReport
             mnuMyReports_Consortium_MarginReport.Enabled = False
             oFrmConsortiumMarginReport.Title = mnuMyReports_Consortium_MarginReport.Text
-            oFrmConsortiumMarginReport.Name = "oFrmConsortiumMarginReport"
-            Add2HT(oFrmConsortiumMarginReport.Name, sender)
+            Add2HT(oFrmConsortiumMarginReport, sender)
             oFrmConsortiumMarginReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1138,8 +1066,7 @@ Partial Public Class MDImain
             oFrmConsortiumOverAllCashSummary.ReportView = eReportViewType.ConsortiumOverAllCashSummary
             mnuMyReports_Consortium_OverAllCashSummary.Enabled = False
             oFrmConsortiumOverAllCashSummary.Title = mnuMyReports_Consortium_OverAllCashSummary.Text
-            oFrmConsortiumOverAllCashSummary.Name = "oFrmConsortiumOverAllCashSummary"
-            Add2HT(oFrmConsortiumOverAllCashSummary.Name, sender)
+            Add2HT(oFrmConsortiumOverAllCashSummary, sender)
             oFrmConsortiumOverAllCashSummary.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1153,8 +1080,7 @@ Partial Public Class MDImain
             oFrmEnrichM2MReportNew.ReportView = eReportViewType.EnrichM2MReportNew
             mnuMyReports_EnrichM2MReportNew.Enabled = False
             oFrmEnrichM2MReportNew.Title = mnuMyReports_EnrichM2MReportNew.Text
-            oFrmEnrichM2MReportNew.Name = "oFrmEnrichM2MReportNew"
-            Add2HT(oFrmEnrichM2MReportNew.Name, sender)
+            Add2HT(oFrmEnrichM2MReportNew, sender)
             oFrmEnrichM2MReportNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1168,8 +1094,7 @@ Partial Public Class MDImain
             oFrmErichDayEndM2MReportNew.ReportView = eReportViewType.EnrichDayEndM2MReportNew
             mnuMyReports_Enrich_DayendM2MreportNew.Enabled = False
             oFrmErichDayEndM2MReportNew.Title = mnuMyReports_Enrich_DayendM2MreportNew.Text
-            oFrmErichDayEndM2MReportNew.Name = "oFrmErichDayEndM2MReportNew"
-            Add2HT(oFrmErichDayEndM2MReportNew.Name, sender)
+            Add2HT(oFrmErichDayEndM2MReportNew, sender)
             oFrmErichDayEndM2MReportNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1183,8 +1108,7 @@ Partial Public Class MDImain
             oFrmEquityRMSReport.ReportView = eReportViewType.EquityRMSReport
             mnuMyReports_EquityRMSReport.Enabled = False
             oFrmEquityRMSReport.Title = mnuMyReports_EquityRMSReport.Text
-            oFrmEquityRMSReport.Name = "oFrmEquityRMSReport"
-            Add2HT(oFrmEquityRMSReport.Name, sender)
+            Add2HT(oFrmEquityRMSReport, sender)
             oFrmEquityRMSReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1198,8 +1122,7 @@ Partial Public Class MDImain
             oFrmFNOM2MSummaryVI.ReportView = eReportViewType.FNOM2MSummaryVI
             mnuMyReports_FNOM2MSummaryVI.Enabled = False
             oFrmFNOM2MSummaryVI.Title = mnuMyReports_FNOM2MSummaryVI.Text
-            oFrmFNOM2MSummaryVI.Name = "oFrmFNOM2MSummaryVI"
-            Add2HT(oFrmFNOM2MSummaryVI.Name, sender)
+            Add2HT(oFrmFNOM2MSummaryVI, sender)
             oFrmFNOM2MSummaryVI.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1213,8 +1136,7 @@ Partial Public Class MDImain
             oFrmFOSummary.ReportView = eReportViewType.FOSummary
             mnuMyReports_FOSummary.Enabled = False
             oFrmFOSummary.Title = mnuMyReports_FOSummary.Text
-            oFrmFOSummary.Name = "oFrmFOSummary"
-            Add2HT(oFrmFOSummary.Name, sender)
+            Add2HT(oFrmFOSummary, sender)
             oFrmFOSummary.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1228,8 +1150,7 @@ Partial Public Class MDImain
             oFrmFnom2msummaryVNew.ReportView = eReportViewType.FnoM2MSummaryVNew
             mnuMyReports_FnoM2MSummaryVNew.Enabled = False
             oFrmFnom2msummaryVNew.Title = mnuMyReports_FnoM2MSummaryVNew.Text
-            oFrmFnom2msummaryVNew.Name = "oFrmFnom2msummaryVNew"
-            Add2HT(oFrmFnom2msummaryVNew.Name, sender)
+            Add2HT(oFrmFnom2msummaryVNew, sender)
             oFrmFnom2msummaryVNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1243,8 +1164,7 @@ Partial Public Class MDImain
             oFrmNBFCRiskReport.ReportView = eReportViewType.NBFCRiskReport
             mnuMyReports_Fut_NBFCRiskReport.Enabled = False
             oFrmNBFCRiskReport.Title = mnuMyReports_Fut_NBFCRiskReport.Text
-            oFrmNBFCRiskReport.Name = "oFrmNBFCRiskReport"
-            Add2HT(oFrmNBFCRiskReport.Name, sender)
+            Add2HT(oFrmNBFCRiskReport, sender)
             oFrmNBFCRiskReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1258,8 +1178,7 @@ Partial Public Class MDImain
             oFrmGlobeSMSReport.ReportView = eReportViewType.GlobeSMSReport
             mnuMyReports_GlobeSMS.Enabled = False
             oFrmGlobeSMSReport.Title = mnuMyReports_GlobeSMS.Text
-            oFrmGlobeSMSReport.Name = "oFrmGlobeSMSReport"
-            Add2HT(oFrmGlobeSMSReport.Name, sender)
+            Add2HT(oFrmGlobeSMSReport, sender)
             oFrmGlobeSMSReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1273,8 +1192,7 @@ Partial Public Class MDImain
             oFrmGlobeClLedgerSummaryNew.ReportView = eReportViewType.GlobeClLedgerSummaryNew
             mnuMyReports_Globe_ClLedgerSummaryNew.Enabled = False
             oFrmGlobeClLedgerSummaryNew.Title = mnuMyReports_Globe_ClLedgerSummaryNew.Text
-            oFrmGlobeClLedgerSummaryNew.Name = "oFrmGlobeClLedgerSummaryNew"
-            Add2HT(oFrmGlobeClLedgerSummaryNew.Name, sender)
+            Add2HT(oFrmGlobeClLedgerSummaryNew, sender)
             oFrmGlobeClLedgerSummaryNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1288,8 +1206,7 @@ Partial Public Class MDImain
             oFrmGlobeClWiseOblDetailsNew.ReportView = eReportViewType.GlobeClWiseObligationDetailsNew
             mnuMyReports_Globe_ClWiseObligationDetailsNew.Enabled = False
             oFrmGlobeClWiseOblDetailsNew.Title = mnuMyReports_Globe_ClWiseObligationDetailsNew.Text
-            oFrmGlobeClWiseOblDetailsNew.Name = "oFrmGlobeClWiseOblDetailsNew"
-            Add2HT(oFrmGlobeClWiseOblDetailsNew.Name, sender)
+            Add2HT(oFrmGlobeClWiseOblDetailsNew, sender)
             oFrmGlobeClWiseOblDetailsNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1303,8 +1220,7 @@ Partial Public Class MDImain
             oFrmGlobeCurrencyM2MSummaryNew.ReportView = eReportViewType.GlobeCurrencyM2MSummaryNEW
             mnuMyReports_Globe_CurrencyM2MSummNew.Enabled = False
             oFrmGlobeCurrencyM2MSummaryNew.Title = mnuMyReports_Globe_CurrencyM2MSummNew.Text
-            oFrmGlobeCurrencyM2MSummaryNew.Name = "oFrmGlobeCurrencyM2MSummaryNew"
-            Add2HT(oFrmGlobeCurrencyM2MSummaryNew.Name, sender)
+            Add2HT(oFrmGlobeCurrencyM2MSummaryNew, sender)
             oFrmGlobeCurrencyM2MSummaryNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1318,8 +1234,7 @@ Partial Public Class MDImain
             oFrmGlobeCurrencyM2MSummary.ReportView = eReportViewType.GlobeCurrencyM2MSummary
             mnuMyReports_Globe_CurrencyM2MSummary.Enabled = False
             oFrmGlobeCurrencyM2MSummary.Title = mnuMyReports_Globe_CurrencyM2MSummary.Text
-            oFrmGlobeCurrencyM2MSummary.Name = "oFrmGlobeCurrencyM2MSummary"
-            Add2HT(oFrmGlobeCurrencyM2MSummary.Name, sender)
+            Add2HT(oFrmGlobeCurrencyM2MSummary, sender)
             oFrmGlobeCurrencyM2MSummary.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1333,8 +1248,7 @@ Partial Public Class MDImain
             oFrmGlobeExchangeWiseMarginReport.ReportView = eReportViewType.GlobeExchangeWiseMarginReport
             mnuMyReports_Globe_ExchangeWiseMargin.Enabled = False
             oFrmGlobeExchangeWiseMarginReport.Title = mnuMyReports_Globe_ExchangeWiseMargin.Text
-            oFrmGlobeExchangeWiseMarginReport.Name = "oFrmGlobeExchangeWiseMarginReport"
-            Add2HT(oFrmGlobeExchangeWiseMarginReport.Name, sender)
+            Add2HT(oFrmGlobeExchangeWiseMarginReport, sender)
             oFrmGlobeExchangeWiseMarginReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1348,8 +1262,7 @@ Partial Public Class MDImain
             oFrmGlobeStockPayoutReport.ReportView = eReportViewType.GlobeStockPayoutReport
             mnuMyReports_Globe_StockPayoutReport.Enabled = False
             oFrmGlobeStockPayoutReport.Title = mnuMyReports_Globe_StockPayoutReport.Text
-            oFrmGlobeStockPayoutReport.Name = "oFrmGlobeStockPayoutReport"
-            Add2HT(oFrmGlobeStockPayoutReport.Name, sender)
+            Add2HT(oFrmGlobeStockPayoutReport, sender)
             oFrmGlobeStockPayoutReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1363,8 +1276,7 @@ Partial Public Class MDImain
             oFrmStressPoint.ReportView = eReportViewType.StressPoint
             mnuMyReports_Globe_StressPoint.Enabled = False
             oFrmStressPoint.Title = mnuMyReports_Globe_StressPoint.Text
-            oFrmStressPoint.Name = "oFrmStressPoint"
-            Add2HT(oFrmStressPoint.Name, sender)
+            Add2HT(oFrmStressPoint, sender)
             oFrmStressPoint.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1378,8 +1290,7 @@ Partial Public Class MDImain
             oFrmJMRiskReport.ReportView = eReportViewType.JMRiskReport
             mnuMyReports_JMRiskReport.Enabled = False
             oFrmJMRiskReport.Title = mnuMyReports_JMRiskReport.Text
-            oFrmJMRiskReport.Name = "oFrmJMRiskReport"
-            Add2HT(oFrmJMRiskReport.Name, sender)
+            Add2HT(oFrmJMRiskReport, sender)
             oFrmJMRiskReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1393,8 +1304,7 @@ Partial Public Class MDImain
             oFrmJMAllSegSummReport.ReportView = eReportViewType.JMAllSegSummaryReport
             mnuMyReports_JM_AllSegmentSummReport.Enabled = False
             oFrmJMAllSegSummReport.Title = mnuMyReports_JM_AllSegmentSummReport.Text
-            oFrmJMAllSegSummReport.Name = "oFrmJMAllSegSummReport"
-            Add2HT(oFrmJMAllSegSummReport.Name, sender)
+            Add2HT(oFrmJMAllSegSummReport, sender)
             oFrmJMAllSegSummReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1408,8 +1318,7 @@ Partial Public Class MDImain
             oFrmKYNFNOM2MSummary.ReportView = eReportViewType.KYNFNOM2MSummary
             mnuMyReports_KYN_FNOM2MSummary.Enabled = False
             oFrmKYNFNOM2MSummary.Title = mnuMyReports_KYN_FNOM2MSummary.Text
-            oFrmKYNFNOM2MSummary.Name = "oFrmKYNFNOM2MSummary"
-            Add2HT(oFrmKYNFNOM2MSummary.Name, sender)
+            Add2HT(oFrmKYNFNOM2MSummary, sender)
             oFrmKYNFNOM2MSummary.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1423,8 +1332,7 @@ Partial Public Class MDImain
             oFrmMTMFNOSummary.ReportView = eReportViewType.MTMFNOSUMMARY
             mnuMyReports_MTMFNOSUMMARY.Enabled = False
             oFrmMTMFNOSummary.Title = mnuMyReports_MTMFNOSUMMARY.Text
-            oFrmMTMFNOSummary.Name = "oFrmMTMFNOSummary"
-            Add2HT(oFrmMTMFNOSummary.Name, sender)
+            Add2HT(oFrmMTMFNOSummary, sender)
             oFrmMTMFNOSummary.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1438,8 +1346,7 @@ Partial Public Class MDImain
             oFrmMarginShortfallReply.ReportView = eReportViewType.MarginShortfallReply
             mnuMyReports_MarginShortfallReply.Enabled = False
             oFrmMarginShortfallReply.Title = mnuMyReports_MarginShortfallReply.Text
-            oFrmMarginShortfallReply.Name = "oFrmMarginShortfallReply"
-            Add2HT(oFrmMarginShortfallReply.Name, sender)
+            Add2HT(oFrmMarginShortfallReply, sender)
             oFrmMarginShortfallReply.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1453,8 +1360,7 @@ Partial Public Class MDImain
             ofrmCommMgnShortFall.ReportView = eReportViewType.CommMgnShortFall
             mnuMyReports_Margin_Comm.Enabled = False
             ofrmCommMgnShortFall.Title = mnuMyReports_Margin_Comm.Text
-            ofrmCommMgnShortFall.Name = "ofrmCommMgnShortFall"
-            Add2HT(ofrmCommMgnShortFall.Name, sender)
+            Add2HT(ofrmCommMgnShortFall, sender)
             ofrmCommMgnShortFall.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1468,8 +1374,7 @@ Partial Public Class MDImain
             g_ofrmDevXReportMarginShortFallCurrFO.ReportView = eReportViewType.MarginShortFallCurrFO
             mnuMyReports_MyRepMarginShortFallCurrFO.Enabled = False
             g_ofrmDevXReportMarginShortFallCurrFO.Title = mnuMyReports_MyRepMarginShortFallCurrFO.Text
-            g_ofrmDevXReportMarginShortFallCurrFO.Name = "g_ofrmDevXReportMarginShortFallCurrFO"
-            Add2HT(g_ofrmDevXReportMarginShortFallCurrFO.Name, sender)
+            Add2HT(g_ofrmDevXReportMarginShortFallCurrFO, sender)
             g_ofrmDevXReportMarginShortFallCurrFO.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1483,8 +1388,7 @@ Partial Public Class MDImain
             oFrmOnlineRiskMonitor.ReportView = eReportViewType.OnlineRiskMonitor
             mnuMyReports_OnlineRiskMonitor.Enabled = False
             oFrmOnlineRiskMonitor.Title = mnuMyReports_OnlineRiskMonitor.Text
-            oFrmOnlineRiskMonitor.Name = "oFrmOnlineRiskMonitor"
-            Add2HT(oFrmOnlineRiskMonitor.Name, sender)
+            Add2HT(oFrmOnlineRiskMonitor, sender)
             oFrmOnlineRiskMonitor.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1498,8 +1402,7 @@ Partial Public Class MDImain
             oFrmOnlineRiskMonitorFamily.ReportView = eReportViewType.OnlineRiskMonitorFamily
             mnuMyReports_OnlineRiskMonitorFamily.Enabled = False
             oFrmOnlineRiskMonitorFamily.Title = mnuMyReports_OnlineRiskMonitorFamily.Text
-            oFrmOnlineRiskMonitorFamily.Name = "oFrmOnlineRiskMonitorFamily"
-            Add2HT(oFrmOnlineRiskMonitorFamily.Name, sender)
+            Add2HT(oFrmOnlineRiskMonitorFamily, sender)
             oFrmOnlineRiskMonitorFamily.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1513,8 +1416,7 @@ Partial Public Class MDImain
             oFrm23LegReport.ReportView = eReportViewType.TwoThreeLegReport
             mnuMyReports_RelianceReport_23LegReport.Enabled = False
             oFrm23LegReport.Title = mnuMyReports_RelianceReport_23LegReport.Text
-            oFrm23LegReport.Name = "oFrm23LegReport"
-            Add2HT(oFrm23LegReport.Name, sender)
+            Add2HT(oFrm23LegReport, sender)
             oFrm23LegReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1528,8 +1430,7 @@ Partial Public Class MDImain
             oFrmMTFLiveReport.ReportView = eReportViewType.MTFLiveReport
             mnuMyReports_RelianceReport_MTFLiveReport.Enabled = False
             oFrmMTFLiveReport.Title = mnuMyReports_RelianceReport_MTFLiveReport.Text
-            oFrmMTFLiveReport.Name = "oFrmMTFLiveReport"
-            Add2HT(oFrmMTFLiveReport.Name, sender)
+            Add2HT(oFrmMTFLiveReport, sender)
             oFrmMTFLiveReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1543,8 +1444,7 @@ Partial Public Class MDImain
             oFrmRelBOReport.ReportView = eReportViewType.RelBOReport
             mnuMyReports_RelianceReport_RelBOReport.Enabled = False
             oFrmRelBOReport.Title = mnuMyReports_RelianceReport_RelBOReport.Text
-            oFrmRelBOReport.Name = "oFrmRelBOReport"
-            Add2HT(oFrmRelBOReport.Name, sender)
+            Add2HT(oFrmRelBOReport, sender)
             oFrmRelBOReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1558,8 +1458,7 @@ Partial Public Class MDImain
             oFrmRelCOReport.ReportView = eReportViewType.RelCOReport
             mnuMyReports_RelianceReport_RelCOReport.Enabled = False
             oFrmRelCOReport.Title = mnuMyReports_RelianceReport_RelCOReport.Text
-            oFrmRelCOReport.Name = "oFrmRelCOReport"
-            Add2HT(oFrmRelCOReport.Name, sender)
+            Add2HT(oFrmRelCOReport, sender)
             oFrmRelCOReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1573,8 +1472,7 @@ Partial Public Class MDImain
             oFrmRelHoldingReport.ReportView = eReportViewType.RelHoldingReport
             mnuMyReports_RelianceReport_RelHoldingReport.Enabled = False
             oFrmRelHoldingReport.Title = mnuMyReports_RelianceReport_RelHoldingReport.Text
-            oFrmRelHoldingReport.Name = "oFrmRelHoldingReport"
-            Add2HT(oFrmRelHoldingReport.Name, sender)
+            Add2HT(oFrmRelHoldingReport, sender)
             oFrmRelHoldingReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1588,8 +1486,7 @@ Partial Public Class MDImain
             oFrmRelPositionConversionReport.ReportView = eReportViewType.RelPositionConversionReport
             mnuMyReports_RelianceReport_RelPositionConversionReport.Enabled = False
             oFrmRelPositionConversionReport.Title = mnuMyReports_RelianceReport_RelPositionConversionReport.Text
-            oFrmRelPositionConversionReport.Name = "oFrmRelPositionConversionReport"
-            Add2HT(oFrmRelPositionConversionReport.Name, sender)
+            Add2HT(oFrmRelPositionConversionReport, sender)
             oFrmRelPositionConversionReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1603,8 +1500,7 @@ Partial Public Class MDImain
             ofrmTradesDataNew.ReportView = eReportViewType.TradesDataNew
             mnuMyReports_RelianceReport_RelTradesDataNew.Enabled = False
             ofrmTradesDataNew.Title = mnuMyReports_RelianceReport_RelTradesDataNew.Text
-            ofrmTradesDataNew.Name = "ofrmTradesDataNew"
-            Add2HT(ofrmTradesDataNew.Name, sender)
+            Add2HT(ofrmTradesDataNew, sender)
             ofrmTradesDataNew.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1618,8 +1514,7 @@ Partial Public Class MDImain
             ofrmSecurityMargin.ReportView = eReportViewType.SecurityMargin
             mnuMyReports_RelianceReport_SecurityMargin.Enabled = False
             ofrmSecurityMargin.Title = mnuMyReports_RelianceReport_SecurityMargin.Text
-            ofrmSecurityMargin.Name = "ofrmSecurityMargin"
-            Add2HT(ofrmSecurityMargin.Name, sender)
+            Add2HT(ofrmSecurityMargin, sender)
             ofrmSecurityMargin.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1633,8 +1528,7 @@ Partial Public Class MDImain
             oFrmTradingWithoutMoney.ReportView = eReportViewType.TradingWithoutMoney
             mnuMyReports_RelianceReport_TradingWithoutMoney.Enabled = False
             oFrmTradingWithoutMoney.Title = mnuMyReports_RelianceReport_TradingWithoutMoney.Text
-            oFrmTradingWithoutMoney.Name = "oFrmTradingWithoutMoney"
-            Add2HT(oFrmTradingWithoutMoney.Name, sender)
+            Add2HT(oFrmTradingWithoutMoney, sender)
             oFrmTradingWithoutMoney.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1648,8 +1542,7 @@ Partial Public Class MDImain
             ofrmRiskManagement.ReportView = eReportViewType.RiskManagement
             mnuMyReports_RiskManagement.Enabled = False
             ofrmRiskManagement.Title = mnuMyReports_RiskManagement.Text
-            ofrmRiskManagement.Name = "ofrmRiskManagement"
-            Add2HT(ofrmRiskManagement.Name, sender)
+            Add2HT(ofrmRiskManagement, sender)
             ofrmRiskManagement.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1663,8 +1556,7 @@ Partial Public Class MDImain
             oFrmRiskMonitoring.ReportView = eReportViewType.RiskMonitoring
             mnuMyReports_RiskMonitoring.Enabled = False
             oFrmRiskMonitoring.Title = mnuMyReports_RiskMonitoring.Text
-            oFrmRiskMonitoring.Name = "oFrmRiskMonitoring"
-            Add2HT(oFrmRiskMonitoring.Name, sender)
+            Add2HT(oFrmRiskMonitoring, sender)
             oFrmRiskMonitoring.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1678,8 +1570,7 @@ Partial Public Class MDImain
             oFrmRiskMonitoringSummary.ReportView = eReportViewType.RiskMonitoringSummary
             mnuMyReports_RiskMonitoringSummary.Enabled = False
             oFrmRiskMonitoringSummary.Title = mnuMyReports_RiskMonitoringSummary.Text
-            oFrmRiskMonitoringSummary.Name = "oFrmRiskMonitoringSummary"
-            Add2HT(oFrmRiskMonitoringSummary.Name, sender)
+            Add2HT(oFrmRiskMonitoringSummary, sender)
             oFrmRiskMonitoringSummary.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1693,8 +1584,7 @@ Partial Public Class MDImain
             ofrmScripConcentration.ReportView = eReportViewType.ScripConcentration
             mnuMyReports_ScripConcentration.Enabled = False
             ofrmScripConcentration.Title = mnuMyReports_ScripConcentration.Text
-            ofrmScripConcentration.Name = "ofrmScripConcentration"
-            Add2HT(ofrmScripConcentration.Name, sender)
+            Add2HT(ofrmScripConcentration, sender)
             ofrmScripConcentration.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1707,8 +1597,7 @@ Partial Public Class MDImain
             oFrmDisplayDataSms.MdiParent = Me
             mnuMyReports_SmsEmailReport.Enabled = False
             oFrmDisplayDataSms.Title = mnuMyReports_SmsEmailReport.Text
-            oFrmDisplayDataSms.Name = "oFrmDisplayDataSms"
-            Add2HT(oFrmDisplayDataSms.Name, sender)
+            Add2HT(oFrmDisplayDataSms, sender)
             oFrmDisplayDataSms.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1722,8 +1611,7 @@ Partial Public Class MDImain
             oFrmSurveillanceData.ReportView = eReportViewType.SurveillanceData
             mnuMyReports_SurveillanceData.Enabled = False
             oFrmSurveillanceData.Title = mnuMyReports_SurveillanceData.Text
-            oFrmSurveillanceData.Name = "oFrmSurveillanceData"
-            Add2HT(oFrmSurveillanceData.Name, sender)
+            Add2HT(oFrmSurveillanceData, sender)
             oFrmSurveillanceData.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1736,8 +1624,7 @@ Partial Public Class MDImain
             oFrmVENCombinedReport.MdiParent = Me
             mnuMyReports_VEN_CombinedReport.Enabled = False
             oFrmVENCombinedReport.Title = mnuMyReports_VEN_CombinedReport.Text
-            oFrmVENCombinedReport.Name = "oFrmVENCombinedReport"
-            Add2HT(oFrmVENCombinedReport.Name, sender)
+            Add2HT(oFrmVENCombinedReport, sender)
             oFrmVENCombinedReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1751,8 +1638,7 @@ Partial Public Class MDImain
             oFrmDorlalixFNOM2MSummary.ReportView = eReportViewType.DorlalixFNOM2MSummary
             mnuMyReports_VEN_FNOM2MSummary.Enabled = False
             oFrmDorlalixFNOM2MSummary.Title = mnuMyReports_VEN_FNOM2MSummary.Text
-            oFrmDorlalixFNOM2MSummary.Name = "oFrmDorlalixFNOM2MSummary"
-            Add2HT(oFrmDorlalixFNOM2MSummary.Name, sender)
+            Add2HT(oFrmDorlalixFNOM2MSummary, sender)
             oFrmDorlalixFNOM2MSummary.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1766,8 +1652,7 @@ Partial Public Class MDImain
             oFrmVenScripConcReport.ReportView = eReportViewType.VenScripConc
             mnuMyReports_VenScripConc.Enabled = False
             oFrmVenScripConcReport.Title = mnuMyReports_VenScripConc.Text
-            oFrmVenScripConcReport.Name = "oFrmVenScripConcReport"
-            Add2HT(oFrmVenScripConcReport.Name, sender)
+            Add2HT(oFrmVenScripConcReport, sender)
             oFrmVenScripConcReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1781,8 +1666,7 @@ Partial Public Class MDImain
             oFrmVenMarginshortfall.ReportView = eReportViewType.VenMarginShortfall
             mnuMyReports_Ven_Marginshortfall.Enabled = False
             oFrmVenMarginshortfall.Title = mnuMyReports_Ven_Marginshortfall.Text
-            oFrmVenMarginshortfall.Name = "oFrmVenMarginshortfall"
-            Add2HT(oFrmVenMarginshortfall.Name, sender)
+            Add2HT(oFrmVenMarginshortfall, sender)
             oFrmVenMarginshortfall.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1796,8 +1680,7 @@ Partial Public Class MDImain
             ofrmVenBillDetails.ReportView = eReportViewType.BillDetails
             mnuMyReports_ven_BillDetails.Enabled = False
             ofrmVenBillDetails.Title = mnuMyReports_ven_BillDetails.Text
-            ofrmVenBillDetails.Name = "ofrmVenBillDetails"
-            Add2HT(ofrmVenBillDetails.Name, sender)
+            Add2HT(ofrmVenBillDetails, sender)
             ofrmVenBillDetails.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -1811,8 +1694,7 @@ Partial Public Class MDImain
             oFrmSecurityObli.ReportView = eReportViewType.SecurityObligation
             mnuMyReports_ven_SecurityObli.Enabled = False
             oFrmSecurityObli.Title = mnuMyReports_ven_SecurityObli.Text
-            oFrmSecurityObli.Name = "oFrmSecurityObli"
-            Add2HT(oFrmSecurityObli.Name, sender)
+            Add2HT(oFrmSecurityObli, sender)
             oFrmSecurityObli.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())

@@ -745,6 +745,7 @@ Partial Public Class MDImain
         Try
             If oFrmCombMgnMonitor Is Nothing OrElse oFrmCombMgnMonitor.IsDisposed Then oFrmCombMgnMonitor = New frmDevXReport
             oFrmCombMgnMonitor.MdiParent = Me
+            oFrmCombMgnMonitor.ReportView = eReportViewType.CombMgnMonitor
             mnuMarginReports_CombMgnMonitor.Enabled = False
             oFrmCombMgnMonitor.Title = mnuMarginReports_CombMgnMonitor.Text
             Add2HT(oFrmCombMgnMonitor, mnuMarginReports_CombMgnMonitor)
@@ -886,6 +887,7 @@ Partial Public Class MDImain
         Try
             If ofrmMarginCalc Is Nothing OrElse ofrmMarginCalc.IsDisposed Then ofrmMarginCalc = New frmMarginCalc
             ofrmMarginCalc.MdiParent = Me
+            ofrmMarginCalc.ReportView = eReportViewType.MarginCalc
             mnuMarginReports_MarginCalc.Enabled = False
             ofrmMarginCalc.Title = mnuMarginReports_MarginCalc.Text
             ofrmMarginCalc.Show()

@@ -881,7 +881,7 @@ Partial Public Class MDImain
         Try
             If oFrmALMFnoReport Is Nothing OrElse oFrmALMFnoReport.IsDisposed Then oFrmALMFnoReport = New frmDevXReport
             oFrmALMFnoReport.MdiParent = Me
-            oFrmALMFnoReport.ReportView = eReportViewType.FNOReport
+            oFrmALMFnoReport.ReportView = eReportViewType.AlmFnoReport
             mnuMyReports_ALM_FNOReport.Enabled = False
             oFrmALMFnoReport.Title = mnuMyReports_ALM_FNOReport.Text
             Add2HT(oFrmALMFnoReport, sender)
@@ -895,7 +895,7 @@ Partial Public Class MDImain
         Try
             If oFrmALMM2mReport Is Nothing OrElse oFrmALMM2mReport.IsDisposed Then oFrmALMM2mReport = New frmDevXReport
             oFrmALMM2mReport.MdiParent = Me
-            oFrmALMM2mReport.ReportView = eReportViewType.XM2MReport
+            oFrmALMM2mReport.ReportView = eReportViewType.AlmM2MReport
             mnuMyReports_ALM_M2MReport.Enabled = False
             oFrmALMM2mReport.Title = mnuMyReports_ALM_M2MReport.Text
             Add2HT(oFrmALMM2mReport, sender)
@@ -1595,6 +1595,7 @@ Partial Public Class MDImain
         Try
             If oFrmDisplayDataSms Is Nothing OrElse oFrmDisplayDataSms.IsDisposed Then oFrmDisplayDataSms = New frmDisplayDataNew
             oFrmDisplayDataSms.MdiParent = Me
+            oFrmDisplayDataSms.ReportView = eReportViewType.DisplayDataSms
             mnuMyReports_SmsEmailReport.Enabled = False
             oFrmDisplayDataSms.Title = mnuMyReports_SmsEmailReport.Text
             Add2HT(oFrmDisplayDataSms, sender)

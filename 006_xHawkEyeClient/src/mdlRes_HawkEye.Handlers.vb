@@ -10,8 +10,8 @@ Partial Public Module mdlRes_HawkEye
     ''' <summary>
     ''' Second stop of every reply ProcessDataHawkEye routes: the table-packed (combined) report
     ''' replies go to ProcessDTNew, which unpacks them and fills their window, the commodity latest
-    ''' SPAN tables to their own handlers. Other codes were handled, or dropped, by the Select of
-    ''' ProcessDataHawkEye.
+    ''' SPAN and the SMS/e-mail data tables to their own handlers. Other codes were handled, or
+    ''' dropped, by the Select of ProcessDataHawkEye.
     ''' </summary>
     Private Sub CombinedReportHawkEye(ByVal Bytes2Process() As Byte, ByVal iMsgCode As MessageCodes)
         Select Case iMsgCode
@@ -21,6 +21,7 @@ Partial Public Module mdlRes_HawkEye
             Case MessageCodes.NCDEXLatestSPANNEW : ProcessNCDEXLATESTSPANResponseNew(Bytes2Process)
             Case MessageCodes.BSECOMMLatestSPANNEW : ProcessBSECOMMLATESTSPANResponseNew(Bytes2Process)
             Case MessageCodes.MCXLatestSPANNEW : ProcessMCXLATESTSPANResponseNew(Bytes2Process)
+            Case MessageCodes.SmsEmailData : ProcessSmsEmailData(Bytes2Process)
             Case MessageCodes.KitStatusResponse, MessageCodes.ViewLimitRequestResp, MessageCodes.LoadPayOutResponse, MessageCodes.CTCLRefreshData,
                  MessageCodes.CSS_ClPersonalDetResp, MessageCodes.CSS_ClientDetailResponse, MessageCodes.CSS_LedgerBalanceResp, MessageCodes.CSS_HoldingPosn,
                  MessageCodes.CSS_ClientRTCashResp, MessageCodes.CSS_ClientRTFNOResp, MessageCodes.CSS_MCXClPosnwithBOD, MessageCodes.CSS_NCDEXclPosnwithBOD,

@@ -2495,6 +2495,13 @@ Partial Public Module mdlStructures
         SellUnderlyingShare_Derivative
         SpotRate_Adjustment
         SpotRate_Conversion
+        ' Views of report windows whose report has a message code (and a reply route) but no view
+        ' of its name: named after that code, which the window sends.
+        CombMgnMonitor
+        AlmFnoReport
+        AlmM2MReport
+        DisplayDataSms
+        MarginCalc
     End Enum
 
     ''' <summary>

@@ -697,6 +697,7 @@ Public Module mdlStructures1
         <Description("")> CurrArbitrageReportI = &H27A
         <Description("")> CurrArbitrageReportIDetails = &H27B
         <Description("Combined Currency Client Position Report")> CurrCombinedClPosition = &H27C
+        <Description("ScripWisePositionSummary_MCXIntraDay")> ScripWisePositionSummary_MCXIntraDay = &H27C
         <Description("Commodity Margin Summary II Request")> SRECommodityMarginSummaryII = &H27D
         <Description("Commodity Margin Summary II Details")> SRECommodityMarginSummaryIIDetails = &H27E
         <Description("")> ElmeVexCommoditySummary = &H280

@@ -1804,6 +1804,7 @@ Public Module mdlStructures1
         <Description("MCX-SX M2M FNO Summary III")> MCXSXFNOM2MSummaryIII = 18038
         <Description("Client Details")> MCXSXFNOM2MSummaryVDetail = 18039
         <Description("MCX-SX M2M FNO Summary V")> MCXSXFNOM2MSummaryV = 18040
+        <Description("MCXSXFnoM2MSummVSDet")> MCXSXFnoM2MSummVSDet = 18040
         <Description("MCX-SX FNO Scrip Wise Margin")> MCXSXFNOScripWiseMargin = 18041
         <Description("MCXSXFNOScripWiseMgn")> MCXSXFNOScripWiseMgn = 18041
         <Description("MCX-SX FNO Scrip Wise Client Margin")> MCXSXFNOScripWiseClientMargin = 18042

@@ -4,12 +4,16 @@
 ' clsTextTable whose "#@" comment lines say which requests it takes (data/README.txt):
 '   #@save <code> <Struct|table>   a request whose members (a structure of the libraries) or whose
 '                                  table's first row fill the columns of one row
-'   #@key <Column>                 a request naming an existing row's key updates that row's
+'   #@key <Column> [...]           a request naming an existing row's key updates that row's
 '                                  non-empty columns; a new row with no key gets the next number
+'   #@date <Column> <Member>       the column takes the request's member, a whole number of seconds
+'                                  since 1980, as a yyyy-MM-dd date
 '   #@new <Column> <Value>         the value a new row's column takes when the request has none
 '   #@when <Member> <Value> [...]  a #@save request saves only when its member has one of the
 '                                  values (an enum member by name), else it is only listed
 '   #@list <code> [...]            a request answered by the list alone
+'   #@match <Column> [...]         the list holds only the rows whose columns have the request's
+'                                  values, where the request sets them (not empty or 0)
 '   #@reply <code>                 the list: the rows (a branch login's own branch only) as a table
 Imports System.Reflection
 Imports System.Runtime.InteropServices
@@ -53,29 +57,38 @@ Public Class clsRecordStore
         SyncLock m_oLock
             Dim sFile As String = FindStore(iCode)
             Dim asLines As String() = File.ReadAllLines(sFile)
-            Dim sKey As String = "", iReply As Integer = 0, sStruct As String = Nothing, asWhen As String() = Nothing
+            Dim asKey As String() = {}, iReply As Integer = 0, sStruct As String = Nothing, asWhen As String() = Nothing, asMatch As String() = {}
             Dim oNew As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+            Dim oDates As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
             For Each sLine As String In asLines
                 Dim asWords As String() = Words(sLine)
                 If asWords.Length < 2 Then Continue For
-                If asWords(0) = "#@key" Then sKey = asWords(1)
+                If asWords(0) = "#@key" Then asKey = asWords.Skip(1).ToArray
+                If asWords(0) = "#@match" Then asMatch = asWords.Skip(1).ToArray
+                If asWords(0) = "#@date" AndAlso asWords.Length > 2 Then oDates(asWords(1)) = asWords(2)
                 If asWords(0) = "#@new" Then oNew(asWords(1)) = String.Join(" ", asWords.Skip(2))
                 If asWords(0) = "#@reply" Then iReply = clsReportFile.CodeOf(asWords(1))
                 If asWords(0) = "#@when" Then asWhen = asWords.Skip(1).ToArray
                 If asWords(0) = "#@save" AndAlso asWords.Length > 2 AndAlso clsReportFile.CodeOf(asWords(1)) = iCode Then sStruct = asWords(2)
             Next
             Dim oTable As New clsTextTable(sFile)
+            Dim oValues As New Dictionary(Of String, String)
             If sStruct IsNot Nothing Then
-                Dim oValues As Dictionary(Of String, String) = ReadRequest(oSession, sStruct, abData)
+                oValues = ReadRequest(oSession, sStruct, abData)
                 If oValues Is Nothing Then Exit Sub
+                For Each oDate As KeyValuePair(Of String, String) In oDates
+                    Dim dSecs As Double = Val(If(oValues.ContainsKey(oDate.Value), oValues(oDate.Value), ""))
+                    oValues(oDate.Key) = If(dSecs > 0 AndAlso dSecs < UInteger.MaxValue, Text(ClassLibrary.mdlCommon.N2D(CUInt(dSecs))), "")
+                Next
                 If WhenMet(asWhen, sStruct, oValues) Then
-                    SaveRow(oTable, oValues, sKey, oUser, oNew)
-                    Log(Path.GetFileNameWithoutExtension(sFile) & ": saved " & If(sKey <> "", sKey & " " & oValues(sKey), "a row"))
+                    SaveRow(oTable, oValues, asKey, oUser, oNew)
+                    Log(Path.GetFileNameWithoutExtension(sFile) & ": saved " & If(asKey.Length > 0, String.Join(" ", asKey.Select(Function(k) k & " " & oValues(k))), "a row"))
                 End If
             End If
             Dim lstRows As New List(Of String())
             For Each oRow As Dictionary(Of String, String) In oTable.Rows
                 If oUser("IsHO") <> "1" AndAlso oRow.ContainsKey("BranchCode") AndAlso String.Compare(oRow("BranchCode"), oUser("BranchID"), True) <> 0 Then Continue For
+                If asMatch.Any(Function(c) oValues.ContainsKey(c) AndAlso oValues(c) <> "" AndAlso oValues(c) <> "0" AndAlso String.Compare(oRow(c), oValues(c), True) <> 0) Then Continue For
                 lstRows.Add(Array.ConvertAll(oTable.Columns, Function(c) oRow(c)))
             Next
             Log(Path.GetFileNameWithoutExtension(sFile) & ": reply " & iReply & ", " & lstRows.Count & " rows")
@@ -139,12 +152,14 @@ Public Class clsRecordStore
     ''' columns the request lacks take: Date today, LoginID the login, BranchCode its branch, others
     ''' the store's #@new value.
     ''' </summary>
-    Private Shared Sub SaveRow(ByVal oTable As clsTextTable, ByVal oValues As Dictionary(Of String, String), ByVal sKey As String, ByVal oUser As Dictionary(Of String, String), ByVal oNew As Dictionary(Of String, String))
+    Private Shared Sub SaveRow(ByVal oTable As clsTextTable, ByVal oValues As Dictionary(Of String, String), ByVal asKey As String(), ByVal oUser As Dictionary(Of String, String), ByVal oNew As Dictionary(Of String, String))
         Dim oRow As Dictionary(Of String, String) = Nothing
-        If sKey <> "" AndAlso oValues.ContainsKey(sKey) AndAlso oValues(sKey) <> "" Then oRow = oTable.Find(sKey, oValues(sKey))
+        If asKey.Length > 0 AndAlso asKey.All(Function(k) oValues.ContainsKey(k) AndAlso oValues(k) <> "") Then
+            oRow = oTable.Rows.Find(Function(r) asKey.All(Function(k) String.Compare(r(k), oValues(k).Trim, True) = 0))
+        End If
         If oRow Is Nothing Then
             oRow = oTable.AddRow()
-            If sKey <> "" AndAlso (Not oValues.ContainsKey(sKey) OrElse oValues(sKey) = "") Then oValues(sKey) = CStr(oTable.Rows.Count)
+            If asKey.Length = 1 AndAlso (Not oValues.ContainsKey(asKey(0)) OrElse oValues(asKey(0)) = "") Then oValues(asKey(0)) = CStr(oTable.Rows.Count)
             oValues("LoginID") = oUser("LoginID")
             If Not oValues.ContainsKey("BranchCode") OrElse oValues("BranchCode") = "" Then oValues("BranchCode") = oUser("BranchID")
             If Not oValues.ContainsKey("Date") OrElse oValues("Date") = "" Then oValues("Date") = Now.ToString("yyyy-MM-dd")

@@ -43,7 +43,18 @@ namespace DevExpress.XtraEditors
             }
         }
 
-        public override string Text { get => _hasValue ? base.Text : ""; set => base.Text = value; }
+        // Text set to a date text (any form DateTime reads) sets that date; an empty text clears the value.
+        public override string Text
+        {
+            get => _hasValue ? base.Text : "";
+            set
+            {
+                DateTime d;
+                if (string.IsNullOrEmpty(value)) EditValue = null;
+                else if (DateTime.TryParse(value, out d)) EditValue = d;
+                else base.Text = value;
+            }
+        }
 
         protected override void OnValueChanged(EventArgs eventargs)
         {

@@ -1,13 +1,13 @@
 Namespace xHawkEyeClient
 ''' <summary>
 ''' The other screens the menu opens: the client snapshot, the Greek calculator of the Option
-''' ITM/OTM items, the utility entries, and the windows of the Main, Tools and Help items.
+''' ITM/OTM items, the utility windows, and the windows of the Main, Tools and Help items.
 ''' </summary>
 Partial Public Class MDImain
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ''' <summary>The utility window of each utility entry item.</summary>
-    Private ReadOnly m_dictUtility As New Dictionary(Of clsUtilityStructures.eUtilityType, frmUtility)
+    ''' <summary>The utility window of each utility item.</summary>
+    Private ReadOnly m_dictUtility As New Dictionary(Of ToolStripMenuItem, frmUtility)
 
     Private Sub mnuCLPosition_ClientSnapShot_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCLPosition_ClientSnapShot.Click
         OpenScreen(ofrmClSnapShot, mnuCLPosition_ClientSnapShot)
@@ -29,14 +29,29 @@ Partial Public Class MDImain
         OpenScreen(oFrmRiskViewer, mnuMarginReports_OptionITMOTM_RiskViewer)
     End Sub
 
-    ''' <summary>An entry item of Utilities: the utility window of its kind (the items in eUtilityType order).</summary>
-    Private Sub mnuUtilities_Entry_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuUtilities_Circular.Click, mnuUtilities_Payment_ReqEntry.Click, mnuUtilities_JV_Entry.Click, mnuUtilities_Journal_JournalEntry.Click, mnuUtilities_AssetReg_AssetRegEntry.Click, mnuUtilities_CMS_CMSEntry.Click, mnuUtilities_Voucher_VoucherEntry.Click
-        Dim eType As clsUtilityStructures.eUtilityType = CType(Array.IndexOf(New ToolStripMenuItem() {mnuUtilities_Circular, mnuUtilities_Payment_ReqEntry, mnuUtilities_JV_Entry, mnuUtilities_Journal_JournalEntry, mnuUtilities_AssetReg_AssetRegEntry, mnuUtilities_CMS_CMSEntry, mnuUtilities_Voucher_VoucherEntry}, sender), clsUtilityStructures.eUtilityType)
+    ''' <summary>
+    ''' An item of Utilities: the utility window of its kind (the rows in eUtilityType order) for
+    ''' entry, verification or report (the columns in eUtilityMode order).
+    ''' </summary>
+    Private Sub mnuUtilities_Item_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuUtilities_Circular.Click, mnuUtilities_Payment_ReqEntry.Click, mnuUtilities_JV_Entry.Click, mnuUtilities_Journal_JournalEntry.Click, mnuUtilities_AssetReg_AssetRegEntry.Click, mnuUtilities_CMS_CMSEntry.Click, mnuUtilities_Voucher_VoucherEntry.Click,
+            mnuUtilities_Payment_ReqVerificatn.Click, mnuUtilities_JV_Verifn.Click, mnuUtilities_Journal_JournalVerifn.Click, mnuUtilities_AssetReg_AssetRegVerifn.Click, mnuUtilities_CMS_CMSVerifn.Click, mnuUtilities_Voucher_VoucherCheck.Click,
+            mnuUtilities_Payment_RptPayment.Click, mnuUtilities_JV_RptJV.Click, mnuUtilities_Journal_RptJournal.Click, mnuUtilities_AssetReg_RptAssetReg.Click, mnuUtilities_CMS_RptCMS.Click, mnuUtilities_Voucher_RptVchr.Click
+        Dim aoItems As ToolStripMenuItem()() = {
+            New ToolStripMenuItem() {mnuUtilities_Circular},
+            New ToolStripMenuItem() {mnuUtilities_Payment_ReqEntry, mnuUtilities_Payment_ReqVerificatn, mnuUtilities_Payment_RptPayment},
+            New ToolStripMenuItem() {mnuUtilities_JV_Entry, mnuUtilities_JV_Verifn, mnuUtilities_JV_RptJV},
+            New ToolStripMenuItem() {mnuUtilities_Journal_JournalEntry, mnuUtilities_Journal_JournalVerifn, mnuUtilities_Journal_RptJournal},
+            New ToolStripMenuItem() {mnuUtilities_AssetReg_AssetRegEntry, mnuUtilities_AssetReg_AssetRegVerifn, mnuUtilities_AssetReg_RptAssetReg},
+            New ToolStripMenuItem() {mnuUtilities_CMS_CMSEntry, mnuUtilities_CMS_CMSVerifn, mnuUtilities_CMS_RptCMS},
+            New ToolStripMenuItem() {mnuUtilities_Voucher_VoucherEntry, mnuUtilities_Voucher_VoucherCheck, mnuUtilities_Voucher_RptVchr}}
+        Dim iType As Integer = Array.FindIndex(aoItems, Function(a) Array.IndexOf(a, sender) >= 0)
+        Dim oItem As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
         Dim oForm As frmUtility = Nothing
-        m_dictUtility.TryGetValue(eType, oForm)
-        OpenScreen(oForm, CType(sender, ToolStripMenuItem))
-        m_dictUtility(eType) = oForm
-        oForm.FormType = eType
+        m_dictUtility.TryGetValue(oItem, oForm)
+        OpenScreen(oForm, oItem)
+        m_dictUtility(oItem) = oForm
+        oForm.Mode = CType(Array.IndexOf(aoItems(iType), sender), clsUtilityStructures.eUtilityMode)
+        oForm.FormType = CType(iType, clsUtilityStructures.eUtilityType)
     End Sub
 
     Private Sub mnuMain_ColorPreferences_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMain_ColorPreferences.Click

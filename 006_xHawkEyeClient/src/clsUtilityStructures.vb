@@ -12,5 +12,12 @@ Public Class clsUtilityStructures
         CMS
         Voucher
     End Enum
+
+    ''' <summary>What the utility window is opened for: entering, verifying (approve or reject) or listing (report) its entries.</summary>
+    Public Enum eUtilityMode
+        Entry
+        Verification
+        Report
+    End Enum
 End Class
 End Namespace

@@ -4,22 +4,29 @@ Namespace xHawkEyeClient
 Partial Public Class frmUtility
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>Per utility (eUtilityType order): the request that saves an entry, the one that lists them, the list's reply.</summary>
+    ''' <summary>
+    ''' Per utility (eUtilityType order): the request that saves an entry, the one that lists them, the
+    ''' list's reply, and the one that approves or rejects an entry (circulars have none).
+    ''' </summary>
     Private Shared ReadOnly m_aiCodes As MessageCodes()() = {
         New MessageCodes() {MessageCodes.Util_CirUploadReq, MessageCodes.Util_SearchReq, MessageCodes.Util_SearchCircResp},
-        New MessageCodes() {MessageCodes.Util_SavePaymentReq, MessageCodes.Util_PendingReqHO, MessageCodes.Util_PendingRespHO},
-        New MessageCodes() {MessageCodes.Util_saveJVEntry, MessageCodes.Util_PendingJVReqHO, MessageCodes.Util_PendingJVRespHO},
-        New MessageCodes() {MessageCodes.Util_saveJournal, MessageCodes.Util_PendingJoReqHO, MessageCodes.Util_PendingJoRespHO},
-        New MessageCodes() {MessageCodes.Util_SaveAsset, MessageCodes.Util_PendingAssetReq, MessageCodes.Util_PendingAssetResp},
-        New MessageCodes() {MessageCodes.Util_CMSSaveReq, MessageCodes.Util_CMSPendingReq, MessageCodes.Util_CMSPendingResp},
-        New MessageCodes() {MessageCodes.Util_VchrSaveReq, MessageCodes.Util_GetUnCheckedVchrsReq, MessageCodes.Util_GetUnCheckedVchrsResp}}
+        New MessageCodes() {MessageCodes.Util_SavePaymentReq, MessageCodes.Util_PendingReqHO, MessageCodes.Util_PendingRespHO, MessageCodes.Util_ClearPaymentReq},
+        New MessageCodes() {MessageCodes.Util_saveJVEntry, MessageCodes.Util_PendingJVReqHO, MessageCodes.Util_PendingJVRespHO, MessageCodes.Util_AccRejJV},
+        New MessageCodes() {MessageCodes.Util_saveJournal, MessageCodes.Util_PendingJoReqHO, MessageCodes.Util_PendingJoRespHO, MessageCodes.Util_AccRejJournal},
+        New MessageCodes() {MessageCodes.Util_SaveAsset, MessageCodes.Util_PendingAssetReq, MessageCodes.Util_PendingAssetResp, MessageCodes.Util_AccRejAsset},
+        New MessageCodes() {MessageCodes.Util_CMSSaveReq, MessageCodes.Util_CMSPendingReq, MessageCodes.Util_CMSPendingResp, MessageCodes.Util_AccRejCMS},
+        New MessageCodes() {MessageCodes.Util_VchrSaveReq, MessageCodes.Util_GetUnCheckedVchrsReq, MessageCodes.Util_GetUnCheckedVchrsResp, MessageCodes.Util_AccRejVchr}}
 
-    ''' <summary>The entry just saved, told back when the server's list comes.</summary>
-    Private m_bSaved As Boolean
+    ''' <summary>The entry just saved ("" a new one, else its number), told back when the server's list comes; Nothing when none.</summary>
+    Private m_sSaved As String
+
+    ''' <summary>Entry, verification or report; set before FormType, which lays the window out for it.</summary>
+    Public Property Mode As clsUtilityStructures.eUtilityMode
 
     ''' <summary>
-    ''' The utility the window is for: only its section shows, below the list of its entries, which
-    ''' is asked for; its required fields are those whose label m_slReqFields names.
+    ''' The utility the window is for: the list of its entries, which is asked for, and below it (but
+    ''' for a report) only its section, whose Reject shows for verification; its required fields are
+    ''' those whose label m_slReqFields names.
     ''' </summary>
     Public Property FormType() As clsUtilityStructures.eUtilityType
         Get
@@ -30,10 +37,14 @@ Partial Public Class frmUtility
                 m_FormType = value
                 Dim aoSections As Control() = {grpCircular, grpChequeRequest, grpJvEntry, grpJournals, pnlAssetReg, grpCMS, grpVoucher}
                 For Each oSection As Control In aoSections
-                    oSection.Visible = oSection Is aoSections(value)
+                    oSection.Visible = oSection Is aoSections(value) AndAlso Mode <> clsUtilityStructures.eUtilityMode.Report
+                Next
+                For Each oReject As Control In New Control() {btnRej, btnJVRej, btnJRej, btnAssetRej, btnCMSRej}
+                    oReject.Visible = Mode = clsUtilityStructures.eUtilityMode.Verification
                 Next
                 aoSections(value).Location = New Point(grpCirculars.Left, grpCirculars.Bottom + 6)
-                Me.ClientSize = New Size(Math.Max(grpCirculars.Right, aoSections(value).Right) + 6, aoSections(value).Bottom + 6)
+                Dim oLast As Control = If(aoSections(value).Visible, aoSections(value), grpCirculars)
+                Me.ClientSize = New Size(Math.Max(grpCirculars.Right, oLast.Right) + 6, oLast.Bottom + 6)
                 m_slReqFields = New SortedList
                 For Each oReq As KeyValuePair(Of Label, Control) In RequiredFields()
                     m_slReqFields.Add(oReq.Key.Text.Trim(" :".ToCharArray), oReq.Value)
@@ -85,9 +96,13 @@ Partial Public Class frmUtility
         End Select
     End Function
 
-    ''' <summary>Saves the section's entry once its required fields are filled; the server's list comes back.</summary>
+    ''' <summary>
+    ''' Saves the section's entry once its required fields are filled (at verification, approves the
+    ''' entry picked in the list); the server's list comes back.
+    ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click, btnCircSave.Click, btnJVSave.Click, btnJourSave.Click, btnAssetSave.Click, btnCMSSave.Click, btnVchrSave.Click
         Try
+            If Mode = clsUtilityStructures.eUtilityMode.Verification Then SetStatus("Approved") : Exit Sub
             For Each sField As String In m_slReqFields.Keys
                 If CType(m_slReqFields(sField), Control).Text.Trim = "" Then
                     MessageBox.Show(Me, "Enter " & sField, Me.Text) : CType(m_slReqFields(sField), Control).Focus() : Exit Sub
@@ -100,8 +115,27 @@ Partial Public Class frmUtility
                 lstValues.Add(If(TypeOf oField.Value Is DateTimePicker, CType(oField.Value, DateTimePicker).Value.ToString("yyyy-MM-dd"), oField.Value.Text.Trim))
             Next
             dt.Rows.Add(lstValues.ToArray)
-            m_bSaved = True
+            m_sSaved = ""
             g_objMDIMain.SendScreenRequest(Me, dt, m_aiCodes(m_FormType)(0), m_aiCodes(m_FormType)(2))
+        Catch ex As Exception
+            ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub btnRej_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRej.Click, btnJVRej.Click, btnJRej.Click, btnAssetRej.Click, btnCMSRej.Click
+        SetStatus("Rejected")
+    End Sub
+
+    ''' <summary>Verification: the entry picked in the list (by its number) gets the status; the server's list comes back.</summary>
+    Private Sub SetStatus(ByVal sStatus As String)
+        Try
+            If Not IsDataRowPicked(Me, c1fgUtility, c1fgUtility.Row) Then Exit Sub
+            Dim sKey As String = EntryFields().Keys.First
+            Dim dt As New DataTable("Utility")
+            dt.Columns.Add(sKey) : dt.Columns.Add("Status")
+            m_sSaved = CStr(c1fgUtility(c1fgUtility.Row, sKey))
+            dt.Rows.Add(m_sSaved, sStatus)
+            g_objMDIMain.SendScreenRequest(Me, dt, m_aiCodes(m_FormType)(3), m_aiCodes(m_FormType)(2))
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
@@ -111,10 +145,10 @@ Partial Public Class frmUtility
     Public Sub PopulateData(ByVal dt As DataTable)
         Try
             ShowTableInFlexGrid(Me, c1fgUtility, dt, Me.Text, Sub() Me.Cursor = Cursors.Default)
-            If Not m_bSaved OrElse dt.Rows.Count = 0 Then Exit Sub
-            m_bSaved = False
-            Dim oRow As DataRow = dt.Rows(dt.Rows.Count - 1)
-            MessageBox.Show(Me, Me.Text & " " & CStr(oRow(0)) & " saved: " & CStr(oRow("Status")), Me.Text)
+            If m_sSaved Is Nothing Then Exit Sub
+            Dim oRow As DataRow = dt.Rows.Cast(Of DataRow).LastOrDefault(Function(r) m_sSaved = "" OrElse CStr(r(0)) = m_sSaved)
+            m_sSaved = Nothing
+            If oRow IsNot Nothing Then MessageBox.Show(Me, Me.Text & " " & CStr(oRow(0)) & " saved: " & CStr(oRow("Status")), Me.Text)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try

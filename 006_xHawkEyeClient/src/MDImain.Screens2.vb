@@ -74,6 +74,21 @@ Partial Public Class MDImain
         OpenScreen(ofrmAboutUS, mnuHelp_AboutUs)
     End Sub
 
+    Private Sub mnuHelp_ServerDetail_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuHelp_ServerDetail.Click
+        OpenScreen(ofrmServerDetail, mnuHelp_ServerDetail)
+    End Sub
+
+    Private Sub mnuHelp_ViewLog_ErrorLog_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuHelp_ViewLog_ErrorLog.Click
+        OpenScreen(ofrmErrorLog, mnuHelp_ViewLog_ErrorLog)
+    End Sub
+
+    ''' <summary>The log window on today's activity log (the requests and the server's notices and connection).</summary>
+    Private Sub mnuHelp_ViewLog_ServerLog_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuHelp_ViewLog_ServerLog.Click
+        If ofrmServerLog.IsDisposed Then ofrmServerLog = New frmLog
+        ofrmServerLog.LogFile = IO.Path.Combine(g_sLogdirectory, "Activity" & Now.ToString("yyyyMMdd") & ".txt")
+        OpenScreen(ofrmServerLog, mnuHelp_ViewLog_ServerLog)
+    End Sub
+
     Private Sub mnuHelp_ShortCutKeys_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuHelp_ShortCutKeys.Click
         OpenScreen(ofrmShortCutKeys, mnuHelp_ShortCutKeys)
     End Sub

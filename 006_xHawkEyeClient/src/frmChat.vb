@@ -1,15 +1,9 @@
 Namespace xHawkEyeClient
 ''' <summary>
-''' Chat window of the main menu (messages with the server's operators).
+''' Chat window: the type of g_ofrmChat, which nothing opens.
 ''' </summary>
 Public Class frmChat
     Inherits System.Windows.Forms.Form
-
-    Public Sub New()
-        Me.Text = "Chat"
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.ClientSize = New System.Drawing.Size(480, 320)
-    End Sub
 
 End Class
 End Namespace

@@ -1,15 +1,9 @@
 Namespace xHawkEyeClient
 ''' <summary>
-''' Client code window.
+''' Client code window: the type of g_ofrmClCd, which nothing opens.
 ''' </summary>
 Public Class frmClCd
     Inherits System.Windows.Forms.Form
-
-    Public Sub New()
-        Me.Text = "Client Code"
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.ClientSize = New System.Drawing.Size(480, 320)
-    End Sub
 
 End Class
 End Namespace

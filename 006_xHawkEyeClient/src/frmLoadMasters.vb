@@ -1,15 +1,9 @@
 Namespace xHawkEyeClient
 ''' <summary>
-''' Masters loading window: shown while the masters are loaded.
+''' Masters loading window: the type of g_objFrmLoadMasters, which nothing shows.
 ''' </summary>
 Public Class frmLoadMasters
     Inherits System.Windows.Forms.Form
-
-    Public Sub New()
-        Me.Text = "Load Masters"
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.ClientSize = New System.Drawing.Size(480, 320)
-    End Sub
 
 End Class
 End Namespace

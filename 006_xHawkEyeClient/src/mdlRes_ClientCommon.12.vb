@@ -241,6 +241,11 @@ Partial Public Module mdlRes_ClientCommon
         End Try
     End Sub
 
+    ''' <summary>Save sends the client's own request (its Insert flag) under the same code, as the other masters' saves do.</summary>
+    Private Sub ofrmClientMaster_DataSave(ByVal stReq As ClientMasterRequest, ByVal oAdvReq As AdvClientMasterRequest, ByVal dtSPAN As DataTable, ByVal dtExposure As DataTable, ByVal dtMTM As DataTable, ByVal dtPositionLimit As DataTable, ByVal dtCMTMLink As DataTable) Handles ofrmClientMaster.DataSave
+        ofrmClientMaster_DataReq(stReq)
+    End Sub
+
     Private Sub ofrmClientMaster_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles ofrmClientMaster.FormClosed
         Try
             g_objMDIMain.mnuCMTMUtils_Masters_ClientMaster.Enabled = True

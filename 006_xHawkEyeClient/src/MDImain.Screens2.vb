@@ -78,7 +78,10 @@ Partial Public Class MDImain
         OpenScreen(ofrmServerDetail, mnuHelp_ServerDetail)
     End Sub
 
+    ''' <summary>The log window on today's error log.</summary>
     Private Sub mnuHelp_ViewLog_ErrorLog_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuHelp_ViewLog_ErrorLog.Click
+        If ofrmErrorLog.IsDisposed Then ofrmErrorLog = New frmLog
+        ofrmErrorLog.LogFile = g_sErrLogfileName
         OpenScreen(ofrmErrorLog, mnuHelp_ViewLog_ErrorLog)
     End Sub
 

@@ -1,14 +1,13 @@
 Namespace xHawkEyeClient
 ''' <summary>
-''' Log viewer of the help menu (error log, server log): shows a log file of the Logs folder,
-''' today's error log unless LogFile names another.
+''' Log viewer of the help menu (error log, server log): shows the log file LogFile names.
 ''' </summary>
 Public Class frmLog
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents txtLog As New System.Windows.Forms.TextBox
 
-    Public Property LogFile() As String = IO.Path.Combine(Application.StartupPath, "Logs", "ErrLog" & Now.ToString("yyyyMMdd") & ".txt")
+    Public Property LogFile() As String
 
     Public Sub New()
         Me.Text = "Log"
@@ -23,11 +22,11 @@ Public Class frmLog
 
     Private Sub frmLog_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Try
-            If IO.File.Exists(LogFile) Then
-                txtLog.Text = IO.File.ReadAllText(LogFile)
-            Else
-                txtLog.Text = "No log: " & LogFile
-            End If
+            ' Read without a File.Exists first: under Mono's path mapping a "\Logs" path is written to
+            ' an existing "logs" folder, which reading finds but File.Exists does not.
+            txtLog.Text = IO.File.ReadAllText(LogFile)
+        Catch ex As IO.IOException
+            txtLog.Text = "No log: " & LogFile
         Catch ex As Exception
             txtLog.Text = ex.Message
         End Try

@@ -65,7 +65,8 @@ Public Class clsSession
     ''' <summary>
     ''' Checks the login against users.txt (the client sends GetMD5Hash of the password) and the client
     ''' version against Server.cfg's MINCLIENTVERSION; tells whether this machine is bound to the login
-    ''' and whether the login must change its password first.
+    ''' and whether the login must change its password first; then sends the menu captions and the
+    ''' e-mail details (the mail host of Server.cfg).
     ''' </summary>
     Private Sub OnLogin(ByVal st As ClientLoginRequestNEW)
         Dim oUser As Dictionary(Of String, String) = g_oData.GetUser(st.ClientCode)
@@ -106,6 +107,11 @@ Public Class clsSession
         If Not stRes.Success Then Exit Sub
         Dim dtCaptions As DataTable = g_oData.GetMenuCaptions(LoginID)
         If dtCaptions.Rows.Count > 0 Then SendTable(dtCaptions, MessageCodes.MenuNames, MessageCodes.MenuNames)
+        If g_sMailHost = "" Then Exit Sub
+        Dim stMail As EmailDetails = CType(clsReportFile.Blank(GetType(EmailDetails)), EmailDetails)
+        stMail.Host = g_sMailHost
+        stMail.isLoaded = True
+        Send(stMail, MessageCodes.EmailDetails)
     End Sub
 
     ''' <summary>The leading numbers of a version text ("1.0.0+abc" gives 1.0.0); 0.0 when there are none.</summary>

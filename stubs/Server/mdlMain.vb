@@ -1,8 +1,9 @@
 ' Stand-in for the server that 006_xHawkEyeClient logs into (the real one cannot be had).
 ' It listens on the port named in Server.cfg beside it (key PORT), or the first argument, through
 ' 016_ClientServer's own server side (clsListener1 and clsWorkerSockets: 016's framing, heartbeats
-' sent), and answers each request from the files of the data folder beside it, or the folder given as
-' second argument (data/README.txt describes them). Its console takes:
+' sent), names the mail host of Server.cfg (key MAILHOST) in the e-mail details after a login, and
+' answers each request from the files of the data folder beside it, or the folder given as second
+' argument (data/README.txt describes them). Its console takes:
 '   who                          the logins connected
 '   shutdown <login> [message]   tells that login's client to shut down (MSGCODE_SRVR_PERFORMSHUTDOWN)
 '   quit
@@ -13,12 +14,15 @@ Public Module mdlMain
     Public g_oData As clsServerData
     Public g_oListener As clsListener1
     Public g_sMinClientVersion As String = "0.0"
+    ''' <summary>The mail (SMTP) host sent in the e-mail details after a login (Server.cfg MAILHOST); none when empty.</summary>
+    Public g_sMailHost As String = ""
     Private ReadOnly m_dictSessions As New Dictionary(Of Integer, clsSession)
 
     Sub Main(ByVal args As String())
         Dim oCfg As New ClassLibrary.clsPersistValues(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Server.cfg"))
         Dim iPort As Integer = CInt(If(args.Length > 0, args(0), oCfg.ReadValue("PORT")))
         If oCfg.VariableExists("MINCLIENTVERSION") Then g_sMinClientVersion = oCfg.ReadValue("MINCLIENTVERSION")
+        If oCfg.VariableExists("MAILHOST") Then g_sMailHost = oCfg.ReadValue("MAILHOST")
         Dim sDataDir As String = If(args.Length > 1, args(1), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data"))
         If Not StartServer(iPort, sDataDir) Then Log("cannot listen on port " & iPort) : Exit Sub
         Do

@@ -40,7 +40,7 @@ Partial Public Class frmKitAcceptReject
         End Try
     End Sub
 
-    ''' <summary>Verify: the kit of the reference no. (or of the picked row) shows its holder, and Approve comes up.</summary>
+    ''' <summary>Verify: the kit of the reference no. (or of the picked row) shows its holder, and Approve and Reject come up.</summary>
     Private Sub btnView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnView.Click
         If Not HasRefNo() Then Exit Sub
         For r As Integer = C1FlexGrid1.Rows.Fixed To C1FlexGrid1.Rows.Count - 1
@@ -48,7 +48,7 @@ Partial Public Class frmKitAcceptReject
                 C1FlexGrid1.Row = r
                 xtbFirstName.Text = CStr(C1FlexGrid1(r, "FirstName"))
                 xtbPanNo.Text = CStr(C1FlexGrid1(r, "PanNo"))
-                btnApprove.Visible = True
+                btnApprove.Visible = True : btnReject.Visible = True
                 Exit Sub
             End If
         Next

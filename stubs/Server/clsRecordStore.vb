@@ -82,7 +82,7 @@ Public Class clsRecordStore
                 Next
                 If WhenMet(asWhen, sStruct, oValues) Then
                     SaveRow(oTable, oValues, asKey, oUser, oNew)
-                    Log(Path.GetFileNameWithoutExtension(sFile) & ": saved " & If(asKey.Length > 0, String.Join(" ", asKey.Select(Function(k) k & " " & oValues(k))), "a row"))
+                    Log(Path.GetFileNameWithoutExtension(sFile) & ": saved " & If(asKey.Length > 0, String.Join(" ", asKey.Select(Function(k) k & " " & If(oValues.ContainsKey(k), oValues(k), ""))), "a row"))
                 End If
             End If
             Dim lstRows As New List(Of String())

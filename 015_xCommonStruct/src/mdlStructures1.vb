@@ -2862,6 +2862,7 @@ Public Module mdlStructures1
         <Description("COMB_BSENSE_TERMINALWISE")> COMB_BSENSE_TERMINALWISE = 20558
         <Description("COMB_MARGIN_MONITOR")> COMB_MARGIN_MONITOR = 20559
         <Description("COMBINED_CASH_FO_SUMMARY")> COMBINED_CASH_FO_SUMMARY = 20560
+        <Description("CombinedSummaryCashFO")> CombinedSummaryCashFO = 20560
         <Description("COMBINED_CASH_MCX_QTY")> COMBINED_CASH_MCX_QTY = 20561
         <Description("COMBINED_CASH_MCXSX_QTY")> COMBINED_CASH_MCXSX_QTY = 20562
         <Description("COMBINED_CASH_QTY")> COMBINED_CASH_QTY = 20563

@@ -567,6 +567,7 @@ Partial Public Class MDImain
         Try
             If ofrmScripDashboard Is Nothing OrElse ofrmScripDashboard.IsDisposed Then ofrmScripDashboard = New frmScripDashboard
             ofrmScripDashboard.MdiParent = Me
+            ofrmScripDashboard.ReportView = eReportViewType.ScripDashboard
             mnuCLPosition_ScripDashboard.Enabled = False
             ofrmScripDashboard.Title = mnuCLPosition_ScripDashboard.Text
             Add2HT(ofrmScripDashboard, mnuCLPosition_ScripDashboard)

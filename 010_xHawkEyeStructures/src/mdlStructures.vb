@@ -2495,6 +2495,8 @@ Partial Public Module mdlStructures
         SellUnderlyingShare_Derivative
         SpotRate_Adjustment
         SpotRate_Conversion
+        ' The scrip dashboard's view: its request and reply code is MessageCodes.ScripDashboard.
+        ScripDashboard
     End Enum
 
     ''' <summary>

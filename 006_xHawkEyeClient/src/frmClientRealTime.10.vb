@@ -312,6 +312,8 @@ Partial Public Class frmClientRealTime
                     Dim oPositionStruct As New ClientPosnRequest()
                     oPositionStruct.LoginID = GetLoginIDForDataReq.Trim()
                     UpdateTitleStartRequest()
+                    ' No arm routes this code: its reply comes back to the window that asked.
+                    RememberReportAsker(LoadMcxSummaryReq, Me)
                     SendData2Server(oPositionStruct, LoadMcxSummaryReq, -1)
                     ShowActivity(Now.TimeOfDay.ToString() & ":  MCX Summary Request ", False, False)
 

@@ -20,6 +20,7 @@ Partial Public Module mdlRes_HawkEye
                 ProcessDTNew(Bytes2Process, iMsgCode)
             Case MessageCodes.NCDEXLatestSPANNEW : ProcessNCDEXLATESTSPANResponseNew(Bytes2Process)
             Case MessageCodes.BSECOMMLatestSPANNEW : ProcessBSECOMMLATESTSPANResponseNew(Bytes2Process)
+            Case MessageCodes.NSECOMMLatestSPANNEW : ProcessNSECOMMLATESTSPANResponseNew(Bytes2Process)
             Case MessageCodes.MCXLatestSPANNEW : ProcessMCXLATESTSPANResponseNew(Bytes2Process)
             Case MessageCodes.KitStatusResponse, MessageCodes.ViewLimitRequestResp, MessageCodes.LoadPayOutResponse, MessageCodes.CTCLRefreshData,
                  MessageCodes.CSS_ClPersonalDetResp, MessageCodes.CSS_ClientDetailResponse, MessageCodes.CSS_LedgerBalanceResp, MessageCodes.CSS_HoldingPosn,

@@ -2038,7 +2038,9 @@ Public Module mdlStructures1
         <Description("BNPelnenorFNOM2MSummaryV")> BNPelnenorFNOM2MSummaryV = 19254
         <Description("FnoM2MSummaryVNew")> FnoM2MSummaryVNew = 19254
         <Description("JalbevikClPosnWithBOD")> JalbevikClPosnWithBOD = 19255
+        <Description("JalbevikClientPositionWithBOD")> JalbevikClientPositionWithBOD = 19255
         <Description("JalbevikAllClPosnWithBOD")> JalbevikAllClPosnWithBOD = 19256
+        <Description("JalbevikAllPosn")> JalbevikAllPosn = 19256
         <Description("JalbevikSummary")> JalbevikSummary = 19257
         <Description("JalbevikSummary")> JalbevikAllTrades = 19258
         <Description("Overall Scripwise Cash Summary")> ScripwiseCashSummary = 19259

@@ -58,7 +58,7 @@ Partial Public Class frmdevx2
             Dim oCode As xCommonStruct.mdlStructures1.MessageCodes
             If Not RequestCode(oCode) Then Exit Sub
             ShowCaption(Me, Title & " : Data Requested.... ", Cursors.WaitCursor)
-            SendClientPosnRequest("", oCode)
+            SendClientPosnRequest("", oCode, , , Me)
             ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " Request", False, False)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())

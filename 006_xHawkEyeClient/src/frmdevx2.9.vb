@@ -103,6 +103,11 @@ Partial Public Class frmdevx2
         End Try
     End Sub
 
+    ''' <summary>A reply that no arm routes comes back to the window that asked: the upper grid shows it.</summary>
+    Public Sub PopulateDtData(ByVal dtNew As DataTable)
+        PopulateUpperGrid(dtNew)
+    End Sub
+
 #End Region
 
 #Region "Named dual reports"

@@ -134,8 +134,10 @@ Partial Public Class MDImain
     Private Sub mnuCommodity_CombineReport_AllCommoditySummary_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_CombineReport_AllCommoditySummary.Click
         Try
             If ofrmAllCommoditySummary Is Nothing OrElse ofrmAllCommoditySummary.IsDisposed Then ofrmAllCommoditySummary = New frmCombinedClPosition
+            ofrmAllCommoditySummary.ReportType = eReportType.AllCommoditySummary
             ofrmAllCommoditySummary.Title = "All Commodity Summary"
             ShowCommCurrReport(ofrmAllCommoditySummary, mnuCommodity_CombineReport_AllCommoditySummary)
+            ofrmAllCommoditySummary.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -237,8 +239,10 @@ Partial Public Class MDImain
     Private Sub mnuCommodity_CombineReport_CommArbitrage_CommArbritageIII_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_CombineReport_CommArbitrage_CommArbritageIII.Click
         Try
             If ofrmCommArbitrageReport3 Is Nothing OrElse ofrmCommArbitrageReport3.IsDisposed Then ofrmCommArbitrageReport3 = New frmCombinedClPosition
+            ofrmCommArbitrageReport3.ReportType = eReportType.CommArbritageIII
             ofrmCommArbitrageReport3.Title = "Arbitrage III"
             ShowCommCurrReport(ofrmCommArbitrageReport3, mnuCommodity_CombineReport_CommArbitrage_CommArbritageIII)
+            ofrmCommArbitrageReport3.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -247,8 +251,10 @@ Partial Public Class MDImain
     Private Sub mnuCommodity_CombineReport_CommArbitrage_CommArbritageReportI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_CombineReport_CommArbitrage_CommArbritageReportI.Click
         Try
             If ofrmCommArbitrageReportI Is Nothing OrElse ofrmCommArbitrageReportI.IsDisposed Then ofrmCommArbitrageReportI = New frmCombinedClPosition
+            ofrmCommArbitrageReportI.ReportType = eReportType.CommArbitrageReportI
             ofrmCommArbitrageReportI.Title = "Arbitrage Report I"
             ShowCommCurrReport(ofrmCommArbitrageReportI, mnuCommodity_CombineReport_CommArbitrage_CommArbritageReportI)
+            ofrmCommArbitrageReportI.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -402,8 +408,10 @@ Partial Public Class MDImain
     Private Sub mnuCommodity_CombineReport_MCXNCDEXSummary_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_CombineReport_MCXNCDEXSummary.Click
         Try
             If ofrmMCXNCDEXSummary Is Nothing OrElse ofrmMCXNCDEXSummary.IsDisposed Then ofrmMCXNCDEXSummary = New frmCombinedClPosition
+            ofrmMCXNCDEXSummary.ReportType = eReportType.MCXNCDEXSummary
             ofrmMCXNCDEXSummary.Title = "MCX NCDEX Summary"
             ShowCommCurrReport(ofrmMCXNCDEXSummary, mnuCommodity_CombineReport_MCXNCDEXSummary)
+            ofrmMCXNCDEXSummary.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1144,8 +1152,10 @@ Partial Public Class MDImain
     Private Sub mnuCurrency_MCXCurrency_M2MSummary_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCurrency_MCXCurrency_M2MSummary.Click
         Try
             If ofrmCUMCXCurrM2MSummary Is Nothing OrElse ofrmCUMCXCurrM2MSummary.IsDisposed Then ofrmCUMCXCurrM2MSummary = New frmCombinedClPosition
+            ofrmCUMCXCurrM2MSummary.ReportType = eReportType.MCXCURRM2MSummary
             ofrmCUMCXCurrM2MSummary.Title = "MCX-SX M2M Report"
             ShowCommCurrReport(ofrmCUMCXCurrM2MSummary, mnuCurrency_MCXCurrency_M2MSummary)
+            ofrmCUMCXCurrM2MSummary.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -1286,8 +1296,10 @@ Partial Public Class MDImain
     Private Sub mnuCurrency_NSECurrency_NSECurrM2MSummary_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCurrency_NSECurrency_NSECurrM2MSummary.Click
         Try
             If ofrmCUNSECurrM2MSummary Is Nothing OrElse ofrmCUNSECurrM2MSummary.IsDisposed Then ofrmCUNSECurrM2MSummary = New frmCombinedClPosition
+            ofrmCUNSECurrM2MSummary.ReportType = eReportType.NSECURRSUMMARYNEW
             ofrmCUNSECurrM2MSummary.Title = "NSE-SX M2M Summary"
             ShowCommCurrReport(ofrmCUNSECurrM2MSummary, mnuCurrency_NSECurrency_NSECurrM2MSummary)
+            ofrmCUNSECurrM2MSummary.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try

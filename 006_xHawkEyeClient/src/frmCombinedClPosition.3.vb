@@ -46,7 +46,7 @@ Partial Public Class frmCombinedClPosition
             If Not [Enum].TryParse(m_ReportType.ToString, True, oCode) Then oCode = xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST
             xtbClientCode.Text = sClient
             UpdateTitleStartRequest()
-            SendClientPosnRequest(sClient, oCode, sSegment)
+            SendClientPosnRequest(sClient, oCode, sSegment, , Me)
             ShowActivity(Now.TimeOfDay.ToString & ": " & Title & " Request :: " & sClient, False, False)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
@@ -140,6 +140,11 @@ Partial Public Class frmCombinedClPosition
     ''' <summary>A table reply shown in the upper grid, read-only, columns sized to the data.</summary>
     Public Sub PopulateUpperTable(ByVal dtNew As DataTable)
         ShowTableInFlexGrid(Me, c1fgUpperGrid, dtNew, Title, AddressOf UpdateTitlePopulateDone)
+    End Sub
+
+    ''' <summary>A reply that no arm routes comes back to the window that asked: the upper grid shows it.</summary>
+    Public Sub PopulateDtData(ByVal dtNew As DataTable)
+        PopulateUpperTable(dtNew)
     End Sub
 
     Public Sub PopulateParamRequest(ByVal dtNew As DataTable)

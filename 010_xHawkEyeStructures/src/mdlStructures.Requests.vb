@@ -1494,6 +1494,12 @@ Partial Public Module mdlStructures
         NSEBSESummary
         BrWiseFNOM2MSummary
         ScripAnalysis
+        AllCommoditySummary
+        MCXNCDEXSummary
+        CommArbritageIII
+        CommArbitrageReportI
+        MCXCURRM2MSummary
+        NSECURRSUMMARYNEW
     End Enum
 
 End Module

@@ -66,6 +66,11 @@ Partial Public Class frmClientRealTime
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
+
+    ''' <summary>A closed window asks no more: the auto-refresh timer stops with it.</summary>
+    Private Sub frmClientRealTime_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        tmrClRealTime.Stop()
+    End Sub
 #End Region
 
     ''' <summary>

@@ -66,6 +66,11 @@ Partial Public Class frmClientRealTime
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
         End Try
     End Sub
+
+    ''' <summary>The auto refresh stops with the window (its timer would go on asking after the close).</summary>
+    Private Sub frmClientRealTime_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        tmrClRealTime.Stop()
+    End Sub
 #End Region
 
     ''' <summary>
@@ -173,7 +178,7 @@ Partial Public Class frmClientRealTime
                 Exit Sub
             End If
             UpdateTitleStartRequest()
-            SendClientPosnRequest(If(sClientCode, "").Trim, oCode, , iDataWithZero, Me)
+            SendClientPosnRequest(xtbClientCode.Text.Trim, oCode, , iDataWithZero, Me)
             ShowActivity(Now.TimeOfDay.ToString() & ": " & Title & " Request", False, False)
         Catch ex As Exception
             Me.Cursor = Cursors.Default

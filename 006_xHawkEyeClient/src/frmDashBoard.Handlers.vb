@@ -46,9 +46,10 @@ Partial Public Class frmDashBoard
         End Try
     End Sub
 
-    ''' <summary>Save As shows only when the grid under the menu has rows.</summary>
+    ''' <summary>Save As shows only when the grid under the menu has rows; Client Code always (Mono routes no shortcut key, its F2, to a context menu).</summary>
     Private Sub cmnuCRISP_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cmnuCRISP.Opening
         Dim grd As C1FlexGrid = TryCast(cmnuCRISP.SourceControl, C1FlexGrid)
+        cmnuClientCode.Visible = True
         cmnuSaveAs.Visible = grd IsNot Nothing AndAlso grd.Rows.Count > grd.Rows.Fixed
     End Sub
 

@@ -47,10 +47,9 @@ Partial Public Class frmSummary
         ShowReportError(Me, Title, sMsg, tlpTotalRecords)
     End Sub
 
-    ''' <summary>The branch tree is asked for as the window opens; the summary grid's right-click menu is the report menu.</summary>
+    ''' <summary>The branch tree is asked for as the window opens.</summary>
     Private Sub frmSummary_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
-            CfgReport.ContextMenuStrip = cmnuClntRealTime
             AskServer(MessageCodes.GetBranchID, "")
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
@@ -153,28 +152,27 @@ Partial Public Class frmSummary
         End Try
     End Sub
 
-    ''' <summary>A click picks the row the report menu acts on, in the grid clicked.</summary>
+    ''' <summary>A click picks the row under the mouse, in the grid clicked, as the row the report menu acts on.</summary>
     Private Sub Grid_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CfgReport.Click, cfgBrSummaryDetails.Click
         sCallerGridforMenu = CType(sender, C1FlexGrid).Name
-        m_iCurrRow = CType(sender, C1FlexGrid).Row
+        m_iCurrRow = CType(sender, C1FlexGrid).MouseRow
     End Sub
 
-    ''' <summary>A right click on the details picks the row under the mouse and shows the report menu there.</summary>
-    Private Sub cfgBrSummaryDetails_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles cfgBrSummaryDetails.MouseDown
+    ''' <summary>A right click on either grid picks the row under the mouse and shows the report menu there.</summary>
+    Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles CfgReport.MouseDown, cfgBrSummaryDetails.MouseDown
         Try
             If e.Button <> MouseButtons.Right Then Exit Sub
-            sCallerGridforMenu = cfgBrSummaryDetails.Name
-            m_iCurrRow = cfgBrSummaryDetails.MouseRow
-            cmnuClntRealTime.Show(cfgBrSummaryDetails, e.Location)
+            Grid_Click(sender, e)
+            cmnuClntRealTime.Show(CType(sender, C1FlexGrid), e.Location)
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
     End Sub
 
-    ''' <summary>A double click on a summary row asks for that client's details.</summary>
-    Private Sub CfgReport_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles CfgReport.DoubleClick
+    ''' <summary>A double click on a row of either grid, or Trade Details on the picked row, asks for that client's details (its trades per scrip).</summary>
+    Private Sub CfgReport_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles CfgReport.DoubleClick, cfgBrSummaryDetails.DoubleClick, cmnuTradeDetails.Click
         Try
-            Grid_Click(CfgReport, e)
+            If TypeOf sender Is C1FlexGrid Then Grid_Click(sender, e)
             Dim sClient As String = RowValue("ClientCode")
             If sClient <> "" Then AskServer(MessageCodes.BranchSummaryEntityWiseDetails, sClient)
         Catch ex As Exception
@@ -194,23 +192,23 @@ Partial Public Class frmSummary
         Return If(grd(m_iCurrRow, sColumn), "").ToString.Trim
     End Function
 
-    ''' <summary>The report menu shows the commands that fit the picked grid's columns.</summary>
+    ''' <summary>The report menu shows the commands that fit the picked grid and row: a drill-down where the row fills its column.</summary>
     Private Sub cmnuClntRealTime_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cmnuClntRealTime.Opening
         Try
             Dim grd As C1FlexGrid = MenuGrid()
             Dim bRows As Boolean = grd.Rows.Count > grd.Rows.Fixed
-            Dim bClient As Boolean = bRows AndAlso grd.Cols.IndexOf("ClientCode") >= 0
+            Dim Fills = Function(sColumn As String) m_iCurrRow >= grd.Rows.Fixed AndAlso m_iCurrRow < grd.Rows.Count AndAlso grd.Cols.IndexOf(sColumn) >= 0 AndAlso If(grd(m_iCurrRow, sColumn), "").ToString.Trim <> ""
             cmnuSaveAs.Visible = bRows
             cmnuVerticalView.Visible = bRows
-            For Each oItem As ToolStripMenuItem In {cmnuCLPosnIntFNO, cmnuClWiseBSECashTrades, cmnuClWiseNSECashTrades, cmnuClWiseNSEFNOTrades}
-                oItem.Visible = bClient
+            For Each oItem As ToolStripMenuItem In {cmnuTradeDetails, cmnuCLPosnIntFNO, cmnuClWiseBSECashTrades, cmnuClWiseNSECashTrades, cmnuClWiseNSEFNOTrades}
+                oItem.Visible = Fills("ClientCode")
             Next
-            cmnuBranchPosn.Visible = bRows AndAlso grd.Cols.IndexOf("BranchId") >= 0
+            cmnuBranchPosn.Visible = Fills("BranchId")
             For Each oItem As ToolStripMenuItem In {cmnuBCashTerminalwiseCl, cmnuNCashTerminalwiseCl, cmnuNFNOTerminalwiseCl}
-                oItem.Visible = bRows AndAlso grd.Cols.IndexOf("TerminalID") >= 0
+                oItem.Visible = Fills("TerminalID")
             Next
-            cmnuScripClMargin.Visible = bRows AndAlso grd.Cols.IndexOf("Symbol") >= 0
-            cmnuScripWiseTO.Visible = cmnuScripClMargin.Visible
+            cmnuScripClMargin.Visible = Fills("Symbol")
+            cmnuScripWiseTO.Visible = Fills("Symbol")
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -260,10 +258,30 @@ Partial Public Class frmSummary
     End Sub
 
     ''' <summary>
+    ''' CreatePriviNex: where the login may create it, 029 builds the square-off (maal fodo) file for the picked
+    ''' row's client from its net margin (in paise; a negative one is squared off), and the user is told how it went.
+    ''' </summary>
+    Private Sub cmnuCreateMaalFodoFile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuCreateMaalFodoFile.Click
+        Try
+            If Not g_bCanCreateMaalFodo Then Exit Sub
+            Dim oReq As New MaalFodoRequest
+            ReDim oReq.MaalFodoReqDet(0)
+            oReq.MaalFodoReqDet(0).ClientCode = RowValue("ClientCode")
+            If oReq.MaalFodoReqDet(0).ClientCode.Trim = "" Then Exit Sub
+            oReq.MaalFodoReqDet(0).LedgBal = CLng(Val(RowValue("NetMargin")) * 100)
+            Using frmPriviNex As New xPriviNex.frmPriviNexNormal
+                MessageBox.Show(Me, If(frmPriviNex.CreatePriviNex4ReqClients(New ArrayList From {oReq}), "Square Off File Created", "Unable to Square Off File Created"), Title)
+            End Using
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Opens the report window of the menus kept in the field, narrowed to the picked row's value
     ''' of the column (its client, branch, terminal or scrip), or asks the open one again for it.
     ''' </summary>
-    Private Sub OpenRowReport(ByRef oForm As frmClientRealTime, ByVal oView As eReportViewType, ByVal sTitle As String, ByVal mnuItem As ToolStripMenuItem, ByVal sColumn As String)
+    Private Sub OpenRowReport(ByRef oForm As frmClientRealTime, ByVal oView As eReportViewType, ByVal mnuItem As ToolStripMenuItem, ByVal sColumn As String)
         Try
             Dim sCode As String = RowValue(sColumn)
             If sCode = "" Then Exit Sub
@@ -271,47 +289,47 @@ Partial Public Class frmSummary
                 oForm = New frmClientRealTime
                 oForm.MdiParent = g_objMDIMain
                 oForm.ReportView = oView
-                oForm.Title = sTitle
+                oForm.Title = mnuItem.Text
                 mnuItem.Enabled = False
+                g_objMDIMain.Add2HT(oForm, mnuItem)
             End If
             oForm.xtbClientCode.Text = sCode
-            oForm.Show()
+            If oForm.Visible Then oForm.PerformRetriveData() Else oForm.Show()
             oForm.BringToFront()
-            oForm.PerformRetriveData()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
     End Sub
 
     Private Sub cmnuCLPosnIntFNO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuCLPosnIntFNO.Click
-        OpenRowReport(ofrmClientpositionIntraFNO, eReportViewType.ClientPositionIntraFNO, "Intraday FNO", g_objMDIMain.mnuCLPosition_IntFNO, "ClientCode")
+        OpenRowReport(ofrmClientpositionIntraFNO, eReportViewType.ClientPositionIntraFNO, g_objMDIMain.mnuCLPosition_IntFNO, "ClientCode")
     End Sub
     Private Sub cmnuClWiseBSECashTrades_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuClWiseBSECashTrades.Click
-        OpenRowReport(ofrmCustBCTrades, eReportViewType.rptRT_CLBSECASH_Current, "Client Wise BSE Cash Trades", g_objMDIMain.mnuCustomer_BCTrades, "ClientCode")
+        OpenRowReport(ofrmCustBCTrades, eReportViewType.CustBCTrades, g_objMDIMain.mnuCustomer_BCTrades, "ClientCode")
     End Sub
     Private Sub cmnuClWiseNSECashTrades_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuClWiseNSECashTrades.Click
-        OpenRowReport(ofrmCustNCTrades, eReportViewType.rptRT_CLNSECASH_Current, "Client Wise NSE Cash Trades", g_objMDIMain.mnuCustomer_NCTrades, "ClientCode")
+        OpenRowReport(ofrmCustNCTrades, eReportViewType.CustNCTrades, g_objMDIMain.mnuCustomer_NCTrades, "ClientCode")
     End Sub
     Private Sub cmnuClWiseNSEFNOTrades_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuClWiseNSEFNOTrades.Click
-        OpenRowReport(ofrmCustNDTrades, eReportViewType.rptRT_CLNSEFNO_Current, "Client Wise NSE FNO Trades", g_objMDIMain.mnuCustomer_NDTrades, "ClientCode")
+        OpenRowReport(ofrmCustNDTrades, eReportViewType.CustNDTrades, g_objMDIMain.mnuCustomer_NDTrades, "ClientCode")
     End Sub
     Private Sub cmnuBranchPosn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuBranchPosn.Click
-        OpenRowReport(oFrmNetPosition, eReportViewType.rptRTSt_BranchPosn, "Branch Position", g_objMDIMain.mnuMarginReports_BranchPosn, "BranchId")
+        OpenRowReport(oFrmNetPosition, eReportViewType.NetPositionBranchWise, g_objMDIMain.mnuMarginReports_BranchPosn, "BranchId")
     End Sub
     Private Sub cmnuBCashTerminalwiseCl_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuBCashTerminalwiseCl.Click
-        OpenRowReport(ofrmCLWiseBCashTerminal, eReportViewType.Cl_WiseBCashTerminal, "Client Wise BSE Cash Terminal Summary", g_objMDIMain.mnuCustomer_TerminalSummary_CLWiseBCashTerminal, "TerminalID")
+        OpenRowReport(ofrmCLWiseBCashTerminal, eReportViewType.CLWiseBCashTerminal, g_objMDIMain.mnuCustomer_TerminalSummary_CLWiseBCashTerminal, "TerminalID")
     End Sub
     Private Sub cmnuNCashTerminalwiseCl_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuNCashTerminalwiseCl.Click
-        OpenRowReport(ofrmCLWiseNCashTerminal, eReportViewType.Cl_WiseNCashTerminal, "Client Wise NSE Cash Terminal Summary", g_objMDIMain.mnuCustomer_TerminalSummary_CLWiseNCashTerminal, "TerminalID")
+        OpenRowReport(ofrmCLWiseNCashTerminal, eReportViewType.CLWiseNCashTerminal, g_objMDIMain.mnuCustomer_TerminalSummary_CLWiseNCashTerminal, "TerminalID")
     End Sub
     Private Sub cmnuNFNOTerminalwiseCl_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuNFNOTerminalwiseCl.Click
-        OpenRowReport(ofrmCLWiseNFNOTerminal, eReportViewType.rptRTSt_ClientNSEFNO_Current, "Client Wise NSE FNO Terminal Summary", g_objMDIMain.mnuCustomer_TerminalSummary_CLWiseNFNOTerminal, "TerminalID")
+        OpenRowReport(ofrmCLWiseNFNOTerminal, eReportViewType.CLWiseNFNOTerminal, g_objMDIMain.mnuCustomer_TerminalSummary_CLWiseNFNOTerminal, "TerminalID")
     End Sub
     Private Sub cmnuScripClMargin_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuScripClMargin.Click
-        OpenRowReport(oFrmScripClMgn, eReportViewType.ScripwiseClMarginDetailsAPI, "Scrip Wise Client Margin", g_objMDIMain.mnuMarginReports_ScripWiseClMgn, "Symbol")
+        OpenRowReport(oFrmScripClMgn, eReportViewType.ScripClientWiseMgn, g_objMDIMain.mnuMarginReports_ScripWiseClMgn, "Symbol")
     End Sub
     Private Sub cmnuScripWiseTO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuScripWiseTO.Click
-        OpenRowReport(ofrmTNSECashTO, eReportViewType.rptRTPT_NSECash_ScripWiseTO, "Scrip Wise NSE Cash Turn-Over", g_objMDIMain.mnuTradesData_TurnoverData_TNSECashTO, "Symbol")
+        OpenRowReport(ofrmTNSECashTO, eReportViewType.TotalNSECashTO, g_objMDIMain.mnuTradesData_TurnoverData_TNSECashTO, "Symbol")
     End Sub
 
 End Class

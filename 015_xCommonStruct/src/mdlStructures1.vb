@@ -2038,7 +2038,9 @@ Public Module mdlStructures1
         <Description("BNPelnenorFNOM2MSummaryV")> BNPelnenorFNOM2MSummaryV = 19254
         <Description("FnoM2MSummaryVNew")> FnoM2MSummaryVNew = 19254
         <Description("JalbevikClPosnWithBOD")> JalbevikClPosnWithBOD = 19255
+        <Description("JalbevikClientPositionWithBOD")> JalbevikClientPositionWithBOD = 19255
         <Description("JalbevikAllClPosnWithBOD")> JalbevikAllClPosnWithBOD = 19256
+        <Description("JalbevikAllPosn")> JalbevikAllPosn = 19256
         <Description("JalbevikSummary")> JalbevikSummary = 19257
         <Description("JalbevikSummary")> JalbevikAllTrades = 19258
         <Description("Overall Scripwise Cash Summary")> ScripwiseCashSummary = 19259
@@ -2862,6 +2864,7 @@ Public Module mdlStructures1
         <Description("COMB_BSENSE_TERMINALWISE")> COMB_BSENSE_TERMINALWISE = 20558
         <Description("COMB_MARGIN_MONITOR")> COMB_MARGIN_MONITOR = 20559
         <Description("COMBINED_CASH_FO_SUMMARY")> COMBINED_CASH_FO_SUMMARY = 20560
+        <Description("CombinedSummaryCashFO")> CombinedSummaryCashFO = 20560
         <Description("COMBINED_CASH_MCX_QTY")> COMBINED_CASH_MCX_QTY = 20561
         <Description("COMBINED_CASH_MCXSX_QTY")> COMBINED_CASH_MCXSX_QTY = 20562
         <Description("COMBINED_CASH_QTY")> COMBINED_CASH_QTY = 20563

@@ -170,6 +170,7 @@ Partial Public Class MDImain
             ofrmCombinedScripWiseCommQty.ReportType = eReportType.Commodity_CombinedScripsWiseQtyDtl1
             ofrmCombinedScripWiseCommQty.Title = "Combined Scrip Wise Qty"
             ShowCommCurrReport(ofrmCombinedScripWiseCommQty, mnuCommodity_CombineReport_CombScripWiseQty)
+            ofrmCombinedScripWiseCommQty.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -949,8 +950,10 @@ Partial Public Class MDImain
     Private Sub mnuCurrency_CombinedReports_CombScripWiseQty_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCurrency_CombinedReports_CombScripWiseQty.Click
         Try
             If ofrmCombinedScripWiseCurrQty Is Nothing OrElse ofrmCombinedScripWiseCurrQty.IsDisposed Then ofrmCombinedScripWiseCurrQty = New frmCombinedClPosition
+            ofrmCombinedScripWiseCurrQty.ReportType = eReportType.ElmeVexCurrencySummary
             ofrmCombinedScripWiseCurrQty.Title = "Combined ScripWise Qty"
             ShowCommCurrReport(ofrmCombinedScripWiseCurrQty, mnuCurrency_CombinedReports_CombScripWiseQty)
+            ofrmCombinedScripWiseCurrQty.SendReportRequest()
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try

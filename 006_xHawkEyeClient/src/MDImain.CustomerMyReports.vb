@@ -796,11 +796,12 @@ Partial Public Class MDImain
         Try
             If ofrmCombinedMCXSXCashQty Is Nothing OrElse ofrmCombinedMCXSXCashQty.IsDisposed Then ofrmCombinedMCXSXCashQty = New frmCombinedClPosition
             ofrmCombinedMCXSXCashQty.MdiParent = Me
-            ofrmCombinedMCXSXCashQty.ReportType = eReportType.ScripWise
+            ofrmCombinedMCXSXCashQty.ReportType = eReportType.CombinedCashQty_MCXSXCOMM
             mnuTradesData_ScripWiseData_CombinedScripWiseMCXSXCashQty.Enabled = False
             ofrmCombinedMCXSXCashQty.Title = mnuTradesData_ScripWiseData_CombinedScripWiseMCXSXCashQty.Text
             Add2HT(ofrmCombinedMCXSXCashQty, sender)
             ofrmCombinedMCXSXCashQty.Show()
+            ofrmCombinedMCXSXCashQty.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -810,11 +811,12 @@ Partial Public Class MDImain
         Try
             If ofrmCombinedMCXSXFNOQty Is Nothing OrElse ofrmCombinedMCXSXFNOQty.IsDisposed Then ofrmCombinedMCXSXFNOQty = New frmCombinedClPosition
             ofrmCombinedMCXSXFNOQty.MdiParent = Me
-            ofrmCombinedMCXSXFNOQty.ReportType = eReportType.ScripWise
+            ofrmCombinedMCXSXFNOQty.ReportType = eReportType.CombinedQtyNew_MCXSXComm
             mnuTradesData_ScripWiseData_CombinedScripWiseMCXSXFNOQty.Enabled = False
             ofrmCombinedMCXSXFNOQty.Title = mnuTradesData_ScripWiseData_CombinedScripWiseMCXSXFNOQty.Text
             Add2HT(ofrmCombinedMCXSXFNOQty, sender)
             ofrmCombinedMCXSXFNOQty.Show()
+            ofrmCombinedMCXSXFNOQty.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try

@@ -1500,6 +1500,9 @@ Partial Public Module mdlStructures
         CommArbitrageReportI
         MCXCURRM2MSummary
         NSECURRSUMMARYNEW
+        CombinedCashQty_MCXSXCOMM
+        CombinedQtyNew_MCXSXComm
+        ElmeVexCurrencySummary
     End Enum
 
 End Module

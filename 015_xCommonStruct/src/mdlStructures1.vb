@@ -697,9 +697,11 @@ Public Module mdlStructures1
         <Description("")> CurrArbitrageReportI = &H27A
         <Description("")> CurrArbitrageReportIDetails = &H27B
         <Description("Combined Currency Client Position Report")> CurrCombinedClPosition = &H27C
+        <Description("ScripWisePositionSummary_MCXIntraDay")> ScripWisePositionSummary_MCXIntraDay = &H27C
         <Description("Commodity Margin Summary II Request")> SRECommodityMarginSummaryII = &H27D
         <Description("Commodity Margin Summary II Details")> SRECommodityMarginSummaryIIDetails = &H27E
         <Description("")> ElmeVexCommoditySummary = &H280
+        <Description("Commodity_CombinedScripsWiseQtyDtl1")> Commodity_CombinedScripsWiseQtyDtl1 = &H280
         ''' <summary>
         ''' &amp;H19F0 is 6640, well away from ElmeVexCommoditySummary (&amp;H280 = 640).
         ''' </summary>
@@ -1803,6 +1805,7 @@ Public Module mdlStructures1
         <Description("MCX-SX M2M FNO Summary III")> MCXSXFNOM2MSummaryIII = 18038
         <Description("Client Details")> MCXSXFNOM2MSummaryVDetail = 18039
         <Description("MCX-SX M2M FNO Summary V")> MCXSXFNOM2MSummaryV = 18040
+        <Description("MCXSXFnoM2MSummVSDet")> MCXSXFnoM2MSummVSDet = 18040
         <Description("MCX-SX FNO Scrip Wise Margin")> MCXSXFNOScripWiseMargin = 18041
         <Description("MCXSXFNOScripWiseMgn")> MCXSXFNOScripWiseMgn = 18041
         <Description("MCX-SX FNO Scrip Wise Client Margin")> MCXSXFNOScripWiseClientMargin = 18042

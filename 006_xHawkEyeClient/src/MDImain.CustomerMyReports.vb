@@ -44,10 +44,12 @@ Partial Public Class MDImain
         Try
             If ofrmBrWiseMCXSXFNOSummary Is Nothing OrElse ofrmBrWiseMCXSXFNOSummary.IsDisposed Then ofrmBrWiseMCXSXFNOSummary = New frmCombinedClPosition
             ofrmBrWiseMCXSXFNOSummary.MdiParent = Me
+            ofrmBrWiseMCXSXFNOSummary.ReportType = eReportType.MCXSXFNOBRSUMM
             mnuCustomer_BrWiseSummary_BrWiseMCXSXFNOSummary.Enabled = False
             ofrmBrWiseMCXSXFNOSummary.Title = mnuCustomer_BrWiseSummary_BrWiseMCXSXFNOSummary.Text
             Add2HT(ofrmBrWiseMCXSXFNOSummary, sender)
             ofrmBrWiseMCXSXFNOSummary.Show()
+            ofrmBrWiseMCXSXFNOSummary.SendReportRequest()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try

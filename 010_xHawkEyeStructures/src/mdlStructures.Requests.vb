@@ -1503,6 +1503,7 @@ Partial Public Module mdlStructures
         CombinedCashQty_MCXSXCOMM
         CombinedQtyNew_MCXSXComm
         ElmeVexCurrencySummary
+        MCXSXFNOBRSUMM
     End Enum
 
 End Module

@@ -142,7 +142,7 @@ Partial Public Class frmCombinedClPosition
         ShowTableInFlexGrid(Me, c1fgUpperGrid, dtNew, Title, AddressOf UpdateTitlePopulateDone)
     End Sub
 
-    ''' <summary>A reply under the window's own request code that no arm routes comes back here: the upper grid shows it.</summary>
+    ''' <summary>A reply that no arm routes comes back to the window that asked: the upper grid shows it.</summary>
     Public Sub PopulateDtData(ByVal dtNew As DataTable)
         PopulateUpperTable(dtNew)
     End Sub

@@ -1494,6 +1494,16 @@ Partial Public Module mdlStructures
         NSEBSESummary
         BrWiseFNOM2MSummary
         ScripAnalysis
+        AllCommoditySummary
+        MCXNCDEXSummary
+        CommArbritageIII
+        CommArbitrageReportI
+        MCXCURRM2MSummary
+        NSECURRSUMMARYNEW
+        CombinedCashQty_MCXSXCOMM
+        CombinedQtyNew_MCXSXComm
+        ElmeVexCurrencySummary
+        MCXSXFNOBRSUMM
     End Enum
 
 End Module

@@ -507,7 +507,7 @@ Partial Public Class MDImain
     ''' <summary>The exchange member master (entry screen); it asks for a member as its id is entered.</summary>
     Private Sub mnuCMTMUtils_Masters_Members_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCMTMUtils_Masters_Members.Click
         Try
-            If ofrmExchangeMemberMaster Is Nothing OrElse ofrmExchangeMemberMaster.IsDisposed Then ofrmExchangeMemberMaster = New xHawkeyeClientUtil.frmMaster(mnuCMTMUtils_Masters_Members, eMasterData.ExchMember)
+            If ofrmExchangeMemberMaster Is Nothing OrElse ofrmExchangeMemberMaster.IsDisposed Then ofrmExchangeMemberMaster = New xHawkeyeClientUtil.frmMaster(mnuCMTMUtils_Masters_Members, eMasterData.ExchMember) With {.gblvar = gblVar}
             ofrmExchangeMemberMaster.MdiParent = Me
             mnuCMTMUtils_Masters_Members.Enabled = False
             ofrmExchangeMemberMaster.Text = "Exchange"

@@ -8,6 +8,7 @@
 '                                  non-empty columns; a new row with no key gets the next number
 '   #@date <Column> <Member>       the column takes the request's member, a whole number of seconds
 '                                  since 1980, as a yyyy-MM-dd date
+'   #@as <Column> <Member>         the column takes the request's member of another name
 '   #@new <Column> <Value>         the value a new row's column takes when the request has none
 '   #@when <Member> <Value> [...]  a #@save request saves only when its member has one of the
 '                                  values (an enum member by name), else it is only listed
@@ -60,12 +61,14 @@ Public Class clsRecordStore
             Dim asKey As String() = {}, iReply As Integer = 0, sStruct As String = Nothing, asWhen As String() = Nothing, asMatch As String() = {}
             Dim oNew As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
             Dim oDates As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+            Dim oAs As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
             For Each sLine As String In asLines
                 Dim asWords As String() = Words(sLine)
                 If asWords.Length < 2 Then Continue For
                 If asWords(0) = "#@key" Then asKey = asWords.Skip(1).ToArray
                 If asWords(0) = "#@match" Then asMatch = asWords.Skip(1).ToArray
                 If asWords(0) = "#@date" AndAlso asWords.Length > 2 Then oDates(asWords(1)) = asWords(2)
+                If asWords(0) = "#@as" AndAlso asWords.Length > 2 Then oAs(asWords(1)) = asWords(2)
                 If asWords(0) = "#@new" Then oNew(asWords(1)) = String.Join(" ", asWords.Skip(2))
                 If asWords(0) = "#@reply" Then iReply = clsReportFile.CodeOf(asWords(1))
                 If asWords(0) = "#@when" Then asWhen = asWords.Skip(1).ToArray
@@ -79,6 +82,9 @@ Public Class clsRecordStore
                 For Each oDate As KeyValuePair(Of String, String) In oDates
                     Dim dSecs As Double = Val(If(oValues.ContainsKey(oDate.Value), oValues(oDate.Value), ""))
                     oValues(oDate.Key) = If(dSecs > 0 AndAlso dSecs < UInteger.MaxValue, Text(ClassLibrary.mdlCommon.N2D(CUInt(dSecs))), "")
+                Next
+                For Each oCol As KeyValuePair(Of String, String) In oAs
+                    If oValues.ContainsKey(oCol.Value) Then oValues(oCol.Key) = oValues(oCol.Value)
                 Next
                 If WhenMet(asWhen, sStruct, oValues) Then
                     SaveRow(oTable, oValues, asKey, oUser, oNew)

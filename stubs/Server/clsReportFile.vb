@@ -17,13 +17,15 @@ Public Class clsReportFile
         Public Code As Integer
         Public IsTable As Boolean
         Public StructName As String = ""
+        ''' <summary>The column that the request's client code narrows (@client; ClientCode unless the file says).</summary>
+        Public ClientColumn As String = "ClientCode"
         Public Columns As String() = New String() {}
         Public ReadOnly Rows As New List(Of String())
     End Class
 
     Public Sub New(ByVal sFile As String)
         Name = Path.GetFileNameWithoutExtension(sFile)
-        Dim oReply As clsReply = Nothing
+        Dim oReply As clsReply = Nothing, sClientColumn As String = "ClientCode"
         For Each sLine As String In File.ReadAllLines(sFile)
             If sLine.StartsWith("#") OrElse sLine.Trim = "" Then Continue For
             Dim asWords As String() = sLine.Trim.Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
@@ -31,8 +33,10 @@ Public Class clsReportFile
                 For i As Integer = 1 To asWords.Length - 1
                     RequestCodes.Add(CodeOf(asWords(i)))
                 Next
+            ElseIf asWords(0).ToLower = "@client" Then
+                sClientColumn = asWords(1)
             ElseIf asWords(0).ToLower = "@reply" Then
-                oReply = New clsReply With {.Code = CodeOf(asWords(1)), .IsTable = asWords(2).ToLower = "table"}
+                oReply = New clsReply With {.Code = CodeOf(asWords(1)), .IsTable = asWords(2).ToLower = "table", .ClientColumn = sClientColumn}
                 If asWords.Length > 3 Then oReply.StructName = asWords(3)
                 Replies.Add(oReply)
             ElseIf oReply Is Nothing Then
@@ -59,7 +63,7 @@ Public Class clsReportFile
     ''' </summary>
     Public Shared Function Narrow(ByVal oReply As clsReply, ByVal oReq As clsRequest, ByVal oUser As Dictionary(Of String, String)) As List(Of String())
         Dim lstRows As New List(Of String())
-        Dim iClient As Integer = Array.FindIndex(oReply.Columns, Function(s) String.Compare(s, "ClientCode", True) = 0)
+        Dim iClient As Integer = Array.FindIndex(oReply.Columns, Function(s) String.Compare(s, oReply.ClientColumn, True) = 0)
         Dim iSeg As Integer = Array.FindIndex(oReply.Columns, Function(s) String.Compare(s, "Segment", True) = 0)
         Dim iBranch As Integer = Array.FindIndex(oReply.Columns, Function(s) String.Compare(s, "BranchCode", True) = 0)
         Dim iDate As Integer = Array.FindIndex(oReply.Columns, Function(s) String.Compare(s, "Date", True) = 0)

@@ -68,22 +68,23 @@ Partial Public Class MDImain
 
 #Region "Margin calculators"
     ''' <summary>
-    ''' Opens a margin calculator in its field and asks for the client positions it works on, under
-    ''' the code whose reply ProcessDataHawkEye routes to that field. The NCDEX and both currency
+    ''' Opens a margin calculator in its field with the view named like the code whose reply
+    ''' ProcessDataHawkEye routes to that field, so the window asks for the client positions it works
+    ''' on as it opens and on Refresh. The NCDEX and both currency
     ''' calculators share ofrmMgnCalcCurr: one open for another item is closed first (giving that
     ''' item back), so each item shows its own positions.
     ''' </summary>
-    Private Sub ShowMarginCalc(ByRef oForm As frmMarginCalc, ByVal oItem As ToolStripMenuItem, ByVal iCode As MessageCodes)
+    Private Sub ShowMarginCalc(ByRef oForm As frmMarginCalc, ByVal oItem As ToolStripMenuItem, ByVal oView As eReportViewType)
         If oForm IsNot Nothing AndAlso Not oForm.IsDisposed Then oForm.Close()
         oForm = New frmMarginCalc
+        oForm.ReportView = oView
         oForm.Title = oItem.Text
         ShowCommCurrReport(oForm, oItem)
-        SendClientPosnRequest("", iCode)
     End Sub
 
     Private Sub mnuCommodity_MCX_MarginCalc_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_MCX_MarginCalc.Click
         Try
-            ShowMarginCalc(ofrmMgnCalcComm, mnuCommodity_MCX_MarginCalc, MessageCodes.MarginCalcMCXCommNew)
+            ShowMarginCalc(ofrmMgnCalcComm, mnuCommodity_MCX_MarginCalc, eReportViewType.MarginCalcMCXCommNew)
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -91,7 +92,7 @@ Partial Public Class MDImain
 
     Private Sub mnuCommodity_NCDEX_MarginCalc_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_NCDEX_MarginCalc.Click
         Try
-            ShowMarginCalc(ofrmMgnCalcCurr, mnuCommodity_NCDEX_MarginCalc, MessageCodes.MarginCalcNCDEXCommNew)
+            ShowMarginCalc(ofrmMgnCalcCurr, mnuCommodity_NCDEX_MarginCalc, eReportViewType.MarginCalcNCDEXCommNew)
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -99,7 +100,7 @@ Partial Public Class MDImain
 
     Private Sub mnuCurrency_NSECurrency_MarginCalc_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCurrency_NSECurrency_MarginCalc.Click
         Try
-            ShowMarginCalc(ofrmMgnCalcCurr, mnuCurrency_NSECurrency_MarginCalc, MessageCodes.MarginCalcNSECurrNew)
+            ShowMarginCalc(ofrmMgnCalcCurr, mnuCurrency_NSECurrency_MarginCalc, eReportViewType.MarginCalcNSECurrNew)
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -107,7 +108,7 @@ Partial Public Class MDImain
 
     Private Sub mnuCurrency_MCXCurrency_MarginCalc_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCurrency_MCXCurrency_MarginCalc.Click
         Try
-            ShowMarginCalc(ofrmMgnCalcCurr, mnuCurrency_MCXCurrency_MarginCalc, MessageCodes.MarginCalcMCXCurrNew)
+            ShowMarginCalc(ofrmMgnCalcCurr, mnuCurrency_MCXCurrency_MarginCalc, eReportViewType.MarginCalcMCXCurrNew)
         Catch ex As Exception
             UTIL.mdlLog.ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try

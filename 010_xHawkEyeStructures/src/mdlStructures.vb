@@ -2504,6 +2504,10 @@ Partial Public Module mdlStructures
         AlmM2MReport
         DisplayDataSms
         MarginCalc
+        MarginCalcMCXCommNew
+        MarginCalcNCDEXCommNew
+        MarginCalcNSECurrNew
+        MarginCalcMCXCurrNew
     End Enum
 
     ''' <summary>

@@ -1706,5 +1706,354 @@ Partial Public Class MDImain
         End Try
     End Sub
 
+    Private Sub mnuMyReports_Report7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Report7.Click
+        Try
+            If oFrmReport7 Is Nothing OrElse oFrmReport7.IsDisposed Then oFrmReport7 = New frmDevXReport
+            oFrmReport7.MdiParent = Me
+            oFrmReport7.ReportView = eReportViewType.Report7
+            mnuMyReports_Report7.Enabled = False
+            oFrmReport7.Title = mnuMyReports_Report7.Text
+            Add2HT(oFrmReport7, sender)
+            oFrmReport7.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_DayEndSMSSummary_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_DayEndSMSSummary.Click
+        Try
+            If oFrmDayEndSMSSummary Is Nothing OrElse oFrmDayEndSMSSummary.IsDisposed Then oFrmDayEndSMSSummary = New frmRMSReports(eReportViewType.DayEndSMSSummary)
+            oFrmDayEndSMSSummary.MdiParent = Me
+            mnuMyReports_DayEndSMSSummary.Enabled = False
+            oFrmDayEndSMSSummary.Title = mnuMyReports_DayEndSMSSummary.Text
+            Add2HT(oFrmDayEndSMSSummary, sender)
+            oFrmDayEndSMSSummary.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Globe_M2MReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Globe_M2MReport.Click
+        Try
+            If oFrmGlobeM2MReport Is Nothing OrElse oFrmGlobeM2MReport.IsDisposed Then oFrmGlobeM2MReport = New frmClientRealTime
+            oFrmGlobeM2MReport.MdiParent = Me
+            oFrmGlobeM2MReport.ReportView = eReportViewType.GlobeM2MReport
+            mnuMyReports_Globe_M2MReport.Enabled = False
+            oFrmGlobeM2MReport.Title = mnuMyReports_Globe_M2MReport.Text
+            Add2HT(oFrmGlobeM2MReport, sender)
+            oFrmGlobeM2MReport.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Globe_ClLedgerSummary_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Globe_ClLedgerSummary.Click
+        Try
+            If oFrmGlobeClLedgerSummary Is Nothing OrElse oFrmGlobeClLedgerSummary.IsDisposed Then oFrmGlobeClLedgerSummary = New frmClientRealTime
+            oFrmGlobeClLedgerSummary.MdiParent = Me
+            oFrmGlobeClLedgerSummary.ReportView = eReportViewType.GlobeClLedgerSummary
+            mnuMyReports_Globe_ClLedgerSummary.Enabled = False
+            oFrmGlobeClLedgerSummary.Title = mnuMyReports_Globe_ClLedgerSummary.Text
+            Add2HT(oFrmGlobeClLedgerSummary, sender)
+            oFrmGlobeClLedgerSummary.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Globe_ClWiseScripWisePortFolio_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Globe_ClWiseScripWisePortFolio.Click
+        Try
+            If oFrmGlobeClWiseScripWisePortfolio Is Nothing OrElse oFrmGlobeClWiseScripWisePortfolio.IsDisposed Then oFrmGlobeClWiseScripWisePortfolio = New frmDevXReport
+            oFrmGlobeClWiseScripWisePortfolio.MdiParent = Me
+            oFrmGlobeClWiseScripWisePortfolio.ReportView = eReportViewType.GlobeClWiseScripWisePortFolio
+            mnuMyReports_Globe_ClWiseScripWisePortFolio.Enabled = False
+            oFrmGlobeClWiseScripWisePortfolio.Title = mnuMyReports_Globe_ClWiseScripWisePortFolio.Text
+            Add2HT(oFrmGlobeClWiseScripWisePortfolio, sender)
+            oFrmGlobeClWiseScripWisePortfolio.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_ElmeVexCashFNOMarginCoverReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_ElmeVexCashFNOMarginCoverReport.Click
+        Try
+            If oFrmElmeVexCashFNOMarginCoverReport Is Nothing OrElse oFrmElmeVexCashFNOMarginCoverReport.IsDisposed Then oFrmElmeVexCashFNOMarginCoverReport = New frmDevXReport
+            oFrmElmeVexCashFNOMarginCoverReport.MdiParent = Me
+            oFrmElmeVexCashFNOMarginCoverReport.ReportView = eReportViewType.RiskManagementNew10
+            mnuMyReports_ElmeVexCashFNOMarginCoverReport.Enabled = False
+            oFrmElmeVexCashFNOMarginCoverReport.Title = mnuMyReports_ElmeVexCashFNOMarginCoverReport.Text
+            Add2HT(oFrmElmeVexCashFNOMarginCoverReport, sender)
+            oFrmElmeVexCashFNOMarginCoverReport.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_EnrichM2MReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_EnrichM2MReport.Click
+        Try
+            If oFrmEnrichM2MReport Is Nothing OrElse oFrmEnrichM2MReport.IsDisposed Then oFrmEnrichM2MReport = New frmDevXReport
+            oFrmEnrichM2MReport.MdiParent = Me
+            oFrmEnrichM2MReport.ReportView = eReportViewType.RiskManagementNew6
+            mnuMyReports_EnrichM2MReport.Enabled = False
+            oFrmEnrichM2MReport.Title = mnuMyReports_EnrichM2MReport.Text
+            Add2HT(oFrmEnrichM2MReport, sender)
+            oFrmEnrichM2MReport.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Raldavel_OptionFNOM2M_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Raldavel_OptionFNOM2M.Click
+        Try
+            If oFrmRaldavelOptionFNOM2M Is Nothing OrElse oFrmRaldavelOptionFNOM2M.IsDisposed Then oFrmRaldavelOptionFNOM2M = New frmDevXReport
+            oFrmRaldavelOptionFNOM2M.MdiParent = Me
+            oFrmRaldavelOptionFNOM2M.ReportView = eReportViewType.RMSRaldavelOptionFNOM2M
+            mnuMyReports_Raldavel_OptionFNOM2M.Enabled = False
+            oFrmRaldavelOptionFNOM2M.Title = mnuMyReports_Raldavel_OptionFNOM2M.Text
+            Add2HT(oFrmRaldavelOptionFNOM2M, sender)
+            oFrmRaldavelOptionFNOM2M.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Alvomex_CombinedM2MReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Alvomex_CombinedM2MReport.Click
+        Try
+            If oFrmAlvomexCombinedM2MReport Is Nothing OrElse oFrmAlvomexCombinedM2MReport.IsDisposed Then oFrmAlvomexCombinedM2MReport = New frmDevXReport
+            oFrmAlvomexCombinedM2MReport.MdiParent = Me
+            oFrmAlvomexCombinedM2MReport.ReportView = eReportViewType.AlvomexCombinedM2MReport
+            mnuMyReports_Alvomex_CombinedM2MReport.Enabled = False
+            oFrmAlvomexCombinedM2MReport.Title = mnuMyReports_Alvomex_CombinedM2MReport.Text
+            Add2HT(oFrmAlvomexCombinedM2MReport, sender)
+            oFrmAlvomexCombinedM2MReport.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Alvomex_CombinedM2MReportNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Alvomex_CombinedM2MReportNew.Click
+        Try
+            If oFrmAlvomexCombinedM2MReportNew Is Nothing OrElse oFrmAlvomexCombinedM2MReportNew.IsDisposed Then oFrmAlvomexCombinedM2MReportNew = New frmDevXReport
+            oFrmAlvomexCombinedM2MReportNew.MdiParent = Me
+            oFrmAlvomexCombinedM2MReportNew.ReportView = eReportViewType.AlvomexCombinedM2MReportNew
+            mnuMyReports_Alvomex_CombinedM2MReportNew.Enabled = False
+            oFrmAlvomexCombinedM2MReportNew.Title = mnuMyReports_Alvomex_CombinedM2MReportNew.Text
+            Add2HT(oFrmAlvomexCombinedM2MReportNew, sender)
+            oFrmAlvomexCombinedM2MReportNew.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Alvomex_M2MreportIII_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Alvomex_M2MreportIII.Click
+        Try
+            If oFrmAlvomexM2MReportIII Is Nothing OrElse oFrmAlvomexM2MReportIII.IsDisposed Then oFrmAlvomexM2MReportIII = New frmDevXReport
+            oFrmAlvomexM2MReportIII.MdiParent = Me
+            oFrmAlvomexM2MReportIII.ReportView = eReportViewType.AlvomexM2MReportIII
+            mnuMyReports_Alvomex_M2MreportIII.Enabled = False
+            oFrmAlvomexM2MReportIII.Title = mnuMyReports_Alvomex_M2MreportIII.Text
+            Add2HT(oFrmAlvomexM2MReportIII, sender)
+            oFrmAlvomexM2MReportIII.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Alvomex_M2MreportIIINew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Alvomex_M2MreportIIINew.Click
+        Try
+            If oFrmAlvomexM2MReportIIINew Is Nothing OrElse oFrmAlvomexM2MReportIIINew.IsDisposed Then oFrmAlvomexM2MReportIIINew = New frmDevXReport
+            oFrmAlvomexM2MReportIIINew.MdiParent = Me
+            oFrmAlvomexM2MReportIIINew.ReportView = eReportViewType.AlvomexM2MReportIIINew
+            mnuMyReports_Alvomex_M2MreportIIINew.Enabled = False
+            oFrmAlvomexM2MReportIIINew.Title = mnuMyReports_Alvomex_M2MreportIIINew.Text
+            Add2HT(oFrmAlvomexM2MReportIIINew, sender)
+            oFrmAlvomexM2MReportIIINew.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_DayEndMgnRep_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_DayEndMgnRep.Click
+        Try
+            If ofrmDayEndMgnRep Is Nothing OrElse ofrmDayEndMgnRep.IsDisposed Then ofrmDayEndMgnRep = New frmDevXReport
+            ofrmDayEndMgnRep.MdiParent = Me
+            ofrmDayEndMgnRep.ReportView = eReportViewType.EndRiskReport
+            mnuMyReports_DayEndMgnRep.Enabled = False
+            ofrmDayEndMgnRep.Title = mnuMyReports_DayEndMgnRep.Text
+            Add2HT(ofrmDayEndMgnRep, sender)
+            ofrmDayEndMgnRep.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Galvetro_Report_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Galvetro_Report.Click
+        Try
+            If oFrmGalvetroReport Is Nothing OrElse oFrmGalvetroReport.IsDisposed Then oFrmGalvetroReport = New frmDevXReport
+            oFrmGalvetroReport.MdiParent = Me
+            oFrmGalvetroReport.ReportView = eReportViewType.EVNOBEXGalvetro
+            mnuMyReports_Galvetro_Report.Enabled = False
+            oFrmGalvetroReport.Title = mnuMyReports_Galvetro_Report.Text
+            Add2HT(oFrmGalvetroReport, sender)
+            oFrmGalvetroReport.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_EVNOBEX_TradedClientDetails_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_EVNOBEX_TradedClientDetails.Click
+        Try
+            If oFrmEVNOBEXTradedClientDetails Is Nothing OrElse oFrmEVNOBEXTradedClientDetails.IsDisposed Then oFrmEVNOBEXTradedClientDetails = New frmDevXReport
+            oFrmEVNOBEXTradedClientDetails.MdiParent = Me
+            oFrmEVNOBEXTradedClientDetails.ReportView = eReportViewType.EVNOBEXTradedClientVENDETAILS
+            mnuMyReports_EVNOBEX_TradedClientDetails.Enabled = False
+            oFrmEVNOBEXTradedClientDetails.Title = mnuMyReports_EVNOBEX_TradedClientDetails.Text
+            Add2HT(oFrmEVNOBEXTradedClientDetails, sender)
+            oFrmEVNOBEXTradedClientDetails.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Globe_UserIdwiseTO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Globe_UserIdwiseTO.Click
+        Try
+            If oFrmGlobeUserIdwiseTO Is Nothing OrElse oFrmGlobeUserIdwiseTO.IsDisposed Then oFrmGlobeUserIdwiseTO = New frmDevXReport
+            oFrmGlobeUserIdwiseTO.MdiParent = Me
+            oFrmGlobeUserIdwiseTO.ReportView = eReportViewType.Globe_UserID_WiseTO
+            mnuMyReports_Globe_UserIdwiseTO.Enabled = False
+            oFrmGlobeUserIdwiseTO.Title = mnuMyReports_Globe_UserIdwiseTO.Text
+            Add2HT(oFrmGlobeUserIdwiseTO, sender)
+            oFrmGlobeUserIdwiseTO.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Globe_MaxMgnUtilization_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Globe_MaxMgnUtilization.Click
+        Try
+            If oFrmGlobeMaxMgnUtilization Is Nothing OrElse oFrmGlobeMaxMgnUtilization.IsDisposed Then oFrmGlobeMaxMgnUtilization = New frmDevXReport
+            oFrmGlobeMaxMgnUtilization.MdiParent = Me
+            oFrmGlobeMaxMgnUtilization.ReportView = eReportViewType.Globe_Max_MgnUtilization
+            mnuMyReports_Globe_MaxMgnUtilization.Enabled = False
+            oFrmGlobeMaxMgnUtilization.Title = mnuMyReports_Globe_MaxMgnUtilization.Text
+            Add2HT(oFrmGlobeMaxMgnUtilization, sender)
+            oFrmGlobeMaxMgnUtilization.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_RaldavelNBFCReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_RaldavelNBFCReport.Click
+        Try
+            If oFrmRaldavelNBFCReport Is Nothing OrElse oFrmRaldavelNBFCReport.IsDisposed Then oFrmRaldavelNBFCReport = New frmDevXReport
+            oFrmRaldavelNBFCReport.MdiParent = Me
+            oFrmRaldavelNBFCReport.ReportView = eReportViewType.RaldavelNBFCReport
+            mnuMyReports_RaldavelNBFCReport.Enabled = False
+            oFrmRaldavelNBFCReport.Title = mnuMyReports_RaldavelNBFCReport.Text
+            Add2HT(oFrmRaldavelNBFCReport, sender)
+            oFrmRaldavelNBFCReport.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Report1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Report1.Click
+        Try
+            If oFrmReport1 Is Nothing OrElse oFrmReport1.IsDisposed Then oFrmReport1 = New frmDevXReport
+            oFrmReport1.MdiParent = Me
+            oFrmReport1.ReportView = eReportViewType.Report1
+            mnuMyReports_Report1.Enabled = False
+            oFrmReport1.Title = mnuMyReports_Report1.Text
+            Add2HT(oFrmReport1, sender)
+            oFrmReport1.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Report2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Report2.Click
+        Try
+            If oFrmReport2 Is Nothing OrElse oFrmReport2.IsDisposed Then oFrmReport2 = New frmDevXReport
+            oFrmReport2.MdiParent = Me
+            oFrmReport2.ReportView = eReportViewType.Report2
+            mnuMyReports_Report2.Enabled = False
+            oFrmReport2.Title = mnuMyReports_Report2.Text
+            Add2HT(oFrmReport2, sender)
+            oFrmReport2.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Report3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Report3.Click
+        Try
+            If g_oFrmReport3 Is Nothing OrElse g_oFrmReport3.IsDisposed Then g_oFrmReport3 = New frmDevXReport
+            g_oFrmReport3.MdiParent = Me
+            g_oFrmReport3.ReportView = eReportViewType.Report3
+            mnuMyReports_Report3.Enabled = False
+            g_oFrmReport3.Title = mnuMyReports_Report3.Text
+            Add2HT(g_oFrmReport3, sender)
+            g_oFrmReport3.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_report4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_report4.Click
+        Try
+            If ofrmReport4 Is Nothing OrElse ofrmReport4.IsDisposed Then ofrmReport4 = New frmDevXReport
+            ofrmReport4.MdiParent = Me
+            ofrmReport4.ReportView = eReportViewType.Report4
+            mnuMyReports_report4.Enabled = False
+            ofrmReport4.Title = mnuMyReports_report4.Text
+            Add2HT(ofrmReport4, sender)
+            ofrmReport4.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Report5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Report5.Click
+        Try
+            If oFrmReport5 Is Nothing OrElse oFrmReport5.IsDisposed Then oFrmReport5 = New frmDevXReport
+            oFrmReport5.MdiParent = Me
+            oFrmReport5.ReportView = eReportViewType.Report5
+            mnuMyReports_Report5.Enabled = False
+            oFrmReport5.Title = mnuMyReports_Report5.Text
+            Add2HT(oFrmReport5, sender)
+            oFrmReport5.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_Combinedreport_Escorts_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Combinedreport_Escorts.Click
+        Try
+            If oFrmCombinedReport_Escorts Is Nothing OrElse oFrmCombinedReport_Escorts.IsDisposed Then oFrmCombinedReport_Escorts = New frmDevXReport
+            oFrmCombinedReport_Escorts.MdiParent = Me
+            oFrmCombinedReport_Escorts.ReportView = eReportViewType.CombinedReport_Escorts
+            mnuMyReports_Combinedreport_Escorts.Enabled = False
+            oFrmCombinedReport_Escorts.Title = mnuMyReports_Combinedreport_Escorts.Text
+            Add2HT(oFrmCombinedReport_Escorts, sender)
+            oFrmCombinedReport_Escorts.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
+    Private Sub mnuMyReports_LongShortReport_Util_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_LongShortReport_Util.Click
+        Try
+            If ofrmLongShortReport_Util Is Nothing OrElse ofrmLongShortReport_Util.IsDisposed Then ofrmLongShortReport_Util = New frmDevXReport
+            ofrmLongShortReport_Util.MdiParent = Me
+            ofrmLongShortReport_Util.ReportView = eReportViewType.LongShortReport_Util
+            mnuMyReports_LongShortReport_Util.Enabled = False
+            ofrmLongShortReport_Util.Title = mnuMyReports_LongShortReport_Util.Text
+            Add2HT(ofrmLongShortReport_Util, sender)
+            ofrmLongShortReport_Util.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
 End Class
 End Namespace

@@ -2508,6 +2508,14 @@ Partial Public Module mdlStructures
         MarginCalcNCDEXCommNew
         MarginCalcNSECurrNew
         MarginCalcMCXCurrNew
+        RiskManagementNew10
+        RiskManagementNew6
+        RMSRaldavelOptionFNOM2M
+        EndRiskReport
+        EVNOBEXGalvetro
+        EVNOBEXTradedClientVENDETAILS
+        Globe_UserID_WiseTO
+        Globe_Max_MgnUtilization
     End Enum
 
     ''' <summary>

@@ -2508,6 +2508,26 @@ Partial Public Module mdlStructures
         MarginCalcNCDEXCommNew
         MarginCalcNSECurrNew
         MarginCalcMCXCurrNew
+        ALMBODMARGINREPORT
+        ALMCASHFNOREPORT
+        ALMFNOSHORTAGE
+        JMCashNewCode
+        SHI_TURNOVER_REPORT
+        EVNOBEXCashREPORT_NEW
+        EVNOBEXCombinedReportNew
+        CombinedM2MReportFinal
+        RMSRiskManagementNew11
+        MARGIN__SHORTFALL_CURRFO
+        RISKMONITORING_COMMODITY
+        ShowTurnOverReportNew_EQ
+        ClWiseScripWisePF_NEW
+        NewPriviNex
+        DORLALIXCOMBMTMII
+        SHORTMARGINREPORT
+        OUT_OF_DUE_REPORT_AMICOMMODITY
+        OUT_OF_DUE_REPORT_AMICOMMODITY_NEW
+        OPENINGBELLSUMMARY
+        OpeningBellSummary_new
     End Enum
 
     ''' <summary>

@@ -2516,6 +2516,26 @@ Partial Public Module mdlStructures
         EVNOBEXTradedClientVENDETAILS
         Globe_UserID_WiseTO
         Globe_Max_MgnUtilization
+        ALMBODMARGINREPORT
+        ALMCASHFNOREPORT
+        ALMFNOSHORTAGE
+        JMCashNewCode
+        SHI_TURNOVER_REPORT
+        EVNOBEXCashREPORT_NEW
+        EVNOBEXCombinedReportNew
+        CombinedM2MReportFinal
+        RMSRiskManagementNew11
+        MARGIN__SHORTFALL_CURRFO
+        RISKMONITORING_COMMODITY
+        ShowTurnOverReportNew_EQ
+        ClWiseScripWisePF_NEW
+        NewPriviNex
+        DORLALIXCOMBMTMII
+        SHORTMARGINREPORT
+        OUT_OF_DUE_REPORT_AMICOMMODITY
+        OUT_OF_DUE_REPORT_AMICOMMODITY_NEW
+        OPENINGBELLSUMMARY
+        OpeningBellSummary_new
     End Enum
 
     ''' <summary>

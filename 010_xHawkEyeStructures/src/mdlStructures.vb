@@ -2508,6 +2508,17 @@ Partial Public Module mdlStructures
         MarginCalcNCDEXCommNew
         MarginCalcNSECurrNew
         MarginCalcMCXCurrNew
+        hedge
+        EVNOBEXAllSegBROTO
+        SCRIPWSPOS
+        BseCurrAllTrade
+        BSECurrLatestSPAN
+        CurrLatestSPAN
+        MCXSXCurrLatestSPAN
+        CURRENCYM2MNEW
+        LatestSPANRiskMargin
+        CurrencyMktWidePosn
+        ShowTurnOverReportNew_CURR
     End Enum
 
     ''' <summary>

@@ -4,8 +4,9 @@ Imports xHawkEyeStructures.mdlStructures
 Namespace xHawkEyeClient
 ''' <summary>
 ''' Currency, Market Statistics and More Reports items whose report window field the server's
-''' messages name: each opens its field's window with the view named like the code of its error
-''' route, so the window asks under that code as it opens; closing it gives the item back.
+''' messages name: each opens its field's window with the view named like its request code (the
+''' code of its error route, for Issued Capital its reply's), so the window asks under that code as
+''' it opens; closing it gives the item back.
 ''' </summary>
 Partial Public Class MDImain
     Inherits DevExpress.XtraEditors.XtraForm

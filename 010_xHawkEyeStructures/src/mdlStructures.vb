@@ -2536,6 +2536,17 @@ Partial Public Module mdlStructures
         OUT_OF_DUE_REPORT_AMICOMMODITY_NEW
         OPENINGBELLSUMMARY
         OpeningBellSummary_new
+        hedge
+        EVNOBEXAllSegBROTO
+        SCRIPWSPOS
+        BseCurrAllTrade
+        BSECurrLatestSPAN
+        CurrLatestSPAN
+        MCXSXCurrLatestSPAN
+        CURRENCYM2MNEW
+        LatestSPANRiskMargin
+        CurrencyMktWidePosn
+        ShowTurnOverReportNew_CURR
     End Enum
 
     ''' <summary>

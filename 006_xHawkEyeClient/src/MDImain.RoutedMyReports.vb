@@ -202,7 +202,7 @@ Partial Public Class MDImain
         Try
             If oFrmTMReport Is Nothing OrElse oFrmTMReport.IsDisposed Then oFrmTMReport = New frmClientRealTime
             oFrmTMReport.MdiParent = Me
-            oFrmTMReport.ReportView = eReportViewType.ShowTurnOverReportNew_EQ
+            oFrmTMReport.ReportView = eReportViewType.TMReport
             mnuMyReports_TMReport.Enabled = False
             oFrmTMReport.Title = mnuMyReports_TMReport.Text
             Add2HT(oFrmTMReport, sender)

@@ -414,6 +414,8 @@ Partial Public Class frmClientRealTime
                         ' profit-loss requests; the server request differs by that field alone.
                         oPositionStruct.DataWithZero = 3
                         UpdateTitleStartRequest()
+                        ' No arm routes this code: its reply comes back to the window that asked.
+                        RememberReportAsker(LoadTMData, Me)
                         If SendData2Server(oPositionStruct, LoadTMData, -1) Then
                             ' Rows are trimmed to the fixed rows only after SendData2Server
                             ' returns True, so a failed send keeps the old data on screen. Rows(1)

@@ -2527,7 +2527,6 @@ Partial Public Module mdlStructures
         RMSRiskManagementNew11
         MARGIN__SHORTFALL_CURRFO
         RISKMONITORING_COMMODITY
-        ShowTurnOverReportNew_EQ
         ClWiseScripWisePF_NEW
         NewPriviNex
         DORLALIXCOMBMTMII

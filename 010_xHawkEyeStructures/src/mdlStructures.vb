@@ -2508,6 +2508,21 @@ Partial Public Module mdlStructures
         MarginCalcNCDEXCommNew
         MarginCalcNSECurrNew
         MarginCalcMCXCurrNew
+        ClientWiseNetPositionNew
+        ClientWiseCashPositionNew
+        ClientWiseFNOPositionNew
+        KOTAKARREPORT
+        KOTAKARREPORTNEW
+        DealerOTSTradeDetailsCommodity
+        VENNAKEDSHORT
+        ClientAllSegPosn
+        SummaryReportFnoGrp
+        Inthemoneyoutthemoney_nsefno
+        Inthemoneyoutthemoney_bsefno
+        EVNOBEXGreekOption
+        ExchangeWisePayInOutCashSegment
+        DeliveryTurnoverReport
+        ClientbackofficedetailNBFC
     End Enum
 
     ''' <summary>

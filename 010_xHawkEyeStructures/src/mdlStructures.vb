@@ -2546,6 +2546,21 @@ Partial Public Module mdlStructures
         LatestSPANRiskMargin
         CurrencyMktWidePosn
         ShowTurnOverReportNew_CURR
+        ClientWiseNetPositionNew
+        ClientWiseCashPositionNew
+        ClientWiseFNOPositionNew
+        KOTAKARREPORT
+        KOTAKARREPORTNEW
+        DealerOTSTradeDetailsCommodity
+        VENNAKEDSHORT
+        ClientAllSegPosn
+        SummaryReportFnoGrp
+        Inthemoneyoutthemoney_nsefno
+        Inthemoneyoutthemoney_bsefno
+        EVNOBEXGreekOption
+        ExchangeWisePayInOutCashSegment
+        DeliveryTurnoverReport
+        ClientbackofficedetailNBFC
     End Enum
 
     ''' <summary>

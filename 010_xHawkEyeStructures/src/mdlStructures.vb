@@ -2508,6 +2508,17 @@ Partial Public Module mdlStructures
         MarginCalcNCDEXCommNew
         MarginCalcNSECurrNew
         MarginCalcMCXCurrNew
+        ClientWiseNetPositionNewMCXSXCurr
+        GlobeCommodityM2MReport
+        COMMODITYM2MNEW
+        DORLALIX_COMMODITY_COMB_M2M
+        ShowTurnOverReport
+        OTSTradeDetails_Commodity_II
+        CommodityPosnDetails
+        ClientWiseNetPositionNewBodWise_UCX
+        DGCXLATESTSPAN
+        DGCXCLIENTBYCLIENTREPORT
+        GiveupApproval
     End Enum
 
     ''' <summary>

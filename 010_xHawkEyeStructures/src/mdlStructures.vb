@@ -2561,6 +2561,17 @@ Partial Public Module mdlStructures
         ExchangeWisePayInOutCashSegment
         DeliveryTurnoverReport
         ClientbackofficedetailNBFC
+        ClientWiseNetPositionNewMCXSXCurr
+        GlobeCommodityM2MReport
+        COMMODITYM2MNEW
+        DORLALIX_COMMODITY_COMB_M2M
+        ShowTurnOverReport
+        OTSTradeDetails_Commodity_II
+        CommodityPosnDetails
+        ClientWiseNetPositionNewBodWise_UCX
+        DGCXLATESTSPAN
+        DGCXCLIENTBYCLIENTREPORT
+        GiveupApproval
     End Enum
 
     ''' <summary>

@@ -1504,6 +1504,9 @@ Partial Public Module mdlStructures
         CombinedQtyNew_MCXSXComm
         ElmeVexCurrencySummary
         MCXSXFNOBRSUMM
+        BranchWiseCashSummary
+        BranchWiseFNOSummary
+        ClientExchSummary
     End Enum
 
 End Module

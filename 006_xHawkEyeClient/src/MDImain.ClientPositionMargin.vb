@@ -18,6 +18,7 @@ Partial Public Class MDImain
             If ofrmAgeing Is Nothing OrElse ofrmAgeing.IsDisposed Then ofrmAgeing = New frmDevXReport
             ofrmAgeing.MdiParent = Me
             ofrmAgeing.ReportView = eReportViewType.AgeingReport
+            mnuMoreReports_AgeingReport.Enabled = True
             mnuAMLA_AgeingData.Enabled = False
             ofrmAgeing.Title = mnuAMLA_AgeingData.Text
             Add2HT(ofrmAgeing, mnuAMLA_AgeingData)
@@ -1548,13 +1549,13 @@ Partial Public Class MDImain
 
     Private Sub mnuMoreUtilities_MCXCOMMOFFLINEORDERS_Click(sender As System.Object, e As System.EventArgs) Handles mnuMoreUtilities_MCXCOMMOFFLINEORDERS.Click
         Try
-            If g_ofrmOfflineOrders Is Nothing OrElse g_ofrmOfflineOrders.IsDisposed Then g_ofrmOfflineOrders = New frmDevXReport
-            g_ofrmOfflineOrders.MdiParent = Me
-            g_ofrmOfflineOrders.ReportView = eReportViewType.OffLineOrders
+            If ofrmMCXAllPosnNewoffline Is Nothing OrElse ofrmMCXAllPosnNewoffline.IsDisposed Then ofrmMCXAllPosnNewoffline = New frmDevXReport
+            ofrmMCXAllPosnNewoffline.MdiParent = Me
+            ofrmMCXAllPosnNewoffline.ReportView = eReportViewType.MCXAllPosnNewoffline
             mnuMoreUtilities_MCXCOMMOFFLINEORDERS.Enabled = False
-            g_ofrmOfflineOrders.Title = mnuMoreUtilities_MCXCOMMOFFLINEORDERS.Text
-            Add2HT(g_ofrmOfflineOrders, mnuMoreUtilities_MCXCOMMOFFLINEORDERS)
-            g_ofrmOfflineOrders.Show()
+            ofrmMCXAllPosnNewoffline.Title = mnuMoreUtilities_MCXCOMMOFFLINEORDERS.Text
+            Add2HT(ofrmMCXAllPosnNewoffline, mnuMoreUtilities_MCXCOMMOFFLINEORDERS)
+            ofrmMCXAllPosnNewoffline.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try

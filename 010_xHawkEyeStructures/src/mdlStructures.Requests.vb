@@ -1504,6 +1504,11 @@ Partial Public Module mdlStructures
         CombinedQtyNew_MCXSXComm
         ElmeVexCurrencySummary
         MCXSXFNOBRSUMM
+        BanscripProSummary
+        CircuitObservation
+        CircuitObservationII
+        IlliquidScripsummary
+        SelfTrades
     End Enum
 
 End Module

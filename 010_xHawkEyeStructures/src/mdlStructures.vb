@@ -2572,6 +2572,13 @@ Partial Public Module mdlStructures
         DGCXLATESTSPAN
         DGCXCLIENTBYCLIENTREPORT
         GiveupApproval
+        ControlStatement
+        hist
+        LiveMargin
+        MarginCalcNew
+        TradedBSEIlliquidScrips
+        TradedNSEIlliquidScrips
+        IlliquidScripsBSETrades
     End Enum
 
     ''' <summary>

@@ -1507,6 +1507,11 @@ Partial Public Module mdlStructures
         BranchWiseCashSummary
         BranchWiseFNOSummary
         ClientExchSummary
+        BanscripProSummary
+        CircuitObservation
+        CircuitObservationII
+        IlliquidScripsummary
+        SelfTrades
     End Enum
 
 End Module

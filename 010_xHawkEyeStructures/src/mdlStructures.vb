@@ -2574,6 +2574,13 @@ Partial Public Module mdlStructures
         GiveupApproval
         NetPositionSymbolWise
         MappedDataNew
+        ControlStatement
+        hist
+        LiveMargin
+        MarginCalcNew
+        TradedBSEIlliquidScrips
+        TradedNSEIlliquidScrips
+        IlliquidScripsBSETrades
     End Enum
 
     ''' <summary>

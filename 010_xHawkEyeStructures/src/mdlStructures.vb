@@ -2572,6 +2572,12 @@ Partial Public Module mdlStructures
         DGCXLATESTSPAN
         DGCXCLIENTBYCLIENTREPORT
         GiveupApproval
+        REJECTEDTRADES
+        CANCELEDTRADES
+        MODIFIEDTRADES
+        REJECTEDFNOTRADES
+        CANCELEDFNOTRADES
+        MODIFIEDFNOTRADES
     End Enum
 
     ''' <summary>

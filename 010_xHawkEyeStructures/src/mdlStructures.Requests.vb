@@ -1512,6 +1512,8 @@ Partial Public Module mdlStructures
         CircuitObservationII
         IlliquidScripsummary
         SelfTrades
+        FnoSriptWiseMktPosn
+        FnoSriptWiseDataMov
     End Enum
 
 End Module

@@ -2581,6 +2581,12 @@ Partial Public Module mdlStructures
         TradedBSEIlliquidScrips
         TradedNSEIlliquidScrips
         IlliquidScripsBSETrades
+        REJECTEDTRADES
+        CANCELEDTRADES
+        MODIFIEDTRADES
+        REJECTEDFNOTRADES
+        CANCELEDFNOTRADES
+        MODIFIEDFNOTRADES
     End Enum
 
     ''' <summary>

@@ -156,6 +156,7 @@ Partial Public Class MDImain
 
     Private Sub mnuCommodity_CombineReport_CentralizedViewcomm_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_CombineReport_CentralizedViewcomm.Click
         Try
+            If ofrmCommodityRiskReport IsNot Nothing AndAlso Not ofrmCommodityRiskReport.IsDisposed Then ofrmCommodityRiskReport.Close()
             If ofrmCommodityRiskReport Is Nothing OrElse ofrmCommodityRiskReport.IsDisposed Then ofrmCommodityRiskReport = New frmDevXReport(eReportViewType.CommodityRiskReport)
             ofrmCommodityRiskReport.Title = "Risk Cover Report(Comm)"
             ShowCommCurrReport(ofrmCommodityRiskReport, mnuCommodity_CombineReport_CentralizedViewcomm)

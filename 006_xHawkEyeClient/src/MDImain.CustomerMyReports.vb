@@ -1359,6 +1359,7 @@ Partial Public Class MDImain
 
     Private Sub mnuMyReports_Margin_Comm_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_Margin_Comm.Click
         Try
+            If ofrmCommMgnShortFall IsNot Nothing AndAlso Not ofrmCommMgnShortFall.IsDisposed Then ofrmCommMgnShortFall.Close()
             If ofrmCommMgnShortFall Is Nothing OrElse ofrmCommMgnShortFall.IsDisposed Then ofrmCommMgnShortFall = New frmDevXReport
             ofrmCommMgnShortFall.MdiParent = Me
             ofrmCommMgnShortFall.ReportView = eReportViewType.CommMgnShortFall

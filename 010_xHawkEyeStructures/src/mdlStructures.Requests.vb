@@ -1504,6 +1504,8 @@ Partial Public Module mdlStructures
         CombinedQtyNew_MCXSXComm
         ElmeVexCurrencySummary
         MCXSXFNOBRSUMM
+        CommBrWiseSummary
+        SRECommodityMarginSummaryII
     End Enum
 
 End Module

@@ -2572,6 +2572,7 @@ Partial Public Module mdlStructures
         DGCXLATESTSPAN
         DGCXCLIENTBYCLIENTREPORT
         GiveupApproval
+        CombinedCommoditySummary
     End Enum
 
     ''' <summary>

@@ -759,7 +759,9 @@ Public Module mdlStructures1
         <Description("Debit Details Report")> DebitDetailsDt = &H2C5
         '**********ICEX'
         <Description("ICEX Client Position With BOD")> ICEXClientPositionwithBODReport = 710
+        <Description("ICEXClientPositionwithBOD")> ICEXClientPositionwithBOD = 710
         <Description("ICEX All Client Position With BOD")> ICEXAllClientPositionwithBODReport = 711
+        <Description("ICEXAllClientBODPosn")> ICEXAllClientBODPosn = 711
         <Description("ICEX Client Wise Trades")> ICEXClWiseTrades = 712
         <Description("ICEX All Client Wise Trades")> ICEXAllTrades = 713
         <Description("ICEX Client Wise Terminal Summary")> ICEXClWiseTerminalSummary = 714
@@ -1943,6 +1945,7 @@ Public Module mdlStructures1
         <Description("Currency Branch Wise  Summary")> CurrBrWiseSummary = 19158
         <Description("")> UCXClPosnWithBOD = 19159
         <Description("ALL UCX Position New")> UCXAllPosn = 19160
+        <Description("UCXAllClientPosnBOD")> UCXAllClientPosnBOD = 19160
         <Description("")> UCXClwiseTrades = 19161
         <Description("")> UCXAllTrades = 19162
         <Description("")> UCXClwiseTerminalSummary = 19163

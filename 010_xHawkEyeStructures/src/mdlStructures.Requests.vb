@@ -1514,6 +1514,8 @@ Partial Public Module mdlStructures
         SelfTrades
         FnoSriptWiseMktPosn
         FnoSriptWiseDataMov
+        CommBrWiseSummary
+        SRECommodityMarginSummaryII
     End Enum
 
 End Module

@@ -2587,6 +2587,7 @@ Partial Public Module mdlStructures
         REJECTEDFNOTRADES
         CANCELEDFNOTRADES
         MODIFIEDFNOTRADES
+        CombinedCommoditySummary
     End Enum
 
     ''' <summary>

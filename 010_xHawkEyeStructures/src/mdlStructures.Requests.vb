@@ -1504,6 +1504,7 @@ Partial Public Module mdlStructures
         CombinedQtyNew_MCXSXComm
         ElmeVexCurrencySummary
         MCXSXFNOBRSUMM
+        DebitDetailsOfNB
     End Enum
 
 End Module

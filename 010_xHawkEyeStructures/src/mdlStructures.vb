@@ -2572,6 +2572,30 @@ Partial Public Module mdlStructures
         DGCXLATESTSPAN
         DGCXCLIENTBYCLIENTREPORT
         GiveupApproval
+        ALMCONSOLI
+        NetMarginAllBranchWise
+        BPTFNOREPORT_NEW
+        BPTCDEqOptionMTM
+        CON_CONSOLI
+        NBMARGIN
+        ENRICHM2M_DAYEND
+        M2MFNOSummaryVenDet
+        GLOBE_CL_WISE_OBLG_DETAILS
+        GLOBE_COM_EXCH_COMB_SUMM
+        GLOBE_COM_EXCH_COMB_SUMM_NEW
+        GLOBE_EXCH_DEBIT_CHKREPORT
+        GLOBE_EXCH_DEBIT_CHKREPORT_NEW
+        GetClientsTO
+        GlobeM2MReportNew
+        COMBINEDALMCONSOLI
+        KNACOMB_CONSOLI_NEW
+        CombinedM2MReportNew
+        CombinedM2MReportNewNew
+        RISKMONITORING_NEW
+        NirPriviNexBrClDetails
+        EMKEYMTMREPORT
+        EVNOBEXFinObl
+        BPTPOSNDETAILS
     End Enum
 
     ''' <summary>

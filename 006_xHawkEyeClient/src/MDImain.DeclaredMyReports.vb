@@ -278,8 +278,8 @@ Partial Public Class MDImain
     End Sub
 
     ''' <summary>
-    ''' ofrmCASHNONCASHReport is also the window of WELTALIO Cash Non-Cash Report: the other item is given back here, as this one is
-    ''' the one disabled and given back on close.
+    ''' ofrmCASHNONCASHReport is also the window of WELTALIO Cash Non-Cash Report: the other item is
+    ''' given back here, as this one is the one disabled and given back on close.
     ''' </summary>
     Private Sub mnuMyReports_KIFS_CASHNONCASH_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_KIFS_CASHNONCASH.Click
         Try
@@ -423,8 +423,9 @@ Partial Public Class MDImain
     End Sub
 
     ''' <summary>
-    ''' oFrmSummaryReport is also the window of Margin Reports › Summary Report: the other item is given back here, as this one is
-    ''' the one disabled and given back on close. An open window asks again for this view.
+    ''' oFrmSummaryReport is also the window of Margin Reports › Summary Report: the other item is
+    ''' given back here, as this one is the one disabled and given back on close. An open window asks
+    ''' again for this view.
     ''' </summary>
     Private Sub mnuMyReports_SummaryReportPer_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_SummaryReportPer.Click
         Try

@@ -1516,6 +1516,7 @@ Partial Public Module mdlStructures
         FnoSriptWiseDataMov
         CommBrWiseSummary
         SRECommodityMarginSummaryII
+        DebitDetailsOfNB
     End Enum
 
 End Module

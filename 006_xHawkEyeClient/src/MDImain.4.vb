@@ -225,6 +225,7 @@ Partial Public Class MDImain
 
             ofrmCASHNONCASHReport.MdiParent = Me
             ofrmCASHNONCASHReport.ReportView = eReportViewType.CASHNONCASHReport
+            mnuMyReports_KIFS_CASHNONCASH.Enabled = True
             mnuMyReports_WELTALIO_CASHNONCASH.Enabled = False
             Add2HT(ofrmCASHNONCASHReport, sender)
             ofrmCASHNONCASHReport.Title = "CASH -NON CASH REPORT"

@@ -423,20 +423,18 @@ Partial Public Class MDImain
     End Sub
 
     ''' <summary>
-    ''' oFrmSummaryReport is also the window of Margin Reports › Summary Report: the other item is
-    ''' given back here, as this one is the one disabled and given back on close. An open window asks
-    ''' again for this view.
+    ''' oFrmSummaryReport is also the window of Margin Reports › Summary Report (another view): one open
+    ''' for the other item closes first, which gives that item back.
     ''' </summary>
     Private Sub mnuMyReports_SummaryReportPer_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_SummaryReportPer.Click
         Try
+            If oFrmSummaryReport IsNot Nothing AndAlso Not oFrmSummaryReport.IsDisposed Then oFrmSummaryReport.Close()
             If oFrmSummaryReport Is Nothing OrElse oFrmSummaryReport.IsDisposed Then oFrmSummaryReport = New frmDevXReport
             oFrmSummaryReport.MdiParent = Me
             oFrmSummaryReport.ReportView = eReportViewType.SummaryReportPer
-            mnuMarginReports_SummaryReport.Enabled = True
             mnuMyReports_SummaryReportPer.Enabled = False
             oFrmSummaryReport.Title = mnuMyReports_SummaryReportPer.Text
             Add2HT(oFrmSummaryReport, sender)
-            If oFrmSummaryReport.Visible Then oFrmSummaryReport.SendReq4ReportsRefresh()
             oFrmSummaryReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())

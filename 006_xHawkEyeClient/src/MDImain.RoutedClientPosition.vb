@@ -204,6 +204,7 @@ Partial Public Class MDImain
 
     Private Sub mnuMarginReports_SummaryReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMarginReports_SummaryReport.Click
         Try
+            If oFrmSummaryReport IsNot Nothing AndAlso Not oFrmSummaryReport.IsDisposed Then oFrmSummaryReport.Close()
             If oFrmSummaryReport Is Nothing OrElse oFrmSummaryReport.IsDisposed Then oFrmSummaryReport = New frmDevXReport
             oFrmSummaryReport.MdiParent = Me
             oFrmSummaryReport.ReportView = eReportViewType.SummaryReportFnoGrp

@@ -1504,6 +1504,8 @@ Partial Public Module mdlStructures
         CombinedQtyNew_MCXSXComm
         ElmeVexCurrencySummary
         MCXSXFNOBRSUMM
+        ArbitrageReport1
+        ArbitrageReport3
     End Enum
 
 End Module

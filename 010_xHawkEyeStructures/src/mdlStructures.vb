@@ -2572,6 +2572,8 @@ Partial Public Module mdlStructures
         DGCXLATESTSPAN
         DGCXCLIENTBYCLIENTREPORT
         GiveupApproval
+        DorlalixDualReq
+        JobberDetails
     End Enum
 
     ''' <summary>

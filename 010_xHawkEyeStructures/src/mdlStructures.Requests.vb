@@ -1517,6 +1517,8 @@ Partial Public Module mdlStructures
         CommBrWiseSummary
         SRECommodityMarginSummaryII
         DebitDetailsOfNB
+        ArbitrageReport1
+        ArbitrageReport3
     End Enum
 
 End Module

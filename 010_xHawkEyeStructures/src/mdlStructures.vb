@@ -2612,6 +2612,8 @@ Partial Public Module mdlStructures
         EMKEYMTMREPORT
         EVNOBEXFinObl
         BPTPOSNDETAILS
+        DorlalixDualReq
+        JobberDetails
     End Enum
 
     ''' <summary>

@@ -301,6 +301,7 @@ Partial Public Class MDImain
 
             ofrmMarginCollateralSummary.MdiParent = Me
             ofrmMarginCollateralSummary.ReportView = eReportType.MarginCollateralSummaryReport
+            mnuCLPosition_KIFS_MarginCollateralSummaryReport.Enabled = True
             mnuCLPosition_WELTALIO_MarginCollateralSummaryReport.Enabled = False
             Add2HT(ofrmMarginCollateralSummary, sender)
             ofrmMarginCollateralSummary.Title = "Margin & Collateral Summary Report"

@@ -555,6 +555,7 @@ Partial Public Class MDImain
             If ofrmRiskObservation Is Nothing OrElse ofrmRiskObservation.IsDisposed Then ofrmRiskObservation = New frmDevXReport
             ofrmRiskObservation.MdiParent = Me
             ofrmRiskObservation.ReportView = eReportViewType.RiskObservation
+            mnuCLPosition_ClientReport.Enabled = True
             mnuCLPosition_RiskObservation.Enabled = False
             ofrmRiskObservation.Title = mnuCLPosition_RiskObservation.Text
             Add2HT(ofrmRiskObservation, mnuCLPosition_RiskObservation)

@@ -1504,6 +1504,12 @@ Partial Public Module mdlStructures
         CombinedQtyNew_MCXSXComm
         ElmeVexCurrencySummary
         MCXSXFNOBRSUMM
+        ArbitrageCurr3
+        CurrArbitrageReportISELL
+        CurrBrWiseSumm
+        CurrCrossTradesNew_NSE
+        NSEMCXSummary
+        CurrSelfTradesNew_NSE
     End Enum
 
 End Module

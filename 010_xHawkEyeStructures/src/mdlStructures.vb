@@ -2572,6 +2572,11 @@ Partial Public Module mdlStructures
         DGCXLATESTSPAN
         DGCXCLIENTBYCLIENTREPORT
         GiveupApproval
+        BseCurrAllClientPositionwithBOD_BODWISE
+        BseCurrClientPositionwithBOD_BODWISE
+        BseCurrClWiseTrade
+        BseCurrTerminalSummary
+        CurrencyTurnOver
     End Enum
 
     ''' <summary>

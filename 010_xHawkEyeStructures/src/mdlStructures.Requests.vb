@@ -1519,6 +1519,12 @@ Partial Public Module mdlStructures
         DebitDetailsOfNB
         ArbitrageReport1
         ArbitrageReport3
+        ArbitrageCurr3
+        CurrArbitrageReportISELL
+        CurrBrWiseSumm
+        CurrCrossTradesNew_NSE
+        NSEMCXSummary
+        CurrSelfTradesNew_NSE
     End Enum
 
 End Module

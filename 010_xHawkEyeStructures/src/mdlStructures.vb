@@ -2614,6 +2614,11 @@ Partial Public Module mdlStructures
         BPTPOSNDETAILS
         DorlalixDualReq
         JobberDetails
+        BseCurrAllClientPositionwithBOD_BODWISE
+        BseCurrClientPositionwithBOD_BODWISE
+        BseCurrClWiseTrade
+        BseCurrTerminalSummary
+        CurrencyTurnOver
     End Enum
 
     ''' <summary>

@@ -225,7 +225,6 @@ Partial Public Class MDImain
 
             ofrmCASHNONCASHReport.MdiParent = Me
             ofrmCASHNONCASHReport.ReportView = eReportViewType.CASHNONCASHReport
-            mnuMyReports_KIFS_CASHNONCASH.Enabled = True
             mnuMyReports_WELTALIO_CASHNONCASH.Enabled = False
             Add2HT(ofrmCASHNONCASHReport, sender)
             ofrmCASHNONCASHReport.Title = "CASH -NON CASH REPORT"
@@ -301,7 +300,6 @@ Partial Public Class MDImain
 
             ofrmMarginCollateralSummary.MdiParent = Me
             ofrmMarginCollateralSummary.ReportView = eReportType.MarginCollateralSummaryReport
-            mnuCLPosition_KIFS_MarginCollateralSummaryReport.Enabled = True
             mnuCLPosition_WELTALIO_MarginCollateralSummaryReport.Enabled = False
             Add2HT(ofrmMarginCollateralSummary, sender)
             ofrmMarginCollateralSummary.Title = "Margin & Collateral Summary Report"

@@ -18,7 +18,6 @@ Partial Public Class MDImain
             If ofrmAgeing Is Nothing OrElse ofrmAgeing.IsDisposed Then ofrmAgeing = New frmDevXReport
             ofrmAgeing.MdiParent = Me
             ofrmAgeing.ReportView = eReportViewType.AgeingReport
-            mnuMoreReports_AgeingReport.Enabled = True
             mnuAMLA_AgeingData.Enabled = False
             ofrmAgeing.Title = mnuAMLA_AgeingData.Text
             Add2HT(ofrmAgeing, mnuAMLA_AgeingData)
@@ -555,7 +554,6 @@ Partial Public Class MDImain
             If ofrmRiskObservation Is Nothing OrElse ofrmRiskObservation.IsDisposed Then ofrmRiskObservation = New frmDevXReport
             ofrmRiskObservation.MdiParent = Me
             ofrmRiskObservation.ReportView = eReportViewType.RiskObservation
-            mnuCLPosition_ClientReport.Enabled = True
             mnuCLPosition_RiskObservation.Enabled = False
             ofrmRiskObservation.Title = mnuCLPosition_RiskObservation.Text
             Add2HT(ofrmRiskObservation, mnuCLPosition_RiskObservation)

@@ -408,14 +408,13 @@ Partial Public Class MDImain
     ''' <summary>
     ''' The Risk Observation window: the reply to this item's code (956) goes to ofrmRiskObservation,
     ''' which the Risk Observation item opens; the item clicked is the one disabled and given back on
-    ''' close (the other one is given back here).
+    ''' close (Add2HT gives the other one back).
     ''' </summary>
     Private Sub mnuCLPosition_ClientReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCLPosition_ClientReport.Click
         Try
             If ofrmRiskObservation Is Nothing OrElse ofrmRiskObservation.IsDisposed Then ofrmRiskObservation = New frmDevXReport
             ofrmRiskObservation.MdiParent = Me
             ofrmRiskObservation.ReportView = eReportViewType.RiskObservation
-            mnuCLPosition_RiskObservation.Enabled = True
             mnuCLPosition_ClientReport.Enabled = False
             ofrmRiskObservation.Title = mnuCLPosition_ClientReport.Text
             Add2HT(ofrmRiskObservation, mnuCLPosition_ClientReport)
@@ -427,15 +426,14 @@ Partial Public Class MDImain
 
     ''' <summary>
     ''' The margin collateral summary window that the Margin &amp; Collateral Summary item opens (the
-    ''' same report); the item clicked is the one disabled and given back on close (the other one is
-    ''' given back here).
+    ''' same report); the item clicked is the one disabled and given back on close (Add2HT gives the
+    ''' other one back).
     ''' </summary>
     Private Sub mnuCLPosition_KIFS_MarginCollateralSummaryReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCLPosition_KIFS_MarginCollateralSummaryReport.Click
         Try
             If ofrmMarginCollateralSummary Is Nothing OrElse ofrmMarginCollateralSummary.IsDisposed Then ofrmMarginCollateralSummary = New frmMarginCollateralSummary
             ofrmMarginCollateralSummary.MdiParent = Me
             ofrmMarginCollateralSummary.ReportView = eReportType.MarginCollateralSummaryReport
-            mnuCLPosition_WELTALIO_MarginCollateralSummaryReport.Enabled = True
             mnuCLPosition_KIFS_MarginCollateralSummaryReport.Enabled = False
             ofrmMarginCollateralSummary.Title = mnuCLPosition_KIFS_MarginCollateralSummaryReport.Text
             Add2HT(ofrmMarginCollateralSummary, mnuCLPosition_KIFS_MarginCollateralSummaryReport)

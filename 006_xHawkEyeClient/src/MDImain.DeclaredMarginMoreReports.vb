@@ -112,14 +112,13 @@ Partial Public Class MDImain
 
     ''' <summary>
     ''' Ageing Report and Analysis › AGEING Data both open ofrmAgeing: the item clicked is the one
-    ''' disabled and given back on close (the other one is given back here).
+    ''' disabled and given back on close (Add2HT gives the other one back).
     ''' </summary>
     Private Sub mnuMoreReports_AgeingReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMoreReports_AgeingReport.Click
         Try
             If ofrmAgeing Is Nothing OrElse ofrmAgeing.IsDisposed Then ofrmAgeing = New frmDevXReport
             ofrmAgeing.MdiParent = Me
             ofrmAgeing.ReportView = eReportViewType.AgeingReport
-            mnuAMLA_AgeingData.Enabled = True
             mnuMoreReports_AgeingReport.Enabled = False
             ofrmAgeing.Title = mnuMoreReports_AgeingReport.Text
             Add2HT(ofrmAgeing, sender)

@@ -278,15 +278,14 @@ Partial Public Class MDImain
     End Sub
 
     ''' <summary>
-    ''' ofrmCASHNONCASHReport is also the window of WELTALIO Cash Non-Cash Report: the other item is
-    ''' given back here, as this one is the one disabled and given back on close.
+    ''' ofrmCASHNONCASHReport is also the window of WELTALIO Cash Non-Cash Report: this item is the one
+    ''' disabled and given back on close (Add2HT gives the other one back).
     ''' </summary>
     Private Sub mnuMyReports_KIFS_CASHNONCASH_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_KIFS_CASHNONCASH.Click
         Try
             If ofrmCASHNONCASHReport Is Nothing OrElse ofrmCASHNONCASHReport.IsDisposed Then ofrmCASHNONCASHReport = New frmdevx2
             ofrmCASHNONCASHReport.MdiParent = Me
             ofrmCASHNONCASHReport.ReportView = eReportViewType.CASHNONCASHReport
-            mnuMyReports_WELTALIO_CASHNONCASH.Enabled = True
             mnuMyReports_KIFS_CASHNONCASH.Enabled = False
             ofrmCASHNONCASHReport.Title = mnuMyReports_KIFS_CASHNONCASH.Text
             Add2HT(ofrmCASHNONCASHReport, sender)

@@ -70,8 +70,13 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    ''' <summary>Notes the menu item that opened a form (the form itself, or its name where it is the only one so named).</summary>
+    ''' <summary>
+    ''' Notes the menu item that opened a form (the form itself, or its name where it is the only one so named);
+    ''' where another item's window is taken over, that item is given back.
+    ''' </summary>
     Public Sub Add2HT(ByVal oForm As Object, ByVal oMenu As Object)
+        Dim oOld As ToolStripItem = TryCast(m_htFormMenu(oForm), ToolStripItem)
+        If oOld IsNot Nothing AndAlso oOld IsNot oMenu Then oOld.Enabled = True
         m_htFormMenu(oForm) = oMenu
     End Sub
 

@@ -124,15 +124,13 @@ Partial Public Class MDImain
 
     ''' <summary>
     ''' Both FNO M2M Summary New items open ofrmFNOM2MSummaryNew: the item clicked is the one
-    ''' disabled and given back on close (the other one is given back here).
+    ''' disabled and given back on close (Add2HT gives the other one back).
     ''' </summary>
     Private Sub mnuMyReports_FNOM2MSummaryNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMyReports_FNOM2MSummaryNew.Click, mnuMyReports_VEN_FNOM2MSummaryNew.Click
         Try
             If ofrmFNOM2MSummaryNew Is Nothing OrElse ofrmFNOM2MSummaryNew.IsDisposed Then ofrmFNOM2MSummaryNew = New frmDevXReport
             ofrmFNOM2MSummaryNew.MdiParent = Me
             ofrmFNOM2MSummaryNew.ReportView = eReportViewType.CombinedM2MReportFinal
-            mnuMyReports_FNOM2MSummaryNew.Enabled = True
-            mnuMyReports_VEN_FNOM2MSummaryNew.Enabled = True
             CType(sender, ToolStripMenuItem).Enabled = False
             ofrmFNOM2MSummaryNew.Title = CType(sender, ToolStripMenuItem).Text
             Add2HT(ofrmFNOM2MSummaryNew, sender)

@@ -333,5 +333,19 @@ Partial Public Class MDImain
         End Try
     End Sub
 
+    Private Sub mnuCommodity_DGCX_MeltelorRMSReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_DGCX_MeltelorRMSReport.Click
+        Try
+            If ofrmMeltelorRMS Is Nothing OrElse ofrmMeltelorRMS.IsDisposed Then ofrmMeltelorRMS = New frmNewDevx2
+            ofrmMeltelorRMS.MdiParent = Me
+            ofrmMeltelorRMS.ReportView = eReportViewType.MeltelorRMS
+            mnuCommodity_DGCX_MeltelorRMSReport.Enabled = False
+            ofrmMeltelorRMS.Title = mnuCommodity_DGCX_MeltelorRMSReport.Text
+            Add2HT(ofrmMeltelorRMS, sender)
+            ofrmMeltelorRMS.Show()
+        Catch ex As Exception
+            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
+        End Try
+    End Sub
+
 End Class
 End Namespace

@@ -3183,6 +3183,16 @@ Partial Module mdlRes_HawkEye
                         Call ProcessGlobalSurvDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
+                Case 19348
+                    If ofrmMeltelorRMS IsNot Nothing Then
+                        Call ProcessMeltelorRMSDetails(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
+                Case 19472
+                    If oFrmUserDefinedReport IsNot Nothing Then
+                        Call ProcessDispDT(Bytes2Process)
+                    End If
+                    g_LastKeyPressAt = Now
                 Case 19349
                     If ofrmDebitClientTrading IsNot Nothing Then
                         Call ProcessDebitClientTrading(Bytes2Process)

@@ -2152,6 +2152,7 @@ Public Module mdlStructures1
         <Description("CombineMargin2")> CombineMargin2 = 19345
         <Description("RiskManagement")> RiskManagement = 19346
         <Description("MeltelorRMSReport")> MeltelorRMSReport = 19347
+        <Description("MeltelorRMS")> MeltelorRMS = 19347
         <Description("MeltelorRMSDetails")> MeltelorRMSDetails = 19348
         <Description("DebitClientTrading ")> DebitClientTrading = 19349
         <Description("DebitClientTradingDetails")> DebitClientTradingDetails = 19350
@@ -2304,6 +2305,7 @@ Public Module mdlStructures1
         <Description("Report4Details1")> Report4Details2 = 19470
         <Description("Report6")> Report6 = 19471
         <Description("DynamicReport")> DynamicReport = 19472
+        <Description("UserDefinedReportNew")> UserDefinedReportNew = 19472
         <Description("CombinedReport")> CombinedReport = 19473
         <Description("CombinedReportDetails1")> CombinedReportDetails1 = 19474
         <Description("CombinedReportDetails2")> CombinedReportDetails2 = 19475

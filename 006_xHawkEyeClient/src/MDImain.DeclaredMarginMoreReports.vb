@@ -369,30 +369,18 @@ Partial Public Class MDImain
 
     ''' <summary>
     ''' User Defined Reports and User Defined Reports New both open oFrmUserDefinedReport, which asks under
-    ''' DynamicReport (19472) and is filled by ProcessDispDT; Add2HT gives the other item back.
+    ''' DynamicReport (19472) and is filled by ProcessDispDT: the item clicked is the one disabled and given
+    ''' back on close (Add2HT gives the other one back).
     ''' </summary>
-    Private Sub mnuMoreReports_UserDefinedReports_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMoreReports_UserDefinedReports.Click
+    Private Sub mnuMoreReports_UserDefinedReports_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMoreReports_UserDefinedReports.Click, mnuMoreReports_UserDefinedReportsNew.Click
         Try
+            Dim oItem As ToolStripMenuItem = DirectCast(sender, ToolStripMenuItem)
             If oFrmUserDefinedReport Is Nothing OrElse oFrmUserDefinedReport.IsDisposed Then oFrmUserDefinedReport = New frmDevXReport
             oFrmUserDefinedReport.MdiParent = Me
             oFrmUserDefinedReport.ReportView = eReportViewType.UserDefinedReportNew
-            mnuMoreReports_UserDefinedReports.Enabled = False
-            oFrmUserDefinedReport.Title = mnuMoreReports_UserDefinedReports.Text
-            Add2HT(oFrmUserDefinedReport, sender)
-            oFrmUserDefinedReport.Show()
-        Catch ex As Exception
-            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
-        End Try
-    End Sub
-
-    Private Sub mnuMoreReports_UserDefinedReportsNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMoreReports_UserDefinedReportsNew.Click
-        Try
-            If oFrmUserDefinedReport Is Nothing OrElse oFrmUserDefinedReport.IsDisposed Then oFrmUserDefinedReport = New frmDevXReport
-            oFrmUserDefinedReport.MdiParent = Me
-            oFrmUserDefinedReport.ReportView = eReportViewType.UserDefinedReportNew
-            mnuMoreReports_UserDefinedReportsNew.Enabled = False
-            oFrmUserDefinedReport.Title = mnuMoreReports_UserDefinedReportsNew.Text
-            Add2HT(oFrmUserDefinedReport, sender)
+            oItem.Enabled = False
+            oFrmUserDefinedReport.Title = oItem.Text
+            Add2HT(oFrmUserDefinedReport, oItem)
             oFrmUserDefinedReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())

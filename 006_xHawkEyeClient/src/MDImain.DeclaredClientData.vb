@@ -224,23 +224,5 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    ''' <summary>
-    ''' DorlalixDueReport and Client Position › Risky Client Report both open oFrmDorlalixDueReport: the item
-    ''' clicked is the one disabled and given back on close (Add2HT gives the other one back).
-    ''' </summary>
-    Private Sub mnuCustomer_DorlalixDueReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCustomer_DorlalixDueReport.Click
-        Try
-            If oFrmDorlalixDueReport Is Nothing OrElse oFrmDorlalixDueReport.IsDisposed Then oFrmDorlalixDueReport = New frmdevx2
-            oFrmDorlalixDueReport.MdiParent = Me
-            oFrmDorlalixDueReport.ReportView = eReportViewType.DorlalixDualReq
-            mnuCustomer_DorlalixDueReport.Enabled = False
-            oFrmDorlalixDueReport.Title = mnuCustomer_DorlalixDueReport.Text
-            Add2HT(oFrmDorlalixDueReport, sender)
-            oFrmDorlalixDueReport.Show()
-        Catch ex As Exception
-            ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
-        End Try
-    End Sub
-
 End Class
 End Namespace

@@ -251,14 +251,19 @@ Partial Public Class MDImain
         End Try
     End Sub
 
-    Private Sub mnuCLPosition_DorlalixDueReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCLPosition_DorlalixDueReport.Click
+    ''' <summary>
+    ''' Risky Client Report and Client Data › DorlalixDueReport both open oFrmDorlalixDueReport: the item
+    ''' clicked is the one disabled and given back on close (Add2HT gives the other one back).
+    ''' </summary>
+    Private Sub mnuCLPosition_DorlalixDueReport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCLPosition_DorlalixDueReport.Click, mnuCustomer_DorlalixDueReport.Click
         Try
+            Dim oItem As ToolStripMenuItem = DirectCast(sender, ToolStripMenuItem)
             If oFrmDorlalixDueReport Is Nothing OrElse oFrmDorlalixDueReport.IsDisposed Then oFrmDorlalixDueReport = New frmdevx2
             oFrmDorlalixDueReport.MdiParent = Me
             oFrmDorlalixDueReport.ReportView = eReportViewType.DorlalixDualReq
-            mnuCLPosition_DorlalixDueReport.Enabled = False
-            oFrmDorlalixDueReport.Title = mnuCLPosition_DorlalixDueReport.Text
-            Add2HT(oFrmDorlalixDueReport, mnuCLPosition_DorlalixDueReport)
+            oItem.Enabled = False
+            oFrmDorlalixDueReport.Title = oItem.Text
+            Add2HT(oFrmDorlalixDueReport, oItem)
             oFrmDorlalixDueReport.Show()
         Catch ex As Exception
             ErrorLog_Common(ex, MethodBase.GetCurrentMethod())

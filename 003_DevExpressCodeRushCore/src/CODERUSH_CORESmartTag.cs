@@ -318,8 +318,8 @@ namespace DevExpress.CodeRush.Core
 		protected SmartTagProviderBase GetSmartTagProvider(string name)
 		{
 			// Linear search with exact string equality, returning the first match. The providers
-			// array must be set, or the foreach throws NullReferenceException.
-			foreach (SmartTagProviderBase provider in _SmartTagProviders)
+			// must be available from the array or the handler, or the foreach throws NullReferenceException.
+			foreach (SmartTagProviderBase provider in SmartTagProviders)
 				if (provider.ProviderName == name)
 					return provider;
 
@@ -414,8 +414,9 @@ namespace DevExpress.CodeRush.Core
 			if (_Visible)
 				return;
 
-			// The providers array is left unset here, so SmartTagProviders builds it from this
+			// The providers array is reset here, so SmartTagProviders builds it from this
 			// handler on first access.
+			_SmartTagProviders = null;
 			_ProvidersFunc = providersHandler;
 			_TextView = view;
 			_TextDocument = view.TextDocument;

@@ -580,8 +580,7 @@ namespace DevExpress.CodeRush.Core {
 		#endregion
 		#region Property: SupportsCodeGeneration
 		/// <summary>
-		/// This is also the guard for OnGetElementBuilder. A GetElementBuilder handler is reached
-		/// only when a GetCodeGenerator handler is attached.
+		/// This tests only GetCodeGenerator. OnGetElementBuilder checks GetElementBuilder itself.
 		/// </summary>
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden), Browsable(false)]
 		public bool SupportsCodeGeneration { get { return GetCodeGenerator != null; } }
@@ -693,7 +692,7 @@ namespace DevExpress.CodeRush.Core {
 		#endregion
 		#region Property: SupportsCheckExtensionMethod
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden), Browsable(false)]
-		public bool SupportsCheckExtensionMethod { get { return CheckExtensionMethod != null; } }
+		public bool SupportsCheckExtensionMethod { get { return CheckIsExtensionMethod != null; } }
 		#endregion
 		#region Property: SupportsAddTypeSuffix
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden), Browsable(false)]
@@ -922,7 +921,7 @@ namespace DevExpress.CodeRush.Core {
 		#endregion
 		#region CheckExtensionMethod
 		/// <summary>
-		/// Marked obsolete. SupportsCheckExtensionMethod still tests this event, but
+		/// Marked obsolete. SupportsCheckExtensionMethod tests CheckIsExtensionMethod, and
 		/// OnCheckExtensionMethod raises only CheckIsExtensionMethod, so a handler attached here is
 		/// never called by this class.
 		/// </summary>
@@ -1285,15 +1284,13 @@ namespace DevExpress.CodeRush.Core {
 		#endregion
 		#region GetElementBuilder
 		/// <summary>
-		/// Gated on SupportsCodeGeneration, which tests GetCodeGenerator, not GetElementBuilder.
-		/// When only GetCodeGenerator has a handler, the call below runs on a null event, throws,
-		/// and is logged. builder has already been reset to null by then.
+		/// Gated on GetElementBuilder having a handler. Without one, builder keeps the caller's value.
 		/// </summary>
 		protected internal virtual void OnGetElementBuilder(ref ElementBuilder builder) {
-			if (!SupportsCodeGeneration) return;
+			if (GetElementBuilder == null) return;
 			try {
-				// This clears any caller-supplied builder before the handler runs, so with code
-				// generation supported, null means no builder was supplied.
+				// This clears any caller-supplied builder before the handler runs, so with a
+				// handler attached, null means no builder was supplied.
 				builder = null;
 				GetElementBuilder(ref builder);
 			}

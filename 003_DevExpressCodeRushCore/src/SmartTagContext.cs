@@ -154,10 +154,16 @@ namespace DevExpress.CodeRush.Core
 
 		private void InitializeCaretAndSelectionFields(SourcePoint caretPoint, SourceRange selectionRange)
 		{
-			_Caret = _TextView.Caret;
+			_Caret = _TextView == null ? null : _TextView.Caret;
 			// An empty caret point falls back to the view's real caret position.
-			_CaretPoint = caretPoint.IsEmpty ? _Caret.SourcePoint : caretPoint;
-			_Caret.GetSurroundingChars(out _LeftChar, out _RightChar);
+			_CaretPoint = caretPoint.IsEmpty ? (_Caret == null ? SourcePoint.Empty : _Caret.SourcePoint) : caretPoint;
+			if (_Caret != null)
+				_Caret.GetSurroundingChars(out _LeftChar, out _RightChar);
+			else
+			{
+				_LeftChar = '\0';
+				_RightChar = '\0';
+			}
 
 			_Selection = _TextView == null ? null : _TextView.Selection;
 			// An explicit selection range takes priority over the view's selection.

@@ -107,14 +107,16 @@ namespace xHawkeyeClientUtil
 			{
 				if (dtSPAN.Rows.Count > 0)
 				{
-					// ClientCode and ExchName are added only at save time and stamped on the first
-					// row only; later rows keep whatever values they already hold. Load removes
-					// ClientCode again so it is not shown as an editable column.
+					// ClientCode and ExchName are added only at save time. ClientCode is stamped on
+					// every row; ExchName on the first row only, so later rows keep whatever
+					// ExchName they already hold. Load removes ClientCode again so it is not shown
+					// as an editable column.
 					if (dtSPAN.Columns.IndexOf("ClientCode") == -1)
 						dtSPAN.Columns.Add("ClientCode");
 					if (dtSPAN.Columns.IndexOf("ExchName") == -1)
 						dtSPAN.Columns.Add("ExchName");
-					dtSPAN.Rows[0]["ClientCode"] = oAdvClientMasterRequest.ClientCode;
+					foreach (DataRow dr in dtSPAN.Rows)
+						dr["ClientCode"] = oAdvClientMasterRequest.ClientCode;
 					dtSPAN.Rows[0]["ExchName"] = oAdvClientMasterRequest.ExchName;
 				}
 			}
@@ -126,7 +128,8 @@ namespace xHawkeyeClientUtil
 						dtExposure.Columns.Add("ClientCode");
 					if (dtExposure.Columns.IndexOf("ExchName") == -1)
 						dtExposure.Columns.Add("ExchName");
-					dtExposure.Rows[0]["ClientCode"] = oAdvClientMasterRequest.ClientCode;
+					foreach (DataRow dr in dtExposure.Rows)
+						dr["ClientCode"] = oAdvClientMasterRequest.ClientCode;
 					dtExposure.Rows[0]["ExchName"] = oAdvClientMasterRequest.ExchName;
 				}
 			}
@@ -138,7 +141,8 @@ namespace xHawkeyeClientUtil
 						dtMTM.Columns.Add("ClientCode");
 					if (dtMTM.Columns.IndexOf("ExchName") == -1)
 						dtMTM.Columns.Add("ExchName");
-					dtMTM.Rows[0]["ClientCode"] = oAdvClientMasterRequest.ClientCode;
+					foreach (DataRow dr in dtMTM.Rows)
+						dr["ClientCode"] = oAdvClientMasterRequest.ClientCode;
 					dtMTM.Rows[0]["ExchName"] = oAdvClientMasterRequest.ExchName;
 				}
 			}
@@ -150,7 +154,8 @@ namespace xHawkeyeClientUtil
 						dtPositionLimit.Columns.Add("ClientCode");
 					if (dtPositionLimit.Columns.IndexOf("ExchName") == -1)
 						dtPositionLimit.Columns.Add("ExchName");
-					dtPositionLimit.Rows[0]["ClientCode"] = oAdvClientMasterRequest.ClientCode;
+					foreach (DataRow dr in dtPositionLimit.Rows)
+						dr["ClientCode"] = oAdvClientMasterRequest.ClientCode;
 					dtPositionLimit.Rows[0]["ExchName"] = oAdvClientMasterRequest.ExchName;
 				}
 			}

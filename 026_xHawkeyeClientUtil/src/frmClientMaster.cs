@@ -55,6 +55,11 @@ namespace xHawkeyeClientUtil
         /// </summary>
         private void btnSave_Click(object sender, EventArgs e)
         {
+            if (this.cmbExchName.SelectedItem == null || this.cmbStatus.SelectedItem == null)
+            {
+                System.Windows.Forms.MessageBox.Show("Select an exchange and a status.");
+                return;
+            }
             stReq = new xHawkEyeStructures.mdlStructures.ClientMasterRequest();
             stReq.ClientCode = txtClientCd.Text;
             stReq.ClientName = txtClientName.Text;
@@ -68,7 +73,7 @@ namespace xHawkeyeClientUtil
 
             object[] obj = xCommonStruct.Custom.GetAllSegmentsAllowed(gblvar);
             // The exchange combo holds value/description pairs loaded from the allowed segments;
-            // the pair's value is cast to ExchSegment. With no selection this cast throws.
+            // the pair's value is cast to ExchSegment. Save returns earlier when nothing is selected.
             stReq.Seg = ((xCommonStruct.Custom.ExchSegment)((ClassLibrary.clsValDescPair)((ClassLibrary.clsValDescPair)this.cmbExchName.SelectedItem)).Value);
             stReq.TradingCode = this.txtTradingCode.Text;
             stReq.CPCode = this.txtCPCode.Text;

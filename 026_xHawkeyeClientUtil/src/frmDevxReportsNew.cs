@@ -419,6 +419,21 @@ namespace xHawkeyeClientUtil
                     m_ParentMenu.Enabled = true;
                 }
 
+                if (m_objTimer != null)
+                {
+                    m_objTimer.Elapsed -= OnTimedEvent;
+                    m_objTimer.Stop();
+                    m_objTimer.Dispose();
+                    m_objTimer = null;
+                }
+                if (m_objTimerSave != null)
+                {
+                    m_objTimerSave.Elapsed -= OnTimedEventSave;
+                    m_objTimerSave.Stop();
+                    m_objTimerSave.Dispose();
+                    m_objTimerSave = null;
+                }
+
                 // Full layout is saved to the path built on load and restored next time this user
                 // opens the same report.
                 GridView1.GridControl.MainView.SaveLayoutToXml(m_regKeyClPosn, OptionsLayoutBase.FullLayout);
@@ -543,9 +558,11 @@ namespace xHawkeyeClientUtil
 
                     sColHeader = grdCol.FieldName;
                     sDataType = grdCol.ColumnType.ToString().Replace("System.", "");
-                    // Decimal places for bound columns are read from the format object, which must
-                    // be a NumberFormatInfo.
-                    dbPlaces = ((System.Globalization.NumberFormatInfo)grdCol.DisplayFormat.Format).CurrencyDecimalDigits;
+                    // Decimal places for bound columns are read from the format object when it is
+                    // a NumberFormatInfo.
+                    System.Globalization.NumberFormatInfo nfi = grdCol.DisplayFormat.Format as System.Globalization.NumberFormatInfo;
+                    if (nfi != null)
+                        dbPlaces = nfi.CurrencyDecimalDigits;
 
                     sCalcFormula = grdCol.DisplayFormat.FormatString;
                 }
@@ -598,14 +615,14 @@ namespace xHawkeyeClientUtil
                             MessageBox.Show(" Please enter proper Column name");
                             return;
                         }
-                        if (sColName != "" && (GridView1.Columns.ColumnByFieldName(sColName) != null))
+                        if (sColName != "" && GridView1.Columns.ColumnByFieldName(sColName) != null && GridView1.Columns.ColumnByFieldName(sColName) != grdCol)
                         {
                             MessageBox.Show("Column name already exists");
                             return;
                         }
 
                         grdCol.FieldName = sColName;
-                        grdCol.Caption = sColName;
+                        grdCol.Caption = sColHeader;
 
                         if (sDataType == "Numeric" || sDataType == "Decimal")
                         {
@@ -619,7 +636,8 @@ namespace xHawkeyeClientUtil
                         grdCol.UnboundExpression = "";
                         grdCol.ShowUnboundExpressionMenu = true;
 
-                        GridView1.Columns.Add(grdCol);
+                        if (grdCol.View != GridView1)
+                            GridView1.Columns.Add(grdCol);
                         GridView1.ShowUnboundExpressionEditor(grdCol);
                         grdCol.VisibleIndex = GridView1.Columns.Count;
                     }
@@ -628,7 +646,7 @@ namespace xHawkeyeClientUtil
                         grdCol.Caption = sColHeader;
 
                         // Only writes the format when the decimals actually changed.
-                        if (dbPlaces1 != dbPlaces)
+                        if (dbPlaces1 != dbPlaces && grdCol.DisplayFormat.Format is System.Globalization.NumberFormatInfo)
                         {
                             ((System.Globalization.NumberFormatInfo)grdCol.DisplayFormat.Format).CurrencyDecimalDigits = dbPlaces;
                         }

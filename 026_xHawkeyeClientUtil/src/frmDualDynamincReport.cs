@@ -179,6 +179,18 @@ namespace xHawkeyeClientUtil
                 {
                     ParentMenu.Enabled = true;
                 }
+                if (m_objTimer != null)
+                {
+                    m_objTimer.Stop();
+                    m_objTimer.Dispose();
+                    m_objTimer = null;
+                }
+                if (m_objTimerSave != null)
+                {
+                    m_objTimerSave.Stop();
+                    m_objTimerSave.Dispose();
+                    m_objTimerSave = null;
+                }
                 oclsReport.SaveLayout(gvUpperGrid);
             }
             catch (Exception ex)
@@ -684,9 +696,10 @@ namespace xHawkeyeClientUtil
                 {
                     ColHeader = col.FieldName;
                     DataType = col.ColumnType.ToString().Replace("System.", "");
-                    // A bound column's decimal places come from its NumberFormatInfo. This cast
-                    // needs the column's format to be a NumberFormatInfo.
-                    iDecimalPlaces = ((System.Globalization.NumberFormatInfo)col.DisplayFormat.Format).CurrencyDecimalDigits;
+                    // A bound column's decimal places come from its NumberFormatInfo, when its
+                    // format is one; other formats keep the default.
+                    if (col.DisplayFormat.Format is System.Globalization.NumberFormatInfo)
+                        iDecimalPlaces = ((System.Globalization.NumberFormatInfo)col.DisplayFormat.Format).CurrencyDecimalDigits;
                 }
                 else
                     iDecimalPlaces = mdlCommon.Conv2Int(col.DisplayFormat.FormatString.Replace("{0:n", "").Replace("}", ""));
@@ -739,13 +752,13 @@ namespace xHawkeyeClientUtil
                             MessageBox.Show(" Please enter proper Column name");
                             return;
                         }
-                        else if (ColName != "" && gvUpperGrid.Columns.ColumnByFieldName(ColName) != null)
+                        else if (ColName != "" && gvUpperGrid.Columns.ColumnByFieldName(ColName) != null && gvUpperGrid.Columns.ColumnByFieldName(ColName) != col)
                         {
                             MessageBox.Show("Column name already exists");
                             return;
                         }
                         col.FieldName = ColName;
-                        col.Caption = ColName;
+                        col.Caption = ColHeader;
                         // "Decimal" is accepted as well as "Numeric" because a column's own type
                         // name can reach the dialog here.
                         if (DataType == "Numeric" || DataType == "Decimal")
@@ -759,7 +772,8 @@ namespace xHawkeyeClientUtil
                         col.UnboundExpression = "";
 
                         col.ShowUnboundExpressionMenu = true;
-                        gvUpperGrid.Columns.Add(col);
+                        if (col.View != gvUpperGrid)
+                            gvUpperGrid.Columns.Add(col);
 
                         gvUpperGrid.ShowUnboundExpressionEditor(col);
 
@@ -769,7 +783,7 @@ namespace xHawkeyeClientUtil
                     {
                         col.Caption = ColHeader;
 
-                        if (oDecimalPlaces != iDecimalPlaces)
+                        if (oDecimalPlaces != iDecimalPlaces && col.DisplayFormat.Format is System.Globalization.NumberFormatInfo)
                         {
                             ((System.Globalization.NumberFormatInfo)col.DisplayFormat.Format).CurrencyDecimalDigits = iDecimalPlaces;
                         }
@@ -927,7 +941,8 @@ namespace xHawkeyeClientUtil
                 {
                     ColHeader = col.FieldName;
                     DataType = col.ColumnType.ToString().Replace("System.", "");
-                    iDecimalPlaces = ((System.Globalization.NumberFormatInfo)col.DisplayFormat.Format).CurrencyDecimalDigits;
+                    if (col.DisplayFormat.Format is System.Globalization.NumberFormatInfo)
+                        iDecimalPlaces = ((System.Globalization.NumberFormatInfo)col.DisplayFormat.Format).CurrencyDecimalDigits;
                 }
                 else
                     iDecimalPlaces = mdlCommon.Conv2Int(col.DisplayFormat.FormatString.Replace("{0:n", "").Replace("}", ""));
@@ -980,13 +995,13 @@ namespace xHawkeyeClientUtil
                             MessageBox.Show(" Please enter proper Column name");
                             return;
                         }
-                        else if (ColName != "" && gvLowerGrid.Columns.ColumnByFieldName(ColName) != null)
+                        else if (ColName != "" && gvLowerGrid.Columns.ColumnByFieldName(ColName) != null && gvLowerGrid.Columns.ColumnByFieldName(ColName) != col)
                         {
                             MessageBox.Show("Column name already exists");
                             return;
                         }
                         col.FieldName = ColName;
-                        col.Caption = ColName;
+                        col.Caption = ColHeader;
                         if (DataType == "Numeric" || DataType == "Decimal")
                         {
                             col.UnboundType = DevExpress.Data.UnboundColumnType.Decimal;
@@ -998,7 +1013,8 @@ namespace xHawkeyeClientUtil
                         col.UnboundExpression = "";
 
                         col.ShowUnboundExpressionMenu = true;
-                        gvLowerGrid.Columns.Add(col);
+                        if (col.View != gvLowerGrid)
+                            gvLowerGrid.Columns.Add(col);
 
                         gvLowerGrid.ShowUnboundExpressionEditor(col);
 
@@ -1008,7 +1024,7 @@ namespace xHawkeyeClientUtil
                     {
                         col.Caption = ColHeader;
 
-                        if (oDecimalPlaces != iDecimalPlaces)
+                        if (oDecimalPlaces != iDecimalPlaces && col.DisplayFormat.Format is System.Globalization.NumberFormatInfo)
                         {
                             ((System.Globalization.NumberFormatInfo)col.DisplayFormat.Format).CurrencyDecimalDigits = iDecimalPlaces;
                         }
@@ -1448,13 +1464,12 @@ namespace xHawkeyeClientUtil
                                     // the upper grid and the detail code fills the lower grid.
                                     if (m_iReportCode == iReportCode)
                                     {
-                                        // The first table of the set is bound here, not the table
-                                        // the loop is on.
-                                        PopulateData(ds.Tables[0], gvUpperGrid, grdUpperGrid, "UPPER");
+                                        // The MAIN table the loop is on is bound here.
+                                        PopulateData(dtTemp, gvUpperGrid, grdUpperGrid, "UPPER");
                                     }
                                     else if (m_iReportCode1 == iReportCode)
                                     {
-                                        PopulateData(ds.Tables[0], gvLowerGrid, grdLowerGrid, "LOWER");
+                                        PopulateData(dtTemp, gvLowerGrid, grdLowerGrid, "LOWER");
                                     }
                                 }
                                 else
@@ -1584,8 +1599,8 @@ namespace xHawkeyeClientUtil
                 {
                     string sIndex = "1";
                     // Every file that starts with the base name is scanned. Each file that has a
-                    // suffix sets the next index to that suffix + 1, so the last file returned
-                    // decides the result. For Title_UPPER_<day>_3.xls the result ends in _4.
+                    // suffix raises the next index to that suffix + 1 when larger, so the highest
+                    // suffix decides the result. For Title_UPPER_<day>_3.xls the result ends in _4.
                     string[] fileArray = System.IO.Directory.GetFiles(sFilePath, sFileName + "*.*");
                     if (fileArray != null && fileArray.Length != 0)
                     {
@@ -1602,7 +1617,8 @@ namespace xHawkeyeClientUtil
                             {
                                 int iIndex = mdlCommon.Conv2Int(sIndex1);
                                 iIndex++;
-                                sIndex = mdlCommon.Conv2Str(iIndex);
+                                if (iIndex > mdlCommon.Conv2Int(sIndex))
+                                    sIndex = mdlCommon.Conv2Str(iIndex);
                             }
                         }
                     }
@@ -1700,7 +1716,7 @@ namespace xHawkeyeClientUtil
         /// </summary>
         private void grdUpperGrid_DoubleClick(object sender, EventArgs e)
         {
-            if (gvUpperGrid.FocusedRowHandle > 0 || gvUpperGrid.FocusedColumn.AbsoluteIndex > 0)
+            if (gvUpperGrid.FocusedRowHandle >= 0 || (gvUpperGrid.FocusedColumn != null && gvUpperGrid.FocusedColumn.AbsoluteIndex > 0))
             {
                 DataRowView dr = (DataRowView)gvUpperGrid.GetFocusedRow();
                 if (dr != null)

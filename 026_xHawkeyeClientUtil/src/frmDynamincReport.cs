@@ -143,6 +143,18 @@ namespace xHawkeyeClientUtil
                 {
                     m_ParentMenu.Enabled = true;
                 }
+                if (m_objTimer != null)
+                {
+                    m_objTimer.Stop();
+                    m_objTimer.Dispose();
+                    m_objTimer = null;
+                }
+                if (m_objTimerSave != null)
+                {
+                    m_objTimerSave.Stop();
+                    m_objTimerSave.Dispose();
+                    m_objTimerSave = null;
+                }
                 // The grid layout is saved on every close, including any custom unbound columns
                 // added this session.
                 oclsReport.SaveLayout(gvJobs);
@@ -463,9 +475,10 @@ namespace xHawkeyeClientUtil
                 {
                     colheader = oCol1.FieldName;
                     coltype = oCol1.ColumnType.ToString().Replace("System.", "");
-                    // Assumes a bound column's Format is a NumberFormatInfo; for other formats the
-                    // cast throws and the edit is abandoned without a message.
-                    decimalplace = ((System.Globalization.NumberFormatInfo)oCol1.DisplayFormat.Format).CurrencyDecimalDigits;
+                    // Reads the decimal places only when a bound column's Format is a
+                    // NumberFormatInfo; other formats keep the default.
+                    if (oCol1.DisplayFormat.Format is System.Globalization.NumberFormatInfo)
+                        decimalplace = ((System.Globalization.NumberFormatInfo)oCol1.DisplayFormat.Format).CurrencyDecimalDigits;
                 }
                 else decimalplace = ClassLibrary.mdlCommon.Conv2Int(oCol1.DisplayFormat.FormatString.Replace("{0:n", "").Replace("}", ""));
 
@@ -514,7 +527,7 @@ namespace xHawkeyeClientUtil
                             MessageBox.Show(" Please enter proper Column name");
                             return;
                         }
-                        else if (colname != "" && gvJobs.Columns.ColumnByFieldName(colname) != null)
+                        else if (colname != "" && gvJobs.Columns.ColumnByFieldName(colname) != null && gvJobs.Columns.ColumnByFieldName(colname) != oCol1)
                         {
                             MessageBox.Show("Column name already exists");
                             return;
@@ -522,9 +535,7 @@ namespace xHawkeyeClientUtil
                         else
                         {
                             oCol1.FieldName = colname;
-                            // The caption is set to the column name, not to the header entered in
-                            // the dialog.
-                            oCol1.Caption = colname;
+                            oCol1.Caption = colheader;
                             if (coltype == "Numeric" || coltype == "Decimal")
                             {
                                 oCol1.UnboundType = DevExpress.Data.UnboundColumnType.Decimal;
@@ -534,7 +545,8 @@ namespace xHawkeyeClientUtil
                             else oCol1.UnboundType = DevExpress.Data.UnboundColumnType.String;
                             oCol1.UnboundExpression = "";
                             oCol1.ShowUnboundExpressionMenu = true;
-                            gvJobs.Columns.Add(oCol1);
+                            if (oCol1.View != gvJobs)
+                                gvJobs.Columns.Add(oCol1);
                             gvJobs.ShowUnboundExpressionEditor(oCol1);
                             oCol1.VisibleIndex = gvJobs.Columns.Count;
                         }
@@ -543,7 +555,7 @@ namespace xHawkeyeClientUtil
                     else
                     {
                         oCol1.Caption = colheader;
-                        if (co2decimalplace!=decimalplace)
+                        if (co2decimalplace!=decimalplace && oCol1.DisplayFormat.Format is System.Globalization.NumberFormatInfo)
                         {
                             ((System.Globalization.NumberFormatInfo)oCol1.DisplayFormat.Format).CurrencyDecimalDigits = decimalplace;
                         }
@@ -1174,9 +1186,10 @@ namespace xHawkeyeClientUtil
                                                 glookup.ButtonsStyle = DevExpress.XtraEditors.Controls.BorderStyles.Office2003;
                                                 glookup.Buttons[0].Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph;
                                                 // The button caption is taken from the first data
-                                                // row, so every row shows the same caption, and an
-                                                // empty result set makes this index throw.
-                                                glookup.Buttons[0].Caption = DynamicDT.Rows[0][DynamicDT.Columns[i].ColumnName].ToString();
+                                                // row, so every row shows the same caption; an
+                                                // empty result set leaves it unset.
+                                                if (DynamicDT.Rows.Count > 0)
+                                                    glookup.Buttons[0].Caption = DynamicDT.Rows[0][DynamicDT.Columns[i].ColumnName].ToString();
                                                 grdJobs.RepositoryItems.Add(glookup);
                                                 column.ColumnEdit = glookup;
                                                 column.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.ShowAlways;
@@ -1407,16 +1420,18 @@ namespace xHawkeyeClientUtil
                         {
                             DevExpress.XtraGrid.Columns.GridColumn column = gvJobs.Columns["Action2take"];
                             column.UnboundType = DevExpress.Data.UnboundColumnType.Object;
-                            // A new repository item is created and added to the grid on every call
-                            // for every matching cell, so the repository collection grows as the
-                            // grid repaints.
-                            repButtonsmsen = new DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit();
-                            repButtonsmsen.Name = "Freeze";
-                            repButtonsmsen.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor;
-                            repButtonsmsen.ButtonsStyle = DevExpress.XtraEditors.Controls.BorderStyles.Office2003;
-                            repButtonsmsen.Buttons[0].Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph;
-                            repButtonsmsen.Buttons[0].Caption = "Freeze";
-                            grdJobs.RepositoryItems.Add(repButtonsmsen);
+                            // The repository item is created and added to the grid only when none
+                            // exists yet, and is reused for every matching cell.
+                            if (repButtonsmsen == null)
+                            {
+                                repButtonsmsen = new DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit();
+                                repButtonsmsen.Name = "Freeze";
+                                repButtonsmsen.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor;
+                                repButtonsmsen.ButtonsStyle = DevExpress.XtraEditors.Controls.BorderStyles.Office2003;
+                                repButtonsmsen.Buttons[0].Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph;
+                                repButtonsmsen.Buttons[0].Caption = "Freeze";
+                                grdJobs.RepositoryItems.Add(repButtonsmsen);
+                            }
                             column.ColumnEdit = repButtonsmsen;
                             column.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.ShowAlways;
                             repButtonsmsen.Buttons[0].Enabled = true;
@@ -1445,13 +1460,16 @@ namespace xHawkeyeClientUtil
                         {
                             DevExpress.XtraGrid.Columns.GridColumn column = gvJobs.Columns["Action2take"];
                             column.UnboundType = DevExpress.Data.UnboundColumnType.Object;
-                            repButtonsmsen = new DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit();
-                            repButtonsmsen.Name = "Freeze";
-                            repButtonsmsen.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor;
-                            repButtonsmsen.ButtonsStyle = DevExpress.XtraEditors.Controls.BorderStyles.Office2003;
-                            repButtonsmsen.Buttons[0].Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph;
-                            repButtonsmsen.Buttons[0].Caption = "Freeze";
-                            grdJobs.RepositoryItems.Add(repButtonsmsen);
+                            if (repButtonsmsen == null)
+                            {
+                                repButtonsmsen = new DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit();
+                                repButtonsmsen.Name = "Freeze";
+                                repButtonsmsen.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor;
+                                repButtonsmsen.ButtonsStyle = DevExpress.XtraEditors.Controls.BorderStyles.Office2003;
+                                repButtonsmsen.Buttons[0].Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph;
+                                repButtonsmsen.Buttons[0].Caption = "Freeze";
+                                grdJobs.RepositoryItems.Add(repButtonsmsen);
+                            }
                             column.ColumnEdit = repButtonsmsen;
                             column.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.ShowAlways;
                             repButtonsmsen.Buttons[0].Enabled = true;

@@ -300,14 +300,14 @@ namespace xHawkeyeClientUtil
                 this.txtHeaderBackColor.BackColor = m_oclsReport.m_oReportSettings.Header_BackColor;
                 this.txtHeaderForeColor.BackColor = m_oclsReport.m_oReportSettings.Header_ForeColor;
                 this.txtHeaderFont.Font = m_oclsReport.m_oReportSettings.Header_Font;
-                this.txtHeaderFont.Text = this.txtHeaderFont.Name;
+                this.txtHeaderFont.Text = this.txtHeaderFont.Font.Name;
                 // Border colours pass through WithoutOpacity because a TextBox rejects a BackColor
                 // with alpha below 255. Saving then writes the opaque colour back to the settings.
                 this.txtHdrLineColor.BackColor = WithoutOpacity(m_oclsReport.m_oReportSettings.Header_Border_Color);
 
                 this.txtBodyBackColor.BackColor = m_oclsReport.m_oReportSettings.Content_BackColor;
                 this.txtBodyForeColor.BackColor = m_oclsReport.m_oReportSettings.Content_ForeColor;
-                this.txtBodyFont.Text = this.txtBodyFont.Name;
+                this.txtBodyFont.Text = this.txtBodyFont.Font.Name;
                 this.txtBodyBackColor_Alt.BackColor = m_oclsReport.m_oReportSettings.AlterNate_BackColor;
                 this.txtLineColor.BackColor = WithoutOpacity(m_oclsReport.m_oReportSettings.Content_Border_Color);
 
@@ -587,7 +587,7 @@ namespace xHawkeyeClientUtil
                         this.m_bDirty = true;
                         this.txtHeaderFont.Font = oFont;
                     }
-                    this.txtHeaderFont.Text = txtHeaderFont.Name;
+                    this.txtHeaderFont.Text = txtHeaderFont.Font.Name;
                 }
                 else if (sender.Equals(btnBodyFont) || sender.Equals(txtBodyFont))
                 {
@@ -597,7 +597,7 @@ namespace xHawkeyeClientUtil
                     {
                         this.m_bDirty = true;
                         this.txtBodyFont.Font = oFont;
-                        this.txtBodyFont.Text = txtBodyFont.Name;
+                        this.txtBodyFont.Text = txtBodyFont.Font.Name;
                     }
                 }
                 this.btnApply.Enabled = true;

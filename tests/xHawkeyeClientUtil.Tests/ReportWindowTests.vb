@@ -1,0 +1,54 @@
+Imports System.IO
+Imports DevExpress.XtraGrid
+Imports Xunit
+Imports xHawkeyeClientUtil
+Imports eReportViewType = xHawkEyeStructures.mdlStructures.eReportViewType
+
+''' <summary>
+''' The report windows show what the host hands them: the dual report's upper grid the reply's MAIN table, the
+''' settings dialog the name of the report's font.
+''' </summary>
+Public Class ReportWindowTests
+    Private ReadOnly m_sLogin As String = "t026_" & Guid.NewGuid().ToString("N").Substring(0, 8)
+
+    <Fact>
+    Public Sub DualReportShowsTheMainTableOfTheReplyWhereverItStands()
+        Dim frm As New frmDualDynamincReport(m_sLogin, eReportViewType.PMLA, xCommonStruct.mdlStructures1.MessageCodes.MC_PMLANEW, xCommonStruct.Custom.ExchSegment.ALL, 5)
+        Try
+            frm.Show()
+            Dim ds As New DataSet()
+            Dim dtTotal As DataTable = ds.Tables.Add("Total")
+            dtTotal.Columns.Add("Msg")
+            dtTotal.Rows.Add("2 clients")
+            Dim dtMain As DataTable = ds.Tables.Add("MAIN")
+            dtMain.Columns.Add("ClientCode")
+            dtMain.Columns.Add("Amount", GetType(Decimal))
+            dtMain.Rows.Add("C1", 10D)
+            dtMain.Rows.Add("C2", 20D)
+            frm.PopulateData1(ds, 5)
+
+            Dim grd As GridControl = DirectCast(frm.Controls.Find("grdUpperGrid", True)(0), GridControl)
+            Dim dtShown As DataTable = DirectCast(grd.DataSource, DataTable)
+            Assert.Equal(2, dtShown.Rows.Count)
+            Assert.Equal("C2", dtShown.Rows(1)("ClientCode"))
+        Finally
+            frm.Dispose()
+            If Directory.Exists(Path.Combine(Application.StartupPath, m_sLogin)) Then Directory.Delete(Path.Combine(Application.StartupPath, m_sLogin), True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SettingsDialogNamesTheHeaderFont()
+        Dim oReport As New clsReport(m_sLogin, 0, eReportViewType.Dynamic)
+        oReport.m_oReportSettings.Header_Font = New Font("Courier New", 10)
+        Dim frm As New frmReportSettings(oReport, False)
+        Try
+            frm.Show()
+            Dim txt As TextBox = DirectCast(frm.Controls.Find("txtHeaderFont", True)(0), TextBox)
+            Assert.Equal(txt.Font.Name, txt.Text)
+        Finally
+            frm.Dispose()
+            If Directory.Exists(Path.Combine(Application.StartupPath, m_sLogin)) Then Directory.Delete(Path.Combine(Application.StartupPath, m_sLogin), True)
+        End Try
+    End Sub
+End Class

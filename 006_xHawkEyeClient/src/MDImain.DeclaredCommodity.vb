@@ -4,7 +4,7 @@ Imports xHawkEyeStructures.mdlStructures
 
 Namespace xHawkEyeClient
 ''' <summary>
-''' Commodity items whose report window field the code declares and routes to (issue 36): each opens
+''' Commodity items whose report window field the code declares and routes to: each opens
 ''' its field's window with the view (report type for frmCombinedClPosition) named like its request
 ''' code, so the window asks under that code; the reply reaches the field through its arm or comes
 ''' back to the window that asked. Closing the window gives the item back.

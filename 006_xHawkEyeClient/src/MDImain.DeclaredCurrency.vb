@@ -3,7 +3,7 @@ Imports UTIL.mdlLog
 
 Namespace xHawkEyeClient
 ''' <summary>
-''' Currency items whose report window field the first commit declares and its server messages
+''' Currency items whose report window field the code declares and its server messages
 ''' name: each opens its field's window with the view or report type named like the code its
 ''' error route names (where none, the code named like the field's view), so the window asks under
 ''' that code as it opens, captioned as the item; the item stays disabled while the window is open.

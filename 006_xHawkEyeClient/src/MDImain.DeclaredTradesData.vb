@@ -4,7 +4,7 @@ Imports xHawkEyeStructures.mdlStructures
 
 Namespace xHawkEyeClient
 ''' <summary>
-''' Trades Data items whose report window field the first commit declares and routes to: each opens
+''' Trades Data items whose report window field the code declares and routes to: each opens
 ''' that window with the view (or report type) named like the code its reply arm or error route
 ''' names, captioned as the item, and keeps the item disabled until the window closes.
 ''' </summary>

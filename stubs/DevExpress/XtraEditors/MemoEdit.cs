@@ -1,5 +1,5 @@
 // Stand-in for DevExpress.XtraEditors.MemoEdit: a multi-line TextEdit.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Windows.Forms;
 using DevExpress.XtraEditors.Repository;
 

@@ -1,5 +1,5 @@
 // Stand-in for DevExpress.XtraEditors.PanelControl, built on a WinForms Panel.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<part>.cs).
+// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.ComponentModel;
 using DevExpress.Utils;
 using DevExpress.XtraEditors.Controls;

@@ -25,57 +25,57 @@ Partial Public Class frmClientRealTime
             Dim sClientCode As String = Nothing
             If validselect() = False Then Exit Sub
             ' The grid column holding the code differs by report view: "ClientCode", "Client
-            ' Code", "AccountCode" or "AccCode". Views 175 to 178 take the code from this window's
-            ' own text box. Any other view opens nothing.
+            ' Code", "AccountCode" or "AccCode". The CustBCTrades to CustBDTrades views take the code
+            ' from this window's own text box. Any other view opens nothing.
             Select Case ReportView
-                Case CType(46, eReportViewType), CType(48, eReportViewType), CType(50, eReportViewType), CType(51, eReportViewType), CType(75, eReportViewType), _
-                     CType(84, eReportViewType), CType(85, eReportViewType), CType(86, eReportViewType), CType(88, eReportViewType), CType(89, eReportViewType), _
-                     CType(90, eReportViewType), CType(91, eReportViewType), CType(92, eReportViewType), CType(93, eReportViewType), CType(94, eReportViewType), _
-                     CType(95, eReportViewType), CType(96, eReportViewType), CType(97, eReportViewType), CType(98, eReportViewType), CType(99, eReportViewType), _
-                     CType(100, eReportViewType), CType(101, eReportViewType), CType(102, eReportViewType), CType(103, eReportViewType), CType(104, eReportViewType), _
-                     CType(105, eReportViewType), CType(163, eReportViewType), CType(164, eReportViewType)
+                Case eReportViewType.FamRepClPosnWithBOD, eReportViewType.FamRepClPosnFNO, eReportViewType.FamRepIntraClPosnFNO, eReportViewType.FamRepIntraClPosnCombined, eReportViewType.AllPosn, _
+                     eReportViewType.AllPosnUni, eReportViewType.AllCash, eReportViewType.AllCashUni, eReportViewType.AllFno, eReportViewType.AllFnoQty, _
+                     eReportViewType.AllFnoQtyUni, eReportViewType.AllIntra, eReportViewType.AllIntraUni, eReportViewType.AllIntraCash, eReportViewType.AllIntraCashUni, _
+                     eReportViewType.AllIntraNse, eReportViewType.AllIntraNseUni, eReportViewType.AllIntraBse, eReportViewType.AllIntraBseUni, eReportViewType.AllIntraFNO, _
+                     eReportViewType.AllIntraFNOUni, eReportViewType.AllCLIntraQtyCash, eReportViewType.AllCLIntraQtyCashUni, eReportViewType.AllClIntraQtyFNO, eReportViewType.AllClIntraQtyFNOUni, _
+                     eReportViewType.AllCashQty, eReportViewType.ClWiseFNOPL, eReportViewType.ClWiseCFPL
                     ' A DBNull cell makes this CType cast throw InvalidCastException. The Catch
                     ' below logs it and no window is opened.
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
-                Case CType(120, eReportViewType)
+                Case eReportViewType.NetPositionBranchWise
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("Client Code"), String).Trim
-                Case CType(123, eReportViewType), CType(139, eReportViewType)
+                Case eReportViewType.SummaryReport, eReportViewType.DayEndMgnRep
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
-                Case CType(63, eReportViewType), CType(110, eReportViewType), CType(265, eReportViewType), CType(274, eReportViewType), CType(444, eReportViewType)
+                Case eReportViewType.FOSummary, eReportViewType.FNOM2MSummaryIII, eReportViewType.DorlalixFNOM2MSummary, eReportViewType.KYNFNOM2MSummary, eReportViewType.FNOBSEM2MSummaryIII
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
-                Case eReportViewType.ScripwiseClMarginDetailsAPI, CType(115, eReportViewType)
+                Case eReportViewType.ScripwiseClMarginDetailsAPI, eReportViewType.ClientMargin
                     ' For these views the value passed on is the row's scrip name, not a client
                     ' code.
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("Scrip Name"), String).Trim
-                Case CType(126, eReportViewType), CType(127, eReportViewType), CType(128, eReportViewType), CType(129, eReportViewType), CType(138, eReportViewType), _
-                     CType(168, eReportViewType), CType(230, eReportViewType)
+                Case eReportViewType.TradesBseCash, eReportViewType.TradesNseCash, eReportViewType.TradesNseFNO, eReportViewType.TradesBseFNO, eReportViewType.TradesWTPANNo, _
+                     eReportViewType.ClientWisePosnLimit, eReportViewType.BanScripsTrades
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
-                Case CType(179, eReportViewType), CType(187, eReportViewType), CType(188, eReportViewType), CType(189, eReportViewType), CType(190, eReportViewType)
+                Case eReportViewType.CLwiseTOverBCash, eReportViewType.CLwiseTOverNCash, eReportViewType.CLwiseTOverOCash, eReportViewType.CLwiseTOverFNO, eReportViewType.CLwiseTOverCombined
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
-                Case CType(141, eReportViewType), CType(142, eReportViewType), CType(143, eReportViewType), CType(144, eReportViewType), CType(149, eReportViewType), _
-                     CType(150, eReportViewType), CType(151, eReportViewType), eReportViewType.Cl_WiseBCashTerminal, eReportViewType.Cl_WiseNCashTerminal, CType(161, eReportViewType)
+                Case eReportViewType.BseCashClientSummary, eReportViewType.NseCashClientSummary, eReportViewType.NBCashClientSummary, eReportViewType.ScripwiseCashSummary, eReportViewType.NseFNOClientSummary, _
+                     eReportViewType.CombinedClientSummary, eReportViewType.CombinedClientSummaryNew, eReportViewType.Cl_WiseBCashTerminal, eReportViewType.Cl_WiseNCashTerminal, eReportViewType.CLWiseNFNOTerminal
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
-                Case CType(208, eReportViewType), CType(209, eReportViewType), CType(210, eReportViewType), CType(211, eReportViewType), CType(212, eReportViewType), _
-                     CType(213, eReportViewType), CType(214, eReportViewType), CType(215, eReportViewType)
+                Case eReportViewType.ModTrades, eReportViewType.CanTrades, eReportViewType.RejTrades, eReportViewType.ModFTrades, eReportViewType.CanFTrades, _
+                     eReportViewType.RejFTrades, eReportViewType.GiveUpAPP, eReportViewType.GiveUpRej
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
-                Case CType(216, eReportViewType)
+                Case eReportViewType.LongShort
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("Client Code"), String).Trim
-                Case CType(222, eReportViewType)
+                Case eReportViewType.BulkDeal
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
-                Case CType(224, eReportViewType)
+                Case eReportViewType.FirstTrade
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
-                Case CType(106, eReportViewType), CType(243, eReportViewType), CType(244, eReportViewType), CType(245, eReportViewType), CType(246, eReportViewType), _
-                     CType(247, eReportViewType), CType(248, eReportViewType), CType(253, eReportViewType), CType(262, eReportViewType), CType(263, eReportViewType), _
-                     CType(275, eReportViewType), CType(276, eReportViewType), CType(280, eReportViewType), CType(318, eReportViewType), CType(319, eReportViewType), _
-                     CType(320, eReportViewType)
+                Case eReportViewType.XM2MReport, eReportViewType.LanviraFNOReport, eReportViewType.LanviraM2MReport, eReportViewType.LanviraBODMarginReport, eReportViewType.LanviraCashMarginReport, _
+                     eReportViewType.LanviraConsolidateReport, eReportViewType.LanviraFNOShortage, eReportViewType.KNAM2MSummaryReport, eReportViewType.SHISummaryReport, eReportViewType.DorlalixSummary, _
+                     eReportViewType.GlobeM2MReport, eReportViewType.GlobeCombinedSummary, eReportViewType.GlobeClWiseObligationDetails, eReportViewType.ConsortiumDetailReport, eReportViewType.ConsortiumMarginReport, _
+                     eReportViewType.ConsortiumConsolidateReport
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
-                Case CType(232, eReportViewType)
+                Case eReportViewType.ClientLedBalHistory
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("AccountCode"), String).Trim
-                Case CType(251, eReportViewType)
+                Case eReportViewType.MINEZOCombConsolidateReport
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("AccCode"), String).Trim
-                Case CType(140, eReportViewType), CType(196, eReportViewType)
+                Case eReportViewType.NewClient, eReportViewType.ClientData
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
-                Case CType(175, eReportViewType), CType(176, eReportViewType), CType(177, eReportViewType), CType(178, eReportViewType)
+                Case eReportViewType.CustBCTrades, eReportViewType.CustNCTrades, eReportViewType.CustNDTrades, eReportViewType.CustBDTrades
                     ' These views read the code from xtbClientCode rather than from the row under
                     ' the mouse.
                     sClientCode = Me.xtbClientCode.Text
@@ -122,7 +122,7 @@ Partial Public Class frmClientRealTime
             c1fgClientRealTime_DoubleClick(sender, e)
             Dim sClientCode As String = Nothing
             Select Case ReportView
-                Case CType(4, eReportViewType), CType(230, eReportViewType), CType(231, eReportViewType), CType(359, eReportViewType), CType(446, eReportViewType)
+                Case eReportViewType.ClientPositionWithBOD, eReportViewType.BanScripsTrades, eReportViewType.BanScripsummary, eReportViewType.MCXCurrencyClPosnWithBOD, eReportViewType.ClientPositionIntraMCXSXFNO
                     sClientCode = CType(Me.c1fgClientRealTime.Rows(MouseRow)("ClientCode"), String).Trim
                 Case Else
                     Exit Sub
@@ -140,16 +140,16 @@ Partial Public Class frmClientRealTime
         Try
             If validselect() = False Then Exit Sub
             Dim sScript As String = Nothing
-            ' Report 112 reads the "Scrip Name" column. The other listed views read
+            ' ScripWiseMgn reads the "Scrip Name" column. The other listed views read
             ' "SymbolSeries".
             Select Case ReportView
-                Case CType(112, eReportViewType)
+                Case eReportViewType.ScripWiseMgn
                     sScript = CType(Me.c1fgClientRealTime.Rows(MouseRow)("Scrip Name"), String).Trim
-                Case CType(165, eReportViewType), CType(167, eReportViewType)
+                Case eReportViewType.MarketWidePosnLimit, eReportViewType.TradingMemberPosnLimit
                     sScript = CType(Me.c1fgClientRealTime.Rows(MouseRow)("SymbolSeries"), String).Trim
-                Case CType(229, eReportViewType)
+                Case eReportViewType.BanScrips
                     sScript = CType(Me.c1fgClientRealTime.Rows(MouseRow)("SymbolSeries"), String).Trim
-                Case CType(168, eReportViewType)
+                Case eReportViewType.ClientWisePosnLimit
                     sScript = CType(Me.c1fgClientRealTime.Rows(MouseRow)("SymbolSeries"), String).Trim
                 Case Else
                     Exit Sub
@@ -193,11 +193,11 @@ Partial Public Class frmClientRealTime
             Select Case ReportView
                 ' The terminal column is "Terminal ID" or "TerminalID" depending on the report
                 ' view.
-                Case CType(126, eReportViewType), CType(138, eReportViewType), CType(226, eReportViewType), CType(227, eReportViewType), CType(230, eReportViewType)
+                Case eReportViewType.TradesBseCash, eReportViewType.TradesWTPANNo, eReportViewType.TradesDifference, eReportViewType.IlliquidScripsTrades, eReportViewType.BanScripsTrades
                     sTerminalID = CType(Me.c1fgClientRealTime.Rows(MouseRow)("Terminal ID"), String).Trim
-                Case CType(175, eReportViewType)
+                Case eReportViewType.CustBCTrades
                     sTerminalID = CType(Me.c1fgClientRealTime.Rows(MouseRow)("Terminal ID"), String).Trim
-                Case CType(146, eReportViewType), CType(148, eReportViewType)
+                Case eReportViewType.BseCashTerminal, eReportViewType.NBCashTerminal
                     sExchange = CType(Me.c1fgClientRealTime.Rows(MouseRow)("Exchange"), String).Trim
                     ' The target is the BSE cash terminal summary, so rows whose Exchange is "NSE
                     ' Cash" or "NSE FNO" open nothing. The comparison is exact, so other spellings
@@ -208,9 +208,9 @@ Partial Public Class frmClientRealTime
                     ' sTerminalID is only set after the Exchange check, so skipped rows never
                     ' reach the window code.
                     sTerminalID = CType(Me.c1fgClientRealTime.Rows(MouseRow)("TerminalID"), String).Trim
-                Case CType(231, eReportViewType)
+                Case eReportViewType.BanScripsummary
                     sTerminalID = CType(Me.c1fgClientRealTime.Rows(MouseRow)("TerminalID"), String).Trim
-                Case CType(158, eReportViewType)
+                Case eReportViewType.CombinedTerminal
                     sTerminalID = CType(Me.c1fgClientRealTime.Rows(MouseRow)("TerminalID"), String).Trim
                 Case Else
                     Exit Sub
@@ -251,16 +251,16 @@ Partial Public Class frmClientRealTime
             If validselect() = False Then Exit Sub
             Dim sTerminalID As String = Nothing
             Dim sExchange As String = Nothing
-            ' Unlike the BSE handler, this one applies no Exchange filter. A view-148 row
+            ' Unlike the BSE handler, this one applies no Exchange filter. An NBCashTerminal row
             ' therefore opens this window whatever its exchange.
             Select Case ReportView
-                Case CType(127, eReportViewType), CType(138, eReportViewType), CType(226, eReportViewType), CType(227, eReportViewType), CType(230, eReportViewType)
+                Case eReportViewType.TradesNseCash, eReportViewType.TradesWTPANNo, eReportViewType.TradesDifference, eReportViewType.IlliquidScripsTrades, eReportViewType.BanScripsTrades
                     sTerminalID = CType(Me.c1fgClientRealTime.Rows(MouseRow)("Terminal ID"), String).Trim
-                Case CType(176, eReportViewType)
+                Case eReportViewType.CustNCTrades
                     sTerminalID = CType(Me.c1fgClientRealTime.Rows(MouseRow)("Terminal ID"), String).Trim
-                Case CType(147, eReportViewType), CType(148, eReportViewType), CType(158, eReportViewType)
+                Case eReportViewType.NseCashTerminal, eReportViewType.NBCashTerminal, eReportViewType.CombinedTerminal
                     sTerminalID = CType(Me.c1fgClientRealTime.Rows(MouseRow)("TerminalID"), String).Trim
-                Case CType(231, eReportViewType)
+                Case eReportViewType.BanScripsummary
                     sTerminalID = CType(Me.c1fgClientRealTime.Rows(MouseRow)("TerminalID"), String).Trim
                 Case Else
                     Exit Sub

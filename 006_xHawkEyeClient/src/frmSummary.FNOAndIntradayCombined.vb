@@ -26,43 +26,43 @@ Partial Public Class frmSummary
             If validselect() = False Then Exit Sub
 
             Select Case m_ReportView
-                ' Several members are matched by raw numeric value through CType rather than by
-                ' name. Views 47, 49, 162, 292, 226, 227, 230, 231, 278 and
-                ' FNO_PNL_SCRIP_TRDR_WISE are handled only by cmnuCLIntCombined_Click, so from
-                ' this menu item they fall to Case Else.
+                ' Views FamRepClPosnCash, FamRepIntraClPosnCash, ClWiseCashPL, NakedShortCash,
+                ' TradesDifference, IlliquidScripsTrades, BanScripsTrades, BanScripsummary,
+                ' GlobeExchDebitChkReport and FNO_PNL_SCRIP_TRDR_WISE are handled only by
+                ' cmnuCLIntCombined_Click, so from this menu item they fall to Case Else.
                 Case xHawkEyeStructures.mdlStructures.eReportViewType.FNO_CLRS_ClientSummary, _
                      xHawkEyeStructures.mdlStructures.eReportViewType.FNO_CLRS_ClientDetail, _
-                     CType(46, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(48, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(50, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(51, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(75, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(84, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(85, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(86, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(88, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(89, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(90, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(91, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(92, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(93, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(94, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(95, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(96, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(97, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(98, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(99, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(100, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(101, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(102, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(103, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(104, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(105, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(163, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(164, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(293, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(299, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(301, xHawkEyeStructures.mdlStructures.eReportViewType)
+                     xHawkEyeStructures.mdlStructures.eReportViewType.FamRepClPosnWithBOD, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.FamRepClPosnFNO, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.FamRepIntraClPosnFNO, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.FamRepIntraClPosnCombined, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllPosn, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllPosnUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllCash, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllCashUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllFno, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllFnoQty, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllFnoQtyUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntra, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraCash, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraCashUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraNse, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraNseUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraBse, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraBseUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraFNO, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraFNOUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllCLIntraQtyCash, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllCLIntraQtyCashUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllClIntraQtyFNO, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllClIntraQtyFNOUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllCashQty, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.ClWiseFNOPL, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.ClWiseCFPL, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.NakedShortFNO, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.RaldavelOptionFNOM2M, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AlvomexCombinedM2MReport
                     strSelectedClientcode = CStr(CfgReport.Rows(m_iCurrRow)("ClientCode")).Trim  ' Column Name Passed From Stored Procedure here ClientCode  is commmon so can be used in all Case No Need to change it 
                 Case xHawkEyeStructures.mdlStructures.eReportViewType.EQ_CLRS_TrdWise
                     ' This view and CL_SHARE_PERCENTAGE use "Client Code" with a space. The column
@@ -252,47 +252,48 @@ Partial Public Class frmSummary
             If validselect() = False Then Exit Sub
 
             Select Case m_ReportView
-                ' This list is not the same as the one in cmnuCLPosnFNO_Click. It adds 47, 49, 162
-                ' and 292. CL_Realized_Total is handled only by the FNO handler, so from this menu
+                ' This list is not the same as the one in cmnuCLPosnFNO_Click. It adds
+                ' FamRepClPosnCash, FamRepIntraClPosnCash, ClWiseCashPL and NakedShortCash.
+                ' CL_Realized_Total is handled only by the FNO handler, so from this menu
                 ' item that view falls to Case Else. A view added to one handler has to be added
                 ' to the other separately if both menu items should work for it.
                 Case xHawkEyeStructures.mdlStructures.eReportViewType.FNO_CLRS_ClientSummary, _
                      xHawkEyeStructures.mdlStructures.eReportViewType.FNO_CLRS_ClientDetail, _
-                     CType(46, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(47, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(48, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(49, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(50, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(51, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(75, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(84, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(85, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(86, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(88, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(89, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(90, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(91, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(92, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(93, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(94, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(95, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(96, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(97, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(98, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(99, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(100, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(101, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(102, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(103, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(104, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(105, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(162, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(163, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(164, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(292, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(293, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(299, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(301, xHawkEyeStructures.mdlStructures.eReportViewType)
+                     xHawkEyeStructures.mdlStructures.eReportViewType.FamRepClPosnWithBOD, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.FamRepClPosnCash, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.FamRepClPosnFNO, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.FamRepIntraClPosnCash, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.FamRepIntraClPosnFNO, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.FamRepIntraClPosnCombined, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllPosn, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllPosnUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllCash, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllCashUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllFno, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllFnoQty, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllFnoQtyUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntra, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraCash, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraCashUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraNse, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraNseUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraBse, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraBseUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraFNO, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllIntraFNOUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllCLIntraQtyCash, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllCLIntraQtyCashUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllClIntraQtyFNO, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllClIntraQtyFNOUni, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AllCashQty, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.ClWiseCashPL, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.ClWiseFNOPL, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.ClWiseCFPL, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.NakedShortCash, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.NakedShortFNO, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.RaldavelOptionFNOM2M, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.AlvomexCombinedM2MReport
                     strSelectedClientcode = CStr(CfgReport.Rows(m_iCurrRow)("ClientCode")).Trim
 
                 Case xHawkEyeStructures.mdlStructures.eReportViewType.EQ_CLRS_CSCTnrWise, _
@@ -320,15 +321,16 @@ Partial Public Class frmSummary
                     ' client code.
                     strSelectedClientcode = CStr(CfgReport.Rows(m_iCurrRow)("Scrip Name")).Trim  ' Column Name Is Common and Replaced the S.P
 
-                ' The numeric values 226, 227, 230 and 278 appear only in this handler's list.
+                ' TradesDifference, IlliquidScripsTrades, BanScripsTrades and GlobeExchDebitChkReport
+                ' appear only in this handler's list.
                 Case xHawkEyeStructures.mdlStructures.eReportViewType.FNO_CLRS_Series_ClientSummary, _
                      xHawkEyeStructures.mdlStructures.eReportViewType.FNO_CLRS_Series_ClientDetail, _
                      xHawkEyeStructures.mdlStructures.eReportViewType.FNO_CLRS_CURRENCY_ClientDetail, _
                      xHawkEyeStructures.mdlStructures.eReportViewType.FNO_CLRS_CURRENCY_Underlying_ClientDetail, _
-                     CType(226, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(227, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(230, xHawkEyeStructures.mdlStructures.eReportViewType), _
-                     CType(278, xHawkEyeStructures.mdlStructures.eReportViewType)
+                     xHawkEyeStructures.mdlStructures.eReportViewType.TradesDifference, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.IlliquidScripsTrades, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.BanScripsTrades, _
+                     xHawkEyeStructures.mdlStructures.eReportViewType.GlobeExchDebitChkReport
                     strSelectedClientcode = CStr(CfgReport.Rows(m_iCurrRow)("ClientCode")).Trim
 
                 Case xHawkEyeStructures.mdlStructures.eReportViewType.PMS_ClientWise_Summary, _
@@ -401,7 +403,7 @@ Partial Public Class frmSummary
 
                 ' This value is matched only by number and exists only in this handler. The FNO
                 ' menu item does nothing for it.
-                Case CType(231, xHawkEyeStructures.mdlStructures.eReportViewType)
+                Case xHawkEyeStructures.mdlStructures.eReportViewType.BanScripsummary
                     strSelectedClientcode = CStr(CfgReport.Rows(m_iCurrRow)("ClientCode")).Trim
            
                 Case xHawkEyeStructures.mdlStructures.eReportViewType.DataNotAvblForFutOptMtm

@@ -74,7 +74,7 @@ namespace xHawkeyeClientUtil
             object[] obj = xCommonStruct.Custom.GetAllSegmentsAllowed(gblvar);
             // The exchange combo holds value/description pairs loaded from the allowed segments;
             // the pair's value is cast to ExchSegment. Save returns earlier when nothing is selected.
-            stReq.Seg = ((xCommonStruct.Custom.ExchSegment)((ClassLibrary.clsValDescPair)((ClassLibrary.clsValDescPair)this.cmbExchName.SelectedItem)).Value);
+            stReq.Seg = ((xCommonStruct.Custom.ExchSegment)((ClassLibrary.clsValDescPair)this.cmbExchName.SelectedItem).Value);
             stReq.TradingCode = this.txtTradingCode.Text;
             stReq.CPCode = this.txtCPCode.Text;
             stReq.ClientType = ClassLibrary.mdlCommon.Conv2Str(this.cmbClientType.SelectedItem);

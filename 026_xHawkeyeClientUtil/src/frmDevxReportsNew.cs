@@ -536,8 +536,7 @@ namespace xHawkeyeClientUtil
             int dbPlaces1 = 2;
             int iAmtType1 = 1;
             frmColumn frmCol = new frmColumn();
-            DevExpress.XtraGrid.Columns.GridColumn grdCol = new DevExpress.XtraGrid.Columns.GridColumn();
-            grdCol = GridView1.FocusedColumn;
+            DevExpress.XtraGrid.Columns.GridColumn grdCol = GridView1.FocusedColumn;
             if (grdCol != null)
             {
                 // Unbound columns are identified by Name. Bound columns show the field name as the
@@ -986,11 +985,9 @@ namespace xHawkeyeClientUtil
         {
             try
             {
-                ClientDataNEW st = new ClientDataNEW();
-                st = ReqStru;
                 // Forwards the child's request structure but with this window's message code and
                 // title, not the ones the child passed.
-                this.ReportReq.Invoke(st, this.m_MsgCode, this.Title);
+                this.ReportReq.Invoke(ReqStru, this.m_MsgCode, this.Title);
                 this.ShowActivity.Invoke(System.DateTime.Now.TimeOfDay.ToString() + ":  Report Request");
             }
             catch (Exception ex)

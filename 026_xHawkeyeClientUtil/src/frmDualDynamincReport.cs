@@ -290,10 +290,8 @@ namespace xHawkeyeClientUtil
         {
             try
             {
-                ClientDataNEW stru = new ClientDataNEW();
-                stru = ReqStru;
                 
-                this.ReportReq(stru, m_MsgCode,this.Title);
+                this.ReportReq(ReqStru, m_MsgCode,this.Title);
 
                 ShowActivity(DateTime.Now.TimeOfDay.ToString() + ":  Report Request");
                 
@@ -679,8 +677,7 @@ namespace xHawkeyeClientUtil
 
 
             frmColumn frm = new frmColumn();
-            GridColumn col = new GridColumn();
-            col = gvUpperGrid.FocusedColumn;
+            GridColumn col = gvUpperGrid.FocusedColumn;
 
             if (col != null)
             {
@@ -926,8 +923,7 @@ namespace xHawkeyeClientUtil
 
 
             frmColumn frm = new frmColumn();
-            GridColumn col = new GridColumn();
-            col = gvLowerGrid.FocusedColumn;
+            GridColumn col = gvLowerGrid.FocusedColumn;
 
             if (col != null)
             {

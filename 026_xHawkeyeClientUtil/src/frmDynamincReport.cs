@@ -288,12 +288,9 @@ namespace xHawkeyeClientUtil
         {
             try
             {
-                xHawkEyeStructures.mdlStructures.ClientDataNEW iReqStru;
-                iReqStru = new xHawkEyeStructures.mdlStructures.ClientDataNEW();
-                iReqStru = ReqStru;
                 // Relays the child's request upward but passes this window's message code and
                 // title in place of the child's.
-                ReportReq.Invoke(iReqStru, m_MsgCode, this.Title);
+                ReportReq.Invoke(ReqStru, m_MsgCode, this.Title);
                 ShowActivity.Invoke(System.DateTime.Now.TimeOfDay.ToString() + ":  Report Request");
             }
             catch (Exception ex)
@@ -461,8 +458,7 @@ namespace xHawkeyeClientUtil
 
 
             frmColumn ofrm = new frmColumn();
-            DevExpress.XtraGrid.Columns.GridColumn oCol1 = new DevExpress.XtraGrid.Columns.GridColumn();
-            oCol1 = gvJobs.FocusedColumn;
+            DevExpress.XtraGrid.Columns.GridColumn oCol1 = gvJobs.FocusedColumn;
             if (oCol1 != null)
             {
                 // Name, not FieldName, is taken as the column name here; a grid-generated column's

@@ -73,7 +73,6 @@ namespace xHawkeyeClientUtil
 			try
 			{
 				MasterRequest request = new MasterRequest();
-				request = new MasterRequest();
 				switch (MasterData)
 				{
 					case eMasterData.ExchMember:

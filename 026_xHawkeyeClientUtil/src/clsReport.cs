@@ -806,11 +806,10 @@ namespace xHawkeyeClientUtil
                                 mdlCommon.ErrorLog(ex2);
                                 try
                                 {
-                                    DataTable dtBeforeAutoSave = new DataTable();
                                     // This last fallback expects the DataSource to be a DataView.
                                     // Any other source throws here, and the exception is logged.
                                     DataView dvBA = ((DataView)(grdCtrlRMSReport.DataSource));
-                                    dtBeforeAutoSave = dvBA.ToTable();
+                                    DataTable dtBeforeAutoSave = dvBA.ToTable();
                                     UTIL.clsSaveExcel oExcel = new UTIL.clsSaveExcel();
                                     bool Stat = UTIL.mdlCommon.GenCSVFile(dtBeforeAutoSave, m_FilePath, false, false);
                                     mdlCommon.ErrorLog("step11");

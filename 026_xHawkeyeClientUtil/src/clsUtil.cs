@@ -98,19 +98,19 @@ namespace xHawkeyeClientUtil
                             ctlName = "lbl";
 
 
-                        x.FieldName = d[1].ToString().ToUpper();
+                        x.FieldName = d[(int)eControlPosninStr.ControlName].ToString().ToUpper();
                         // The three-letter prefix matters: getQry and setQry strip exactly three
                         // characters from the name to get the field back. For example, "txtCustNo"
                         // gives "CustNo".
-                        x.ControlName = ctlName + d[1].ToString();
-                        x.ControlCaption = d[2].ToString();
+                        x.ControlName = ctlName + d[(int)eControlPosninStr.ControlName].ToString();
+                        x.ControlCaption = d[(int)eControlPosninStr.ControlCaption].ToString();
                         x.ControlAutoSize = true;
                         x.ControlEnabled = true;
                         x.ControlVisible = true;
 
                         if (d.Length > 5)
                         {
-                            string ctlData = d[5].ToString();
+                            string ctlData = d[(int)eControlPosninStr.ControlValue].ToString();
 
                             // A value containing both '[' and ']' is kept as FieldValue instead of
                             // ControlValue. The label branch then shows it and stores it in Tag,
@@ -139,11 +139,11 @@ namespace xHawkeyeClientUtil
                         // An empty Enabled or Visible flag keeps the default of true. Any text
                         // other than "Y" turns it off.
                         if (d.Length > 3)
-                            if (d[3].ToString() != "")
-                                x.ControlEnabled = (d[3].ToString() == "Y") ? true : false;
+                            if (d[(int)eControlPosninStr.ControlEnabled].ToString() != "")
+                                x.ControlEnabled = (d[(int)eControlPosninStr.ControlEnabled].ToString() == "Y") ? true : false;
                         if (d.Length > 4)
-                            if (d[4].ToString() != "")
-                                x.ControlVisible = (d[4].ToString() == "Y") ? true : false;
+                            if (d[(int)eControlPosninStr.ControlVisible].ToString() != "")
+                                x.ControlVisible = (d[(int)eControlPosninStr.ControlVisible].ToString() == "Y") ? true : false;
 
                         if (d.Length > 6)
                         {
@@ -151,7 +151,7 @@ namespace xHawkeyeClientUtil
                             // "Description^Value". For example, "Open^O,Closed^C" gives two
                             // value/description pairs. An option without '^' is used as both text
                             // and value.
-                            string[] ss = d[6].ToString().Split(',');
+                            string[] ss = d[(int)eControlPosninStr.LST].ToString().Split(',');
                             object[] lst = new object[ss.Length];
                             // Every option is listed; an empty ControlValue matches none, so
                             // selectedIndex stays 0.

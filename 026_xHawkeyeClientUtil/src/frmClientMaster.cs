@@ -31,7 +31,7 @@ namespace xHawkeyeClientUtil
 
         public xCommonStruct.mdlCommon.GlobalVars gblvar
         {
-            get { return (xCommonStruct.mdlCommon.GlobalVars)m_gblvar; }
+            get { return m_gblvar; }
             set { m_gblvar = value; }
         }
 
@@ -237,7 +237,7 @@ namespace xHawkeyeClientUtil
         private void frmClientMaster_Load(object sender, EventArgs e)
         {
             //Segments
-            cmbExchName.Properties.Items.AddRange((object[])xCommonStruct.Custom.GetAllSegmentsAllowed(gblvar));
+            cmbExchName.Properties.Items.AddRange(xCommonStruct.Custom.GetAllSegmentsAllowed(gblvar));
 
             //Client Status
             foreach (object o in Enum.GetValues(typeof(xHawkEyeStructures.mdlStructures.eClientStatus)))

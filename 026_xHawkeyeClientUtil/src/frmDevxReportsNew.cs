@@ -1519,9 +1519,8 @@ namespace xHawkeyeClientUtil
                 }
                 else
                 {
-                    stUploadFileDetails objFile = new stUploadFileDetails();
                     // Only the first entry of the list is used for the last-span label.
-                    objFile = (stUploadFileDetails)alTradesResp[0];
+                    stUploadFileDetails objFile = (stUploadFileDetails)alTradesResp[0];
 
 
                     string sLastMsg = mdlCommon.N2D(mdlCommon.Conv2UInt(objFile.Expiry.ToString())).ToString("dd-MMM-yyyy hh:mm:ss tt").Trim();

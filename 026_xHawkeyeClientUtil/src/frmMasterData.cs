@@ -79,10 +79,10 @@ namespace xHawkeyeClientUtil
                     // Reads the focused row, not the clicked point. The column names must match
                     // the supplied table, or the lookup throws, is logged and the form stays open.
                     string strClientCode = this.GridView1.GetDataRow(GridView1.FocusedRowHandle)["Clientcode"].ToString();
-                    string strClientName = this.GridView1.GetDataRow(GridView1.FocusedRowHandle)["ExchName"].ToString();
+                    string strExchName = this.GridView1.GetDataRow(GridView1.FocusedRowHandle)["ExchName"].ToString();
                     // DataReq has no null check, so a caller must subscribe before the user can
                     // double-click. Otherwise the exception is logged and the window stays open.
-                    DataReq(strClientCode, "", strClientName, "");
+                    DataReq(strClientCode, "", strExchName, "");
                     this.Close();
                 }
                 else if (this.MasterData == eMasterData.TMMaster || this.MasterData == eMasterData.ExchMember)

@@ -528,7 +528,7 @@ namespace xHawkeyeClientUtil
                 if (drReportDetails != null)
                 {
                     // Submenu created dynamically
-                    string ReportCode = drReportDetails[0]["ReportDesc"].ToString();
+                    string ReportDesc = drReportDetails[0]["ReportDesc"].ToString();
                     string sParam = drReportDetails[0]["Reportparam"].ToString();
                     // The panel is cleared first so that reloading does not stack a second set of
                     // filter controls.

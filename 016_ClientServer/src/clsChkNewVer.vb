@@ -216,7 +216,7 @@ Public Class clsChkNewVer
                 End If
 
                 If hstClientFiles.Contains(stClient.Data(I).FileName) = False Then
-                    hstClientFiles.Add(stClient.Data(I).FileName, CType(stClient.Data(I), FileDet))
+                    hstClientFiles.Add(stClient.Data(I).FileName, stClient.Data(I))
                 End If
 
             Next I

@@ -251,7 +251,7 @@ Public Module mdlCommon
                 BytesRecd = ChopOff(BytesRecd, AddUp(aDecrypt, aRemove))
                 Return aDecrypt
             Else
-                aDecompressed = DeCompressData(stCompMsgHdr.MsgCompLen, stCompMsgHdr.MsgLen, CInt(iCurrPos), BytesRecd, oCurrOSBit)
+                aDecompressed = DeCompressData(stCompMsgHdr.MsgCompLen, stCompMsgHdr.MsgLen, iCurrPos, BytesRecd, oCurrOSBit)
                 BytesRecd = ChopOff(BytesRecd, stCompMsgHdr.MsgCompLen + aRemove.Length)
                 Return aDecompressed
             End If

@@ -52,7 +52,7 @@ Public Module mdlmenus
                     ' Top-level items have no owner and get ParentID 0. Otherwise the owner's Tag
                     ' must convert to an integer. If it doesn't, the Catch below skips this item
                     ' and its whole subtree.
-                    iParentID = CInt(DirectCast(oOwnerItem, System.Windows.Forms.ToolStripItem).Tag)
+                    iParentID = CInt(oOwnerItem.Tag)
                     sOwnenItemName = oOwnerItem.Name
                 End If
 

@@ -337,7 +337,7 @@ Public Class frmGridSettings
                         m_bDirty = True
                         txtHeaderFont.Font = newFont
                         txtHeaderFont.Text = txtHeaderFont.Font.Name
-                        If chkPreview.Checked Then .Fixed.Font = CType(txtHeaderFont.Font, Font)
+                        If chkPreview.Checked Then .Fixed.Font = txtHeaderFont.Font
                     End If
 
                 ElseIf sender.Equals(btnBodyFont) OrElse sender.Equals(txtBodyFont) Then
@@ -347,7 +347,7 @@ Public Class frmGridSettings
                         txtBodyFont.Font = newFont
                         txtBodyFont.Text = txtBodyFont.Font.Name
                         If chkPreview.Checked Then
-                            .Normal.Font = CType(txtBodyFont.Font, Font)
+                            .Normal.Font = txtBodyFont.Font
                             ' Alternate rows follow the body font so both row types match.
                             .Alternate.Font = .Normal.Font
                         End If

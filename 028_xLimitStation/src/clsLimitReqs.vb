@@ -430,7 +430,7 @@ Public Class clsLimitReqs
                 For Each deInit In htLimitReq
                     If CInt(deInit.Key) = 0 Then Continue For
                     dayInitLimit = CType(deInit.Value, mdlCommon.DayReqWithChqImage)
-                    InitLimit = CType(dayInitLimit.LimitReq, mdlStructureServer.ReqLimitData)
+                    InitLimit = dayInitLimit.LimitReq
                     alLimitReq.Add(InitLimit)
                 Next
             Next
@@ -461,7 +461,7 @@ Public Class clsLimitReqs
 
                     If CInt(deInit.Key) = 0 Then Continue For
                     dayInitLimit = CType(deInit.Value, mdlCommon.DayReqWithChqImage)
-                    InitLimit = CType(dayInitLimit.LimitReq, mdlStructureServer.ReqLimitData)
+                    InitLimit = dayInitLimit.LimitReq
 
                     If InitLimit.ApprovedBy = LoginId.Trim Then
                         alLimitReq.Add(InitLimit)
@@ -501,7 +501,7 @@ Public Class clsLimitReqs
                 For Each deInit In htLimitReq
                     If CInt(deInit.Key) = 0 Then Continue For
                     dayInitLimit = CType(deInit.Value, mdlCommon.DayReqWithChqImage)
-                    InitLimit = CType(dayInitLimit.LimitReq, mdlStructureServer.ReqLimitData)
+                    InitLimit = dayInitLimit.LimitReq
                     alLimitReq.Add(InitLimit)
                     If Not htGroup.Contains(GetBranchName(InitLimit.ClientCode.ToString)) Then
                         htGroup.Add(GetBranchName(InitLimit.ClientCode.ToString), GetBranchName(InitLimit.ClientCode.ToString))
@@ -533,7 +533,7 @@ Public Class clsLimitReqs
                 For Each deInit In htLimitReq
                     If CInt(deInit.Key) = 0 Then Continue For
                     dayInitLimit = CType(deInit.Value, mdlCommon.DayReqWithChqImage)
-                    InitLimit = CType(dayInitLimit.LimitReq, mdlStructureServer.ReqLimitData)
+                    InitLimit = dayInitLimit.LimitReq
                     alLimitReq.Add(InitLimit)
                     If Not htGroup.Contains(InitLimit.ClientCode.ToString) Then
                         htGroup.Add(InitLimit.ClientCode.ToString, InitLimit.ClientCode.ToString)
@@ -1271,7 +1271,7 @@ Public Class clsLimitReqs
                 For Each deLimitReq In htInitLimit
                     If CInt(deLimitReq.Key) = 0 Then Continue For
                     dayReqLimit = CType(deLimitReq.Value, mdlCommon.DayReqWithChqImage)
-                    LimitReq = CType(dayReqLimit.LimitReq, mdlStructureServer.ReqLimitData)
+                    LimitReq = dayReqLimit.LimitReq
                     If LimitReq.Status = mdlStructureServer.eStatus.Approved AndAlso LimitReq.RequestedBy = mdlCommon.gblVar.UserID.ToString AndAlso LimitReq.ApprovedBy = mdlCommon.gblVar.UserID.ToString Then
                         If LimitReq.Segment = "E" Then
                             ' CLng rounds the running total at each step. For example, 1000.4 then
@@ -1311,7 +1311,7 @@ Public Class clsLimitReqs
                 For Each deLimitReq In htInitLimit
                     If CInt(deLimitReq.Key) = 0 Then Continue For
                     dayReqLimit = CType(deLimitReq.Value, mdlCommon.DayReqWithChqImage)
-                    LimitReq = CType(dayReqLimit.LimitReq, mdlStructureServer.ReqLimitData)
+                    LimitReq = dayReqLimit.LimitReq
                     If LimitReq.Status = mdlStructureServer.eStatus.Approved AndAlso LimitReq.RequestedBy = sLoginID.Trim.ToString AndAlso LimitReq.ApprovedBy = sLoginID.Trim.ToString Then
                         lTotAmt = CLng(lTotAmt + LimitReq.ReqLimit.M2MLimitCash)
                     End If
@@ -1348,7 +1348,7 @@ Public Class clsLimitReqs
                 htTemp = CType(m_htLimitReqs.Item(sClientCode), Hashtable)
                 ' Seeds from the seconds elapsed within the current hour, 0 to 3599. For example,
                 ' 10:05:30 gives 5 * 60 + 30 = 330.
-                Randomize(CInt(Now.Minute) * 60 + CInt(Now.Second))
+                Randomize(Now.Minute * 60 + Now.Second)
                 iReqID = 0
                 ' The candidate is tested before each draw, and the loop stops at the first id
                 ' missing from the client's table.

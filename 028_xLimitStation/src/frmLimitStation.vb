@@ -787,8 +787,7 @@ Public Class frmLimitStation
             Dim iIndexOfCol As Short = cfgParams.Cols("ReqID").Index
             ' Searches the ReqID column from row 0 for a full, case-insensitive match without
             ' wrapping. Returns -1 when there is no match.
-            Dim iLineNo As Integer = cfgParams.FindRow(CStr(ReqID), 0, iIndexOfCol, False, True, False)
-            Return iLineNo
+            Return cfgParams.FindRow(CStr(ReqID), 0, iIndexOfCol, False, True, False)
 
         Catch ex As Exception
             ErrorLog(ex)

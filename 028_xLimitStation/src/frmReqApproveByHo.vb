@@ -210,7 +210,7 @@ Public Class frmReqApproveByHo
     Private Sub xtbMargin_TextChanged(sender As Object, e As EventArgs) Handles xtbMargin.TextChanged
         Try
             If (cmbAddUpdate.Text.ToUpper = "ADD") Then
-                lblMarginAmt.Text = (CLng(m_iMaxlimitAmt) + m_Margin + Conv2Sng(xtbMargin.Text))
+                lblMarginAmt.Text = (m_iMaxlimitAmt + m_Margin + Conv2Sng(xtbMargin.Text))
             Else
                 lblMarginAmt.Text = (m_Margin + Conv2Sng(xtbMargin.Text))
             End If
@@ -248,7 +248,7 @@ Public Class frmReqApproveByHo
         Try
             btnApprove.Enabled = xtbFilled()
             If (cmbAddUpdate.Text.ToUpper = "ADD") Then
-                lblMarginAmt.Text = (CLng(m_iMaxlimitAmt) + m_Margin + Conv2Sng(xtbMargin.Text))
+                lblMarginAmt.Text = (m_iMaxlimitAmt + m_Margin + Conv2Sng(xtbMargin.Text))
             Else
                 lblMarginAmt.Text = (m_Margin + Conv2Sng(xtbMargin.Text))
             End If

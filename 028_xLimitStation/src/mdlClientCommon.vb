@@ -138,28 +138,28 @@ Public Module mdlClientCommon
             Dim objClass As New ErrorMessage
             Dim objResp As ErrorMessage = Bytes2Struct(Bytes2Process, objClass.GetType)
 
-            If objResp.MsgCode = 14005 Then
+            If objResp.MsgCode = MessageCodes.BankDetails Then
                 ' A form variable can still refer to a closed form, so IsDisposed is checked
                 ' before calling into it.
                 If g_ofrmLimit IsNot Nothing AndAlso g_ofrmLimit.IsDisposed = False Then
                     g_ofrmLimit.SetCmbMode()
                 End If
             End If
-            If objResp.MsgCode = 14030 Then
+            If objResp.MsgCode = MessageCodes.LimitUpdationLog Then
                 If g_ofrmLimitUpdationLog IsNot Nothing AndAlso g_ofrmLimitUpdationLog.IsDisposed = False Then
 
                     g_ofrmLimitUpdationLog.UpdateTitlePopulateDone()
 
                 End If
             End If
-            If objResp.MsgCode = 14032 Then
+            If objResp.MsgCode = MessageCodes.ClientCodeManagerMismatch Then
                 If g_ofrmDuplicateMappedIPDetails IsNot Nothing AndAlso g_ofrmDuplicateMappedIPDetails.IsDisposed = False Then
 
                     g_ofrmDuplicateMappedIPDetails.UpdateTitlePopulateDone()
 
                 End If
             End If
-            If objResp.MsgCode = 14031 Then
+            If objResp.MsgCode = MessageCodes.GETMappedBrIPLIST Then
                 If g_ofrmMappedIPList IsNot Nothing AndAlso g_ofrmMappedIPList.IsDisposed = False Then
 
                     g_ofrmMappedIPList.UpdateTitlePopulateDone()
@@ -168,7 +168,7 @@ Public Module mdlClientCommon
             End If
             ' The sales MIS report takes priority. The exchange-wise report is updated only when
             ' the sales form is not open.
-            If objResp.MsgCode = 14047 OrElse objResp.MsgCode = 14046 OrElse objResp.MsgCode = 14051 Then
+            If objResp.MsgCode = MessageCodes.BrokGridData OrElse objResp.MsgCode = MessageCodes.GetEntityIds OrElse objResp.MsgCode = MessageCodes.BrokGridExchWiseData Then
                 If g_ofrmSalesMisReport IsNot Nothing AndAlso g_ofrmSalesMisReport.IsDisposed = False Then
                     g_ofrmSalesMisReport.UpdateTitlePopulateDone()
                     g_ofrmSalesMisReport.ClearGrid()
@@ -178,7 +178,7 @@ Public Module mdlClientCommon
                 End If
             End If
 
-            If objResp.MsgCode = 14049 OrElse objResp.MsgCode = 14048 Then
+            If objResp.MsgCode = MessageCodes.BrokGridDataEntityWise OrElse objResp.MsgCode = MessageCodes.DesigNationMaster Then
 
                 If g_ofrmEntityWiseRevenueTracker IsNot Nothing AndAlso g_ofrmEntityWiseRevenueTracker.IsDisposed = False Then
                     g_ofrmEntityWiseRevenueTracker.UpdateTitlePopulateDone()
@@ -186,14 +186,14 @@ Public Module mdlClientCommon
                 End If
             End If
 
-            If objResp.MsgCode = 14050 Then
+            If objResp.MsgCode = MessageCodes.BrokGridDataDateWise Then
 
                 If g_ofrmDateWiseRevenueTracker IsNot Nothing AndAlso g_ofrmDateWiseRevenueTracker.IsDisposed = False Then
                     g_ofrmDateWiseRevenueTracker.UpdateTitlePopulateDone()
                     g_ofrmDateWiseRevenueTracker.ClearGrid()
                 End If
             End If
-            If objResp.MsgCode = 14033 OrElse objResp.MsgCode = 14034 OrElse objResp.MsgCode = 14035 Then
+            If objResp.MsgCode = MessageCodes.GetLimitHistoryDate OrElse objResp.MsgCode = MessageCodes.GetHisToricalData OrElse objResp.MsgCode = MessageCodes.GetLimitHistoryDateWiseClientCode Then
                 If g_ofrmLimitHistory IsNot Nothing AndAlso g_ofrmLimitHistory.IsDisposed = False Then
 
                     g_ofrmLimitHistory.UpdateTitlePopulateDone()
@@ -297,81 +297,81 @@ Public Module mdlClientCommon
         Try
 
             ' Codes without a case are ignored. Some codes share a handler and differ only by the
-            ' flags passed: 14009 and 14011, 14024 and 14025. 14021 and 14016 use the same
-            ' handler.
+            ' flags passed: NewLimit and NewLimitMCast, BothReqApproveByHo and NewLimitByHOMCast.
+            ' UpdateStatusByHo and HOLimitApprovalMCast use the same handler.
             Select Case iMsgCode
-                Case 14001
+                Case MessageCodes.Login
                     ProcessLoginResponse(Bytes2Process)
-                Case 14097
+                Case MessageCodes.PwdChangeResponse
                     Dim objResp As New ChangePasswordResponse
                     g_ofrmChangePassword.OnResponse(Bytes2Struct(Bytes2Process, objResp.GetType))
-                Case 14004
+                Case MessageCodes.UserRights
                     ProcessUsrMenuResponse(Bytes2Process)
-                Case 14022
+                Case MessageCodes.XtbToEnable
                     ProccesXtbToEnableResponse(Bytes2Process)
-                Case 14027
+                Case MessageCodes.PredefinedReasons
                     ProccesPredefinedReasons(Bytes2Process)
-                Case 14028
+                Case MessageCodes.LoginIDWiseLimitAmt
                     ProccesLoginIDWiseLimitAmt(Bytes2Process)
-                Case 14030
+                Case MessageCodes.LimitUpdationLog
                     ProcessLimitUpdationLog(Bytes2Process)
-                Case 14033
+                Case MessageCodes.GetLimitHistoryDate
                     ProcessGetHistoryDate(Bytes2Process)
-                Case 14034
+                Case MessageCodes.GetHisToricalData
                     ProcessGetHistoryData(Bytes2Process)
-                Case 14035
+                Case MessageCodes.GetLimitHistoryDateWiseClientCode
                     ProcessGetLimitHistoryDateWiseClientCode(Bytes2Process)
-                Case 14046
+                Case MessageCodes.GetEntityIds
                     ProcessEntityIDs(Bytes2Process)
-                Case 14052
+                Case MessageCodes.GetExchange
                     ProcessExchangeData(Bytes2Process)
-                Case 14047
+                Case MessageCodes.BrokGridData
                     ProcessBrokGridData(Bytes2Process)
-                Case 14051
+                Case MessageCodes.BrokGridExchWiseData
                     ProcessBrokGridExchWiseData(Bytes2Process)
-                Case 14048
+                Case MessageCodes.DesigNationMaster
                     ProcessDesigNationMaster(Bytes2Process)
-                Case 14049
+                Case MessageCodes.BrokGridDataEntityWise
                     ProcessBrokGridDataEntityWise(Bytes2Process)
-                Case 14050
+                Case MessageCodes.BrokGridDataDateWise
                     ProcessBrokGridDataDateWise(Bytes2Process)
-                Case 14031
+                Case MessageCodes.GETMappedBrIPLIST
                     ProcessGETMappedBrIPLIST(Bytes2Process)
-                Case 14032
+                Case MessageCodes.ClientCodeManagerMismatch
                     ProcessClientCodeManagerMismatch(Bytes2Process)
-                Case 14023
+                Case MessageCodes.Column2Hide
                     ProccesColumn2HideResponse(Bytes2Process)
-                Case 14012
+                Case MessageCodes.InitLimit
                     ProcessInitLimit(Bytes2Process)
-                Case 14013
+                Case MessageCodes.DayLimitReq
                     ProcessDayLimit(Bytes2Process)
-                Case 14009
+                Case MessageCodes.NewLimit
                     ProcessNewLimit(Bytes2Process, True)
-                Case 14011
+                Case MessageCodes.NewLimitMCast
                     ProcessNewLimit(Bytes2Process, False)
-                Case 14024
+                Case MessageCodes.BothReqApproveByHo
                     ProcessNewLimitByHO(Bytes2Process, False, True)
-                Case 14025
+                Case MessageCodes.NewLimitByHOMCast
                     ProcessNewLimitByHO(Bytes2Process, True, False)
-                Case 14005
+                Case MessageCodes.BankDetails
                     ProcessGetBankName(Bytes2Process)
-                Case 14021
+                Case MessageCodes.UpdateStatusByHo
                     ProcessUpdateStatusByHoResponse(Bytes2Process)
-                Case 14016
+                Case MessageCodes.HOLimitApprovalMCast
                     ProcessUpdateStatusByHoResponse(Bytes2Process)
-                Case 14008
+                Case MessageCodes.ImageView
                     ProcessViewChqImageResponse(Bytes2Process)
-                Case 14019
+                Case MessageCodes.CancelAddLimitReq
                     ProcessCancelAddLimiReq(Bytes2Process)
-                Case 14018
+                Case MessageCodes.StatusDetails
                     ProcessStatusDetailsResponse(Bytes2Process)
-                Case 14099
+                Case MessageCodes.ErrorMsg
                     ProcessErrorMsgResponse(Bytes2Process)
-                Case 14026
+                Case MessageCodes.Notification
                     ShowHOMsg(Bytes2Process)
-                Case 10039
+                Case MessageCodes.ClientVersionRes
                     ProcessClientVersionRes(Bytes2Process)
-                Case 10041
+                Case MessageCodes.AutoUpdateResp
                     ProcessAutoUpdateResp(Bytes2Process)
 
             End Select

@@ -188,7 +188,7 @@ Public Class clsSendRecv
 			'  Split into portions of 8000 bytes 
 			Dim stData As New ByteData
 			stData.TotalSize = nBytes
-			NoOfPackets = nBytes \ 8000 + 1
+			NoOfPackets = nBytes \ ByteData.cLEN + 1
 			' Dimension whole bytedata array
 			ReDim aByteData(NoOfPackets - 1)
 	
@@ -197,8 +197,8 @@ Public Class clsSendRecv
 	
 			While PacketNo < NoOfPackets
 				Dim aBytes(7999) As Byte ' byte array to send
-				stData.NoOfBytes = Math.Min(aBytes.Length, nBytes - (PacketNo * 8000))
-				Array.Copy(Bytes2Send, PacketNo * 8000, aBytes, 0, stData.NoOfBytes)
+				stData.NoOfBytes = Math.Min(aBytes.Length, nBytes - (PacketNo * ByteData.cLEN))
+				Array.Copy(Bytes2Send, PacketNo * ByteData.cLEN, aBytes, 0, stData.NoOfBytes)
 	
 				stData.SeqNo = PacketNo
 				PacketNo = PacketNo + 1

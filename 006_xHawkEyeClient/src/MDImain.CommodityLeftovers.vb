@@ -53,7 +53,7 @@ Partial Public Class MDImain
 
     ''' <summary>
     ''' As the other commodity latest SPAN windows: it asks as it opens (ReqOnLoad) through its
-    ''' ReportReq handler in mdlRes_ClientCommon.11, whose FormClosed gives the item back.
+    ''' ReportReq handler in mdlRes_ClientCommon.CommodityMonitorEvents, whose FormClosed gives the item back.
     ''' </summary>
     Private Sub mnuCommodity_NseCommodity_LatestSPAN_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_NseCommodity_LatestSPAN.Click
         Try

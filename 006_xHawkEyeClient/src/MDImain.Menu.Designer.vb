@@ -1,4 +1,4 @@
-' Generated from the AssignNewTags table (MDImain.3.vb) and the menu items other code names:
+' Generated from the AssignNewTags table (MDImain.MenuAccessCodes.vb) and the menu items other code names:
 ' the menu items no other MDImain file declares, and CreateMenuItems, which creates every menu item field.
 Namespace xHawkEyeClient
 Partial Public Class MDImain

@@ -5,7 +5,7 @@ Namespace xHawkEyeClient
 ''' <summary>
 ''' Commodity items (MCX and NCDEX margin shortfall, the combined reports, ICEX, UCX) and CM/TM Utils'
 ''' Give Approval: each opens the report window of its mdlRes_ClientCommon field with the view named
-''' like the code its server messages name (mdlRes_ClientCommon.8/.9), which the window asks under.
+''' like the code its server messages name (mdlRes_ClientCommon.ErrorMessageActions/.GeneralErrorActions), which the window asks under.
 ''' </summary>
 Partial Public Class MDImain
     Inherits DevExpress.XtraEditors.XtraForm

@@ -519,7 +519,7 @@ Partial Public Class MDImain
 
     ''' <summary>
     ''' The commodity latest SPAN windows ask as they open (ReqOnLoad) and on Refresh, through their
-    ''' ReportReq handler in mdlRes_ClientCommon.11 with the code given here.
+    ''' ReportReq handler in mdlRes_ClientCommon.CommodityMonitorEvents with the code given here.
     ''' </summary>
     Private Sub mnuCommodity_NCDEX_LATESTSPAN_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCommodity_NCDEX_LATESTSPAN.Click
         Try

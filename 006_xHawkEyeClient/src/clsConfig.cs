@@ -72,10 +72,7 @@ public class clsConfig
     {
         get
         {
-            xHawkEyeStructures.mdlCommon.eConnType oUserType;
-
-            oUserType = ((xHawkEyeStructures.mdlCommon.eConnType)Enum.Parse(typeof(xHawkEyeStructures.mdlCommon.eConnType), ReadValue(cCONNECTIONTYPE)));
-            return oUserType;
+            return (xHawkEyeStructures.mdlCommon.eConnType)Enum.Parse(typeof(xHawkEyeStructures.mdlCommon.eConnType), ReadValue(cCONNECTIONTYPE));
         }
     }
 
@@ -120,7 +117,7 @@ public class clsConfig
     {
         get
         {
-            return (ReadValue(cREMME).ToString()).CompareTo("Y") == 0;
+            return (ReadValue(cREMME)).CompareTo("Y") == 0;
         }
         set
         {
@@ -132,7 +129,7 @@ public class clsConfig
     {
         get
         {
-            return (ReadValue(cBROADCAST).ToString()).CompareTo("N") == 0;
+            return (ReadValue(cBROADCAST)).CompareTo("N") == 0;
         }
     }
 
@@ -444,7 +441,7 @@ public class clsConfig
     {
         get
         {
-            return ClassLibrary.mdlCommon.Conv2Bool((((ReadValue(cMsgAlert)).CompareTo("-1") == 0) ? true : false).ToString());
+            return ReadValue(cMsgAlert).CompareTo("-1") == 0;
         }
         set
         {
@@ -456,7 +453,7 @@ public class clsConfig
     {
         get
         {
-            return ClassLibrary.mdlCommon.Conv2Bool((((ReadValue(cMsgBalloon)).CompareTo("-1") == 0) ? true : false).ToString());
+            return ReadValue(cMsgBalloon).CompareTo("-1") == 0;
         }
         set
         {
@@ -485,10 +482,8 @@ public class clsConfig
     {
         try
         {
-            ClassLibrary.clsPersistValues oValues = g_oUserINFO;
-            oValues.WriteValue(sFieldName, sFieldVal);
-            oValues.SaveToFile(true);
-            oValues = null;
+            g_oUserINFO.WriteValue(sFieldName, sFieldVal);
+            g_oUserINFO.SaveToFile(true);
         }
         catch (Exception oEx)
         {
@@ -518,10 +513,8 @@ public class clsConfig
     {
         try
         {
-            ClassLibrary.clsPersistValues oValues = g_oUserINFO;
-            oValues.Remove(sFieldName);
-            oValues.SaveToFile(true);
-            oValues = null;
+            g_oUserINFO.Remove(sFieldName);
+            g_oUserINFO.SaveToFile(true);
         }
         catch (Exception oEx)
         {

@@ -91,14 +91,14 @@ Partial Public Module mdlRes_HawkEye
     Private Sub ProcessCASHNONCASHDetailsReportResponse(ByVal bytes2Process() As Byte)
         Try
             Static lstCASHNONCASHDetailsReportResponse As New ArrayList
-            Dim stCASHNONCASHSummaryReportResponse As stUserPositionResponse = New stUserPositionResponse()
-            stCASHNONCASHSummaryReportResponse = CType(Bytes2Struct(bytes2Process, stCASHNONCASHSummaryReportResponse.GetType()), stUserPositionResponse)
-            lstCASHNONCASHDetailsReportResponse.Add(stCASHNONCASHSummaryReportResponse)
+            Dim stCASHNONCASHDetailsReportResponse As stUserPositionResponse = New stUserPositionResponse()
+            stCASHNONCASHDetailsReportResponse = CType(Bytes2Struct(bytes2Process, stCASHNONCASHDetailsReportResponse.GetType()), stUserPositionResponse)
+            lstCASHNONCASHDetailsReportResponse.Add(stCASHNONCASHDetailsReportResponse)
             If Not IsNothing(ofrmCASHNONCASHReport) Then
-                ofrmCASHNONCASHReport.DisplayCounter(stCASHNONCASHSummaryReportResponse.Pktcount)
+                ofrmCASHNONCASHReport.DisplayCounter(stCASHNONCASHDetailsReportResponse.Pktcount)
             End If
 
-            If stCASHNONCASHSummaryReportResponse.Pktcount = 0 Then
+            If stCASHNONCASHDetailsReportResponse.Pktcount = 0 Then
                 If Not IsNothing(ofrmCASHNONCASHReport) Then
                     ofrmCASHNONCASHReport.PopulateCASHNONCASHDetailsReport(lstCASHNONCASHDetailsReportResponse)
                 End If
@@ -227,19 +227,19 @@ Partial Public Module mdlRes_HawkEye
     ''' </summary>
     Private Sub ProcessCombinePeakMgnReportResponse(ByVal bytes2Process() As Byte)
         Try
-            Static lstscripWith As New ArrayList
-            Dim ststscripWith As stPeakMgnReportRes = New stPeakMgnReportRes()
-            ststscripWith = CType(Bytes2Struct(bytes2Process, ststscripWith.GetType()), stPeakMgnReportRes)
-            lstscripWith.Add(ststscripWith)
+            Static lstCombinePeakMgnReportResponse As New ArrayList
+            Dim stCombinePeakMgnReportResponse As stPeakMgnReportRes = New stPeakMgnReportRes()
+            stCombinePeakMgnReportResponse = CType(Bytes2Struct(bytes2Process, stCombinePeakMgnReportResponse.GetType()), stPeakMgnReportRes)
+            lstCombinePeakMgnReportResponse.Add(stCombinePeakMgnReportResponse)
             If Not IsNothing(ofrmCombinePeakMgnReport) Then
-                ofrmCombinePeakMgnReport.DisplayCounter(ststscripWith.PktCount)
+                ofrmCombinePeakMgnReport.DisplayCounter(stCombinePeakMgnReportResponse.PktCount)
             End If
 
-            If ststscripWith.PktCount = 0 Then
+            If stCombinePeakMgnReportResponse.PktCount = 0 Then
                 If Not IsNothing(ofrmCombinePeakMgnReport) Then
-                    ofrmCombinePeakMgnReport.PopulateCombinePeakMgnReport(lstscripWith)
+                    ofrmCombinePeakMgnReport.PopulateCombinePeakMgnReport(lstCombinePeakMgnReportResponse)
                 End If
-                lstscripWith.Clear()
+                lstCombinePeakMgnReportResponse.Clear()
             End If
         Catch ex As Exception
             Dim oMethod As MethodBase = MethodBase.GetCurrentMethod()
@@ -254,19 +254,19 @@ Partial Public Module mdlRes_HawkEye
     ''' </summary>
     Private Sub ProcessCombinePeakMgnReportResponseDetails(ByVal bytes2Process() As Byte)
         Try
-            Static lstscripWith2 As New ArrayList
-            Dim stscripWith2 As stPeakMgnReportResDetails = New stPeakMgnReportResDetails()
-            stscripWith2 = CType(Bytes2Struct(bytes2Process, stscripWith2.GetType()), stPeakMgnReportResDetails)
-            lstscripWith2.Add(stscripWith2)
+            Static lstCombinePeakMgnReportResponseDetails As New ArrayList
+            Dim stCombinePeakMgnReportResponseDetails As stPeakMgnReportResDetails = New stPeakMgnReportResDetails()
+            stCombinePeakMgnReportResponseDetails = CType(Bytes2Struct(bytes2Process, stCombinePeakMgnReportResponseDetails.GetType()), stPeakMgnReportResDetails)
+            lstCombinePeakMgnReportResponseDetails.Add(stCombinePeakMgnReportResponseDetails)
             If Not IsNothing(ofrmCombinePeakMgnReport) Then
-                ofrmCombinePeakMgnReport.DisplayCounter(stscripWith2.PktCount)
+                ofrmCombinePeakMgnReport.DisplayCounter(stCombinePeakMgnReportResponseDetails.PktCount)
             End If
 
-            If stscripWith2.PktCount = 0 Then
+            If stCombinePeakMgnReportResponseDetails.PktCount = 0 Then
                 If Not IsNothing(ofrmCombinePeakMgnReport) AndAlso ofrmCombinePeakMgnReport.IsDisposed = False Then
-                    ofrmCombinePeakMgnReport.PopulateCombinePeakMgnReportDetails(lstscripWith2)
+                    ofrmCombinePeakMgnReport.PopulateCombinePeakMgnReportDetails(lstCombinePeakMgnReportResponseDetails)
                 End If
-                lstscripWith2.Clear()
+                lstCombinePeakMgnReportResponseDetails.Clear()
             End If
         Catch ex As Exception
             Dim oMethod As MethodBase = MethodBase.GetCurrentMethod()

@@ -99,7 +99,7 @@ Partial Public Module mdlSPAN
     ''' <param name="iHedgedQty">Hedged Qty for Specific Maturity</param>
     ''' <returns>Updated Net Qty with Increased hedged qty and decrease in Net Qty.  It also contains details of Maturities.</returns>
     Private Function UpdateHedgedQty(ByVal st As HedgedExp, ByVal iHedgedQty As Single) As HedgedExp
-        'TFS#6365 - Hedged Qty for MC was not considered. 
+        'Hedged Qty for MC was not considered. 
         Try
             ' Moves Qty toward zero by iHedgedQty and shifts HedgedQty by the same signed step: a
             ' long of 10 hedged by 4 gives Qty 6 and HedgedQty -4, and a short of -10 gives -6 and
@@ -123,7 +123,6 @@ Partial Public Module mdlSPAN
     ''' , to identify whether all the product contracts in the same month are MINIFTY or not
     ''' </remarks>
     Private Function CalcInterMonSpreadNEW(ByVal sContract As String, ByVal sdctExpiry As SortedDictionary(Of String, Double), ByVal sType As String) As Double
-        'TFS-2638
         Dim sArralExp() As String
         Dim dArrSpr() As Double
         Dim dMaturityNetting As Dictionary(Of String, Double) 'to hold the netting for all the maturities
@@ -132,8 +131,8 @@ Partial Public Module mdlSPAN
         Dim iLongs, iShorts As Single 'variable to store longs and shorts proportion
         Dim dMatSpr As Double
         Dim sKey As String
-        Dim sngIntraSpread As Single 'TFS-3152
-        Dim sngMuliplier As Single 'TFS-5427
+        Dim sngIntraSpread As Single
+        Dim sngMuliplier As Single
 
         ' Any error is swallowed and 0 is returned.
         Try
@@ -177,16 +176,14 @@ Partial Public Module mdlSPAN
                 AddLog(xCommonStruct.Custom.ExchSegment.NSE_FO, sType, ".kvp.Value:" & kvp.Value, False, False, "CalcInterMonSpreadNEW", False)
             Next
 
-            'TFS-4164, TFS-4136, TFS-5427
             If sContract = "MINIFTY" Then sContract = "NIFTY"
 
-            'TFS-3152 & TFS-4382
             sKey = sContract
             ' The underlying's PDE scales the spread. It stays 1 when no underlying is found and
             ' is forced back to 1 for MC, and the "_NM" key applies to E, NX and NTM.
-            sngMuliplier = 1 'TFS-5427
+            sngMuliplier = 1
             If sType = "E" OrElse sType = "NX" OrElse sType = "NTM" Then sKey = sContract & "_NM"
-            If g_htUnderlyingDetails.Contains(sKey.ToUpper) Then 'TFS-5754
+            If g_htUnderlyingDetails.Contains(sKey.ToUpper) Then
                 Dim UDet As New UnderlyingDetails
                 UDet = DirectCast(g_htUnderlyingDetails.Item(sKey.ToUpper), UnderlyingDetails)
                 sngMuliplier = UDet.PDE
@@ -194,14 +191,12 @@ Partial Public Module mdlSPAN
             AddLog(xCommonStruct.Custom.ExchSegment.NSE_FO, sType, ".iLongs:" & iLongs & ".iShorts:" & iShorts, False, False, "CalcInterMonSpreadNEW", False)
             sngIntraSpread = Math.Min(iLongs, iShorts * -1)
 
-            'EQBAS-1269
             If (sContract = "MINIFTY") Then sContract = "NIFTY"
 
-            'TFS-3152 & TFNO-868, TFS-5830
             If sType = "MC" Then sngMuliplier = 1
             sKey = sContract & "_" & sType
             If sType = "F" OrElse sType = "C" OrElse sType = "MC" OrElse sType = "E" _
-                OrElse sType = "X" OrElse sType = "BU" OrElse sType = "NTM" Then 'BU = BASISRANGEUNDERLYING, X = BASISRANGEAUDER 'TFS-4075
+                OrElse sType = "X" OrElse sType = "BU" OrElse sType = "NTM" Then 'BU = BASISRANGEUNDERLYING, X = BASISRANGEAUDER
                 sKey = sContract
             End If
 
@@ -215,13 +210,13 @@ Partial Public Module mdlSPAN
                     ' contract alone, and a pair matching neither adds nothing. Example:
                     ' IntraSpreads 200, multiplier 1.5 and netted 3 add 900.
                     sKey = sContract & kvp.Key
-                    If g_htContractDetails.ContainsKey(sKey) Then 'TFS-5754
+                    If g_htContractDetails.ContainsKey(sKey) Then
                         Dim ContDet As ContractDetails = DirectCast(g_htContractDetails.Item(sKey), ContractDetails)
                         AddLog(xCommonStruct.Custom.ExchSegment.NSE_FO, sType, "sKey:" & sKey & ",dIMS:" & dIMS & ",ContDet.IntraSpreads:" & _
                                ContDet.IntraSpreads & ",sngMuliplier:" & sngMuliplier & ",kvp.Value:" & kvp.Value, False, False, "CalcInterMonSpreadNEW", False)
                         dIMS += ContDet.IntraSpreads * sngMuliplier * kvp.Value
                     Else
-                        If g_htContractDetails.ContainsKey(sContract) Then 'TFS-5754
+                        If g_htContractDetails.ContainsKey(sContract) Then
                             Dim ContDet As ContractDetails = DirectCast(g_htContractDetails.Item(sContract), ContractDetails)
                             AddLog(xCommonStruct.Custom.ExchSegment.NSE_FO, sType, "sContract:" & sContract & ",dIMS:" & dIMS & ",ContDet.IntraSpreads:" & _
                                 ContDet.IntraSpreads & ",sngMuliplier:" & sngMuliplier & ",kvp.Value:" & kvp.Value, False, False, "CalcInterMonSpreadNEW", False)
@@ -329,7 +324,7 @@ Partial Public Module mdlSPAN
                 If sOptType = "C" AndAlso fPutSpecl = 0 Then fPutSpecl = 1
                 If sOptType = "P" AndAlso fCallSpecl = 0 Then fCallSpecl = 1
 
-                If g_htContractDetails.ContainsKey(sContract) Then 'TFS-5754
+                If g_htContractDetails.ContainsKey(sContract) Then
                 End If
                 If iQty > 0 Then
                     If sOptType = "P" Then iPEShort += iQty Else iCEShort += iQty

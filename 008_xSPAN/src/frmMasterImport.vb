@@ -120,7 +120,7 @@ Public Class frmMasterImport
             Dim sTooltip As String = String.Empty
             With cfgImport
                 If .MouseRow > 0 AndAlso Not .Rows(.MouseRow).UserData Is Nothing Then
-                    sTooltip = CType(.Rows(.MouseRow).UserData, Object).ToString
+                    sTooltip = .Rows(.MouseRow).UserData.ToString
                 End If
                 ' The tooltip is set only when the text changes, so moving within the same row
                 ' does not reset it on every mouse move.

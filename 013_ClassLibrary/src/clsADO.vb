@@ -612,7 +612,7 @@ Public Class clsADO
                 ' ExecuteNonQuery returns a row count, and storing it in a Boolean turns any
                 ' nonzero count into True. For example, 0 rows gives False, 3 rows gives True, and
                 ' -1 (returned when NOCOUNT is on) gives True.
-                bRetVal = CInt(.ExecuteNonQuery)
+                bRetVal = .ExecuteNonQuery
 
                 ' The output value is read only when the caller passes a non-Nothing OutputValue,
                 ' and it is looked up by the name of the last Output parameter added. It must be

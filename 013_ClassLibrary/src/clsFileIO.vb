@@ -129,7 +129,7 @@ Partial Public Class clsFileIO
             ReDim bytSource(CInt(fsinput.Length - 1))
 
             'Read data to array
-            Dim dataRead As Integer = fsinput.Read(bytSource, 0, CInt(bytSource.Length))
+            Dim dataRead As Integer = fsinput.Read(bytSource, 0, bytSource.Length)
 
             If Not dataRead = bytSource.Length Then
                 fsinput.Close()

@@ -420,17 +420,17 @@ Partial Public Class frmChart
             sngCurX = TotMgn.Left
             ' Prices map to y as (price - StAdj.High) * StAdj.Prop + top margin. For example, High
             ' 110, Prop -4 and top margin 20 put a close of 105 at y 40.
-            sngCurY = CSng(((ChartData(m_iStartDataPoint).sngClose - StAdj.High) * StAdj.Prop) + TotMgn.Top)
+            sngCurY = ((ChartData(m_iStartDataPoint).sngClose - StAdj.High) * StAdj.Prop) + TotMgn.Top
             LVolbar = CLng(ChartData(m_iStartDataPoint).lVol * StAdj.PropVol)
 
             'Take the first data point and plot 
             GRVol.DrawLine(PenVolBar, sngCurX, CSng(picVolume.Height - LVolbar), sngCurX, picVolume.Height)
             Dim penMA As New Pen(Color.FromArgb(150, Color.AliceBlue.R, Color.AliceBlue.G, Color.AliceBlue.B))
-            Dim sngMaxHeight As Single = CSng(picchart.DisplayRectangle.Height - TotMgn.Top - TotMgn.Bottom)
+            Dim sngMaxHeight As Single = picchart.DisplayRectangle.Height - TotMgn.Top - TotMgn.Bottom
             ' The first point only sets the start position and its volume bar. Each later point
             ' draws a segment from the previous point, coloured by comparing the two closes.
             For cnt As Integer = m_iStartDataPoint + 1 To m_iEndDataPoint
-                sngLowCurY = CSng(((ChartData(cnt).sngClose - StAdj.High) * StAdj.Prop) + TotMgn.Top)
+                sngLowCurY = ((ChartData(cnt).sngClose - StAdj.High) * StAdj.Prop) + TotMgn.Top
                 LVolbar = CLng(ChartData(cnt).lVol * StAdj.PropVol)
                 Dim pn As Pen = New Pen(GetLineColor(ChartData(cnt).sngClose, ChartData(cnt - 1).sngClose))
 
@@ -447,8 +447,8 @@ Partial Public Class frmChart
                         ' Moving-average values use ChartInfo.DrawHigh, not StAdj.High, as the
                         ' reference. Each MA's Data is indexed like ChartData, so it must cover
                         ' every index plotted.
-                        sng = CSng((m_Studies.MA(iCnt).Data(cnt - 1) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top)
-                        snN = CSng((m_Studies.MA(iCnt).Data(cnt) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top)
+                        sng = (m_Studies.MA(iCnt).Data(cnt - 1) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top
+                        snN = (m_Studies.MA(iCnt).Data(cnt) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top
                         ' Skips segments whose starting y is at or beyond sngMaxHeight.
                         If sng < sngMaxHeight Then GR.DrawLine(penMA, sngCurX - StAdj.XAxisGap, sng, sngCurX, snN)
                     Next
@@ -482,13 +482,13 @@ Partial Public Class frmChart
             'Draw Reference lines for MA IF options are checked
 
             Dim penMA As New Pen(Color.FromArgb(150, Color.AliceBlue.R, Color.AliceBlue.G, Color.AliceBlue.B))
-            sngMaxHeight = CSng(picchart.DisplayRectangle.Height - TotMgn.Top - TotMgn.Bottom)
+            sngMaxHeight = picchart.DisplayRectangle.Height - TotMgn.Top - TotMgn.Bottom
             For cnt As Integer = StartDataPoint To EndDataPoint
 
-                sngOpenY = CSng(((ChartData(cnt).sngOpen - StAdj.High) * StAdj.Prop) + TotMgn.Top)
-                sngHighCurY = CSng(((ChartData(cnt).sngHigh - StAdj.High) * StAdj.Prop) + TotMgn.Top)
-                sngLowCurY = CSng(((ChartData(cnt).sngLow - StAdj.High) * StAdj.Prop) + TotMgn.Top)
-                sngCloseY = CSng(((ChartData(cnt).sngClose - StAdj.High) * StAdj.Prop) + TotMgn.Top)
+                sngOpenY = ((ChartData(cnt).sngOpen - StAdj.High) * StAdj.Prop) + TotMgn.Top
+                sngHighCurY = ((ChartData(cnt).sngHigh - StAdj.High) * StAdj.Prop) + TotMgn.Top
+                sngLowCurY = ((ChartData(cnt).sngLow - StAdj.High) * StAdj.Prop) + TotMgn.Top
+                sngCloseY = ((ChartData(cnt).sngClose - StAdj.High) * StAdj.Prop) + TotMgn.Top
                 LVolbar = CLng(ChartData(cnt).lVol * StAdj.PropVol)
 
                 Dim pn As Pen
@@ -515,8 +515,8 @@ Partial Public Class frmChart
                     If m_Studies.MA IsNot Nothing Then
                         For iCnt As Integer = 0 To m_Studies.MA.GetUpperBound(0)
 
-                            sngHighCurY = CSng((m_Studies.MA(iCnt).Data(cnt - 1) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top)
-                            sngLowCurY = CSng((m_Studies.MA(iCnt).Data(cnt) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top)
+                            sngHighCurY = (m_Studies.MA(iCnt).Data(cnt - 1) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top
+                            sngLowCurY = (m_Studies.MA(iCnt).Data(cnt) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top
                             If sngHighCurY < sngMaxHeight Then GR.DrawLine(penMA, sngCurX - StAdj.XAxisGap, sngHighCurY, sngCurX, sngLowCurY)
                         Next
                     End If
@@ -547,14 +547,14 @@ Partial Public Class frmChart
             'Draw Reference lines for MA IF options are checked
 
             Dim penMA As New Pen(Color.FromArgb(150, Color.AliceBlue.R, Color.AliceBlue.G, Color.AliceBlue.B))
-            sngMaxHeight = CSng(picchart.DisplayRectangle.Height - TotMgn.Top - TotMgn.Bottom)
+            sngMaxHeight = picchart.DisplayRectangle.Height - TotMgn.Top - TotMgn.Bottom
 
             For cnt As Integer = StartDataPoint To EndDataPoint
 
-                sngOpenY = CSng(((ChartData(cnt).sngOpen - StAdj.High) * StAdj.Prop) + TotMgn.Top)
-                sngHighCurY = CSng(((ChartData(cnt).sngHigh - StAdj.High) * StAdj.Prop) + TotMgn.Top)
-                sngLowCurY = CSng(((ChartData(cnt).sngLow - StAdj.High) * StAdj.Prop) + TotMgn.Top)
-                sngCloseY = CSng(((ChartData(cnt).sngClose - StAdj.High) * StAdj.Prop) + TotMgn.Top)
+                sngOpenY = ((ChartData(cnt).sngOpen - StAdj.High) * StAdj.Prop) + TotMgn.Top
+                sngHighCurY = ((ChartData(cnt).sngHigh - StAdj.High) * StAdj.Prop) + TotMgn.Top
+                sngLowCurY = ((ChartData(cnt).sngLow - StAdj.High) * StAdj.Prop) + TotMgn.Top
+                sngCloseY = ((ChartData(cnt).sngClose - StAdj.High) * StAdj.Prop) + TotMgn.Top
                 LVolbar = CLng(ChartData(cnt).lVol * StAdj.PropVol)
 
                 Dim pn As Pen
@@ -591,8 +591,8 @@ Partial Public Class frmChart
                     If m_Studies.MA IsNot Nothing Then
                         For iCnt As Integer = 0 To m_Studies.MA.GetUpperBound(0)
 
-                            sngHighCurY = CSng((m_Studies.MA(iCnt).Data(cnt - 1) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top)
-                            sngLowCurY = CSng((m_Studies.MA(iCnt).Data(cnt) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top)
+                            sngHighCurY = (m_Studies.MA(iCnt).Data(cnt - 1) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top
+                            sngLowCurY = (m_Studies.MA(iCnt).Data(cnt) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top
                             If sngHighCurY < sngMaxHeight Then GR.DrawLine(penMA, sngCurX - StAdj.XAxisGap, sngHighCurY, sngCurX, sngLowCurY)
                         Next
                     End If

@@ -173,15 +173,15 @@ Partial Public Class frmChart
             Dim oStudies As mdlSettings.stStudies = mdlSettings.Studies
             Dim minPosn As Short = GetMinPosn(oStudies)
 
-            m_Studies.ATR.n = oStudies.ATR.n : m_Studies.ATR.Posn = CShort(oStudies.ATR.Posn - minPosn)
-            m_Studies.WillR.n = oStudies.WillR.n : m_Studies.WillR.Posn = CShort(oStudies.WillR.Posn - minPosn)
-            m_Studies.RSI.n = oStudies.RSI.n : m_Studies.RSI.Posn = CShort(oStudies.RSI.Posn - minPosn)
-            m_Studies.ROC.n = oStudies.ROC.n : m_Studies.ROC.Posn = CShort(oStudies.ROC.Posn - minPosn)
-            m_Studies.MFI.n = oStudies.MFI.n : m_Studies.MFI.Posn = CShort(oStudies.MFI.Posn - minPosn)
-            m_Studies.MACD.nLong = oStudies.MACD.nLong : m_Studies.MACD.nShort = oStudies.MACD.nShort : m_Studies.MACD.Posn = CShort(oStudies.MACD.Posn - minPosn)
-            m_Studies.Stoc.KPeriod = oStudies.Stoc.KPeriod : m_Studies.Stoc.NPeriod = oStudies.Stoc.NPeriod : m_Studies.Stoc.Posn = CShort(oStudies.Stoc.Posn - minPosn)
-            m_Studies.OBV.Posn = CShort(oStudies.OBV.Posn - minPosn)
-            m_Studies.Mome.n = oStudies.Mome.n : m_Studies.Mome.Posn = CShort(oStudies.Mome.Posn - minPosn)
+            m_Studies.ATR.n = oStudies.ATR.n : m_Studies.ATR.Posn = oStudies.ATR.Posn - minPosn
+            m_Studies.WillR.n = oStudies.WillR.n : m_Studies.WillR.Posn = oStudies.WillR.Posn - minPosn
+            m_Studies.RSI.n = oStudies.RSI.n : m_Studies.RSI.Posn = oStudies.RSI.Posn - minPosn
+            m_Studies.ROC.n = oStudies.ROC.n : m_Studies.ROC.Posn = oStudies.ROC.Posn - minPosn
+            m_Studies.MFI.n = oStudies.MFI.n : m_Studies.MFI.Posn = oStudies.MFI.Posn - minPosn
+            m_Studies.MACD.nLong = oStudies.MACD.nLong : m_Studies.MACD.nShort = oStudies.MACD.nShort : m_Studies.MACD.Posn = oStudies.MACD.Posn - minPosn
+            m_Studies.Stoc.KPeriod = oStudies.Stoc.KPeriod : m_Studies.Stoc.NPeriod = oStudies.Stoc.NPeriod : m_Studies.Stoc.Posn = oStudies.Stoc.Posn - minPosn
+            m_Studies.OBV.Posn = oStudies.OBV.Posn - minPosn
+            m_Studies.Mome.n = oStudies.Mome.n : m_Studies.Mome.Posn = oStudies.Mome.Posn - minPosn
 
             ' GetPlotted reads m_Studies, so it must run after the positions above have been
             ' assigned.

@@ -361,7 +361,7 @@ Partial Public Class frmChart
                     ' Keys.L, B and C have the same codes as the upper-case letters, so the letter
                     ' itself is passed. A False result leaves the chart as it was without
                     ' redrawing.
-                    If SetChartType(Chr(CInt(CType(e.KeyCode, Keys)))) = False Then Exit Sub
+                    If SetChartType(Chr(CInt(e.KeyCode))) = False Then Exit Sub
                 ElseIf e.KeyCode = Keys.Oemplus Or e.KeyCode = Keys.Add Then 'Zoom In
                     ZoomIn()
                 ElseIf e.KeyCode = Keys.OemMinus Or e.KeyCode = Keys.Subtract Then 'Zoom Out

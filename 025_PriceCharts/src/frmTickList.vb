@@ -106,7 +106,7 @@ Public Class frmTickList
                     ' False only for intraday data with interval 0. Then columns 2 to 4 are hidden
                     ' and the window is narrowed.
                     Dim bCondition As Boolean = Not (m_bIntraDay And m_iTimeInterval = 0)
-                    .Rows(0).Item(1) = CObj(IIf(m_bIntraDay, "Time", "Date"))
+                    .Rows(0).Item(1) = IIf(m_bIntraDay, "Time", "Date")
 
                     If bCondition Then
                         .Rows(0).Item(5) = "Price"

@@ -658,8 +658,7 @@ Public Class clsRMS
             clsCmd.AddParameterToSQLCommand(SqlDbType.VarChar, "@ClientCode", sClCd, ParameterDirection.Input)
             clsCmd.AddParameterToSQLCommand(SqlDbType.VarChar, "@OrdReqCode", sOrdReqCd, ParameterDirection.Input)
             clsCmd.AddParameterToSQLCommand(SqlDbType.Int, "@Seg", Seg, ParameterDirection.Input)
-            Dim dtTable As DataTable = clsCmd.GetDataTableFromSP(m_sConnStr)
-            Return dtTable
+            Return clsCmd.GetDataTableFromSP(m_sConnStr)
         Catch ex As Exception
             ErrorLog(ex)
             Return Nothing

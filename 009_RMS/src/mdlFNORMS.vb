@@ -687,8 +687,7 @@ Public Module mdlFNORMS
 
                 If slHedgedExp.ContainsKey(sExpiryA & sOrdTypeA) Then
                     Dim HE As HedgedExp
-                    Dim objHE As Object = slHedgedExp(sExpiryA & sOrdTypeA)
-                    HE = objHE
+                    HE = slHedgedExp(sExpiryA & sOrdTypeA)
                     ' Only futures and sold options enter the offsets. A bought option's quantity
                     ' is set to 0.
                     If sOrdTypeA <> "F" AndAlso iQtyA > 0 Then iQtyA = 0
@@ -1563,8 +1562,7 @@ Public Module mdlFNORMS
                     RSP = m_htRiskArrays.Item(sOptPosKeyExp)
                     If slHedgedExp.ContainsKey(sExpiry) Then
                         Dim HE As HedgedExp
-                        Dim objHE As Object = slHedgedExp(sExpiry)
-                        HE = objHE
+                        HE = slHedgedExp(sExpiry)
                         HE.OrgQty += iQty
                         HE.Qty = HE.OrgQty
                         If bLastRate4Exp Then
@@ -1768,8 +1766,7 @@ Public Module mdlFNORMS
                     'Checking whether the current expiry is available in the expiry ordered list
                     If slHedgedExp.ContainsKey(sExpiry) Then
                         Dim HE As HedgedExp
-                        Dim objHE As Object = slHedgedExp(sExpiry)
-                        HE = objHE
+                        HE = slHedgedExp(sExpiry)
                         HE.OrgQty += iQty
                         HE.Qty = HE.OrgQty
                         If bLastRate4Exp Then
@@ -2061,8 +2058,7 @@ Public Module mdlFNORMS
                     Dim RSP As New RAD : RSP = objHedgedExp
                     If slHedgedExp.ContainsKey(sExpiry) Then
                         Dim HE As HedgedExp
-                        Dim objHE As Object = slHedgedExp(sExpiry)
-                        HE = objHE
+                        HE = slHedgedExp(sExpiry)
                         HE.OrgQty += iQty
                         HE.Qty = HE.OrgQty
                         slHedgedExp(sExpiry) = HE
@@ -2191,8 +2187,7 @@ Public Module mdlFNORMS
                     Dim RSP As New RAD : RSP = objHedgedExp
                     If slHedgedExp.ContainsKey(sExpiry) Then
                         Dim HE As HedgedExp
-                        Dim objHE As Object = slHedgedExp(sExpiry)
-                        HE = objHE
+                        HE = slHedgedExp(sExpiry)
                         HE.OrgQty += iQty
                         HE.Qty = HE.OrgQty
                         If bLastRate4Exp Then
@@ -2314,8 +2309,7 @@ Public Module mdlFNORMS
                 If LongQty > 0 Then iLongT = iLongT + LongQty Else iShortT = iShortT + LongQty
                 If slHedgedExp.ContainsKey(sExpiry) Then
                     Dim HE As HedgedExp
-                    Dim objHE As Object = slHedgedExp(sExpiry)
-                    HE = objHE
+                    HE = slHedgedExp(sExpiry)
                     HE.OrgQty += LongQty
                     HE.Qty = HE.OrgQty
                     HE.OrgPrice = dt.Rows(iCtr).Item("LastRate")

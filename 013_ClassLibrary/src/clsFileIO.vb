@@ -74,8 +74,7 @@ Partial Public Class clsFileIO
     Public Function ReadFile(ByVal sFile As String) As IO.StreamReader
         Try
             If IO.File.Exists(sFile) Then
-                Dim t As IO.StreamReader = IO.File.OpenText(sFile)
-                Return t
+                Return IO.File.OpenText(sFile)
             End If
         Catch ex As Exception
             ErrorLog(ex)

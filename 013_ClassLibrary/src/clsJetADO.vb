@@ -496,8 +496,7 @@ Public Class clsJetADO
             Dim m_Dr As OleDb.OleDbDataReader = GetDataReader(sQueryString, sConnectionString)
             m_Dr.Close()
             ' return number of Row(s) returned by the DataReader
-            Dim lTmp As Long = m_Dr.RecordsAffected
-            GetRecordCount = lTmp
+            GetRecordCount = m_Dr.RecordsAffected
         Catch ex As Exception
             Return -1
         End Try

@@ -432,7 +432,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, sizeconst:=100)>
         Dim _VendorName() As Byte
         Public dispatchDate As UInteger
-        <MarshalAs(UnmanagedType.ByValArray, sizeconst:=50)>
+        <MarshalAs(UnmanagedType.ByValArray, sizeconst:=cNoofRecs)>
         Dim KitRefData() As KitRefData
         <MarshalAs(UnmanagedType.ByValArray, sizeconst:=20)>
         Dim m_BranchCode() As Byte
@@ -684,7 +684,7 @@ Partial Public Module mdstructlKitDetail
         <MarshalAs(UnmanagedType.ByValArray, sizeconst:=100)>
         Dim _VendorName() As Byte
         Public DispatchDate As UInteger
-        <MarshalAs(UnmanagedType.ByValArray, sizeconst:=50)>
+        <MarshalAs(UnmanagedType.ByValArray, sizeconst:=cNoofRecs)>
         Dim KitRefData() As KitRefData
         <MarshalAs(UnmanagedType.ByValArray, sizeconst:=30)>
         Dim m_RefNo() As Byte

@@ -163,8 +163,8 @@ Public Structure RejectionRequest
         ''' Each array must hold exactly 50 elements before marshaling, to match SizeConst. Unused
         ''' slots still take their full size in the record.
         ''' </summary>
-        <MarshalAs(UnmanagedType.ByValArray, sizeconst:=50)> Public Reasoncodes() As ReasonCodes
-        <MarshalAs(UnmanagedType.ByValArray, sizeconst:=50)> Public ReasoncodesC() As ReasonCodesC
+        <MarshalAs(UnmanagedType.ByValArray, sizeconst:=cNoofRecs)> Public Reasoncodes() As ReasonCodes
+        <MarshalAs(UnmanagedType.ByValArray, sizeconst:=cNoofRecs)> Public ReasoncodesC() As ReasonCodesC
         Dim isAllScanUploaded As Integer 'is All Scan Uploaded
 
     End Structure

@@ -97,7 +97,7 @@ Public Class frmCashPeakMarginReport
         End Try
     End Sub
 
-    '#15074-Introduce Peak Margin Report for cash segment in xTradeSPAN
+    'Introduce Peak Margin Report for cash segment in xTradeSPAN
     Private Sub btnCopytoExcel_ItemClick(sender As Object, e As EventArgs)
         Try
             clsGridView.CopyDataInGridView(sender)

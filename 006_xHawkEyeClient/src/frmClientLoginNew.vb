@@ -334,7 +334,7 @@ Public Class frmClientLoginNew
 
             stZoneRemarksValidateRequest.LoginID = LoginID
 
-            Call SendData2Server(stZoneRemarksValidateRequest, 968, -1)
+            Call SendData2Server(stZoneRemarksValidateRequest, MessageCodes.ZoneRemarksValidateRequest, -1)
 
 
         Catch ex As Exception

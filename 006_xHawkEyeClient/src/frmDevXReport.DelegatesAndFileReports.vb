@@ -400,12 +400,12 @@ Partial Public Class frmDevXReport
                 If Not dtNew.Columns.IndexOf("FilePath") = -1 Then
                     ' CStr throws on a DBNull path. The catch below then logs the error and no
                     ' message is shown.
-                    sFilePath = CStr(dtNew.Rows(i).Item("FilePath")).ToString
+                    sFilePath = CStr(dtNew.Rows(i).Item("FilePath"))
                 End If
             Next
             ' The message box is modal, so the activity line and title update wait until the user
             ' closes it.
-            MessageBox.Show("File Created On :" & sFilePath.ToString, "xHawkeye Client", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("File Created On :" & sFilePath, "xHawkeye Client", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ShowActivity(Now.TimeOfDay.ToString() & ": Data Complete --> Blocking UnBlocking File Created", False, False)
             UpdateTitlePopulateDone()
         Catch ex As Exception

@@ -384,9 +384,8 @@ Partial Public Class frmDevXReport
         ' The enum value is kept here, and the grid tag below carries the same value as text.
         m_ReportView = oReportView
         ' The grid's Tag carries the same report-view name as the form settings, so the report
-        ' type can be recovered from the grid control alone. The cast to Control only reaches the
-        ' Tag property.
-        CType(grdCtrlRMSReport, Control).Tag = oReportView.ToString
+        ' type can be recovered from the grid control alone.
+        grdCtrlRMSReport.Tag = oReportView.ToString
 
     End Sub
 #End Region
@@ -423,8 +422,7 @@ Partial Public Class frmDevXReport
             ' A failure is logged with this method's identity and not rethrown, so the caller
             ' carries on. Settings applied before the failure remain, so one box can end up with
             ' suggestions while the other has none.
-            Dim m As System.Reflection.MethodBase = System.Reflection.MethodInfo.GetCurrentMethod()
-            ErrorLog_Common(ex, m)
+            ErrorLog_Common(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
     End Sub
 #End Region

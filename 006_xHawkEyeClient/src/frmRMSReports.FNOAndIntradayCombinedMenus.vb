@@ -157,8 +157,7 @@ Partial Public Class frmRMSReports
         Catch cc As Exception
             ' Any failure is only logged; no message is shown. Steps already done, such as a
             ' window already shown or a menu item already disabled, stay as they are.
-            Dim l_mb As MethodBase = MethodInfo.GetCurrentMethod()
-            ErrorLog_Common(cc, l_mb)
+            ErrorLog_Common(cc, MethodInfo.GetCurrentMethod())
         End Try
     End Sub
 
@@ -253,8 +252,7 @@ Partial Public Class frmRMSReports
         Catch cc As Exception
             ' Failures are logged and swallowed, leaving whatever window state was reached before
             ' the exception.
-            Dim l_mb As MethodBase = MethodInfo.GetCurrentMethod()
-            ErrorLog_Common(cc, l_mb)
+            ErrorLog_Common(cc, MethodInfo.GetCurrentMethod())
         End Try
     End Sub
 

@@ -149,8 +149,7 @@ Partial Public Class frmRMSReports
         Catch ex As Exception
             ' Failures, including a missing column or a bad row index, are logged against this
             ' method and not shown to the user. The handler does not rethrow.
-            Dim objCurrentMethod As System.Reflection.MethodBase = System.Reflection.MethodInfo.GetCurrentMethod()
-            UTIL.mdlLog.ErrorLog_Common(ex, objCurrentMethod)
+            UTIL.mdlLog.ErrorLog_Common(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
     End Sub
 #End Region
@@ -249,8 +248,7 @@ Partial Public Class frmRMSReports
                 End If
             End If
         Catch ex As Exception
-            Dim objCurrentMethod As System.Reflection.MethodBase = System.Reflection.MethodInfo.GetCurrentMethod()
-            UTIL.mdlLog.ErrorLog_Common(ex, objCurrentMethod)
+            UTIL.mdlLog.ErrorLog_Common(ex, System.Reflection.MethodInfo.GetCurrentMethod())
         End Try
     End Sub
 #End Region

@@ -288,8 +288,7 @@ Partial Public Class frmdevx2
             Me.Cursor = Cursors.Default
             ' This passes this method's own metadata to the log, so the entry names the method
             ' where formatting failed.
-            Dim st As System.Reflection.MethodBase = System.Reflection.MethodBase.GetCurrentMethod()
-            UTIL.mdlLog.ErrorLog_Common(ex, st)
+            UTIL.mdlLog.ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
 
         End Try
     End Sub

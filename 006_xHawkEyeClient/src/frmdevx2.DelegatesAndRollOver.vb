@@ -204,8 +204,7 @@ Partial Public Class frmdevx2
             ' A failure is logged with the method that raised it and not rethrown; the cursor is
             ' reset so the screen does not stay in the wait state.
             Me.Cursor = Cursors.Default
-            Dim currentMethod As System.Reflection.MethodBase = System.Reflection.MethodInfo.GetCurrentMethod
-            ErrorLog_Common(ex, currentMethod)
+            ErrorLog_Common(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
     End Sub
     Public Sub PopulateLongShortRollOverReport(dt As DataTable)
@@ -263,8 +262,7 @@ Partial Public Class frmdevx2
             ' Same handling as the details report: restore the cursor, log, and swallow the
             ' exception.
             Me.Cursor = Cursors.Default
-            Dim currentMethod As System.Reflection.MethodBase = System.Reflection.MethodInfo.GetCurrentMethod
-            ErrorLog_Common(ex, currentMethod)
+            ErrorLog_Common(ex, System.Reflection.MethodInfo.GetCurrentMethod)
         End Try
     End Sub
 

@@ -445,8 +445,7 @@ Partial Public Class frmdevx2
             ' GetCurrentMethod passes this method to the common log so the entry records where the
             ' error arose. The exception is not rethrown, so the caller carries on with whatever
             ' summaries were set before the failure.
-            Dim st As MethodBase = System.Reflection.MethodBase.GetCurrentMethod()
-            UTIL.mdlLog.ErrorLog_Common(ex, st)
+            UTIL.mdlLog.ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())
 
         End Try
     End Sub

@@ -2,7 +2,7 @@ Namespace xHawkEyeClient
 Partial Public Class frmDevXReport
     Inherits System.Windows.Forms.Form
 
-    ' The report code a reply hands over after its table (see vent).
+    ' The report code a reply hands over after its table (see ShowReportCode).
     Private m_sReportCode As String = ""
 
 #Region "Generic table report"
@@ -187,10 +187,10 @@ Partial Public Class frmDevXReport
     ''' <summary>
     ''' Takes the report code a reply carries after its table and shows it in the status bar.
     ''' </summary>
-    Public Sub vent(ByVal sReportCode As String)
+    Public Sub ShowReportCode(ByVal sReportCode As String)
         Try
             If Me.InvokeRequired Then
-                Me.Invoke(New Action(Of String)(AddressOf vent), sReportCode)
+                Me.Invoke(New Action(Of String)(AddressOf ShowReportCode), sReportCode)
                 Exit Sub
             End If
             m_sReportCode = If(sReportCode, "").Trim

@@ -2,7 +2,7 @@ Namespace xHawkEyeClient
 Partial Public Class frmdevx2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ' The report code a reply hands over after its table (see vent).
+    ' The report code a reply hands over after its table (see ShowReportCode).
     Private m_sReportCode As String = ""
 
 #Region "Properties the menu handlers set"
@@ -44,10 +44,10 @@ Partial Public Class frmdevx2
     ''' <summary>
     ''' Takes the report code a reply carries after its tables and shows it in the caption.
     ''' </summary>
-    Public Sub vent(ByVal sReportCode As String)
+    Public Sub ShowReportCode(ByVal sReportCode As String)
         Try
             If Me.InvokeRequired Then
-                Me.Invoke(New dg_PopulateDorlalixtimer(AddressOf vent), sReportCode)
+                Me.Invoke(New dg_PopulateDorlalixtimer(AddressOf ShowReportCode), sReportCode)
                 Exit Sub
             End If
             m_sReportCode = If(sReportCode, "").Trim

@@ -459,9 +459,9 @@ Partial Module mdlRes_NewDTHandling
                         oFrmDorlalixDueReport.PopulateDorlalixDualReportuppergrid(dt)
                     End If
                 End If
-                ' vent runs whenever the window is open, with or without a table in this reply.
+                ' ShowReportCode runs whenever the window is open, with or without a table in this reply.
                 If Not IsNothing(oFrmDorlalixDueReport) Then
-                    oFrmDorlalixDueReport.vent(rptcode)
+                    oFrmDorlalixDueReport.ShowReportCode(rptcode)
                 End If
             End If
         Catch ex As Exception

@@ -42,16 +42,16 @@ Partial Module mdlRes_NewDTHandling
             stDt = UTIL.mdlRes_NewDTHandling.ProcessDtData(BytesRecd, eRetType.dt, MessageCodes.ResClientMaster)
             If stDt.SendComp Then
                 Dim ldt As DataTable = stDt.dt
-                Dim vent As String = ""
+                Dim rptcode As String = ""
                 If Not IsNothing(ldt) Then
                     If Not IsNothing(ofrmVENMARGINSHORTFALLNEWReport) Then
                         ofrmVENMARGINSHORTFALLNEWReport.PopulateVenMarginShortFallNew(ldt)
                     End If
                 End If
-                ' This sits outside the ldt check, so vent runs whenever the window is open, even
+                ' This sits outside the ldt check, so ShowReportCode runs whenever the window is open, even
                 ' when no table came back, and it always receives the empty string from above.
                 If Not IsNothing(ofrmVENMARGINSHORTFALLNEWReport) Then
-                    ofrmVENMARGINSHORTFALLNEWReport.vent(vent)
+                    ofrmVENMARGINSHORTFALLNEWReport.ShowReportCode(rptcode)
                 End If
             End If
         Catch ex As Exception

@@ -130,24 +130,22 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(ofrmKNAMCXSummary, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.MINEZOCommodityMarginReport
                ShowErrMsg(ofrmMINEZOCommodityMarginReport, oErrorMessage.ErrorMessage.Trim)
-            ' Bare numbers are compared by value against MsgCd and are not tied to any
-            ' MessageCodes name. If the enumeration is renumbered, these arms will not follow it.
-            ' Codes 643 and 644 both reach ofrmMCXNCDEXSummary.
-            Case 643, 644
+            ' Codes MCXNCDEXSummary and MCXNCDEXSummaryDetails both reach ofrmMCXNCDEXSummary.
+            Case MessageCodes.MCXNCDEXSummary, MessageCodes.MCXNCDEXSummaryDetails
                ShowErrMsg(ofrmMCXNCDEXSummary, oErrorMessage.ErrorMessage.Trim)
-            Case 19431, 19432
+            Case MessageCodes.NseBseCommSummary, MessageCodes.NseBseCommSummaryDetails
                ' The mdlCommon qualifier binds this call to that module's ShowErrMsg. The
                ' unqualified calls elsewhere in this Select resolve by normal name lookup. That
                ' lookup checks members of this module, including its other partial parts, before
                ' anything reached through the namespace or the imports.
                mdlCommon.ShowErrMsg(oFrmNseBseCommSummary, oErrorMessage.ErrorMessage.Trim)
-            Case 19081, 19082
+            Case MessageCodes.AllCommoditySummaryDetails, MessageCodes.AllCommoditySummary
                mdlCommon.ShowErrMsg(ofrmAllCommoditySummary, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.Pledgereport
                mdlCommon.ShowErrMsg(g_ofrmPledgereport, oErrorMessage.ErrorMessage.Trim)
-            Case 19377, 19378
+            Case MessageCodes.Pledge1, MessageCodes.Pledge1Details
                mdlCommon.ShowErrMsg(g_ofrmPledge1, oErrorMessage.ErrorMessage.Trim)
-            Case 19379, 19380
+            Case MessageCodes.Pledge2, MessageCodes.Pledge2Details
                mdlCommon.ShowErrMsg(g_ofrmPledge2, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.PledgeReportI
                mdlCommon.ShowErrMsg(g_ofrmPledgeReportI, oErrorMessage.ErrorMessage.Trim)
@@ -394,9 +392,8 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(ofrmClpositionIntraCashSegWiseNew, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ClientIntradayposition_Cash_EQTOFNO
                ShowErrMsg(oFrmcliwntexchfo, oErrorMessage.ErrorMessage.Trim)
-            ' Twelve separate numbers all feed ofrmClSnapShot. They are compared by value only, so
-            ' this arm does not follow any renumbering of MessageCodes.
-            Case 4703, 4704, 4712, 4716, 4721, 4725, 4726, 4729, 4731, 4733, 4734, 4736
+            ' Twelve separate codes all feed ofrmClSnapShot.
+            Case MessageCodes.CSS_ClientTradesResp, MessageCodes.CSS_ClientMarginResp, MessageCodes.CSS_ClientRTFNOResp, MessageCodes.CSS_ClientsDataResp, MessageCodes.CSS_ClientDetailResponse, MessageCodes.CSS_NCDEXclPosnwithBOD, MessageCodes.CSS_MCXClPosnwithBOD, MessageCodes.CSS_ClientInfoResp, MessageCodes.CSS_ClientRTCashResp, MessageCodes.CSS_ClPersonalDetResp, MessageCodes.CSS_HoldingPosn, MessageCodes.CSS_NakedSell
                ShowErrMsg(ofrmClSnapShot, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ClientWiseAllPosition
                ShowErrMsg(oFrmAllPosn, oErrorMessage.ErrorMessage.Trim)
@@ -488,11 +485,11 @@ Partial Public Module mdlRes_ClientCommon
                mdlCommon.ShowErrMsg(ofrmDayEndMgnRep, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ClientWiseAllFullQtyCashPosition, MessageCodes.ClientDayWiseAllFullQtyCashPositi
                ShowErrMsg(oFrmAllIntraQtyCash, oErrorMessage.ErrorMessage.Trim)
-            Case 19055, 19056
+            Case MessageCodes.AllCLIntraQtyMCXSXCashUni, MessageCodes.AllCLIntraQtyMCXSXCash
                ShowErrMsg(oFrmAllIntraQtyMCXSXCash, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ClientWiseAllIntradayFullFnoQtyPosition, MessageCodes.ClientDayWiseFnoPos
                ShowErrMsg(oFrmAllIntraQtyFNO, oErrorMessage.ErrorMessage.Trim)
-            Case 19052, 19053
+            Case MessageCodes.AllCLIntraQtyMCXSXFNOUni, MessageCodes.AllCLIntraQtyMCXSXFNO
                ShowErrMsg(oFrmAllIntraQtyMCXSXFNO, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ClientCashIntraDayPosition
                ShowErrMsg(oFrmCLIntraCashDealer, oErrorMessage.ErrorMessage.Trim)
@@ -533,17 +530,17 @@ Partial Public Module mdlRes_ClientCommon
             ' CombinedCashFutureQty shares ofrmCombinedCashQty with CombinedCashQty above.
             Case MessageCodes.CombinedCashFutureQty
                mdlCommon.ShowErrMsg(ofrmCombinedCashQty, oErrorMessage.ErrorMessage.Trim)
-            ' Codes 458 and 459 reach ofrmArbitrageReport3 through two separate arms. Likewise,
-            ' 19195 and 19194 both reach ofrmArbitrageCurr3.
-            Case 458
+            ' Codes ArbitrageReport3 and ArbitrageReport3Details reach ofrmArbitrageReport3 through two separate arms. Likewise,
+            ' ArbitrageCurr3 and ArbitrageCurr3Details both reach ofrmArbitrageCurr3.
+            Case MessageCodes.ArbitrageReport3
                ShowErrMsg(ofrmArbitrageReport3, oErrorMessage.ErrorMessage.Trim)
-            Case 19195
+            Case MessageCodes.ArbitrageCurr3
                ShowErrMsg(ofrmArbitrageCurr3, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ArbitrageReportCashFNO_ClientGroupWise_SectorWise_GroupWise
                ShowErrMsg(ofrmGroupWiseArbitrageReport, oErrorMessage.ErrorMessage.Trim)
-            Case 459
+            Case MessageCodes.ArbitrageReport3Details
                ShowErrMsg(ofrmArbitrageReport3, oErrorMessage.ErrorMessage.Trim)
-            Case 19194
+            Case MessageCodes.ArbitrageCurr3Details
                ShowErrMsg(ofrmArbitrageCurr3, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ArbitrageReportCashFNO_ClientGroupWise_SectorWise_GroupWise_NSE
                ShowErrMsg(ofrmGroupWiseArbitrageReport, oErrorMessage.ErrorMessage.Trim)
@@ -551,12 +548,12 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmArbitrageReport4, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ARReportNsefno5
                ShowErrMsg(oFrmArbitrageReport5, oErrorMessage.ErrorMessage.Trim)
-            ' Three codes, 466, 467 and 468, feed oFrmArbitrageReport6.
-            Case 466, 467, 468
+            ' Three codes, ArbitrageReport6, ArbitrageTradesData and ArbitrageTradesSummary, feed oFrmArbitrageReport6.
+            Case MessageCodes.ArbitrageReport6, MessageCodes.ArbitrageTradesData, MessageCodes.ArbitrageTradesSummary
                ShowErrMsg(oFrmArbitrageReport6, oErrorMessage.ErrorMessage.Trim)
             Case 204
                ShowErrMsg(oFrmNetPosition, oErrorMessage.ErrorMessage.Trim)
-            Case 206
+            Case MessageCodes.NetMarginAllBranchWise
                ShowErrMsg(g_ofrmNetMarginAllBranchWise, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.BRWISEOBLGTIONBYTO, MessageCodes.BRWISEOBLGTIONBYTONew
                ShowErrMsg(oFrmBrObligation, oErrorMessage.ErrorMessage.Trim)
@@ -598,11 +595,11 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmAlvomexM2MReportIIINew, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.DebitDetailsOfNB, MessageCodes.DebitDetailsOfNBScrip
                ShowErrMsg(oFrmDebitDetailsNB, oErrorMessage.ErrorMessage.Trim)
-            Case 190
+            Case MessageCodes.M2MFNOSummaryI
                ShowErrMsg(oFrmM2MFnoSummary, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.M2MFnoSummaryAntiMny
                ShowErrMsg(oFrmM2MFnoSummaryAnt, oErrorMessage.ErrorMessage.Trim)
-            Case 185
+            Case MessageCodes.FNOM2MSummaryIII
                ShowErrMsg(oFrmFNOM2MSummaryIII, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.MCXSXM2MFnoSummaryIII
                ShowErrMsg(oFrmMCXSXFNOM2MSummaryIII, oErrorMessage.ErrorMessage.Trim)
@@ -610,16 +607,16 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmFNOBSEM2MSummaryIII, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.CONFnoM2MSummary
                ShowErrMsg(oFrmMTMFNOSummary, oErrorMessage.ErrorMessage.Trim)
-            Case 297
+            Case MessageCodes.AlvomexFNOM2MSummaryIII
                ShowErrMsg(oFrmAlvomexFNOM2MSummaryIII, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.M2MFnoSummaryV, MessageCodes.M2MFnoSummaryVExp
                ShowErrMsg(oFrmM2MFnoSummaryV, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.BSEM2MFnoSummaryV
                ShowErrMsg(oFrmDGCXSummaryI, oErrorMessage.ErrorMessage.Trim)
-            Case 19233
-               ' 19233 shares oFrmDGCXSummaryI with BSEM2MFnoSummaryV in the arm above.
+            Case MessageCodes.DGCXSummarydetails
+               ' DGCXSummarydetails shares oFrmDGCXSummaryI with BSEM2MFnoSummaryV in the arm above.
                ShowErrMsg(oFrmDGCXSummaryI, oErrorMessage.ErrorMessage.Trim)
-            Case 18039, 18040
+            Case MessageCodes.MCXSXFNOM2MSummaryVDetail, 18040
                ShowErrMsg(oFrmMCXSXM2MFnoSummaryV, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.M2MFnoSummaryBrwisercl
                ShowErrMsg(ofrmFNOSummaryDetail, oErrorMessage.ErrorMessage.Trim)
@@ -654,28 +651,28 @@ Partial Public Module mdlRes_ClientCommon
                If IsNothing(ofrmMarginCalc) = False Then
                   If ofrmMarginCalc.IsDisposed = False Then ofrmMarginCalc.ShowErrMsg(oErrorMessage.ErrorMessage.Trim)
                End If
-            Case 174, 175
-               ' Same guard as above, for codes 174 and 175 on ofrmMgnCalcNew.
+            Case MessageCodes.MarginCalcNew, MessageCodes.MarginActualCalcNew
+               ' Same guard as above, for codes MarginCalcNew and MarginActualCalcNew on ofrmMgnCalcNew.
                If IsNothing(ofrmMgnCalcNew) = False Then
                   If ofrmMgnCalcNew.IsDisposed = False Then ofrmMgnCalcNew.ShowErrMsg(oErrorMessage.ErrorMessage.Trim)
                End If
-            Case 18016, 18017
-               ' Same guard as above, for codes 18016 and 18017 on ofrmMgnCalcComm.
+            Case MessageCodes.MarginActualCalcNewComm, MessageCodes.MarginCalcMCXCommNew
+               ' Same guard as above, for codes MarginActualCalcNewComm and MarginCalcMCXCommNew on ofrmMgnCalcComm.
                If IsNothing(ofrmMgnCalcComm) = False Then
                   If ofrmMgnCalcComm.IsDisposed = False Then ofrmMgnCalcComm.ShowErrMsg(oErrorMessage.ErrorMessage.Trim)
                End If
-            ' The pairs 18018/18019, 19071/19072 and 18020/18021 all reach ofrmMgnCalcCurr with
+            ' The pairs MarginActualCalcNewNSEECurr/MarginCalcNSECurrNew, MarginCalcMCXCurrNew/MarginActualCalcNewMCXCurr and MarginActualCalcNewNCDEXComm/MarginCalcNCDEXCommNew all reach ofrmMgnCalcCurr with
             ' the same guard. Because the three arms hold distinct values, they behave as one
             ' list.
-            Case 18018, 18019
+            Case MessageCodes.MarginActualCalcNewNSEECurr, MessageCodes.MarginCalcNSECurrNew
                If IsNothing(ofrmMgnCalcCurr) = False Then
                   If ofrmMgnCalcCurr.IsDisposed = False Then ofrmMgnCalcCurr.ShowErrMsg(oErrorMessage.ErrorMessage.Trim)
                End If
-            Case 19071, 19072
+            Case MessageCodes.MarginCalcMCXCurrNew, MessageCodes.MarginActualCalcNewMCXCurr
                If IsNothing(ofrmMgnCalcCurr) = False Then
                   If ofrmMgnCalcCurr.IsDisposed = False Then ofrmMgnCalcCurr.ShowErrMsg(oErrorMessage.ErrorMessage.Trim)
                End If
-            Case 18020, 18021
+            Case MessageCodes.MarginActualCalcNewNCDEXComm, MessageCodes.MarginCalcNCDEXCommNew
                If IsNothing(ofrmMgnCalcCurr) = False Then
                   If ofrmMgnCalcCurr.IsDisposed = False Then ofrmMgnCalcCurr.ShowErrMsg(oErrorMessage.ErrorMessage.Trim)
                End If
@@ -739,11 +736,11 @@ Partial Public Module mdlRes_ClientCommon
                mdlCommon.ShowErrMsg(ofrmTradingMemberPosnLimit, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.CLIENTWISEPOSNLIMIT
                ShowErrMsg(ofrmClientWisePosnLimit, oErrorMessage.ErrorMessage.Trim)
-            Case 571
+            Case MessageCodes.TradingMemberI
                ShowErrMsg(ofrmTradingMemberI, oErrorMessage.ErrorMessage.Trim)
-            Case 572
+            Case MessageCodes.TradingMemberII
                ShowErrMsg(ofrmTradingMemberII, oErrorMessage.ErrorMessage.Trim)
-            Case 573
+            Case MessageCodes.TradingMemberIII
                ShowErrMsg(ofrmTradingMemberIII, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.FnoSriptWiseMktPosn, MessageCodes.FnoSriptWiseMktPosn_SliceScrip
                ShowErrMsg(ofrmFNOScripWiseMktPosn, oErrorMessage.ErrorMessage.Trim)
@@ -866,7 +863,7 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(ofrmCLWiseMCXSXCashTerminal, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.NseFnoClientTerminal
                ShowErrMsg(ofrmCLWiseNFNOTerminal, oErrorMessage.ErrorMessage.Trim)
-            Case 19063
+            Case MessageCodes.ClWiseMCXSXFNOTerminal
                ShowErrMsg(ofrmCLWiseMCXSXFNOTerminal, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.NEWCLIENT
                ShowErrMsg(ofrmNewClient, oErrorMessage.ErrorMessage.Trim)
@@ -918,9 +915,9 @@ Partial Public Module mdlRes_ClientCommon
                mdlCommon.ShowErrMsg(oFrmLongShortScrip, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.LongShortScripMCXSXFNO
                mdlCommon.ShowErrMsg(oFrmMCXSXLongShortScrip, oErrorMessage.ErrorMessage.Trim)
-            Case 549
+            Case MessageCodes.JMClScripWiseEqtReport
                mdlCommon.ShowErrMsg(oFrmJMClScripWiseEqtReport, oErrorMessage.ErrorMessage.Trim)
-            Case 837
+            Case MessageCodes.JMClScripWiseEqtReportNew
                ShowErrMsg(oFrmJMClScripWiseEqtReportNew, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.JMCashReport
                mdlCommon.ShowErrMsg(oFrmJMCashReport, oErrorMessage.ErrorMessage.Trim)
@@ -1009,8 +1006,8 @@ Partial Public Module mdlRes_ClientCommon
                If IsNothing(ofrmIlliquidScripsTrades) = False Then
                   If ofrmIlliquidScripsTrades.IsDisposed = False Then mdlCommon.ShowErrMsg(ofrmIlliquidScripsTrades, oErrorMessage.ErrorMessage.Trim)
                End If
-            Case 416, 417
-               ' 416 and 417 are matched by number and go to the NSE illiquid-scrip window under
+            Case MessageCodes.ALLNSEIlliquidScrips, MessageCodes.TradedNSEIlliquidScrips
+               ' ALLNSEIlliquidScrips and TradedNSEIlliquidScrips go to the NSE illiquid-scrip window under
                ' the same guard.
                If IsNothing(ofrmIlliquidScripsNSE) = False Then
                   If ofrmIlliquidScripsNSE.IsDisposed = False Then mdlCommon.ShowErrMsg(ofrmIlliquidScripsNSE, oErrorMessage.ErrorMessage.Trim)
@@ -1032,9 +1029,9 @@ Partial Public Module mdlRes_ClientCommon
                mdlCommon.ShowErrMsg(ofrmBrWiseLedBalHistory, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.BrwiseLedgerBalHistory_NseCurr, MessageCodes.BrwiseLedgerBalHistory_BseCurr, MessageCodes.BrwiseLedgerBalHistory_McxCurr
                mdlCommon.ShowErrMsg(ofrmCurrBrWiseLedBalHistory, oErrorMessage.ErrorMessage.Trim)
-            ' 878, 879 and 880, and the three NCDEX ledger codes in the next arm, all reach
+            ' MCXCurrBrWiseLedBalHistoryDetails, MCXCurrBrWiseLedBalHistory and MCXCurrGetLedBalHistoryDates, and the three NCDEX ledger codes in the next arm, all reach
             ' ofrmMCXCurrBrWiseLedBalHistory.
-            Case 878, 879, 880
+            Case MessageCodes.MCXCurrBrWiseLedBalHistoryDetails, MessageCodes.MCXCurrBrWiseLedBalHistory, MessageCodes.MCXCurrGetLedBalHistoryDates
                mdlCommon.ShowErrMsg(ofrmMCXCurrBrWiseLedBalHistory, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.BrwiseLedgerBalHistory_NcdexComm, MessageCodes.BrwiseLedgerBalHistory_NcdexCash, MessageCodes.BrwiseLedgerBalHistory_NcdexFno
                mdlCommon.ShowErrMsg(ofrmMCXCurrBrWiseLedBalHistory, oErrorMessage.ErrorMessage.Trim)
@@ -1068,9 +1065,9 @@ Partial Public Module mdlRes_ClientCommon
                mdlCommon.ShowErrMsg(ofrmOpenInterest, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.TotalSecurities_Globe
                mdlCommon.ShowErrMsg(oFrmTotalSecuritiesNewreport, oErrorMessage.ErrorMessage.Trim)
-            Case 776
+            Case MessageCodes.ArbitrageReportVI
                mdlCommon.ShowErrMsg(oFrmArbitrageReportVI, oErrorMessage.ErrorMessage.Trim)
-            Case 910
+            Case MessageCodes.ArbitrageReportVII
                mdlCommon.ShowErrMsg(oFrmArbitrageReportVII, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.EVNOBEXCombinedCommodity
                mdlCommon.ShowErrMsg(oFrmEVNOBEXCombinedCommodity, oErrorMessage.ErrorMessage.Trim)
@@ -1084,7 +1081,7 @@ Partial Public Module mdlRes_ClientCommon
                mdlCommon.ShowErrMsg(oFrmNakedShortFNO, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.NAKEDSHORTCOMMODITY
                mdlCommon.ShowErrMsg(oFrmNakedShortMCXSXFNO, oErrorMessage.ErrorMessage.Trim)
-            Case 856
+            Case MessageCodes.CombinedCommodityShort
                mdlCommon.ShowErrMsg(ofrmCombinedCommodityShort, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.COMMARGINSHORTFALL
                ShowErrMsg(ofrmCommMgnShortFall, oErrorMessage.ErrorMessage.Trim)
@@ -1248,7 +1245,7 @@ Partial Public Module mdlRes_ClientCommon
                mdlCommon.ShowErrMsg(oFrmOpeningBellSummaryNew, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.EMKEYMTMREPORT
                mdlCommon.ShowErrMsg(oFrmVellemexRealTimeRiskReport, oErrorMessage.ErrorMessage.Trim)
-            Case 485
+            Case MessageCodes.DayEndSMSSummary
                mdlCommon.ShowErrMsg(oFrmDayEndSMSSummary, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.CommodityPosnDetails
                mdlCommon.ShowErrMsg(oFrmCommPosnDetails, oErrorMessage.ErrorMessage.Trim)
@@ -1278,20 +1275,20 @@ Partial Public Module mdlRes_ClientCommon
                mdlCommon.ShowErrMsg(oFrmGlobeCurrencyM2MSummaryNew, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.NBMARGIN
                mdlCommon.ShowErrMsg(oFrmNBMgnData, oErrorMessage.ErrorMessage.Trim)
-            Case 529, 530, 531, 532
-               ' 529 through 532 are four single values written out. They go to
+            Case MessageCodes.NirPriviNexBrClDetails, MessageCodes.NirPriviNexClCdList, MessageCodes.NirPriviNexBrCl_T30_Details, MessageCodes.NirPriviNexBrCl_T7_Details
+               ' NirPriviNexBrClDetails through NirPriviNexBrCl_T7_Details are four single values written out. They go to
                ' oFrmElmeVexPriviNex, which is a different window from ofrmPriviNexNew further
                ' down.
                mdlCommon.ShowErrMsg(oFrmElmeVexPriviNex, oErrorMessage.ErrorMessage.Trim)
-            Case 122
+            Case MessageCodes.TradeRequest
                mdlCommon.ShowErrMsg(ofrmTradeFile, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.MarketWidePosnLimit
                mdlCommon.ShowErrMsg(ofrmMarketWidePosnLimit1, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.TurnOverReportBseNew
                mdlCommon.ShowErrMsg(ofrmTradeFile, oErrorMessage.ErrorMessage.Trim)
-            ' 122, 128, 129, 130 and TurnOverReportBseNew all reach ofrmTradeFile, spread over
+            ' TradeRequest, NCDEXTradeRequest, NSECurrTradeRequest, MCXCurrTradeRequest and TurnOverReportBseNew all reach ofrmTradeFile, spread over
             ' three arms.
-            Case 128, 129, 130
+            Case MessageCodes.NCDEXTradeRequest, MessageCodes.NSECurrTradeRequest, MessageCodes.MCXCurrTradeRequest
                mdlCommon.ShowErrMsg(ofrmTradeFile, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.TIMEOFBARGAIN
                If IsNothing(ofrmClientRT) = False Then
@@ -1316,15 +1313,15 @@ Partial Public Module mdlRes_ClientCommon
                ' This shares oFrmAllCashQty with ClientWiseAllCashPositionQty above, again through
                ' the qualified helper.
                mdlCommon.ShowErrMsg(oFrmAllCashQty, oErrorMessage.ErrorMessage.Trim)
-            ' These two codes, and 18033 and 18034 in the next arm, go to oFrmAllFNOQty, the same
+            ' These two codes, and ClientwiseMCXSXFNOQtyUni and ClientwiseMCXSXFNOQty in the next arm, go to oFrmAllFNOQty, the same
             ' window as ClientAllFnoPosQty above.
             Case MessageCodes.ALLCASH_QTY_MATCHWITH_CLAUSE_44, MessageCodes.ClientDayWiseAllCashPos_ClosePrice
                mdlCommon.ShowErrMsg(oFrmAllFNOQty, oErrorMessage.ErrorMessage.Trim)
-            Case 18033, 18034
+            Case MessageCodes.ClientwiseMCXSXFNOQtyUni, MessageCodes.ClientwiseMCXSXFNOQty
                mdlCommon.ShowErrMsg(oFrmAllFNOQty, oErrorMessage.ErrorMessage.Trim)
-            ' 620 goes to oFrmAllIntraQtyFNO, the window also used by
+            ' FNOExpiryDate goes to oFrmAllIntraQtyFNO, the window also used by
             ' ClientWiseAllIntradayFullFnoQtyPosition above.
-            Case 620
+            Case MessageCodes.FNOExpiryDate
                mdlCommon.ShowErrMsg(oFrmAllIntraQtyFNO, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ALLPOSN_MATCHWITH_CLAUSE44
                ' This shares oFrmAllPosn with ClientWiseAllPosition above. Here the call is
@@ -1348,7 +1345,7 @@ Partial Public Module mdlRes_ClientCommon
                If IsNothing(ofrmClientRTCOmm) = False Then ofrmClientRTCOmm.ClearRiskyClient("HIGH")
             Case MessageCodes.TEMPBANLOWLIQUIDITY_COM
                If IsNothing(ofrmClientRTCOmm) = False Then ofrmClientRTCOmm.ClearRiskyClient("LOW")
-            Case 15995, 15996, 15997, 15998, 15999
+            Case MessageCodes.ClientDetailsData, MessageCodes.BranchDetailsData, MessageCodes.ClientFamilyData, MessageCodes.ClientLedBalData, MessageCodes.AllExpiryDates
                ' This uses the same time-prefixed line as the ShowActivity arm near the top. These
                ' five codes go to the activity log rather than to any report window.
                ShowActivity(Now.TimeOfDay.ToString & ": " & oErrorMessage.ErrorMessage.Trim, False, False)
@@ -1363,9 +1360,9 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(ofrmNCMBAllCLPosnWithBOD, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.MARGIN__SHORTFALL_CURRFO
                ShowErrMsg(g_ofrmDevXReportMarginShortFallCurrFO, oErrorMessage.ErrorMessage.Trim)
-            Case 905
+            Case MessageCodes.RiskMonitoring
                ShowErrMsg(oFrmRiskMonitoring, oErrorMessage.ErrorMessage.Trim)
-            Case 936
+            Case MessageCodes.RiskMonitoringComparison
                ShowErrMsg(oFrmRiskMonitoringComparison, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.RISKMONITORING_COMMODITY
                ShowErrMsg(oFrmRiskMonitoringCommodity, oErrorMessage.ErrorMessage.Trim)
@@ -1407,9 +1404,9 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmArbitrageReportIX, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ExchangeWisePayInOutCashSegment
                ShowErrMsg(oFrmExchangeWisePayInOutCashSegment, oErrorMessage.ErrorMessage.Trim)
-            Case 944, 945
+            Case MessageCodes.NSEMCXSummaryDetails, MessageCodes.NSEMCXSummary
                ShowErrMsg(ofrmNSEMCXSummary, oErrorMessage.ErrorMessage.Trim)
-            Case 19323, 19324
+            Case MessageCodes.NSEBSESummary, MessageCodes.NSEBSESummaryDetails
                ShowErrMsg(ofrmNSEBSESummary, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.RiskMonitoringSummary
                ShowErrMsg(oFrmRiskMonitoringSummary, oErrorMessage.ErrorMessage.Trim)
@@ -1439,42 +1436,42 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmClientExposureReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.BranchWiseScripConcentrationReport
                ShowErrMsg(oFrmBranchWiseScripConcentrationReport, oErrorMessage.ErrorMessage.Trim)
-            Case 18013, 18014
+            Case MessageCodes.FNOM2MBSEFnoSummaryV, MessageCodes.FNOM2MBSESummaryVDetail
                ShowErrMsg(oFrmM2MBSEFnoSummaryV, oErrorMessage.ErrorMessage.Trim)
-            Case 18030
+            Case MessageCodes.ClientPositionMCXSXFNO
                ShowErrMsg(ofrmClientpositionMCXSXFNO, oErrorMessage.ErrorMessage.Trim)
             ' The underscore continues the Case list onto the next line. All seventeen values go
-            ' to ofrmRMDashBoardNew: the named StressTestClientsBranchWise plus sixteen numbers.
-            ' The numbers are not contiguous (19129 is routed to g_ofrmRMMisReport below), so a
+            ' to ofrmRMDashBoardNew, each named by its MessageCodes member.
+            ' The numbers are not contiguous (MISDataRes is routed to g_ofrmRMMisReport below), so a
             ' range cannot replace this list.
-            Case MessageCodes.StressTestClientsBranchWise, 19126, 19127, 19128, 19130, 19131, _
-            19132, 19133, 19134, 19135, 19136, 19137, 19146, 19147, 19149, 19156, 19172
+            Case MessageCodes.StressTestClientsBranchWise, MessageCodes.ScripMovementRes, MessageCodes.MisRes, MessageCodes.TurnoverRes, MessageCodes.ScripMovement, MessageCodes.ClientPart, _
+            MessageCodes.RMBMPerformance, MessageCodes.DEALERPerformance, MessageCodes.SalesPersonPerformance, MessageCodes.MISEvnobex, MessageCodes.TurnOverEvnobex, MessageCodes.SegWisePerformance, MessageCodes.ScripMovementSeg, MessageCodes.RMPerformance, MessageCodes.BMPerformance, MessageCodes.DealerData, MessageCodes.commentary
                mdlCommon.ShowErrMsg(ofrmRMDashBoardNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19174, 19175
+            Case MessageCodes.JobberDetails, MessageCodes.ScripWiseMarginjob
                mdlCommon.ShowErrMsg(ofrmJobberDB, oErrorMessage.ErrorMessage.Trim)
-            ' 19129 sits inside the run of dashboard numbers above but goes to g_ofrmRMMisReport,
-            ' together with 19122 and 19125.
-            Case 19122, 19125, 19129
+            ' MISDataRes sits inside the run of dashboard numbers above but goes to g_ofrmRMMisReport,
+            ' together with MISDATA and GetSalesMisExchange.
+            Case MessageCodes.MISDATA, MessageCodes.GetSalesMisExchange, MessageCodes.MISDataRes
                mdlCommon.ShowErrMsg(g_ofrmRMMisReport, oErrorMessage.ErrorMessage.Trim)
-            Case 19177
+            Case MessageCodes.GetClientsTO
                mdlCommon.ShowErrMsg(ofrmKotClientsTO, oErrorMessage.ErrorMessage.Trim)
-            Case 19216
+            Case MessageCodes.GreekCalculator
                mdlCommon.ShowErrMsg(oFrmGreekCalculator, oErrorMessage.ErrorMessage.Trim)
-            Case 19314
+            Case MessageCodes.RiskManager
                mdlCommon.ShowErrMsg(oFrmRiskManager, oErrorMessage.ErrorMessage.Trim)
-            Case 19315
+            Case MessageCodes.RiskViewer
                mdlCommon.ShowErrMsg(oFrmRiskViewer, oErrorMessage.ErrorMessage.Trim)
-            Case 19250
+            Case MessageCodes.MarginShortfallReply
                ShowErrMsg(oFrmMarginShortfallReply, oErrorMessage.ErrorMessage.Trim)
-            Case 19252
+            Case MessageCodes.SaveChequeDetails
                ShowErrMsg(oFrmChequeDetails, oErrorMessage.ErrorMessage.Trim)
             Case 19255
                ShowErrMsg(ofrmJalbevikClientpositionWithBODNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19266
+            Case MessageCodes.ApprovedUnapproved
                ShowErrMsg(ofrmApprovedUnapproved, oErrorMessage.ErrorMessage.Trim)
-            Case 19269
+            Case MessageCodes.ApprovedUnapprovedPosn
                ShowErrMsg(ofrmApprovedNonapprovedposn, oErrorMessage.ErrorMessage.Trim)
-            Case 19273
+            Case MessageCodes.TradesDataNew
                ShowErrMsg(ofrmTradesDataNew, oErrorMessage.ErrorMessage.Trim)
             Case 19279
                ShowErrMsg(oFrmRelBOReport, oErrorMessage.ErrorMessage.Trim)
@@ -1484,59 +1481,59 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmRelHoldingReport, oErrorMessage.ErrorMessage.Trim)
             Case 19280
                ShowErrMsg(oFrmRelPositionConversionReport, oErrorMessage.ErrorMessage.Trim)
-            Case 19282
+            Case MessageCodes.CustomerLastTrade
                ShowErrMsg(ofrmCustomerLastTrade, oErrorMessage.ErrorMessage.Trim)
-            Case 19307
-               ' 19307 shares ofrmCustomerLastTrade with 19282.
+            Case MessageCodes.CustomerLastTrade1
+               ' CustomerLastTrade1 shares ofrmCustomerLastTrade with CustomerLastTrade.
                ShowErrMsg(ofrmCustomerLastTrade, oErrorMessage.ErrorMessage.Trim)
-            Case 19283
+            Case MessageCodes.MTMReportSummary
                ShowErrMsg(ofrmMTMReportSummary, oErrorMessage.ErrorMessage.Trim)
-            Case 19284
+            Case MessageCodes.NseFnoSummaryNew
                ShowErrMsg(ofrmNseFnoSummaryNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19285
+            Case MessageCodes.OverallCashsummaryNew
                ShowErrMsg(ofrmOverallCashSummaryNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19290
+            Case MessageCodes.ScripConcentration
                ShowErrMsg(ofrmScripConcentration, oErrorMessage.ErrorMessage.Trim)
-            ' The numbers 19291, 19297, 19298, 19299, 19316, 19317 and 19318 all reach
+            ' The codes NewPriviNex, NewPriviNexProc1, NewPriviNexProc2, NewPriviNexReverse, NewPriviNexProc3, NewPriviNexReverse1 and NewPriviNexReverse2 all reach
             ' ofrmPriviNexNew through separate arms spread across this block. Arm order only
             ' matters when a value repeats, so these arms act as one list.
-            Case 19291
+            Case MessageCodes.NewPriviNex
                ShowErrMsg(ofrmPriviNexNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19297
+            Case MessageCodes.NewPriviNexProc1
                ShowErrMsg(ofrmPriviNexNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19298
+            Case MessageCodes.NewPriviNexProc2
                ShowErrMsg(ofrmPriviNexNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19316
+            Case MessageCodes.NewPriviNexProc3
                ShowErrMsg(ofrmPriviNexNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19300
+            Case MessageCodes.MTFLiveReport
                ShowErrMsg(oFrmMTFLiveReport, oErrorMessage.ErrorMessage.Trim)
-            Case 19301
+            Case MessageCodes.TradingWithoutMoney
                ShowErrMsg(oFrmTradingWithoutMoney, oErrorMessage.ErrorMessage.Trim)
             Case 19302
                ShowErrMsg(oFrm23LegReport, oErrorMessage.ErrorMessage.Trim)
-            Case 19303
+            Case MessageCodes.CombineMarginReport
                ShowErrMsg(oFrmCombineMarginReport, oErrorMessage.ErrorMessage.Trim)
-            Case 19299
+            Case MessageCodes.NewPriviNexReverse
                ShowErrMsg(ofrmPriviNexNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19317
+            Case MessageCodes.NewPriviNexReverse1
                ShowErrMsg(ofrmPriviNexNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19318
+            Case MessageCodes.NewPriviNexReverse2
                ShowErrMsg(ofrmPriviNexNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19327
+            Case MessageCodes.RelianceAnalysisDetails
                ShowErrMsg(ofrmRelAnalysis, oErrorMessage.ErrorMessage.Trim)
             Case 19333
                ' 19333 reaches the same ofrmCommTurnOver window as CommodityTurnOver above. This
                ' arm uses the unqualified ShowErrMsg, while that one uses mdlCommon.ShowErrMsg.
                ShowErrMsg(ofrmCommTurnOver, oErrorMessage.ErrorMessage.Trim)
-            Case 19372
+            Case MessageCodes.CombinedTMOIV
                ShowErrMsg(oFrmCombinedTMOIV, oErrorMessage.ErrorMessage.Trim)
-            Case 19373
+            Case MessageCodes.CombinedClientOIV
                ShowErrMsg(oFrmCombinedClientOIV, oErrorMessage.ErrorMessage.Trim)
-            Case 19374
+            Case MessageCodes.CombinedTMLimit
                ShowErrMsg(oFrmCombinedTMLimit, oErrorMessage.ErrorMessage.Trim)
-            Case 19375
+            Case MessageCodes.CombinedClientLimit
                ShowErrMsg(oFrmCombinedClientLimit, oErrorMessage.ErrorMessage.Trim)
-            Case 19385, 19386
+            Case MessageCodes.SavePledgeQty, MessageCodes.PledgeAllocProcess
                ShowErrMsg(ofrmPledgeReportNew, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.LinkSegmentMarginMonitoring
                ShowErrMsg(oFrmOnlineRiskMonitor, oErrorMessage.ErrorMessage.Trim)
@@ -1548,20 +1545,20 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmOnlineMonitorNew_MCX, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.DEALMonitoring
                ShowErrMsg(oFrmDealMoneyReport, oErrorMessage.ErrorMessage.Trim)
-            ' A named code and the bare number 19526 share the blocking-file window.
-            Case MessageCodes.NSE_Mtf_Blocking_file, 19526
+            ' NSE_Mtf_Blocking_file and BlockingUnBlockingFileCreationOnServer share the blocking-file window.
+            Case MessageCodes.NSE_Mtf_Blocking_file, MessageCodes.BlockingUnBlockingFileCreationOnServer
                ShowErrMsg(ofrmBlockingUnBlockingFileCreation, oErrorMessage.ErrorMessage.Trim)
-            Case 19455
+            Case MessageCodes.Report1
                ShowErrMsg(oFrmReport1, oErrorMessage.ErrorMessage.Trim)
-            Case 19456
+            Case MessageCodes.Report2
                ShowErrMsg(oFrmReport2, oErrorMessage.ErrorMessage.Trim)
-            Case 19468
+            Case MessageCodes.Report5
                ShowErrMsg(oFrmReport5, oErrorMessage.ErrorMessage.Trim)
-            Case 19471
+            Case MessageCodes.Report6
                ShowErrMsg(oFrmReport6, oErrorMessage.ErrorMessage.Trim)
-            Case 19489
+            Case MessageCodes.Report7
                ShowErrMsg(oFrmReport7, oErrorMessage.ErrorMessage.Trim)
-            Case 19444
+            Case MessageCodes.Quavetixreport
                ShowErrMsg(oFrmQuavetixreport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.Scripwise_clientPosition
                ShowErrMsg(oFrmScripwiseClientPosition, oErrorMessage.ErrorMessage.Trim)
@@ -1615,9 +1612,9 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(ofrmTenderMaster, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.CombinedReport
                ShowErrMsg(oFrmCombinedReport, oErrorMessage.ErrorMessage.Trim)
-            ' This arm matches 19495, 19496, 19497 and 19504. A range and a single value can be
+            ' This arm matches 19495, 19496, 19497 and SegmentASMGSMReport. A range and a single value can be
             ' mixed in one Case list, so a gap such as 19498 to 19503 is not included.
-            Case 19495 To 19497, 19504
+            Case 19495 To 19497, MessageCodes.SegmentASMGSMReport
                ShowErrMsg(ofrmNSEASMGSMReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ClientWiseScripWiseLongShort, MessageCodes.ClientWiseScripWiseLongShortDetails
                ShowErrMsg(ofrmClientWiseScripWiseLongShort, oErrorMessage.ErrorMessage.Trim)
@@ -1627,25 +1624,25 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmPeakMarginReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.CashPeakMarginReport
                ShowErrMsg(oFrmCashPeakMarginReport, oErrorMessage.ErrorMessage.Trim)
-            ' This arm and the four like it below each pair a named code with a bare number, so
+            ' This arm and the four like it below each pair two named codes, so
             ' both values reach the same window.
-            Case MessageCodes.CashNoncashReport, 19503
+            Case MessageCodes.CashNoncashReport, MessageCodes.CASHNONCASHREPORTDETAILS
                ShowErrMsg(ofrmCASHNONCASHReport, oErrorMessage.ErrorMessage.Trim)
-            Case MessageCodes.CashMarginDualReport, 19486
+            Case MessageCodes.CashMarginDualReport, MessageCodes.CashMarginDualReportDetails
                ShowErrMsg(oFrmCashMarginDualReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.VenMarginShortfallNewReport
                ShowErrMsg(ofrmVENMARGINSHORTFALLNEWReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.TurnoverData_NewReport
                ShowErrMsg(ofrmTurnoverData_NewReport, oErrorMessage.ErrorMessage.Trim)
-            Case 19507, 19508
+            Case MessageCodes.PaytmOnlineRiskReport, MessageCodes.PaytmOnlineRiskReportDetails
                ShowErrMsg(ofrmPaytmOnlineRiskReport, oErrorMessage.ErrorMessage.Trim)
-            Case MessageCodes.LongShortRollOverReport, 19523
+            Case MessageCodes.LongShortRollOverReport, MessageCodes.LongShortRollOverReportDetails
                ShowErrMsg(ofrmLongShortRollOverReport, oErrorMessage.ErrorMessage.Trim)
-            Case MessageCodes.MarginCollateralSummary, 19510
+            Case MessageCodes.MarginCollateralSummary, MessageCodes.MarginCollateralSummaryDetails
                ShowErrMsg(ofrmMarginCollateralSummary, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.RelianceClientRefNoReport
                ShowErrMsg(ofrmRelianceClientRefNoReport, oErrorMessage.ErrorMessage.Trim)
-            Case MessageCodes.CombinePeakMgnReport, 19517
+            Case MessageCodes.CombinePeakMgnReport, MessageCodes.CombinePeakMgnReportDetails
                ShowErrMsg(ofrmCombinePeakMgnReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.DynamicDayEndFiles
                ' The whole ErrorMessage goes to ProcessDynamicReport, not just its text. No Trim
@@ -1661,7 +1658,7 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmMgnViewNotification, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.LongShortRollOverReportCurrency
                ' The currency variant shares ofrmLongShortRollOverReport with
-               ' LongShortRollOverReport and 19523 above.
+               ' LongShortRollOverReport and LongShortRollOverReportDetails above.
                ShowErrMsg(ofrmLongShortRollOverReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.LongShortReportUtilWithErrorMessage
                ' This arm passes the ErrorMessage object itself rather than its trimmed text, so

@@ -23,7 +23,7 @@ Partial Module mdlRes_HawkEye
         ' sees a normal return.
         Try
 
-            ' The case labels are plain integers matched against the MessageCodes value. Select
+            ' The case labels, MessageCodes names or plain integers, are matched by value. Select
             ' Case runs only the first branch whose label matches. A code added here that is
             ' already listed further down would therefore leave one of the two branches
             ' unreachable, so search the whole list before adding a code. Most branches call their
@@ -32,9 +32,9 @@ Partial Module mdlRes_HawkEye
             ' combined report after the Select.
             Select Case iMsgCode
 
-                ' Codes 111 and 121 further down are gated on this same form, so three message
+                ' Codes TradeFileBroadCastResp and CurrentRateResp further down are gated on this same form, so three message
                 ' codes feed ofrmClientpositionWithBOD.
-                Case 21
+                Case MessageCodes.ClientPositionWithBOD
                     If ofrmClientpositionWithBOD IsNot Nothing Then
                         Call ProcessClientPositionDataResponse(Bytes2Process)
                     End If
@@ -45,20 +45,20 @@ Partial Module mdlRes_HawkEye
 
                 ' The form variable here carries the g_ prefix, unlike most of the report forms
                 ' checked in this Select.
-                Case 19218
+                Case MessageCodes.VarMargin
                     If g_ofrmVarMarginBSE_NSE IsNot Nothing Then
 
                         Call ProcessVarMarginResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19232
+                Case MessageCodes.margindifferencereport
                     If g_ofrmMarginDiffReport IsNot Nothing Then
 
                         Call ProcessMarginDifferencereportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 932
+                Case MessageCodes.ClientPositionWithBODTM
                     If ofrmClientpositionWithBODTM IsNot Nothing Then
 
                         Call ProcessClientPositionDataResponseTM(Bytes2Process)
@@ -70,15 +70,15 @@ Partial Module mdlRes_HawkEye
                         Call ProcessCLPosnBODTMNewResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Codes 19197, 19198 and 5510 all feed ofrmFundUtilization, each through its own
+                ' Codes clientAmountDetails, clientAmountDetailsNO and ClientRemarkSegment all feed ofrmFundUtilization, each through its own
                 ' handler.
-                Case 19197
+                Case MessageCodes.clientAmountDetails
                     If ofrmFundUtilization IsNot Nothing Then
                         Call ProcessclientAmountDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19198
+                Case MessageCodes.clientAmountDetailsNO
                     If ofrmFundUtilization IsNot Nothing Then
                         Call ProcessclientAmountDetailsNOResponse(Bytes2Process)
                     End If
@@ -86,13 +86,13 @@ Partial Module mdlRes_HawkEye
 
                 ' The scrip-name reply is gated on ofrmStockUpdate, not on a report form of the
                 ' same name.
-                Case 19199
+                Case MessageCodes.GetScripNames
                     If ofrmStockUpdate IsNot Nothing Then
                         Call ProcessGetScripNamesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 933
+                Case MessageCodes.CurrClPosnBODTM
                     If ofrmCurrClPosnBODTM IsNot Nothing Then
 
                         Call ProcessCurrClientPositionDataResponseTM(Bytes2Process)
@@ -105,13 +105,13 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 22
+                Case MessageCodes.ClientPositionCash
                     If ofrmClientpositionCash IsNot Nothing Then
                         Call ProcessClientPositionCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 23
+                Case MessageCodes.ClientPositionFNO
                     If ofrmClientpositionFNO IsNot Nothing Then
                         Call ProcessClientPositionFNO(Bytes2Process)
                     End If
@@ -129,123 +129,123 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 27
+                Case MessageCodes.ClientPositionIntraCashSegWise
                     If ofrmClientpositionIntraCashSegWise IsNot Nothing Then
 
                         Call ProcessCRTIntCashSegmentWise(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 26
+                Case MessageCodes.ClientPositionIntraFNO
                     If ofrmClientpositionIntraFNO IsNot Nothing Then
                         Call ProcessClientPositionIntraFNO(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                ' Codes 276 and 2000 go to the same handler under the same form check. A change to
+                ' Codes AllPosn and AllPosnUni go to the same handler under the same form check. A change to
                 ' one branch must be made to the other, or the two codes will be handled
                 ' differently.
-                Case 276
+                Case MessageCodes.AllPosn
                     If oFrmAllPosn IsNot Nothing Then
 
                         Call ProcessAlClientsPosn(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Same handler and form as code 276.
-                Case 2000
+                ' Same handler and form as code AllPosn.
+                Case MessageCodes.AllPosnUni
                     If oFrmAllPosn IsNot Nothing Then
 
                         Call ProcessAlClientsPosn(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 277
+                Case MessageCodes.AllCash
                     If oFrmAllCash IsNot Nothing Then
 
                         Call ProcessAllClientsCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 279
+                Case MessageCodes.AllFno
                     If oFrmAllFno IsNot Nothing Then
 
                         Call ProcessAllClientsFNO(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                ' Codes 280 and 2003 share this handler and form.
-                Case 280
+                ' Codes AllIntra and AllIntraUNi share this handler and form.
+                Case MessageCodes.AllIntra
                     If oFrmAllIntra IsNot Nothing Then
 
                         Call ProcessAllClientsIntra(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Same handler and form as code 280.
-                Case 2003
+                ' Same handler and form as code AllIntra.
+                Case MessageCodes.AllIntraUNi
                     If oFrmAllIntra IsNot Nothing Then
 
                         Call ProcessAllClientsIntra(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Codes 281 and 2004 share this handler and form.
-                Case 281
+                ' Codes AllIntraCash and AllIntraCashUni share this handler and form.
+                Case MessageCodes.AllIntraCash
                     If oFrmAllIntraCash IsNot Nothing Then
 
                         Call ProcessAllClientsIntraCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 2004
+                Case MessageCodes.AllIntraCashUni
                     If oFrmAllIntraCash IsNot Nothing Then
 
                         Call ProcessAllClientsIntraCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Codes 282 and 2006 share this handler and form.
-                Case 282
+                ' Codes AllIntraBse and AllIntraBseUni share this handler and form.
+                Case MessageCodes.AllIntraBse
                     If oFrmAllIntraBse IsNot Nothing Then
 
                         Call ProcessAllClientsIntraBSE(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 2006
+                Case MessageCodes.AllIntraBseUni
                     If oFrmAllIntraBse IsNot Nothing Then
 
                         Call ProcessAllClientsIntraBSE(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                ' Codes 283 and 2005 share this handler and form. Note that the paired code here
-                ' is 2005, not 2006.
-                Case 283
+                ' Codes AllIntraNse and AllIntraNseUni share this handler and form. Note that the paired code here
+                ' is AllIntraNseUni, not AllIntraBseUni.
+                Case MessageCodes.AllIntraNse
                     If oFrmAllIntraNse IsNot Nothing Then
 
                         Call ProcessAllClientsIntraNSE(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 2005
+                Case MessageCodes.AllIntraNseUni
                     If oFrmAllIntraNse IsNot Nothing Then
 
                         Call ProcessAllClientsIntraNSE(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 284
+                Case MessageCodes.AllIntraFno
                     If oFrmAllIntraFNO IsNot Nothing Then
 
                         Call ProcessAllClientsIntraFNO(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Same handler and form as code 284.
-                Case 2007
+                ' Same handler and form as code AllIntraFno.
+                Case MessageCodes.AllIntraFnoUni
                     If oFrmAllIntraFNO IsNot Nothing Then
 
                         Call ProcessAllClientsIntraFNO(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Codes 288 and 290 both go to ProcessAllClCashQtyResponse under oFrmAllCashQty.
-                Case 288
+                ' Codes AllCashQty and ClientWiseCashQty both go to ProcessAllClCashQtyResponse under oFrmAllCashQty.
+                Case MessageCodes.AllCashQty
 
                     If oFrmAllCashQty IsNot Nothing Then
 
@@ -253,63 +253,63 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 290
+                Case MessageCodes.ClientWiseCashQty
                     If oFrmAllCashQty IsNot Nothing Then
 
                         Call ProcessAllClCashQtyResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Four codes feed ProcessAllClFNOQtyResponse under oFrmAllFNOQty: 285, 2001, 289
-                ' and 2002. The last two are handled much further down, so all four branches need
+                ' Four codes feed ProcessAllClFNOQtyResponse under oFrmAllFNOQty: AllFNOQty, AllFNOQtyUni, ClientwiseFNOQty
+                ' and ClientwiseFNOQtyUni. The last two are handled much further down, so all four branches need
                 ' to be kept in step.
-                Case 285
+                Case MessageCodes.AllFNOQty
                     If oFrmAllFNOQty IsNot Nothing Then
 
                         Call ProcessAllClFNOQtyResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 2001
+                Case MessageCodes.AllFNOQtyUni
                     If oFrmAllFNOQty IsNot Nothing Then
 
                         Call ProcessAllClFNOQtyResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Codes 286 and 2009 share this handler and form.
-                Case 286
+                ' Codes AllCLIntraQtyCash and AllCLIntraQtyCashUni share this handler and form.
+                Case MessageCodes.AllCLIntraQtyCash
                     If oFrmAllIntraQtyCash IsNot Nothing Then
 
                         Call ProcessAllClIntraQtyCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 2009
+                Case MessageCodes.AllCLIntraQtyCashUni
                     If oFrmAllIntraQtyCash IsNot Nothing Then
 
                         Call ProcessAllClIntraQtyCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Codes 287 and 2010 share this handler and form.
-                Case 287
+                ' Codes AllCLIntraQtyFNO and AllCLIntraQtyFNOUni share this handler and form.
+                Case MessageCodes.AllCLIntraQtyFNO
                     If oFrmAllIntraQtyFNO IsNot Nothing Then
 
                         Call ProcessAllIntraQtyFNO(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 2010
+                Case MessageCodes.AllCLIntraQtyFNOUni
                     If oFrmAllIntraQtyFNO IsNot Nothing Then
 
                         Call ProcessAllIntraQtyFNO(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 31
+                Case MessageCodes.ArbitrageCashFNOPosn
                     If oFrmARCashFNOReport IsNot Nothing Then
 
                         Call ProcessArbitrageCashFNOPosnResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 36
+                Case MessageCodes.ArbitrageAllSegmentPosn
                     If oFrmARAllSegmentPosnReport IsNot Nothing Then
 
                         Call ProcessArbitrageAllSegmentPosnResponse(Bytes2Process)
@@ -323,7 +323,7 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 743
+                Case MessageCodes.ArbitrageReportISectorWise
                     If oFrmArbitrageReportISectorWise IsNot Nothing Then
 
                         Call ProcessArbitRepISectorWise(Bytes2Process)
@@ -332,35 +332,35 @@ Partial Module mdlRes_HawkEye
 
                 ' This is the detail reply for the window used by code 35. This branch leaves
                 ' g_LastKeyPressAt unchanged, unlike its neighbours.
-                Case 49
+                Case MessageCodes.ArbitrageReport1Details
                     If oFrmArbitrageReport1 IsNot Nothing Then
 
                         Call ProcessArbritageReportIDetailsResponse(Bytes2Process)
                     End If
 
-                ' This is the detail reply for the sector-wise window that code 743 fills.
-                Case 742
+                ' This is the detail reply for the sector-wise window that code ArbitrageReportISectorWise fills.
+                Case MessageCodes.ArbitrageReportISectorWiseDetails
                     If oFrmArbitrageReportISectorWise IsNot Nothing Then
 
                         Call ProcessArbritageReportISecWiseDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 50
+                Case MessageCodes.ArbitrageReport2
                     If oFrmArbitrageReport2 IsNot Nothing Then
 
                         Call ProcessArbitrageReport2(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 458
+                Case MessageCodes.ArbitrageReport3
                     If ofrmArbitrageReport3 IsNot Nothing Then
 
                         Call ProcessArbitrageReport3Response(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19195
+                Case MessageCodes.ArbitrageCurr3
                     If ofrmArbitrageCurr3 IsNot Nothing Then
 
                         Call ProcessArbitrageCurr3Response(Bytes2Process)
@@ -374,141 +374,141 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                ' Detail replies such as 459, 19194 and 861 reach their handler only while the
+                ' Detail replies such as ArbitrageReport3Details, ArbitrageCurr3Details and grWiseArbitrageReportIIIDetails reach their handler only while the
                 ' same form as the matching summary code is open.
-                Case 459
+                Case MessageCodes.ArbitrageReport3Details
                     If ofrmArbitrageReport3 IsNot Nothing Then
 
                         Call ProcessArbitrageReport3DetResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19194
+                Case MessageCodes.ArbitrageCurr3Details
                     If ofrmArbitrageCurr3 IsNot Nothing Then
 
                         Call ProcessArbitrageCurr3DetResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 861
+                Case MessageCodes.grWiseArbitrageReportIIIDetails
                     If ofrmGroupWiseArbitrageReport IsNot Nothing Then
 
                         Call ProcessGrpWiseArbitrageReport3DetResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 464
+                Case MessageCodes.ArbitrageReport4
                     If oFrmArbitrageReport4 IsNot Nothing Then
 
                         Call ProcessArbitrageReport4Response(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 465
+                Case MessageCodes.ArbitrageReport5
                     If oFrmArbitrageReport5 IsNot Nothing Then
 
                         Call ProcessArbitrageReport5Response(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 467
+                Case MessageCodes.ArbitrageTradesData
                     If oFrmArbitrageReport6 IsNot Nothing Then
 
                         Call ProcessArbitrageTradesDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                ' Codes 467 and 468 both feed oFrmArbitrageReport6, one with trade rows and one
+                ' Codes ArbitrageTradesData and ArbitrageTradesSummary both feed oFrmArbitrageReport6, one with trade rows and one
                 ' with a summary.
-                Case 468
+                Case MessageCodes.ArbitrageTradesSummary
                     If oFrmArbitrageReport6 IsNot Nothing Then
 
                         Call ProcessArbitrageTradesSummaryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 51
+                Case MessageCodes.DealerWiseNetPosnReport
                     If oFrmDealerWiseNetPosnReport IsNot Nothing Then
 
                         Call ProcessDealerNetPosnResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 539
+                Case MessageCodes.DealerWiseTurnover
                     If ofrmDealerWiseTurnover IsNot Nothing Then
 
                         Call ProcessDealerWiseTurnoverResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 32
+                Case MessageCodes.ClIntraCashDealer
                     If oFrmCLIntraCashDealer IsNot Nothing Then
 
                         Call ProcessClIntCashDealer(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 33
+                Case MessageCodes.ClIntraFNODealer
                     If oFrmCLIntraFNODealer IsNot Nothing Then
 
                         Call ProcessClIntFNODealer(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 34
+                Case MessageCodes.ClIntraCombinedDealer
                     If oFrmCLIntraCombinedDealer IsNot Nothing Then
 
                         Call ProcessClIntCombinedDealer(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 46
+                Case MessageCodes.TerminalWiseCashSummary
                     If oFrmTerminalWiseCashSummary IsNot Nothing Then
 
                         Call ProcessTerminalWiseCashSummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 47
+                Case MessageCodes.TerminalWiseFNOSummary
                     If oFrmTerminalWiseFNOSummary IsNot Nothing Then
 
                         Call ProcessTerminalWiseFNOSummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 48
+                Case MessageCodes.TerminalWiseCombinedSummary
                     If oFrmTerminalWiseCombinedSummary IsNot Nothing Then
 
                         Call ProcessTerminalWiseCombinedSummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 40
+                Case MessageCodes.FamRepClPosnWithBOD
                     If oFrmFRClPosnWithBOD IsNot Nothing Then
 
                         Call ProcessFamRepClPosnWithBOD(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 41
+                Case MessageCodes.FamRepClPosnCash
                     If oFrmFRClPosnCash IsNot Nothing Then
 
                         Call ProcessFamRepClPosnCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 42
+                Case MessageCodes.FamRepClPosnFNO
                     If oFrmFRClPosnFNO IsNot Nothing Then
 
                         Call ProcessFamRepClPosnFNO(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 43
+                Case MessageCodes.FamRepIntraClPosnCombined
                     If oFrmFRIntraClPosnCombined IsNot Nothing Then
 
                         Call ProcessFamRepIntraClPosnCombined(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 44
+                Case MessageCodes.FamRepIntraClPosnCash
                     If oFrmFRIntraClPosnCash IsNot Nothing Then
 
                         Call ProcessFamRepIntraClPosnCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 45
+                Case MessageCodes.FamRepIntraClPosnFNO
                     If oFrmFRIntraClPosnFNO IsNot Nothing Then
 
                         Call ProcessFamRepIntraClPosnFNO(Bytes2Process)
@@ -521,37 +521,37 @@ Partial Module mdlRes_HawkEye
                         Call ProcessOptionPremiumResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 535
+                Case MessageCodes.IntheMoneyOuttheMoneyI
                     If ofrmIntheMoneyOuttheMoneyI IsNot Nothing Then
 
                         Call ProcessInMoneyOutMoneyIResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 536
+                Case MessageCodes.IntheMoneyOuttheMoneyII
                     If ofrmIntheMoneyOuttheMoneyII IsNot Nothing Then
 
                         Call ProcessInMoneyOutMoneyIIResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 37
+                Case MessageCodes.CashCollateralReport
                     If ofrmCashCollateralRep IsNot Nothing Then
 
                         Call ProcessCashCollateralDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 38
+                Case MessageCodes.FNOCollateralReport
                     If ofrmFNOCollateralRep IsNot Nothing Then
 
                         Call ProcessFNOCollateralDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 294
+                Case MessageCodes.AllSegClientPosn
                     If ofrmAllSegClientPosn IsNot Nothing Then
 
                         Call ProcessAllSegClientPosnDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 450
+                Case MessageCodes.CombinedClPositionBOD
                     If ofrmCombinedCLPosn IsNot Nothing Then
 
                         Call ProcessClCombinedPositionBODResponse(Bytes2Process)
@@ -564,7 +564,7 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 454
+                Case MessageCodes.CombinedFNOQtyDetails
                     If ofrmCombinedFNOQty IsNot Nothing Then
                         Call ProcessCombinedFNOQty(Bytes2Process)
                     End If
@@ -580,7 +580,7 @@ Partial Module mdlRes_HawkEye
                 ' The two If blocks are independent. The summary handler runs first, then the
                 ' details handler, on the same reply. Either, both or neither may run, depending
                 ' on which windows are open. Both run before the timestamp update.
-                Case 456
+                Case MessageCodes.CombinedCashQtyDetails
                     If ofrmCombinedCashQty IsNot Nothing Then
 
                         Call ProcessCombinedCashQty(Bytes2Process)
@@ -598,27 +598,27 @@ Partial Module mdlRes_HawkEye
                         Call ProcessNetMarginBrResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 209
+                Case MessageCodes.BranchObligation
                     If oFrmBrObligation IsNot Nothing Then
 
                         Call ProcessBranchObligationResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 208
+                Case MessageCodes.BrObligationUni
                     If oFrmBrObligation IsNot Nothing Then
 
                         Call ProcessBrObligationResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 191
+                Case MessageCodes.SummaryReport
                     If oFrmSummaryReport IsNot Nothing Then
 
                         Call ProcessSummaryReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 192
+                Case MessageCodes.SummaryReportPer
                     If oFrmSummaryReport IsNot Nothing Then
 
                         Call ProcessSummaryReportPerResponse(Bytes2Process)
@@ -627,56 +627,56 @@ Partial Module mdlRes_HawkEye
 
 
                 ' This branch leaves g_LastKeyPressAt unchanged.
-                Case 206
+                Case MessageCodes.NetMarginAllBranchWise
                     If g_ofrmNetMarginAllBranchWise IsNot Nothing Then
                         Call ProcessNetMarginAllBrResponse(Bytes2Process)
                     End If
 
-                Case 207
+                Case MessageCodes.XM2MReport
                     If oFrmXM2MReport IsNot Nothing Then
 
                         Call ProcessXM2MReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 725
+                Case MessageCodes.XM2MReportNew
                     If oFrmXM2MReportNew IsNot Nothing Then
 
                         Call ProcessXM2MReportResponseNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 190
+                Case MessageCodes.M2MFNOSummaryI
                     If oFrmM2MFnoSummary IsNot Nothing Then
 
                         Call ProcessM2MFnoSummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 187
+                Case MessageCodes.M2MFNOSummaryII
                     If oFrmM2MFnoSummaryAnt IsNot Nothing Then
 
                         Call ProcessM2MFnoSummaryAnt(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 185
+                Case MessageCodes.FNOM2MSummaryIII
                     If oFrmFNOM2MSummaryIII IsNot Nothing Then
 
                         Call ProcessFNOM2MSummaryIIIRepsonse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 18015
+                Case MessageCodes.FNOBSEM2MSummaryIII
                     If oFrmFNOBSEM2MSummaryIII IsNot Nothing Then
 
                         Call ProcessFNOBSEM2MSummaryIIIRepsonse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 684
+                Case MessageCodes.MTMFNOSUMMARY
                     If oFrmMTMFNOSummary IsNot Nothing Then
 
                         Call ProcessMTMFNOSUMMARYRepsonse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 297
+                Case MessageCodes.AlvomexFNOM2MSummaryIII
                     If oFrmAlvomexFNOM2MSummaryIII IsNot Nothing Then
 
                         Call ProcessAlvomexFNOM2MSummaryIIIRepsonse(Bytes2Process)
@@ -689,49 +689,49 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 20008
+                Case MessageCodes.PhysicalDelivery
                     If oFrmPhysicalDelivery IsNot Nothing Then
 
                         Call ProcessPhysicalDelivery(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 20009
+                Case MessageCodes.PhysicalDeliveryDetails
                     If oFrmPhysicalDelivery IsNot Nothing Then
 
                         Call ProcessPhysicalDeliveryDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19231
+                Case MessageCodes.DGCXSummary
                     If oFrmDGCXSummaryI IsNot Nothing Then
 
                         Call ProcessDGCXSummaryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 18013
+                Case MessageCodes.FNOM2MBSEFnoSummaryV
                     If oFrmM2MBSEFnoSummaryV IsNot Nothing Then
 
                         Call ProcessM2MBSEFnoSummaryV(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                ' No form check is made. The handler is called for every 407 reply, whether or not
-                ' any report window is open. The same holds for 189, 188 and 186 below.
-                Case 407
+                ' No form check is made. The handler is called for every FileDetails reply, whether or not
+                ' any report window is open. The same holds for M2MFNOSummaryDet, M2MFNOSummaryAntDet and M2MFNOSummaryVenDet below.
+                Case MessageCodes.FileDetails
                     Call ProcessfileDetail(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 189
+                Case MessageCodes.M2MFNOSummaryDet
                     Call ProcessFNOSummDetail(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 188
+                Case MessageCodes.M2MFNOSummaryAntDet
                     Call ProcessFNOSummAntDetail(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 186
+                Case MessageCodes.M2MFNOSummaryVenDet
                     Call ProcessFNOSummVenDetail(Bytes2Process)
                     g_LastKeyPressAt = Now
 
@@ -748,14 +748,14 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 182
+                Case MessageCodes.LatestSPAN
                     If oFrmLatestSPAN IsNot Nothing Then
 
                         Call ProcessLatestSPAN(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19084
+                Case MessageCodes.BSEFNOLatestSPAN
                     If oFrmBSEFNOLatestSPAN IsNot Nothing Then
 
                         Call ProcessBSEFNOLatestSPAN(Bytes2Process)
@@ -763,116 +763,116 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
                 ' Called with no form check, like the margin-calculation codes that follow, from
-                ' 193 through 19071.
+                ' MgnHistory through MarginCalcMCXCurrNew.
                 Case 176
                     Call ProcessClientMargin(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 198
+                Case MessageCodes.ClientWiseScripMargin
                     If oFrmClientWiseScripMargin IsNot Nothing Then
 
                         Call ProcessClientWiseScripMargin(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 193
+                Case MessageCodes.MgnHistory
                     Call ProcessMgnHistory(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 194
+                Case MessageCodes.MgnHistoryDetails
                     Call ProcessMgnHistoryDetails(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 181
+                Case MessageCodes.MarginCalc
                     Call ProcessMarginPosition(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 174
+                Case MessageCodes.MarginCalcNew
                     Call ProcessMarginNewPosition(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 180
+                Case MessageCodes.MarginCalcScripData
                     Call ProcessMarginScrip(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 179
+                Case MessageCodes.MarginCalcExpiry
                     Call ProcessMarginExpiry(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 178
+                Case MessageCodes.MarginCalcStPrice
                     Call ProcessScripStPrice(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 177
+                Case MessageCodes.MarginActualCalc
                     Call ProcessActualMargin(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 175
+                Case MessageCodes.MarginActualCalcNew
                     Call ProcessActualMarginNew(Bytes2Process)
                     g_LastKeyPressAt = Now
-                ' Codes 18016 to 18021, 19072 and 19071 are all dispatched with no form check, one
+                ' Codes MarginActualCalcNewComm to MarginCalcNCDEXCommNew, MarginActualCalcNewMCXCurr and MarginCalcMCXCurrNew are all dispatched with no form check, one
                 ' handler per code.
-                Case 18016
+                Case MessageCodes.MarginActualCalcNewComm
                     Call ProcessMgnCalcMCXNew(Bytes2Process)
                     g_LastKeyPressAt = Now
-                Case 18017
+                Case MessageCodes.MarginCalcMCXCommNew
                     Call ProcessMarginNewMCXCommPosition(Bytes2Process)
                     g_LastKeyPressAt = Now
-                Case 18018
+                Case MessageCodes.MarginActualCalcNewNSEECurr
                     Call ProcessMgnCalcNSECurrNew(Bytes2Process)
                     g_LastKeyPressAt = Now
-                Case 18019
+                Case MessageCodes.MarginCalcNSECurrNew
                     Call ProcessMarginNewNSECurrPosition(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 18020
+                Case MessageCodes.MarginActualCalcNewNCDEXComm
                     Call ProcessMgnCalcNCDEXNew(Bytes2Process)
                     g_LastKeyPressAt = Now
-                Case 18021
+                Case MessageCodes.MarginCalcNCDEXCommNew
                     Call ProcessMarginNewNCDEXCommPosition(Bytes2Process)
                     g_LastKeyPressAt = Now
-                Case 19072
+                Case MessageCodes.MarginActualCalcNewMCXCurr
                     Call ProcessMgnCalcMCXCurrNew(Bytes2Process)
                     g_LastKeyPressAt = Now
-                Case 19071
+                Case MessageCodes.MarginCalcMCXCurrNew
                     Call ProcessMarginNewMCXCurrPosition(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 648
+                Case MessageCodes.MarginShortfall
                     If oFrmMarginShortfall IsNot Nothing Then
 
                         Call ProcessMarginShortfallResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 912
+                Case MessageCodes.FamilyWiseMarginShortfall
                     If oFrmFamilyWiseMarginShortfall IsNot Nothing Then
 
                         Call ProcessFamilyWiseMarginShortfallResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 647
+                Case MessageCodes.CombMgnMonitor
                     If oFrmCombMgnMonitor IsNot Nothing Then
 
                         Call ProcessCombMgnMonitorResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 487
+                Case MessageCodes.CombMgnMonitorDetails
                     If oFrmCombMgnMonitor IsNot Nothing Then
 
                         Call ProcessCombMgnMonitorDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 210
+                Case MessageCodes.TradesBSECash
                     If oFrmBseCashTrades IsNot Nothing Then
 
                         Call ProcessTradesBSECashRes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 211
+                Case MessageCodes.TradesNSECash
                     If oFrmNseCashTrades IsNot Nothing Then
 
                         Call ProcessTradesNSECashRes(Bytes2Process)
@@ -884,30 +884,30 @@ Partial Module mdlRes_HawkEye
                         Call ProcessTradesSLBMRes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 212
+                Case MessageCodes.TradesNSEFno
                     If oFrmNseFNOTrades IsNot Nothing Then
 
                         Call ProcessTradesNSEFnoRes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19114
+                Case MessageCodes.DealerTradeDetails
                     If oFrmDealerTradeDetails IsNot Nothing Then
 
                         Call ProcessDealerTradeDetailsRes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19116
+                Case MessageCodes.CommRMSReport
                     If oFrmCommRMSReport IsNot Nothing Then
 
                         Call ProcessCommRMSReportRes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                ' Codes 19114 and 19115 both feed oFrmDealerTradeDetails, through different
+                ' Codes DealerTradeDetails and DealerTradeDetailsUpdate both feed oFrmDealerTradeDetails, through different
                 ' handlers.
-                Case 19115
+                Case MessageCodes.DealerTradeDetailsUpdate
                     If oFrmDealerTradeDetails IsNot Nothing Then
 
                         Call ProcessDealerTradeDetailsUpdateRes(Bytes2Process)
@@ -915,149 +915,149 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
                 ' This handler has a dealer-trade name but is gated on oFrmEVNOBEXTradedClientDetails.
-                Case 19181
+                Case MessageCodes.DealerTradeDetailsUpdateNew
                     If oFrmEVNOBEXTradedClientDetails IsNot Nothing Then
 
                         Call ProcessDealerTradeDetailsUpdateResNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 914
+                Case MessageCodes.TradesBSEFno
                     If oFrmBseFNOTrades IsNot Nothing Then
 
                         Call ProcessTradesBSEFnoRes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Same handler and form as code 210, so both codes end up in the same BSE cash
+                ' Same handler and form as code TradesBSECash, so both codes end up in the same BSE cash
                 ' trades window.
-                Case 214
+                Case MessageCodes.TradesBSECashIlliquidscrips
                     If oFrmBseCashTrades IsNot Nothing Then
 
                         Call ProcessTradesBSECashRes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 221
+                Case MessageCodes.TotalBSECashTO
                     If ofrmTBSECashTO IsNot Nothing Then
 
                         Call ProcessTotalBSECashTORes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 222
+                Case MessageCodes.TotalNSECashTO
                     If ofrmTNSECashTO IsNot Nothing Then
 
                         Call ProcessTotalNSECashTOResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 237
+                Case MessageCodes.TotalNSEFNOTO
                     If ofrmTNSEFNOTO IsNot Nothing Then
                         Call ProcessTotalNSEFNOTORes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 216
+                Case MessageCodes.OverallCashTO
                     If ofrmOverallCashTO IsNot Nothing Then
 
                         Call ProcessOverallCashTORes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 220
+                Case MessageCodes.ScripWiseCombinedTO
                     If ofrmScripWiseCombinedTO IsNot Nothing Then
 
                         Call ProcessScripWiseCombinedTOResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 218
+                Case MessageCodes.TotalTurnover
                     If ofrmTotalTurnover IsNot Nothing Then
 
                         Call ProcessTotalTurnOverResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19201
+                Case MessageCodes.CurrTurnOver
                     If ofrmCurrTurnOver IsNot Nothing Then
 
                         Call ProcessCurrTurnOverResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19202
+                Case MessageCodes.CommTurnOver
                     If ofrmCommTurnOver IsNot Nothing Then
 
                         Call ProcessCommTurnOverResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 256
+                Case MessageCodes.TradesWTPANNo
                     If ofrmTrdWTPANNo IsNot Nothing Then
 
                         Call ProcessTradesWTPANNoResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 265
+                Case MessageCodes.MarketWidePosnLimit
                     If ofrmMarketWidePosnLimit IsNot Nothing Then
 
                         Call ProcessMarketWidePosnLimitResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 269
+                Case MessageCodes.TradingMemberPosnLimit
                     If ofrmTradingMemberPosnLimit IsNot Nothing Then
 
                         Call ProcessTradingMemberLimitResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 270
+                Case MessageCodes.ClientWisePosnLimit
                     If ofrmClientWisePosnLimit IsNot Nothing Then
 
                         Call ProcessClientWisePosnLimitResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 571
+                Case MessageCodes.TradingMemberI
                     If ofrmTradingMemberI IsNot Nothing Then
 
                         Call ProcessTradingMemberIResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 572
+                Case MessageCodes.TradingMemberII
                     If ofrmTradingMemberII IsNot Nothing Then
 
                         Call ProcessTradingMemberIIResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 573
+                Case MessageCodes.TradingMemberIII
                     If ofrmTradingMemberIII IsNot Nothing Then
 
                         Call ProcessTradingMemberIIIResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 295
+                Case MessageCodes.FNOScripWiseMktPosn
                     If ofrmFNOScripWiseMktPosn IsNot Nothing Then
 
                         Call ProcessFNOScripWiseMktPosnResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 296
+                Case MessageCodes.FNOScripWiseMktPosnDetails
                     If ofrmFNOScripWiseMktPosn IsNot Nothing Then
 
                         Call ProcessFNOScripWiseMktPosnDetailsResponse(Bytes2Process)
 
                     End If
                     g_LastKeyPressAt = Now
-                Case 19479
+                Case MessageCodes.FNOScripWiseData
                     If ofrmFNOScripWiseData IsNot Nothing Then
 
                         Call ProcessFNOScripWiseDataResponse(Bytes2Process)
 
                     End If
                     g_LastKeyPressAt = Now
-                Case 19480
+                Case MessageCodes.FNOScripWisePosnDetails
                     If ofrmFNOScripWiseData IsNot Nothing Then
 
                         Call ProcessFNOScripWisePosnDetailsResponse(Bytes2Process)
@@ -1065,20 +1065,20 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 231
+                Case MessageCodes.CustBCTrades
                     If ofrmCustBCTrades IsNot Nothing Then
 
                         Call ProcessCustBCResponse(Bytes2Process)
 
                     End If
                     g_LastKeyPressAt = Now
-                Case 232
+                Case MessageCodes.CustNCTrades
                     If ofrmCustNCTrades IsNot Nothing Then
 
                         Call ProcessCustNCResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 233
+                Case MessageCodes.CustNDTrades
                     If ofrmCustNDTrades IsNot Nothing Then
 
                         Call ProcessCustNDResponse(Bytes2Process)
@@ -1092,56 +1092,56 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 238
+                Case MessageCodes.CLwiseTOverBCash
                     If oFrmClwiseTOverBCash IsNot Nothing Then
                         Call ProcessCLWiseTOverBCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 778
+                Case MessageCodes.CLwiseTOverMcx
                     If oFrmClwiseTOverMCX IsNot Nothing Then
                         Call ProcessCLWiseTOverMCX(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 7778
+                Case MessageCodes.CLwiseTOverSPOT
                     If oFrmClwiseTOverSPOT IsNot Nothing Then
                         Call ProcessCLWiseTOverSPOT(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 782
+                Case MessageCodes.CLwiseCombinedCommTOver
                     If oFrmClwiseCombinedCommTOver IsNot Nothing Then
                         Call ProcessCLWiseCombinedCommTOver(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 781
+                Case MessageCodes.CLwiseTOvernseCurr
                     If oFrmClwiseTOverNSECurr IsNot Nothing Then
                         Call ProcessCLWiseTOverNSECurr(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 780
+                Case MessageCodes.CLwiseTOverMcxCurr
                     If oFrmClwiseTOverMCXCurr IsNot Nothing Then
                         Call ProcessCLWiseTOverMCXCurr(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 783
+                Case MessageCodes.CLwiseTOverCombinedCurr
                     If oFrmClwiseTOverCombinedCurr IsNot Nothing Then
                         Call ProcessCLWiseTOverCombinedCurr(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 779
+                Case MessageCodes.CLwiseTOverNcdex
                     If oFrmClwiseTOverNCDEX IsNot Nothing Then
                         Call ProcessCLWiseTOverNcdex(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 239
+                Case MessageCodes.CLwiseTOverNCash
                     If oFrmClwiseTOverNCash IsNot Nothing Then
 
                         Call ProcessCLWiseTOverNCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 235
+                Case MessageCodes.CLwiseTOverFNO
                     If oFrmCLwiseTOverFNO IsNot Nothing Then
 
                         Call ProcessCLWiseTOverNSEFNO(Bytes2Process)
@@ -1154,49 +1154,49 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 236
+                Case MessageCodes.CLwiseTOverCombined
                     If oFrmCLwiseTOverCombined IsNot Nothing Then
 
                         Call ProcessCLWiseTOverByCombined(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 240
+                Case MessageCodes.GrpwiseTOverBCash
                     If oFrmGrpwiseTOverBCash IsNot Nothing Then
 
                         Call ProcessGrpWiseTOverBCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 952
+                Case MessageCodes.BranchWiseMCXCommodityTurnOver
                     If oFrmBranchWiseMCXCommodityTurnOver IsNot Nothing Then
 
                         Call ProcessBranchWiseMCXCommodityTurnOver(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 953
+                Case MessageCodes.BranchWiseNCDEXCommodityTurnOver
                     If oFrmBranchWiseNCDEXCommodityTurnOver IsNot Nothing Then
 
                         Call ProcessBranchWiseNCDEXCommodityTurnOver(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 954
+                Case MessageCodes.BranchWiseMCXNCDEXCommodityTurnOver
                     If oFrmBranchWiseMCXNCDEXCommodityTurnOver IsNot Nothing Then
 
                         Call ProcessBranchWiseMCXNCDEXCommodityTurnOver(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 241
+                Case MessageCodes.GrpwiseTOverNCash
                     If oFrmGrpwiseTOverNCash IsNot Nothing Then
 
                         Call ProcessGrpWiseTOverNCash(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 242
+                Case MessageCodes.GrpwiseTOverNFNO
                     If oFrmGrpwiseTOverNFNO IsNot Nothing Then
 
                         Call ProcessGrpWiseTOverNFNO(Bytes2Process)
@@ -1204,7 +1204,7 @@ Partial Module mdlRes_HawkEye
 
                     End If
                     g_LastKeyPressAt = Now
-                Case 243
+                Case MessageCodes.GrpwiseTOverOCash
                     If oFrmGrpwiseTOverOCash IsNot Nothing Then
 
                         Call ProcessGrpWiseTOverOCash(Bytes2Process)
@@ -1212,14 +1212,14 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 244
+                Case MessageCodes.GrpwiseTOverCombined
                     If oFrmGrpwiseTOverCombined IsNot Nothing Then
 
                         Call ProcessGrpWiseTOverCombined(Bytes2Process)
 
                     End If
                     g_LastKeyPressAt = Now
-                Case 250
+                Case MessageCodes.BseCashClientSummary
 
                     If ofrmBCashSumm IsNot Nothing Then
 
@@ -1230,7 +1230,7 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
 
-                Case 251
+                Case MessageCodes.NseCashClientSummary
                     If ofrmNCashSumm IsNot Nothing Then
 
                         Call ProcessNCClientSummary(Bytes2Process)
@@ -1240,7 +1240,7 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
                 ' This branch leaves g_LastKeyPressAt unchanged.
-                Case 262
+                Case MessageCodes.NseFNOClientSummary
                     If ofrmNFNOSumm IsNot Nothing Then
 
                         Call ProcessNFClientSummary(Bytes2Process)
@@ -1248,7 +1248,7 @@ Partial Module mdlRes_HawkEye
 
                     End If
 
-                Case 252
+                Case MessageCodes.NBCashClientSummary
                     If ofrmNBCashSumm IsNot Nothing Then
 
                         Call ProcessNBClientSummary(Bytes2Process)
@@ -1258,150 +1258,150 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
                 ' This branch leaves g_LastKeyPressAt unchanged.
-                Case 19259
+                Case MessageCodes.ScripwiseCashSummary
                     If ofrmScripwiseCashSumm IsNot Nothing Then
 
                         Call ProcessScripwiseCashSummary(Bytes2Process)
 
                     End If
 
-                ' No form check is made. The handler is called for every 266 reply, whether or not
+                ' No form check is made. The handler is called for every CombinedClientSummary reply, whether or not
                 ' a window is open.
-                Case 266
+                Case MessageCodes.CombinedClientSummary
                     Call ProcessCombinedClientSummary(Bytes2Process)
                     g_LastKeyPressAt = Now
 
 
-                Case 271
+                Case MessageCodes.CombinedClientSummaryNew
                     If ofrmCombinedSummNew IsNot Nothing Then
 
                         Call ProcessCombinedClientSummaryNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 253
+                Case MessageCodes.BseCashTerminal
                     If ofrmBCashTerminal IsNot Nothing Then
 
                         Call ProcessBCashTerminal(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 254
+                Case MessageCodes.NseCashTerminal
                     If ofrmNCashTerminal IsNot Nothing Then
 
                         Call ProcessNCashTerminal(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 258
+                Case MessageCodes.NseFNOTerminal
                     If ofrmNFNOTerminal IsNot Nothing Then
 
                         Call ProcessNseFNOTerminal(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 255
+                Case MessageCodes.NBCashTerminal
                     If ofrmNBCashTerminal IsNot Nothing Then
 
                         Call ProcessNBCashTerminal(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 267
+                Case MessageCodes.CombinedTerminal
                     If ofrmCombinedTerminal IsNot Nothing Then
 
                         Call ProcessCombinedTerminal(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 259
+                Case MessageCodes.ClWiseBCashTerminal
                     If ofrmCLWiseBCashTerminal IsNot Nothing Then
 
                         Call ProcessClWiseBCashTerminal(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 260
+                Case MessageCodes.ClWiseNCashTerminal
                     If ofrmCLWiseNCashTerminal IsNot Nothing Then
 
                         Call ProcessClWiseNCashTerminal(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 261
+                Case MessageCodes.ClWiseNFNOTerminal
                     If ofrmCLWiseNFNOTerminal IsNot Nothing Then
 
                         Call ProcessClWiseNFNOTerminal(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 257
+                Case MessageCodes.NewClient
                     If ofrmNewClient IsNot Nothing Then
 
                         Call ProcessNewClientResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 263
+                Case MessageCodes.ClWiseCashPL
                     If ofrmCLWiseCashPL IsNot Nothing Then
 
                         Call ProcessClWiseCashPLResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 264
+                Case MessageCodes.ClWiseFNOPL
                     If ofrmCLWiseFNOPL IsNot Nothing Then
 
                         Call ProcessClWiseFNOPLResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 268
+                Case MessageCodes.CLWiseCFPL
                     If ofrmCLWiseCFPL IsNot Nothing Then
 
                         Call ProcessClWiseCFPLResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 405
+                Case MessageCodes.ClientData
                     If ofrmClientData IsNot Nothing Then
 
                         Call ProcessClientDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 462
+                Case MessageCodes.BranchWiseCashSummary
                     If ofrmBrWiseCashSummary IsNot Nothing Then
 
                         Call ProcessBranchWiseCashSummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 463
+                Case MessageCodes.BranchWiseCashSummaryDetails
                     If ofrmBrWiseCashSummary IsNot Nothing Then
 
                         Call ProcessBranchWiseCashSummaryDetail(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 469
+                Case MessageCodes.BranchWiseFNOSummary
                     If ofrmBrWiseFNOSummary IsNot Nothing Then
 
                         Call ProcessBranchWiseFNOSummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 470
+                Case MessageCodes.BranchWiseFNOSummaryDetails
                     If ofrmBrWiseFNOSummary IsNot Nothing Then
 
                         Call ProcessBranchWiseFNOSummaryDetail(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 471
+                Case MessageCodes.BrWiseFNOM2MSummary
                     If ofrmBrWiseFNOM2MSummary IsNot Nothing Then
                         Call ProcessBrWiseFNOM2MSummary(Bytes2Process)
 
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 472
+                Case MessageCodes.BrWiseFNOM2MSummaryDetails
 
                     If ofrmBrWiseFNOM2MSummary IsNot Nothing Then
                         Call ProcessBrWiseFNOM2MSummaryDetails(Bytes2Process)
@@ -1409,21 +1409,21 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 483
+                Case MessageCodes.ClientExchSummary
                     If ofrmClientExchSummary IsNot Nothing Then
 
                         Call ProcessClientExchSummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 484
+                Case MessageCodes.ClientExchSummaryDetails
                     If ofrmClientExchSummary IsNot Nothing Then
 
                         Call ProcessClientExchSummaryDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 481
+                Case MessageCodes.GetClientBOSegment
                     If oFrmClientBackOfficeDetails IsNot Nothing Then
 
                         Call ProcessGetClientBOSegmentResponse(Bytes2Process)
@@ -1431,21 +1431,21 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 721
+                Case MessageCodes.GetClientBOSegmentNDFC
                     If oFrmClientBackOfficeDetailsNBFC IsNot Nothing Then
 
                         Call ProcessGetClientBOSegmentResponseNDFC(Bytes2Process)
 
                     End If
                     g_LastKeyPressAt = Now
-                Case 480
+                Case MessageCodes.ClientBackOfficeDetails
                     If oFrmClientBackOfficeDetails IsNot Nothing Then
 
                         Call ProcessClientBackOfficeDetailsResponse(Bytes2Process)
 
                     End If
                     g_LastKeyPressAt = Now
-                Case 722
+                Case MessageCodes.ClientBackOfficeDetailsNDFCResp
                     If oFrmClientBackOfficeDetailsNBFC IsNot Nothing Then
 
                         Call ProcessClientBackOfficeDetailsResponseNDFC(Bytes2Process)
@@ -1453,7 +1453,7 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 537
+                Case MessageCodes.DeliveryIntradayTurnOver
                     If ofrmDeliveryIntradayTurnOver IsNot Nothing Then
 
                         Call ProcessDeliveryIntradayTurnoverResponse(Bytes2Process)
@@ -1461,35 +1461,35 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 225
+                Case MessageCodes.RejCashTrades
                     If ofrmRejTrd IsNot Nothing Then
 
                         Call ProcessRejTrades(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 224
+                Case MessageCodes.CanCashTrades
                     If ofrmCanTrd IsNot Nothing Then
 
                         Call ProcessCanTrades(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 223
+                Case MessageCodes.ModCashTrades
                     If ofrmModTrd IsNot Nothing Then
 
                         Call ProcessModTrades(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 228
+                Case MessageCodes.RejFNOTrades
                     If ofrmRejFTrd IsNot Nothing Then
 
                         Call ProcessRejFTrades(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 227
+                Case MessageCodes.CanFNOTrades
                     If ofrmCanFTrd IsNot Nothing Then
 
                         Call ProcessCanFTrades(Bytes2Process)
@@ -1497,21 +1497,21 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
                 ' This branch leaves g_LastKeyPressAt unchanged.
-                Case 226
+                Case MessageCodes.ModFNOTrades
                     If ofrmModFTrd IsNot Nothing Then
 
                         Call ProcessModFTrades(Bytes2Process)
                     End If
 
 
-                Case 229
+                Case MessageCodes.GiveUpApp
                     If ofrmGiveUpApp IsNot Nothing Then
 
                         Call ProcessGiveUpAdd(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 230
+                Case MessageCodes.GiveUpRej
                     If ofrmGiveUpRej IsNot Nothing Then
 
                         Call ProcessGiveUpRej(Bytes2Process)
@@ -1525,40 +1525,40 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 400
+                Case MessageCodes.LongShortScrip
                     If oFrmLongShortScrip IsNot Nothing Then
 
                         Call ProcessLongShortScripRes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 402
+                Case MessageCodes.OurMktPositionCash
                     If oFrmOurMktPosnCash IsNot Nothing Then
 
                         Call ProcessOurMktCashPosnResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 403
+                Case MessageCodes.OurMktPositionFNO
                     If oFrmOurMktPosnFNO IsNot Nothing Then
 
                         Call ProcessOurMktFNOPosnResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 291
+                Case MessageCodes.OurMktPositionMCX
                     If oFrmOurMktPosnMCX IsNot Nothing Then
 
                         Call ProcessOurMktMCXPosnResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 292
+                Case MessageCodes.OurMktPositionNCDEX
                     If oFrmOurMktPosnNCDEX IsNot Nothing Then
 
                         Call ProcessOurMktNCDEXPosnResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 302
+                Case MessageCodes.CrossTrades
                     If ofrmCrossTrades IsNot Nothing Then
 
                         Call ProcessCrossTradeResponse(Bytes2Process)
@@ -1566,31 +1566,31 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
 
-                Case 562
+                Case MessageCodes.CommCrossTrades
                     If ofrmCommCrossTrades IsNot Nothing Then
 
                         Call ProcessCommCrossTradeResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19189
+                Case MessageCodes.CurrCrossTrades
                     If ofrmCurrCrossTrades IsNot Nothing Then
 
                         Call ProcessCurrCrossTradeResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19188
+                Case MessageCodes.CurrCrossTradesDetails
                     If ofrmCurrCrossTrades IsNot Nothing Then
 
                         Call ProcessCurrCrossTradeDtailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19192
+                Case MessageCodes.CurrSelfTradesDetails
                     If ofrmCurrSelfTrades IsNot Nothing Then
 
                         Call ProcessCurrSelfTradeDtailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 498
+                Case MessageCodes.CrossTradesDetails
                     If ofrmCrossTrades IsNot Nothing Then
 
                         Call ProcessCrossTradesDetailsResponse(Bytes2Process)
@@ -1598,14 +1598,14 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
 
-                Case 564
+                Case MessageCodes.CommCrossTradesDetails
                     If ofrmCommCrossTrades IsNot Nothing Then
 
                         Call ProcessCommCrossTradeDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 303
+                Case MessageCodes.SelfTrades
                     If ofrmSelfTrades IsNot Nothing Then
 
                         Call ProcessSelfTradeResponse(Bytes2Process)
@@ -1613,19 +1613,19 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
 
-                Case 563
+                Case MessageCodes.CommSelfTrades
                     If ofrmCommSelfTrades IsNot Nothing Then
 
                         Call ProcessCommSelfTradeResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19193
+                Case MessageCodes.CurrSelfTrades
                     If ofrmCurrSelfTrades IsNot Nothing Then
 
                         Call ProcessCurrSelfTradeResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 499
+                Case MessageCodes.SelfTradesDetails
                     If ofrmSelfTrades IsNot Nothing Then
 
                         Call ProcessSelfTradesDetailsResponse(Bytes2Process)
@@ -1633,73 +1633,73 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
 
-                Case 565
+                Case MessageCodes.CommSelfTradesDetails
                     If ofrmCommSelfTrades IsNot Nothing Then
 
                         Call ProcessCommSelfTradeDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 420
+                Case MessageCodes.IlliquidScripsummaryDetails
                     If ofrmIlliquidScripsummary IsNot Nothing Then
 
                         Call ProcessIlliquidScripSummaryDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 301
+                Case MessageCodes.BulkDeal
                     If ofrmBulkDeal IsNot Nothing Then
 
                         Call ProcessBulkDealResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 404
+                Case MessageCodes.StakeReport
                     If ofrmStakeReport IsNot Nothing Then
 
                         Call ProcessStakeDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 406
+                Case MessageCodes.FirstTrade
                     If ofrmFirstTrade IsNot Nothing Then
 
                         Call ProcessFirstTradeDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 304
+                Case MessageCodes.ScripWiseOpenInterest
                     If ofrmScripWiseOpenInterest IsNot Nothing Then
 
                         Call ProcessScripWiseOpenInterestResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 305
+                Case MessageCodes.ScripWiseOpenInterestDetails
                     If ofrmScripWiseOpenInterest IsNot Nothing Then
 
                         Call ProcessScripWiseOpenInterestDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
                 ' Both codes in this list run the same handler under the same form check.
-                Case 408, 409
+                Case MessageCodes.BanScrips, MessageCodes.TradedBanScrips
                     If ofrmBanScrips IsNot Nothing Then
 
                         Call ProcessBanScripsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 410
+                Case MessageCodes.BanScripsTrades
                     If ofrmBanScripsTrades IsNot Nothing Then
 
                         Call ProcessBanScripsTradesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 411
+                Case MessageCodes.BanScripsummary
                     If ofrmBanScripsummary IsNot Nothing Then
 
                         Call ProcessBanScripsummaryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19222
+                Case MessageCodes.BanscripProSummary
                     If oFrmbanscrippro IsNot Nothing Then
 
                         Call ProcessBanScripProsummaryResponse(Bytes2Process)
@@ -1707,14 +1707,14 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
                 ' Both codes run the same handler. This branch leaves g_LastKeyPressAt unchanged,
-                ' unlike the 416/417 and 415/418 branches that follow.
-                Case 412, 414
+                ' unlike the ALLNSEIlliquidScrips/TradedNSEIlliquidScrips and IlliquidScripsBSETrades/IlliquidScripsNSETrades branches that follow.
+                Case MessageCodes.IlliquidScrips, MessageCodes.TradedBSEIlliquidScrips
                     If ofrmIlliquidScrips IsNot Nothing Then
 
                         Call ProcessIlliquidScripsResponse(Bytes2Process)
                     End If
 
-                Case 416, 417
+                Case MessageCodes.ALLNSEIlliquidScrips, MessageCodes.TradedNSEIlliquidScrips
                     If ofrmIlliquidScripsNSE IsNot Nothing Then
 
                         Call ProcessNSEIlliquidScripsResponse(Bytes2Process)
@@ -1722,45 +1722,45 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
 
-                Case 415, 418
+                Case MessageCodes.IlliquidScripsBSETrades, MessageCodes.IlliquidScripsNSETrades
                     If ofrmIlliquidScripsTrades IsNot Nothing Then
 
                         Call ProcessIlliquidScripsTradesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 419
+                Case MessageCodes.IlliquidScripsummary
                     If ofrmIlliquidScripsummary IsNot Nothing Then
 
                         Call ProcessIlliquidScripsummaryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 413
+                Case MessageCodes.TradesDifference
                     If ofrmTradesDifference IsNot Nothing Then
 
                         Call ProcessTradesDifferenceResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 474
+                Case MessageCodes.GetBSEGroupNames
                     If ofrmBSEGrpWiseCashQty IsNot Nothing Then
 
                         Call ProcessGetBSEGroupNamesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 475
+                Case MessageCodes.BSEGroupWiseCashQty
                     If ofrmBSEGrpWiseCashQty IsNot Nothing Then
 
                         Call ProcessBSEGroupWiseCashQtyResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 476
+                Case MessageCodes.BSEGroupWiseCashQtyDetails
                     If ofrmBSEGrpWiseCashQty IsNot Nothing Then
 
                         Call ProcessBSEGroupWiseCashQtyDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 490
+                Case MessageCodes.GetLedBalHistoryDates
                     If ofrmBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessGetLedBalHistoryDatesResponse(Bytes2Process)
@@ -1768,270 +1768,270 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
                 ' This branch leaves g_LastKeyPressAt unchanged. The other ledger-balance date
-                ' codes nearby, such as 880, 883 and 885, do update it.
-                Case 877
+                ' codes nearby, such as MCXCurrGetLedBalHistoryDates, MCXGetLedBalHistoryDates and NCDEXGetLedBalHistoryDates, do update it.
+                Case MessageCodes.CurrGetLedBalHistoryDates
                     If ofrmCurrBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessGetCurrLedBalHistoryDatesResponse(Bytes2Process)
 
                     End If
-                Case 880
+                Case MessageCodes.MCXCurrGetLedBalHistoryDates
                     If ofrmMCXCurrBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessGetMCXCurrLedBalHistoryDatesResponse(Bytes2Process)
 
                     End If
                     g_LastKeyPressAt = Now
-                Case 883
+                Case MessageCodes.MCXGetLedBalHistoryDates
                     If ofrmMCXBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessGetMCXLedBalHistoryDatesResponse(Bytes2Process)
 
                     End If
                     g_LastKeyPressAt = Now
-                Case 885
+                Case MessageCodes.NCDEXGetLedBalHistoryDates
                     If ofrmNCDEXBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessGetNCDEXLedBalHistoryDatesResponse(Bytes2Process)
 
                     End If
                     g_LastKeyPressAt = Now
-                Case 491
+                Case MessageCodes.BrWiseLedBalHistory
                     If ofrmBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessBranchWiseLedBalHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 876
+                Case MessageCodes.CurrBrWiseLedBalHistory
                     If ofrmCurrBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessCurrBranchWiseLedBalHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 879
+                Case MessageCodes.MCXCurrBrWiseLedBalHistory
                     If ofrmMCXCurrBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessMCXCurrBrWiseLedBalHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 882
+                Case MessageCodes.MCXBrWiseLedBalHistory
                     If ofrmMCXBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessMCXBrWiseLedBalHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 886
+                Case MessageCodes.NCDEXBrWiseLedBalHistory
                     If ofrmNCDEXBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessNCDEXBrWiseLedBalHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 492
+                Case MessageCodes.BrWiseLedBalHistoryDetails
                     If ofrmBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessBranchWiseLedBalHistoryDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 875
+                Case MessageCodes.CurrBrWiseLedBalHistoryDetails
                     If ofrmCurrBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessCurrBranchWiseLedBalHistoryDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 878
+                Case MessageCodes.MCXCurrBrWiseLedBalHistoryDetails
                     If ofrmMCXCurrBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessMCXCurrBrWiseLedBalHistoryDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 881
+                Case MessageCodes.MCXBrWiseLedBalHistoryDetails
                     If ofrmMCXBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessMCXBrWiseLedBalHistoryDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 884
+                Case MessageCodes.NCDEXBrWiseLedBalHistoryDetails
                     If ofrmNCDEXBrWiseLedBalHistory IsNot Nothing Then
 
                         Call ProcessNCDEXBrWiseLedBalHistoryDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 477
+                Case MessageCodes.ClientledBalHistory
                     If ofrmClientLedBalHistory IsNot Nothing Then
 
                         Call ProcessClientLedBalHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 871
+                Case MessageCodes.CurrClientledBalHistory
                     If ofrmCurrClientLedBalHistory IsNot Nothing Then
 
                         Call ProcessCurrClientLedBalHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 872
+                Case MessageCodes.MCXCurrClientledBalHistory
                     If ofrmMCXCurrClientLedBalHistory IsNot Nothing Then
 
                         Call ProcessMCXCurrClientLedBalHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 873
+                Case MessageCodes.MCXClientledBalHistory
                     If ofrmMCXClientLedBalHistory IsNot Nothing Then
 
                         Call ProcessMCXClientLedBalHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 874
+                Case MessageCodes.NCDEXClientledBalHistory
                     If ofrmNCDEXClientLedBalHistory IsNot Nothing Then
 
                         Call ProcessNCDEXClientLedBalHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 488
+                Case MessageCodes.GetClPosnHistoryDates
                     If ofrmClientPosnHistory IsNot Nothing Then
 
                         Call ProcessGetClPosnHistoryDatesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 863
+                Case MessageCodes.GetNseCurrPosnHistoryDates
                     If ofrmNseCurrClientPosnHistory IsNot Nothing Then
 
                         Call ProcessGetNseCurrClPosnHistoryDatesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 865
+                Case MessageCodes.GetMCXCurrPosnHistoryDates
                     If ofrmMCXCurrClientPosnHistory IsNot Nothing Then
 
                         Call ProcessGetMCXCurrClPosnHistoryDatesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 868
+                Case MessageCodes.GetMCXPosnHistoryDates
                     If ofrmMCXClientPosnHistory IsNot Nothing Then
 
                         Call ProcessGetMCXClPosnHistoryDatesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 870
+                Case MessageCodes.GetNCDEXPosnHistoryDates
                     If ofrmNCDEXClientPosnHistory IsNot Nothing Then
 
                         Call ProcessGetNCDEXClPosnHistoryDatesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' This code uses the same handler as 868, but it is gated on
+                ' This code uses the same handler as GetMCXPosnHistoryDates, but it is gated on
                 ' ofrmMcxClPosnHistoryData, not ofrmMCXClientPosnHistory. The reply is processed
                 ' only while that window is open.
-                Case 771
+                Case MessageCodes.GetCommClPosnHistoryDates
                     If ofrmMcxClPosnHistoryData IsNot Nothing Then
 
                         Call ProcessGetMCXClPosnHistoryDatesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 775
+                Case MessageCodes.TotalSecuritiesNewreport
                     If oFrmTotalSecuritiesNewreport IsNot Nothing Then
 
                         Call ProcessTotalSecuritiesNewResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 776
+                Case MessageCodes.ArbitrageReportVI
                     If oFrmArbitrageReportVI IsNot Nothing Then
 
                         Call ProcessArbitrageReportVIResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 910
+                Case MessageCodes.ArbitrageReportVII
                     If oFrmArbitrageReportVII IsNot Nothing Then
 
                         Call ProcessArbitrageReportVIIResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' The corpus reply is gated on the same form as code 776.
-                Case 745
+                ' The corpus reply is gated on the same form as code ArbitrageReportVI.
+                Case MessageCodes.Corpus
                     If oFrmArbitrageReportVI IsNot Nothing Then
 
                         Call ProcessCorpusResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 777
+                Case MessageCodes.EVNOBEXCombinedCommodity
                     If oFrmEVNOBEXCombinedCommodity IsNot Nothing Then
 
                         Call ProcessEVNOBEXCombinedCommodityResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 760
+                Case MessageCodes.CurrClientWisePosnLimit
                     If oFrmCurrClientWisePosnLimit IsNot Nothing Then
 
                         Call ProcessCurrClientWisePosnLimitResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 489
+                Case MessageCodes.ClientPosnHistory
                     If ofrmClientPosnHistory IsNot Nothing Then
                         Call ProcessClientPosnHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 862
+                Case MessageCodes.NseCurrClientPosnHistory
                     If ofrmNseCurrClientPosnHistory IsNot Nothing Then
                         Call ProcessNseCurrClientPosnHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 866
+                Case MessageCodes.MCXCurrClientPosnHistory
                     If ofrmMCXCurrClientPosnHistory IsNot Nothing Then
                         Call ProcessMCXCurrClientPosnHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 867
+                Case MessageCodes.MCXClientPosnHistory
                     If ofrmMCXClientPosnHistory IsNot Nothing Then
                         Call ProcessMCXClientPosnHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 869
+                Case MessageCodes.NCDEXClientPosnHistory
                     If ofrmNCDEXClientPosnHistory IsNot Nothing Then
                         Call ProcessNCDEXClientPosnHistoryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 293
+                Case MessageCodes.OpenInterest
                     If ofrmOpenInterest IsNot Nothing Then
                         Call ProcessOpenInterestResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 495
+                Case MessageCodes.CircuitObservation
                     If ofrmCircuitObservation IsNot Nothing Then
                         Call ProcessCircuitObservationResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 496
+                Case MessageCodes.CircuitObservationDetails
                     If ofrmCircuitObservation IsNot Nothing Then
                         Call ProcessCircuitObservationDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19484
+                Case MessageCodes.TenderMarginMCX
                     If oFrmTenderMarginMCX IsNot Nothing Then
 
                         Call ProcessTenderMarginMCXResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19485
+                Case MessageCodes.CashMarginDualReport
                     If oFrmCashMarginDualReport IsNot Nothing Then
 
                         Call ProcessCashMarginDualReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19486
+                Case MessageCodes.CashMarginDualReportDetails
                     If oFrmCashMarginDualReport IsNot Nothing Then
 
                         Call ProcessCashMarginDualDetailsReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19487
+                Case MessageCodes.IssuedCapitalDualReport
                     If oFrmIssuedCapitalDualReport IsNot Nothing Then
 
                         Call ProcessIssuedCapitalDualReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19488
+                Case MessageCodes.IssuedCapitalDualReportDetails
                     If oFrmIssuedCapitalDualReport IsNot Nothing Then
 
                         Call ProcessIssuedCapitalDualReportDetailsResponse(Bytes2Process)
@@ -2048,201 +2048,201 @@ Partial Module mdlRes_HawkEye
                         Call ProcessCircuitObservation2Response(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 479
+                Case MessageCodes.CircuitObservationIIDetails
                     If ofrmCircuitObservationII IsNot Nothing Then
                         Call ProcessCircuitObservationIIDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19363
+                Case MessageCodes.CircuitObservation2Det
                     If ofrmCircuitObservation2 IsNot Nothing Then
                         Call ProcessCircuitObservation2DetResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 649
+                Case MessageCodes.NakedShortCash
                     If oFrmNakedShortCash IsNot Nothing Then
                         Call ProcessNakedShortCashResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 667
+                Case MessageCodes.NakedShortFNO
                     If oFrmNakedShortFNO IsNot Nothing Then
                         Call ProcessNakedShortFNOResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 650
+                Case MessageCodes.MarketTurnOver
                     If oFrmMarketTurnOver IsNot Nothing Then
                         Call ProcessMarketTurnOverResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 651
+                Case MessageCodes.DerivativesTrends
                     If oFrmDerivativesTrends IsNot Nothing Then
                         Call ProcessDerivativesTrendsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 652
+                Case MessageCodes.UnusualVolumeStocks
                     If oFrmUnusualVolumeStocks IsNot Nothing Then
                         Call ProcessUnusualVolumeStocksResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 653
+                Case MessageCodes.StockTrends
                     If oFrmStockTrends IsNot Nothing Then
                         Call ProcessStockTrendsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 654
+                Case MessageCodes.StockHighLow
                     If oFrmStockHighLow IsNot Nothing Then
                         Call ProcessStockHighLowResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 679
+                Case MessageCodes.MarketGainersLosers
                     If oFrmMarketGainersLosers IsNot Nothing Then
                         Call ProcessMarketGainersLosersResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 473
+                Case MessageCodes.OpeningBalSummary
                     If oFrmOpeningBellSummary IsNot Nothing Then
                         Call ProcessOpeningBalSummaryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 834
+                Case MessageCodes.OpeningBalSummaryNew
                     If oFrmOpeningBellSummaryNew IsNot Nothing Then
                         Call ProcessOpeningBalSummaryNewResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 678
+                Case MessageCodes.CircuitFilterSummary
                     If oFrmCircutFilterSummary IsNot Nothing Then
                         Call ProcessCircuitFilterSummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 680
+                Case MessageCodes.InvestorCategorywiseTurnover
                     If oFrmInvestorCategorywiseTurnover IsNot Nothing Then
                         Call ProcessInvestorCategorywiseTurnover(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 681
+                Case MessageCodes.TradingHighlights
                     If oFrmTradingHighlights IsNot Nothing Then
                         Call ProcessTradingHighlights(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 810
+                Case MessageCodes.MarketBulkDeals
                     If oFrmMarketBulkDeals IsNot Nothing Then
                         Call ProcessMarketBulkDeals(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 928
+                Case MessageCodes.LiveMarketBulkDeals
                     If oFrmLiveMarketBulkDeals IsNot Nothing Then
                         Call ProcessLiveMarketBulkDeals(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 811
+                Case MessageCodes.MarketBlockDeals
                     If oFrmMarketBlockDeals IsNot Nothing Then
                         Call ProcessMarketBlockDeals(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 485
+                Case MessageCodes.DayEndSMSSummary
                     If oFrmDayEndSMSSummary IsNot Nothing Then
                         Call ProcessDayEndSMSSummaryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' No form check is made. The handler is called for every 124 reply.
-                Case 124
+                ' No form check is made. The handler is called for every SingleTradeResponse reply.
+                Case MessageCodes.SingleTradeResponse
                     Call ProcessSingleTradeResponse(Bytes2Process)
                     g_LastKeyPressAt = Now
 
                 ' The handler runs when either of the two forms is open. So it can be reached with
-                ' only one of them present. Code 19334 below uses the same pair.
-                Case 123
+                ' only one of them present. Code TradeBook below uses the same pair.
+                Case MessageCodes.TradeResponse
                     If ofrmTradeFile IsNot Nothing OrElse oFrmClientPosnHis IsNot Nothing Then
                         Call ProcessTradeFileResonse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19334
+                Case MessageCodes.TradeBook
                     If ofrmTradeFile IsNot Nothing OrElse oFrmClientPosnHis IsNot Nothing Then
                         Call ProcessTradeBookResonse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                ' This is a real-time update for the window that code 21 fills. It is dropped
+                ' This is a real-time update for the window that code ClientPositionWithBOD fills. It is dropped
                 ' while that window is closed.
-                Case 111
+                Case MessageCodes.TradeFileBroadCastResp
                     If ofrmClientpositionWithBOD IsNot Nothing Then
                         Call UpdateRealTimeClnt(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 739
+                Case MessageCodes.MarketWidePosnLimit1
                     If ofrmMarketWidePosnLimit1 IsNot Nothing Then
                         Call MarketWidePosnLimit1Response(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 121
+                Case MessageCodes.CurrentRateResp
                     If ofrmClientpositionWithBOD IsNot Nothing Then
                         Call CurrentRateRes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Codes 201 and 203 call the same handler with the same form check. The literal
+                ' Codes RiskyHGClientRes and RiskyLWClientRes call the same handler with the same form check. The literal
                 ' passed, "High" or "Low", is what tells the handler which of the two codes the
                 ' reply came from.
-                Case 201
+                Case MessageCodes.RiskyHGClientRes
                     If ofrmClientRT IsNot Nothing Then
                         Call ProcessRiskyClientResponse(Bytes2Process, "High")
                     End If
                     g_LastKeyPressAt = Now
-                Case 203
+                Case MessageCodes.RiskyLWClientRes
                     If ofrmClientRT IsNot Nothing Then
                         Call ProcessRiskyClientResponse(Bytes2Process, "Low")
                     End If
                     g_LastKeyPressAt = Now
-                ' Same pattern as 201 and 203, for the commodity window: "High" for 18006 and
-                ' "Low" for 18007.
-                Case 18006
+                ' Same pattern as RiskyHGClientRes and RiskyLWClientRes, for the commodity window: "High" for RiskyHGClientCommRes and
+                ' "Low" for RiskyLWClientCommRes.
+                Case MessageCodes.RiskyHGClientCommRes
                     If ofrmClientRTCOmm IsNot Nothing Then
                         Call ProcessRiskyClientCommResponse(Bytes2Process, "High")
                     End If
                     g_LastKeyPressAt = Now
-                Case 18007
+                Case MessageCodes.RiskyLWClientCommRes
                     If ofrmClientRTCOmm IsNot Nothing Then
                         Call ProcessRiskyClientCommResponse(Bytes2Process, "Low")
                     End If
                     g_LastKeyPressAt = Now
-                ' Code 202 feeds the same ofrmClientRT window as 201 and 203, through a flag
+                ' Code ClientRealTimeRiskResponseFlag feeds the same ofrmClientRT window as RiskyHGClientRes and RiskyLWClientRes, through a flag
                 ' handler.
-                Case 202
+                Case MessageCodes.ClientRealTimeRiskResponseFlag
                     If ofrmClientRT IsNot Nothing Then
                         Call ProcessClientRTFlagResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' No form check is made. The handler is called for every 126 reply, as are 620,
-                ' 217 and 2999 below.
-                Case 126
+                ' No form check is made. The handler is called for every AZCatResponse reply, as are FNOExpiryDate,
+                ' TotalTrades and WHATSNEW below.
+                Case MessageCodes.AZCatResponse
                     Call ProcessAZCatResponse(Bytes2Process)
                     g_LastKeyPressAt = Now
-                ' Code 289 joins 285, 2001 and 2002 on ProcessAllClFNOQtyResponse under
+                ' Code ClientwiseFNOQty joins AllFNOQty, AllFNOQtyUni and ClientwiseFNOQtyUni on ProcessAllClFNOQtyResponse under
                 ' oFrmAllFNOQty.
-                Case 289
+                Case MessageCodes.ClientwiseFNOQty
                     If oFrmAllFNOQty IsNot Nothing Then
 
                         Call ProcessAllClFNOQtyResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 2002
+                Case MessageCodes.ClientwiseFNOQtyUni
                     If oFrmAllFNOQty IsNot Nothing Then
 
                         Call ProcessAllClFNOQtyResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 620
+                Case MessageCodes.FNOExpiryDate
                     Call ProcessFNOExpiryDate(Bytes2Process)
                     g_LastKeyPressAt = Now
-                Case 217
+                Case MessageCodes.TotalTrades
                     Call ProcessTotalTradesRes(Bytes2Process)
                     g_LastKeyPressAt = Now
-                Case 2999
+                Case MessageCodes.WHATSNEW
                     Call ProcessWhatsNew(Bytes2Process)      'WhatsNew
                     g_LastKeyPressAt = Now
                 ' The two If blocks are independent. The same detail reply goes to the summary V
                 ' window and then to the new summary V window, if each is open.
-                Case 195
+                Case MessageCodes.FNOM2MSummaryVDetail
                     If oFrmM2MFnoSummaryV IsNot Nothing Then
                         Call ProcessFNOM2MSummaryVDetailsResponse(Bytes2Process)
                     End If
@@ -2253,7 +2253,7 @@ Partial Module mdlRes_HawkEye
                     End If
 
                     g_LastKeyPressAt = Now
-                Case 19235
+                Case MessageCodes.PledgeReportI
                     If g_ofrmPledgeReportI IsNot Nothing Then
 
                         Call ProcessPledgeReportI(Bytes2Process)
@@ -2261,7 +2261,7 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
 
-                Case 19236
+                Case MessageCodes.PledgeReportIDetails
                     If g_ofrmPledgeReportI IsNot Nothing Then
 
                         Call ProcessPledgeReportIDetails(Bytes2Process)
@@ -2269,7 +2269,7 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
 
-                Case 19237
+                Case MessageCodes.PledgeReportII
 
                     If g_ofrmPledgereportII IsNot Nothing Then
                         Call ProcessPledgeReportII(Bytes2Process)
@@ -2277,95 +2277,95 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
 
-                Case 19238
+                Case MessageCodes.PledgeReportIIDetails
                     If g_ofrmPledgereportII IsNot Nothing Then
 
                         Call ProcessPledgeReportIIDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19243
+                Case MessageCodes.ScripDashboard
                     If ofrmScripDashboard IsNot Nothing Then
                         Call ProcessScripDashboard(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
 
-                Case 19274
+                Case MessageCodes.PledgeReportIII
                     If g_ofrmPledgereport IsNot Nothing Then
                         Call ProcessPledgeReportIII(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19275
+                Case MessageCodes.PledgeReportIIIDetails
                     If g_ofrmPledgereport IsNot Nothing Then
                         Call ProcessPledgeReportIIIDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19276
+                Case MessageCodes.PledgeReportIV
                     If g_ofrmPledgereportIV IsNot Nothing Then
                         Call ProcessPledgeReportIV(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19377
+                Case MessageCodes.Pledge1
                     If g_ofrmPledge1 IsNot Nothing Then
                         Call ProcessPledge1(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19378
+                Case MessageCodes.Pledge1Details
                     If g_ofrmPledge1 IsNot Nothing Then
                         Call ProcessPledge1Details(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' This branch leaves g_LastKeyPressAt unchanged. Code 19380 for the same form does
+                ' This branch leaves g_LastKeyPressAt unchanged. Code Pledge2Details for the same form does
                 ' update it.
-                Case 19379
+                Case MessageCodes.Pledge2
                     If g_ofrmPledge2 IsNot Nothing Then
                         Call ProcessPledge2(Bytes2Process)
                     End If
-                Case 19380
+                Case MessageCodes.Pledge2Details
                     If g_ofrmPledge2 IsNot Nothing Then
                         Call ProcessPledge2Details(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19381
+                Case MessageCodes.BranchwiseTurnover
                     If g_oFrmBranchwiseTurnOver IsNot Nothing Then
                         Call ProcessBranchwiseTurnover(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19382
+                Case MessageCodes.BranchwiseClient
                     If g_oFrmBranchwiseTurnOver IsNot Nothing Then
                         Call ProcessBranchwiseClient(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                ' Codes 19501, 19478 and 19331 are gated on ofrmTradeFile, even though their
+                ' Codes CombinedReportDetails3, BanScripsTradesdetails and JMClientRemark are gated on ofrmTradeFile, even though their
                 ' handler names point at other reports.
-                Case 19501
+                Case MessageCodes.CombinedReportDetails3
                     If ofrmTradeFile IsNot Nothing Then
                         Call ProcessCombinedReportDetails3(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19478
+                Case MessageCodes.BanScripsTradesdetails
                     If ofrmTradeFile IsNot Nothing Then
                         Call ProcessBanScripsTradesdetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19457
+                Case MessageCodes.Report3
                     If g_oFrmReport3 IsNot Nothing Then
                         Call Processreport3(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
 
-                Case 19458
+                Case MessageCodes.Report3Details
                     If g_oFrmReport3 IsNot Nothing Then
                         Call ProcessReport3Details(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19441
+                Case MessageCodes.SquareOfReport
                     If g_oFrmSquareOfReport IsNot Nothing Then
                         Call ProcessSquareOfReport(Bytes2Process)
                     End If
@@ -2488,49 +2488,49 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 668
+                Case MessageCodes.GetBillDetails
                     If ofrmBillDetails IsNot Nothing Then
                         Call ProcessGetBillDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 16109
+                Case MessageCodes.CompanyWisePosition
                     If oFrmCompanyWisePosition IsNot Nothing Then
                         ProcessCompanyWisePosition(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 16111
+                Case MessageCodes.ControlStatement
                     If oFrmControlStatement IsNot Nothing Then
                         ProcessControlStatement(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 16112
+                Case MessageCodes.ControlStatementComm
                     If oFrmControlStatementComm IsNot Nothing Then
                         ProcessControlStatementComm(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 575
+                Case MessageCodes.AgeingReport
                     If ofrmAgeing IsNot Nothing Then
 
                         Call ProcessAgeingReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 750
+                Case MessageCodes.ClientPositionWithBODNew
                     If ofrmClientpositionWithBODNew IsNot Nothing Then
                         Call ProcessClientPositionBODNewDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19429
+                Case MessageCodes.NseCommClientPosition
                     If ofrmNseCommClientPosition IsNot Nothing Then
                         Call ProcessNseCommClientPositionDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19436
+                Case MessageCodes.BseCommClientPosition
                     If ofrmBseCommClientPosition IsNot Nothing Then
                         Call ProcessBseCommClientPositionDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19387
+                Case MessageCodes.ClientPositionAstha
                     If oFrmClientPosition IsNot Nothing Then
                         Call ProcessClientPositionFenlarioDataResponse(Bytes2Process)
                     End If
@@ -2540,7 +2540,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessMCXClPosnBODNewDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19203
+                Case MessageCodes.MCXBRClPosnWithBODNew
                     If ofrmMCXBRwiseCLPosnBOD IsNot Nothing Then
                         Call ProcessMCXBRClPosnBODNewDataResponse(Bytes2Process)
                     End If
@@ -2555,27 +2555,27 @@ Partial Module mdlRes_HawkEye
                         Call ProcessNSESXXClPosnBODNewDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19206
+                Case MessageCodes.BSESXClPosnWithBODNew
                     If ofrmBSESXClientPosnBOD IsNot Nothing Then
                         Call ProcessBSESXClPosnBODNewDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19208
+                Case MessageCodes.BSESXClwiseTrades
                     If ofrmBSESXClwiseTrade IsNot Nothing Then
                         Call ProcessBSESXClWiseTradesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19207
+                Case MessageCodes.BSESXAllBSESXClPosnBOD
                     If ofrmBSESXAllBSESXClientPosnBOD IsNot Nothing Then
                         Call ProcessBSESXAllClPosnBODNewDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19209
+                Case MessageCodes.BSESXAllTrades
                     If ofrmBSESXAllTrades IsNot Nothing Then
                         Call ProcessBSESXAllTradesDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19213
+                Case MessageCodes.BSESXTerminalWiseSummary
                     If ofrmBSESXTerminalWiseSummary IsNot Nothing Then
                         Call ProcessBSESXTerminalWiseSummaryDataResponse(Bytes2Process)
                     End If
@@ -2585,53 +2585,53 @@ Partial Module mdlRes_HawkEye
                         Call ProcessMCXSXClPosnBODNewDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 925
+                Case MessageCodes.ClientPositionWithBODAllSegments
                     If ofrmClientpositionWithBODAllSegments IsNot Nothing Then
                         Call ProcessClientPositionBODAllSegmentsDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 751
+                Case MessageCodes.ClientPositionCashNew
                     If ofrmClientpositionCashNew IsNot Nothing Then
                         Call ProcessClientPositionCashNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19271
+                Case MessageCodes.ClientPositionSLBM
                     If ofrmClientpositionSLBM IsNot Nothing Then
                         Call ProcessClientPositionSLBM(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 752
+                Case MessageCodes.ClientPositionFNONew
                     If ofrmClientpositionFNONew IsNot Nothing Then
                         Call ProcessClientPositionFNONew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 753
+                Case MessageCodes.ClPositionIntraCombinedNew
                     If ofrmClpositionIntraCombinedNew IsNot Nothing Then
                         Call ProcessClientPositionIntraCombinedNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 754
+                Case MessageCodes.ClientPositionIntraCashNew
                     If ofrmClientpositionIntraCashNew IsNot Nothing Then
                         Call ProcessClientPositionIntraCashNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 755
+                Case MessageCodes.ClPositionIntraCashSegWiseNew
                     If ofrmClpositionIntraCashSegWiseNew IsNot Nothing Then
                         Call ProcessCRTIntCashSegmentWiseNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19223
+                Case MessageCodes.ClPositionIntraCashSegWiseNewforho
                     If oFrmcliwntexchfo IsNot Nothing Then
                         Call ProcessCRTIntCashSegmentWiseNewHO(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 756
+                Case MessageCodes.ClientPositionIntraFNONew
                     If ofrmClientpositionIntraFNONew IsNot Nothing Then
                         Call ProcessClientPositionIntraFNONew(Bytes2Process)
                     End If
@@ -2639,75 +2639,75 @@ Partial Module mdlRes_HawkEye
 
                 ' The handler runs when either the all-positions window or the square-off report
                 ' is open. So it can be reached with only one of them present.
-                Case 770
+                Case MessageCodes.AllPosnNew
 
                     If ofrmAllPosnNew IsNot Nothing OrElse g_oFrmSquareOfReport IsNot Nothing Then
                         Call ProcessAlClientsPosnNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
                 ' The handler runs when either ofrmAllPosnNew1 or oFrmORSDoubleGrid is open.
-                Case 19229
+                Case MessageCodes.AllPosnNew1
                     If ofrmAllPosnNew1 IsNot Nothing OrElse oFrmORSDoubleGrid IsNot Nothing Then
                         Call ProcessAlClientsPosnNew1(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 890
+                Case MessageCodes.MCXAllPosnNew
 
                     If ofrmMCXAllPosnNew IsNot Nothing Then
                         Call ProcessMCXAlClientsPosnNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19430
+                Case MessageCodes.NseCommAllClientPosnWithBodNew
                     If oFrmNseCommAllClientPosnWithBodNew IsNot Nothing Then
                         Call ProcessNseCommAllClientPosnWithBodNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19437
+                Case MessageCodes.BseCommAllClientPosnWithBodNew
                     If oFrmBseCommAllClientPosnWithBodNew IsNot Nothing Then
                         Call ProcessBseCommAllClientPosnWithBodNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19226
+                Case MessageCodes.MCXAllPosnNewoffline
                     If ofrmMCXAllPosnNewoffline IsNot Nothing Then
                         Call ProcessMCXAlClientsPosnNewoffline(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 891
+                Case MessageCodes.NCDEXAllPosnNew
                     If ofrmNCDEXAllPosnNew IsNot Nothing Then
                         Call ProcessNCDEXAlClientsPosnNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 900
+                Case MessageCodes.AllSegCombinedReport
                     If ofrmAllSegCombinedReport IsNot Nothing Then
                         Call ProcessAllSegCombinedReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 744
+                Case MessageCodes.NBFCAllPosn
                     If ofrmNBFCAllPosn IsNot Nothing Then
                         Call ProcessNBFCAlClientsPosn(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 758
+                Case MessageCodes.OptionPremiumNew
                     If oFrmOptionPremiumNew IsNot Nothing Then
                         Call ProcessOptionPremiumNewResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 757
+                Case MessageCodes.CashCollateralReportNew
                     If ofrmCashCollateralRepNew IsNot Nothing Then
                         Call ProcessCashCollateralNewDataResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 911
+                Case MessageCodes.CashCollateralDetail
                     If ofrmCashCollateralDetail IsNot Nothing Then
                         Call ProcessCashCollateralDetailResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 961
+                Case MessageCodes.CashHoldingDetail
                     If ofrmCashHoldingDetail IsNot Nothing Then
                         Call ProcessCashHoldingData(Bytes2Process)
                     End If
@@ -2721,61 +2721,61 @@ Partial Module mdlRes_HawkEye
                         Call ProcessDTNew(Bytes2Process, iMsgCode)
                     End If
                     g_LastKeyPressAt = Now
-                Case 579
+                Case MessageCodes.GetBranchID
                     If oFrmBranchWiseSummary IsNot Nothing Then
                         Call ProcessBranchIDs(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 580
+                Case MessageCodes.BranchSummaryEntityWise
                     If oFrmBranchWiseSummary IsNot Nothing Then
                         Call ProcessBranchSummaryEntityWise(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 581
+                Case MessageCodes.BranchSummaryEntityWiseDetails
                     If oFrmBranchWiseSummary IsNot Nothing Then
                         Call ProcessBranchSummaryEntityWiseDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 913
+                Case MessageCodes.CapitalManagement
                     If ofrmCapitalManagement IsNot Nothing Then
                         Call ProcessCapitalManagementResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 937
+                Case MessageCodes.RiskReport
                     If ofrmRiskReport IsNot Nothing Then
                         Call ProcessRiskReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 940
+                Case MessageCodes.CommodityRiskReport
                     If ofrmCommodityRiskReport IsNot Nothing Then
                         Call ProcessCommodityRiskReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 948
+                Case MessageCodes.ArbitrageReportVIII
                     If oFrmArbitrageReportVIII IsNot Nothing Then
                         Call ProcessArbitrageReportVIIIResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19167
+                Case MessageCodes.ArbitrageReportIX
                     If oFrmArbitrageReportIX IsNot Nothing Then
                         Call ProcessArbitrageReportIXResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 950
+                Case MessageCodes.ExchangeWisePayCashSegment
                     If oFrmExchangeWisePayInOutCashSegment IsNot Nothing Then
                         Call ProcessExchangeWisePayCashSegment(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 951
+                Case MessageCodes.ExchangeWisePayDerivativeSegment
                     If oFrmExchangeWisePayInOutDerivativeSegment IsNot Nothing Then
                         Call ProcessExchangeWisePayDerivativeSegment(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 959
+                Case MessageCodes.AllSegmentM2MReport
                     If oFrmAllSegmentM2MReport IsNot Nothing Then
                         Call ProcessAllSegmentM2MReport(Bytes2Process)
                     End If
@@ -2785,23 +2785,23 @@ Partial Module mdlRes_HawkEye
                         Call ProcessAllSegBODLiveMarginLimit(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19528
+                Case MessageCodes.AllSegBODLiveMarginLimitUpdate
                     If oFrmAllSegBODLiveMarginLimitUpdation IsNot Nothing Then
                         Call ProcessAllSegBODLiveMarginLimitUpdate(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 960
+                Case MessageCodes.FOSummary
                     If oFrmFOSummary IsNot Nothing Then
                         Call ProcessFOSummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 974
+                Case MessageCodes.ClientExposureReport
                     If oFrmClientExposureReport IsNot Nothing Then
                         Call ProcessClientExposureReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 970
+                Case MessageCodes.ClientWiseUncoveredReport
                     If oFrmClientWiseUncoveredReport IsNot Nothing Then
                         Call ProcessClientWiseUncoveredReport(Bytes2Process)
                     End If
@@ -2811,51 +2811,51 @@ Partial Module mdlRes_HawkEye
                         Call ProcessBranchOrZoneWiseUncoveredReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 973
+                Case MessageCodes.ClientWiseScripWiseVarMgn
                     If oFrmClientWiseScripWiseVarMgn IsNot Nothing Then
                         Call ProcessClientWiseScripWiseVarMgn(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 975
+                Case MessageCodes.BranchWiseScripConcentrationReport
                     If oFrmBranchWiseScripConcentrationReport IsNot Nothing Then
                         Call ProcessBranchWiseScripConcentrationReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19290
+                Case MessageCodes.ScripConcentration
                     If ofrmScripConcentration IsNot Nothing Then
                         Call ProcessScripConcentrationReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19369
+                Case MessageCodes.VenScripConc
                     If oFrmVenScripConcReport IsNot Nothing Then
                         Call ProcessVenScripConcReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' No form check is made. The handler is called for every 906 reply, as is
-                ' processNetPositionSymbolWise for 949.
-                Case 906
+                ' No form check is made. The handler is called for every LastTradeTime reply, as is
+                ' processNetPositionSymbolWise for NetPositionSymbolWise.
+                Case MessageCodes.LastTradeTime
                     Call ProcessLastTradeTime(Bytes2Process)
                     g_LastKeyPressAt = Now
-                Case 949
+                Case MessageCodes.NetPositionSymbolWise
                     processNetPositionSymbolWise(Bytes2Process)
                     g_LastKeyPressAt = Now
 
-                Case 945
+                Case MessageCodes.NSEMCXSummary
                     If ofrmNSEMCXSummary IsNot Nothing Then
                         Call ProcessNSEMCXSummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19323
+                Case MessageCodes.NSEBSESummary
                     If ofrmNSEBSESummary IsNot Nothing Then
                         Call ProcessNSEBSESummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 944
+                Case MessageCodes.NSEMCXSummaryDetails
                     If ofrmNSEMCXSummary IsNot Nothing Then
                         Call ProcessNSEMCXSummaryDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19324
+                Case MessageCodes.NSEBSESummaryDetails
                     If ofrmNSEBSESummary IsNot Nothing Then
                         Call ProcessNSEBSESummaryDetails(Bytes2Process)
                     End If
@@ -2865,38 +2865,38 @@ Partial Module mdlRes_HawkEye
                         Call ProcessClientReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 967
+                Case MessageCodes.GetZoneRemarksDetails
                     If oFrmZoneRemarks IsNot Nothing Then
                         Call ProcessGetZoneRemarks(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 18014
+                Case MessageCodes.FNOM2MBSESummaryVDetail
                     If oFrmM2MBSEFnoSummaryV IsNot Nothing Then
                         Call ProcessFNOM2MBSESummaryVDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19233
+                Case MessageCodes.DGCXSummarydetails
                     If oFrmDGCXSummaryI IsNot Nothing Then
                         Call ProcessDGCXSUMMARYREPORTDETAILS(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19153
+                Case MessageCodes.TradedBanComm
                     If oFrmTradedBanComm IsNot Nothing Then
                         Call ProcessTradedBanCommResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19154
+                Case MessageCodes.BanCommTrades
                     If oFrmBanCommTrades IsNot Nothing Then
                         Call ProcessBanCommTradesResponse(Bytes2Process)
 
                     End If
                     g_LastKeyPressAt = Now
-                Case 19155
+                Case MessageCodes.BanCommSummary
                     If oFrmBanCommSummary IsNot Nothing Then
                         Call ProcessBanCommSummaryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19219
+                Case MessageCodes.LiveMargin
                     If ofrmLiveMargin IsNot Nothing Then
                         Call ProcessLiveMarginResponse(Bytes2Process)
                     End If
@@ -2911,12 +2911,12 @@ Partial Module mdlRes_HawkEye
                         Call ProcessNcdexLiveMarginResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19261
+                Case MessageCodes.DailyAlertsresp
                     If ofrmDailyAlerts IsNot Nothing Then
                         Call Processdailyalerts(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19221
+                Case MessageCodes.OfflineOrdersHO
                     If g_ofrmOfflineOrders IsNot Nothing Then
                         Call ProcessOfflineOrdersResponse(Bytes2Process)
                     End If
@@ -2924,56 +2924,56 @@ Partial Module mdlRes_HawkEye
                 ' The timestamp is set before the handler runs, unlike every other branch. So an
                 ' exception in ProcessDorlalixdualreq still leaves activity recorded. No form
                 ' check is made.
-                Case 19248
+                Case MessageCodes.DorlalixDualReq
 
                     g_LastKeyPressAt = Now
                     ProcessDorlalixdualreq(Bytes2Process)
-                Case 19249
+                Case MessageCodes.DorlalixDualRequpper
                     ' This handler also receives iMsgCode.
                     If oFrmDorlalixDueReport IsNot Nothing Then
                         Call ProcessDorlalixdualrequpper(Bytes2Process, iMsgCode)
                     End If
                     g_LastKeyPressAt = Now
                 ' This branch leaves g_LastKeyPressAt unchanged.
-                Case 19225
+                Case MessageCodes.ScripProDatails
                     If oFrmbanscrippro IsNot Nothing Then
                         Call ProcessScripProDetailsResponse(Bytes2Process)
                     End If
 
                 ' The handler takes no bytes, so the contents of this reply are not passed on. The
-                ' timestamp is updated only inside the If. A 19228 reply that arrives while the
+                ' timestamp is updated only inside the If. An OfflineOrdersupdate reply that arrives while the
                 ' offline window is closed is therefore not counted as activity.
-                Case 19228
+                Case MessageCodes.OfflineOrdersupdate
                     If ofrmMCXAllPosnNewoffline IsNot Nothing Then
                         Call Processofflineupdate()
                         g_LastKeyPressAt = Now
                     End If
 
 
-                Case 19240
+                Case MessageCodes.ScripAnalysis
                     If ofrmScripAnalysis IsNot Nothing Then
                         Call ProcessScripAnalysisResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19241
+                Case MessageCodes.ScripAnalysisDetails
                     If ofrmScripAnalysis IsNot Nothing Then
                         Call ProcessScripAnalysisDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19250
+                Case MessageCodes.MarginShortfallReply
                     If oFrmMarginShortfallReply IsNot Nothing Then
                         Call ProcessMarginShortfallReplyResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Codes 19251 and 19252 leave g_LastKeyPressAt unchanged. So do 19254, 19255,
-                ' 19256, 19273, 19282 and 19307 below.
+                ' Codes 19251 and SaveChequeDetails leave g_LastKeyPressAt unchanged. So do 19254, 19255,
+                ' 19256, TradesDataNew, CustomerLastTrade and CustomerLastTrade1 below.
                 Case 19251
                     If oFrmChequeDetails IsNot Nothing Then
                         Call ProcessChequeDetailsResponse(Bytes2Process)
                     End If
 
-                Case 19252
+                Case MessageCodes.SaveChequeDetails
                     If oFrmChequeDetails IsNot Nothing Then
                         Call ProcessSaveChequeDetailsResponse(Bytes2Process)
                     End If
@@ -2991,7 +2991,7 @@ Partial Module mdlRes_HawkEye
                     If ofrmIpstaAllPosn IsNot Nothing Then
                         Call ProcessIpstaAlClientsPosn(Bytes2Process)
                     End If
-                Case 19273
+                Case MessageCodes.TradesDataNew
                     If ofrmTradesDataNew IsNot Nothing Then
                         Call ProcessTradesDataNew(Bytes2Process)
                     End If
@@ -3015,143 +3015,143 @@ Partial Module mdlRes_HawkEye
                         Call ProcessReliancePositionconversionReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19281
+                Case MessageCodes.TickerSound
                     If ofrmTicker IsNot Nothing Then
                         Call ProcessTickerSound(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19282
+                Case MessageCodes.CustomerLastTrade
                     If ofrmCustomerLastTrade IsNot Nothing Then
                         Call ProcessCustomerLastTrade(Bytes2Process)
                     End If
-                Case 19307
+                Case MessageCodes.CustomerLastTrade1
                     If ofrmCustomerLastTrade IsNot Nothing Then
                         Call ProcessCustomerLastTradeAnalysis(Bytes2Process)
                     End If
-                Case 19283
+                Case MessageCodes.MTMReportSummary
                     If ofrmMTMReportSummary IsNot Nothing Then
                         Call ProcessMTMReportSummary(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
                 ' This check also tests IsDisposed. A form whose variable is still set after it
-                ' has been closed is skipped here. Most branches test only for Nothing. Code 19285
+                ' has been closed is skipped here. Most branches test only for Nothing. Code OverallCashsummaryNew
                 ' below does the same.
-                Case 19284
+                Case MessageCodes.NseFnoSummaryNew
                     If ofrmNseFnoSummaryNew IsNot Nothing AndAlso ofrmNseFnoSummaryNew.IsDisposed = False Then
                         Call ProcessNseFnoSummaryNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19285
+                Case MessageCodes.OverallCashsummaryNew
                     If ofrmOverallCashSummaryNew IsNot Nothing AndAlso ofrmOverallCashSummaryNew.IsDisposed = False Then
                         Call ProcessOverallCashSummaryNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19294
+                Case MessageCodes.NewPriviNexFile
                     If ofrmPriviNexNew IsNot Nothing Then
                         Call ProcessPriviNexFile(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19296
+                Case MessageCodes.NewPriviNexFile2
                     If ofrmPriviNexNew IsNot Nothing Then
                         Call ProcessPriviNexFile1(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19295
+                Case MessageCodes.NewPriviNexFile1
                     If ofrmPriviNexNew IsNot Nothing Then
                         Call ProcessPriviNexAnalysis(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19303
+                Case MessageCodes.CombineMarginReport
                     If oFrmCombineMarginReport IsNot Nothing Then
                         Call ProcessCombineMarginReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19345
+                Case MessageCodes.CombineMargin2
                     If ofrmCombineMargin2 IsNot Nothing Then
                         Call ProcessCombineMarginReport2(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19308
+                Case MessageCodes.UnPledgeReportI
                     If g_ofrmUnpledgereportI IsNot Nothing Then
                         Call ProcessUnPledgeReportIReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19309
+                Case MessageCodes.UnPledgeReportDetails
                     If g_ofrmUnpledgereportI IsNot Nothing Then
                         Call ProcessUnPledgeReportDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19313
+                Case MessageCodes.PledgeReportV
                     If g_ofrmPledgereportV IsNot Nothing Then
                         Call ProcessPledgeReportV(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19319
+                Case MessageCodes.PledgeReportStatus
                     If g_ofrmPledgereportV IsNot Nothing Then
                         Call ProcessPledgeReportStatus(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19320
+                Case MessageCodes.PriviNexStatus
                     If ofrmPriviNexNew IsNot Nothing Then
                         Call ProcessPriviNexStatus(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19325
+                Case MessageCodes.NewPriviNexM2M
                     If ofrmPriviNexNew IsNot Nothing Then
                         Call ProcessPriviNexM2M(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19352
+                Case MessageCodes.NewPriviNexM2M1
                     If ofrmPriviNexNew IsNot Nothing Then
                         Call ProcessPriviNexM2M1(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19328
+                Case MessageCodes.CommOpenInterest
                     If oFrmOpenInterestComm IsNot Nothing Then
                         Call ProcessCommOpenInterest(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19364
+                Case MessageCodes.DownloadMTMFiles
                     If ofrmPriviNexNew IsNot Nothing Then
                         Call ProcessDownloadMTMFiles(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19365
+                Case MessageCodes.DownloadReverseFiles
                     If ofrmPriviNexNew IsNot Nothing Then
                         Call ProcessDownloadReverseFiles(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19329
+                Case MessageCodes.PriviNexFile
                     If ofrmPriviNexNew IsNot Nothing Then
                         Call ProcessMaalFile(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19330
+                Case MessageCodes.JMRiskReport
                     If oFrmJMRiskReport IsNot Nothing Then
                         Call ProcessJMRiskReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19331
+                Case MessageCodes.JMClientRemark
                     If ofrmTradeFile IsNot Nothing Then
                         Call ProcessClientRemark(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19332
+                Case MessageCodes.CommScrips
                     If oFrmCommCombinedTurnOver IsNot Nothing Then
                         Call ProcessCommScrips(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19337
+                Case MessageCodes.CommExpiry
                     If oFrmCommCombinedTurnOver IsNot Nothing Then
                         Call ProcessCommExpiry(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19335
+                Case MessageCodes.RiskHeaders
                     If ofrmRiskObserv IsNot Nothing Then
                         Call ProcessRiskHeaders(Bytes2Process)
                     End If
@@ -3163,27 +3163,27 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19338
+                Case MessageCodes.CustomerTrade
                     If ofrmCustomerLastTrade IsNot Nothing Then
                         Call ProcessCustomerTrade(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19339
+                Case MessageCodes.LedgerBalDate
                     If oFrmAgeingReport IsNot Nothing Then
                         Call ProcessLedgerBalDate(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19341
+                Case MessageCodes.ParamRequest
                     If ofrmCircuitObservation IsNot Nothing Then
                         Call ProcessParamResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19343
+                Case MessageCodes.GlobalServDetails
                     If ofrmGlobalSurveillance IsNot Nothing Then
                         Call ProcessGlobalSurvDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19348
+                Case MessageCodes.MeltelorRMSDetails
                     If ofrmMeltelorRMS IsNot Nothing Then
                         Call ProcessMeltelorRMSDetails(Bytes2Process)
                     End If
@@ -3193,27 +3193,27 @@ Partial Module mdlRes_HawkEye
                         Call ProcessDispDT(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19349
+                Case MessageCodes.DebitClientTrading
                     If ofrmDebitClientTrading IsNot Nothing Then
                         Call ProcessDebitClientTrading(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19350
+                Case MessageCodes.DebitClientTradingDetails
                     If ofrmDebitClientTrading IsNot Nothing Then
                         Call ProcessDebitClientTradingDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19361
+                Case MessageCodes.NBFCReport
                     If ofrmNBFCReport IsNot Nothing Then
                         Call ProcessNBFCReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19383
+                Case MessageCodes.PledgeNew
                     If ofrmPledgeReportNew IsNot Nothing Then
                         Call ProcessPledgeReportNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19384
+                Case MessageCodes.PledgeNewDetails
                     If ofrmPledgeReportNew IsNot Nothing Then
                         Call ProcessPledgeReportNewDetails(Bytes2Process)
                     End If
@@ -3224,27 +3224,27 @@ Partial Module mdlRes_HawkEye
                         Call ProcessVenClientPosn(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' From here to the 20010 branch, no case updates g_LastKeyPressAt. Replies with
+                ' From here to the OnlineRiskMonitorDetails branch, no case updates g_LastKeyPressAt. Replies with
                 ' these codes are processed without counting as activity.
-                Case 19368
+                Case MessageCodes.NewMTMReport
                     If oFrmNewMTMReport IsNot Nothing Then
                         Call ProcessNewMTMReport(Bytes2Process)
                     End If
-                Case 20001
+                Case MessageCodes.PriviNexCashMTM1
                     If ofrmPriviNexNew IsNot Nothing Then
                         Call ProcessCashMTM1Report(Bytes2Process)
                     End If
-                Case 20002
+                Case MessageCodes.PriviNexCashMTM2
                     If ofrmPriviNexNew IsNot Nothing Then
                         Call ProcessCashMTM2Report(Bytes2Process)
                     End If
                 ' The handler runs when either the online risk monitor or the double-grid window
-                ' is open. Code 20010 below feeds only the double-grid window.
-                Case 20003
+                ' is open. Code OnlineRiskMonitorDetails below feeds only the double-grid window.
+                Case MessageCodes.OnlineRiskMonitor
                     If oFrmOnlineRiskMonitor IsNot Nothing OrElse oFrmORSDoubleGrid IsNot Nothing Then
                         Call ProcessOnlineRiskMonitor(Bytes2Process)
                     End If
-                Case 20004
+                Case MessageCodes.PledgeHistory
                     If oFrmPledgeHistory IsNot Nothing Then
                         Call ProcessPledgeHistory(Bytes2Process)
                     End If
@@ -3252,15 +3252,15 @@ Partial Module mdlRes_HawkEye
                     If oFrmPledgeHistory IsNot Nothing Then
                         Call ProcessPledgeHistDates(Bytes2Process)
                     End If
-                Case 20006
+                Case MessageCodes.OnlineRiskMonitorFamily
                     If oFrmOnlineRiskMonitorFamily IsNot Nothing Then
                         Call ProcessOnlineRiskMonitorFamily(Bytes2Process)
                     End If
-                Case 20007
+                Case MessageCodes.CommITMOTM
                     If oFrmCommITMOTM IsNot Nothing Then
                         Call ProcessCommITMOTM(Bytes2Process)
                     End If
-                Case 19427
+                Case MessageCodes.DealMoneyReport
                     If oFrmDealMoneyReport IsNot Nothing Then
                         Call ProcessDealMoneyReport(Bytes2Process)
                     End If
@@ -3268,129 +3268,129 @@ Partial Module mdlRes_HawkEye
                     If ofrmBlockingUnBlockingFileCreation IsNot Nothing Then
                         Call ProcessBlockingUnBlockingFileCreation(Bytes2Process)
                     End If
-                Case 19526
+                Case MessageCodes.BlockingUnBlockingFileCreationOnServer
                     If ofrmBlockingUnBlockingFileCreation IsNot Nothing Then
                         Call ProcessBlockingUnBlockingFileCreationStatus(Bytes2Process)
                     End If
-                Case 19455
+                Case MessageCodes.Report1
                     If oFrmReport1 IsNot Nothing Then
                         Call ProcessReport1(Bytes2Process)
                     End If
-                Case 19456
+                Case MessageCodes.Report2
                     If oFrmReport2 IsNot Nothing Then
                         Call ProcessReport2(Bytes2Process)
                     End If
-                Case 19468
+                Case MessageCodes.Report5
                     If oFrmReport5 IsNot Nothing Then
                         Call ProcessReport5(Bytes2Process)
                     End If
-                Case 19471
+                Case MessageCodes.Report6
                     If oFrmReport6 IsNot Nothing Then
                         Call Processreport6(Bytes2Process)
                     End If
-                Case 19489
+                Case MessageCodes.Report7
                     If oFrmReport7 IsNot Nothing Then
                         Call ProcessReport7(Bytes2Process)
                     End If
-                Case 19490
+                Case MessageCodes.Report7Combo
                     If oFrmReport7 IsNot Nothing Then
                         Call ProcessReport7Combo(Bytes2Process)
                     End If
-                Case 19444
+                Case MessageCodes.Quavetixreport
                     If oFrmQuavetixreport IsNot Nothing Then
                         Call ProcessQuavetixreport(Bytes2Process)
                     End If
-                Case 19428
+                Case MessageCodes.ScripwiseClientPosition
                     If oFrmScripwiseClientPosition IsNot Nothing Then
                         Call ProcessScripwiseClientPosition(Bytes2Process)
                     End If
-                Case 20010
+                Case MessageCodes.OnlineRiskMonitorDetails
                     If oFrmORSDoubleGrid IsNot Nothing Then
                         Call ProcessOnlineRiskMonitorDetails(Bytes2Process)
                     End If
-                Case 19467
+                Case MessageCodes.Report4
                     If ofrmReport4 IsNot Nothing Then
                         Call Processreport4(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19469
+                Case MessageCodes.Report4Details1
                     If ofrmReport4 IsNot Nothing Then
                         Call Processreport4Details1(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19470
+                Case MessageCodes.Report4Details2
                     If ofrmReport4 IsNot Nothing Then
                         Call Processreport4details2(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19481
+                Case MessageCodes.HedgeReport
                     If oFrmHedgeReport IsNot Nothing Then
                         Call ProcessHedgeReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19491
+                Case MessageCodes.HedgeReportCur
                     If oFrmHedgeReportCur IsNot Nothing Then
                         Call ProcessHedgeReportCur(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
                 ' The handler name carries its suffix as it stands. The code gates on
                 ' oFrmCombinedReport_Escorts.
-                Case 19493
+                Case MessageCodes.CombinedReport_Escorts
                     If oFrmCombinedReport_Escorts IsNot Nothing Then
                         Call ProcessCombinedReport_Escorts(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19483
+                Case MessageCodes.CashMarginReport
                     If oFrmCashMarginReport IsNot Nothing Then
                         Call ProcessCashMarginReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Exactly one handler runs for every 19492 reply. ProcessViewNotification is used
+                ' Exactly one handler runs for every ViewNotification reply. ProcessViewNotification is used
                 ' when the view form is open and its menu item is disabled.
                 ' ProcessViewNotificationAutoForm is used otherwise, including when the form is
                 ' Nothing. AndAlso means the menu item is read only when the form exists.
-                Case 19492
+                Case MessageCodes.ViewNotification
                     If oFrmViewNotification IsNot Nothing AndAlso g_objMDIMain.mnuHelp_ViewNotification.Enabled = False Then
                         Call ProcessViewNotification(Bytes2Process)
                     Else
                         Call ProcessViewNotificationAutoForm(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' No form check is made. The handler is called for every 19494 reply.
-                Case 19494
+                ' No form check is made. The handler is called for every M2MNewT7Details reply.
+                Case MessageCodes.M2MNewT7Details
                     Call ProcessM2MNewT7Details(Bytes2Process)
                     g_LastKeyPressAt = Now
-                Case 19495
+                Case MessageCodes.NSEASMGSMReportGroupName
                     If ofrmNSEASMGSMReport IsNot Nothing Then
                         Call ProcessGetNSEASNGSMGroupNamesResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19504
+                Case MessageCodes.SegmentASMGSMReport
                     If ofrmNSEASMGSMReport IsNot Nothing Then
                         Call ProcessGetSegmentASMGSMReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19496
+                Case MessageCodes.NSEASMGSMReport
                     If ofrmNSEASMGSMReport IsNot Nothing Then
                         Call ProcessNSEASMGSMReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19497
+                Case MessageCodes.NSEASMGSMReportDetails
                     If ofrmNSEASMGSMReport IsNot Nothing Then
                         Call ProcessNSEASMGSMReportDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19498
+                Case MessageCodes.ClientWiseScripWiseLongShort
                     If ofrmClientWiseScripWiseLongShort IsNot Nothing Then
                         Call ProcessClientWiseScripWiseLongShortResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19499
+                Case MessageCodes.ClientWiseScripWiseLongShortDetails
                     If ofrmClientWiseScripWiseLongShort IsNot Nothing Then
                         Call ProcessClientWiseScripWiseLongShortDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19482
+                Case MessageCodes.ClientDetails
                     If ofrmclientDetails IsNot Nothing Then
                         Call ProcessClientDetails(Bytes2Process)
                     End If
@@ -3405,12 +3405,12 @@ Partial Module mdlRes_HawkEye
                         Call ProcessCashPeakMarginReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19502
+                Case MessageCodes.CASHNONCASHREPORT
                     If ofrmCASHNONCASHReport IsNot Nothing Then
                         Call ProcessCASHNONCASHREPORTResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19503
+                Case MessageCodes.CASHNONCASHREPORTDETAILS
                     If ofrmCASHNONCASHReport IsNot Nothing Then
                         Call ProcessCASHNONCASHDetailsReportResponse(Bytes2Process)
                     End If
@@ -3420,32 +3420,32 @@ Partial Module mdlRes_HawkEye
                         Call ProcessVenMarginShortFallNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19506
+                Case MessageCodes.TurnOverNewReport
                     If ofrmTurnoverData_NewReport IsNot Nothing Then
                         Call ProcessTurnOverNewReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19507
+                Case MessageCodes.PaytmOnlineRiskReport
                     If ofrmPaytmOnlineRiskReport IsNot Nothing Then
                         Call ProcessPaytmOnlineRiskReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19508
+                Case MessageCodes.PaytmOnlineRiskReportDetails
                     If ofrmPaytmOnlineRiskReport IsNot Nothing Then
                         Call ProcessPaytmOnlineRiskReportDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19509
+                Case MessageCodes.MarginCollateralSummary
                     If ofrmMarginCollateralSummary IsNot Nothing Then
                         Call ProcessMarginCollateralSummaryResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19510
+                Case MessageCodes.MarginCollateralSummaryDetails
                     If ofrmMarginCollateralSummary IsNot Nothing Then
                         Call ProcessMarginCollateralSummaryDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Same pattern as 19492. The dedicated handler is used only when
+                ' Same pattern as ViewNotification. The dedicated handler is used only when
                 ' oFrmMgnViewNotification is open and the live margin utilization menu item is
                 ' disabled. Every other 19511 reply goes to the auto-form handler.
                 Case 19511
@@ -3456,7 +3456,7 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19512
+                Case MessageCodes.RelianceClientRefNoReport
                     If ofrmRelianceClientRefNoReport IsNot Nothing Then
                         Call ProcessRelianceClientRefNoReport(Bytes2Process)
                     End If
@@ -3466,7 +3466,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessScripWisePhysicalDeliveryReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19514
+                Case MessageCodes.ScripWisePhysicalDeliveryReportDetails
                     If ofrmScripWisePhysicalDeliveryReport IsNot Nothing Then
                         Call ProcessScripWisePhysicalDeliveryReportDetailsResponse(Bytes2Process)
                     End If
@@ -3476,18 +3476,18 @@ Partial Module mdlRes_HawkEye
                         Call ProcessCombinePeakMgnReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19517
+                Case MessageCodes.CombinePeakMgnReportDetails
                     If ofrmCombinePeakMgnReport IsNot Nothing Then
                         Call ProcessCombinePeakMgnReportResponseDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19518
+                Case MessageCodes.PaytmOnlineRiskReportNew
                     If ofrmPaytmOnlineRiskReportNew IsNot Nothing Then
                         Call ProcessPaytmOnlineRiskReportNew(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' This reply is gated on the same form that codes 35 and 49 feed.
-                Case 19519
+                ' This reply is gated on the same form that codes 35 and ArbitrageReport1Details feed.
+                Case MessageCodes.ArbitrageReport1File
                     If oFrmArbitrageReport1 IsNot Nothing Then
                         Call ProcessArbitrageReport1File(Bytes2Process)
                     End If
@@ -3504,7 +3504,7 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
                 ' This is the only four-digit code below 7778 besides the 2000-series pairs. It is
                 ' gated on ofrmFundUtilization.
-                Case 5510
+                Case MessageCodes.ClientRemarkSegment
                     If ofrmFundUtilization IsNot Nothing Then
                         Call ProcessClientRemarkSegments(Bytes2Process)
                     End If

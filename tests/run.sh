@@ -12,4 +12,7 @@ for proj in */*.vbproj; do
   dlls+=("$(dirname "$proj")/bin/Debug/net48/$name.dll")
 done
 [ ${#dlls[@]} -eq 0 ] && { echo "no test projects"; exit 0; }
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "${dlls[@]}" -parallel none -noshadow < /dev/null
+run() { timeout 300 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "${dlls[@]}" -parallel none -noshadow < /dev/null; }
+# Now and then Mono spins while it unloads a finished test assembly's domain (its timer thread aborted mid-sort),
+# after that assembly's tests have all run; a run that hangs (timeout's 124) is run once more.
+run || { rc=$?; [ $rc -eq 124 ] || exit $rc; echo "the test run hung in Mono's domain unload; running it once more"; run; }

@@ -56,8 +56,10 @@ Public Class frmLogin
             If m_bHardCoded = True Then
                 If xtbUserName.Text.Trim.ToUpper = m_sValidLoginID.ToUpper AndAlso xtbPassword.Text.Trim.ToUpper = m_sValidPwd.ToUpper Then
                     RaiseEvent LoginSuccessful(m_sValidLoginID, GetMD5Hash(m_sValidPwd))
+                    Me.Close()
+                Else
+                    lblMessage.Text = "Invalid user name or password"
                 End If
-                Me.Close()
                 Exit Sub
             End If
 

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The editor's start form: 001's login form in its hard-coded mode, letting in only the login id and
 ''' password of the program's settings (LoginID, Password in ConfigEditor.exe.config). The right pair
-''' opens the editor; a wrong one closes the login and the program with it.
+''' opens the editor; a wrong one is refused with a message and the login stays open for another try.
 ''' </summary>
 Public Class frmLogin
     Inherits Authentication.frmLogin

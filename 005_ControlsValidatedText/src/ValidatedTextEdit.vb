@@ -167,12 +167,12 @@ Partial Public Class xtb
     Private m_AmountPattern As String = "-?\d+(\.\d{2})?"
     Private m_NumericPattern As String = "(\+|-)?[0-9][0-9]*(\.[0-9]*)?"
     Private m_DigitsPattern As String = "\d+"
-    Private m_CharMonPattern As String = "[Jan|Feb|Mar|Apr|May|Jun|July|Aug|Sep|Oct|Nov|Dec]"
+    Private m_CharMonPattern As String = "(Jan|Feb|Mar|Apr|May|Jun|Jul|Aug|Sep|Oct|Nov|Dec)"
     ''' <summary>
     ''' Exactly six digits.
     ''' </summary>
     Private m_PINPattern As String = "\d{6,6}"
-    Private m_EMailIDPattern As String = "([a-zA-Z0-9_\-\.])+@(([0-2]?[0-5]?[0-5]\.[0-2]?[0-5]?[0-5]\.[0-2]?[0-5]?[0-5]\.[0-2]?[0-5]?[0-5])|((([a-zA-Z0-9\-])+\.)+([a-zA-Z\-])+))"
+    Private m_EMailIDPattern As String = "([a-zA-Z0-9_\-\.])+@(((2[0-4]\d|25[0-5]|[01]?\d\d?)\.(2[0-4]\d|25[0-5]|[01]?\d\d?)\.(2[0-4]\d|25[0-5]|[01]?\d\d?)\.(2[0-4]\d|25[0-5]|[01]?\d\d?))|((([a-zA-Z0-9\-])+\.)+([a-zA-Z\-])+))"
     ''' <summary>
     ''' Four dot-separated octets, each limited to 0 to 255.
     ''' </summary>
@@ -248,9 +248,9 @@ Partial Public Class xtb
             ' The background follows the enabled state at once instead of waiting for the next
             ' focus change.
             If value Then
-                Properties.Appearance.BackColor = m_LostFocusBackColor
+                Call ColorOnLostFocus()
             Else
-                Properties.Appearance.BackColor = m_DisabledBackColor
+                Properties.Appearance.BackColor = cDefDisabledBackColor
             End If
         End Set
     End Property
@@ -278,17 +278,17 @@ Partial Public Class xtb
                     If Not MyBase.Text = value Then
                         MyBase.Text = value
                         ' Validation runs only for a required field whose new value differs
-                        ' from DefaultText. The CancelEventArgs is created here and never read
-                        ' afterwards, so only the ErrorText it may set stays visible.
-                        If Not value = m_DefaultText And m_Required Then
+                        ' from DefaultText and the inline label. The CancelEventArgs is created
+                        ' here and never read afterwards, so only the ErrorText it may set stays visible.
+                        If Not value = m_DefaultText And Not value = m_InlineLabel And m_Required Then
                             OnValidating(New CancelEventArgs)
                         End If
                     End If
                 End If
                 If Not m_InlineLabel = String.Empty AndAlso MyBase.Text = m_InlineLabel Then
-                    Me.ForeColor = Color.Gray
+                    Properties.Appearance.ForeColor = Color.Gray
                 Else
-                    Me.ForeColor = Color.Black
+                    Properties.Appearance.ForeColor = Color.Black
                 End If
 
             End If
@@ -574,7 +574,7 @@ Partial Public Class xtb
         ElseIf m_DataType = eDataType.Port Then
             ' Only a value of exactly zero is rejected here. The upper limit of 65535 comes
             ' from the mask.
-            If CInt(Me.Text) = 0 Then
+            If Not Me.Text = String.Empty AndAlso CInt(Me.Text) = 0 Then
                 e.Cancel = True
                 MyBase.ErrorText = "Port number cannot be zero"
             End If

@@ -63,9 +63,9 @@ Partial Public Class xtbTextArea
         Set(ByVal value As Boolean)
             MyBase.Enabled = value
             If value Then
-                Me.Properties.Appearance.BackColor = m_LostFocusBackColor
+                ColorOnLostFocus()
             Else
-                Me.Properties.Appearance.BackColor = m_DisabledBackColor
+                Me.Properties.Appearance.BackColor = cDefDisabledBackColor
             End If
         End Set
     End Property
@@ -88,14 +88,14 @@ Partial Public Class xtbTextArea
             ElseIf MyBase.Text <> value Then
                 MyBase.Text = value
                 ' On assignment, validation runs only for required fields whose new value differs
-                ' from DefaultText.
-                If value <> m_DefaultText And m_Required Then OnValidating(New System.ComponentModel.CancelEventArgs())
+                ' from DefaultText and from the hint.
+                If value <> m_DefaultText And value <> m_InlineLabel And m_Required Then OnValidating(New System.ComponentModel.CancelEventArgs())
             End If
             ' Grey marks the hint. Any other content is drawn black.
             If m_InlineLabel <> String.Empty AndAlso MyBase.Text = m_InlineLabel Then
-                ForeColor = System.Drawing.Color.Gray
+                Me.Properties.Appearance.ForeColor = System.Drawing.Color.Gray
             Else
-                ForeColor = System.Drawing.Color.Black
+                Me.Properties.Appearance.ForeColor = System.Drawing.Color.Black
             End If
         End Set
     End Property
@@ -357,7 +357,7 @@ Partial Public Class xtbTextArea
 
         ElseIf m_DataType = eDataType.Port Then
             ' The port mask accepts zero, so a zero port is rejected here instead of while typing.
-            If CInt(Text) = 0 Then
+            If Text <> String.Empty AndAlso CInt(Text) = 0 Then
                 e.Cancel = True
                 ErrorText = "Port number cannot be zero"
             End If
@@ -451,12 +451,12 @@ Partial Public Class xtbTextArea
     Private m_AmountPattern As String = "-?\d+(\.\d{2})?"
     Private m_NumericPattern As String = "(\+|-)?[0-9][0-9]*(\.[0-9]*)?"
     Private m_DigitsPattern As String = "\d+"
-    Private m_CharMonPattern As String = "[Jan|Feb|Mar|Apr|May|Jun|July|Aug|Sep|Oct|Nov|Dec]"
+    Private m_CharMonPattern As String = "(Jan|Feb|Mar|Apr|May|Jun|Jul|Aug|Sep|Oct|Nov|Dec)"
     ''' <summary>
     ''' Exactly six digits.
     ''' </summary>
     Private m_PINPattern As String = "\d{6,6}"
-    Private m_EMailIDPattern As String = "([a-zA-Z0-9_\-\.])+@(([0-2]?[0-5]?[0-5]\.[0-2]?[0-5]?[0-5]\.[0-2]?[0-5]?[0-5]\.[0-2]?[0-5]?[0-5])|((([a-zA-Z0-9\-])+\.)+([a-zA-Z\-])+))"
+    Private m_EMailIDPattern As String = "([a-zA-Z0-9_\-\.])+@(((2[0-4]\d|25[0-5]|[01]?\d\d?)\.(2[0-4]\d|25[0-5]|[01]?\d\d?)\.(2[0-4]\d|25[0-5]|[01]?\d\d?)\.(2[0-4]\d|25[0-5]|[01]?\d\d?))|((([a-zA-Z0-9\-])+\.)+([a-zA-Z\-])+))"
     Private m_IPAddressPattern As String = "((2[0-4]\d|25[0-5]|[01]?\d\d?)\.){3}(2[0-4]\d|25[0-5]|[01]?\d\d?)"
     ''' <summary>
     ''' Matches whole numbers from 0 to 65535. Example: "65535" matches but "65536" does not.

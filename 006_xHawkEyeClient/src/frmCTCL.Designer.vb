@@ -1121,7 +1121,7 @@ Partial Class frmCTCL
         Me.xtbFathersTitle.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbFathersTitle.BorderStyle1 = 1
         Me.xtbFathersTitle.CaseType = CType(0, Short)
-        Me.xtbFathersTitle.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbFathersTitle.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.xtbFathersTitle.DateMask = "dd/mm/yyyy"
         Me.xtbFathersTitle.DecimalPlaces = CType(2, Short)
         Me.xtbFathersTitle.DefaultText = ""
@@ -1189,7 +1189,7 @@ Partial Class frmCTCL
         Me.xtbPanNo.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbPanNo.BorderStyle1 = 1
         Me.xtbPanNo.CaseType = CType(0, Short)
-        Me.xtbPanNo.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbPanNo.DataType = xtb.xtb.eDataType.AlphaNumeric
         Me.xtbPanNo.DateMask = "dd/mm/yyyy"
         Me.xtbPanNo.DecimalPlaces = CType(2, Short)
         Me.xtbPanNo.DefaultText = ""
@@ -1305,7 +1305,7 @@ Partial Class frmCTCL
         Me.xtbFLastName.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbFLastName.BorderStyle1 = 1
         Me.xtbFLastName.CaseType = CType(0, Short)
-        Me.xtbFLastName.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbFLastName.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.xtbFLastName.DateMask = "dd/mm/yyyy"
         Me.xtbFLastName.DecimalPlaces = CType(2, Short)
         Me.xtbFLastName.DefaultText = ""
@@ -1353,7 +1353,7 @@ Partial Class frmCTCL
         Me.xtbFMiddleName.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbFMiddleName.BorderStyle1 = 1
         Me.xtbFMiddleName.CaseType = CType(0, Short)
-        Me.xtbFMiddleName.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbFMiddleName.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.xtbFMiddleName.DateMask = "dd/mm/yyyy"
         Me.xtbFMiddleName.DecimalPlaces = CType(2, Short)
         Me.xtbFMiddleName.DefaultText = ""
@@ -1401,7 +1401,7 @@ Partial Class frmCTCL
         Me.xtbFFirstName.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbFFirstName.BorderStyle1 = 1
         Me.xtbFFirstName.CaseType = CType(0, Short)
-        Me.xtbFFirstName.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbFFirstName.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.xtbFFirstName.DateMask = "dd/mm/yyyy"
         Me.xtbFFirstName.DecimalPlaces = CType(2, Short)
         Me.xtbFFirstName.DefaultText = ""
@@ -1459,7 +1459,7 @@ Partial Class frmCTCL
         Me.xtbLastNAme.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbLastNAme.BorderStyle1 = 1
         Me.xtbLastNAme.CaseType = CType(0, Short)
-        Me.xtbLastNAme.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbLastNAme.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.xtbLastNAme.DateMask = "dd/mm/yyyy"
         Me.xtbLastNAme.DecimalPlaces = CType(2, Short)
         Me.xtbLastNAme.DefaultText = ""
@@ -1507,7 +1507,7 @@ Partial Class frmCTCL
         Me.XtbMiddleName.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.XtbMiddleName.BorderStyle1 = 1
         Me.XtbMiddleName.CaseType = CType(0, Short)
-        Me.XtbMiddleName.DataType = xtb.xtb.eDataType.Numeric
+        Me.XtbMiddleName.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.XtbMiddleName.DateMask = "dd/mm/yyyy"
         Me.XtbMiddleName.DecimalPlaces = CType(2, Short)
         Me.XtbMiddleName.DefaultText = ""
@@ -1564,7 +1564,7 @@ Partial Class frmCTCL
         Me.xtbFirstName.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbFirstName.BorderStyle1 = 1
         Me.xtbFirstName.CaseType = CType(0, Short)
-        Me.xtbFirstName.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbFirstName.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.xtbFirstName.DateMask = "dd/mm/yyyy"
         Me.xtbFirstName.DecimalPlaces = CType(2, Short)
         Me.xtbFirstName.DefaultText = ""
@@ -1603,7 +1603,7 @@ Partial Class frmCTCL
         Me.xtbTitle.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbTitle.BorderStyle1 = 1
         Me.xtbTitle.CaseType = CType(0, Short)
-        Me.xtbTitle.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbTitle.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.xtbTitle.DateMask = "dd/mm/yyyy"
         Me.xtbTitle.DecimalPlaces = CType(2, Short)
         Me.xtbTitle.DefaultText = ""
@@ -1968,7 +1968,7 @@ Partial Class frmCTCL
         Me.xtbAddress3.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbAddress3.BorderStyle1 = 1
         Me.xtbAddress3.CaseType = CType(0, Short)
-        Me.xtbAddress3.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbAddress3.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.xtbAddress3.DateMask = "dd/mm/yyyy"
         Me.xtbAddress3.DecimalPlaces = CType(0, Short)
         Me.xtbAddress3.DefaultText = ""
@@ -2016,7 +2016,7 @@ Partial Class frmCTCL
         Me.xtbAddress2.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbAddress2.BorderStyle1 = 1
         Me.xtbAddress2.CaseType = CType(0, Short)
-        Me.xtbAddress2.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbAddress2.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.xtbAddress2.DateMask = "dd/mm/yyyy"
         Me.xtbAddress2.DecimalPlaces = CType(0, Short)
         Me.xtbAddress2.DefaultText = ""
@@ -2057,14 +2057,14 @@ Partial Class frmCTCL
         '
         Me.xtbAddress1.Alignment = CType(0, Short)
         Me.xtbAddress1.AllowNegative = False
-        Me.xtbAddress1.AllowSpaces = False
+        Me.xtbAddress1.AllowSpaces = True
         Me.xtbAddress1.AllowSplChars = False
         Me.xtbAddress1.Appearance = 0
         Me.xtbAddress1.AssocCtl = ""
         Me.xtbAddress1.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbAddress1.BorderStyle1 = 1
         Me.xtbAddress1.CaseType = CType(0, Short)
-        Me.xtbAddress1.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbAddress1.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.xtbAddress1.DateMask = "dd/mm/yyyy"
         Me.xtbAddress1.DecimalPlaces = CType(0, Short)
         Me.xtbAddress1.DefaultText = ""
@@ -2182,7 +2182,7 @@ Partial Class frmCTCL
         Me.xtbNameOfBroker.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbNameOfBroker.BorderStyle1 = 1
         Me.xtbNameOfBroker.CaseType = CType(0, Short)
-        Me.xtbNameOfBroker.DataType = xtb.xtb.eDataType.Numeric
+        Me.xtbNameOfBroker.DataType = xtb.xtb.eDataType.AlphaNumeric_Space
         Me.xtbNameOfBroker.DateMask = "dd/mm/yyyy"
         Me.xtbNameOfBroker.DecimalPlaces = CType(2, Short)
         Me.xtbNameOfBroker.DefaultText = ""

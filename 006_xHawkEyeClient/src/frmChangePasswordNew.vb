@@ -100,9 +100,9 @@ Public Class frmChangePasswordNew
         Dim bFirstChar As Boolean
         Try
 
-            Dim sOldPwd As String = Trim(xtbOldPwd.Text)
-            Dim sNewPwd As String = Trim(xtbNewPwd.Text)
-            Dim sConfirmPwd As String = Trim(xtbConfirmPwd.Text)
+            Dim sOldPwd As String = xtbOldPwd.Text
+            Dim sNewPwd As String = xtbNewPwd.Text
+            Dim sConfirmPwd As String = xtbConfirmPwd.Text
             nCharCount = 0
             nDigitCount = 0
             nSpaceCount = 0
@@ -204,7 +204,7 @@ Public Class frmChangePasswordNew
                 Me.Invoke(cb_StatusMsg, New Object() {stRes})
             Else
                 MsgBox(stRes.Msg)
-                bCanCloseForm = stRes.Success
+                bCanCloseForm = stRes.Success Or Not bCloseOnSuccess
                 If stRes.Success Then
                     If bCloseOnSuccess Then
                         Me.Close()

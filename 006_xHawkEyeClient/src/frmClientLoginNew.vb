@@ -89,6 +89,7 @@ Public Class frmClientLoginNew
             btnLogin.Enabled = False
             If PopulateServerDetails() = False Then
                 MsgBox(" Unable to populate Server Details.")
+                btnLogin.Enabled = True
                 Return
             End If
 
@@ -98,6 +99,7 @@ Public Class frmClientLoginNew
                 g_sServerLoginTime = Now.ToString("dd-MMM-yyyy hh:mm:ss tt")
                 If bRet = False Then
                     MsgBox(" Error in connecting Server.")
+                    btnLogin.Enabled = True
                 End If
                 SaveUserOptions()
             Else
@@ -372,13 +374,12 @@ Public Class frmClientLoginNew
                 g_oUserINFO.Loginid = g_sLoginId
                 g_oUserINFO.RemMe = chkRememberID.Checked
             End If
-            Me.Close()
-            g_objMDIMain.Text = System.Windows.Forms.Application.ProductName & " " & My.Application.Info.Version.ToString & " for " & g_sLoginId & " :: " & g_OLoginRes.AppName & " "
-            g_objMDIMain.Show()
-
             If IsNothing(g_objMDIMain) OrElse g_objMDIMain.IsDisposed Then
                 g_objMDIMain = New MDImain
             End If
+            Me.Close()
+            g_objMDIMain.Text = System.Windows.Forms.Application.ProductName & " " & My.Application.Info.Version.ToString & " for " & g_sLoginId & " :: " & g_OLoginRes.AppName & " "
+            g_objMDIMain.Show()
             SaveLastLoginDt(g_sLoginId)
             g_objMDIMain.mnuMain_ReconnectToRiskPertServer.Enabled = False
 

@@ -98,11 +98,10 @@ Partial Public Class frmClientRealTime
 
             If Me.m_ReportView = eReportViewType.TbCombinedHPYVenusSales Then
                 ' Trim applies only to the literal "' ", giving "'", so a factor of 1000 reads
-                ' "Figures In '1000' Refreshed at ...". The "hh" format is a 12-hour clock with no
-                ' AM/PM marker.
-                Me.Text = Me.Title + " :  Figures In '" & mdlRes_ClientCommon.g_iAmtDivideFactor & "' ".Trim + " Refreshed at " + Now.ToString("dd-MMM-yyyy hh:mm:ss")
+                ' "Figures In '1000' Refreshed at ...". The "HH" format is a 24-hour clock.
+                Me.Text = Me.Title + " :  Figures In '" & mdlRes_ClientCommon.g_iAmtDivideFactor & "' ".Trim + " Refreshed at " + Now.ToString("dd-MMM-yyyy HH:mm:ss")
             Else
-                Me.Text = Me.Title + " Refreshed at " + Now.ToString("dd-MMM-yyyy hh:mm:ss")
+                Me.Text = Me.Title + " Refreshed at " + Now.ToString("dd-MMM-yyyy HH:mm:ss")
             End If
 
         Catch ex As Exception

@@ -188,7 +188,7 @@ Partial Public Class frmClientRealTime
                 ' new client.
                 If ofrmClientpositionWithBOD Is Nothing OrElse ofrmClientpositionWithBOD.IsDisposed OrElse Not ofrmClientpositionWithBOD.Visible Then
                     ' A blank client code, after trimming, opens no new window.
-                    If (MouseRow <> -1 Or MouseRow <> 0) And strclientcode.Trim <> "" Then
+                    If (MouseRow <> -1 And MouseRow <> 0) And strclientcode.Trim <> "" Then
                         ' The BOD report is another instance of this same form, switched to the
                         ' BOD view through ReportView.
                         ofrmClientpositionWithBOD = New frmClientRealTime
@@ -242,7 +242,7 @@ Partial Public Class frmClientRealTime
                 ' disposed or hidden, and reused otherwise.
                 If ofrmClientpositionWithBODTM Is Nothing OrElse ofrmClientpositionWithBODTM.IsDisposed OrElse Not ofrmClientpositionWithBODTM.Visible Then
                     ' A blank client code, after trimming, opens no new window.
-                    If (MouseRow <> -1 Or MouseRow <> 0) And strclientcode.Trim <> "" Then
+                    If (MouseRow <> -1 And MouseRow <> 0) And strclientcode.Trim <> "" Then
                         ' This report is also an instance of this form, set to the
                         ' CmpClientpositionWithBODTM view.
                         ofrmClientpositionWithBODTM = New frmClientRealTime
@@ -295,7 +295,7 @@ Partial Public Class frmClientRealTime
                 ' hidden, and reused otherwise.
                 If ofrmCLPosnBODTM Is Nothing OrElse ofrmCLPosnBODTM.IsDisposed OrElse Not ofrmCLPosnBODTM.Visible Then
                     ' A blank client code, after trimming, opens no new window.
-                    If (MouseRow <> -1 Or MouseRow <> 0) And strclientcode.Trim <> "" Then
+                    If (MouseRow <> -1 And MouseRow <> 0) And strclientcode.Trim <> "" Then
                         ofrmCLPosnBODTM = New frmDevXReport
                         ofrmCLPosnBODTM.MdiParent = g_objMDIMain
                         ' Both source views open the same CmpCLPosnBODTMNEW view.
@@ -311,11 +311,11 @@ Partial Public Class frmClientRealTime
                     End If
                 Else
 
-                    ' Reuse path: only the client code is changed and the window raised. Unlike
-                    ' the two handlers above, no retrieve call is made here.
+                    ' Reuse path: the open window gets the new client code and is queried again.
                     ofrmCLPosnBODTM.xtbClientCode.Text = strclientcode.Trim
                     ofrmCLPosnBODTM.Show()
                     ofrmCLPosnBODTM.BringToFront()
+                    ofrmCLPosnBODTM.btnRetrive_Click(sender, e)
                 End If
             End If
         Catch ex As Exception

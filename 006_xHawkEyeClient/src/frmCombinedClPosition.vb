@@ -175,7 +175,7 @@ Partial Public Class frmCombinedClPosition
 
                 ShowActivity(Now.TimeOfDay.ToString & ": Data Complete --> PhysicalDelivey ", False, False)
                 UpdateTitlePopulateDone()
-                lblFilter1.Text = "Total Records : " & c1fgUpperGrid.Rows.Count - 2
+                lblFilter1.Text = "Total Records : " & c1fgUpperGrid.Rows.Count - 1
             End If
 
         Catch ex As Exception
@@ -360,10 +360,10 @@ Partial Public Class frmCombinedClPosition
     ''' </summary>
     Private Sub SelectLastRowCol()
         Try
-            If m_iPreRefreshCol > c1fgUpperGrid.Cols.Count Then
+            If m_iPreRefreshCol >= c1fgUpperGrid.Cols.Count Then
                 m_iPreRefreshCol = 0
             End If
-            If m_iPreRefreshRow > c1fgUpperGrid.Rows.Count Then
+            If m_iPreRefreshRow >= c1fgUpperGrid.Rows.Count Then
                 m_iPreRefreshRow = 0
             End If
             c1fgUpperGrid.Select(m_iPreRefreshRow, m_iPreRefreshCol)
@@ -413,9 +413,10 @@ Partial Public Class frmCombinedClPosition
                 Next
 
                 cmbGrpName.Items.AddRange(sPoupltCmbItems)
-                ' With no names added, the list is empty and setting index 0 raises an exception
-                ' that is logged below.
-                cmbGrpName.SelectedIndex = 0
+                ' With no names added, the list is empty and no index is selected.
+                If cmbGrpName.Items.Count > 0 Then
+                    cmbGrpName.SelectedIndex = 0
+                End If
 
                 UpdateTitlePopulateDone()
 

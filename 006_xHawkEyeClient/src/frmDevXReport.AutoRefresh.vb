@@ -126,6 +126,7 @@ Partial Public Class frmDevXReport
             If m_bEnableAutoRefresh = True Then
 
                 'Assign Elapsed handler
+                RemoveHandler g_Timer.Elapsed, AddressOf RefreshReports
                 AddHandler g_Timer.Elapsed, AddressOf RefreshReports
 
                 ' With an interval of 0 or less the handler is still attached but the timer is
@@ -161,6 +162,7 @@ Partial Public Class frmDevXReport
             End If
 
             'Assign Elapsed handler
+            RemoveHandler g_TimerAutoSave.Elapsed, AddressOf RefreshReports
             AddHandler g_TimerAutoSave.Elapsed, AddressOf RefreshReports
 
             If g_iAutoSaveIntvl > 0 Then
@@ -200,7 +202,7 @@ Partial Public Class frmDevXReport
     End Sub
 
     ''' <summary>
-    ''' Stopping leaves the Elapsed handler attached to the timer.
+    ''' Stopping also detaches the Elapsed handler from the timer.
     ''' </summary>
     Public Sub StopAutoSave()
         Try
@@ -208,6 +210,7 @@ Partial Public Class frmDevXReport
                 .Enabled = False
                 .Stop()
             End With
+            RemoveHandler g_TimerAutoSave.Elapsed, AddressOf RefreshReports
         Catch ex As Exception
             Call ErrorLog_Common(ex, MethodBase.GetCurrentMethod())
         End Try
@@ -251,12 +254,13 @@ Partial Public Class frmDevXReport
 
             Debug.Print(ReportView.ToString)
             ' Each tick clears the flag before requesting, so later ticks skip until it is set
-            ' True again. EnableAutoRefresh, EnableAutoSave and StartAutoSave set it here.
+            ' True again. EnableAutoRefresh, EnableAutoSave, StartAutoSave and the skipped PEX
+            ' case below set it here.
             If g_bCanReq4Data = True Then
                 g_bCanReq4Data = False
                 SetDataFormat()
                 ' Focused row is captured before the data request is sent.
-                m_iPreRefreshRow = GridView1.FocusedRowHandle
+                m_iPreRefreshRow = CInt(Me.Invoke(New Func(Of Integer)(Function() GridView1.FocusedRowHandle)))
                 ' m_bRefresh is set only when the auto-refresh timer is running and auto-refresh
                 ' is enabled. An auto-save tick alone leaves it unchanged.
                 If g_Timer.Enabled = True Then
@@ -273,11 +277,11 @@ Partial Public Class frmDevXReport
                 ElseIf ReportView = eReportViewType.PEXSumPosnSnapShotNew Then
 
                     ' For this report, when g_AutoRefresh is not 1 the tick ends with no request
-                    ' sent. g_bCanReq4Data is already False, so later ticks also do nothing until
-                    ' something sets it True again.
+                    ' sent. g_bCanReq4Data is set True again so later ticks can still request.
                     If g_AutoRefresh = 1 Then
                         SendReq4ReportsRefresh()
                     Else
+                        g_bCanReq4Data = True
                         Exit Sub
                     End If
                 Else

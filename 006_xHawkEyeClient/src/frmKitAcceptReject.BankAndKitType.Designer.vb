@@ -540,7 +540,7 @@ Partial Class frmKitAcceptReject
         xtbCity.BackColor = System.Drawing.Color.FromArgb(CType(191, Byte), CType(227, Byte), CType(247, Byte))
         xtbCity.BorderStyle1 = 1
         xtbCity.CaseType = xtb.xtb.eCaseType.eLower
-        xtbCity.DataType = xtb.xtb.eDataType.eNumber
+        xtbCity.DataType = xtb.xtb.eDataType.eCharacter
         xtbCity.DateMask = "dd-MMM-yyyy"
         xtbCity.DecimalPlaces = CType(0, Short)
         xtbCity.DefaultText = ""
@@ -913,7 +913,7 @@ Partial Class frmKitAcceptReject
         xtbPanNo.BackColor = System.Drawing.Color.FromArgb(CType(191, Byte), CType(227, Byte), CType(247, Byte))
         xtbPanNo.BorderStyle1 = 1
         xtbPanNo.CaseType = xtb.xtb.eCaseType.eUpper
-        xtbPanNo.DataType = xtb.xtb.eDataType.eNumber
+        xtbPanNo.DataType = xtb.xtb.eDataType.eCharacter
         xtbPanNo.DateMask = "dd-MMM-yyyy"
         xtbPanNo.DecimalPlaces = CType(0, Short)
         xtbPanNo.DefaultText = ""

@@ -606,7 +606,7 @@ Partial Class frmKitAcceptReject
         Me.xtbFaxNo.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.xtbFaxNo.BorderStyle1 = xtb.xtb.ExBorderStyle.Inset
         Me.xtbFaxNo.CaseType = xtb.xtb.eCaseType.NONE
-        Me.xtbFaxNo.DataType = xtb.xtb.eDataType.[Date]
+        Me.xtbFaxNo.DataType = xtb.xtb.eDataType.[Integer]
         Me.xtbFaxNo.DateMask = "dd-MMM-yyyy"
         Me.xtbFaxNo.DecimalPlaces = CType(0, Short)
         Me.xtbFaxNo.DefaultText = ""

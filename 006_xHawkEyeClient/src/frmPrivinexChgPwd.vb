@@ -307,6 +307,9 @@ Public Class frmPrivinexChgPwd
             txtOldPwd.Enabled = bEnable
             txtNewPwd.Enabled = bEnable
             txtConfPwd.Enabled = bEnable
+            txtOldPIN.Enabled = bEnable
+            txtNewPIN.Enabled = bEnable
+            txtConfPIN.Enabled = bEnable
             ' With both buttons disabled, no second request can be sent until a reply comes.
             btnDone.Enabled = bEnable
             btnCancel.Enabled = bEnable

@@ -50,9 +50,9 @@ Partial Public Class frmRMSReports
                     Case mdlStructures.eReportViewType.PendingDems, mdlStructures.eReportViewType.PendingDemsSeries, mdlStructures.eReportViewType.DormantReport
                         strClientCode = CType(cfgReport.Rows(m_iCurrRow).Item("ClientCode"), String).Trim
                     Case mdlStructures.eReportViewType.ClientAccwise_OC_MarginAsOnDate, mdlStructures.eReportViewType.DeliveryListScriptwise
-                        ' For these two views, the value passed on as the client code is the scrip
-                        ' name from the row.
-                        strClientCode = CType(cfgReport.Rows(m_iCurrRow).Item("Scrip Name"), String).Trim
+                        ' For these two views, the value passed on as the client code is the client
+                        ' code from the row.
+                        strClientCode = CType(cfgReport.Rows(m_iCurrRow).Item("ClientCode"), String).Trim
                     Case mdlStructures.eReportViewType.TerminalwiseBCashClient, mdlStructures.eReportViewType.TerminalwiseNCashClient, mdlStructures.eReportViewType.TerminalwiseNFNOClient, _
                          mdlStructures.eReportViewType.TerminalwiseCoClient, mdlStructures.eReportViewType.ActCashMarginwise
                         strClientCode = CType(cfgReport.Rows(m_iCurrRow).Item("ClientCode"), String).Trim
@@ -224,9 +224,8 @@ Partial Public Class frmRMSReports
     End Sub
 
     ''' <summary>
-    ''' Opens or refreshes the client-wise NSE cash terminal summary. Unlike the BSE and NFNO
-    ''' handlers, this one filters no rows by exchange, so a terminal ID from any exchange row of
-    ''' MarginwiseClient_AllExch is passed on.
+    ''' Opens or refreshes the client-wise NSE cash terminal summary. Like the NFNO handler, this
+    ''' one skips the rows of MarginwiseClient_AllExch that belong to another exchange.
     ''' </summary>
     Private Sub cmnuNCashTerminalwiseCl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuNCashTerminalwiseCl.Click
         Try
@@ -238,7 +237,11 @@ Partial Public Class frmRMSReports
                         strTerminalID = CType(cfgReport.Rows(m_iCurrRow).Item("Terminal ID"), String).Trim
                     Case eReportViewType.TerminalwiseClientPosition_NCash
                         strTerminalID = CType(cfgReport.Rows(m_iCurrRow).Item("Terminal ID"), String).Trim
-                    Case eReportViewType.NCash_MarginwiseClient, eReportViewType.IncmpCashMarginwise, eReportViewType.MarginwiseClient_AllExch
+                    Case eReportViewType.NCash_MarginwiseClient, eReportViewType.IncmpCashMarginwise
+                        strTerminalID = CType(cfgReport.Rows(m_iCurrRow).Item("TerminalID"), String).Trim
+                    Case eReportViewType.MarginwiseClient_AllExch
+                        strExch = CType(cfgReport.Rows(m_iCurrRow).Item("Exchange"), String).Trim
+                        If strExch = "BSE Cash" OrElse strExch = "NSE FNO" Then Exit Sub
                         strTerminalID = CType(cfgReport.Rows(m_iCurrRow).Item("TerminalID"), String).Trim
                     Case eReportViewType.Terminalwise_ActiveClient
                         strTerminalID = CType(cfgReport.Rows(m_iCurrRow).Item("TerminalID"), String).Trim

@@ -163,6 +163,7 @@ Partial Public Class frmRMSReports
                         End If
                     Else
                         ofrmTBSECashTO.Show()
+                        ofrmTBSECashTO.BringToFront()
                         ofrmTBSECashTO.PerformRetriveData()
                     End If
                 ElseIf CStr(cfgReport.Rows(m_iCurrRow).Item("Segment")).Trim = "NSE CASH" Then
@@ -360,7 +361,7 @@ Partial Public Class frmRMSReports
                         ' The position request is sent on both the new-window path and the reuse
                         ' path, so every click sends one RequestCashPosition for the chosen code.
                         SendData2Server(New ClientPosnRequest() With {.ClientCode = sClientCode.Trim, .LoginID = GetLoginIDForDataReq.Trim, .Segment = "B"}, MessageCodes.RequestCashPosition, -1)
-                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise Bse Cash Position Request :: " & Me.sClientCode, False, False)
+                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise Bse Cash Position Request :: " & sClientCode.Trim, False, False)
                     End If
                 Else
                     With ofrmCombinedCashQty
@@ -374,7 +375,7 @@ Partial Public Class frmRMSReports
                         ofrmCombinedCashQty.SendReportRequest()
                     End With
                     SendData2Server(New ClientPosnRequest() With {.ClientCode = sClientCode.Trim, .LoginID = GetLoginIDForDataReq.Trim, .Segment = "B"}, MessageCodes.RequestCashPosition, -1)
-                    ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise Bse Cash Position Request :: " & Me.sClientCode, False, False)
+                    ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise Bse Cash Position Request :: " & sClientCode.Trim, False, False)
                 End If
             End If
 

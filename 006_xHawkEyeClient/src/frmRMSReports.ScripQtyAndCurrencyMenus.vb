@@ -98,7 +98,7 @@ Partial Public Class frmRMSReports
                     objClientReq.LoginID = GetLoginIDForDataReq().Trim()
                     objClientReq.Segment = "N"
                     SendData2Server(objClientReq, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST, -1)
-                    ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE Cash Position Request :: " + sClientCode, False, False)
+                    ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE Cash Position Request :: " + sClientCd.Trim, False, False)
                 Else
                     If ((m_iCurrRow <> -1) Or (m_iCurrRow <> 0)) And sClientCd.Trim <> "" Then
                         ofrmCombinedCashQty = New frmCombinedClPosition()
@@ -120,7 +120,7 @@ Partial Public Class frmRMSReports
                         objClientReq.LoginID = GetLoginIDForDataReq().Trim()
                         objClientReq.Segment = "N"
                         SendData2Server(objClientReq, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST, -1)
-                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE Cash Position Request :: " + sClientCode, False, False)
+                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE Cash Position Request :: " + sClientCd.Trim, False, False)
                     End If
                 End If
             End If
@@ -242,7 +242,7 @@ Partial Public Class frmRMSReports
                         objClientReq.LoginID = GetLoginIDForDataReq().Trim()
 
                         SendData2Server(objClientReq, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST_F_SCRIPWISE, -1)
-                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE FNO Position Request :: " + sClientCode, False, False)
+                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE FNO Position Request :: " + sSeries.Trim, False, False)
                     End If
                 Else
                     ' When both the scrip code and the series are present, a new window is opened
@@ -263,7 +263,7 @@ Partial Public Class frmRMSReports
                             objClientReq.ClientCode = sSeries.Trim
                             objClientReq.LoginID = GetLoginIDForDataReq().Trim()
                             SendData2Server(objClientReq, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST_F_SCRIPWISE, -1)
-                            ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE FNO Position Request :: " + sClientCode, False, False)
+                            ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE FNO Position Request :: " + sSeries.Trim, False, False)
                         End If
                     Else
                         ' When only the scrip code is present, the window is opened and loaded

@@ -205,6 +205,8 @@ Namespace xHawkEyeClient
 
                         Case ePandLView, eCashCommoditySegmentWise, eCashSectorWiseClientExposure, eCLPosnWithOpenSellQty_Profit, eCLPosnWithOpenSellQty_Loss, eFutureCLPosn, eCKV_ClientExposure, eCKV_ClientsBrok_Static, eCKV_INC_EXC_Brok_Static, eCKV_Clients_With_ChangedSlab, eCKV_Clients_With_Inc_Slab, eCKV_Clients_With_Dec_Slab, CrossMarginOpenPosition, eFullMarginShortfallReport, eCLPosnWithOpenSellQty_Settled, eFullMarginClientExposure, eCLPosnWithOpenSellQty_Loss_Settled, ConsolidatedROFOVROrder, eApplicableBrokerage, eOpenPositionBrokerage_OpeningVR, eOpenPositionBrokerage_ClosingVR, eApplicableBrokerage_Incremental, eApplicableBrokerage_Percent_Incremental, eApplicableBrokerage_Incremental_Gainers, eApplicableBrokerage_Incremental_Losers, eSEBI_INTERNAL_brokerageReport, rptFinancePayin, rptFinancePayout, eMemberTurnOverReport, eCLPosn_ShortValue
 
+                            szClientCode = CfgReport.Rows(m_iCurrRow).Item("ClientCode").ToString.Trim
+
                         Case CLPosn_User
 
                             szClientCode = CfgReport.Rows(m_iCurrRow).Item("Client Code").ToString.Trim

@@ -49,6 +49,7 @@ Partial Public Class frmSummary
                     Case eReportViewType.ScripWiseOpenInterest_MCXSX
                         ' For NSE CASH rows neither value is read from the row.
                         If CStr(CfgReport.Rows(m_iCurrRow)("Exchange")).Trim = "NSE CASH" Then
+                            Exit Sub
                         Else
                             sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("ScripName")).Trim
                             sSymbolSeries = ""
@@ -218,8 +219,8 @@ Partial Public Class frmSummary
         Try
             Dim sTerminalID As String = Nothing
 
-            ' This handler does not call validselect before reading the row.
-            If m_iCurrRow <> -1 Or m_iCurrRow <> 0 Then
+            ' This handler does not call validselect; it skips no row (-1) and the header row (0).
+            If m_iCurrRow <> -1 And m_iCurrRow <> 0 Then
                 Select Case m_ReportView
                     Case eReportViewType.ClientWiseTerminalSummary_NSECurr
                         ' The column is named "TerminalID" in this layout and "Terminal ID" in the
@@ -238,7 +239,7 @@ Partial Public Class frmSummary
                 Else
                     ofrmCUClWiseTerminalSummary = New frmClientRealTime()
                     ofrmCUClWiseTerminalSummary.MdiParent = g_objMDIMain
-                    ofrmCUClWiseTerminalSummary.ReportView = eReportViewType.ClientRealTime_BODPositionNSECURR_UserDefined_Downtrend
+                    ofrmCUClWiseTerminalSummary.ReportView = eReportViewType.NSECurrClWiseTerminalSummary
                     g_objMDIMain.mnuCurrency_NSECurrency_ClWiseTerminalSummary.Enabled = False
                     ofrmCUClWiseTerminalSummary.Title = "Client Wise NSE Currency Terminal Summary"
                 End If

@@ -890,7 +890,7 @@ Partial Class frmTabKitTransaction
         Me.dtpDate_SH.CustomFormat = "dd-MMM-yyyy"
         Me.dtpDate_SH.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpDate_SH.Location = New System.Drawing.Point(459, 131)
-        Me.dtpDate_SH.MinDate = New Date(1980, 1, 1, 0, 0, 0, 0)
+        Me.dtpDate_SH.MinDate = System.Windows.Forms.DateTimePicker.MinimumDateTime
         Me.dtpDate_SH.Name = "dtpDate_SH"
         Me.dtpDate_SH.Size = New System.Drawing.Size(150, 21)
         Me.dtpDate_SH.TabIndex = 37

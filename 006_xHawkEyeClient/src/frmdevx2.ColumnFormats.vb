@@ -214,7 +214,7 @@ Partial Public Class frmdevx2
                 FormatDevXCol(GridView2.Columns.Item("SettlementPrice"), g_NUMFORMAT)
                 FormatDevXCol(GridView2.Columns.Item("DeliveryValue (Contract Level)"), g_AMTFORMAT)
                 FormatDevXCol(GridView2.Columns.Item("DeliveryMargin"), g_AMTFORMAT)
-                FormatDevXCol(GridView2.Columns.Item("DeliveryPositionNetContractLevel"), g_AMTFORMAT)
+                FormatDevXCol(GridView2.Columns.Item("DeliveryPositionNetContractLevel"), g_NUMFORMAT)
                 FormatDevXCol(GridView2.Columns.Item("DeliveryValueNetContractLevel"), g_AMTFORMAT)
                 FormatDevXCol(GridView2.Columns.Item("Exp Mgn"), g_AMTFORMAT)
                 FormatDevXCol(GridView2.Columns.Item("TotalMargin"), g_AMTFORMAT)

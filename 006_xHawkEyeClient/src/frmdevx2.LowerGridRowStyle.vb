@@ -17,16 +17,14 @@ Partial Public Class frmdevx2
                 ' Group rows have negative handles and no quantity cell of their own, so they keep
                 ' default styling.
                 If e.RowHandle >= 0 Then
-                    Dim category As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("Net_Qty"))
-                    ' This converts the display text, not the cell value, so empty or non-numeric
-                    ' text throws, goes to the catch, and the row keeps its default colour.
-                    If CType(category, Double) < 0 Then
+                    Dim category As Object = View.GetRowCellValue(e.RowHandle, View.Columns("Net_Qty"))
+                    ' This converts the cell value, not the display text, so an empty cell is
+                    ' treated as non-negative.
+                    If category IsNot Nothing AndAlso Not IsDBNull(category) AndAlso CType(category, Double) < 0 Then
                         e.Appearance.ForeColor = Color.Red
-                        ' These options belong to all of GridView2, not this row, so the first
-                        ' negative row turns off alternate shading for every row, and nothing here
-                        ' turns it back on.
-                        GridView2.OptionsView.EnableAppearanceEvenRow = False
-                        GridView2.OptionsView.EnableAppearanceOddRow = False
+                        ' Give only this row the plain row background instead of the alternate
+                        ' shading.
+                        e.Appearance.BackColor = View.PaintAppearance.Row.BackColor
                     Else
                         e.Appearance.ForeColor = Color.Black
                     End If
@@ -37,11 +35,10 @@ Partial Public Class frmdevx2
             If m_ReportView = eReportViewType.TradeWiseEntryExitSationary Then
                 Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
                 If e.RowHandle >= 0 Then
-                    Dim category As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("NetQty"))
-                    If CType(category, Double) < 0 Then
+                    Dim category As Object = View.GetRowCellValue(e.RowHandle, View.Columns("NetQty"))
+                    If category IsNot Nothing AndAlso Not IsDBNull(category) AndAlso CType(category, Double) < 0 Then
                         e.Appearance.ForeColor = Color.Red
-                        GridView2.OptionsView.EnableAppearanceEvenRow = False
-                        GridView2.OptionsView.EnableAppearanceOddRow = False
+                        e.Appearance.BackColor = View.PaintAppearance.Row.BackColor
                     Else
                         e.Appearance.ForeColor = Color.Black
                     End If
@@ -51,11 +48,10 @@ Partial Public Class frmdevx2
             If m_ReportView = eReportViewType.EntityNetLiveTotalHorizontd Then
                 Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
                 If e.RowHandle >= 0 Then
-                    Dim category As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns("NetQty"))
-                    If CType(category, Double) < 0 Then
+                    Dim category As Object = View.GetRowCellValue(e.RowHandle, View.Columns("NetQty"))
+                    If category IsNot Nothing AndAlso Not IsDBNull(category) AndAlso CType(category, Double) < 0 Then
                         e.Appearance.ForeColor = Color.Red
-                        GridView2.OptionsView.EnableAppearanceEvenRow = False
-                        GridView2.OptionsView.EnableAppearanceOddRow = False
+                        e.Appearance.BackColor = View.PaintAppearance.Row.BackColor
                     Else
                         ' Only this layout shows non-negative rows in blue.
                         e.Appearance.ForeColor = Color.Blue

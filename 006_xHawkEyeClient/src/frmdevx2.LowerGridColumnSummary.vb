@@ -37,10 +37,10 @@ Partial Public Class frmdevx2
                 GridView2.Columns("SellQty").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("SellQty").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("BuyAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("BuyAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("BuyAvgRate").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("SellAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("SellAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("SellAvgRate").SummaryItem.DisplayFormat = "{0:n2}"
 
                 ' This view's net quantity column is "Net_Qty", while the other views use
@@ -66,10 +66,10 @@ Partial Public Class frmdevx2
                 GridView2.Columns("BOD").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("BOD").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("Rate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("Rate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("Rate").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("LTP").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("LTP").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("LTP").SummaryItem.DisplayFormat = "{0:n2}"
 
 
@@ -82,20 +82,20 @@ Partial Public Class frmdevx2
                 GridView2.Columns("BOD").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("BOD").SummaryItem.DisplayFormat = "{0}"
 
-                GridView2.Columns("Rate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("Rate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("Rate").SummaryItem.DisplayFormat = "{0:n2}"
 
                 GridView2.Columns("BuyQty").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("BuyQty").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("BuyAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("BuyAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("BuyAvgRate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
                 GridView2.Columns("SellQty").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("SellQty").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("SellAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("SellAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("SellAvgRate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
@@ -148,7 +148,7 @@ Partial Public Class frmdevx2
                 GridView2.Columns("SPECIAL Mgn").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("SPECIAL Mgn").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("LTP").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("LTP").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("LTP").SummaryItem.DisplayFormat = "{0:n2}"
 
             ElseIf m_ReportView = eReportViewType.AjEnerView Then
@@ -160,27 +160,27 @@ Partial Public Class frmdevx2
                 GridView2.Columns("BOD").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("BOD").SummaryItem.DisplayFormat = "{0}"
 
-                GridView2.Columns("Rate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("Rate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("Rate").SummaryItem.DisplayFormat = "{0:n2}"
 
                 GridView2.Columns("BuyQty").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("BuyQty").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("BuyAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("BuyAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("BuyAvgRate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
                 GridView2.Columns("SellQty").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("SellQty").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("SellAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("SellAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("SellAvgRate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
                 GridView2.Columns("NetQty").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("NetQty").SummaryItem.DisplayFormat = "{0}"
 
-                GridView2.Columns("LastRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("LastRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("LastRate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
@@ -218,7 +218,7 @@ Partial Public Class frmdevx2
                 GridView2.Columns("AddExpMgn").SummaryItem.DisplayFormat = "{0:n2}"
 
 
-                GridView2.Columns("StrikePrice").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("StrikePrice").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("StrikePrice").SummaryItem.DisplayFormat = "{0:n2}"
 
                 GridView2.Columns("TotalMargin").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
@@ -260,14 +260,14 @@ Partial Public Class frmdevx2
                 GridView2.Columns("BuyValue").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("BuyValue").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("BuyAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("BuyAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("BuyAvgRate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
                 GridView2.Columns("M2M").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("M2M").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("Rate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("Rate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("Rate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
@@ -283,7 +283,7 @@ Partial Public Class frmdevx2
                 GridView2.Columns("Booked").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("Booked").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("LastRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("LastRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("LastRate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
@@ -294,7 +294,7 @@ Partial Public Class frmdevx2
                 GridView2.Columns("SellValue").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("SellValue").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("SellAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("SellAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("SellAvgRate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
@@ -334,7 +334,7 @@ Partial Public Class frmdevx2
                 GridView2.Columns("shorfall_Del_margin").SummaryItem.DisplayFormat = "{0:n2}"
 
 
-                GridView2.Columns("SettlementPrice").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("SettlementPrice").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("SettlementPrice").SummaryItem.DisplayFormat = "{0:n2}"
 
 
@@ -349,14 +349,14 @@ Partial Public Class frmdevx2
                 GridView2.Columns("BuyValue").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("BuyValue").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("BuyAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("BuyAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("BuyAvgRate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
                 GridView2.Columns("M2M").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("M2M").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("Rate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("Rate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("Rate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
@@ -370,7 +370,7 @@ Partial Public Class frmdevx2
                 GridView2.Columns("Booked").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("Booked").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("LastRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("LastRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("LastRate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
@@ -381,7 +381,7 @@ Partial Public Class frmdevx2
                 GridView2.Columns("SellValue").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 GridView2.Columns("SellValue").SummaryItem.DisplayFormat = "{0:n2}"
 
-                GridView2.Columns("SellAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("SellAvgRate").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("SellAvgRate").SummaryItem.DisplayFormat = "{0:n2}"
 
 
@@ -431,7 +431,7 @@ Partial Public Class frmdevx2
                 GridView2.Columns("PeakCashMgn").SummaryItem.DisplayFormat = "{0:n2}"
 
 
-                GridView2.Columns("StrikePrice").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                GridView2.Columns("StrikePrice").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.None
                 GridView2.Columns("StrikePrice").SummaryItem.DisplayFormat = "{0:n2}"
 
 

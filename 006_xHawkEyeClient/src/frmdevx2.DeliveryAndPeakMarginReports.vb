@@ -54,7 +54,6 @@ Partial Public Class frmdevx2
                             .Rows(i)("LossOnShortSell") = Math.Round(Conv2Dbl(.Rows(i)("LossOnShortSell")) / (100 * g_iAmtDivideFactor), 0)
                             .Rows(i)("Cover%") = Math.Round(Conv2Dbl(.Rows(i)("Cover%")) / (100 * g_iAmtDivideFactor), 0)
                             .Rows(i)("CFS") = Math.Round(Conv2Dbl(.Rows(i)("CFS")) / (100 * g_iAmtDivideFactor), 0)
-                            .Rows(i)("LossOnShortSell") = Math.Round(Conv2Dbl(.Rows(i)("LossOnShortSell")) / (100 * g_iAmtDivideFactor), 0)
 
                         End If
                     Next

@@ -223,8 +223,6 @@ Partial Public Class frmdevx2
                 ' schema, not from a previous report's.
                 GridView1.Columns.Clear()
 
-                GridView1.BestFitColumns()
-
                 UpdateTitlePopulatingData()
 
                 GridView1.ActiveFilterEnabled = True
@@ -250,6 +248,8 @@ Partial Public Class frmdevx2
                     ' of the setup, including the saved layout, is skipped.
                     GridView1.Columns("xToken").Visible = False
                 Next
+
+                GridView1.BestFitColumns()
 
                 ' Restoring after the formatting above lets the saved layout override those
                 ' defaults wherever the layout covers the same settings.

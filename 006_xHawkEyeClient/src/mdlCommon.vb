@@ -97,10 +97,10 @@ Namespace xHawkEyeClient
         Public Const csCurrAMTFORMAT As String = "##,##0.0000 ;-##,##0.0000"       'Format for Currency Calculations
 
         ''' <summary>
-        ''' Unlike the other cs patterns, this one brackets negatives and matches cAMTFORMATdgcx
-        ''' character for character, so choosing either gives the same text.
+        ''' Like the other cs patterns, this one shows negatives with a minus sign, with five
+        ''' decimals as in cAMTFORMATdgcx: -12.345678 shows "-12.34568".
         ''' </summary>
-        Public Const csAMTFORMATdgcx As String = "##,##0.00000 ;(##,##0.00000)"     '//For Commodity Calculations
+        Public Const csAMTFORMATdgcx As String = "##,##0.00000 ;-##,##0.00000"     '//For Commodity Calculations
         ''' <summary>
         ''' There is no comma between placeholders, so output is never grouped: 1234567.8 shows
         ''' "1234567.80 " and -1234567.8 shows "(1234567.80)".

@@ -339,9 +339,9 @@ Partial Public Module mdlRes_ClientCommon
                     ' OrElse stops early on the first two cases, so Visible is never read on a
                     ' missing or disposed form.
                     If (Not ofrmCommodityPosnNew Is Nothing AndAlso Not ofrmCommodityPosnNew.IsDisposed) = False OrElse ofrmCommodityPosnNew.Visible = False Then
-                        ' The segment is fixed when the window is built. A visible window created
-                        ' by the BSECOMM monitor is reused here as is, because both monitors share
-                        ' this variable.
+                        ' The segment is set when the window is built. A visible window created
+                        ' by the BSECOMM monitor is reused below and switched to this segment,
+                        ' because both monitors share this variable.
                         ofrmCommodityPosnNew = New frmDevxReportsNew(GetLoginIDForDataReq().Trim, eReportViewType.eCMTMClientPosn, MsgCodes, xCommonStruct.Custom.ExchSegment.NSECOMM)
                         ofrmCommodityPosnNew.MdiParent = g_objMDIMain
                         ofrmCommodityPosnNew.Title = "Commodity Client Position"
@@ -358,6 +358,7 @@ Partial Public Module mdlRes_ClientCommon
                         ' Restores a minimized or maximized window before the new request
                         ' refreshes it.
                         ofrmCommodityPosnNew.WindowState = FormWindowState.Normal
+                        ofrmCommodityPosnNew.Seg = xCommonStruct.Custom.ExchSegment.NSECOMM
                         SendData2Server(ReqStru, MsgCodes, -1)
                     End If
                 Case MessageCodes.CMTM_CLIENT_MRG_DATA_REQ  'sending report
@@ -377,6 +378,7 @@ Partial Public Module mdlRes_ClientCommon
                         ofrmCommodityMarginNew.Show()
                         ofrmCommodityMarginNew.BringToFront()
                         ofrmCommodityMarginNew.WindowState = FormWindowState.Normal
+                        ofrmCommodityMarginNew.Seg = xCommonStruct.Custom.ExchSegment.NSECOMM
                         SendData2Server(ReqStru, MsgCodes, -1)
                     End If
 
@@ -460,7 +462,7 @@ Partial Public Module mdlRes_ClientCommon
             Select Case MsgCodes
                 Case MessageCodes.CMTM_CLIENT_POSN_DATA_REQ  'sending report
                     ' Same reuse rule as the NSECOMM monitor. A visible window built for NSECOMM
-                    ' keeps its NSECOMM segment here.
+                    ' is reused and switched to the BSECOMM segment here.
                     If (Not ofrmCommodityPosnNew Is Nothing AndAlso Not ofrmCommodityPosnNew.IsDisposed) = False OrElse ofrmCommodityPosnNew.Visible = False Then
                         ofrmCommodityPosnNew = New frmDevxReportsNew(GetLoginIDForDataReq().Trim, eReportViewType.eCMTMClientPosn, MsgCodes, xCommonStruct.Custom.ExchSegment.BSECOMM)
                         ofrmCommodityPosnNew.MdiParent = g_objMDIMain
@@ -475,6 +477,7 @@ Partial Public Module mdlRes_ClientCommon
                         ofrmCommodityPosnNew.Show()
                         ofrmCommodityPosnNew.BringToFront()
                         ofrmCommodityPosnNew.WindowState = FormWindowState.Normal
+                        ofrmCommodityPosnNew.Seg = xCommonStruct.Custom.ExchSegment.BSECOMM
                         SendData2Server(ReqStru, MsgCodes, -1)
                     End If
 
@@ -495,6 +498,7 @@ Partial Public Module mdlRes_ClientCommon
                         ofrmCommodityMarginNew.Show()
                         ofrmCommodityMarginNew.BringToFront()
                         ofrmCommodityMarginNew.WindowState = FormWindowState.Normal
+                        ofrmCommodityMarginNew.Seg = xCommonStruct.Custom.ExchSegment.BSECOMM
                         SendData2Server(ReqStru, MsgCodes, -1)
                     End If
             End Select

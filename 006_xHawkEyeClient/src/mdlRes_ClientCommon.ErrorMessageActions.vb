@@ -1282,7 +1282,7 @@ Partial Public Module mdlRes_ClientCommon
                mdlCommon.ShowErrMsg(oFrmElmeVexPriviNex, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.TradeRequest
                mdlCommon.ShowErrMsg(ofrmTradeFile, oErrorMessage.ErrorMessage.Trim)
-            Case MessageCodes.MarketWidePosnLimit
+            Case MessageCodes.MarketWidePosnLimit1
                mdlCommon.ShowErrMsg(ofrmMarketWidePosnLimit1, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.TurnOverReportBseNew
                mdlCommon.ShowErrMsg(ofrmTradeFile, oErrorMessage.ErrorMessage.Trim)
@@ -1430,7 +1430,7 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmClientWiseUncoveredReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ZoneWiseUncovereReport
                ShowErrMsg(oFrmBranchORZoneWiseUncoveredReport, oErrorMessage.ErrorMessage.Trim)
-            Case MessageCodes.ClientWiseScripWiseMargin
+            Case MessageCodes.ClientWiseScripWiseVarMgn
                ShowErrMsg(oFrmClientWiseScripWiseVarMgn, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ClientExposureReport
                ShowErrMsg(oFrmClientExposureReport, oErrorMessage.ErrorMessage.Trim)

@@ -163,8 +163,8 @@ Partial Module mdlRes_NewDTHandling
                     ' PopulateArbitrageReport1File always receives one shape.
                     Dim ltb As DataTable = stDt.dt
                     lds = New DataSet
-                    lds.Tables.Add(ltb)
                     If Not IsNothing(ltb) Then
+                        lds.Tables.Add(ltb)
                         If Not IsNothing(oFrmArbitrageReport1) Then
                             oFrmArbitrageReport1.PopulateArbitrageReport1File(lds)
                         End If

@@ -41,6 +41,8 @@ Public Class CloseButton
             ' each axis; Me sizes stand in for Button1's because OnResize keeps them equal.
             .DrawLine(pen, Me.m_ButtonPadding + Me.m_Offset, Me.m_ButtonPadding + Me.m_Offset, Me.Width - (Me.m_ButtonPadding * 2), Me.Height - (Me.m_ButtonPadding * 2))
             .DrawLine(pen, Me.m_ButtonPadding + Me.m_Offset, Me.Height - (Me.m_ButtonPadding * 2), Me.Width - (Me.m_ButtonPadding * 2), Me.m_ButtonPadding + Me.m_Offset)
+            pen.Dispose()
+            brush.Dispose()
         End With
     End Sub
 

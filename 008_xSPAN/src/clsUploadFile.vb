@@ -92,7 +92,10 @@ Public Class clsUploadFile
                 dTm = Now
 
                 ' PopulateDT returns False after any error, so nothing is bulk-copied.
-                If Not PopulateDT(dt) Then Return False
+                If Not PopulateDT(dt) Then
+                    m_sErrMsg = "Upload failed for " & m_sMsg
+                    Return False
+                End If
                 RaiseEvent UpdateStatus(m_sMsg & " - Populated DataTable in " & Now.Subtract(dTm).TotalSeconds & " secs")
 
                 dTm = Now
@@ -226,6 +229,7 @@ Public Class clsUploadFile
             fs.Close()
             Return True
         Catch ex As Exception
+            If Not fs Is Nothing Then fs.Close()
             MsgBox(ex.ToString)
             ErrorLog(ex)
         End Try

@@ -223,7 +223,9 @@ Public Class frmMasterImport
         Try
             If Me.InvokeRequired Then
                 Dim dgIncrementPgbCls As New dgIncrementPgb(AddressOf IncrementPgb)
-                Me.Invoke(dgIncrementPgbCls, New Object() {iStep, iCnt})
+                Dim oArgs As Object() = New Object() {iStep, iCnt}
+                Me.Invoke(dgIncrementPgbCls, oArgs)
+                iCnt = CInt(oArgs(1))
             Else
                 ' Only every iStep-th call moves the bar. With a step of 20, it moves at counts 0,
                 ' 20, 40 and so on. The caller keeps iCnt and passes the step returned by InitPgb.

@@ -164,11 +164,16 @@ Partial Public Module mdlSPAN
                             ' example, with Jan +10 at 100 and Feb -4 at 105, both legs get
                             ' HedgedQty 4 and Jan's price becomes 0, so only 4 x 105 x rate / 100
                             ' is charged. A zeroed price stays zero for the rest of that leg's
-                            ' pairings and for the charge.
+                            ' pairings and for the charge. An earlier month that already carries
+                            ' offsets keeps its price and leaves this offset out of its HedgedQty.
                             If (HedgedExp.OrgPrice > objHedgedExp2_1.OrgPrice) Then
                                 objHedgedExp2_1.OrgPrice = 0
                             Else
-                                HedgedExp.OrgPrice = 0
+                                If HedgedExp.HedgedQty > hedgeQty Then
+                                    HedgedExp.HedgedQty = HedgedExp.HedgedQty - hedgeQty
+                                Else
+                                    HedgedExp.OrgPrice = 0
+                                End If
                             End If
                         End If
                         ' OpenQty records the quantity still unoffset after each pairing.
@@ -210,8 +215,8 @@ Partial Public Module mdlSPAN
     End Function
 
     ''' <summary>
-    ''' Groups rows by month as CalcIMSpreadNCDEXOLD does, but each pairing reduces only the
-    ''' higher-priced leg and no price is zeroed.
+    ''' Groups rows by month as CalcIMSpreadNCDEXOLD does, but each pairing marks only the
+    ''' higher-priced leg hedged and no price is zeroed.
     ''' </summary>
     Private Function CalcIMSpreadNCDEX20160304(ByVal dt As DataTable, Optional bLastRate4Exp As Boolean = False) As Double
         Dim dNetVar As Double = 0
@@ -337,11 +342,12 @@ Partial Public Module mdlSPAN
                         bExpiryDone = False
                         If hedgedQty Then
                             hedgeQty = CInt(System.Math.Min(System.Math.Abs(HedgedExp.Qty), System.Math.Abs(objHedgedExp2_1.Qty)))
-                            ' Only the leg with the higher price is reduced and marked hedged; the
-                            ' other keeps its full quantity for pairing with later months. Equal
-                            ' prices reduce the later month. For example, with Jan +10 at 100 and
-                            ' Feb -4 at 105, Feb drops to 0 with HedgedQty 4, Jan stays +10, and
-                            ' the charge is 4 x 105 x rate / 100.
+                            ' Only the leg with the higher price is marked hedged. The earlier leg
+                            ' is always reduced by the offset; a lower-priced later leg keeps its
+                            ' full quantity for pairing with later months. Equal prices mark the
+                            ' later month. For example, with Jan +10 at 100 and Feb -4 at 105, Feb
+                            ' drops to 0 with HedgedQty 4, Jan drops to +6, and the charge is
+                            ' 4 x 105 x rate / 100.
                             If (HedgedExp.OrgPrice > objHedgedExp2_1.OrgPrice) Then
                                 If HedgedExp.Qty > 0 Then
                                     HedgedExp.Qty = HedgedExp.Qty - hedgeQty
@@ -357,9 +363,14 @@ Partial Public Module mdlSPAN
                                     objHedgedExp2_1.Qty = objHedgedExp2_1.Qty + hedgeQty
                                 End If
                                 objHedgedExp2_1.HedgedQty = objHedgedExp2_1.HedgedQty + hedgeQty
-                                ' The scan stops once the later leg's total offset equals the
-                                ' earlier leg's quantity, which this branch does not reduce.
-                                bExpiryDone = ((HedgedExp.Qty - objHedgedExp2_1.HedgedQty) = 0)
+                                ' The earlier leg's quantity drops by the offset, and the scan
+                                ' stops once it is used up.
+                                If HedgedExp.Qty > 0 Then
+                                    HedgedExp.Qty = HedgedExp.Qty - hedgeQty
+                                Else
+                                    HedgedExp.Qty = HedgedExp.Qty + hedgeQty
+                                End If
+                                bExpiryDone = (HedgedExp.Qty = 0)
                             End If
                         End If
                         objHedgedExp2_1.OpenQty = objHedgedExp2_1.Qty

@@ -152,12 +152,14 @@ Partial Public Module mdlSPAN
                             Else
                                 If JJ.Qty > 0 Then
                                     JJ.Qty -= HQ
+                                    II.Qty += HQ
                                 Else
                                     '--- To handle short positions, -VE reported if +VE value is added, need to & from to sustain -VE -- 190920
                                     JJ.Qty += HQ
+                                    II.Qty -= HQ
                                 End If
                                 JJ.HedgedQty += HQ
-                                bDeleted = (II.Qty - JJ.HedgedQty = 0)
+                                bDeleted = (II.Qty = 0)
                             End If
                         End If
                         ' JJ is written back on every pass, so the outer loop sees the reduced

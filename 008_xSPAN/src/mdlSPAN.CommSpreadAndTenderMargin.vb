@@ -151,8 +151,8 @@ Partial Public Module mdlSPAN
             For k = sArralExp.Length - 1 To 0 Step -1
                 dMatSpr = dArrSpr(k)
                 ' From the last maturity backwards, each maturity nets against every
-                ' opposite-signed one by the smaller magnitude. dMatSpr is a local copy; only the
-                ' partner's array entry is reduced in place. Example: +5 against -3 nets 3,
+                ' opposite-signed one by the smaller magnitude. dMatSpr is a local copy written
+                ' back after the pass; the partner's array entry is reduced in place. Example: +5 against -3 nets 3,
                 ' leaving +2 locally and 0 in the array, and records 3 under the pair key.
                 For j As Integer = sArralExp.Length - 2 To 0 Step -1
                     If (dMatSpr > 0 AndAlso dArrSpr(j) < 0) OrElse (dMatSpr < 0 AndAlso dArrSpr(j) > 0) Then
@@ -168,6 +168,7 @@ Partial Public Module mdlSPAN
                         If dMaturityNetting.ContainsKey(sKey) Then dMaturityNetting(sKey) += dSpreadToNet Else dMaturityNetting.Add(sKey, dSpreadToNet)
                     End If
                 Next
+                dArrSpr(k) = dMatSpr
             Next
 
             For Each kvp As KeyValuePair(Of String, Double) In dMaturityNetting
@@ -343,7 +344,7 @@ Partial Public Module mdlSPAN
                     ' Outside MC only negative quantities accumulate into OrgQty, and Qty is then
                     ' reset to OrgQty, so a merged long row of another type leaves no long
                     ' quantity.
-                    If iQty < 0 Then hedgeFinal.OrgQty += iQty
+                    If sOptType <> "MC" AndAlso iQty < 0 Then hedgeFinal.OrgQty += iQty
                     hedgeFinal.Qty = hedgeFinal.OrgQty
                     Dim fLastRate As Single = Conv2Sng(dr(i)("LastRate"))
                     ' For types other than F the price always ends as LastRate. F keeps its first
@@ -460,6 +461,7 @@ Partial Public Module mdlSPAN
             oMgn.DeliveryMgn = dDeliveryMgn
             CalcMCXAddSpeclTendMgn1 = oMgn
         Catch ex As Exception
+            ErrorLog(ex)
         End Try
     End Function
 #End Region

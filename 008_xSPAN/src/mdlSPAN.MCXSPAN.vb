@@ -260,7 +260,7 @@ Partial Public Module mdlSPAN
             CalcMCXSPANNew.SPANMgn = dblMargin
             AddLog(ExchSegment.MCX, sType, ".dblSPAN:" & dblMargin, False, False, "CalcMCXSPANNew", True)
         Catch ex As Exception
-
+            ErrorLog(ex)
         End Try
     End Function
 End Module

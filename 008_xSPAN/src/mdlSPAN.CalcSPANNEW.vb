@@ -16,7 +16,7 @@ Imports System.IO.MemoryMappedFiles
 Partial Public Module mdlSPAN
     ''' <summary>
     ''' Sums a scenario-weighted risk array over all rows, then applies the spread charge, the net
-    ''' option value and the short option minimum. Falls out of the Try with 0 when any step throws.
+    ''' option value and the short option minimum. Logs a diagnostic dump and rethrows when any step throws.
     ''' </summary>
     Public Function CalcSPANNEW(ByVal dt As DataTable, ByVal seg As ExchSegment, ByVal Optional bHedge As Boolean = False, ByVal Optional sType As String = "") As Double
         Dim stRAD As RAD
@@ -240,7 +240,8 @@ Partial Public Module mdlSPAN
             AddLog(seg, sType, "dSPANMgn:" & dSPANMgn & ",dInterMonSpread:" & dInterMonSpread & ",dAvlNetOpt:" & dAvlNetOpt, False, False, "CalcSPANNEW", True)
             Return dSPAN
         Catch ex As Exception
-            If ex.Message.Contains("System.OutOfMemoryException") Then
+            Dim sDump As String = ex.ToString
+            If dt IsNot Nothing Then
                 sb = New Text.StringBuilder
                 sb.Append(Now.ToString("dd-MMM-yy HH:mm:ss.fff")).Append(" ").AppendLine(ex.Message)
                 ' Index -1 writes the column header line before the data rows.
@@ -257,7 +258,10 @@ Partial Public Module mdlSPAN
                     sb.AppendLine()
                 Next
                 sb.Append("iLine at this time is ").Append(iLine).Append("; iRow at this time is ").Append(iRow)
+                sDump = sb.ToString
             End If
+            AddLog(seg, sType, sDump, False, False, "CalcSPANNEW", True)
+            Throw
         End Try
     End Function
 

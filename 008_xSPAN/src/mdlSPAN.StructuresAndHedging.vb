@@ -48,6 +48,7 @@ Partial Public Module mdlSPAN
 
             Dim htExp As SortedList
             htExp = New SortedList
+            Dim htExpRow As New Hashtable
 
             Dim dr As DataRow
             For Day As Integer = 0 To dt.Rows.Count - 1
@@ -106,6 +107,7 @@ Partial Public Module mdlSPAN
                     ' Tender margin is taken only from the first row seen for each expiry.
                     Spread.TenderMgn = TenderMargin
                     htExp.Add(strExpiry, Spread)
+                    htExpRow.Add(strExpiry, Day)
                 End If
 
 
@@ -184,7 +186,7 @@ Partial Public Module mdlSPAN
                 If Not HedgeQty.HedgedQty = 0 Then
                     drHedged = dtHedged.NewRow
                     For Col As Integer = 0 To dt.Columns.Count - 1
-                        drHedged.Item(Col) = dt.Rows(Day).Item(Col)
+                        drHedged.Item(Col) = dt.Rows(CInt(htExpRow(htExp.GetKey(Day)))).Item(Col)
                     Next
                     drHedged.Item("Qty") = HedgeQty.HedgedQty
                     dtHedged.Rows.Add(drHedged)

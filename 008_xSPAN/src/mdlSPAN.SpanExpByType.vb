@@ -119,7 +119,7 @@ Partial Public Module mdlSPAN
             ElseIf Type = "BM" Then
                 bIsTypeGU = True
                 objADO.BuildNewSQLCommand("Proc_DataForSPANExpNew")
-                objADO.AddParameterToSQLCommand(SqlDbType.Int, "@Seg", ExchSegment.NSECOMM, ParameterDirection.Input)
+                objADO.AddParameterToSQLCommand(SqlDbType.Int, "@Seg", ExchSegment.BSECOMM, ParameterDirection.Input)
                 eSegment = ExchSegment.BSECOMM
 
             End If
@@ -274,7 +274,9 @@ Partial Public Module mdlSPAN
                                 drSPANExpMgn("TendMgn") = mcxMgn.TenderMgn
                                 drSPANExpMgn("AddMgn") = mcxMgn.AddMgn
                                 drSPANExpMgn("SpecialMgn") = mcxMgn.SpecialMgn
-                                drSPANExpMgn("ELMMgn") = mcxMgn.ELMMgn
+                                If (drSPANExpMgn.Table.Columns.IndexOf("ELMMgn") > 0) Then
+                                    drSPANExpMgn("ELMMgn") = mcxMgn.ELMMgn
+                                End If
                                 If (drSPANExpMgn.Table.Columns.IndexOf("Concentrationmgn") > 0) Then
                                     drSPANExpMgn("Concentrationmgn") = mcxMgn.Concentrationmgn
                                 End If
@@ -305,9 +307,11 @@ Partial Public Module mdlSPAN
                             Dim ncdexMgn As FNOMargin = New FNOMargin()
                             ncdexMgn = CalcExpComm(dtTmp, "NX", bLastRate4Exp)
                             drSPANExpMgn("ExposureMgn") = ncdexMgn.ExpMgn
-                            drSPANExpMgn("TendMgn") = ncdexMgn.TenderMgn
-                            drSPANExpMgn("AddMgn") = ncdexMgn.AddMgn
-                            drSPANExpMgn("SpecialMgn") = ncdexMgn.SpecialMgn
+                            If (drSPANExpMgn.Table.Columns.IndexOf("TendMgn") > 0) Then
+                                drSPANExpMgn("TendMgn") = ncdexMgn.TenderMgn
+                                drSPANExpMgn("AddMgn") = ncdexMgn.AddMgn
+                                drSPANExpMgn("SpecialMgn") = ncdexMgn.SpecialMgn
+                            End If
                             If (drSPANExpMgn.Table.Columns.IndexOf("Concentrationmgn") > 0) Then
                                 drSPANExpMgn("Concentrationmgn") = ncdexMgn.Concentrationmgn
                             End If
@@ -336,7 +340,9 @@ Partial Public Module mdlSPAN
                                 ' bLastRate4Exp is passed to every exposure routine but never to
                                 ' the SPAN routines.
                                 drSPANExpMgn("ExposureMgn") = CalcExp(dtTmp, bLastRate4Exp)
-                                drSPANExpMgn("AddExpMgn") = CalcAddExpMgn(dtTmp, bLastRate4Exp)
+                                If (drSPANExpMgn.Table.Columns.IndexOf("AddExpMgn") > 0) Then
+                                    drSPANExpMgn("AddExpMgn") = CalcAddExpMgn(dtTmp, bLastRate4Exp)
+                                End If
                             End If
                         End If
                     End If
@@ -381,7 +387,9 @@ Partial Public Module mdlSPAN
                         drSPANExpMgn("TendMgn") = mcxMgn.TenderMgn
                         drSPANExpMgn("AddMgn") = mcxMgn.AddMgn
                         drSPANExpMgn("SpecialMgn") = mcxMgn.SpecialMgn
-                        drSPANExpMgn("ELMMgn") = mcxMgn.ELMMgn
+                        If (drSPANExpMgn.Table.Columns.IndexOf("ELMMgn") > 0) Then
+                            drSPANExpMgn("ELMMgn") = mcxMgn.ELMMgn
+                        End If
                         If (drSPANExpMgn.Table.Columns.IndexOf("Concentrationmgn") > 0) Then
                             drSPANExpMgn("Concentrationmgn") = mcxMgn.Concentrationmgn
                         End If
@@ -407,9 +415,11 @@ Partial Public Module mdlSPAN
                     Dim ncdexMgn As FNOMargin = New FNOMargin()
                     ncdexMgn = CalcExpComm(dtTmp, "NX", bLastRate4Exp)
                     drSPANExpMgn("ExposureMgn") = ncdexMgn.ExpMgn
-                    drSPANExpMgn("TendMgn") = ncdexMgn.TenderMgn
-                    drSPANExpMgn("AddMgn") = ncdexMgn.AddMgn
-                    drSPANExpMgn("SpecialMgn") = ncdexMgn.SpecialMgn
+                    If (drSPANExpMgn.Table.Columns.IndexOf("TendMgn") > 0) Then
+                        drSPANExpMgn("TendMgn") = ncdexMgn.TenderMgn
+                        drSPANExpMgn("AddMgn") = ncdexMgn.AddMgn
+                        drSPANExpMgn("SpecialMgn") = ncdexMgn.SpecialMgn
+                    End If
                     If (drSPANExpMgn.Table.Columns.IndexOf("Concentrationmgn") > 0) Then
                         drSPANExpMgn("Concentrationmgn") = ncdexMgn.Concentrationmgn
                     End If
@@ -433,7 +443,9 @@ Partial Public Module mdlSPAN
                         m_sbLog.Append("0,0" & vbCrLf)
                     Else
                         drSPANExpMgn("ExposureMgn") = CalcExp(dtTmp, bLastRate4Exp)
-                        drSPANExpMgn("AddExpMgn") = CalcAddExpMgn(dtTmp, bLastRate4Exp)
+                        If (drSPANExpMgn.Table.Columns.IndexOf("AddExpMgn") > 0) Then
+                            drSPANExpMgn("AddExpMgn") = CalcAddExpMgn(dtTmp, bLastRate4Exp)
+                        End If
                     End If
                 End If
                 ' AcceptChanges marks every row added so far as Unchanged, including rows from

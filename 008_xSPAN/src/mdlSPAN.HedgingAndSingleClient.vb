@@ -17,6 +17,7 @@ Partial Public Module mdlSPAN
     Private Function GetHedgedContracts(ByVal dt As DataTable, ByRef iOpenQty As Single) As DataTable
         Try
             Dim iLongQty As Integer, iShortQty As Integer
+            Dim htExpRow As New Hashtable
 
             Dim htHedgedExp As New SortedList
             For i As Integer = 0 To dt.Rows.Count - 1
@@ -72,6 +73,7 @@ Partial Public Module mdlSPAN
                     HedgedExpDetails.Qty = iQty
                     HedgedExpDetails.TenderMgn = TenderMgn
                     htHedgedExp.Add(sExpiry, HedgedExpDetails)
+                    htExpRow.Add(sExpiry, dr)
                 End If
             Next
             If htHedgedExp.Count > 0 Then
@@ -150,8 +152,9 @@ Partial Public Module mdlSPAN
                     If Hedgedexp1.HedgedQty <> 0 Then
                         Dim drL As DataRow
                         drL = dtL.NewRow()
+                        Dim drSrc As DataRow = CType(htExpRow(htHedgedExp.GetKey(i)), DataRow)
                         For ii As Integer = 0 To dt.Columns.Count - 1
-                            drL(ii) = dt.Rows(i)(ii)
+                            drL(ii) = drSrc(ii)
                         Next
                         drL("Qty") = Hedgedexp1.HedgedQty
                         dtL.Rows.Add(drL)
@@ -222,6 +225,7 @@ Partial Public Module mdlSPAN
         Try
 
             Dim iLongQty As Integer, iShortQty As Integer
+            Dim htExpRow As New Hashtable
 
             Dim htHedgedExp As New SortedList
             For i As Integer = 0 To dt.Rows.Count - 1
@@ -249,6 +253,7 @@ Partial Public Module mdlSPAN
                     HedgedExpDetails.OrgQty = iQty
                     HedgedExpDetails.Qty = iQty
                     htHedgedExp.Add(sExpiry, HedgedExpDetails)
+                    htExpRow.Add(sExpiry, dr)
                 End If
             Next
             If htHedgedExp.Count > 0 Then
@@ -307,8 +312,9 @@ Partial Public Module mdlSPAN
                     If Hedgedexp1.HedgedQty <> 0 Then
                         Dim drL As DataRow
                         drL = dtL.NewRow()
+                        Dim drSrc As DataRow = CType(htExpRow(htHedgedExp.GetKey(i)), DataRow)
                         For ii As Integer = 0 To dt.Columns.Count - 1
-                            drL(ii) = dt.Rows(i)(ii)
+                            drL(ii) = drSrc(ii)
                         Next
                         drL("Qty") = Hedgedexp1.HedgedQty
                         dtL.Rows.Add(drL)
@@ -504,6 +510,8 @@ Partial Public Module mdlSPAN
                     drNew("ELMMgn") = objMargin.ELMMgn
                     drNew("DeliveryMgn") = objMargin.DeliveryMgn
 
+                Else
+                    drNew("SpanMgn") = 0
                 End If
                 drNew("ExposureMgn") = 0
                 dtMarginData.AcceptChanges()

@@ -27,15 +27,15 @@ Partial Public Module mdlSPAN
             If Type = "FTM" Then
                 ' WHERE 1=0 returns no rows, only the column layout of the target table, giving an
                 ' empty result table to fill.
-                dtExp = adoPTS.GetDataTable("SELECT clientcode, scripname, spanmgn, exposuremgn, TenderMgn, AddMgn, SpecialMgn TMCode FROM spanexposuremgnTM WITH (NOLOCK) WHERE 1=0", g_sSpanConnStr)
+                dtExp = adoPTS.GetDataTable("SELECT clientcode, scripname, spanmgn, exposuremgn, TenderMgn, AddMgn, SpecialMgn, TMCode FROM spanexposuremgnTM WITH (NOLOCK) WHERE 1=0", g_sSpanConnStr)
             ElseIf Type = "CTM" Then
-                dtExp = adoPTS.GetDataTable("SELECT clientcode, scripname, spanmgn, exposuremgn, TenderMgn, AddMgn, SpecialMgn TMCode FROM spanexposuremgnRestTM WITH (NOLOCK) WHERE 1=0", g_sSpanConnStr)
+                dtExp = adoPTS.GetDataTable("SELECT clientcode, scripname, spanmgn, exposuremgn, TenderMgn, AddMgn, SpecialMgn, TMCode FROM spanexposuremgnRestTM WITH (NOLOCK) WHERE 1=0", g_sSpanConnStr)
             ElseIf Type = "MTM" Then
                 dtExp = adoPTS.GetDataTable("SELECT clientcode, scripname, spanmgn, TendMgn, AddMgn, SpecialMgn, exposuremgn, TMCode FROM spanexposuremgnMCXTM WITH (NOLOCK) WHERE 1=0", g_sSpanConnStr)
             ElseIf Type = "NTM" Then
-                dtExp = adoPTS.GetDataTable("SELECT clientcode, scripname, spanmgn, exposuremgn, TenderMgn, AddMgn, SpecialMgn TMCode FROM spanexposuremgnNCDEXTM WITH (NOLOCK) WHERE 1=0", g_sSpanConnStr)
+                dtExp = adoPTS.GetDataTable("SELECT clientcode, scripname, spanmgn, exposuremgn, TenderMgn, AddMgn, SpecialMgn, TMCode FROM spanexposuremgnNCDEXTM WITH (NOLOCK) WHERE 1=0", g_sSpanConnStr)
             ElseIf Type = "XTM" Then
-                dtExp = adoPTS.GetDataTable("SELECT clientcode, scripname, spanmgn, exposuremgn, TenderMgn, AddMgn, SpecialMgn TMCode FROM spanexposuremgnMCXCURRTM WITH (NOLOCK) WHERE 1=0", g_sSpanConnStr)
+                dtExp = adoPTS.GetDataTable("SELECT clientcode, scripname, spanmgn, exposuremgn, TenderMgn, AddMgn, SpecialMgn, TMCode FROM spanexposuremgnMCXCURRTM WITH (NOLOCK) WHERE 1=0", g_sSpanConnStr)
             End If
             dtExp.TableName = "SPANExpMgnTM"
             Dim dtPos As DataTable
@@ -86,8 +86,8 @@ Partial Public Module mdlSPAN
                                 drAdd("TendMgn") = mg.TenderMgn
                                 drAdd("AddMgn") = mg.AddMgn
                                 drAdd("SpecialMgn") = mg.SpecialMgn
-                                drAdd("ELMMgn") = mg.ELMMgn
-                                drAdd("DeliveryMgn") = mg.DeliveryMgn
+                                If dtExp.Columns.IndexOf("ELMMgn") <> -1 Then drAdd("ELMMgn") = mg.ELMMgn
+                                If dtExp.Columns.IndexOf("DeliveryMgn") <> -1 Then drAdd("DeliveryMgn") = mg.DeliveryMgn
                             Else
                                 drAdd("SpanMgn") = CalcSPAN(dtPos, Type, False)
                             End If
@@ -96,7 +96,7 @@ Partial Public Module mdlSPAN
                         End If
 
                         If Type = "NTM" Then
-                            drAdd("ExposureMgn") = CalcExpComm(dtPos, "NX", bLastRate4Exp)
+                            drAdd("ExposureMgn") = CalcExpComm(dtPos, "NX", bLastRate4Exp).ExpMgn
                         ElseIf Type = "CTM" OrElse Type = "XTM" Then
                             drAdd("ExposureMgn") = CalcExpCurr(dtPos, bLastRate4Exp, Type)
                         ElseIf Type = "MTM" Then
@@ -132,8 +132,8 @@ Partial Public Module mdlSPAN
                         drAdd("TendMgn") = mg.TenderMgn
                         drAdd("AddMgn") = mg.AddMgn
                         drAdd("SpecialMgn") = mg.SpecialMgn
-                        drAdd("ELMMgn") = mg.ELMMgn
-                        drAdd("DeliveryMgn") = mg.DeliveryMgn
+                        If dtExp.Columns.IndexOf("ELMMgn") <> -1 Then drAdd("ELMMgn") = mg.ELMMgn
+                        If dtExp.Columns.IndexOf("DeliveryMgn") <> -1 Then drAdd("DeliveryMgn") = mg.DeliveryMgn
                     Else
                         drAdd("SpanMgn") = CalcSPAN(dtPos, Type, False)
                     End If
@@ -144,7 +144,7 @@ Partial Public Module mdlSPAN
                     Dim mg As New FNOMargin
                     mg = CalcExpComm(dtPos, "NX", bLastRate4Exp)
                     drAdd("ExposureMgn") = mg.ExpMgn
-                    drAdd("TendMgn") = mg.TenderMgn
+                    drAdd("TenderMgn") = mg.TenderMgn
                     drAdd("AddMgn") = mg.AddMgn
                     drAdd("SpecialMgn") = mg.SpecialMgn
                 ElseIf Type = "CTM" OrElse Type = "XTM" Then
@@ -260,8 +260,8 @@ Partial Public Module mdlSPAN
                                 drAdd("TendMgn") = mg.TenderMgn
                                 drAdd("AddMgn") = mg.AddMgn
                                 drAdd("SpecialMgn") = mg.SpecialMgn
-                                drAdd("ELMMgn") = mg.ELMMgn
-                                drAdd("DeliveryMgn") = mg.DeliveryMgn
+                                If dtExp.Columns.IndexOf("ELMMgn") <> -1 Then drAdd("ELMMgn") = mg.ELMMgn
+                                If dtExp.Columns.IndexOf("DeliveryMgn") <> -1 Then drAdd("DeliveryMgn") = mg.DeliveryMgn
                             Else
                                 drAdd("SpanMgn") = CalcSPAN(dtPos, Type, False)
                             End If
@@ -275,9 +275,11 @@ Partial Public Module mdlSPAN
                             Dim mg As New FNOMargin
                             mg = CalcExpComm(dtPos, "NX", bLastRate4Exp)
                             drAdd("ExposureMgn") = mg.ExpMgn
-                            drAdd("TendMgn") = mg.TenderMgn
-                            drAdd("AddMgn") = mg.AddMgn
-                            drAdd("SpecialMgn") = mg.SpecialMgn
+                            If dtExp.Columns.IndexOf("TendMgn") <> -1 Then
+                                drAdd("TendMgn") = mg.TenderMgn
+                                drAdd("AddMgn") = mg.AddMgn
+                                drAdd("SpecialMgn") = mg.SpecialMgn
+                            End If
                         ElseIf Type = "CDW" OrElse Type = "XDW" Then
                             drAdd("ExposureMgn") = CalcExpCurr(dtPos, bLastRate4Exp, Type)
                         Else
@@ -309,8 +311,8 @@ Partial Public Module mdlSPAN
                         drAdd("TendMgn") = mg.TenderMgn
                         drAdd("AddMgn") = mg.AddMgn
                         drAdd("SpecialMgn") = mg.SpecialMgn
-                        drAdd("ELMMgn") = mg.ELMMgn
-                        drAdd("DeliveryMgn") = mg.DeliveryMgn
+                        If dtExp.Columns.IndexOf("ELMMgn") <> -1 Then drAdd("ELMMgn") = mg.ELMMgn
+                        If dtExp.Columns.IndexOf("DeliveryMgn") <> -1 Then drAdd("DeliveryMgn") = mg.DeliveryMgn
                     Else
                         drAdd("SpanMgn") = CalcSPAN(dtPos, Type, False)
                     End If
@@ -320,7 +322,7 @@ Partial Public Module mdlSPAN
                 If Type = "MDW" Then
                     drAdd("ExposureMgn") = 0
                 ElseIf Type = "NDW" Then
-                    drAdd("ExposureMgn") = CalcExpComm(dtPos, "NX", bLastRate4Exp)
+                    drAdd("ExposureMgn") = CalcExpComm(dtPos, "NX", bLastRate4Exp).ExpMgn
                 ElseIf Type = "CDW" OrElse Type = "XDW" Then
                     drAdd("ExposureMgn") = CalcExpCurr(dtPos, bLastRate4Exp, Type)
                 Else

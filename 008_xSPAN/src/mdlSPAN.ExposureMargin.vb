@@ -59,7 +59,7 @@ Partial Public Module mdlSPAN
                         If bLastRate4Exp = True Then
                             ' Only short options are charged, on their price. For example, -50 at
                             ' 120 and rate 0.03 gives 50*120*0.03 = 180.
-                            nExpLoss += -1 * nQty * CSng(dt.Rows(idx).Item("LastRate")) * sExpMgn
+                            nExpLoss += -1 * nQty * Conv2Sng(dt.Rows(idx).Item("LastRate")) * sExpMgn
                         Else
                             nExpLoss += -1 * nQty * objOptContract.Price * sExpMgn
                         End If
@@ -175,8 +175,9 @@ Partial Public Module mdlSPAN
             m_sbLog.Append(CStr(Math.Round(nExpLoss, 4)) + "," + CStr(sExpMgn) + vbNewLine)
             Return Math.Round(nExpLoss, 4)
         Catch ex As Exception
-            ' On any exception the error is logged and the function returns 0, the default Double.
+            ' On any exception the error is logged and passed on to the caller.
             ErrorLog(ex)
+            Throw
         End Try
 
     End Function
@@ -223,7 +224,7 @@ Partial Public Module mdlSPAN
                     If nQty < 0 Then
                         Dim objOptContract As ContractDetails = g_htContractDetails(sContract)
                         If bLastRate4Exp = True Then
-                            nExpLoss += -1 * nQty * CSng(dt.Rows(idx).Item("LastRate")) * nAddExpMgn
+                            nExpLoss += -1 * nQty * Conv2Sng(dt.Rows(idx).Item("LastRate")) * nAddExpMgn
                         Else
                             nExpLoss += -1 * nQty * objOptContract.Price * nAddExpMgn
                         End If
@@ -320,6 +321,7 @@ Partial Public Module mdlSPAN
             Return Math.Round(nExpLoss, 4)
         Catch ex As Exception
             ErrorLog(ex)
+            Throw
         End Try
 
     End Function

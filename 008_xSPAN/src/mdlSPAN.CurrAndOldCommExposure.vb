@@ -79,7 +79,7 @@ Partial Public Module mdlSPAN
                     If nQty < 0 Then
                         td = g_htContractDetails.Item(sContract)
                         If bLastRate4Exp = True Then
-                            lExp = lExp + (-1 * nQty * CSng(dt.Rows(e).Item("LastRate")) * lCurrexpmin)
+                            lExp = lExp + (-1 * nQty * Conv2Sng(dt.Rows(e).Item("LastRate")) * lCurrexpmin)
                         Else
                             lExp = lExp + (-1 * nQty * td.Price * lCurrexpmin)
                         End If
@@ -120,7 +120,7 @@ Partial Public Module mdlSPAN
                         heQty.Qty = heQty.OrgQty
 
                         If bLastRate4Exp = True Then
-                            heQty.OrgPrice = dt.Rows(e).Item("LastRate")
+                            heQty.OrgPrice = Conv2Sng(dt.Rows(e).Item("LastRate"))
                         Else
                             heQty.OrgPrice = oRad.Price
                         End If
@@ -214,8 +214,9 @@ Partial Public Module mdlSPAN
             ' multiplied by 1000.
             Return Math.Round(lExp * 1000, 4)
         Catch ex As Exception
-            ' After logging, the function returns 0 for a Double.
+            ' After logging, the error is raised again; an empty table still returns 0.
             ErrorLog(ex)
+            If dt Is Nothing OrElse dt.Rows.Count > 0 Then Throw
         End Try
     End Function
 
@@ -363,6 +364,7 @@ Partial Public Module mdlSPAN
             Return Math.Round(lExp, 4)
         Catch ex As Exception
             ErrorLog(ex)
+            Throw
         End Try
     End Function
 

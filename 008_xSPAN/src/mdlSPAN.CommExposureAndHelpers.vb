@@ -50,20 +50,20 @@ Partial Public Module mdlSPAN
             Dim sngExpMarginLong As Single
             For iCtr As Integer = 0 To dt.Rows.Count - 1
                 Dim dr = dt.Rows(iCtr)
-                Dim sngAddLMarginLong As Single
-                Dim sngAddLMarginShort As Single
-                Dim sngPriceLong As Single
-                Dim sngSpCashMarginLong As Single
-                Dim sngSpCashMarginShort As Single
-                Dim sngTenderMarginLong As Single
+                Dim sngAddLMarginLong As Single = 0
+                Dim sngAddLMarginShort As Single = 0
+                Dim sngPriceLong As Single = 0
+                Dim sngSpCashMarginLong As Single = 0
+                Dim sngSpCashMarginShort As Single = 0
+                Dim sngTenderMarginLong As Single = 0
                 Dim _drBE As RAD
                 Dim _hspLong As HedgedExp
-                Dim _dblDeliveryMarginLong As Double
-                Dim _dblDeliveryMarginShort As Double
-                Dim _dblConcentrationMarginLong As Double
-                Dim _dblForwardIncrementalMarginLong As Double
-                Dim _dblForwardInitialMarginLong As Double
-                Dim _dblUnidirectionalMarginLong As Double
+                Dim _dblDeliveryMarginLong As Double = 0
+                Dim _dblDeliveryMarginShort As Double = 0
+                Dim _dblConcentrationMarginLong As Double = 0
+                Dim _dblForwardIncrementalMarginLong As Double = 0
+                Dim _dblForwardInitialMarginLong As Double = 0
+                Dim _dblUnidirectionalMarginLong As Double = 0
 
                 strContract = dr.Item("Contract").ToString
                 strExpiry = dr.Item("Expiry").ToString
@@ -122,7 +122,7 @@ Partial Public Module mdlSPAN
                     hspLong.OrgQty = intQty
                     hspLong.Qty = intQty
                     If bLastRate4Exp Then
-                        hspLong.OrgPrice = CSng(dr.Item("LastRate"))
+                        hspLong.OrgPrice = Conv2Sng(dr.Item("LastRate"))
                     Else
                         hspLong.OrgPrice = sngPriceLong
                     End If
@@ -466,7 +466,7 @@ Partial Public Module mdlSPAN
             While dicExp.MoveNext
 
                 _entry = DirectCast(dicExp.Current, DictionaryEntry)
-                If CInt(_entry.Value) > 0 Then
+                If CDbl(_entry.Value) > 0 Then
                     dblLongQty = dblLongQty + CSng(_entry.Value)
                 Else
                     dblShortQty = dblShortQty + CSng(_entry.Value)

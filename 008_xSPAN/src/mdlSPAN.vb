@@ -65,11 +65,18 @@ Partial Public Module mdlSPAN
                 sCond2 = sCond
                 '''''''''''''''''''''''''''''''''''''''''''
                 '' replace clcode for new symbols aliased in NSECM and MCXCM 
-                For Each item As DictionaryEntry In g_htScripMaster
-                    ' The key is matched with its trailing "|", so only the scrip part in front of
-                    ' the separator is swapped. The whole condition is upper-cased on every pass.
-                    sCond2 = Replace(sCond2.ToUpper, item.Key.ToString.Trim & "|", item.Value.ToString.Trim & "|")
+                For i As Integer = 0 To e
+                    If g_htScripMaster.Count > 0 Then aF(i) = aF(i).ToUpper
+                    For Each item As DictionaryEntry In g_htScripMaster
+                        ' The key is matched with its leading quote and trailing "|", so only a whole
+                        ' scrip part is swapped, and each pair is swapped at most once.
+                        If aF(i).StartsWith("'" & item.Key.ToString.Trim & "|", StringComparison.Ordinal) Then
+                            aF(i) = "'" & item.Value.ToString.Trim & aF(i).Substring(item.Key.ToString.Trim.Length + 1)
+                            Exit For
+                        End If
+                    Next
                 Next
+                sCond2 = String.Join(",", aF)
                 sCond = sCond2.Trim
                 '''''''''''''''''''''''''''''''''''''''''''
             End If  '' added for mcx currency New scrip alias - April 06 2017 added "bBseComm"
@@ -116,12 +123,14 @@ Partial Public Module mdlSPAN
 
             'get a datatable with column and table definition from SpanExposureMgn table
             Dim dtExp As New DataTable
+            ' NSE and BSE commodity (read through Proc_DataForSpanExpNEW above) are margined like MCX.
+            Dim bComm As Boolean = Not bFNO And Not bMCX And (bNseComm OrElse bBseComm)
             If bFNO And Not bMCX Then
                 ' WHERE 1=0 returns no rows, only the schema. The column set differs by segment,
                 ' so the margin columns written later (TendMgn, AddExpMgn and the rest) must exist
                 ' in the table chosen here.
                 dtExp = oData.GetDataTable("SELECT clientcode, scripname, spanmgn, exposuremgn, AddExpMgn  FROM spanexposuremgn WITH (NOLOCK) WHERE 1=0", g_sSpanConnStr)
-            ElseIf Not bFNO And Not bMCX Then
+            ElseIf Not bFNO And Not bMCX And Not bNseComm And Not bBseComm Then
                 dtExp = oData.GetDataTable("SELECT clientcode, scripname, spanmgn, exposuremgn FROM spanexposuremgnRest WITH (NOLOCK) WHERE 1=0", g_sSpanConnStr)
             ElseIf Not bFNO And bMCX Then
                 If bGiveUpTrades Then
@@ -193,7 +202,7 @@ Partial Public Module mdlSPAN
                         drExp.Item("ClientCode") = sClientCode
                         drExp.Item("ScripName") = sScripName
                         If (bCalcSPAN) Then
-                            If Not bFNO And bMCX Then
+                            If (Not bFNO And bMCX) OrElse bComm Then
                                 Dim MCXMargin As New FNOMargin
 
                                 ' For MCX commodity, SPAN, tender, additional, special, ELM and
@@ -213,17 +222,17 @@ Partial Public Module mdlSPAN
                             ' -1 records that SPAN was not calculated for this group.
                             drExp.Item("SpanMgn") = -1
                         End If
-                        If Not bFNO And Not bMCX Then
+                        If Not bFNO And Not bMCX And Not bComm Then
                             drExp.Item("ExposureMgn") = CalcExpCurr(dtScrips, bLastRate4Exp, sSPCode)
                         ElseIf bFNO And bMCX Then
                             drExp.Item("ExposureMgn") = CalcExpCurr(dtScrips, bLastRate4Exp, sSPCode)
-                        ElseIf Not bFNO And bMCX Then
+                        ElseIf (Not bFNO And bMCX) OrElse bComm Then
                             ' MCX commodity exposure is stored as 0. The other MCX margins are
                             ' written from CalcMCXSPANNew above.
                             drExp.Item("ExposureMgn") = 0
                         Else
-                            ' This branch covers FNO without MCX, and also NSE/BSE commodity. It
-                            ' is the only one that fills AddExpMgn.
+                            ' This branch covers FNO without MCX. It is the only one that fills
+                            ' AddExpMgn.
                             drExp.Item("ExposureMgn") = CalcExp(dtScrips, bLastRate4Exp)
                             drExp.Item("AddExpMgn") = CalcAddExpMgn(dtScrips, bLastRate4Exp)
                         End If
@@ -251,7 +260,7 @@ Partial Public Module mdlSPAN
                 drExp.Item("ClientCode") = sClientCode
                 drExp.Item("ScripName") = sScripName
                 If bCalcSPAN Then
-                    If Not bFNO And bMCX Then
+                    If (Not bFNO And bMCX) OrElse bComm Then
                         Dim MCXMargin As New FNOMargin
 
                         MCXMargin = CalcMCXSPANNew(dtScrips, sSPCode)
@@ -266,13 +275,13 @@ Partial Public Module mdlSPAN
                         drExp.Item("SpanMgn") = CalcSPAN(dtScrips, sSPCode, False)
                     End If
                 Else
-                    drExp.Item("SpanMgn") = 0
+                    drExp.Item("SpanMgn") = -1
                 End If
-                If Not bFNO And Not bMCX Then
+                If Not bFNO And Not bMCX And Not bComm Then
                     drExp.Item("ExposureMgn") = CalcExpCurr(dtScrips, bLastRate4Exp, sSPCode)
                 ElseIf bFNO And bMCX Then
                     drExp.Item("ExposureMgn") = CalcExpCurr(dtScrips, bLastRate4Exp, sSPCode)
-                ElseIf Not bFNO And bMCX Then
+                ElseIf (Not bFNO And bMCX) OrElse bComm Then
                     drExp.Item("ExposureMgn") = 0
                 Else
                     drExp.Item("ExposureMgn") = CalcExp(dtScrips, bLastRate4Exp)
@@ -292,7 +301,7 @@ Partial Public Module mdlSPAN
                 ' TM trades take the non-give-up MCX save procedure, even though they were read
                 ' from their own table.
                 SaveThruXML(dtExp, "Proc_UpdateSPANExpMgnXML", "@SPANExpMgn")
-            ElseIf Not bFNO And Not bMCX Then
+            ElseIf Not bFNO And Not bMCX And Not bNseComm And Not bBseComm Then
                 SaveThruXML(dtExp, "Proc_UpdateSPANExpMgnRestXML", "@SPANExpMgn")
             ElseIf Not bFNO And bMCX Then
                 If bGiveUpTrades Then
@@ -302,6 +311,10 @@ Partial Public Module mdlSPAN
                 End If
             ElseIf bFNO And bMCX Then
                 SaveThruXML(dtExp, "Proc_UpdateSPANExpMgnMCXCurrXML", "@SPANExpMgn")
+            ElseIf bNseComm Then
+                SaveThruXML(dtExp, "Proc_UpdateSPANExpMgnNSECOMMXML", "@SPANExpMgn")
+            ElseIf bBseComm Then
+                SaveThruXML(dtExp, "Proc_UpdateSPANExpMgnBSECOMMXML", "@SPANExpMgn")
             End If
             sStep &= ",Step8"
 
@@ -359,9 +372,16 @@ Partial Public Module mdlSPAN
             sCond2 = sCond
             '''''''''''''''''''''''''''''''''''''''''''
             '' replace clcode for new symbols aliased in NSECM and MCXCM 
-            For Each item As DictionaryEntry In g_htScripMaster
-                sCond2 = Replace(sCond2.ToUpper, item.Key.ToString.Trim & "|", item.Value.ToString.Trim & "|")
+            For i As Integer = 0 To e
+                If g_htScripMaster.Count > 0 Then aF(i) = aF(i).ToUpper
+                For Each item As DictionaryEntry In g_htScripMaster
+                    If aF(i).StartsWith("'" & item.Key.ToString.Trim & "|", StringComparison.Ordinal) Then
+                        aF(i) = "'" & item.Value.ToString.Trim & aF(i).Substring(item.Key.ToString.Trim.Length + 1)
+                        Exit For
+                    End If
+                Next
             Next
+            sCond2 = String.Join(",", aF)
             sCond = sCond2.Trim
             '''''''''''''''''''''''''''''''''''''''''''
             sStep &= ",Step3"
@@ -464,7 +484,7 @@ Partial Public Module mdlSPAN
                 If bCalcSPAN Then
                     drExp.Item("SpanMgn") = CalcSPAN(dtScrips, sSPCode, False)
                 Else
-                    drExp.Item("SpanMgn") = 0
+                    drExp.Item("SpanMgn") = -1
                 End If
                 If bFNO And Not bBSE Then
                     drExp.Item("ExposureMgn") = CalcExpCurr(dtScrips, bLastRate4Exp, sSPCode)

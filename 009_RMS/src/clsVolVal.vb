@@ -117,9 +117,9 @@ Public Class clsVolValCS
         Try
             Dim sb As New Text.StringBuilder
             For Each dEnt As DictionaryEntry In Dictionary
-                Dim s As String = dEnt.Value.ToString
+                Dim s As String = CType(dEnt.Value, clsVolValScrip).MemDump
                 If s <> String.Empty Then
-                    sb.AppendLine(dEnt.Value.ToString)
+                    sb.AppendLine(s)
                 End If
             Next
             Return sb.ToString

@@ -70,6 +70,13 @@ Public Class frmDBQueue
         End Try
     End Sub
 
+    Private Sub frmDBQueue_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If m_timer IsNot Nothing Then
+            m_timer.Dispose()
+            m_timer = Nothing
+        End If
+    End Sub
+
     Private Delegate Sub dgGetTrdMismatch(ByVal state As Object)
     Private Sub GetTrdMismatch(ByVal state As Object)
         Try
@@ -82,6 +89,7 @@ Public Class frmDBQueue
                 ' The timer is stopped while the query runs so that no tick can start a second
                 ' query on top of this one.
                 m_timer.Change(Timeout.Infinite, Timeout.Infinite)
+                Try
                 m_Count += 1
                 Me.lblMismatch.Text = "Fired Query. Count = " & m_Count
                 Dim m_oADO As New clsADO
@@ -93,7 +101,9 @@ Public Class frmDBQueue
                     Me.lblMismatchQ.Text = Conv2Str(dt.Rows(0).Item(0))
                     Me.lblMismatchQ.Refresh()
                 End If
+                Finally
                 m_timer.Change(m_interval, Timeout.Infinite)
+                End Try
             End If
         Catch ex As Exception
             Call ClassLibrary.ErrorLog(ex)

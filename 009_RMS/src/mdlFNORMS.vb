@@ -541,16 +541,16 @@ Public Module mdlFNORMS
                     For iCtr1 As Integer = iCtr + 1 To slUnHedged.Count - 1
                         UN = slUnHedged.GetByIndex(iCtr1)
                         ' Only opposite-signed open quantities offset, pairing each contract with
-                        ' later ones in key order until it is used up. After an offset, QtyHedged
-                        ' takes the sign of what is left, or negative when nothing is left.
+                        ' later ones in key order until it is used up. QtyHedged takes the sign
+                        ' the quantity had before the offset.
                         ' Whenever QtyOpen is nonzero the two share a sign, so the ratios below
                         ' are never negative.
                         If (UP.EquivQty > 0 And UN.EquivQty < 0) Or (UP.EquivQty < 0 And UN.EquivQty > 0) Then
                             Dim iHedgedQty As Single = Math.Min(Math.Abs(UP.EquivQty), Math.Abs(UN.EquivQty))
-                            If UP.EquivQty > 0 Then UP.EquivQty -= iHedgedQty Else UP.EquivQty += iHedgedQty
-                            If UN.EquivQty > 0 Then UN.EquivQty -= iHedgedQty Else UN.EquivQty += iHedgedQty
                             If UP.EquivQty > 0 Then UP.QtyHedged += iHedgedQty Else UP.QtyHedged -= iHedgedQty
                             If UN.EquivQty > 0 Then UN.QtyHedged += iHedgedQty Else UN.QtyHedged -= iHedgedQty
+                            If UP.EquivQty > 0 Then UP.EquivQty -= iHedgedQty Else UP.EquivQty += iHedgedQty
+                            If UN.EquivQty > 0 Then UN.EquivQty -= iHedgedQty Else UN.EquivQty += iHedgedQty
                         End If
                         UN.QtyOpen = UN.EquivQty
                         slUnHedged(slUnHedged.GetKey(iCtr1)) = UN
@@ -806,6 +806,7 @@ Public Module mdlFNORMS
         Try
 
             Dim slHedgeYrs As New SortedList
+            Dim slHedgeRows As New SortedList
             Dim dr As DataRow
             Dim iQty As Integer, sContract As String, sExpiry As String, sOpTyp As String, sOptstrprice As String         '	Prepare the sorted list of quantities by expiry
             For iCtr As Integer = 0 To dt.Rows.Count - 1
@@ -846,6 +847,7 @@ Public Module mdlFNORMS
                     CD = htContractDetails(sKey)
                     dTendMgn = CD.TenderMgn
                 End If
+                If sOpTyp = "F" OrElse Not slHedgeRows.ContainsKey(sExpiry) Then slHedgeRows(sExpiry) = iCtr
                 If slHedgeYrs.ContainsKey(sExpiry) Then
                     Dim HE As HedgedExp
                     HE = slHedgeYrs(sExpiry)
@@ -896,7 +898,7 @@ Public Module mdlFNORMS
                     If Not HE.HedgedQty = 0 Then
                         Dim dr2 As DataRow = dtRet.NewRow
                         For i As Integer = 0 To dt.Columns.Count - 1
-                            dr2(i) = dt.Rows(iCtr)(i)
+                            dr2(i) = dt.Rows(CInt(slHedgeRows(slHedgeYrs.GetKey(iCtr))))(i)
                         Next
                         dr2("Qty") = HE.HedgedQty
                         dtRet.Rows.Add(dr2)
@@ -985,10 +987,10 @@ Public Module mdlFNORMS
                         UN = slUnHedged.GetByIndex(iCtr1)
                         If (UP.EquivQty > 0 And UN.EquivQty < 0) Or (UP.EquivQty < 0 And UN.EquivQty > 0) Then
                             Dim iHedgedQty As Single = Math.Min(Math.Abs(UP.EquivQty), Math.Abs(UN.EquivQty))
-                            If UP.EquivQty > 0 Then UP.EquivQty -= iHedgedQty Else UP.EquivQty += iHedgedQty
-                            If UN.EquivQty > 0 Then UN.EquivQty -= iHedgedQty Else UN.EquivQty += iHedgedQty
                             If UP.EquivQty > 0 Then UP.QtyHedged += iHedgedQty Else UP.QtyHedged -= iHedgedQty
                             If UN.EquivQty > 0 Then UN.QtyHedged += iHedgedQty Else UN.QtyHedged -= iHedgedQty
+                            If UP.EquivQty > 0 Then UP.EquivQty -= iHedgedQty Else UP.EquivQty += iHedgedQty
+                            If UN.EquivQty > 0 Then UN.EquivQty -= iHedgedQty Else UN.EquivQty += iHedgedQty
                         End If
                         UN.QtyOpen = UN.EquivQty
                         slUnHedged(slUnHedged.GetKey(iCtr1)) = UN
@@ -1260,7 +1262,7 @@ Public Module mdlFNORMS
             ErrorLog(ex)
             ' On out-of-memory the whole input table is dumped with the step marker iLine, which
             ' records how far the loop got.
-            If ex.Message.Contains("System.OutOfMemoryException") Then
+            If TypeOf ex Is OutOfMemoryException Then
                 Dim sb As New StringBuilder
                 sb.Append(Now.ToString("dd-MMM-yy HH:mm:ss.fff")).Append(" ").AppendLine(ex.Message)
 
@@ -1474,7 +1476,7 @@ Public Module mdlFNORMS
 
         Catch ex As Exception
             ErrorLog(ex)
-            If ex.Message.Contains("System.OutOfMemoryException") Then
+            If TypeOf ex Is OutOfMemoryException Then
                 Dim sb As New StringBuilder
                 sb.Append(Now.ToString("dd-MMM-yy HH:mm:ss.fff")).Append(" ").AppendLine(ex.Message)
 
@@ -2089,17 +2091,18 @@ Public Module mdlFNORMS
                         Dim bNullExposure As Boolean = False
                         If bComplementary Then
                             Dim iHedgedQty As Single = Math.Min(Math.Abs(HE.Qty), Math.Abs(HP.Qty))
-                            ' Only the higher-priced leg has its quantity reduced and its
-                            ' HedgedQty counted. On equal prices the later expiry's leg is the one
-                            ' reduced.
+                            ' Only the higher-priced leg has its HedgedQty counted. On equal
+                            ' prices the later expiry's leg is the one counted, and then the
+                            ' earlier leg's quantity is reduced as well.
                             If HE.OrgPrice > HP.OrgPrice Then
                                 If HE.Qty > 0 Then HE.Qty -= iHedgedQty Else HE.Qty += iHedgedQty
                                 HE.HedgedQty += iHedgedQty
                                 bNullExposure = HE.Qty = 0
                             Else
                                 If HP.Qty > 0 Then HP.Qty -= iHedgedQty Else HP.Qty += iHedgedQty
+                                If HE.Qty > 0 Then HE.Qty -= iHedgedQty Else HE.Qty += iHedgedQty
                                 HP.HedgedQty += iHedgedQty
-                                bNullExposure = (HE.Qty - HP.HedgedQty = 0)
+                                bNullExposure = HE.Qty = 0
                             End If
                         End If
                         HP.OpenQty = HP.Qty
@@ -2228,12 +2231,14 @@ Public Module mdlFNORMS
                             Dim iHedgedQty As Single = Math.Min(Math.Abs(HE.Qty), Math.Abs(HP.Qty))
                             If HE.OrgPrice > HP.OrgPrice Then
                                 If HE.Qty > 0 Then HE.Qty -= iHedgedQty Else HE.Qty += iHedgedQty
+                                If HP.Qty > 0 Then HP.Qty -= iHedgedQty Else HP.Qty += iHedgedQty
                                 HE.HedgedQty += iHedgedQty
                                 bNullExposure = HE.Qty = 0
                             Else
                                 If HP.Qty > 0 Then HP.Qty -= iHedgedQty Else HP.Qty += iHedgedQty
+                                If HE.Qty > 0 Then HE.Qty -= iHedgedQty Else HE.Qty += iHedgedQty
                                 HP.HedgedQty += iHedgedQty
-                                bNullExposure = (HE.Qty - HP.HedgedQty = 0)
+                                bNullExposure = HE.Qty = 0
                             End If
                         End If
                         HP.OpenQty = HP.Qty
@@ -2543,9 +2548,9 @@ Public Module mdlFNORMS
         'SPANMgn for RMSQty in IPSTA
         Try
             Dim iRMSQty As Integer = Conv2Int(dt.Rows(0).Item("Qty"))
-            ' The signed position quantity is passed through unchanged, so a short position falls
-            ' into the first tier and gives a negative margin.
-            FNOMgn.SPANMgn = ComputeIPSTAMgn(iRMSQty)
+            ' The size of the position quantity is passed, so a short position is charged at the
+            ' same tiers as a long one.
+            FNOMgn.SPANMgn = ComputeIPSTAMgn(Math.Abs(iRMSQty))
         Catch ex As Exception
             ErrorLog(ex)
         End Try

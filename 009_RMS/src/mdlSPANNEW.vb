@@ -872,7 +872,7 @@ Partial Public Module mdlSPANNEW
         Try
             Dim sngPosLong, sngPosShort As Single
             For Each st As DictionaryEntry In htExpiry
-                If CInt(st.Value) > 0 Then  'Pos Long
+                If CDbl(st.Value) > 0 Then  'Pos Long
                     sngPosLong = sngPosLong + CSng(st.Value)
                 Else
                     sngPosShort = sngPosShort + CSng(st.Value)
@@ -1210,8 +1210,11 @@ Partial Public Module mdlSPANNEW
             cm.CommandText = SpName
             cm.CommandType = CommandType.StoredProcedure
             cn.Open()
-            SqlClient.SqlCommandBuilder.DeriveParameters(cm)
-            cn.Close()
+            Try
+                SqlClient.SqlCommandBuilder.DeriveParameters(cm)
+            Finally
+                cn.Close()
+            End Try
             For Each param As SqlClient.SqlParameter In cm.Parameters
                 If param.ParameterName.ToUpper = ParamName.ToUpper Then
                     Return True

@@ -304,7 +304,7 @@ Partial Public Module mdstructlKitDetail
                 Passportno = Byte2String(_PassportNo)
             End Get
             Set(ByVal Value As String)
-                _PassportNo = System.Text.Encoding.ASCII.GetBytes(Value.PadRight(21).Remove(20))
+                _PassportNo = System.Text.Encoding.ASCII.GetBytes(Value.PadRight(11).Remove(10))
             End Set
         End Property
         <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=10)> Public _PlcIssPassport As Byte()
@@ -313,7 +313,7 @@ Partial Public Module mdstructlKitDetail
                 PassportPlace = Byte2String(_PlcIssPassport)
             End Get
             Set(ByVal Value As String)
-                _PlcIssPassport = System.Text.Encoding.ASCII.GetBytes(Value.PadRight(21).Remove(20))
+                _PlcIssPassport = System.Text.Encoding.ASCII.GetBytes(Value.PadRight(11).Remove(10))
             End Set
         End Property
         Public DtIssPassport As UInteger
@@ -333,7 +333,7 @@ Partial Public Module mdstructlKitDetail
                 DLPlace = Byte2String(_PlcIssDL)
             End Get
             Set(ByVal Value As String)
-                _PlcIssDL = System.Text.Encoding.ASCII.GetBytes(Value.PadRight(21).Remove(20))
+                _PlcIssDL = System.Text.Encoding.ASCII.GetBytes(Value.PadRight(11).Remove(10))
             End Set
         End Property
         Public DtIssDL As UInteger

@@ -218,12 +218,14 @@ Public Class clsADO
     ''' </summary>
     Public Function GenerateConnectionString(ByVal sDataSource As String, ByVal sInitCatalog As String, ByVal sUserID As String, ByVal sPwd As String) As String
         Try
-            ' Values are inserted as given, without quoting. ("srv","db","u","p") gives "Data
-            ' Source=srv;Initial Catalog=db;User Id=u;Password=p".
-            Return "Data Source=" + sDataSource + ";" + _
-                "Initial Catalog=" + sInitCatalog + ";" + _
-                "User Id=" + sUserID + ";" + _
-                "Password=" + sPwd
+            ' Values are quoted where needed. ("srv","db","u","p") gives "Data
+            ' Source=srv;Initial Catalog=db;User ID=u;Password=p".
+            Dim csb As New SqlConnectionStringBuilder()
+            csb.DataSource = sDataSource
+            csb.InitialCatalog = sInitCatalog
+            csb.UserID = sUserID
+            csb.Password = sPwd
+            Return csb.ConnectionString
         Catch ex As Exception
             Throw (New Exception(ex.Message, ex.InnerException))
         End Try
@@ -403,6 +405,7 @@ Public Class clsADO
             If SetUpForDataAccess(sQueryString, sConnectionString) Then
                 Dim cmd As New SqlCommand(m_QueryString, m_Connection)
                 cmd.CommandTimeout = m_TimeOut
+                If Not m_SqlTrans Is Nothing Then cmd.Transaction = m_SqlTrans
                 Dim da As New SqlDataAdapter(cmd)
 
                 'Execute query
@@ -428,6 +431,7 @@ Public Class clsADO
                 Return Nothing
             End If
         Catch ex As Exception
+            If sConnectionString <> "" AndAlso m_Connection IsNot Nothing Then m_Connection.Close()
             Throw (New Exception(ex.Message, ex.InnerException))
         End Try
     End Function
@@ -446,6 +450,7 @@ Public Class clsADO
             If SetUpForDataAccess(sQueryString, sConnectionString) Then
                 Dim cmd As New SqlCommand(m_QueryString, m_Connection)
                 cmd.CommandTimeout = m_TimeOut
+                If Not m_SqlTrans Is Nothing Then cmd.Transaction = m_SqlTrans
                 Dim da As New SqlDataAdapter(cmd)
 
                 'Execute query
@@ -471,6 +476,7 @@ Public Class clsADO
                 Return Nothing
             End If
         Catch ex As Exception
+            If sConnectionString <> "" AndAlso m_Connection IsNot Nothing Then m_Connection.Close()
             Throw (New Exception(ex.Message, ex.InnerException))
         End Try
     End Function
@@ -486,12 +492,13 @@ Public Class clsADO
             If SetUpForDataAccess(sQueryString, sConnectionString) Then
                 Dim cmd As New SqlCommand(m_QueryString, m_Connection)
                 cmd.CommandTimeout = m_TimeOut
+                If Not m_SqlTrans Is Nothing Then cmd.Transaction = m_SqlTrans
                 'Execute query
                 If ValidQuery(m_QueryString) Then
                     Try
                         ' The reader is also kept in m_DataReader so that Dispose can close it if
                         ' the caller does not.
-                        rdr = cmd.ExecuteReader
+                        rdr = cmd.ExecuteReader(If(sConnectionString <> "", CommandBehavior.CloseConnection, CommandBehavior.Default))
                         m_DataReader = rdr
                     Catch ex As Exception
                         Throw (New Exception(ex.Message, ex.InnerException))
@@ -505,11 +512,13 @@ Public Class clsADO
                 m_log = CreateLog(cmd)
 
                 'Perform common clean-up actions
-                CleanUpAfterDataAccess(sQueryString, sConnectionString)
+                ' A connection opened from sConnectionString is closed when the reader is closed.
+                CleanUpAfterDataAccess(sQueryString, "")
             Else
                 Return Nothing
             End If
         Catch ex As Exception
+            If sConnectionString <> "" AndAlso m_Connection IsNot Nothing Then m_Connection.Close()
             Throw (New Exception(ex.Message, ex.InnerException))
         End Try
     End Function
@@ -528,6 +537,7 @@ Public Class clsADO
             'Perform common setup actions
             If SetUpForDataAccess(sQueryString, sConnectionString) Then
                 Dim cmd As New SqlCommand(m_QueryString, m_Connection)
+                cmd.CommandTimeout = m_TimeOut
                 If Not m_SqlTrans Is Nothing Then cmd.Transaction = m_SqlTrans
                 'Execute query
                 If ValidQuery(m_QueryString) Then
@@ -552,6 +562,7 @@ Public Class clsADO
                 Return Nothing
             End If
         Catch ex As Exception
+            If sConnectionString <> "" AndAlso m_Connection IsNot Nothing Then m_Connection.Close()
             Throw (New Exception(ex.Message, ex.InnerException))
         End Try
     End Function
@@ -567,10 +578,13 @@ Public Class clsADO
 
         Try
             Reader = GetDataReader(sQueryString, sConnectionString)
-            ' RecordsAffected is only final after the reader has been closed, hence Close comes
-            ' before the read.
+            ' The rows are counted by reading them, since RecordsAffected is -1 for SELECT.
+            Dim lCount As Long = 0
+            While Reader.Read()
+                lCount += 1
+            End While
             Reader.Close()
-            GetRecordCount = Reader.RecordsAffected
+            GetRecordCount = lCount
         Catch ex As Exception
             Throw (New Exception(ex.Message, ex.InnerException))
         End Try
@@ -633,6 +647,10 @@ Public Class clsADO
             End With
             Return bRetVal
         Catch ex As Exception
+            If m_Connection IsNot Nothing Then
+                RemoveHandler m_Connection.InfoMessage, AddressOf InfoMsg
+                If sConnectionString <> "" Then m_Connection.Close()
+            End If
             Throw (New Exception(ex.Message, ex.InnerException))
         End Try
     End Function
@@ -693,6 +711,7 @@ Public Class clsADO
             da.Dispose()
             oDt.Dispose()
             m_log = CreateLog()
+            If m_bFireInfoMessageEventOnUserErrors Then RemoveHandler m_Connection.InfoMessage, AddressOf InfoMsg
             Call CleanUpAfterDataAccess(sConnectionString)
         End Try
     End Function
@@ -830,11 +849,13 @@ Public Class clsADO
                 ' This uses the method's own TimeOut argument (300 seconds by default), not the
                 ' instance timeout.
                 bc.BulkCopyTimeout = TimeOut
-                bc.WriteToServer(dt)
-
-                'Clean up after Data Access
-                Call CleanUpAfterDataAccess("", sConnStr)
-                bc.Close()
+                Try
+                    bc.WriteToServer(dt)
+                Finally
+                    'Clean up after Data Access
+                    Call CleanUpAfterDataAccess("", sConnStr)
+                    bc.Close()
+                End Try
                 Return True
             End If
         Catch ex As Exception
@@ -863,7 +884,7 @@ Public Class clsADO
             End If
         Catch ex As Exception
             ' Errors are handed to ErrorLog and not rethrown, so the caller gets no exception when
-            ' the transaction cannot start. The same applies to commit and rollback.
+            ' the transaction cannot start. The same applies to rollback; a failed commit is logged and rethrown.
             Call ErrorLog(ex)
         End Try
 
@@ -879,6 +900,7 @@ Public Class clsADO
             End If
         Catch ex As Exception
             Call ErrorLog(ex)
+            Throw (New Exception(ex.Message, ex.InnerException))
         End Try
 
     End Sub

@@ -172,9 +172,9 @@ Public Class clsConnStr
 
     Public Function VerifyConnection(Optional ByVal sCn As String = "") As Short
         Try
-            ' Uses the cached field, not the ConnectionString property, so an unloaded string is
-            ' not loaded here.
-            If sCn = "" Then sCn = m_sConnStr
+            ' Uses the ConnectionString property, so an unloaded string is loaded from UDLFile
+            ' here.
+            If sCn = "" Then sCn = ConnectionString
             Dim iRc As Short
             Dim objADO As New clsADO()
             iRc = objADO.Open(sCn)

@@ -3,7 +3,7 @@ Partial Public Class clsFileIO
 
     Public Function Write2Bin(ByVal sFile As String, ByVal Data As Byte(), Optional ByVal CreateNew As Boolean = False) As Boolean
 
-        Dim bw As IO.BinaryWriter
+        Dim bw As IO.BinaryWriter = Nothing
         Try
 
             If CreateNew = False Then
@@ -18,6 +18,9 @@ Partial Public Class clsFileIO
             Return False
         Catch ex As Exception
             ErrorLog(ex)
+            If Not IsNothing(bw) Then
+                Try : bw.Close() : Catch : End Try
+            End If
             Return False
         End Try
 
@@ -34,7 +37,7 @@ Partial Public Class clsFileIO
             If IO.File.Exists(sFile) Then
                 Dim f As New IO.FileStream(sFile, IO.FileMode.Open, IO.FileAccess.Read)
                 br = New IO.BinaryReader(f)
-                If Not br.PeekChar = -1 Then
+                If f.Length > 0 Then
                     ReDim bytBuffer(CInt(f.Length - 1))
                     br.Read(bytBuffer, 0, CInt(f.Length))
                 End If
@@ -59,7 +62,7 @@ Partial Public Class clsFileIO
             AllLog = strIn
             Do Until strIn Is Nothing
                 strIn = t.ReadLine
-                AllLog = AllLog & strIn
+                If strIn IsNot Nothing Then AllLog = AllLog & vbCrLf & strIn
             Loop
             t.Close()
             Return AllLog
@@ -142,9 +145,10 @@ Partial Public Class clsFileIO
             gzs.Write(bytSource, 0, bytSource.Length)
 
             gzs.Close()
-            Return ms.GetBuffer
+            Return ms.ToArray
 
         Catch ex As Exception
+            ErrorLog(ex)
             Return Nothing
         End Try
  
@@ -165,6 +169,7 @@ Partial Public Class clsFileIO
             Return compressedDataStream.ToArray()
 
         Catch ex As Exception
+            ErrorLog(ex)
         Finally
             objMemStream.Close()
             objMemStream = Nothing
@@ -187,6 +192,7 @@ Partial Public Class clsFileIO
             Return compressedDataStream.ToArray()
 
         Catch ex As Exception
+            ErrorLog(ex)
         Finally
             objMemStream.Close()
             objMemStream = Nothing
@@ -220,7 +226,7 @@ Partial Public Class clsFileIO
             End If
             Return ds
         Catch ex As Exception
-
+            ErrorLog(ex)
         End Try
     End Function
 
@@ -248,7 +254,7 @@ Partial Public Class clsFileIO
             End If
             Return dt
         Catch ex As Exception
-
+            ErrorLog(ex)
         End Try
     End Function
 
@@ -270,16 +276,20 @@ Partial Public Class clsFileIO
 
             End Using
         Catch ex As Exception
+            Throw
         End Try
         Return ms.ToArray()
     End Function 'ReadFullStream
 
     Public Sub Serialize2File(ByVal Obj As Object, ByVal FileName As String)
         Try
-            Dim fs As New IO.FileStream(FileName, IO.FileMode.OpenOrCreate)
-            Dim bFormatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-            bFormatter.Serialize(fs, Obj)
-            fs.Close()
+            Dim fs As New IO.FileStream(FileName, IO.FileMode.Create)
+            Try
+                Dim bFormatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                bFormatter.Serialize(fs, Obj)
+            Finally
+                fs.Close()
+            End Try
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -290,10 +300,13 @@ Partial Public Class clsFileIO
         Try
 
             Dim fs As New IO.FileStream(sFileName, IO.FileMode.Open)
-            Dim bFormatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-            Dim obj As Object = bFormatter.Deserialize(fs)
-            fs.Close()
-            Return obj
+            Try
+                Dim bFormatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                Dim obj As Object = bFormatter.Deserialize(fs)
+                Return obj
+            Finally
+                fs.Close()
+            End Try
 
 
         Catch ex As Exception
@@ -309,10 +322,13 @@ Partial Public Class clsFileIO
         Try
 
 
-            Dim fs As New IO.FileStream(FileName, IO.FileMode.OpenOrCreate)
-            Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-            formatter.Serialize(fs, ArrList)
-            fs.Close()
+            Dim fs As New IO.FileStream(FileName, IO.FileMode.Create)
+            Try
+                Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+                formatter.Serialize(fs, ArrList)
+            Finally
+                fs.Close()
+            End Try
 
 
         Catch ex As Exception
@@ -342,9 +358,12 @@ Partial Public Class clsFileIO
     Public Overloads Function SaveArrList2File(ByVal ArrList As ArrayList, ByVal sFile As String) As Boolean
         Try
             Dim fs As IO.FileStream = IO.File.Create(sFile)
-            Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-            formatter.Serialize(fs, ArrList)
-            fs.Close()
+            Try
+                Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+                formatter.Serialize(fs, ArrList)
+            Finally
+                fs.Close()
+            End Try
             Return True
         Catch ex As Exception
             ErrorLog(ex)

@@ -62,6 +62,7 @@ Public Class clsMail
         Try
             Me.m_sSMTPHost = sSMTPHost.Trim
             Me.m_bEnableSSL = bEnableSSL
+            Me.m_bIgnoreCertErr = bIgnoreCertErr
             m_sFrom = sFrom.Trim
             m_sDisplayName = sDispName
             m_sPWD = sPwd
@@ -189,7 +190,8 @@ Public Class clsMail
     ''' <param name="sPath">Path to save mail if the sending failed due to problem with internet connection.</param>
     ''' <remarks></remarks>
     Public Sub SendMail(Optional ByVal sPath As String = "")
-        Dim msg As MailMessage
+        Dim msg As MailMessage = Nothing
+        Dim sClient As SmtpClient = Nothing
         Try
             msg = New MailMessage
             With msg
@@ -212,21 +214,27 @@ Public Class clsMail
                     If us <> "" Then .Attachments.Add(New Attachment(us.Trim))
                 Next
             End With
-            Dim sClient As New SmtpClient(m_sSMTPHost, m_iPort)
+            sClient = New SmtpClient(m_sSMTPHost, m_iPort)
             sClient.EnableSsl = m_bEnableSSL
             Dim smtpuser As New NetworkCredential(m_sFrom, m_sPWD)
             sClient.DeliveryMethod = SmtpDeliveryMethod.Network
             sClient.UseDefaultCredentials = True
             sClient.Credentials = smtpuser
             If m_bIgnoreCertErr Then ServicePointManager.ServerCertificateValidationCallback = AddressOf IgnoreCertErr
-            sClient.Send(msg)
-            If sPath <> String.Empty Then
+            Try
+                sClient.Send(msg)
+            Catch exSend As SmtpException When sPath <> String.Empty
+                ErrorLog(exSend)
                 sClient.DeliveryMethod = SmtpDeliveryMethod.SpecifiedPickupDirectory
                 sClient.PickupDirectoryLocation = sPath
                 sClient.Send(msg)
-            End If
+            End Try
         Catch ex As Exception
             ErrorLog(ex)
+            Throw
+        Finally
+            If sClient IsNot Nothing Then sClient.Dispose()
+            If msg IsNot Nothing Then msg.Dispose()
         End Try
     End Sub
 

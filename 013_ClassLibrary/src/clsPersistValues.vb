@@ -64,7 +64,7 @@ Public Class clsPersistValues
                 m_dsPV.Tables.Add(dtb)
             End If
         Catch ex As Exception
-            If ex.Message.StartsWith("Data at the root level is invalid. Line 1, position 1") OrElse ex.Message.StartsWith("Invalid character in the given encoding") Then 'File is encrypted.
+            If TypeOf ex Is XmlException Then 'File is encrypted.
                 ReadEncrypted()
             Else
                 ErrorLog(ex)
@@ -83,7 +83,7 @@ Public Class clsPersistValues
             m_bisDataLoaded = True
         Catch ex As Exception
             ErrorLog(ex)
-            m_bisDataLoaded = (m_dsPV.Tables(0).Rows.Count > 0)
+            m_bisDataLoaded = (m_dsPV.Tables.Count > 0 AndAlso m_dsPV.Tables(0).Rows.Count > 0)
         End Try
     End Sub
 
@@ -136,9 +136,9 @@ Public Class clsPersistValues
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function ReadValue(ByVal sItemName As String) As String
-        Dim dvInfo As DataView = m_dsPV.Tables.Item(sDATATABLE).DefaultView
         Dim sVal As String = ""
         Try
+            Dim dvInfo As DataView = m_dsPV.Tables.Item(sDATATABLE).DefaultView
             dvInfo.RowFilter = "ItemName='" & Replace(sItemName, "'", "''") & "'"
             '----- Check whether the item is there in the XML file
             If dvInfo.Count > 0 Then
@@ -157,8 +157,8 @@ Public Class clsPersistValues
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function VariableExists(ByVal sItemName As String) As Boolean
-        Dim dvInfo As DataView = m_dsPV.Tables.Item(sDATATABLE).DefaultView
         Try
+            Dim dvInfo As DataView = m_dsPV.Tables.Item(sDATATABLE).DefaultView
             dvInfo.RowFilter = "ItemName='" & Replace(sItemName, "'", "''") & "'"
             '----- Check whether the item is there in the XML file
             Return dvInfo.Count > 0
@@ -175,9 +175,9 @@ Public Class clsPersistValues
     ''' <returns>True if the operation is successfull</returns>
     ''' <remarks></remarks>
     Public Function WriteValue(ByVal sItemName As String, ByVal sValue As String) As Boolean
-        Dim dvInfo As DataView = m_dsPV.Tables.Item(sDATATABLE).DefaultView
-        dvInfo.RowFilter = "ItemName='" & Replace(sItemName, "'", "''") & "'"
         Try
+            Dim dvInfo As DataView = m_dsPV.Tables.Item(sDATATABLE).DefaultView
+            dvInfo.RowFilter = "ItemName='" & Replace(sItemName, "'", "''") & "'"
             If dvInfo.Count > 0 Then
                 '----- the item already exists
                 dvInfo.Item(0)("Value") = sValue
@@ -202,9 +202,9 @@ Public Class clsPersistValues
     ''' <returns>returns True if successful.</returns>
     ''' <remarks>To sabe the change Persist Values you need to call the SavetoFile Method</remarks>
     Public Function Remove(ByVal sItemName As String) As Boolean
-        Dim dvInfo As DataView = m_dsPV.Tables.Item(sDATATABLE).DefaultView
-        dvInfo.RowFilter = "ItemName='" & Replace(sItemName, "'", "''") & "'"
         Try
+            Dim dvInfo As DataView = m_dsPV.Tables.Item(sDATATABLE).DefaultView
+            dvInfo.RowFilter = "ItemName='" & Replace(sItemName, "'", "''") & "'"
             If dvInfo.Count > 0 Then
                 '----- the item already exists
                 dvInfo.Item(0).Delete()

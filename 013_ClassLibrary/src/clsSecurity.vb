@@ -97,6 +97,7 @@ Public Class clsSecurity
 
         Catch ex As Exception
             ErrorLog(ex)
+            Encrypted = Nothing
         End Try
         'Return the Encrypted data
         Return Encrypted
@@ -119,7 +120,13 @@ Public Class clsSecurity
             Dim memStr As MemoryStream = New MemoryStream(data)
 
             sr = New CryptoStream(memStr, DecryptFunc, CryptoStreamMode.Read)
-            sr.Read(Decrypted, 0, Decrypted.Length)
+            Dim total As Integer = 0
+            Dim n As Integer
+            Do
+                n = sr.Read(Decrypted, total, Decrypted.Length - total)
+                total += n
+            Loop While n > 0
+            ReDim Preserve Decrypted(total - 1)
 
             memStr.Close()
             sr.Close()

@@ -114,7 +114,7 @@ Public Class clsSendRecvDT
                     output = dBytes
                 End If
             Catch ex As Exception
-                If ex.Message = "Exception of type 'System.OutOfMemoryException' was thrown." Then
+                If TypeOf ex Is OutOfMemoryException Then
                     Return dt2bytesByFile(dt, bCompress)
                 Else
                     ErrorLog(ex)
@@ -136,11 +136,14 @@ Public Class clsSendRecvDT
         Try
             dt.RemotingFormat = SerializationFormat.Binary
             Dim binaryFormatter As New BinaryFormatter()
-            Dim fileStreamPath As String = Application.StartupPath & "\logs\" & Now.ToString("yyMMdd") & "\dt2Bytes" & (Now.Subtract(Now.Date).TotalMinutes) & ".bin"
-            Using fileStream As FileStream = New FileStream(fileStreamPath, FileMode.Create, System.IO.FileAccess.Write)
-                Dim defStream As New DeflateStream(fileStream, CompressionMode.Compress, True)
-                binaryFormatter.Serialize(defStream, dt)
-                defStream.Close()
+            Using fileStream As FileStream = New FileStream(TmpFile, FileMode.Create, System.IO.FileAccess.Write)
+                If bCompress Then
+                    Dim defStream As New DeflateStream(fileStream, CompressionMode.Compress, True)
+                    binaryFormatter.Serialize(defStream, dt)
+                    defStream.Close()
+                Else
+                    binaryFormatter.Serialize(fileStream, dt)
+                End If
             End Using
 
             Using srcStream As New FileStream(TmpFile, FileMode.Open, System.IO.FileAccess.Read)
@@ -349,7 +352,7 @@ Public Class clsSendRecvDT
     Public Function File2ByteData(ByVal sFile As String) As ByteData()
         Dim TmpByteData As ByteData() = New ByteData() {}
         Try
-            Dim sName As String = sFile.Substring(sFile.LastIndexOf("\"))
+            Dim sName As String = sFile.Substring(Math.Max(sFile.LastIndexOf("\"), 0))
             Dim FileBytes As Byte() = File2Bytes(sFile)
             TmpByteData = Bytes2ByteData(FileBytes, sName)
         Catch ex As Exception
@@ -361,7 +364,7 @@ Public Class clsSendRecvDT
     Public Function Bytes2File(ByVal aBytes As Byte(), ByVal sPath As String) As Boolean
         Try
             If Not sPath.EndsWith("\") Then sPath += "\"
-            sPath += m_Name
+            sPath += Path.GetFileName(m_Name)
             File.WriteAllBytes(sPath, aBytes)
             Return True
         Catch ex As Exception

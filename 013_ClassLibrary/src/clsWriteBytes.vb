@@ -11,6 +11,7 @@ Public Class clsWriteBytes
     Private m_bLockUpd As Boolean = False
     Private m_timer As Timers.Timer
     Private m_alBytes As ArrayList
+    Private ReadOnly m_oLock As New Object
     Private m_aSep() As Byte = System.Text.Encoding.ASCII.GetBytes("Xtrem")
     Private m_bUseSep As Boolean = True
     Private m_bLenAsHdr As Boolean = False
@@ -22,7 +23,9 @@ Public Class clsWriteBytes
             ' create folder if it does not exist
             Dim sFolder As String
             sFolder = GetFolder(sRawFile)
-            If Not System.IO.Directory.Exists(sFolder) Then System.IO.Directory.CreateDirectory(sFolder)
+            Try
+                If Not System.IO.Directory.Exists(sFolder) Then System.IO.Directory.CreateDirectory(sFolder)
+            Catch ex As Exception : ErrorLog(ex) : End Try
             m_sRawFile = sRawFile
             m_sOrigFile = sRawFile
             ' Set variables
@@ -50,9 +53,10 @@ Public Class clsWriteBytes
             If System.IO.File.Exists(m_sRawFile) Then
                 Dim aList() As String
                 Dim sFolderPath As String = GetFolder(m_sRawFile)
-                Dim iStart As Integer = sFolderPath.Length + 1
-                Dim sFileNamePrefix As String = m_sRawFile.Substring(iStart, m_sRawFile.LastIndexOf(".") - iStart)
+                Dim sFileNamePrefix As String = System.IO.Path.GetFileNameWithoutExtension(m_sRawFile)
+                Dim sExt As String = System.IO.Path.GetExtension(m_sRawFile)
                 aList = System.IO.Directory.GetFiles(sFolderPath, sFileNamePrefix & "*")
+                aList = Array.FindAll(aList, Function(s) SplitNoOf(s, sFileNamePrefix, sExt) >= 0)
                 If aList.Length > 0 Then
                     If aList.Length = 1 Then    ' there is only 1 file, no splits.
                         m_SplitNo = 0
@@ -60,10 +64,9 @@ Public Class clsWriteBytes
                         VBfiInfo = My.Computer.FileSystem.GetFileInfo(aList(0))
                         m_FileLen = VBfiInfo.Length
                     ElseIf aList.Length >= 2 Then    ' there are files after a split
-                        Array.Sort(aList)
+                        Array.Sort(aList, New Comparison(Of String)(Function(a, b) SplitNoOf(a, sFileNamePrefix, sExt).CompareTo(SplitNoOf(b, sFileNamePrefix, sExt))))
                         Dim sLastFile As String = aList(aList.Length - 1)
-                        iStart = sLastFile.LastIndexOf("_") + 1
-                        m_SplitNo = Conv2Int(sLastFile.Substring(iStart, sLastFile.LastIndexOf(".") - iStart))
+                        m_SplitNo = SplitNoOf(sLastFile, sFileNamePrefix, sExt)
                         Dim VBfiInfo As System.IO.FileInfo
                         VBfiInfo = My.Computer.FileSystem.GetFileInfo(sLastFile)
                         m_FileLen = VBfiInfo.Length
@@ -74,12 +77,24 @@ Public Class clsWriteBytes
         Catch ex As Exception : ErrorLog(ex) : End Try
     End Sub
 
+    Friend Shared Function SplitNoOf(ByVal sFile As String, ByVal sPrefix As String, ByVal sExt As String) As Integer
+        ' 0 for the original file, n for a split named prefix_n plus extension, -1 otherwise.
+        Dim sName As String = System.IO.Path.GetFileName(sFile)
+        If String.Equals(sName, sPrefix & sExt, StringComparison.OrdinalIgnoreCase) Then Return 0
+        If sName.Length <= sPrefix.Length + 1 + sExt.Length OrElse Not sName.StartsWith(sPrefix & "_", StringComparison.OrdinalIgnoreCase) OrElse Not sName.EndsWith(sExt, StringComparison.OrdinalIgnoreCase) Then Return -1
+        Dim sNum As String = sName.Substring(sPrefix.Length + 1, sName.Length - sPrefix.Length - 1 - sExt.Length)
+        Dim iNo As Integer
+        If Integer.TryParse(sNum, System.Globalization.NumberStyles.None, System.Globalization.CultureInfo.InvariantCulture, iNo) AndAlso iNo > 0 AndAlso CStr(iNo) = sNum Then Return iNo
+        Return -1
+    End Function
+
     Public Sub Add(ByVal Bytes() As Byte)
         Try
             ' Waits while the queue is being copied, so a record is not added between the copy and
             ' the clear.
             Do Until Not m_bLockUpd
             Loop
+            SyncLock m_oLock
             m_alBytes.Add(Bytes)
             If m_alBytes.Count >= 250 Then
                 ' The timer is stopped so it does not flush at the same time, because this write
@@ -94,6 +109,7 @@ Public Class clsWriteBytes
                 Write2File(alNewBytes)
                 m_timer.Enabled = True
             End If
+            End SyncLock
 
         Catch ex As Exception
             ErrorLog(ex) : m_bLockUpd = False : m_timer.Enabled = True
@@ -104,6 +120,7 @@ Public Class clsWriteBytes
         Try
             ' A tick that finds the flag set is skipped, and the queue is written on a later tick
             ' or at 250 records.
+            SyncLock m_oLock
             If Not m_bLockUpd Then
                 m_timer.Enabled = False
                 If m_alBytes.Count > 0 Then
@@ -116,6 +133,7 @@ Public Class clsWriteBytes
                 m_timer.Enabled = True
                 m_timer.Interval = 3000
             End If
+            End SyncLock
         Catch ex As Exception : ErrorLog(ex) : m_bLockUpd = False : m_timer.Enabled = True : End Try
     End Sub
     Private Sub Write2File(ByVal al As ArrayList)
@@ -180,7 +198,7 @@ Public Class clsWriteBytes
             If m_FileLen > 99 * 1024 * 1024 Then ' >99Mb
                 m_SplitNo += 1
                 m_FileLen = 0
-                Dim iDot As Integer = m_sOrigFile.LastIndexOf(".")
+                Dim iDot As Integer = m_sOrigFile.Length - System.IO.Path.GetExtension(m_sOrigFile).Length
                 m_sRawFile = (m_sOrigFile.Substring(0, iDot)) & "_" & CStr(m_SplitNo) & m_sOrigFile.Substring(iDot)
             End If
         Catch ex As Exception : ErrorLog(ex) : End Try

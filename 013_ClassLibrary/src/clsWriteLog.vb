@@ -14,6 +14,8 @@ Public Class clsWriteLog
     Private m_timer As Timers.Timer
     Private m_sSoftLogMsg As String = String.Empty
     Private m_sFileHdr As String = String.Empty
+    Private ReadOnly m_oBufLock As New Object
+    Private ReadOnly m_oWriteLock As New Object
 
 Public ReadOnly Property FileName() As String
     Get
@@ -67,9 +69,10 @@ Private Sub SetSplitNo_FileLen()
         If System.IO.File.Exists(m_sLogFile) Then
             Dim aList() As String
             Dim sFolderPath As String = GetFolder(m_sLogFile)
-            Dim iStart As Integer = sFolderPath.Length + 1
-            Dim sFileNamePrefix As String = m_sLogFile.Substring(iStart, m_sLogFile.LastIndexOf(".") - iStart)
+            Dim sFileNamePrefix As String = System.IO.Path.GetFileNameWithoutExtension(m_sLogFile)
+            Dim sExt As String = System.IO.Path.GetExtension(m_sLogFile)
             aList = System.IO.Directory.GetFiles(sFolderPath, sFileNamePrefix & "*")
+            aList = Array.FindAll(aList, Function(s) clsWriteBytes.SplitNoOf(s, sFileNamePrefix, sExt) >= 0)
             If aList.Length > 0 Then
                 If aList.Length = 1 Then    ' there is only 1 file, no splits.
                     m_SplitNo = 0
@@ -77,10 +80,9 @@ Private Sub SetSplitNo_FileLen()
                     VBfiInfo = My.Computer.FileSystem.GetFileInfo(aList(0))
                     m_FileLen = VBfiInfo.Length
                 ElseIf aList.Length >= 2 Then    ' there are files after a split
-                    Array.Sort(aList)
+                    Array.Sort(aList, New Comparison(Of String)(Function(a, b) clsWriteBytes.SplitNoOf(a, sFileNamePrefix, sExt).CompareTo(clsWriteBytes.SplitNoOf(b, sFileNamePrefix, sExt))))
                     Dim sLastFile As String = aList(aList.Length - 1)
-                    iStart = sLastFile.LastIndexOf("_") + 1
-                    m_SplitNo = Conv2Int(sLastFile.Substring(iStart, sLastFile.LastIndexOf(".") - iStart))
+                    m_SplitNo = clsWriteBytes.SplitNoOf(sLastFile, sFileNamePrefix, sExt)
                     Dim VBfiInfo As System.IO.FileInfo
                     VBfiInfo = My.Computer.FileSystem.GetFileInfo(sLastFile)
                     m_FileLen = VBfiInfo.Length
@@ -90,16 +92,19 @@ Private Sub SetSplitNo_FileLen()
         End If
     Catch ex As Exception : ErrorLog(ex) : End Try
 End Sub
+
     Public Sub Add(ByVal sLogMsg As String)
         Try
             Do Until Not m_bLockUpd
             Loop
+            SyncLock m_oBufLock
             ' SoftAdd always ends its text with CRLF, so any pending soft text is prepended, e.g.
             ' SoftAdd("a") then Add("b") writes "a" CRLF "b" CRLF.
             If m_sSoftLogMsg.Contains(vbCrLf) Then sLogMsg = m_sSoftLogMsg & sLogMsg
             m_sSoftLogMsg = String.Empty
             m_sbLogMsgs.AppendLine(sLogMsg)
             m_iMsgs += 1
+            End SyncLock
             ' Flushes on the caller's thread. If the lock flag is set, the lines stay buffered
             ' until a later timer tick.
             If m_iMsgs >= 250 Then
@@ -120,16 +125,21 @@ End Sub
         Try
             If Not m_bLockUpd Then
                 m_timer.Enabled = False
+                SyncLock m_oWriteLock
+                Dim sNewLogMsgs As String = String.Empty
+                SyncLock m_oBufLock
                 If m_sbLogMsgs.Length > 0 Then
                     m_iMsgs = 0
                     m_bLockUpd = True
-                    Dim sNewLogMsgs As String = m_sbLogMsgs.ToString
+                    sNewLogMsgs = m_sbLogMsgs.ToString
                     ' A new builder replaces the old one, so later Add calls start empty while
                     ' this text is written.
                     m_sbLogMsgs = New Text.StringBuilder
                     m_bLockUpd = False
-                    Write2File(sNewLogMsgs)
                 End If
+                End SyncLock
+                If sNewLogMsgs.Length > 0 Then Write2File(sNewLogMsgs)
+                End SyncLock
                 m_timer.Enabled = True
                 m_timer.Interval = 3000
 
@@ -174,7 +184,7 @@ End Sub
             If m_FileLen > 99 * 1024 * 1024 Then ' >99Mb
                 m_SplitNo += 1
                 m_FileLen = 0
-                Dim iDot As Integer = m_sOrigLogFileName.LastIndexOf(".")
+                Dim iDot As Integer = m_sOrigLogFileName.Length - System.IO.Path.GetExtension(m_sOrigLogFileName).Length
                 m_sLogFile = (m_sOrigLogFileName.Substring(0, iDot)) & "_" & CStr(m_SplitNo) & m_sOrigLogFileName.Substring(iDot)
             End If
         Catch ex As Exception : ErrorLog(ex) : End Try

@@ -216,6 +216,8 @@ Public Module mdlCommon
         Catch ex As Exception
             ' Any failure is reported only through the False result and is never rethrown.
             WriteToEventLog = False
+        Finally
+            EventLog1.Dispose()
         End Try
     End Function
 
@@ -406,7 +408,7 @@ Public Module mdlCommon
     Public Function Conv2UInt(ByVal value As Object) As UInt32
         Try
             ' Negative inputs return 0 instead of raising.
-            If IsNumeric(value) AndAlso CInt(value) >= 0 Then Return value
+            If IsNumeric(value) AndAlso CLng(value) >= 0 Then Return value
         Catch ex As Exception
             Throw New Exception("Error in Conv2UInt", ex)
         End Try
@@ -552,9 +554,8 @@ Public Module mdlCommon
             ' This epoch is 1900, unlike the 1980 epoch used by the second and millisecond
             ' helpers.
             If dt < DateSerial(1900, 1, 1) Then : Return 0 : End If
-            ' CInt rounds half to even, so 10.5 days gives 10 and 10.75 gives 11. Times after
-            ' midday can therefore count as the next day.
-            Return CInt(dt.Subtract(DateSerial(1900, 1, 1)).TotalDays)
+            ' Partial days are dropped, so 10.5 days and 10.75 days both give 10.
+            Return CInt(Math.Floor(dt.Subtract(DateSerial(1900, 1, 1)).TotalDays))
         Catch ex As Exception
             ErrorLog(ex)
             Return (0)
@@ -696,6 +697,7 @@ Public Module mdlCommon
                 tabControlBackBrush = New SolidBrush(tab.Parent.BackColor)
 
                 e.Graphics.FillRectangle(tabControlBackBrush, outerFocusRect)
+                tabControlBackBrush.Dispose()
             End If
 
             ' get the tab
@@ -737,6 +739,7 @@ Public Module mdlCommon
                     imageRect = New Point( _
                          CInt(r.X + 2 + ((r.Height - iconSize.Height) / 2)), _
                          CInt(r.Y + 2 + ((r.Height - iconSize.Height) / 2)))
+                    e.Graphics.DrawImage(backImage, imageRect)
 
                     ' The text area is shifted right by the icon width plus 4 pixels.
                     i = 4 + iconSize.Width
@@ -758,11 +761,13 @@ Public Module mdlCommon
 
             'draws formatted string when selected tab is painted
             If (e.Index = tab.SelectedIndex) Then
-                e.Graphics.DrawString(text.Trim, _
-                                      New Font(e.Font, FontStyle.Bold), _
-                                      tabForeColorBrush, _
-                                      tx_rect, _
-                                      sf)
+                Using boldFont As New Font(e.Font, FontStyle.Bold)
+                    e.Graphics.DrawString(text.Trim, _
+                                          boldFont, _
+                                          tabForeColorBrush, _
+                                          tx_rect, _
+                                          sf)
+                End Using
 
                 '
                 'fills the background color under the selected tab
@@ -781,6 +786,7 @@ Public Module mdlCommon
                 ' them, which keeps the dotted border inside the filled area.
                 selectRectBase = New Rectangle(staticSelectionRect.X, staticSelectionRect.Y, staticSelectionRect.Width - 1, staticSelectionRect.Height - 1)
                 e.Graphics.DrawRectangle(focusPen, selectRectBase)
+                focusPen.Dispose()
             Else
                 e.Graphics.DrawString(text, e.Font, tabForeColorBrush, tx_rect, sf)
             End If

@@ -138,7 +138,7 @@ Public Module mdlPointer
         ''' </summary>
         ReadOnly Property MsgLen As Integer
             Get
-                Return RespRecSize * RespCnt
+                Return CInt(RespRecSize) * CInt(RespCnt)
             End Get
         End Property
     End Structure
@@ -832,7 +832,7 @@ Public Module mdlPointer
         Public Overrides Function ToString() As String
             Dim AllValues As New StringBuilder
             AllValues.Append(TraderIDLen).Append(",").Append(TraderID).Append(",").Append(AcctType).Append(",")
-            AllValues.Append(TNLen).Append(",").Append(TraderName).Append(",").Append(TraderID).Append(AllowNSECurrency).Append(",")
+            AllValues.Append(TNLen).Append(",").Append(TraderName).Append(",").Append(AllowNSECurrency).Append(",")
             AllValues.Append(BranchID).Append(",").Append(AllowNSECash).Append(",").Append(AllowNSEDeriv).Append(",")
             AllValues.Append(AllowBSECash)
             Return AllValues.ToString
@@ -1986,7 +1986,7 @@ Public Module mdlPointer
             AllValues.Append(ScripName).Append(",").Append(BuySell).Append(",").Append(Qty).Append(",").Append(AtMkt).Append(",")
             AllValues.Append(Rate).Append(",").Append(WithSL).Append(",").Append(SLTriggered).Append(",").Append(TriggerRate).Append(",")
             AllValues.Append(BrokerOrdID).Append(",").Append(BrokerOrdTime.ToString("dd-MMM-yy HH:mm:ss")).Append(",")
-            AllValues.Append(MgnBlocked).Append(",").Append(TraderReqID).Append(",").Append(",").Append(oldQty).Append(",")
+            AllValues.Append(MgnBlocked).Append(",").Append(TraderReqID).Append(",").Append(oldQty).Append(",")
             AllValues.Append(TradedQty).Append(",").Append(PendQty).Append(",").Append(ExchOrdID).Append(",")
             AllValues.Append(ExchOrdTime.ToString("dd-MMM-yy HH:mm:ss")).Append(",").Append(IOC).Append(",").Append(DiscQty).Append(",")
             AllValues.Append(AHStatus)
@@ -2572,7 +2572,7 @@ Public Module mdlPointer
         End Property
         Public Overrides Function ToString() As String
             Dim AllValues As New StringBuilder
-            AllValues.Append(InstType).Append(",").Append(SymLen).Append(",").Append(Symbol).Append(",").Append(ExpiryDate).Append(",").Append(CPType).Append(",").Append(CALevel)
+            AllValues.Append(InstType).Append(",").Append(SymLen).Append(",").Append(Symbol).Append(",").Append(ExpiryDate).Append(",").Append(_StrikePrice).Append(",").Append(CPType).Append(",").Append(CALevel)
             Return AllValues.ToString
         End Function
     End Structure
@@ -2727,6 +2727,7 @@ Public Module mdlPointer
             AllValues.Append(Exch).Append(",").Append(ExchType).Append(",").Append(ScripCode).Append(",").Append(DerivInfo.ToString).Append(",")
             AllValues.Append(BuySell).Append(",").Append(Qty).Append(",").Append(AtMkt).Append(",")
             AllValues.Append(Rate).Append(",").Append(WithSL).Append(",").Append(TriggerRate).Append(",").Append(TraderReqID).Append(",")
+            AllValues.Append(BrokerOrdID).Append(",").Append(BrokerOrdTime.ToString("dd-MMM-yy HH:mm:ss")).Append(",").Append(MgnBlocked).Append(",")
             AllValues.Append(IOC)
             Return AllValues.ToString
         End Function
@@ -3040,7 +3041,8 @@ Public Module mdlPointer
             Dim AllValues As New StringBuilder
             AllValues.Append(Exch).Append(",").Append(ExchType).Append(",").Append(ScripCode).Append(",").Append(DerivInfo.ToString).Append(",")
             AllValues.Append(BuySell).Append(",").Append(Qty).Append(",").Append(AtMkt).Append(",")
-            AllValues.Append(Rate).Append(",").Append(WithSL).Append(",").Append(SLTriggered).Append(",").Append(TradedQty).Append(",")
+            AllValues.Append(Rate).Append(",").Append(WithSL).Append(",").Append(SLTriggered).Append(",").Append(TriggerRate).Append(",")
+            AllValues.Append(OldQty).Append(",").Append(TradedQty).Append(",")
             AllValues.Append(PendQty).Append(",").Append(TraderReqID).Append(",").Append(ExchOrdID).Append(",")
             AllValues.Append(ExchOrdTime.ToString("dd-MMM-yy HH:mm:ss")).Append(",").Append(AHStatus)
             Return AllValues.ToString
@@ -3150,9 +3152,11 @@ Public Module mdlPointer
             Dim AllValues As New StringBuilder
             AllValues.Append(Exch).Append(",").Append(ExchType).Append(",").Append(ScripCode).Append(",").Append(DerivInfo.ToString).Append(",")
             AllValues.Append(BuySell).Append(",").Append(Qty).Append(",").Append(AtMkt).Append(",")
-            AllValues.Append(Rate).Append(",").Append(WithSL).Append(",").Append(SLTriggered).Append(",").Append(TradedQty).Append(",")
+            AllValues.Append(Rate).Append(",").Append(WithSL).Append(",").Append(SLTriggered).Append(",").Append(TriggerRate).Append(",")
+            AllValues.Append(OldQty).Append(",").Append(TradedQty).Append(",")
             AllValues.Append(PendQty).Append(",").Append(TraderReqID).Append(",").Append(AHStatus).Append(",")
             AllValues.Append(ExchOrdID).Append(",").Append(ExchOrdTime.ToString("dd-MMM-yy HH:mm:ss")).Append(",")
+            AllValues.Append(BrokerOrdID).Append(",").Append(BrokerOrdTime.ToString("dd-MMM-yy HH:mm:ss")).Append(",").Append(MgnBlocked)
             Return AllValues.ToString
         End Function
     End Structure
@@ -3257,7 +3261,7 @@ Public Module mdlPointer
             AllValues.Append(Rate).Append(",").Append(WithSL).Append(",").Append(TriggerRate).Append(",").Append(TradedQty).Append(",")
             AllValues.Append(PendQty).Append(",").Append(BrokerOrdID).Append(",").Append(BrokerOrdTime.ToString("dd-MMM-yy HH:mm:ss")).Append(",")
             AllValues.Append(ExchOrdID).Append(",").Append(ExchOrdTime.ToString("dd-MMM-yy HH:mm:ss")).Append(",").Append(ExchReplyCode).Append(",")
-            AllValues.Append(ExchReasonCode).Append(",").Append(ExchErrorCode).Append(StLen).Append(",").Append(Status)
+            AllValues.Append(ExchReasonCode).Append(",").Append(ExchErrorCode).Append(",").Append(StLen).Append(",").Append(Status)
             Return AllValues.ToString
         End Function
     End Structure

@@ -61,12 +61,12 @@ Public Class clsListener
             RaiseEvent WriteLog("IP, port bound.. socket put in listen mode")
 
             'Create the call back for connections of client
+            m_isListening = True
             m_socListener.BeginAccept(New AsyncCallback(AddressOf OnClientConnect), Nothing)
 
-            ' isListening still reads False inside ListeningStarted handlers, because the flag is
-            ' set afterwards.
+            ' isListening already reads True inside ListeningStarted handlers, because the flag is
+            ' set before the accept is armed.
             RaiseEvent ListeningStarted()
-            m_isListening = True
 
             bRet = True
 
@@ -96,11 +96,14 @@ Public Class clsListener
 
     'Callback method to accept incoming connections and also to raise event for the main thread
     Public Sub OnClientConnect(ByVal ar As IAsyncResult)
+        Dim socAccepted As Socket = Nothing
+        Dim bRearmed As Boolean = False
         Try
             RaiseEvent WriteLog("New client connection received")
 
             ' Complete the asynchronous accept of the incoming connection
             m_socWorker = (m_socListener.EndAccept(ar))
+            socAccepted = m_socWorker
 
             ' A connection completed before StartListen sets m_isListening, or after StopListening
             ' clears it, is shut down rather than handed out.
@@ -116,6 +119,7 @@ Public Class clsListener
                 'Let the worker socket do the further processing for the just connected client
                 RaiseEvent AddWorkerSocket(objWorkerSocket)
                 objWorkerSocket.WaitForData()
+                socAccepted = Nothing ' the worker owns the socket from here
 
                 'Wait for more clients 
                 'In asynchronous mode the 'BeginAccept' returns immediately but its processes in background
@@ -125,6 +129,7 @@ Public Class clsListener
                 ' time. It is armed before ClientConnected so accepting resumes however long the
                 ' handlers take.
                 m_socListener.BeginAccept(New AsyncCallback(AddressOf OnClientConnect), Nothing)
+                bRearmed = True
 
                 RaiseEvent ClientConnected(objWorkerSocket)
             Else
@@ -148,6 +153,9 @@ Public Class clsListener
             End If
 
         Catch SocketExcept As SocketException
+            If Not bRearmed AndAlso socAccepted IsNot Nothing Then
+                socAccepted.Close()
+            End If
             If m_socListener.Connected Then
                 RaiseEvent WriteLog("Begin Accept called on SocketException")
                 m_socListener.BeginAccept(New AsyncCallback(AddressOf OnClientConnect), Nothing)
@@ -156,6 +164,16 @@ Public Class clsListener
                 m_socListener.BeginAccept(New AsyncCallback(AddressOf OnClientConnect), Nothing)
             End If
         Catch ex As Exception
+            If Not bRearmed AndAlso socAccepted IsNot Nothing Then
+                socAccepted.Close()
+                If m_isListening Then
+                    Try
+                        m_socListener.BeginAccept(New AsyncCallback(AddressOf OnClientConnect), Nothing)
+                    Catch exAccept As Exception
+                        RaiseEvent OnError(exAccept)
+                    End Try
+                End If
+            End If
             RaiseEvent OnError(ex)
         End Try
 

@@ -160,10 +160,10 @@ Public Class clsChkNewVer
             DtTm = Now
             While True
                 Try
-                    ' The file is opened for read/write while sharing read only, so it cannot be
+                    ' The file is opened for reading while sharing read only, so it cannot be
                     ' opened while another process writes it. The open is retried without pause
                     ' for up to 10 seconds, after which Nothing is returned.
-                    FsStream = New FileStream(sFile, FileMode.Open, FileAccess.ReadWrite, FileShare.Read)
+                    FsStream = New FileStream(sFile, FileMode.Open, FileAccess.Read, FileShare.Read)
                     Exit While
                 Catch Err As Exception
                     DtTm2 = Now
@@ -393,6 +393,7 @@ Public Class clsChkNewVer
                 ' A record is added only when signature files were created or files changed.
                 m_objUpdMgmt.AddUpdateNo(m_UpdDet)
             End If
+            PerformServerOperation = True
 
         Catch Err As Exception
             ErrorLog(Err)
@@ -502,6 +503,9 @@ Friend NotInheritable Class MyDeserializationBinder
 
             sClsTypeName = String.Format("{0}, {1}", sTypeName, sAssemblyName)
             tyType = Type.GetType(sClsTypeName)
+            If tyType Is Nothing Then
+                Throw New SerializationException("Type is not permitted in update files: " & sTypeName)
+            End If
             ' Core-library types must be in the permitted list, or deserialization stops with a
             ' SerializationException.
             If tyType IsNot Nothing AndAlso tyType.Assembly Is GetType(Object).Assembly _

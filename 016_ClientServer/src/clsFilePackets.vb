@@ -36,6 +36,7 @@ Public Class clsFilePackets
                 m_alQueue.Add(stFileData)
             End If
             Monitor.Exit(m_alQueue)
+            Return True
         Catch ex As Exception
             ErrorLog(ex)
             m_bInProcess = False
@@ -45,20 +46,25 @@ Public Class clsFilePackets
     Private Sub ProcessFilePkt(ByVal stFileData As mdlCustom.FileData)
         Try
             Dim stFP As stFilePacket
-            If m_ht.Contains(stFileData.FileName) Then
-                stFP = CType(m_ht(stFileData.FileName), stFilePacket)
-                stFP.al.Add(stFileData)
-                stFP.sl.Add(stFileData.SeqNo, stFileData.FileContent)
-                m_ht(stFileData.FileName) = stFP
-            Else
-                stFP = New stFilePacket
-                stFP.al = New ArrayList
-                stFP.sl = New SortedList
-                stFP.al.Add(stFileData)
-                stFP.sl.Add(stFileData.SeqNo, stFileData.FileContent)
-                m_ht.Add(stFileData.FileName, stFP)
-            End If
-            m_iBytesRecd += stFileData.NoOfBytes
+            SyncLock m_ht
+                If m_ht.Contains(stFileData.FileName) Then
+                    stFP = CType(m_ht(stFileData.FileName), stFilePacket)
+                    If Not stFP.sl.ContainsKey(stFileData.SeqNo) Then
+                        stFP.al.Add(stFileData)
+                        stFP.sl.Add(stFileData.SeqNo, stFileData.FileContent)
+                        m_iBytesRecd += stFileData.NoOfBytes
+                    End If
+                    m_ht(stFileData.FileName) = stFP
+                Else
+                    stFP = New stFilePacket
+                    stFP.al = New ArrayList
+                    stFP.sl = New SortedList
+                    stFP.al.Add(stFileData)
+                    stFP.sl.Add(stFileData.SeqNo, stFileData.FileContent)
+                    m_ht.Add(stFileData.FileName, stFP)
+                    m_iBytesRecd += stFileData.NoOfBytes
+                End If
+            End SyncLock
             ProcessQueue()
         Catch ex As Exception
             ErrorLog(ex)
@@ -100,7 +106,10 @@ Public Class clsFilePackets
                 End If
                 Try
                     File.WriteAllBytes(strFile, aBytes)
+                    WriteFile = True
                 Catch err As Exception
+                    ErrorLog(err)
+                    RaiseEvent DownloadFailure(socClient, stFileData.FileName)
                     If File.Exists(strFile) Then File.Delete(strFile)
                     My.Computer.FileSystem.RenameFile(Application.StartupPath & "\" & strOldFile, stFileData.FileName)
                 End Try
@@ -126,7 +135,7 @@ Public Class clsFilePackets
         Dim abRet(-1) As Byte
         Try
             Dim stFP As stFilePacket
-            Monitor.Enter(m_ht)
+            SyncLock m_ht
             If m_ht.Contains(sFile) Then
                 stFP = CType(m_ht(sFile), stFilePacket)
                 If Not stFP.sl Is Nothing AndAlso stFP.sl.Count > 0 Then
@@ -142,7 +151,7 @@ Public Class clsFilePackets
                     Next
                 End If
             End If
-            Monitor.Exit(m_ht)
+            End SyncLock
         Catch ex As Exception
             ErrorLog(ex)
             m_bInProcess = False
@@ -152,8 +161,16 @@ Public Class clsFilePackets
 
     Public Function Clear(ByVal sFile As String) As Boolean
         Try
-            If m_ht.Contains(sFile) Then m_ht.Remove(sFile)
-            m_iBytesRecd = 0
+            SyncLock m_ht
+                If m_ht.Contains(sFile) Then
+                    Dim stFP As stFilePacket = CType(m_ht(sFile), stFilePacket)
+                    For Each o As Object In stFP.al
+                        m_iBytesRecd -= CType(o, mdlCustom.FileData).NoOfBytes
+                    Next
+                    m_ht.Remove(sFile)
+                End If
+            End SyncLock
+            Return True
         Catch ex As Exception
             ErrorLog(ex)
         End Try

@@ -122,7 +122,11 @@ Public Class clsListener1
         Set(ByVal value As Boolean)
             m_bAllowEXEUpdate = value
             ' Stored for sockets added later and also pushed to every connected socket.
-            For Each objSockets As DictionaryEntry In m_SocketCol
+            Dim objColTemp As SortedList
+            SyncLock m_SocketCol
+                objColTemp = m_SocketCol.Clone
+            End SyncLock
+            For Each objSockets As DictionaryEntry In objColTemp
                 DirectCast(objSockets.Value, clsWorkerSockets).AllowEXEUpdate = value
             Next
         End Set
@@ -137,7 +141,10 @@ Public Class clsListener1
                 m_bWriteLog = Value
                 ' Loops over a clone of the collection. A socket removed from m_SocketCol during
                 ' the loop does not break the For Each.
-                Dim objColTemp As SortedList = m_SocketCol.Clone
+                Dim objColTemp As SortedList
+                SyncLock m_SocketCol
+                    objColTemp = m_SocketCol.Clone
+                End SyncLock
                 For Each objSockets As DictionaryEntry In objColTemp
                     DirectCast(objSockets.Value, clsWorkerSockets).WriteLog = Value
                 Next
@@ -194,7 +201,10 @@ Public Class clsListener1
             m_objListener.StopListening()
             ' Iterates a clone because closing workers can remove entries from m_SocketCol while
             ' the loop runs.
-            Dim objColTemp As SortedList = m_SocketCol.Clone
+            Dim objColTemp As SortedList
+            SyncLock m_SocketCol
+                objColTemp = m_SocketCol.Clone
+            End SyncLock
             For Each objSoc As DictionaryEntry In objColTemp
                 Dim objWS As clsWorkerSockets = objSoc.Value
                 objWS.SocketClosing = True
@@ -236,7 +246,10 @@ Public Class clsListener1
     ''' </summary>
     Public Function Send2All(ByVal bytes2send() As Byte, Optional ByVal sLogInfo As String = "") As Boolean
         Try
-            Dim objColTemp As SortedList = m_SocketCol.Clone
+            Dim objColTemp As SortedList
+            SyncLock m_SocketCol
+                objColTemp = m_SocketCol.Clone
+            End SyncLock
 
             For Each objSoc As DictionaryEntry In objColTemp
                 Send(DirectCast(objSoc.Value, clsWorkerSockets), bytes2send)
@@ -287,7 +300,9 @@ Public Class clsListener1
                 ' SortedList.Add throws ArgumentException on a duplicate SocketID. That is
                 ' reported through OnError, and the entry already stored is kept. All shared
                 ' settings and handlers are applied before this line.
-                m_SocketCol.Add(.SocketID, objWorkerSoc)
+                SyncLock m_SocketCol
+                    m_SocketCol.Add(.SocketID, objWorkerSoc)
+                End SyncLock
             End With
         Catch ex As Exception
             RaiseEvent OnError(ex, "Method:Add")
@@ -307,7 +322,10 @@ Public Class clsListener1
     End Function
     Public Sub SendHtBtStatusChanged()
         Try
-            Dim objColTemp As SortedList = m_SocketCol.Clone
+            Dim objColTemp As SortedList
+            SyncLock m_SocketCol
+                objColTemp = m_SocketCol.Clone
+            End SyncLock
             For Each objSockets As DictionaryEntry In objColTemp
                 DirectCast(objSockets.Value, clsWorkerSockets).SendHtBt = m_bSendHtBt
             Next

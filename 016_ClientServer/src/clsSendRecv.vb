@@ -327,7 +327,7 @@ Public Class clsSendRecv
 	Public Function Bytes2File(aBytes() As byte, sPath As String) As Boolean 
 		Try
 	    	If Not sPath.EndsWith("\") Then sPath = sPath & "\"
-	    	sPath = sPath & m_Name
+	    	sPath = sPath & Path.GetFileName(m_Name)
 	    	System.IO.File.WriteAllBytes(sPath, aBytes)
 	    	Return True
 	    Catch ex As Exception

@@ -17,6 +17,7 @@ Public Class clsUDPClient
     ''' append to.
     ''' </summary>
     Private m_cfdBytes() As Byte = {}
+    Private ReadOnly m_oRecvLock As New Object
 
     Private m_bXtremServer As Boolean
     Private m_bComprUsedByServer As Boolean = True
@@ -94,7 +95,7 @@ Public Class clsUDPClient
 #Region "Disconnect from Server"
     Public Sub Disconnect()
         Try
-            m_socClient.Shutdown(SocketShutdown.Both)
+            If m_socClient.Connected Then m_socClient.Shutdown(SocketShutdown.Both)
             m_socClient.Close()
             RaiseEvent SocketDisconnected()
         Catch ex As SocketException
@@ -146,11 +147,15 @@ Public Class clsUDPClient
                 If m_bXtremServer AndAlso m_bComprUsedByServer Then
                     ' Bytes from an unfinished frame are returned and kept here, then prefixed to
                     ' the next datagram.
-                    m_cfdBytes = _
-                        ProcessRecdData(AddUp(m_cfdBytes, BytesRecd), m_OSBit)
+                    SyncLock m_oRecvLock
+                        m_cfdBytes = _
+                            ProcessRecdData(AddUp(m_cfdBytes, BytesRecd), m_OSBit)
+                    End SyncLock
                 Else
                     RaiseEvent SocketDataArrival(BytesRecd)
                 End If
+            Else
+                WaitForData(theSockId.thisSocket)
             End If
 
         Catch ex As ObjectDisposedException

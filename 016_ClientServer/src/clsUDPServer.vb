@@ -66,6 +66,7 @@ Public Class clsUDPServer
             m_socServer.SetSocketOption(SocketOptionLevel.IP, SocketOptionName.MulticastTimeToLive, 2)
             Return True
         Catch ex As Exception
+            If m_socServer IsNot Nothing Then m_socServer.Close()
             RaiseEvent OnError(ex)
             Return False
         End Try
@@ -80,7 +81,7 @@ Public Class clsUDPServer
             RaiseEvent SocketConnected()
             WaitForData(m_socServer)
         Catch ObjDisposedException As ObjectDisposedException
-            Throw New Exception(ObjDisposedException.Message, ObjDisposedException.InnerException)
+            RaiseEvent SocketDisconnected()
         Catch SockException As SocketException
             ' 10061 is the Winsock connection-refused code, so it is reported as a disconnect
             ' instead of an error.
@@ -96,9 +97,9 @@ Public Class clsUDPServer
 
     Public Sub Disconnect()
         Try
-            ' If the socket was never created or is already closed, the exception goes to OnError
-            ' and SocketDisconnected is not raised.
-            m_socServer.Shutdown(SocketShutdown.Both)
+            ' If the socket was never created, the exception goes to OnError and
+            ' SocketDisconnected is not raised.
+            If m_socServer.Connected Then m_socServer.Shutdown(SocketShutdown.Both)
             m_socServer.Close()
             RaiseEvent SocketDisconnected()
         Catch SockException As SocketException
@@ -132,7 +133,9 @@ Public Class clsUDPServer
             Dim theSockId As clsUDPSocketPacket = CType(ar.AsyncState, clsUDPSocketPacket)
             Dim iRx As Integer = theSockId.thisSocket.EndReceiveFrom(ar, theSockId.RemoteEndPoint)
 
-            RaiseEvent SocketDataArrival(theSockId.dataBuffer)
+            Dim BytesRecd(iRx - 1) As Byte
+            Array.Copy(theSockId.dataBuffer, BytesRecd, iRx)
+            RaiseEvent SocketDataArrival(BytesRecd)
             ' Re-arm the receive after each packet so listening continues; once the socket is
             ' disposed the chain ends through ObjectDisposedException.
             WaitForData(m_socServer)

@@ -6,6 +6,7 @@ Imports ClassLibrary
 
 Public Class clsUpdateMgmt
     Private m_bInProcess As Boolean = False
+    Private ReadOnly m_oLock As New Object
     Private m_dt As DataTable
     Private m_sFile As String = Application.StartupPath & "\ClVer.dat"
     Private cCURRUPDNO As String = "CurrUpdateNo"
@@ -54,6 +55,7 @@ Public Class clsUpdateMgmt
     End Sub
 
     Public Sub AddUpdateNo(ByVal stUpdDet As UpdateDetails)
+        SyncLock m_oLock
         Try
             While m_bInProcess : Threading.Thread.Sleep(1) : End While
             m_bInProcess = True
@@ -74,6 +76,7 @@ Public Class clsUpdateMgmt
             m_bInProcess = False
             ErrorLog(ex)
         End Try
+        End SyncLock
     End Sub
 
     Public Function GetLastCompUpdNo(ByVal iCurrUpdNo As Integer) As Integer
@@ -124,9 +127,10 @@ Public Class clsUpdateMgmt
             m_dt.WriteXml(stream, XmlWriteMode.WriteSchema)
             'Writes to the Application path
             Dim a_byte() As Byte = stream.ToArray
-            Dim writer As New FileStream(m_sFile, FileMode.Create)
+            Using writer As New FileStream(m_sFile, FileMode.Create)
             writer.Write(a_byte, 0, a_byte.Length)
             writer.Close()
+            End Using
 
         Catch ex As Exception
             ErrorLog(ex)
@@ -136,7 +140,7 @@ Public Class clsUpdateMgmt
     Public Sub ReadFromFile()
         Try
             If System.IO.File.Exists(m_sFile) Then
-                Dim reader As New FileStream(m_sFile, FileMode.Open, FileAccess.Read)
+                Using reader As New FileStream(m_sFile, FileMode.Open, FileAccess.Read)
                 Dim a_byte(Conv2Int(reader.Length - 1)) As Byte
                 reader.Read(a_byte, 0, a_byte.Length)
                 reader.Close()
@@ -146,6 +150,7 @@ Public Class clsUpdateMgmt
                 dtRead.ReadXml(stream)
                 m_dt = dtRead
                 m_dt.RemotingFormat = SerializationFormat.Binary
+                End Using
             End If
         Catch ex As Exception
             ErrorLog(ex)

@@ -29,7 +29,7 @@ Public Class clsZLib64
             stResult.byteResult = New Byte(CInt(iCSz + (iCSz * 0.01) + 12)) {}
             iOSz = stResult.byteResult.Length
             stResult.iResult = compress(stResult.byteResult, iOSz, SourceBytes, SourceBytes.Length)
-            ReDim Preserve stResult.byteResult(iOSz)
+            ReDim Preserve stResult.byteResult(iOSz - 1)
 
             Return stResult
         Catch Exc As Exception

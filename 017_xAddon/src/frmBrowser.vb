@@ -72,7 +72,7 @@ Public Class frmBrowser
                                    Handles WebPage.Navigating
 
         Try
-            tstAddress.Text = WebPage.Url.ToString
+            tstAddress.Text = e.Url.ToString
             Me.Text = WebPage.DocumentTitle
         Catch Ex As Exception
             ClassLibrary.mdlCommon.ErrorLog(Ex)

@@ -442,10 +442,11 @@ Public Class clsFormSettings
                     completeHash.Add(newHT)
                 End If
             Else
-                ' The folder is the part before the last backslash. A name with no backslash makes
-                ' Substring throw, and the catch logs it and returns False.
-                Dim fp As String = (FileName.Substring(0, FileName.LastIndexOf("\")))
-                If Not System.IO.Directory.Exists(fp) Then
+                ' The folder is the part before the last backslash. A name with no backslash has
+                ' no folder part, and no folder is created.
+                Dim iSlash As Integer = FileName.LastIndexOf("\")
+                Dim fp As String = If(iSlash >= 0, FileName.Substring(0, iSlash), "")
+                If fp <> "" AndAlso Not System.IO.Directory.Exists(fp) Then
                     System.IO.Directory.CreateDirectory(fp)
                 End If
                 Dim newHT As New Hashtable

@@ -1139,6 +1139,7 @@ Public Class clsConfig_SERVER
             ' With no server name, the built string is discarded and the UDL file under the config
             ' folder is used instead.
             If xDBSERVERNAME = "" Then
+                sRtn = ""
                 Dim udlName As New clsConnStr
                 ' The product-name UDL is used only when sUDLName is empty. Calls through
                 ' DB_CONNSTR always pass a non-empty name.
@@ -1150,7 +1151,7 @@ Public Class clsConfig_SERVER
             End If
         Catch ex As Exception
             ' On an exception the string built so far is returned. If the UDL read fails after an
-            ' empty server name, that is the partly empty formatted string, not "".
+            ' empty server name, that is "".
             Call ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
 

@@ -21,11 +21,11 @@ Public Class clsInstall
 
             ' CreateSubKey also opens a key that already exists, so repeat runs leave existing
             ' settings intact.
-            regkey.CreateSubKey("NorthwindLabs")
+            CloseKey(regkey.CreateSubKey("NorthwindLabs"))
             regkey.Close()
 
             regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\NorthwindLabs", True)
-            regkey.CreateSubKey(m_sAppName)
+            CloseKey(regkey.CreateSubKey(m_sAppName))
             regkey.Close()
             Return True
         Catch ex As Exception
@@ -44,14 +44,12 @@ Public Class clsInstall
             Dim regkey As Microsoft.Win32.RegistryKey
             regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
 
-            regkey.CreateSubKey("NorthwindLabs")
+            CloseKey(regkey.CreateSubKey("NorthwindLabs"))
             regkey.Close()
 
             regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\NorthwindLabs", True)
             If IsNothing(regkey.GetValue(sKeyName)) = True Then
                 regkey.SetValue(sKeyName, sValue)
-            Else
-                regkey.CreateSubKey(sKeyName)
             End If
 
             regkey.Close()
@@ -62,6 +60,10 @@ Public Class clsInstall
             Return False
         End Try
     End Function
+
+    Private Sub CloseKey(ByVal key As Microsoft.Win32.RegistryKey)
+        If key IsNot Nothing Then key.Close()
+    End Sub
 
 #End Region '...folder 
 

@@ -124,6 +124,7 @@ Public Class clsMail
             Dim client As New SmtpClient()
             Dim mail As New MailMessage()
             Dim fname As String
+            Try
             ' UseDefaultCredentials is assigned first; explicit credentials are set only when
             ' default authentication is off.
             client.UseDefaultCredentials = m_bDefaultAuth
@@ -143,6 +144,9 @@ Public Class clsMail
             mail.Subject = m_sSubject
             mail.IsBodyHtml = m_bisBodyHTML
             mail.Body = m_sBody
+            If m_sCC <> String.Empty Then mail.CC.Add(m_sCC)
+            If m_sBCC <> String.Empty Then mail.Bcc.Add(m_sBCC)
+            If m_sAttachment <> String.Empty Then mail.Attachments.Add(New Attachment(m_sAttachment))
             fname = Now.ToString("yyyyMMddhhmmss")
             ' This callback is process-wide, so it replaces any other validation callback for
             ' every later SSL connection. It is set before Send so it applies to this one.
@@ -150,6 +154,10 @@ Public Class clsMail
             client.Send(mail)
 
             resp.bStatus = True
+            Finally
+                mail.Dispose()
+                client.Dispose()
+            End Try
         Catch ex As Exception
             mdlLog.ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod)
             resp.Msg = ex.ToString

@@ -23,6 +23,7 @@ Public Class frmAboutUsNew
         Try
             ' The designer leaves this label empty, so the title only appears once Load runs.
             lblProductName.Text = My.Application.Info.Title
+            Me.KeyPreview = True
             ' Seven 13-pixel lines starting at y 121 end near y 212, clearing the OK button at y
             ' 257. More lines would overlap it.
             lblProduct.Text = "Product Developed by " & ControlChars.NewLine & _

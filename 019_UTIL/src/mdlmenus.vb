@@ -60,7 +60,7 @@ Public Module mdlmenus
 
                 sContent = "{" & temp.Name & ", """ & temp.Name & """, " & FormNo & ", " & iParentID & "," & sOwnenItemName & "}"
                 oClsFormMasterExcel.Add(sContent, 1)
-                sContent = "insert into formmaster(SrNo, FormNo, Menu, FormName, ParentID, Mandatory, ActiveFlag, isAdminMenu, AppID, Segment) values(" & iSrNo & "," & FormNo & "," & temp.Name & "," & temp.Text & "," & iParentID & "," & 0 & "," & 1 & "," & 0 & "," & iAppID & "," & 0 & ")"
+                sContent = "insert into formmaster(SrNo, FormNo, Menu, FormName, ParentID, Mandatory, ActiveFlag, isAdminMenu, AppID, Segment) values(" & iSrNo & "," & FormNo & ",'" & Replace(temp.Name, "'", "''") & "','" & Replace(temp.Text, "'", "''") & "'," & iParentID & "," & 0 & "," & 1 & "," & 0 & "," & iAppID & "," & 0 & ")"
                 oClsFormMasterExcel1.Add(sContent, 1)
 
                 iLevel = iLevel + 1

@@ -42,10 +42,9 @@ Public Class clsPersistValues
             End If
         Catch exp As Exception
             ' An encrypted file is not XML, so the parser fails on its first characters. Only
-            ' these two messages send it to the decrypting read; any other error is just
+            ' an XML parse error sends it to the decrypting read; any other error is just
             ' logged and leaves the set empty.
-            If exp.Message.StartsWith("Data at the root level is invalid. Line 1, position 1") OrElse _
-               exp.Message.StartsWith("Invalid character in the given encoding") Then
+            If TypeOf exp Is System.Xml.XmlException Then
                 ReadEncrypted()
                 Return
             End If
@@ -64,6 +63,7 @@ Public Class clsPersistValues
             ' to them.
             m_dsPV.Clear()
             m_dsPV.ReadXml(sr)
+            m_bisDataLoaded = True
         Catch exp As Exception
             ErrorLogNew(exp, "")
         End Try
@@ -113,9 +113,9 @@ Public Class clsPersistValues
     End Sub
 
     Public Function ReadValue(ByVal sItemName As String) As String
-        Dim dv As DataView = m_dsPV.Tables(sDATATABLE).DefaultView
         Dim sValue As String = ""
         Try
+            Dim dv As DataView = m_dsPV.Tables(sDATATABLE).DefaultView
             ' Doubling single quotes keeps the name inside the filter literal, e.g. O'Neil
             ' becomes 'O''Neil'.
             dv.RowFilter = "ItemName='" & Replace(sItemName, "'", "''") & "'"
@@ -133,9 +133,9 @@ Public Class clsPersistValues
     ''' Returns True only when a new row is added; an update or an error returns False.
     ''' </summary>
     Public Function WriteValue(ByVal sItemName As String, ByVal sValue As String) As Boolean
-        Dim dv As DataView = m_dsPV.Tables(sDATATABLE).DefaultView
-        dv.RowFilter = "ItemName='" & Replace(sItemName, "'", "''") & "'"
         Try
+            Dim dv As DataView = m_dsPV.Tables(sDATATABLE).DefaultView
+            dv.RowFilter = "ItemName='" & Replace(sItemName, "'", "''") & "'"
             If dv.Count > 0 Then
                 dv.Item(0).Item("Value") = sValue
             Else
@@ -153,9 +153,9 @@ Public Class clsPersistValues
     ''' Only the first matching row is deleted; duplicates remain.
     ''' </summary>
     Public Function Remove(ByVal sItemName As String) As Boolean
-        Dim dv As DataView = m_dsPV.Tables(sDATATABLE).DefaultView
-        dv.RowFilter = "ItemName='" & Replace(sItemName, "'", "''") & "'"
         Try
+            Dim dv As DataView = m_dsPV.Tables(sDATATABLE).DefaultView
+            dv.RowFilter = "ItemName='" & Replace(sItemName, "'", "''") & "'"
             If dv.Count > 0 Then
                 dv.Item(0).Delete()
                 Return True

@@ -27,7 +27,7 @@ Public Class clsFormSettings
         End Get
         Set(ByVal Value As String)
             If (Value.Contains("-") = True) Then
-                Stop
+                System.Diagnostics.Debug.WriteLine("Form name contains a hyphen: " & Value)
             End If
             m_sFormName = Value
             If IsNothing(ParentForm) = False Then
@@ -39,7 +39,7 @@ Public Class clsFormSettings
         End Set
     End Property
     Private m_LTWH As Rectangle
-    Private m_bSizeIsEmpty As Boolean
+    Private m_bSizeIsEmpty As Boolean = True
     Public Property LTWH() As Rectangle
         Get
             Return m_LTWH
@@ -137,7 +137,7 @@ Public Class clsFormSettings
                 MyBase.OnMove(sender, e)
                 With ParentForm
                     If (.WindowState = FormWindowState.Normal) Then
-                        Me.Location = Me.LTWH.Location
+                        Me.Location = .Location
                     End If
                 End With
             End If
@@ -172,8 +172,8 @@ Public Class clsFormSettings
                             Dim recValues As ArrayList = CType(ht(m_sFormName), ArrayList) ' single record for the requested form
                             m_bFromCode = True ' dont rebuild the ltwh when setting the Location and Size properties
                             If m_bSizeIsEmpty = True Then
-                                ' The saved rectangle is loaded only when LTWH was last assigned
-                                ' an empty size, so a non-empty LTWH set by the caller wins over
+                                ' The saved rectangle is loaded only when LTWH was never assigned
+                                ' or was last assigned an empty size, so a non-empty LTWH set by the caller wins over
                                 ' the file. Writes straight to m_LTWH leave the flag as it was.
                                 m_LTWH = CType(recValues.Item(cLTWH), Rectangle)
                             End If
@@ -227,10 +227,10 @@ Public Class clsFormSettings
                     new_a1.Add(ht)
                 End If
             Else
-                ' The path must contain a backslash; without one Substring throws and the error is
-                ' only logged.
-                Dim dir As String = sFileName.Substring(0, sFileName.LastIndexOf("\"))
-                If Directory.Exists(dir) = False Then
+                ' The folder is the part before the last backslash; a name with none has no
+                ' folder part, and no folder is created.
+                Dim dir As String = sFileName.Substring(0, Math.Max(sFileName.LastIndexOf("\"), 0))
+                If dir <> "" AndAlso Directory.Exists(dir) = False Then
                     Directory.CreateDirectory(dir)
                 End If
                 Dim ht As Hashtable = New Hashtable
@@ -241,6 +241,7 @@ Public Class clsFormSettings
             ' The whole list is rewritten, so other forms' records are kept only because they were
             ' read back above.
             Call f.Serialize2File(new_a1, sFileName)
+            Return True
         Catch ex As Exception
             MdlCommon.ErrorLog(ex)
         End Try

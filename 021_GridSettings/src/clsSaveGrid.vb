@@ -38,12 +38,12 @@ Public Class clsSaveGrid
                     Grid.Select(rngFirst, False)
                     Grid.SaveExcel(sFileName & sFileExt, "Sheet1", C1.Win.C1FlexGrid.FileFlags.IncludeFixedCells + C1.Win.C1FlexGrid.FileFlags.SelectedRowsOnly)
                 Else
-                    For i As Integer = 0 To iNo
+                    For i As Integer = 0 To (Grid.Rows.Count - 2) \ 65535
                         sFileName = sfdSaveFD.FileName.Substring(0, InStrRev(sfdSaveFD.FileName, ".") - 1)
                         sFileName = sFileName & (i + 1).ToString
                         sFileExt = sfdSaveFD.FileName.Substring(InStrRev(sfdSaveFD.FileName, ".") - 1)
 
-                        rngFirst = Grid.GetCellRange(i * 65535 + 1, 0, Math.Min((i + 1) * 65535 - 1, Grid.Rows.Count - 1), Grid.Cols.Count - 1)
+                        rngFirst = Grid.GetCellRange(i * 65535 + 1, 0, Math.Min((i + 1) * 65535, Grid.Rows.Count - 1), Grid.Cols.Count - 1)
                         Grid.Select(rngFirst, False)
                         Grid.SaveExcel(sFileName & sFileExt, "Sheet1", C1.Win.C1FlexGrid.FileFlags.IncludeFixedCells + C1.Win.C1FlexGrid.FileFlags.SelectedRowsOnly)
                     Next

@@ -14,6 +14,7 @@ Public Class frmGridCols
     Private m_sUserID As String
     Private m_objSettings As clsSettings
     Private m_Action As eAction
+    Private m_nItemColIndex As New System.Collections.Generic.List(Of Integer)
 #End Region
 
 #Region "Properties"
@@ -43,6 +44,7 @@ Public Class frmGridCols
         ' UserID, set after the constructor returns, passes the user on as well.
         m_objSettings.UserId = m_sUserID
         m_objSettings.CloseOnEscapeKey = True
+        Me.KeyPreview = True
         ' Add any initialization after the InitializeComponent() call.
     End Sub
 #End Region
@@ -67,7 +69,7 @@ Public Class frmGridCols
             Dim nRow As Integer
             Dim nIndex As Integer
             For nRow = 0 To clstColumns.Items.Count - 1
-                nIndex = GetColIndex(clstColumns.Items(nRow).ToString)
+                nIndex = m_nItemColIndex(nRow)
                 m_objSourceColDefn(nIndex).Visible = clstColumns.GetItemCheckState(nRow) = CheckState.Checked
             Next nRow
         Catch ex As Exception
@@ -106,6 +108,7 @@ Public Class frmGridCols
                 If Not m_objSourceColDefn(nRow).AlwaysHidden AndAlso m_objSourceColDefn(nRow).Position >= 1 Then
                     If m_objSourceColDefn(nRow).Caption.Trim.Length > 0 Then
                         clstColumns.Items.Add(m_objSourceColDefn(nRow).Caption, m_objSourceColDefn(nRow).Visible)
+                        m_nItemColIndex.Add(nRow)
                     End If
                 End If
             Next nRow

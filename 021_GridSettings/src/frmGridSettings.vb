@@ -86,7 +86,7 @@ Public Class frmGridSettings
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         Try
-            ' m_bDirty is set by the colour, font, resizing and grid-line handlers.
+            ' m_bDirty is set by the colour, font, resizing, grid-line and thickness handlers.
             If m_bDirty Then Save2GridSetting()
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
@@ -269,33 +269,31 @@ Public Class frmGridSettings
     End Sub
 
     Private Sub chkShowGridLines_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkColLines.CheckedChanged, chkRowLines.CheckedChanged
-        Dim newBorder As CellBorder
+        Dim newWidth As Integer, newDirection As BorderDirEnum
         Try
-            ' This border is only a scratch value used to work out the new width and direction
+            ' These locals are only scratch values used to work out the new width and direction
             ' before they are compared with the Normal style.
-            newBorder = c1fgGrid.GetCellRange(0, 0).StyleNew.Border
-            With newBorder
-                .Width = 1
-                If chkRowLines.Checked And chkColLines.Checked Then
-                    .Direction = BorderDirEnum.Both
-                ElseIf chkRowLines.Checked Then
-                    .Direction = BorderDirEnum.Horizontal
-                ElseIf chkColLines.Checked Then
-                    .Direction = BorderDirEnum.Vertical
-                Else
-                    ' With both boxes unchecked, the width drops to 0 and the direction stays as
-                    ' it was.
-                    .Width = 0
-                End If
-            End With
+            newWidth = 1
+            newDirection = c1fgGrid.Styles.Normal.Border.Direction
+            If chkRowLines.Checked And chkColLines.Checked Then
+                newDirection = BorderDirEnum.Both
+            ElseIf chkRowLines.Checked Then
+                newDirection = BorderDirEnum.Horizontal
+            ElseIf chkColLines.Checked Then
+                newDirection = BorderDirEnum.Vertical
+            Else
+                ' With both boxes unchecked, the width drops to 0 and the direction stays as
+                ' it was.
+                newWidth = 0
+            End If
             ' Only a real change marks the form dirty. Without this check, unchanged settings
             ' would enable Apply.
-            If c1fgGrid.Styles.Normal.Border.Width <> newBorder.Width OrElse c1fgGrid.Styles.Normal.Border.Direction <> newBorder.Direction Then
+            If c1fgGrid.Styles.Normal.Border.Width <> newWidth OrElse c1fgGrid.Styles.Normal.Border.Direction <> newDirection Then
                 m_bDirty = True
                 btnApply.Enabled = True
                 With c1fgGrid.Styles.Normal.Border
-                    .Width = newBorder.Width
-                    .Direction = newBorder.Direction
+                    .Width = newWidth
+                    .Direction = newDirection
                 End With
             End If
         Catch ex As Exception
@@ -362,12 +360,13 @@ Public Class frmGridSettings
     End Sub
 
     ''' <summary>
-    ''' This handler enables Apply but leaves m_bDirty unchanged. Ok only saves when m_bDirty is
+    ''' This handler enables Apply and sets m_bDirty. Ok only saves when m_bDirty is
     ''' set.
     ''' </summary>
     Private Sub nudLineThickness_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudLineThickness.ValueChanged
         Try
             If Not m_bInitialising Then
+                m_bDirty = True
                 btnApply.Enabled = True
                 ' The current border colour is reused, and only its alpha changes with the
                 ' spinner.
@@ -381,6 +380,7 @@ Public Class frmGridSettings
     Private Sub nudHdrLineThickness_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudHdrLineThickness.ValueChanged
         Try
             If Not m_bInitialising Then
+                m_bDirty = True
                 btnApply.Enabled = True
                 If chkPreview.Checked Then c1fgGrid.Styles.Fixed.Border.Color = WithOpacity(CType(nudHdrLineThickness.Value * 2.55, Integer), c1fgGrid.Styles.Fixed.Border.Color)
             End If

@@ -280,9 +280,9 @@ Public Module mdlApplyGridSettings
                                 .Visible = cCol.Visible
                             End If
 
+                            If .AutoSizable Then .AutoSizable = Not (cCol.Width = .Width)
                             .Width = cCol.Width
                             .Position = cCol.Index
-                            If .AutoSizable Then .AutoSizable = Not (cCol.Width = oldGridSettings.ColumnDefn(i).Width)
                             .GroupedOn = False
                             .UserData = cCol.UserData
                         End If
@@ -317,11 +317,12 @@ Public Module mdlApplyGridSettings
             Dim i As Integer
             Dim cCol As C1.Win.C1FlexGrid.Column
             For i = 0 To ColDefn.Length - 1
-                ' An unknown name gives Nothing here. The exception then stops the loop, and
-                ' later columns keep their visibility.
+                ' An unknown name gives Nothing here, and that definition is skipped.
                 cCol = cfg.Cols(ColDefn(i).Name)
+                If cCol Is Nothing Then Continue For
                 cCol.Visible = If(Not ColDefn(i).Visible OrElse ColDefn(i).AlwaysHidden, False, True)
             Next
+            Return True
         Catch ex As Exception
             ErrorLog(ex)
         End Try

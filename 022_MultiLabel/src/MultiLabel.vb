@@ -47,7 +47,9 @@ Public Class MultiLabel
             Return m_Labels(i)
         End Get
         Set(ByVal Value As Label)
+            Me.Controls.Remove(m_Labels(i))
             m_Labels(i) = Value
+            Me.Controls.Add(Value)
         End Set
     End Property
 
@@ -66,6 +68,10 @@ Public Class MultiLabel
 
             m_iNoOfLabels = Value
 
+            For iCount = Math.Max(m_iNoOfLabels, 0) To m_Labels.Length - 1
+                Me.Controls.Remove(m_Labels(iCount))
+            Next iCount
+
             If m_iNoOfLabels > 0 Then
 
                 iOldSize = m_Labels.Length
@@ -81,6 +87,11 @@ Public Class MultiLabel
                     ' close gaps.
                     m_Labels(iCount).AutoSize = True
                     Me.Controls.Add(m_Labels(iCount))
+                    If Me.Created Then
+                        AddHandler m_Labels(iCount).MouseDown, AddressOf ctlMouseDown
+                        AddHandler m_Labels(iCount).MouseMove, AddressOf ctlMouseMove
+                        AddHandler m_Labels(iCount).MouseUp, AddressOf ctlMouseUp
+                    End If
 
                     If iCount > 0 Then
 
@@ -95,6 +106,8 @@ Public Class MultiLabel
 
                 Next iCount
 
+            Else
+                ReDim m_Labels(-1)
             End If
 
         End Set
@@ -139,8 +152,10 @@ Public Class MultiLabel
 
             If m_Arrange = eArrange.Horizontal Then
                 m_Labels(iCount).Left = m_Labels(iCount - 1).Left + m_Labels(iCount - 1).Width + 1
+                m_Labels(iCount).Top = m_Labels(iCount - 1).Top
             ElseIf m_Arrange = eArrange.Vertical Then
                 m_Labels(iCount).Top = m_Labels(iCount - 1).Top + m_Labels(iCount - 1).Height + 1
+                m_Labels(iCount).Left = m_Labels(iCount - 1).Left
             End If
 
         Next iCount
@@ -157,8 +172,8 @@ Public Class MultiLabel
 
         For Each ctl In Me.Controls
 
-            ' Handlers are attached only to controls present at Load, so labels created by
-            ' NoOfLabels after Load do not forward mouse events.
+            ' Handlers are attached here to controls present at Load; labels created by
+            ' NoOfLabels after Load get their handlers when they are created.
             AddHandler ctl.MouseDown, AddressOf ctlMouseDown
             AddHandler ctl.MouseMove, AddressOf ctlMouseMove
             AddHandler ctl.MouseUp, AddressOf ctlMouseUp

@@ -56,7 +56,7 @@ Public Class clsZLib64
 
             oRslt.iResult = compress(oRslt.byteResult, iReqLen, SourceBytes, SourceBytes.Length)
 
-            ReDim Preserve oRslt.byteResult(iReqLen)
+            ReDim Preserve oRslt.byteResult(iReqLen - 1)
 
             Return oRslt
         Catch exc As Exception

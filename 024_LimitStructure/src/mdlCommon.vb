@@ -114,6 +114,7 @@ Public Module mdlCommon
 
                     oMsgBytes = oz32Rslt.byteResult
                     BytesRecd = ChopOff(BytesRecd, AddUp(oMsgCompBytes, iPrfix))
+                    If oz32Rslt.iResult <> clsZLib.enumzLibResult.Z_OK Then Return Nothing
                 Else
                     'Uncompress using 64 Bit Code
                     Dim oz64Io As New clsZLib64
@@ -122,6 +123,7 @@ Public Module mdlCommon
 
                     oMsgBytes = oz64Rslt.byteResult
                     BytesRecd = ChopOff(BytesRecd, AddUp(oMsgCompBytes, iPrfix))
+                    If oz64Rslt.iResult <> clsZLib64.enumzLibResult.Z_OK Then Return Nothing
                 End If
                 Return oMsgBytes
 

@@ -897,7 +897,7 @@ Public Structure ColumnToHIDEDATA
                 Return System.Text.ASCIIEncoding.ASCII.GetString(_LimitClosed).Replace(vbNullChar, "").Trim
             End Get
             Set(ByVal Value As String)
-                _LimitClosed = Text.ASCIIEncoding.ASCII.GetBytes(Value.PadRight(11).Remove(10))
+                _LimitClosed = Text.ASCIIEncoding.ASCII.GetBytes(Value.PadRight(6).Remove(5))
             End Set
         End Property
 
@@ -933,7 +933,7 @@ Public Structure ColumnToHIDEDATA
                 Return System.Text.ASCIIEncoding.ASCII.GetString(_ClientGRP).Replace(vbNullChar, "").Trim
             End Get
             Set(ByVal Value As String)
-                _ClientGRP = Text.ASCIIEncoding.ASCII.GetBytes(Value.PadRight(11).Remove(10))
+                _ClientGRP = Text.ASCIIEncoding.ASCII.GetBytes(Value.PadRight(6).Remove(5))
             End Set
         End Property
         Public Property BranchCode() As String
@@ -1009,10 +1009,9 @@ Public Structure ColumnToHIDEDATA
                 Return (_UnclearChqcash / 100) ' Check For Divisibly.
             End Get
             Set(ByVal Value As Single)
-                ' CInt limits this setter to the Int32 range, about ±21,474,836.47 after scaling,
-                ' even though the field is Int64. A larger amount throws OverflowException. The
-                ' same holds for UnclearChqFNO, CashstockMargin and ClientDpStock.
-                _UnclearChqcash = CInt(Value * 100)
+                ' CLng rounds the scaled amount into the Int64 field. The same holds for
+                ' UnclearChqFNO, CashstockMargin and ClientDpStock.
+                _UnclearChqcash = CLng(Value * 100)
             End Set
         End Property
         Public Property UnclearChqFNO() As Single
@@ -1020,7 +1019,7 @@ Public Structure ColumnToHIDEDATA
                 Return (_UnclearChqFNO / 100) ' Check For Divisibly.
             End Get
             Set(ByVal Value As Single)
-                _UnclearChqFNO = CInt(Value * 100)
+                _UnclearChqFNO = CLng(Value * 100)
             End Set
         End Property
         Public Property CashstockMargin() As Single
@@ -1028,7 +1027,7 @@ Public Structure ColumnToHIDEDATA
                 Return (_CashstockMargin / 100)
             End Get
             Set(ByVal Value As Single)
-                _CashstockMargin = CInt(Value * 100)
+                _CashstockMargin = CLng(Value * 100)
             End Set
         End Property
         Public Property ClientDpStock() As Single
@@ -1036,7 +1035,7 @@ Public Structure ColumnToHIDEDATA
                 Return (_ClientDpStock / 100)
             End Get
             Set(ByVal Value As Single)
-                _ClientDpStock = CInt(Value * 100)
+                _ClientDpStock = CLng(Value * 100)
             End Set
         End Property
         Public Property FNOStock() As Single

@@ -9,7 +9,7 @@ Public Module FileIO
 #Region "XML IO Functions"
     Public Function WriteToFile(ByVal sFile As String, ByVal sFileData As String, Optional ByVal CreateNew As Boolean = False) As Boolean
         ' Writes the data to a new file when CreateNew is set, otherwise appends it to the file
-        Dim oWrite As StreamWriter
+        Dim oWrite As StreamWriter = Nothing
         Try
             If (CreateNew) Then
                 oWrite = File.CreateText(sFile)
@@ -21,8 +21,9 @@ Public Module FileIO
             Return False
         Catch ex1 As Exception
             Return False
+        Finally
+            If oWrite IsNot Nothing Then oWrite.Close()
         End Try
-        oWrite.Close()
         Return True
     End Function
     ''' <summary>
@@ -34,7 +35,7 @@ Public Module FileIO
     ''' <returns>true/false if file was saved</returns>
     Public Function Write2Bin(ByVal sFile As String, ByVal Data() As Byte, Optional ByVal CreateNew As Boolean = False) As Boolean
         ' Writes the data to a new file when CreateNew is set, otherwise appends it to the file
-        Dim oWrite As BinaryWriter
+        Dim oWrite As BinaryWriter = Nothing
         Try
             If (CreateNew = False) Then
                 oWrite = New BinaryWriter(File.Open(sFile, FileMode.Append))
@@ -47,8 +48,9 @@ Public Module FileIO
         Catch ex1 As Exception
             MsgBox(ex1.Message)
             Return False
+        Finally
+            If oWrite IsNot Nothing Then oWrite.Close()
         End Try
-        oWrite.Close()
         Return True
     End Function
     ''' <summary>
@@ -63,8 +65,8 @@ Public Module FileIO
             If (File.Exists(sFile)) Then
                 Dim fs As New FileStream(sFile, FileMode.Open, FileAccess.Read)
                 br = New BinaryReader(fs)
-                If (br.PeekChar <> -1) Then
-                    ReDim data(CInt(fs.Length))
+                If (fs.Length > 0) Then
+                    ReDim data(CInt(fs.Length) - 1)
                     br.Read(data, 0, CInt(fs.Length))
                 End If
             Else
@@ -83,19 +85,22 @@ Public Module FileIO
 
     Public Function ReadLog(ByVal sFile As String) As String
         Dim sText As String
+        Dim sr As StreamReader = Nothing
         Try
-            Dim sr As StreamReader = ReadFile(sFile)
+            sr = ReadFile(sFile)
             Dim l As String = sr.ReadLine
             sText = l
             While Not l Is Nothing
                 l = sr.ReadLine
-                sText &= l
+                If l IsNot Nothing Then sText &= Environment.NewLine & l
             End While
             sr.Close()
             Return (sText)
         Catch ex As Exception
             ErrorLog(ex)
             sText = ""
+        Finally
+            If sr IsNot Nothing Then sr.Close()
         End Try
         Return (sText)
     End Function
@@ -130,9 +135,10 @@ Public Module FileIO
     ''' <param name="sFile">The file to be compressed</param>
     ''' <returns>The compressed data as a byte array</returns>
     Public Function CompressFile(ByVal sFile As String) As Byte()
+        Dim sourceStream As System.IO.FileStream = Nothing
         Try
             ' Create the stream.
-            Dim sourceStream As New System.IO.FileStream(sFile, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
+            sourceStream = New System.IO.FileStream(sFile, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
             ' Read the file to be compressed into a byte array.
             Dim Decompressed(CInt(sourceStream.Length - 1)) As Byte
             Dim numBytesToRead As Integer = Decompressed.Length
@@ -153,8 +159,10 @@ Public Module FileIO
             zipStream.Write(Decompressed, 0, Decompressed.Length)
             ' Close the stream first so that all remaining data is flushed to the stream.
             zipStream.Close()
-            Return (memoryStream.GetBuffer)
+            Return (memoryStream.ToArray)
         Catch ex As Exception
+            ErrorLog(ex)
+            If sourceStream IsNot Nothing Then sourceStream.Close()
             Return Nothing
         End Try
     End Function
@@ -238,6 +246,7 @@ Public Module FileIO
             Return (ds)
 
         Catch ex As Exception
+            ErrorLog(ex)
             Return Nothing
         End Try
     End Function
@@ -257,7 +266,8 @@ Public Module FileIO
                 End While
             End Using
         Catch ex As Exception
-
+            ErrorLog(ex)
+            Return Nothing
         End Try
         Return destination.ToArray
     End Function

@@ -177,7 +177,7 @@ Public Class clsBusLogic
             ' Column 0 holds the lower band, 1 the middle and 2 the upper. Rows before n stay 0.
             ReDim sngBnd(ChartData.GetUpperBound(0), 2)
             For i = n To ChartData.GetUpperBound(0)
-                sngStdDev = StdDev(ChartData, i - n, i)
+                sngStdDev = StdDev(ChartData, i - n + 1, i)
                 ' sd is the band-width multiplier applied to the standard deviation.
                 sngBnd(i, 0) = sngMiddleBand(i) - (sd * sngStdDev)      ' LBand
                 sngBnd(i, 1) = sngMiddleBand(i)                         ' MBand
@@ -214,9 +214,9 @@ Public Class clsBusLogic
                 dblSum += (ChartData(i).sngClose - sngAvg) ^ 2
             Next
 
-            ' Fewer than 31 closes are divided by n - 1 (the sample form); longer windows are
-            ' divided by n. For example, 21 closes divide the squared-deviation sum by 20.
-            If n <= 30 Then
+            ' Two to 30 closes are divided by n - 1 (the sample form); a single close and longer
+            ' windows are divided by n. For example, 21 closes divide the squared-deviation sum by 20.
+            If n > 1 And n <= 30 Then
                 n = n - 1
             End If
 

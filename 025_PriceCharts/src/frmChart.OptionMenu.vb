@@ -45,7 +45,7 @@ Partial Public Class frmChart
                 iExtraHt = 0
 
                 chartJPGGraphic.DrawImage(picchart.Image, 0, iExtraHt)
-                iExtraHt = iExtraHt + picchart.Height + 1
+                iExtraHt = iExtraHt + picchart.Height
 
                 If picVolume.Visible Then
                     chartJPGGraphic.DrawImage(picVolume.Image, 0, iExtraHt)
@@ -61,7 +61,9 @@ Partial Public Class frmChart
                 iExtraHt = iExtraHt + picTime.Height
 
                 chartJPGGraphic.DrawImage(picStatus.Image, 0, iExtraHt)
+                chartJPGGraphic.Dispose()
 
+                If picSaveJPG.Image IsNot Nothing Then picSaveJPG.Image.Dispose()
                 picSaveJPG.Image = myChartBitMap
                 ' IndexOf matches the extension anywhere past the first character, not only at the
                 ' end, and the .bmp test is made first.
@@ -69,6 +71,9 @@ Partial Public Class frmChart
                     picSaveJPG.Image.Save(dlgSaveFileAs.FileName, System.Drawing.Imaging.ImageFormat.Bmp)
                 ElseIf dlgSaveFileAs.FileName.ToLower.IndexOf(".jpg") >= 1 Or dlgSaveFileAs.FileName.ToLower.IndexOf(".jpeg") >= 1 Then
                     picSaveJPG.Image.Save(dlgSaveFileAs.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
+                Else
+                    MsgBox("Image " & dlgSaveFileAs.FileName & " not saved. Use a .bmp or .jpg file name.", MsgBoxStyle.Exclamation)
+                    Exit Sub
                 End If
                 MsgBox("Image " & dlgSaveFileAs.FileName & " saved.", MsgBoxStyle.Information)
             End If
@@ -286,6 +291,7 @@ Partial Public Class frmChart
 
             ' A fresh frmStudies is built on each click. Assigning the WithEvents field moves its
             ' event handlers to the new instance.
+            If oFrmStudiesNew IsNot Nothing Then oFrmStudiesNew.Dispose()
             oFrmStudiesNew = New frmStudies
             With oFrmStudiesNew
                 .StudyToDisplay = eMainStudyType.MovingAverage
@@ -337,6 +343,7 @@ Partial Public Class frmChart
                 csmOpt_BollBand.CheckState = CheckState.Checked
             End If
 
+            If oFrmStudiesNew IsNot Nothing Then oFrmStudiesNew.Dispose()
             oFrmStudiesNew = New frmStudies
             With oFrmStudiesNew
                 .StudyToDisplay = eMainStudyType.Bollinger_Bands
@@ -382,6 +389,7 @@ Partial Public Class frmChart
                 MsgBox("Average True Range cannot be plotted on intraday tickdata with a Period 0")
                 Exit Sub
             End If
+            If oFrmStudiesNew IsNot Nothing Then oFrmStudiesNew.Dispose()
             oFrmStudiesNew = New frmStudies
             With oFrmStudiesNew
                 .StudyToDisplay = eMainStudyType.AverageTrueRange
@@ -433,6 +441,7 @@ Partial Public Class frmChart
                 MsgBox("Williams %R cannot be plotted on intraday tickdata with a Period 0")
                 Exit Sub
             End If
+            If oFrmStudiesNew IsNot Nothing Then oFrmStudiesNew.Dispose()
             oFrmStudiesNew = New frmStudies
             With oFrmStudiesNew
                 .StudyToDisplay = eMainStudyType.WilliamsPercentageR
@@ -473,6 +482,7 @@ Partial Public Class frmChart
                 csmOpt_RSI.CheckState = CheckState.Checked
             End If
 
+            If oFrmStudiesNew IsNot Nothing Then oFrmStudiesNew.Dispose()
             oFrmStudiesNew = New frmStudies
             With oFrmStudiesNew
                 .StudyToDisplay = eMainStudyType.RelativeStrengthIndex
@@ -513,6 +523,7 @@ Partial Public Class frmChart
                 csmOpt_ROC.CheckState = CheckState.Checked
             End If
 
+            If oFrmStudiesNew IsNot Nothing Then oFrmStudiesNew.Dispose()
             oFrmStudiesNew = New frmStudies
             With oFrmStudiesNew
                 .StudyToDisplay = eMainStudyType.PriceRateofChange
@@ -556,6 +567,7 @@ Partial Public Class frmChart
                 MsgBox("Money Flow Index cannot be plotted on intraday tickdata with a Period 0")
                 Exit Sub
             End If
+            If oFrmStudiesNew IsNot Nothing Then oFrmStudiesNew.Dispose()
             oFrmStudiesNew = New frmStudies
             With oFrmStudiesNew
                 .StudyToDisplay = eMainStudyType.MoneyFlowIndex
@@ -595,6 +607,7 @@ Partial Public Class frmChart
                 csmOpt_MACD.CheckState = CheckState.Checked
             End If
 
+            If oFrmStudiesNew IsNot Nothing Then oFrmStudiesNew.Dispose()
             oFrmStudiesNew = New frmStudies
             With oFrmStudiesNew
                 .StudyToDisplay = eMainStudyType.MACD
@@ -648,6 +661,7 @@ Partial Public Class frmChart
                 Exit Sub
             End If
 
+            If oFrmStudiesNew IsNot Nothing Then oFrmStudiesNew.Dispose()
             oFrmStudiesNew = New frmStudies
             With oFrmStudiesNew
                 .StudyToDisplay = eMainStudyType.Stochastics

@@ -80,12 +80,16 @@ Partial Public Class frmChart
                     Else
                         HandleStudies()
                     End If
+                Else
+                    csmOpt_Momentum.Checked = (FindStudyPosn(eMainStudyType.Momentum) <> 0)
                 End If
             End With
 
 
         Catch ex As Exception
             ErrorLog(ex)
+        Finally
+            If oFrmStudiesNew IsNot Nothing Then oFrmStudiesNew.Dispose()
         End Try
     End Sub
 
@@ -107,6 +111,7 @@ Partial Public Class frmChart
                 ReWorkHeight()
                 ReDrawChart() 'Need to reconsider positions of the studies
             End With
+            oRemStudies.Dispose()
             csmOpt_RemoveStudies.Enabled = True
         Catch ex As Exception
             ErrorLog(ex)
@@ -170,7 +175,14 @@ Partial Public Class frmChart
         ' non-empty display area.
         Dim bm As New Bitmap(PicBox.DisplayRectangle.Width, PicBox.DisplayRectangle.Height)
         Dim GR As Graphics = Graphics.FromImage(bm)
-        PicBox.Image = bm
+        GR.Dispose()
+        ReplaceImage(PicBox, bm)
+    End Sub
+
+    Private Sub ReplaceImage(ByVal PicBox As PictureBox, ByVal img As Image)
+        Dim oldImg As Image = PicBox.Image
+        PicBox.Image = img
+        If oldImg IsNot Nothing AndAlso oldImg IsNot img Then oldImg.Dispose()
     End Sub
 
     Public Sub OpenChartIntraday(ByVal iScripCode As Integer, ByVal sSymbol As String, ByVal Data() As stChartData)
@@ -218,6 +230,7 @@ Partial Public Class frmChart
             ' End-of-day rows are plotted as given, with no interval grouping.
             TickData = Data
             ChartData = TickData
+            EndDataPoint = ChartData.GetUpperBound(0)
 
             sptVolStudies.Panel2Collapsed = Not csmOpt_ShowStudies.Checked
             ReDrawChart()
@@ -310,14 +323,18 @@ Partial Public Class frmChart
                 PlotBest5(GRPrice)
                 PlotOAPLines(GRPrice)
                 PlotGridLines(GRPrice, GRVol)
-                picchart.Image = bmPrice
+                ReplaceImage(picchart, bmPrice)
                 If m_Studies.MA IsNot Nothing Then
                     DispMABollDet()
                 End If
-                picVolume.Image = bmVol
+                ReplaceImage(picVolume, bmVol)
                 HandleStudies()
                 PlotTimeAxis(GRTime)
-                picTime.Image = bmTime
+                ReplaceImage(picTime, bmTime)
+                GRPrice.Dispose()
+                GRVol.Dispose()
+                GRTime.Dispose()
+                pn.Dispose()
 
                 'Show the last tick or latest data point on screen
                 iLastDataPoint = Math.Min(iLastDataPoint, UBound(ChartData))
@@ -399,8 +416,12 @@ Partial Public Class frmChart
                 End If
 
                 PlotGridLinesInStudies(GR)
-                picStudies.Image = bm
+                GR.Dispose()
+                ReplaceImage(picStudies, bm)
                 picStudies.Visible = True
+            Else
+                GR.Dispose()
+                bm.Dispose()
             End If
         Catch ex As Exception
             ErrorLog(ex)
@@ -437,6 +458,7 @@ Partial Public Class frmChart
                 sngCurX += StAdj.XAxisGap
 
                 GR.DrawLine(pn, sngCurX - StAdj.XAxisGap, sngCurY, sngCurX, sngLowCurY)
+                pn.Dispose()
                 sngCurY = sngLowCurY
 
                 If m_Studies.MA IsNot Nothing Then
@@ -459,6 +481,7 @@ Partial Public Class frmChart
             Next cnt
 
             PlotPriceVolScale(GR, GRVol, StAdj.High, StAdj.Low, StAdj.Prop, StAdj.Vol, StAdj.PropVol, sngMaxHeight)
+            penMA.Dispose()
 
         Catch ex As Exception
             ErrorLog(ex)
@@ -509,6 +532,7 @@ Partial Public Class frmChart
 
                 '(C) The horizontal close line
                 GR.DrawLine(pn, sngCurX, sngCloseY, CSng(sngCurX + StAdj.XAxisGap * 0.45), sngCloseY)
+                pn.Dispose()
 
                 ' Index 0 has no previous MA value, so no segment is drawn for it.
                 If cnt > 0 Then
@@ -526,6 +550,7 @@ Partial Public Class frmChart
             Next cnt
 
             PlotPriceVolScale(GR, GRVol, StAdj.High, StAdj.Low, StAdj.Prop, StAdj.Vol, StAdj.PropVol, sngMaxHeight)
+            penMA.Dispose()
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -586,6 +611,9 @@ Partial Public Class frmChart
                 Else
                     FillRect(GR, brFill, sngCurX, StAdj.XAxisGap, sngOpenY, sngCloseY)
                 End If
+                brFill.Dispose()
+                brJap.Dispose()
+                pn.Dispose()
 
                 If cnt > 0 Then
                     If m_Studies.MA IsNot Nothing Then
@@ -602,6 +630,7 @@ Partial Public Class frmChart
             Next cnt
 
             PlotPriceVolScale(GR, GRVol, StAdj.High, StAdj.Low, StAdj.Prop, StAdj.Vol, StAdj.PropVol, sngMaxHeight)
+            penMA.Dispose()
 
         Catch ex As Exception
             ErrorLog(ex)

@@ -126,6 +126,12 @@ Partial Public Class frmChart
                 GR.DrawLine(PenAxisLine, TotMgn.Left - 2, sngYPos, TotMgn.Left + 2, sngYPos)
 
             End If
+
+            PenAxisLine.Dispose()
+            FontAxisValue.Dispose()
+            PenClose.Dispose()
+            BrushClose.Dispose()
+            FontClose.Dispose()
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -190,9 +196,11 @@ Partial Public Class frmChart
                 Next
 
                 'plot last day rear
-                sngXPos = picchart.DisplayRectangle.Width + TotMgn.Left
-                If sngXPos - sngXStart > intXGrid Then GRTime.DrawString(Format(ChartData(EndDataPoint).dtmDateTime, "h:mm"), FontAxisValue, BrushAxisValue, sngXPos, -1)
+                sngXPos = picchart.DisplayRectangle.Width - GRTime.MeasureString(Format(ChartData(EndDataPoint).dtmDateTime, "ddMMMyyyy"), FontAxisValue).Width
+                If sngXPos - sngXStart > intXGrid Then GRTime.DrawString(Format(ChartData(EndDataPoint).dtmDateTime, "ddMMMyyyy"), FontAxisValue, BrushAxisValue, sngXPos, -1)
             End If
+            PenAxisLine.Dispose()
+            FontAxisValue.Dispose()
 
         Catch ex As Exception
             ErrorLog(ex)
@@ -236,14 +244,16 @@ Partial Public Class frmChart
                         sngLen = sngEndX * 0.1 / intBOMaxQty
                         For intCtr = 0 To 4
                             sngYPos = GetYPos(Best5.Bid(intCtr).Price)
-                            sngStrtX = sngEndX - (Best5.Bid(intCtr).Qty * sngLen)
+                            sngStrtX = sngRightX - (Best5.Bid(intCtr).Qty * sngLen)
                             GR.DrawLine(PenOCG, sngStrtX, sngYPos, sngRightX, sngYPos)
 
                             sngYPos = GetYPos(Best5.Offer(intCtr).Price)
-                            sngStrtX = sngEndX - (Best5.Offer(intCtr).Qty * sngLen)
+                            sngStrtX = sngRightX - (Best5.Offer(intCtr).Qty * sngLen)
                             GR.DrawLine(PenORG, sngStrtX, sngYPos, sngRightX, sngYPos)
                         Next
                     End If
+                    PenOCG.Dispose()
+                    PenORG.Dispose()
 
                 End If
             End If
@@ -279,6 +289,7 @@ Partial Public Class frmChart
                 PenOAP.DashStyle = Drawing2D.DashStyle.Solid
                 sngYPos = GetYPos(ChartInfoDisp.PrevClose)
                 GR.DrawLine(PenOAP, TotMgn.Left, sngYPos, picchart.DisplayRectangle.Width - TotMgn.Right, sngYPos)
+                PenOAP.Dispose()
 
             End If
 
@@ -332,6 +343,7 @@ Partial Public Class frmChart
                         GR.DrawLine(PenGrid, TotMgn.Left, sngYPos, picchart.DisplayRectangle.Width - TotMgn.Right, sngYPos)
                     Next
                 End If
+                PenGrid.Dispose()
 
             End If
 
@@ -357,6 +369,7 @@ Partial Public Class frmChart
                 For sngXPos As Single = 80 + TotMgn.Left To picchart.DisplayRectangle.Width - TotMgn.Right Step 80
                     GR.DrawLine(PenGrid, sngXPos, 0, sngXPos, picStudies.DisplayRectangle.Height)
                 Next
+                PenGrid.Dispose()
             End If
 
         Catch ex As Exception
@@ -431,6 +444,8 @@ Partial Public Class frmChart
                         GRVol.DrawLine(PenAxisLine, TotMgn.Left - 2, sngYPos, TotMgn.Left + 2, sngYPos)
                     End If
                 Next
+                PenAxisLine.Dispose()
+                FontAxisValue.Dispose()
             End If
 
         Catch ex As Exception

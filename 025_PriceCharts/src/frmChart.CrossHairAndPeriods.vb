@@ -29,11 +29,11 @@ Partial Public Class frmChart
                 ' day. A tick whose minute is smaller than the current bucket start joins that
                 ' bucket.
                 iTotMin = Int(pTickData(iCtr).dtmDateTime.TimeOfDay.TotalMinutes)
-                ' The start time must match exactly. iInd still points at the bucket before any
-                ' new one this tick opens. Math.Max covers the first tick, when iInd is -1. If no
+                ' The start time must match exactly. iInd is advanced by one when this tick opens
+                ' a new bucket. Math.Max covers the first tick, when iInd is -1. If no
                 ' tick matches, StartDataPoint keeps its old value.
                 If pTickData(iCtr).dtmDateTime = dtmStartRange Then
-                    StartDataPoint = Math.Max(iInd, 0)
+                    StartDataPoint = Math.Max(iInd + If(iTotMin - iLastTotMin >= iInterval, 1, 0), 0)
                 End If
                 ' A bucket opens once a tick is at least iInterval minutes past the start of the
                 ' current bucket, so buckets start at the first tick of each group, not on clock
@@ -115,6 +115,7 @@ Partial Public Class frmChart
             iXCtr = 2
             For xCtr = 1 To 5
                 y = iXCtr + (iEachPart * xCtr) - 5
+                hpen.Dispose()
                 hpen = New Pen(Color.FromArgb(120, Color.Gray.R, Color.Gray.G, Color.Gray.B))
                 graph.DrawLine(hpen, y, 0, y, picStatus.Height)
             Next
@@ -154,7 +155,13 @@ Partial Public Class frmChart
                     graph.DrawString("V:" + Format(pSTChartData.lVol, "0"), xFont, xBrush, iXCtr, -1)
                 End If
             End If
+            graph.Dispose()
+            hpen.Dispose()
+            xBrush.Dispose()
+            xFont.Dispose()
+            Dim oldImage As Image = picStatus.Image
             picStatus.Image = xbitmap
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -279,8 +286,8 @@ Partial Public Class frmChart
                     DispCrossHairDet(XPos, YPos)
                 Else
                     ' Since point will be within the chart area, it will always be > 0
-                    If XPos >= TotMgn.Left And XPos <= picchart.DisplayRectangle.Width - TotMgn.Right - TotMgn.Left And _
-                        YPos >= TotMgn.Top And YPos <= picchart.DisplayRectangle.Height - TotMgn.Bottom - TotMgn.Top Then
+                    If XPos >= TotMgn.Left And XPos <= picchart.DisplayRectangle.Width - TotMgn.Right And _
+                        YPos >= TotMgn.Top And YPos <= picchart.DisplayRectangle.Height - TotMgn.Bottom Then
                         DispHLine(YPos)
                         DispVLine(XPos)
                         DispCrossHairDet(XPos, YPos)
@@ -428,10 +435,11 @@ Partial Public Class frmChart
         Try
             ShowPeriodChecked(iInterval)
             If Chart = eChart.IntraDay Then
-                ' Interval 0 is not applied to bar or candlestick charts, but the menu check has
-                ' already moved to it above.
+                ' Interval 0 is not applied to bar or candlestick charts, so the menu check is
+                ' put back on the current interval.
                 If (iInterval = 0 And (ChartType = eChartType.Bar Or _
                     ChartType = eChartType.CandleStick)) Then
+                    ShowPeriodChecked(iTimeInterval)
                 Else
                     iTimeInterval = iInterval
                     ' Grouping must come first because it sets StartDataPoint and EndDataPoint.

@@ -24,6 +24,11 @@ Public Class XtbRulesTests
             Next
             Return sRefused
         End Function
+        ''' <summary>Focus enters and leaves with nothing typed.</summary>
+        Public Sub EnterAndLeave()
+            OnGotFocus(EventArgs.Empty)
+            OnLostFocus(EventArgs.Empty)
+        End Sub
     End Class
 
     <Fact>
@@ -44,6 +49,30 @@ Public Class XtbRulesTests
         Assert.Equal("1", pan.Type("1ABCDE1234F"))
         Assert.Equal("ABCDE1234F", pan.Text)
         Assert.Equal(10, pan.Properties.MaxLength)
+    End Sub
+
+    <Fact>
+    Public Sub MonthMaskTakesAThreeLetterMonth()
+        Dim m As New TypedXtb()
+        m.DataType = xtb.xtb.eDataType.CharMonth
+        Assert.Equal("", m.Type("Jul"))
+        Assert.Equal("Jul", m.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FieldLeftEmptyShowsItsGreyLabelWithoutError()
+        Dim p As New TypedXtb()
+        p.DataType = xtb.xtb.eDataType.Port
+        p.InlineLabel = "Port"
+        p.EnterAndLeave()
+        Assert.Equal("Port", CStr(p.EditValue))
+        Assert.Equal(System.Drawing.Color.Gray, p.Properties.Appearance.ForeColor)
+        Dim w As New TypedXtb()
+        w.DataType = xtb.xtb.eDataType.PasswordType
+        w.DefaultPwdValidation = True
+        w.InlineLabel = "Password"
+        w.EnterAndLeave()
+        Assert.Equal("", w.ErrorText)
     End Sub
 
     <Fact>

@@ -37,4 +37,16 @@ Public Class StudiesTests
         Assert.Equal(-200.0F / 3.0F, wr(3), 3)
     End Sub
 
+    <Fact>
+    Public Sub BollingerBands_TakeTheDeviationOfTheLastNCloses()
+        Dim data = Bars(New Single() {10, 10, 10}, New Single() {12, 12, 12}, New Single() {14, 14, 14}, New Single() {16, 16, 16})
+
+        Dim bb = New clsBusLogic().CalcBollBand(data, 2, 1)
+        ' closes 12 and 14: sample deviation Sqrt(2); lower band in column 0, upper in 2
+        Assert.Equal(2 * Math.Sqrt(2), bb(2, 2) - bb(2, 0), 3)
+        ' one close deviates by nothing
+        bb = New clsBusLogic().CalcBollBand(data, 1, 1)
+        Assert.Equal(0.0F, bb(3, 2) - bb(3, 0))
+    End Sub
+
 End Class

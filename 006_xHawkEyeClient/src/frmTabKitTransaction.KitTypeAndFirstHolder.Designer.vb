@@ -705,7 +705,7 @@ Partial Class frmTabKitTransaction
         Me.dtpDate_FH.CustomFormat = "dd-MMM-yyyy"
         Me.dtpDate_FH.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpDate_FH.Location = New System.Drawing.Point(459, 138)
-        Me.dtpDate_FH.MinDate = New Date(1980, 1, 1, 0, 0, 0, 0)
+        Me.dtpDate_FH.MinDate = System.Windows.Forms.DateTimePicker.MinimumDateTime
         Me.dtpDate_FH.Name = "dtpDate_FH"
         Me.dtpDate_FH.Size = New System.Drawing.Size(150, 21)
         Me.dtpDate_FH.TabIndex = 37

@@ -112,6 +112,50 @@ Public Class StartTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ChangePasswordFromTheMenuRefusesASpacedPasswordAndClosesAfterARefusal()
+        m_oUi.Run(
+            Sub()
+                NewClient()
+                LogInBr1()
+                Dim sHash As String = Server.mdlMain.g_oData.GetUser("br1")("PasswordHash")
+                DirectCast(g_objMDIMain.MainMenuStrip.Items("mnuMain"), ToolStripMenuItem).DropDownItems("mnuMain_ChangePassword").PerformClick()
+                ChangePassword(objfrmChngPwd, "demo@123", " next@456")
+                Assert.Equal("Spaces are not allowed", m_oUi.NextMessage())
+                ChangePassword(objfrmChngPwd, "wrong@123", "next@456")
+                Assert.Equal("Old password is wrong", m_oUi.NextMessage())
+                Assert.True(objfrmChngPwd.bCanCloseForm)
+                objfrmChngPwd.Close()
+                m_oUi.WaitFor(Function() objfrmChngPwd.IsDisposed)
+                Assert.Equal(sHash, Server.mdlMain.g_oData.GetUser("br1")("PasswordHash"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoginAfterTheMainWindowWasClosedOpensANewMainWindow()
+        m_oUi.Run(
+            Sub()
+                NewClient()
+                g_objMDIMain.Dispose()
+                LogInBr1()
+                Assert.False(g_objMDIMain.IsDisposed)
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Logs br1 in with demo@123, no password change due (ho1's first binding is left to the other tests), through
+    ''' the login window, answering the machine binding question when asked, until the main window shows.
+    ''' </summary>
+    Private Sub LogInBr1()
+        Server.mdlMain.g_oData.SetUserValue("br1", "PasswordHash", ClassLibrary.mdlCommon.GetMD5Hash("demo@123"))
+        Server.mdlMain.g_oData.SetUserValue("br1", "MustChangePwd", "0")
+        Dim oMID As New ClassLibrary.clsMachineID
+        Dim bBound As Boolean = Server.mdlMain.g_oData.IsBound("br1", oMID.GetMachineID, oMID.GetHDDSrNo, oMID.GetMACAddress)
+        m_oUi.StartLogin("br1")
+        If Not bBound Then Assert.Equal("Do you want to keep this machine as your Main machine?Y/N", m_oUi.NextMessage())
+        m_oUi.WaitFor(Function() objfrmLogin.IsDisposed AndAlso Not g_objMDIMain.IsDisposed AndAlso g_objMDIMain.Visible)
+    End Sub
+
     ''' <summary>The client as it starts, whatever a test before left: no connection, a new login and main window.</summary>
     Private Shared Sub NewClient()
         g_objclient.Disconnect("test over")

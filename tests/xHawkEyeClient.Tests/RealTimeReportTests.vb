@@ -44,6 +44,28 @@ Public Class RealTimeReportTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PhysicalDeliveryCountsTheRowsItShows()
+        m_oUi.Run(
+            Sub()
+                LoggedOut()
+                Dim oMID As New ClassLibrary.clsMachineID
+                Dim bBound As Boolean = Server.mdlMain.g_oData.IsBound("ho1", oMID.GetMachineID, oMID.GetHDDSrNo, oMID.GetMACAddress)
+                m_oUi.StartLogin("ho1")
+                If Not bBound Then Assert.Equal("Do you want to keep this machine as your Main machine?Y/N", m_oUi.NextMessage())
+                m_oUi.WaitFor(Function() g_objMDIMain.Visible)
+
+                MenuItem(g_objMDIMain.MainMenuStrip.Items, "mnuMoreReports_PhysicalDelivery").PerformClick()
+                Dim grd As C1.Win.C1FlexGrid.C1FlexGrid = CType(oFrmPhysicalDelivery.Controls.Find("c1fgUpperGrid", True)(0), C1.Win.C1FlexGrid.C1FlexGrid)
+                Dim lbl As Control = oFrmPhysicalDelivery.Controls.Find("lblFilter1", True)(0)
+                m_oUi.WaitFor(Function() lbl.Text.StartsWith("Total Records"))
+                Assert.Equal(3, grd.Rows.Count - grd.Rows.Fixed)
+                Assert.Equal("Total Records : 3", lbl.Text)
+                oFrmPhysicalDelivery.Close()
+                LoggedOut()
+            End Sub)
+    End Sub
+
     ''' <summary>The client as before any login (the other tests of the run start from there).</summary>
     Private Shared Sub LoggedOut()
         If Not objfrmLogin.IsDisposed Then Exit Sub

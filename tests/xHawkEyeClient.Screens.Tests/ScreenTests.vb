@@ -45,6 +45,36 @@ Public Class ScreenTests
         DirectCast(Member(oForm, sButton), Button).PerformClick()
     End Sub
 
+    ''' <summary>Types the keys into the box one by one through its own key handling (its mask); the text it ends with.</summary>
+    Private Shared Function Typed(ByVal oBox As Object, ByVal sKeys As String) As String
+        Dim oText As TextBox = DirectCast(oBox, TextBox)
+        oText.Text = ""
+        For Each c As Char In sKeys
+            Dim e As New KeyPressEventArgs(c)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oText, New Object() {e})
+            If Not e.Handled Then oText.Text &= c : oText.SelectionStart = oText.Text.Length
+        Next
+        Return oText.Text
+    End Function
+
+    <Fact>
+    Public Sub CtclAndKitVerificationBoxesTakeNamesAddressesAndPansAsTyped()
+        m_oUi.Run(
+            Sub()
+                Dim oCtcl As Form = OpenFromMenu("mnuMoreUtilities_CTCLActivation", "frmCTCL")
+                Assert.Equal("Mrs", Typed(Member(oCtcl, "xtbTitle"), "Mrs"))
+                For Each sBox As String In {"xtbFirstName", "xtbFLastName", "xtbNameOfBroker"}
+                    Assert.Equal("Asha Verma", Typed(Member(oCtcl, sBox), "Asha Verma"))
+                Next
+                Assert.Equal("12 Park Street", Typed(Member(oCtcl, "xtbAddress1"), "12 Park Street"))
+                Assert.Equal("ABCDE1234F", Typed(Member(oCtcl, "xtbPanNo"), "ABCDE1234F"))
+                Dim oVerify As Form = OpenFromMenu("mnuKitTransaction_KitDetails_ApproveRejectKit", "frmKitAcceptReject")
+                Assert.Equal("pune", Typed(Member(oVerify, "xtbCity"), "pune"))
+                Assert.Equal("ABCDE1234F", Typed(Member(oVerify, "xtbPanNo"), "ABCDE1234F"))
+                oCtcl.Close() : oVerify.Close()
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub KitIsPunchedWithItsMandatoryFieldThenApprovedAtVerification()
         m_oUi.Run(

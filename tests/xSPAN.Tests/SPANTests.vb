@@ -43,4 +43,34 @@ Public Class SPANTests
         dt = Futures(New Object() {"NIFTY", #3/27/2025#, "F", 0, 2}, New Object() {"NIFTY", #4/24/2025#, "F", 0, 1})
         Assert.Equal(232.0, xSPAN.mdlSPAN.CalcSPANNEW(dt, ExchSegment.NSE_FO, False, "F"))
     End Sub
+
+    <Fact>
+    Public Sub EachSpreadLotIsNettedOnlyOnce()
+        ' Mar +3, Apr -5, May +4 with flat risk arrays: May nets 4 of Apr, Mar the last 1 of Apr, so 5
+        ' lots pay the spread rate 50; Apr's used lot must not net against Mar again.
+        RiskArray("BANKNIFTY20250327F0", 0) : RiskArray("BANKNIFTY20250424F0", 0) : RiskArray("BANKNIFTY20250529F0", 0)
+        Dim cd As New ContractDetails
+        cd.IntraSpreads = 50
+        g_htContractDetails("BANKNIFTY") = cd
+        Dim dt As DataTable = Futures(New Object() {"BANKNIFTY", #3/27/2025#, "F", 0, 3},
+                                      New Object() {"BANKNIFTY", #4/24/2025#, "F", 0, -5},
+                                      New Object() {"BANKNIFTY", #5/29/2025#, "F", 0, 4})
+        Assert.Equal(250.0, xSPAN.mdlSPAN.CalcSPANNEW(dt, ExchSegment.NSE_FO, False, "F"))
+
+        ' NCDEX: Jan +5 offsets Feb -3 and then only 2 of Mar -4. Risk 12 lots x 80 = 960, less 5 hedged
+        ' lots x 80 per lot x 0.75 x 2 = 600.
+        RiskArray("SOYA20250120F0", 10) : RiskArray("SOYA20250220F0", 10) : RiskArray("SOYA20250320F0", 10)
+        xSPAN.mdlSPAN.g_ht_MCXContracts("SOYA_N_M") = 1
+        dt = Futures(New Object() {"SOYA", #1/20/2025#, "F", 0, 5},
+                     New Object() {"SOYA", #2/20/2025#, "F", 0, -3},
+                     New Object() {"SOYA", #3/20/2025#, "F", 0, -4})
+        Assert.Equal(360.0, xSPAN.mdlSPAN.CalcSPANNEW(dt, ExchSegment.NCDEX, False, "E"))
+    End Sub
+
+    <Fact>
+    Public Sub AFailedCalculationIsNotAZeroMargin()
+        RiskArray("NIFTY20250327F0", 10)
+        Dim dt As DataTable = Futures(New Object() {"NIFTY", #3/27/2025#, "F", 0, DBNull.Value})
+        Assert.ThrowsAny(Of Exception)(Function() xSPAN.mdlSPAN.CalcSPANNEW(dt, ExchSegment.NSE_FO, False, "F"))
+    End Sub
 End Class

@@ -314,7 +314,7 @@ Public Class clsJetADO
             End If
 
         Catch ex As Exception
-
+            If sConnectionString <> "" AndAlso m_Connection IsNot Nothing Then m_Connection.Close()
             Return Nothing
 
         End Try
@@ -368,7 +368,7 @@ Public Class clsJetADO
             End If
 
         Catch ex As Exception
-
+            If sConnectionString <> "" AndAlso m_Connection IsNot Nothing Then m_Connection.Close()
             Return Nothing
 
         End Try
@@ -399,7 +399,7 @@ Public Class clsJetADO
                 If ValidQuery(m_QueryString) Then
                     Try
                         ' return the data reader
-                        TmpDr = TmpCmd.ExecuteReader()
+                        TmpDr = TmpCmd.ExecuteReader(If(sConnectionString <> "", CommandBehavior.CloseConnection, CommandBehavior.Default))
                         m_DataReader = TmpDr
 
                     Catch ex As Exception
@@ -412,16 +412,15 @@ Public Class clsJetADO
 
                 ' cleanup
                 TmpCmd.Dispose()
-                TmpDr.Close()
 
-                ' cleanup for data access
-                CleanUpAfterDataAccess(sQueryString, sConnectionString)
+                ' cleanup for data access; a connection opened from sConnectionString is closed with the reader
+                CleanUpAfterDataAccess(sQueryString, "")
             Else
                 Return Nothing
             End If
 
         Catch ex As Exception
-
+            If sConnectionString <> "" AndAlso m_Connection IsNot Nothing Then m_Connection.Close()
             Return Nothing
 
         End Try
@@ -475,7 +474,7 @@ Public Class clsJetADO
             End If
 
         Catch ex As Exception
-
+            If sConnectionString <> "" AndAlso m_Connection IsNot Nothing Then m_Connection.Close()
             Return Nothing
 
         End Try
@@ -494,9 +493,13 @@ Public Class clsJetADO
         Try
             ' create DataReader
             Dim m_Dr As OleDb.OleDbDataReader = GetDataReader(sQueryString, sConnectionString)
+            ' return number of Row(s) returned by the DataReader, counted by reading them (RecordsAffected is -1 for SELECT)
+            Dim lCount As Long = 0
+            While m_Dr.Read()
+                lCount += 1
+            End While
             m_Dr.Close()
-            ' return number of Row(s) returned by the DataReader
-            GetRecordCount = m_Dr.RecordsAffected
+            GetRecordCount = lCount
         Catch ex As Exception
             Return -1
         End Try

@@ -83,7 +83,7 @@ Public Class clsLogin
         Dim iCnt As Int64
 
         sql = "SELECT count(*) FROM " & TBL_USERS & " WHERE userid='" & SqlStr(sUserID) & "'"
-        iCnt = objADO.GetRecordCount(sql, sConnStr)
+        iCnt = CLng(objADO.ExecuteScalarQuery(sql, sConnStr))
         Return iCnt > 0
     End Function
 
@@ -91,7 +91,7 @@ Public Class clsLogin
         Dim sql As String
         Dim iCnt As Int64
         sql = "SELECT count(*) FROM " & TBL_BANNEDUSERS & " WHERE userid='" & SqlStr(sUserID) & "'"
-        iCnt = objADO.GetRecordCount(sql, sConnStr)
+        iCnt = CLng(objADO.ExecuteScalarQuery(sql, sConnStr))
         Return iCnt > 0
     End Function
 

@@ -25,4 +25,17 @@ Public Class PersistValuesTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub UnreadableFileLeavesTheValuesEmpty()
+        Dim sFile As String = Path.Combine(Path.GetTempPath(), "pv" & Guid.NewGuid().ToString("N") & ".cfg")
+        Try
+            File.WriteAllText(sFile, "not a config")
+            Dim pv As New clsPersistValues(sFile)
+            Assert.False(pv.isDataLoaded)
+            Assert.Equal("", pv.ReadValue("IP"))
+        Finally
+            File.Delete(sFile)
+        End Try
+    End Sub
+
 End Class

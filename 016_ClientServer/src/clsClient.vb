@@ -178,7 +178,7 @@ Public Class clsClient
             Dim sLog As String = Now.ToString("HH:mm:ss.ffff") & ", Disconnect, Reason:" & sReason
             m_oLog.Add(sLog)
             RaiseEvent evtWriteLog(sLog)
-            m_socClient.Shutdown(SocketShutdown.Both)
+            If m_socClient.Connected Then m_socClient.Shutdown(SocketShutdown.Both)
             m_socClient.Close()
             If m_HtBtTimer IsNot Nothing Then
                 m_HtBtTimer.Dispose()

@@ -99,4 +99,24 @@ Public Class GridSettingsTests
         End Try
     End Sub
 
+    ''' <summary>Hide/Unhide Columns: of two columns with one caption, the one the user ticks is shown.</summary>
+    <Fact>
+    Public Sub ColumnDialogTicksReachColumnsThatShareACaption()
+        Dim aCols(2) As clsGridSettings.ColDefn
+        Dim aNames() As String = {"Client", "BuyQty", "SellQty"}
+        For i As Integer = 0 To 2
+            aCols(i).Name = aNames(i)
+            aCols(i).Caption = If(i = 0, "Client", "Qty")
+            aCols(i).Visible = (i <> 2)
+            aCols(i).Position = i + 1
+        Next
+        Using frm As New frmGridCols(aCols)
+            frm.Show()
+            Dim lst As CheckedListBox = CType(frm.Controls.Find("clstColumns", True)(0), CheckedListBox)
+            lst.SetItemChecked(2, True)
+            CType(frm.Controls.Find("btnOK", True)(0), Button).PerformClick()
+        End Using
+        Assert.True(aCols(1).Visible And aCols(2).Visible)
+    End Sub
+
 End Class

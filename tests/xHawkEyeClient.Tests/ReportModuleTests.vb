@@ -1,0 +1,52 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports System.Reflection
+
+''' <summary>
+''' The report modules' routing of server messages (mdlRes_ClientCommon.PerformErrorAction) through the real
+''' login as ho1 and the main menu: the server's message for a report's request reaches the window that asked.
+''' </summary>
+<Collection("Client")>
+Public Class ReportModuleTests
+
+    Private ReadOnly m_oUi As StartTests.UiThread
+
+    Public Sub New(ByVal oUi As StartTests.UiThread)
+        m_oUi = oUi
+    End Sub
+
+    <Fact>
+    Public Sub ServerMessageForClientWiseScripWiseVarMgnReachesItsWindow()
+        m_oUi.Run(
+            Sub()
+                FreshStart()
+                m_oUi.StartLogin("ho1")
+                m_oUi.WaitFor(Function() g_objMDIMain.Visible)
+                Dim sDataDir As String = CStr(GetType(Server.clsServerData).GetField("m_sDir", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Server.mdlMain.g_oData))
+                Dim sFile As String = Path.Combine(sDataDir, "reports", "ClientWiseScripWiseVarMgn.txt")
+                Dim sKept As String = File.ReadAllText(sFile)
+                Try
+                    File.Delete(sFile)
+                    Dim oItem As ToolStripItem = GetType(MDImain).GetProperty("mnuMyReports_ClientWiseScripWiseVarMgn", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(g_objMDIMain)
+                    oItem.PerformClick()
+                    Dim sMsg As String = m_oUi.NextMessage()
+                    If sMsg.StartsWith("Do you want to keep this machine") Then sMsg = m_oUi.NextMessage()
+                    Assert.StartsWith("No data held for ", sMsg)
+                    Dim oStatus As StatusStrip = oFrmClientWiseScripWiseVarMgn.Controls.Find("stsReports", True)(0)
+                    Assert.Equal(sMsg, oStatus.Items("stlActivity").Text)
+                    oFrmClientWiseScripWiseVarMgn.Close()
+                Finally
+                    File.WriteAllText(sFile, sKept)
+                    FreshStart()
+                End Try
+            End Sub)
+    End Sub
+
+    ''' <summary>The client as it starts, whatever a test before left: no connection, a new login and main window.</summary>
+    Private Shared Sub FreshStart()
+        g_objclient.Disconnect("test over")
+        g_objMDIMain.Dispose()
+        g_objMDIMain = New MDImain
+        objfrmLogin = New frmClientLoginNew
+    End Sub
+End Class

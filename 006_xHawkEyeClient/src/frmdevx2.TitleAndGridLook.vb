@@ -12,7 +12,7 @@ Partial Public Class frmdevx2
     End Sub
 
     Public Sub UpdateTitlePopulateDoneTimer()
-        ShowCaption(Me, Title & " Refreshed at " & Now.ToString("dd-MMM-yyyy hh:mm:ss"), Cursors.Default)
+        ShowCaption(Me, Title & " Refreshed at " & Now.ToString("dd-MMM-yyyy HH:mm:ss"), Cursors.Default)
     End Sub
 #End Region
 

@@ -163,7 +163,12 @@ Public Class clsMail
                 oSMTPClient.UseDefaultCredentials = True
             Catch exCred As NotImplementedException
             End Try
-            oSMTPClient.Send(oMailMessage)
+            Try
+                oSMTPClient.Send(oMailMessage)
+            Finally
+                oMailMessage.Dispose()
+                oSMTPClient.Dispose()
+            End Try
             Return True
         Catch ex As Exception
             ' Send failures are shown to the user in a message box rather than written by

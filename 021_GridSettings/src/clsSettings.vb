@@ -226,7 +226,7 @@ Public Class clsSettings
             Dim dt As DateTime = Now
             While True
                 Try
-                    fs = New FileStream(sFile, FileMode.Open, FileAccess.ReadWrite, FileShare.Read)
+                    fs = New FileStream(sFile, FileMode.Open, FileAccess.Read, FileShare.Read)
                     Exit While
                 Catch ex As Exception
                     Dim ts As TimeSpan = Now.Subtract(dt)

@@ -318,23 +318,8 @@ Partial Public Class clsFileIO
     End Function
 
     Public Sub Serialize2File(ByVal ArrList As ArrayList, ByVal FileName As String)
-
-        Try
-
-
-            Dim fs As New IO.FileStream(FileName, IO.FileMode.Create)
-            Try
-                Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-                formatter.Serialize(fs, ArrList)
-            Finally
-                fs.Close()
-            End Try
-
-
-        Catch ex As Exception
-            ErrorLog(ex)
-        End Try
-
+        ' Written the same way as any other object.
+        Serialize2File(CObj(ArrList), FileName)
     End Sub
     Public Function ReadBinaryFile(ByVal sFile As String, ByRef ArrList As ArrayList) As Boolean
 

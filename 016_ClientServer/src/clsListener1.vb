@@ -122,10 +122,7 @@ Public Class clsListener1
         Set(ByVal value As Boolean)
             m_bAllowEXEUpdate = value
             ' Stored for sockets added later and also pushed to every connected socket.
-            Dim objColTemp As SortedList
-            SyncLock m_SocketCol
-                objColTemp = m_SocketCol.Clone
-            End SyncLock
+            Dim objColTemp As SortedList = SocketsSnapshot()
             For Each objSockets As DictionaryEntry In objColTemp
                 DirectCast(objSockets.Value, clsWorkerSockets).AllowEXEUpdate = value
             Next
@@ -141,10 +138,7 @@ Public Class clsListener1
                 m_bWriteLog = Value
                 ' Loops over a clone of the collection. A socket removed from m_SocketCol during
                 ' the loop does not break the For Each.
-                Dim objColTemp As SortedList
-                SyncLock m_SocketCol
-                    objColTemp = m_SocketCol.Clone
-                End SyncLock
+                Dim objColTemp As SortedList = SocketsSnapshot()
                 For Each objSockets As DictionaryEntry In objColTemp
                     DirectCast(objSockets.Value, clsWorkerSockets).WriteLog = Value
                 Next
@@ -201,10 +195,7 @@ Public Class clsListener1
             m_objListener.StopListening()
             ' Iterates a clone because closing workers can remove entries from m_SocketCol while
             ' the loop runs.
-            Dim objColTemp As SortedList
-            SyncLock m_SocketCol
-                objColTemp = m_SocketCol.Clone
-            End SyncLock
+            Dim objColTemp As SortedList = SocketsSnapshot()
             For Each objSoc As DictionaryEntry In objColTemp
                 Dim objWS As clsWorkerSockets = objSoc.Value
                 objWS.SocketClosing = True
@@ -246,10 +237,7 @@ Public Class clsListener1
     ''' </summary>
     Public Function Send2All(ByVal bytes2send() As Byte, Optional ByVal sLogInfo As String = "") As Boolean
         Try
-            Dim objColTemp As SortedList
-            SyncLock m_SocketCol
-                objColTemp = m_SocketCol.Clone
-            End SyncLock
+            Dim objColTemp As SortedList = SocketsSnapshot()
 
             For Each objSoc As DictionaryEntry In objColTemp
                 Send(DirectCast(objSoc.Value, clsWorkerSockets), bytes2send)
@@ -320,12 +308,15 @@ Public Class clsListener1
             RaiseEvent OnError(ex, "Method:Exists")
         End Try
     End Function
+    ''' <summary>A copy of the socket collection, taken under its lock, to loop over while sockets come and go.</summary>
+    Private Function SocketsSnapshot() As SortedList
+        SyncLock m_SocketCol
+            Return DirectCast(m_SocketCol.Clone, SortedList)
+        End SyncLock
+    End Function
     Public Sub SendHtBtStatusChanged()
         Try
-            Dim objColTemp As SortedList
-            SyncLock m_SocketCol
-                objColTemp = m_SocketCol.Clone
-            End SyncLock
+            Dim objColTemp As SortedList = SocketsSnapshot()
             For Each objSockets As DictionaryEntry In objColTemp
                 DirectCast(objSockets.Value, clsWorkerSockets).SendHtBt = m_bSendHtBt
             Next

@@ -150,7 +150,7 @@ EndLine:
                 Dim chartbmp As New Bitmap(picchart.Image)
                 Dim GR As Graphics = Graphics.FromImage(chartbmp)
                 Dim X1 As Single = TotMgn.Left
-                For i As Integer = StartDataPoint + 1 To MA.Length - 1
+                For i As Integer = StartDataPoint + 1 To Min(EndDataPoint, MA.Length - 1)
                     Dim X As Single = X1 + propx
                     Dim Y As Single = (MA(i) - ChartInfo.DrawHigh) * sngProp + TotMgn.Top
                     ' A segment is skipped when it starts from a non-positive average, which marks
@@ -162,7 +162,11 @@ EndLine:
                     X1 = X
                     Y2 = Y
                 Next
+                Dim oldImg As System.Drawing.Image = picchart.Image
                 picchart.Image = chartbmp
+                If oldImg IsNot Nothing Then oldImg.Dispose()
+                GR.Dispose()
+                Vol.Dispose()
             End If
         Catch ex As Exception
             mdlCommonFunctions.ErrorLog(ex)
@@ -195,7 +199,11 @@ EndLine:
             Dim chartbmp As New Bitmap(picchart.Image)
             Dim GR As Graphics = Graphics.FromImage(chartbmp)
             GR.DrawString(sTxt, chartFont, chartBrush, TotMgn.Left + 10, 5)
+            Dim oldImg As System.Drawing.Image = picchart.Image
             picchart.Image = chartbmp
+            If oldImg IsNot Nothing Then oldImg.Dispose()
+            GR.Dispose()
+            chartFont.Dispose()
 
         Catch ex As Exception
             mdlCommonFunctions.ErrorLog(ex)
@@ -223,7 +231,7 @@ EndLine:
                 Const Trans As Integer = 150
                 Dim Clr As System.Drawing.Color = System.Drawing.Color.FromArgb(Trans, White.R, White.G, White.B)
                 Dim Vol As System.Drawing.Pen = New System.Drawing.Pen(Clr)
-                For i As Integer = StartDataPoint + 1 To BollBand.GetUpperBound(0)
+                For i As Integer = StartDataPoint + 1 To Min(EndDataPoint, BollBand.GetUpperBound(0))
                     For ii As Integer = 0 To Y2.Length - 1
                         Y1(ii) = (BollBand(i, ii) - ChartInfo.DrawHigh) * sngProp + TotMgn.Top
                     Next
@@ -241,7 +249,11 @@ EndLine:
                         Y2(ii) = Y1(ii)
                     Next
                 Next
+                Dim oldImg As System.Drawing.Image = picchart.Image
                 picchart.Image = chartbmp
+                If oldImg IsNot Nothing Then oldImg.Dispose()
+                GR.Dispose()
+                Vol.Dispose()
             End If
         Catch ex As Exception
             mdlCommonFunctions.ErrorLog(ex)
@@ -276,7 +288,7 @@ EndLine:
                 ' Every panel after the first gets a line along its top edge that separates it
                 ' from the panel above.
                 If iPosn > 1 Then GR.DrawLine(Vol, TotMgn.Left, (iPosn - 1) * sngStudyHeight, sngBarWd + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
-                For i As Integer = StartDataPoint + 1 To ATR.GetUpperBound(0)
+                For i As Integer = StartDataPoint + 1 To Min(EndDataPoint, ATR.GetUpperBound(0))
                     Dim Y1 As Single = (ATR(i) - sngHigh) * sngProp + (iPosn - 1) * sngStudyHeight
                     Dim X As Single = X1 + propx
                     ' The first n points lack a full window, so no segment is drawn until i
@@ -285,6 +297,7 @@ EndLine:
                     X1 = X
                     Y2 = Y1
                 Next
+                Vol.Dispose()
                 Dim iTop As Single = (iPosn - 1) * sngStudyHeight
                 Dim sTxt As String = "ATR(" & m_Studies.ATR.n & ")"
                 Call PlotStudyAxis(GR, iTop, sngStudyHeight, sTxt)
@@ -310,6 +323,8 @@ EndLine:
 
             Dim chartFont As New Drawing.Font("Arial Narrow", 8, FontStyle.Regular, GraphicsUnit.Point)
             GR.DrawString(sTxt, chartFont, AxisBrushText, TotMgn.Left + 10, iTop + 5)
+            Clr.Dispose()
+            chartFont.Dispose()
         Catch ex As Exception
             mdlCommonFunctions.ErrorLog(ex)
         End Try
@@ -330,6 +345,8 @@ EndLine:
                 ' Passing Y - 8 roughly centres the 8-point label on its line.
                 Call DrawGuideLine(GR, Format(sngVal, "#0"), chartFont, AxisBrushText, X, Y - 8, penGuideLine, Y, iMin, iTop)
             Next
+            penGuideLine.Dispose()
+            chartFont.Dispose()
         Catch ex As Exception
             mdlCommonFunctions.ErrorLog(ex)
         End Try
@@ -374,13 +391,14 @@ EndLine:
                 Dim Clr As System.Drawing.Color = System.Drawing.Color.FromArgb(Trans, AliceBlue.R, AliceBlue.G, AliceBlue.B)
                 Dim Vol As System.Drawing.Pen = New System.Drawing.Pen(Clr)
                 If iPosn > 1 Then GR.DrawLine(Vol, TotMgn.Left, (iPosn - 1) * sngStudyHeight, sngBarWd + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
-                For i As Integer = StartDataPoint + 1 To WillR.GetUpperBound(0)
+                For i As Integer = StartDataPoint + 1 To Min(EndDataPoint, WillR.GetUpperBound(0))
                     Dim Y1 As Single = (WillR(i) + 100) * sngProp + (iPosn - 1) * sngStudyHeight
                     Dim X As Single = X1 + propx
                     If i > m_Studies.WillR.n Then GR.DrawLine(Vol, X1, Y2, X, Y1)
                     X1 = X
                     Y2 = Y1
                 Next
+                Vol.Dispose()
                 Dim iTop As Single = (iPosn - 1) * sngStudyHeight
                 Dim sTxt As String = "Williams %R(" & m_Studies.WillR.n & ")"
                 Call PlotStudyAxis(GR, iTop, sngStudyHeight, sTxt)
@@ -419,6 +437,8 @@ EndLine:
             penGuideLine.DashStyle = Drawing2D.DashStyle.Solid
             Y = (-50 - sngHigh) * sngProp + (iPosn - 1) * sngStudyHeight
             GR.DrawLine(penGuideLine, TotMgn.Left, Y, X, Y)
+            penGuideLine.Dispose()
+            chartFont.Dispose()
 
         Catch ex As Exception
             mdlCommonFunctions.ErrorLog(ex)
@@ -442,13 +462,14 @@ EndLine:
                 Dim Clr As System.Drawing.Color = System.Drawing.Color.FromArgb(Trans, AliceBlue.R, AliceBlue.G, AliceBlue.B)
                 Dim Vol As System.Drawing.Pen = New System.Drawing.Pen(Clr)
                 If iPosn > 1 Then GR.DrawLine(Vol, TotMgn.Left, (iPosn - 1) * sngStudyHeight, sngBarWd + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
-                For i As Integer = StartDataPoint + 1 To RSI.GetUpperBound(0)
+                For i As Integer = StartDataPoint + 1 To Min(EndDataPoint, RSI.GetUpperBound(0))
                     Dim Y1 As Single = (RSI(i) - 100) * sngProp + (iPosn - 1) * sngStudyHeight
                     Dim X As Single = X1 + propx
                     If i > m_Studies.RSI.n Then GR.DrawLine(Vol, X1, Y2, X, Y1)
                     X1 = X
                     Y2 = Y1
                 Next
+                Vol.Dispose()
                 Dim iTop As Single = (iPosn - 1) * sngStudyHeight
                 Dim sTxt As String = "RSI(" & m_Studies.RSI.n & ")"
                 Call PlotStudyAxis(GR, iTop, sngStudyHeight, sTxt)

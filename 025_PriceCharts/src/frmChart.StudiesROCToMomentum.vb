@@ -50,6 +50,8 @@ Partial Public Class frmChart
 
                 GR.DrawLine(Pen, TotMgn.Left, sngGuideLine, VLine, sngGuideLine)
             Next iLoop
+            Pen.Dispose()
+            Font.Dispose()
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -97,7 +99,7 @@ Partial Public Class frmChart
                     GR.DrawLine(pen, TotMgn.Left, (iPosn - 1) * sngStudyHeight, _
                             totWidth + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
                 End If
-                For i = StartDataPoint + 1 To ROC.GetUpperBound(0)
+                For i = StartDataPoint + 1 To Min(EndDataPoint, ROC.GetUpperBound(0))
                     yNew = (ROC(i) - sngLow) * yProp + (iPosn - 1) * sngStudyHeight
                     xNew = xCurr + xProp
                     ' The first n values fall inside the ROC look-back, so segments ending at or
@@ -111,6 +113,7 @@ Partial Public Class frmChart
                 Next
 
                 sngLowerLim = (iPosn - 1) * sngStudyHeight
+                pen.Dispose()
                 Dim strAxisText As String = "Price ROC(" & m_Studies.ROC.n & ")"
                 PlotStudyAxis(GR, sngLowerLim, sngStudyHeight, strAxisText)
                 PlotROCGuideLines(GR, sngLow, sngHigh, yProp, iPosn, sngStudyHeight)
@@ -144,6 +147,8 @@ Partial Public Class frmChart
             ' panel's band.
             sngGuideLine = ((-sngHigh) * sngProp) + ((iPosn - 1) * sngStudyHeight)
             GR.DrawLine(Pen, TotMgn.Left, sngGuideLine, VLine, sngGuideLine)
+            Pen.Dispose()
+            Font.Dispose()
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -182,7 +187,7 @@ Partial Public Class frmChart
                     GR.DrawLine(pen, TotMgn.Left, (iPosn - 1) * sngStudyHeight, _
                             totWidth + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
                 End If
-                For i = StartDataPoint + 1 To MFI.GetUpperBound(0)
+                For i = StartDataPoint + 1 To Min(EndDataPoint, MFI.GetUpperBound(0))
                     yNew = (MFI(i) - 100) * yProp + (iPosn - 1) * sngStudyHeight
                     xNew = xCurr + xProp
                     If i > m_Studies.MFI.n Then
@@ -193,6 +198,7 @@ Partial Public Class frmChart
                 Next
 
                 sngLowerLim = (iPosn - 1) * sngStudyHeight
+                pen.Dispose()
                 Dim strAxisText As String = "MoneyFlowIndex(" & m_Studies.MFI.n & ")"
                 PlotStudyAxis(GR, sngLowerLim, sngStudyHeight, strAxisText)
                 ' Here 100 and 0 go into the matching high and low parameters, so the guide lines
@@ -230,6 +236,8 @@ Partial Public Class frmChart
                 End If
 
             Next iLoop
+            Pen.Dispose()
+            Font.Dispose()
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -276,7 +284,7 @@ Partial Public Class frmChart
                 End If
 
 
-                For i = StartDataPoint + 1 To MACD.GetUpperBound(0)
+                For i = StartDataPoint + 1 To Min(EndDataPoint, MACD.GetUpperBound(0))
                     yNew = (MACD(i) - sngLow) * yProp + (iPosn - 1) * sngStudyHeight
                     xNew = xCurr + xProp
                     If i > m_Studies.MACD.nLong Then
@@ -284,15 +292,17 @@ Partial Public Class frmChart
                     End If
                     ' The signal needs nLong bars for MACD plus SignalPeriods more before it is
                     ' drawn.
+                    ySignalNew = (SignalPrices(i) - sngLow) * yProp + (iPosn - 1) * sngStudyHeight
                     If i > (m_Studies.MACD.SignalPeriods + m_Studies.MACD.nLong) Then
-                        ySignalNew = (SignalPrices(i) - sngLow) * yProp + (iPosn - 1) * sngStudyHeight
                         GR.DrawLine(Pen2, xCurr, ySignalCurr, xNew, ySignalNew)
-                        ySignalCurr = ySignalNew
                     End If
+                    ySignalCurr = ySignalNew
                     xCurr = xNew
                     yCurr = yNew
                 Next
                 sngLowerLim = (iPosn - 1) * sngStudyHeight
+                pen.Dispose()
+                Pen2.Dispose()
                 Dim sabc As String = "MACD(" & m_Studies.MACD.nShort & "," & m_Studies.MACD.nLong & "," & m_Studies.MACD.SignalPeriods & ")"
 
                 PlotStudyAxis(GR, sngLowerLim, sngStudyHeight, sabc)
@@ -325,6 +335,8 @@ Partial Public Class frmChart
             ' This is the y where a value of 0 plots. Like the ROC zero line it is unclamped.
             sngGuideLine = ((-sngHigh) * sngProp) + ((iPosn - 1) * sngStudyHeight)
             GR.DrawLine(Pen, TotMgn.Left, sngGuideLine, VLine, sngGuideLine)
+            Pen.Dispose()
+            Font.Dispose()
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -361,7 +373,7 @@ Partial Public Class frmChart
                     GR.DrawLine(pen, TotMgn.Left, (iPosn - 1) * sngStudyHeight, _
                             totWidth + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
                 End If
-                For i = StartDataPoint + 1 To Stoc.GetUpperBound(0)
+                For i = StartDataPoint + 1 To Min(EndDataPoint, Stoc.GetUpperBound(0))
                     yNew = (Stoc(i) - 100) * yProp + (iPosn - 1) * sngStudyHeight
                     xNew = xCurr + xProp
                     ' A segment is skipped whenever the value it starts from is zero or below,
@@ -374,6 +386,7 @@ Partial Public Class frmChart
                 Next
 
                 sngLowerLim = (iPosn - 1) * sngStudyHeight
+                pen.Dispose()
                 Dim sngTmp As String = "Stochastics(" & m_Studies.Stoc.KPeriod & "," & m_Studies.Stoc.NPeriod & ")"
                 PlotStudyAxis(GR, sngLowerLim, sngStudyHeight, sngTmp)
                 PlotStocGuideLines(GR, 100, 0, yProp, iPosn, sngStudyHeight)
@@ -412,6 +425,8 @@ Partial Public Class frmChart
             ' The midline at 50 is drawn with the pen still in the dash style set inside the loop.
             sngGuideLine = ((50 - sngHigh) * sngProp) + ((iPosn - 1) * sngStudyHeight)
             GR.DrawLine(Pen, TotMgn.Left, sngGuideLine, VLine, sngGuideLine)
+            Pen.Dispose()
+            Font.Dispose()
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -449,12 +464,12 @@ Partial Public Class frmChart
                     GR.DrawLine(pen, TotMgn.Left, (iPosn - 1) * sngStudyHeight, _
                             totWidth + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
                 End If
-                For i = StartDataPoint + 1 To OBV.GetUpperBound(0)
+                For i = StartDataPoint + 1 To Min(EndDataPoint, OBV.GetUpperBound(0))
                     yNew = ((OBV(i)) - sngLow) * yProp + (iPosn - 1) * sngStudyHeight
                     xNew = xCurr + xProp
-                    ' Segments starting from a zero or negative balance are not drawn, but the
+                    ' Segments starting from a zero balance are not drawn, but the
                     ' point position still moves on.
-                    If (OBV(i - 1)) > 0 Then
+                    If (OBV(i - 1)) <> 0 Then
                         GR.DrawLine(pen, xCurr, yCurr, xNew, yNew)
                     End If
                     Me.sTxt1 = Me.sTxt1 & xCurr & "," & yCurr & "," & xNew & "," & yNew & vbCrLf
@@ -463,6 +478,7 @@ Partial Public Class frmChart
                 Next
 
                 sngLowerLim = (iPosn - 1) * sngStudyHeight
+                pen.Dispose()
                 Dim sngTmp As String = "On Balance Volume"
                 PlotStudyAxis(GR, sngLowerLim, sngStudyHeight, sngTmp)
             End If
@@ -502,12 +518,12 @@ Partial Public Class frmChart
                     GR.DrawLine(pen, TotMgn.Left, (iPosn - 1) * sngStudyHeight, _
                             totWidth + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
                 End If
-                For i = StartDataPoint + 1 To Momentum.GetUpperBound(0)
+                For i = StartDataPoint + 1 To Min(EndDataPoint, Momentum.GetUpperBound(0))
                     yNew = ((Momentum(i)) - sngLow) * yProp + (iPosn - 1) * sngStudyHeight
                     xNew = xCurr + xProp
-                    ' Segments starting from a zero or negative momentum value are skipped in the
+                    ' Segments starting from a zero momentum value are skipped in the
                     ' same way.
-                    If (Momentum(i - 1)) > 0 Then
+                    If (Momentum(i - 1)) <> 0 Then
                         GR.DrawLine(pen, xCurr, yCurr, xNew, yNew)
                     End If
                     xCurr = xNew
@@ -515,6 +531,7 @@ Partial Public Class frmChart
                 Next
 
                 sngLowerLim = (iPosn - 1) * sngStudyHeight
+                pen.Dispose()
                 Dim sngTmp As String = "Momentum(" & m_Studies.Mome.n & ")"
                 PlotStudyAxis(GR, sngLowerLim, sngStudyHeight, sngTmp)
                 PlotMACDGuideLines(GR, sngLow, sngHigh, yProp, iPosn, sngStudyHeight)

@@ -250,6 +250,9 @@ Partial Public Class frmChart
             m_ChartColor = Value
             ' The brushes and pen are rebuilt from the new colours, so colours must be set through
             ' this property and not the field, or drawing keeps the old ones.
+            If BrushText IsNot Nothing Then BrushText.Dispose()
+            If AxisBrushText IsNot Nothing Then AxisBrushText.Dispose()
+            If PenVolBar IsNot Nothing Then PenVolBar.Dispose()
             BrushText = New SolidBrush(m_ChartColor.Text)
             AxisBrushText = New SolidBrush(m_ChartColor.AxisLabel)
             PenVolBar = New Pen(m_ChartColor.VolBar)
@@ -297,9 +300,9 @@ Partial Public Class frmChart
     Public WriteOnly Property DataPktRecd() As Integer
         Set(ByVal Value As Integer)
             m_DataPktRecd = Value
-            ' Shows the larger of packets still pending and packets received. With 10 in total, 3
-            ' received shows 7 and 8 received shows 8.
-            DispMsg(Math.Max(m_TotDataPkts - m_DataPktRecd, m_DataPktRecd))
+            ' Shows the packets still pending. With 10 in total, 3
+            ' received shows 7 and 8 received shows 2.
+            DispMsg(m_TotDataPkts - m_DataPktRecd)
         End Set
     End Property
 #End Region

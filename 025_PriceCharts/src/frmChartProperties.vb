@@ -60,6 +60,7 @@ Public Class frmChartProperties
         DispColorInUI()
         ' Defaults are not previewed and reach the chart only through Apply.
         isDirty = True
+        btnApply.Enabled = True
     End Sub
     Private Sub frmChartProperties_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim result As Boolean
@@ -124,7 +125,7 @@ Public Class frmChartProperties
                 End If
 
                 If isDirty Then
-                    pic.BackColor = .Color
+                    pic.BackColor = Color.FromArgb(Clr.A, .Color)
                     SaveColor(pic)
                     If chkPreview.Checked Then
                         ' Previewing pushes the colours to the chart at once. Clearing isDirty

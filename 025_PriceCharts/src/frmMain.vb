@@ -3,7 +3,7 @@ Public Class frmMain
     Private Sub btnEoDChart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEoDChart.Click
         Try
             ' A non-numeric start point makes CLng throw, which is logged and no chart opens.
-            DisplayChart(eChart.EoD, CType(cmbChartType.SelectedIndex, eChartType), Application.StartupPath & "\SATYAMEoD.csv", CLng(txtStartDataPoint.Text))
+            DisplayChart(eChart.EoD, CType(cmbChartType.SelectedIndex, eChartType), Application.StartupPath & "\iil.csv", CLng(txtStartDataPoint.Text))
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -11,7 +11,7 @@ Public Class frmMain
 
     Private Sub btnIntraDayChart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIntraDayChart.Click
         Try
-            DisplayChart(eChart.IntraDay, eChartType.Line, Application.StartupPath & "\iil.csv", CLng(txtStartDataPoint.Text))
+            DisplayChart(eChart.IntraDay, eChartType.Line, Application.StartupPath & "\RPLIntraDay.csv", CLng(txtStartDataPoint.Text))
         Catch ex As Exception
             ErrorLog(ex)
         End Try
@@ -28,7 +28,7 @@ Public Class frmMain
                 .ChartType = emChartType
 
                 If emChart = eChart.IntraDay Then
-                    oChartData = ReadIntraDayFromFile(Application.StartupPath & "\RPLIntraDay.csv")
+                    oChartData = ReadIntraDayFromFile(sDataFile)
 
                     .StartDataPoint = Convert.ToInt32(lStartDataPoint)
                     ' A failed read returns Nothing, so this throws and the outer Catch logs it.
@@ -44,7 +44,7 @@ Public Class frmMain
                     .PreviousClose = 166.0
                     .OpenChartIntraday(1, "", oChartData)
                 Else
-                    oChartData = ReadEoDFromFile(Application.StartupPath & "\iil.csv")
+                    oChartData = ReadEoDFromFile(sDataFile)
 
                     .StartDataPoint = Convert.ToInt32(lStartDataPoint)
                     .EndDataPoint = oChartData.GetUpperBound(0)

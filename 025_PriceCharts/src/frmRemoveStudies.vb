@@ -58,8 +58,8 @@ Public Class frmRemoveStudies
             Dim bScroll As Boolean = False
 
             Dim aPosn() As Short = GetExistingPosn()
-            For Each obj As Object In lstStudies.CheckedItems
-                Dim nStudyIndex As Integer = lstStudies.Items.IndexOf(obj)
+            For Each nCheckedIndex As Integer In lstStudies.CheckedIndices
+                Dim nStudyIndex As Integer = nCheckedIndex
                 ' Codes of 100 and above stand for moving averages, and the code minus 100 is the
                 ' index into the MA array.
                 If CShort(alStudies(nStudyIndex)) >= 100 Then
@@ -155,6 +155,11 @@ Public Class frmRemoveStudies
                 ' array rather than Nothing.
                 ReDim Preserve aMA(nMAIndex - 1)
                 m_Studies.MA = aMA
+                If nMAIndex > 0 Then
+                    m_ChartForm.csmOpt_MovAvg.CheckState = CheckState.Checked
+                Else
+                    m_ChartForm.csmOpt_MovAvg.CheckState = CheckState.Unchecked
+                End If
             End If
             ' Hands the set back only after the panes are renumbered and the moving averages
             ' compacted.
@@ -175,8 +180,8 @@ Public Class frmRemoveStudies
                     For ctr = 0 To .MA.GetUpperBound(0)
                         If Not m_Studies.MA(ctr).Data Is Nothing Then
                             lstStudies.Items.Add("Moving Average (" & m_Studies.MA(ctr).Type & ", " & m_Studies.MA(ctr).n.ToString & ")", False)
+                            alStudies.Add(100 + ctr)
                         End If
-                        alStudies.Add(100 + ctr)
                     Next
                 End With
             End If

@@ -180,14 +180,13 @@ Public Class frmStudies
     Private Sub AssignDefault()
         Try
             If m_eStudyToDisplay = eMainStudyType.MovingAverage Then
-                ' Loads from the last MA entry. An empty array has upper bound -1 and is skipped.
-                If m_Studies.MA.GetUpperBound(0) >= 0 Then
+                ' Loads from the last MA entry. No array yet, or an empty one (upper bound -1), is
+                ' skipped.
+                If m_Studies.MA IsNot Nothing AndAlso m_Studies.MA.GetUpperBound(0) >= 0 Then
                     txtPeriod_B.Text = m_Studies.MA(m_Studies.MA.GetUpperBound(0)).n.ToString
                     ' The letters S, W and E follow the order of cboType's items. A type not in
                     ' that string gives -1, which leaves nothing selected.
                     cboType.SelectedIndex = "SWE".IndexOf(m_Studies.MA(m_Studies.MA.GetUpperBound(0)).Type)
-                    txtPeriod_B.Text = "30"
-                    cboType.Text = "Weighted"
                 End If
             Else
                 If m_eStudyToDisplay = eMainStudyType.Bollinger_Bands Then
@@ -215,6 +214,7 @@ Public Class frmStudies
                 End If
             End If
         Catch ex As Exception
+            ErrorLog(ex)
         End Try
     End Sub
 

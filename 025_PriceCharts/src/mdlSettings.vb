@@ -32,8 +32,9 @@ Public Module mdlSettings
         Dim n, sd, _Type, Posn As Short       'S - Simple, W - Weighted MA, E - Exponential
         Public Property Type() As String
             Get
-                ' When _Type is 0 the start index is -1 and Substring throws. For example, 2 gives
+                ' When _Type is outside 1 to 3 an empty string is returned. For example, 2 gives
                 ' "W".
+                If _Type < 1 OrElse _Type > 3 Then Return String.Empty
                 Return "SWE".Substring(_Type - 1, 1)
             End Get
             Set(ByVal Value As String)
@@ -175,7 +176,7 @@ Public Module mdlSettings
         m_Posn = sSettings.Posn
         m_Display = sSettings.Display
         m_Studies = sSettings.Studies
-        ' DispJapCandleSticks is not taken from the file and keeps its current value.
+        m_DispJapCandleSticks = sSettings.DispJapCandleSticks
         m_ChartColor = sSettings.Color
     End Sub
 
@@ -189,7 +190,7 @@ Public Module mdlSettings
             objSettings.Display = m_Display
             objSettings.Studies = m_Studies
             objSettings.Color = m_ChartColor
-            ' DispJapCandleSticks is not included in the saved bytes.
+            objSettings.DispJapCandleSticks = m_DispJapCandleSticks
             Return Struct2Array(objSettings)
 
         Catch ex As Exception
@@ -220,6 +221,7 @@ Public Module mdlSettings
             Marshal.Copy(hPtr, btBuff, 0, iSize)
 
             'Free the pointer
+            Marshal.DestroyStructure(hPtr, MyType.GetType)
             Marshal.FreeHGlobal(hPtr)
 
             'Return the array of bytes
@@ -237,12 +239,13 @@ Public Module mdlSettings
             'Get a pointer
             Dim hPtr As System.Runtime.InteropServices.GCHandle = System.Runtime.InteropServices.GCHandle.Alloc(Buff, System.Runtime.InteropServices.GCHandleType.Pinned)
 
-            'Parse the pointer with the specified structure and set our object to it
-            Array2Struct = Marshal.PtrToStructure(hPtr.AddrOfPinnedObject, MyType)
-
-
-            'Free the memory previously used
-            hPtr.Free()
+            Try
+                'Parse the pointer with the specified structure and set our object to it
+                Array2Struct = Marshal.PtrToStructure(hPtr.AddrOfPinnedObject, MyType)
+            Finally
+                'Free the memory previously used
+                hPtr.Free()
+            End Try
         Catch ex As Exception
             ErrorLog(ex) : Return Nothing
         End Try

@@ -361,9 +361,9 @@ Public Class clsLimitReqs
             Dim de As DictionaryEntry
             For Each de In clonehtla
                 htTemp = CType(de.Value, Hashtable)
-                ' Only inner tables with more than one entry are searched. A client holding a
-                ' single entry, whether the morning limit or one request, is skipped.
-                If htTemp.Count > 1 Then
+                ' Every inner table with at least one entry is searched, including a client
+                ' holding a single request and no morning limit.
+                If htTemp.Count > 0 Then
                     For Each der As DictionaryEntry In htTemp
                         ' Key 0 holds InitLimitData, not DayReqWithChqImage, so it must be skipped
                         ' before the cast.
@@ -1215,11 +1215,17 @@ Public Class clsLimitReqs
                     ' for example "Image" followed by "12345.67".
                     sFileName = Application.StartupPath & "\" & "Image" & CStr(Rnd() * 100000)
                     fs = New FileStream(sFileName, FileMode.OpenOrCreate, FileAccess.Write)
-                    w = New BinaryWriter(fs)
-                    dayreq = CType(htTemp.Item(iReqID), mdlCommon.DayReqWithChqImage)
-                    w.Write(dayreq.ImageData)
-                    w.Flush()
-                    w.Close()
+                    Try
+                        w = New BinaryWriter(fs)
+                        dayreq = CType(htTemp.Item(iReqID), mdlCommon.DayReqWithChqImage)
+                        w.Write(dayreq.ImageData)
+                        w.Flush()
+                        w.Close()
+                    Catch
+                        fs.Close()
+                        File.Delete(sFileName)
+                        Throw
+                    End Try
                     fs.Close()
                     w = Nothing
                     fs.Dispose()
@@ -1350,9 +1356,9 @@ Public Class clsLimitReqs
                 ' 10:05:30 gives 5 * 60 + 30 = 330.
                 Randomize(Now.Minute * 60 + Now.Second)
                 iReqID = 0
-                ' The candidate is tested before each draw, and the loop stops at the first id
-                ' missing from the client's table.
-                Do Until Not (htTemp.Contains(iReqID))
+                ' The candidate is tested before each draw, and the loop stops at the first nonzero
+                ' id missing from the client's table, since key 0 is kept for the morning limit.
+                Do Until iReqID <> 0 AndAlso Not (htTemp.Contains(iReqID))
                     ' CInt rounds, so drawn ids range from 0 to 100000 inclusive.
                     iReqID = CInt(Rnd() * 100000)
                 Loop

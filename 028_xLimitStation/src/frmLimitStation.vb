@@ -21,6 +21,8 @@ Public Class frmLimitStation
     Private m_iMaxlimitAmt As Long
     Private m_iDeposit As Long
     Private m_Margin As Long
+    Private m_SaveToolTip As New ToolTip
+    Private m_htBankCodes As New Hashtable
 #Region "Properties"
 
     Public Property ReportView() As eViewReportType
@@ -112,7 +114,7 @@ Public Class frmLimitStation
             LimitReq.RequestMode = cmbMode.SelectedIndex
             ' Bank, cheque number, date and image flag are filled only for the bank cheque mode.
             If cmbMode.SelectedIndex = 2 Then
-                LimitReq.BankCode = cmbBankName.SelectedText
+                LimitReq.BankCode = m_htBankCodes(cmbBankName.Text) & ""
                 LimitReq.ChequeNo = xtbChequeNo.Text.Trim
                 LimitReq.ChqDate = dtpForBankCheque.Value
                 LimitReq.isChqImageAdded = xtbFilePath.Text.Trim.Length > 0
@@ -201,7 +203,7 @@ Public Class frmLimitStation
     Private Sub btnSave_EnabledChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.EnabledChanged
         Try
 
-            Dim oToolTip As New ToolTip
+            Dim oToolTip As ToolTip = m_SaveToolTip
             If btnSave.Enabled = True Then
                 oToolTip.SetToolTip(btnSave, "Click On Save To Forward Limit Request")
             Else
@@ -285,8 +287,10 @@ Public Class frmLimitStation
             If Not isEnabled Then
                 picImageUploaded.Image = Nothing
                 xtbFilePath.Text = ""
+                xtbFilePath.Tag = Nothing
             Else
                 ' The bank list is filled later by AddBankToCmb when the server replies.
+                cmbBankName.Items.Clear()
                 GetBankName()
             End If
             btnSave.Enabled = CheckValidation()
@@ -403,6 +407,7 @@ Public Class frmLimitStation
             picImageUploaded.Image = New Bitmap(Application.StartupPath & "\remove.png")
             ' A single space trims to empty in btnSave_Click, so isChqImageAdded becomes False.
             xtbFilePath.Text = " "
+            xtbFilePath.Tag = Nothing
             obj.SetToolTip(picImageUploaded, "Image Removed. Click on Browse button to Select Cheque Image")
             iFlag = 2
         End If
@@ -424,8 +429,8 @@ Public Class frmLimitStation
     ''' </summary>
     Private Sub AfterFormload()
         Try
-            PopCmbClCd()
             CreateCmbMode()
+            PopCmbClCd()
             ' Setting this raises radEquity_CheckedChanged, which fills the status strip for the
             ' selected client.
             radEquity.Checked = True
@@ -480,6 +485,7 @@ Public Class frmLimitStation
             xtbValue.Text = "0"
             xtbChequeNo.Text = ""
             xtbFilePath.Text = ""
+            xtbFilePath.Tag = Nothing
             lblMarginAmt.Text = "0"
             picImageUploaded.Image = Nothing
 
@@ -913,6 +919,7 @@ Public Class frmLimitStation
                         If BankRow.Data(iBankinfoCount).BankName.Trim <> "" AndAlso Asc(BankRow.Data(iBankinfoCount).BankName.Trim) <> 0 Then
                             With cmbBankName
                                 .Items.Add(BankRow.Data(iBankinfoCount).BankName.ToString)
+                                m_htBankCodes(BankRow.Data(iBankinfoCount).BankName.ToString) = BankRow.Data(iBankinfoCount).BankCode
                             End With
                         End If
                     Next

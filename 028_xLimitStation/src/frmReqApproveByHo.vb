@@ -156,7 +156,7 @@ Public Class frmReqApproveByHo
             ' xtbMargin_TextChanged, which reads them.
             xtbMargin.Text = m_iMaxlimitAmt.ToString
             lblDepositAmt.Text = CStr(m_iDeposit)
-            lblMarginAmt.Text = CStr(m_Margin + Conv2Sng(xtbMargin.Text))
+            lblMarginAmt.Text = CStr(If(cmbAddUpdate.Text.ToUpper = "ADD", m_iMaxlimitAmt, 0) + m_Margin + Conv2Sng(xtbMargin.Text))
             lblLimitClosed.Visible = g_objLimitReqs.IsClCdLimitClosed(cmbClientCode.Text.Trim)
             lblLimitClosed.Text = "Limit Closed"
         Catch ex As Exception
@@ -281,7 +281,7 @@ Public Class frmReqApproveByHo
 
             xtbMargin.Text = m_iMaxlimitAmt.ToString
             lblDepositAmt.Text = CStr(m_iDeposit)
-            lblMarginAmt.Text = CStr(m_Margin + Conv2Sng(xtbMargin.Text))
+            lblMarginAmt.Text = CStr(If(cmbAddUpdate.Text.ToUpper = "ADD", m_iMaxlimitAmt, 0) + m_Margin + Conv2Sng(xtbMargin.Text))
             lblLimitClosed.Visible = g_objLimitReqs.IsClCdLimitClosed(cmbClientCode.Text.Trim)
 
         Catch ex As Exception

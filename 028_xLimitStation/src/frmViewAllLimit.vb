@@ -494,7 +494,11 @@ Public Class frmViewAllLimit
                         If stLimitReq.status.ToString() = eStatus.REJECTED.ToString() Then
                             .Rows(iIndex1).Style = cfgViewAllLimit.Styles("Rejected")
                         End If
-                        .Rows(iIndex1).Item("AppM2M") = stLimitReq.AppLimit.M2MLimitCash
+                        If stLimitReq.Segment = "C" Then
+                            .Rows(iIndex1).Item("AppM2M") = stLimitReq.AppLimit.M2MlimitFno
+                        Else
+                            .Rows(iIndex1).Item("AppM2M") = stLimitReq.AppLimit.M2MLimitCash
+                        End If
                         .Rows(iIndex1).Item("AppMargin") = stLimitReq.AppLimit.MarginCash
                         .Rows(iIndex1).Item("MarginValue") = stLimitReq.AppLimit.MarginValue
                         .Rows(iIndex1).Item("Status") = stLimitReq.status.ToString

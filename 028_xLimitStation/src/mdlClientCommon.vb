@@ -263,11 +263,13 @@ Public Module mdlClientCommon
         Try
             ' g_Exit suppresses the prompt when the disconnect comes from the application closing.
             If g_Exit <> True Then
-                ' The prompt and the red indicator are shown only while the login form exists.
+                ' The prompt and the red indicator are shown whether or not the login form exists.
                 If IsNothing(g_objfrmLogin) = False Then
                     MsgBox("Server Disconnected. Please reconnect.....")
-                    g_objMDIMain.DrawFilledCircle(g_objMDIMain.picOnOff, Color.Red, g_sHAWKEYESERVER)
+                Else
+                    MsgBox("Server Disconnected. Please Reconnect the server using Reconnect.")
                 End If
+                g_objMDIMain.DrawFilledCircle(g_objMDIMain.picOnOff, Color.Red, g_sHAWKEYESERVER)
 
             End If
         Catch ex As Exception
@@ -275,7 +277,7 @@ Public Module mdlClientCommon
         End Try
     End Sub
     ''' <summary>
-    ''' Returns False when framing yields Nothing or when sending throws. The error is only logged.
+    ''' Returns False when framing yields Nothing or when the send fails. The error is only logged.
     ''' </summary>
     Public Function SendData(ByVal oData2Send As Object, ByVal MsgCode As MessageCodes, ByVal oCurrOSBit As eOSBit) As Boolean
         Dim bytes2Send() As Byte
@@ -285,8 +287,7 @@ Public Module mdlClientCommon
             bytes2Send = GetBytes2Send(oData2Send, MsgCode, oCurrOSBit)
             If IsNothing(bytes2Send) = True Then Return False
 
-            g_objclient.Send(bytes2Send)
-            Return True
+            Return g_objclient.Send(bytes2Send)
 
         Catch ex As Exception
             ErrorLog(ex)

@@ -57,6 +57,8 @@ Module mdlRequests
             If g_objclient.IsConnected Then
                 g_objclient.Send(bytSubscribeData)
                 UpdateLogFile([Enum].GetName(GetType(LimitStructure.mdlStructureServer.MessageCodes), (CInt(MsgCd))) & "- Data sent to Server. " & bytSubscribeData.Length & " bytes sent.")
+            Else
+                Return False
             End If
             Return True
         Catch ex As Exception

@@ -72,7 +72,7 @@ Public Class frmPriviNexNormal
 
                 For iClientDetCount As Integer = 0 To dtViolatedClient.Rows.Count - 1
                     PriviNexClients.MaalFodoReqDet(iClientDetCount).ClientCode = CStr(dtViolatedClient.Rows(iClientDetCount)("ClientCode"))
-                    PriviNexClients.MaalFodoReqDet(iClientDetCount).LedgBal = CLng(dtViolatedClient.Rows(iClientDetCount)("NetMargin")) * 100
+                    PriviNexClients.MaalFodoReqDet(iClientDetCount).LedgBal = CLng(CDbl(dtViolatedClient.Rows(iClientDetCount)("NetMargin")) * 100)
                 Next
                 oFinalPass = New ArrayList
                 oFinalPass.Add(PriviNexClients)
@@ -117,7 +117,7 @@ Public Class frmPriviNexNormal
                             Dim dt2 As DataTable = getPriviNexDetails(dt, PriviNexClients.MaalFodoReqDet(iClientCount).LedgBal * -0.01, PriviNexClients.MaalFodoReqDet(iClientCount).ClientCode)
                             ' A client for whom no orders could be built is written to
                             ' exception.txt.
-                            If dt2.Rows.Count = 0 Then
+                            If IsNothing(dt2) OrElse dt2.Rows.Count = 0 Then
                                 Dim IO As clsFileIO = New clsFileIO
                                 With IO
                                     .WriteToFile(Application.StartupPath & "\logs\exception.txt", PriviNexClients.MaalFodoReqDet(iClientCount).ClientCode & "," & vbCrLf, False)
@@ -246,9 +246,8 @@ Public Class frmPriviNexNormal
                         iLot = CInt(dr("MktLot"))
 
                         If dblMargin > dblEachLot Then
-                            ' For a positive NetPosition, Max limits the cut to no more than that
-                            ' quantity.
-                            Dim iTmpQty As Integer = Math.Max(CInt(Math.Floor(dblMargin / dblEachLot) * iLot * -1), iQty * -1)
+                            ' Max limits the cut to no more than the size of the position.
+                            Dim iTmpQty As Integer = Math.Max(CInt(Math.Floor(dblMargin / dblEachLot) * iLot * -1), Math.Abs(iQty) * -1)
                             Dim res As Boolean = False
                             res = UpdateRecord(newDt, dr, iTmpQty)
                             ' iTmpQty is negative, so this lowers the surplus by the value
@@ -308,7 +307,7 @@ Public Class frmPriviNexNormal
                         iLot = CInt(dr("MktLot"))
 
                         If dblMargin > dblEachLot Then
-                            Dim iTmpQty As Integer = Math.Max(CInt(Math.Floor(dblMargin / dblEachLot) * iLot * -1), iQty * -1)
+                            Dim iTmpQty As Integer = Math.Max(CInt(Math.Floor(dblMargin / dblEachLot) * iLot * -1), Math.Abs(iQty) * -1)
                             Dim res As Boolean = False
                             res = UpdateRecord(newDt, dr, iTmpQty)
                             If res Then dblMargin += iTmpQty / iLot * dblEachLot
@@ -438,7 +437,7 @@ Public Class frmPriviNexNormal
 
             If Not IsNothing(dtPathName) Then If dtPathName.Rows.Count >= 1 Then sMemberCode = dtPathName.Rows(0)("FileName").ToString
 
-            dt.Columns.Remove("Identifier")
+            If dt.Columns.Contains("Identifier") Then dt.Columns.Remove("Identifier")
             dt.AcceptChanges()
 
             If Not System.IO.Directory.Exists(sFilePath) Then System.IO.Directory.CreateDirectory(sFilePath)
@@ -451,7 +450,7 @@ Public Class frmPriviNexNormal
             IO.WriteToFile(sFileName, sFileContent, True)
 
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.ToString)
             ErrorLog(ex)
         End Try
     End Sub

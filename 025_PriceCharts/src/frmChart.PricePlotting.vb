@@ -323,6 +323,7 @@ Partial Public Class frmChart
                 PlotBest5(GRPrice)
                 PlotOAPLines(GRPrice)
                 PlotGridLines(GRPrice, GRVol)
+                GRPrice.Dispose()
                 ReplaceImage(picchart, bmPrice)
                 If m_Studies.MA IsNot Nothing Then
                     DispMABollDet()
@@ -331,7 +332,6 @@ Partial Public Class frmChart
                 HandleStudies()
                 PlotTimeAxis(GRTime)
                 ReplaceImage(picTime, bmTime)
-                GRPrice.Dispose()
                 GRVol.Dispose()
                 GRTime.Dispose()
                 pn.Dispose()

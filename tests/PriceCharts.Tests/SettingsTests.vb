@@ -40,4 +40,14 @@ Public Class SettingsTests
         Assert.All(saved.Skip(iMA).Take(IntPtr.Size), Sub(b) Assert.Equal(0, b))
     End Sub
 
+    <Fact>
+    Public Sub CandlestickSetting_IsSavedAndReadBack()
+        mdlSettings.DispJapCandleSticks = True
+        Dim saved() As Byte = mdlSettings.SetValues()
+        mdlSettings.DispJapCandleSticks = False
+        mdlSettings.GetValues(saved)
+
+        Assert.True(mdlSettings.DispJapCandleSticks)
+    End Sub
+
 End Class

@@ -57,4 +57,33 @@ Public Class LimitReqsTests
         Dim iNew As Integer = o.GetNewReqID("C1")
         Assert.False(o.GetLimitReqs("C1").Contains(iNew))
     End Sub
+
+    <Fact>
+    Public Sub ClientWithoutMorningLimitGetsItsImageByDocketAndNoIdZero()
+        Dim o As New clsLimitReqs
+        Dim st As ReqLimitData = Req("C1", 5, "E", 10, eStatus.Pending, "u1", 0)
+        st.DocketNo = 77
+        o.AddLimitReq(st)
+        o.AddChequeImage(77, New Byte() {4, 5})
+        Assert.Equal(New Byte() {4, 5}, o.GetChqImage("C1", 5))
+        ' Key 0 is the morning limit's, so a new request never gets it.
+        Assert.NotEqual(0, o.GetNewReqID("C1"))
+    End Sub
+
+    <Fact>
+    Public Sub HoPreviewForAddCountsTheCurrentMaxLimit()
+        Dim oOld As clsLimitReqs = g_objLimitReqs
+        g_objLimitReqs = New clsLimitReqs
+        g_objLimitReqs.AddInitialLimit(Morning("H1", 1000, ""))
+        Dim f As New frmReqApproveByHo
+        Try
+            f.Show()
+            ' The mode starts at ADD: the client's max 1000 plus the entered 1000 (no margin).
+            CType(f.Controls.Find("cmbClientCode", True)(0), Windows.Forms.ComboBox).SelectedIndex = 0
+            Assert.Equal("2000", f.Controls.Find("lblMarginAmt", True)(0).Text)
+        Finally
+            f.Dispose()
+            g_objLimitReqs = oOld
+        End Try
+    End Sub
 End Class

@@ -65,4 +65,37 @@ Public Class RoundTripTests
         g_Exit = True           ' as the station does when it closes: no reconnect prompt
         g_objclient.Disconnect("test over")
     End Sub
+    <Fact>
+    Public Sub SendWithoutAConnectionReportsFailure()
+        ' The station's sender sits in a module of its own assembly; it is reached by name.
+        Dim m As Reflection.MethodInfo = GetType(MDIMain).Assembly.GetType("xLimitStation.mdlRequests").GetMethod("SendData2Server")
+        Assert.False(g_objclient.IsConnected)
+        Assert.False(CBool(m.Invoke(Nothing, New Object() {LimitStructure.mdlCommon.Struct2Bytes(New ViewChqImageReq), MessageCodes.ImageView})))
+    End Sub
+
+    <Fact>
+    Public Sub HeadOfficeDecisionOnACommodityRequestShowsItsFnoM2M()
+        gblVar.UserID = "ho01"
+        Dim frm As New frmViewAllLimit
+        Try
+            ' The grids' columns come from the station's default layout beside the tests.
+            Dim sGst As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "xLimitStation_def.gst")
+            For Each sField As String In New String() {"m_objGridViewAllLimits", "m_objGridSingleClient"}
+                CType(GetType(frmViewAllLimit).GetField(sField, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm), GridSettings.clsGridSettings).FileName = sGst
+            Next
+            frm.Show()
+            Dim cfgOne As C1.Win.C1FlexGrid.C1FlexGrid = CType(frm.Controls.Find("cfgSingleClient", True)(0), C1.Win.C1FlexGrid.C1FlexGrid)
+
+            ' Head office's decision on a commodity request shown in the lower grid: its F&O M2M.
+            Dim rOne As C1.Win.C1FlexGrid.Row = cfgOne.Rows.Add()
+            rOne("ReqID") = 7
+            Dim stUpd As New UpdateStatusHo
+            stUpd.DocketNo = 7 : stUpd.Segment = "C" : stUpd.status = eStatus.Approved : stUpd.HORemarks = "ok"
+            stUpd.AppLimit.M2MlimitFno = 700
+            frm.UpdateLimit(stUpd)
+            Assert.Equal(700.0F, CSng(rOne("AppM2M")))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
 End Class

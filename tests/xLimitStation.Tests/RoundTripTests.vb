@@ -71,6 +71,7 @@ Public Class RoundTripTests
         Dim m As Reflection.MethodInfo = GetType(MDIMain).Assembly.GetType("xLimitStation.mdlRequests").GetMethod("SendData2Server")
         Assert.False(g_objclient.IsConnected)
         Assert.False(CBool(m.Invoke(Nothing, New Object() {LimitStructure.mdlCommon.Struct2Bytes(New ViewChqImageReq), MessageCodes.ImageView})))
+        Assert.False(SendData(New ViewChqImageReq, MessageCodes.ImageView, g_oCurrOSBit))
     End Sub
 
     <Fact>

@@ -46,4 +46,18 @@ Public Class SquareOffFileTests
             Assert.Equal("BBB", dt.Rows(1)("symbol")) : Assert.Equal("50", dt.Rows(1)("QTY"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SurplusTrimOverAShortPositionCutsItsQuantity()
+        Using frm As New frmPriviNexNormal
+            ' 2 lots short worth 100 each are taken whole, then 3 lots of 1000 leave 700 surplus: the 100 short is cut to 0.
+            Dim dt As DataTable = frm.getPriviNexDetails(Positions(Fut(1, 100, -100, "AAA"), Fut(1, 1000, -300, "BBB")), 2500, "C001")
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal("BBB", dt.Rows(0)("symbol")) : Assert.Equal("150", dt.Rows(0)("QTY"))
+            ' The same through the shortfall path (priority 5 rows).
+            dt = frm.getPriviNexDetails(Positions(Fut(5, 100, -100, "AAA"), Fut(5, 1000, -300, "BBB")), 2500, "C001")
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal("BBB", dt.Rows(0)("symbol")) : Assert.Equal("150", dt.Rows(0)("QTY"))
+        End Using
+    End Sub
 End Class

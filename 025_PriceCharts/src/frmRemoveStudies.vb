@@ -58,20 +58,13 @@ Public Class frmRemoveStudies
             Dim bScroll As Boolean = False
 
             Dim aPosn() As Short = GetExistingPosn()
-            For Each nCheckedIndex As Integer In lstStudies.CheckedIndices
-                Dim nStudyIndex As Integer = nCheckedIndex
+            For Each nStudyIndex As Integer In lstStudies.CheckedIndices
                 ' Codes of 100 and above stand for moving averages, and the code minus 100 is the
                 ' index into the MA array.
                 If CShort(alStudies(nStudyIndex)) >= 100 Then
                     ' Only the data is cleared here. Array entries are removed after the loop, so
                     ' indices from earlier checked items stay valid.
                     m_Studies.MA(CShort(alStudies(nStudyIndex)) - 100).Data = Nothing
-
-                    If m_Studies.MA.GetUpperBound(0) > 0 Then
-                        m_ChartForm.csmOpt_MovAvg.CheckState = CheckState.Checked
-                    Else
-                        m_ChartForm.csmOpt_MovAvg.CheckState = CheckState.Unchecked
-                    End If
                 ElseIf CShort(alStudies(nStudyIndex)) = cBOLLBAND Then
                     m_Studies.BollBand.Data = Nothing
                     ' Bollinger Band is never entered in the pane map, so only its Posn is reset

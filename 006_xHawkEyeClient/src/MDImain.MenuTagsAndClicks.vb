@@ -76,16 +76,16 @@ Partial Public Class MDImain
                 ' classes derived from ToolStripMenuItem are skipped, together with everything
                 ' below them.
                 If oMenu.GetType Is GetType(ToolStripMenuItem) Then
-                    Dim mnutmp As ToolStripMenuItem = DirectCast(oMenu, ToolStripMenuItem)
+                    Dim oMenuItem As ToolStripMenuItem = DirectCast(oMenu, ToolStripMenuItem)
 
                     ' The hashtable is keyed by the menu item objects themselves, not by names. An
                     ' item with no entry keeps its current Tag rather than being cleared.
-                    If htMenua.Contains(mnutmp) Then mnutmp.Tag = htMenua(mnutmp)
+                    If htMenua.Contains(oMenuItem) Then oMenuItem.Tag = htMenua(oMenuItem)
 
-                    For k = 0 To mnutmp.DropDownItems.Count - 1
+                    For k = 0 To oMenuItem.DropDownItems.Count - 1
                         ' Each child is walked in its own call with its own Catch. A failure in
                         ' one branch is logged and the loop goes on with the next sibling.
-                        If mnutmp.DropDownItems(k).GetType Is GetType(ToolStripMenuItem) Then SetSubMenuTags1(mnutmp.DropDownItems(k), iAppID, htMenua)
+                        If oMenuItem.DropDownItems(k).GetType Is GetType(ToolStripMenuItem) Then SetSubMenuTags1(oMenuItem.DropDownItems(k), iAppID, htMenua)
                     Next
                 End If
             End If

@@ -152,7 +152,7 @@ Partial Public Module mdlRes_ClientCommon
 
     End Sub
 
-    Private Function ofrmexchangemembermaster_DataSave1(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse Handles ofrmExchangeMemberMaster.DataSave
+    Private Function ofrmexchangemembermaster_DataSave(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse Handles ofrmExchangeMemberMaster.DataSave
         Try
             ' A send failure is logged here and not passed back to the form.
             SendData2Server(stReq, mdlStructures1.MessageCodes.eUIReq_MasterDataMaintRequest_MC_ExchMemMaster, -1)

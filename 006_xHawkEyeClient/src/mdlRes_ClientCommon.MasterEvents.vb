@@ -185,7 +185,7 @@ Partial Public Module mdlRes_ClientCommon
 
     End Sub
 
-    Private Function ofrmTenderMaster_DataSave1(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse Handles ofrmTenderMaster.DataSave
+    Private Function ofrmTenderMaster_DataSave(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse Handles ofrmTenderMaster.DataSave
         Try
             SendData2Server(stReq, mdlStructures1.MessageCodes.St_Tender_Master_MC_BSE_TRADING_UIReq, -1)
         Catch ex As Exception

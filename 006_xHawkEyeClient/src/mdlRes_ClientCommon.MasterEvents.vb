@@ -213,7 +213,7 @@ Partial Public Module mdlRes_ClientCommon
 
     End Sub
 
-    Private Function ofrmHolidayMaster_DataSave1(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse Handles ofrmHolidayMaster.DataSave
+    Private Function ofrmHolidayMaster_DataSave(ByVal stReq As xHawkEyeStructures.mdlStructures.MasterRequest) As ClassLibrary.mdlStructure.FuncResponse Handles ofrmHolidayMaster.DataSave
         Try
             SendData2Server(stReq, mdlStructures1.MessageCodes.St_Holiday_Master_MC_BSE_TRADING_UIReq, -1)
         Catch ex As Exception

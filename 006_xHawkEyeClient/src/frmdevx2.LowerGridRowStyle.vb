@@ -17,10 +17,10 @@ Partial Public Class frmdevx2
                 ' Group rows have negative handles and no quantity cell of their own, so they keep
                 ' default styling.
                 If e.RowHandle >= 0 Then
-                    Dim category As Object = View.GetRowCellValue(e.RowHandle, View.Columns("Net_Qty"))
+                    Dim oNetQty As Object = View.GetRowCellValue(e.RowHandle, View.Columns("Net_Qty"))
                     ' This converts the cell value, not the display text, so an empty cell is
                     ' treated as non-negative.
-                    If category IsNot Nothing AndAlso Not IsDBNull(category) AndAlso CType(category, Double) < 0 Then
+                    If oNetQty IsNot Nothing AndAlso Not IsDBNull(oNetQty) AndAlso CType(oNetQty, Double) < 0 Then
                         e.Appearance.ForeColor = Color.Red
                         ' Give only this row the plain row background instead of the alternate
                         ' shading.
@@ -35,8 +35,8 @@ Partial Public Class frmdevx2
             If m_ReportView = eReportViewType.TradeWiseEntryExitSationary Then
                 Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
                 If e.RowHandle >= 0 Then
-                    Dim category As Object = View.GetRowCellValue(e.RowHandle, View.Columns("NetQty"))
-                    If category IsNot Nothing AndAlso Not IsDBNull(category) AndAlso CType(category, Double) < 0 Then
+                    Dim oNetQty As Object = View.GetRowCellValue(e.RowHandle, View.Columns("NetQty"))
+                    If oNetQty IsNot Nothing AndAlso Not IsDBNull(oNetQty) AndAlso CType(oNetQty, Double) < 0 Then
                         e.Appearance.ForeColor = Color.Red
                         e.Appearance.BackColor = View.PaintAppearance.Row.BackColor
                     Else
@@ -48,8 +48,8 @@ Partial Public Class frmdevx2
             If m_ReportView = eReportViewType.EntityNetLiveTotalHorizontd Then
                 Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
                 If e.RowHandle >= 0 Then
-                    Dim category As Object = View.GetRowCellValue(e.RowHandle, View.Columns("NetQty"))
-                    If category IsNot Nothing AndAlso Not IsDBNull(category) AndAlso CType(category, Double) < 0 Then
+                    Dim oNetQty As Object = View.GetRowCellValue(e.RowHandle, View.Columns("NetQty"))
+                    If oNetQty IsNot Nothing AndAlso Not IsDBNull(oNetQty) AndAlso CType(oNetQty, Double) < 0 Then
                         e.Appearance.ForeColor = Color.Red
                         e.Appearance.BackColor = View.PaintAppearance.Row.BackColor
                     Else

@@ -347,7 +347,7 @@ Public Class frmClientLoginNew
     Public Sub GetRemarks()
         Try
             Dim stRemarksResp As New xHawkEyeStructures.mdlStructures.stRemarksResp
-            SendMsg2SERVER(Struct2Bytes(stRemarksResp), 971)
+            SendMsg2SERVER(Struct2Bytes(stRemarksResp), MessageCodes.GetRemarks)
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
@@ -433,7 +433,7 @@ Public Class frmClientLoginNew
                     g_objScripMaster.DwnldStatus(seg) = ScripMaster.eDwnldStatus.dsNotDone
                 End If
             Next
-            SendData2Server(New xHawkEyeStructures.Custom.IncrMasterDownloadRequest With {._SegPermitted = gblVar.Seg4Viewing, ._FromDate = g_objScripMaster.GetMaxDate()}, 10056, -1)
+            SendData2Server(New xHawkEyeStructures.Custom.IncrMasterDownloadRequest With {._SegPermitted = gblVar.Seg4Viewing, ._FromDate = g_objScripMaster.GetMaxDate()}, MessageCodes.IncrMastDwnld, -1)
 
            
         Catch ex As Exception

@@ -30,8 +30,8 @@ Partial Public Class frmDevXReport
         If Me.InvokeRequired Then
             ' Invoke blocks until the UI thread has run this method again with the same table;
             ' Exit Sub keeps the body from also running on the worker thread.
-            Dim pmar As New dg_PopulateOnlineRiskMonitor(AddressOf PopulateOnlineRiskMonitor)
-            Me.Invoke(pmar, New Object() {dtNew})
+            Dim d As New dg_PopulateOnlineRiskMonitor(AddressOf PopulateOnlineRiskMonitor)
+            Me.Invoke(d, New Object() {dtNew})
             Exit Sub
         End If
         Try
@@ -110,8 +110,8 @@ Partial Public Class frmDevXReport
     ''' </summary>
     Public Sub PopulateOnlineRiskMonitorFamily(ByVal dtNew As DataTable)
         If Me.InvokeRequired Then
-            Dim pmar As New dg_PopulateOnlineRiskMonitorFamily(AddressOf PopulateOnlineRiskMonitorFamily)
-            Me.Invoke(pmar, New Object() {dtNew})
+            Dim d As New dg_PopulateOnlineRiskMonitorFamily(AddressOf PopulateOnlineRiskMonitorFamily)
+            Me.Invoke(d, New Object() {dtNew})
             Exit Sub
         End If
         Try
@@ -179,8 +179,8 @@ Partial Public Class frmDevXReport
     ''' </summary>
     Public Sub PopulatePledgeHistory(ByVal dtNew As DataTable)
         If Me.InvokeRequired Then
-            Dim pmar As New dg_PopulatePledgeHistory(AddressOf PopulatePledgeHistory)
-            Me.Invoke(pmar, New Object() {dtNew})
+            Dim d As New dg_PopulatePledgeHistory(AddressOf PopulatePledgeHistory)
+            Me.Invoke(d, New Object() {dtNew})
             Exit Sub
         End If
         Try
@@ -218,8 +218,8 @@ Partial Public Class frmDevXReport
     ''' </summary>
     Public Sub PopulatePledgeHistDates(ByVal dtNew As DataTable)
         If Me.InvokeRequired Then
-            Dim pmar As New dg_PopulatePledgeHistDates(AddressOf PopulatePledgeHistDates)
-            Me.Invoke(pmar, New Object() {dtNew})
+            Dim d As New dg_PopulatePledgeHistDates(AddressOf PopulatePledgeHistDates)
+            Me.Invoke(d, New Object() {dtNew})
             Exit Sub
         End If
         Try
@@ -247,8 +247,8 @@ Partial Public Class frmDevXReport
     ''' </summary>
     Public Sub PopulateCommITMOTM(ByVal dtNew As DataTable)
         If Me.InvokeRequired Then
-            Dim pmar As New dg_PopulateCommITMOTM(AddressOf PopulateCommITMOTM)
-            Me.Invoke(pmar, New Object() {dtNew})
+            Dim d As New dg_PopulateCommITMOTM(AddressOf PopulateCommITMOTM)
+            Me.Invoke(d, New Object() {dtNew})
             Exit Sub
         End If
         Try
@@ -282,8 +282,8 @@ Partial Public Class frmDevXReport
     ''' </summary>
     Public Sub PopulateOnlineMonitor(ByVal dtNew As DataTable)
         If Me.InvokeRequired Then
-            Dim pmar As New dg_PopulateOnlineMonitor(AddressOf PopulateOnlineMonitor)
-            Me.Invoke(pmar, New Object() {dtNew})
+            Dim d As New dg_PopulateOnlineMonitor(AddressOf PopulateOnlineMonitor)
+            Me.Invoke(d, New Object() {dtNew})
             Exit Sub
         End If
         Try
@@ -316,8 +316,8 @@ Partial Public Class frmDevXReport
     ''' </summary>
     Public Sub PopulateOmmOITMOIV(ByVal dtNew As DataTable)
         If Me.InvokeRequired Then
-            Dim pmar As New dg_PopulateOmmOITMOIV(AddressOf PopulateOmmOITMOIV)
-            Me.Invoke(pmar, New Object() {dtNew})
+            Dim d As New dg_PopulateOmmOITMOIV(AddressOf PopulateOmmOITMOIV)
+            Me.Invoke(d, New Object() {dtNew})
             Exit Sub
         End If
         Try
@@ -349,8 +349,8 @@ Partial Public Class frmDevXReport
     ''' </summary>
     Public Sub PopulateOMMOIClientWise(ByVal dtNew As DataTable)
         If Me.InvokeRequired Then
-            Dim pmar As New dg_PopulateOMMOIClientWise(AddressOf PopulateOMMOIClientWise)
-            Me.Invoke(pmar, New Object() {dtNew})
+            Dim d As New dg_PopulateOMMOIClientWise(AddressOf PopulateOMMOIClientWise)
+            Me.Invoke(d, New Object() {dtNew})
             Exit Sub
         End If
         Try
@@ -384,8 +384,8 @@ Partial Public Class frmDevXReport
     ''' </summary>
     Public Sub PopulateCommodityPosnReq(ByVal dtNew As DataTable)
         If Me.InvokeRequired Then
-            Dim pmar As New dg_PopulateCommodityPosnReq(AddressOf PopulateCommodityPosnReq)
-            Me.Invoke(pmar, New Object() {dtNew})
+            Dim d As New dg_PopulateCommodityPosnReq(AddressOf PopulateCommodityPosnReq)
+            Me.Invoke(d, New Object() {dtNew})
             Exit Sub
         End If
         Try
@@ -417,8 +417,8 @@ Partial Public Class frmDevXReport
     ''' </summary>
     Public Sub PopulateCommodityMarginReq(ByVal dtNew As DataTable)
         If Me.InvokeRequired Then
-            Dim pmar As New dg_PopulateCommodityMarginReq(AddressOf PopulateCommodityMarginReq)
-            Me.Invoke(pmar, New Object() {dtNew})
+            Dim d As New dg_PopulateCommodityMarginReq(AddressOf PopulateCommodityMarginReq)
+            Me.Invoke(d, New Object() {dtNew})
             Exit Sub
         End If
         Try

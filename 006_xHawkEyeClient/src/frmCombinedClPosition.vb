@@ -37,8 +37,8 @@ Partial Public Class frmCombinedClPosition
             ' The grids are touched only on the UI thread; calls from other threads are re-run
             ' there through the delegate.
             If InvokeRequired Then
-                Dim addItem As New dg_PopulatePhysicalDelivery(AddressOf PopulatePhysicalDelivery)
-                Invoke(addItem, New Object() {alTCResp})
+                Dim d As New dg_PopulatePhysicalDelivery(AddressOf PopulatePhysicalDelivery)
+                Invoke(d, New Object() {alTCResp})
             Else
                 UpdateTitlePopulatingData()
 
@@ -192,8 +192,8 @@ Partial Public Class frmCombinedClPosition
     Public Sub PopulatePhysicalDeliveryDetails(ByVal alFNOSumm As ArrayList)
         Try
             If InvokeRequired Then
-                Dim addItem As New dg_PopulatePhysicalDeliveryDetails(AddressOf PopulatePhysicalDeliveryDetails)
-                Invoke(addItem, New Object() {alFNOSumm})
+                Dim d As New dg_PopulatePhysicalDeliveryDetails(AddressOf PopulatePhysicalDeliveryDetails)
+                Invoke(d, New Object() {alFNOSumm})
             Else
                 UpdateTitlePopulatingData()
                 Dim stFNOSumm As New stClientPositionResponse
@@ -376,8 +376,8 @@ Partial Public Class frmCombinedClPosition
     Public Sub PopulateGetNSEASMGSMGroupNames(ByVal alBGrpNames As ArrayList)
         Try
             If InvokeRequired Then
-                Dim addItem As New dg_PopulateGetNSEASMGSMGroupNames(AddressOf PopulateGetNSEASMGSMGroupNames)
-                Invoke(addItem, New Object() {alBGrpNames})
+                Dim d As New dg_PopulateGetNSEASMGSMGroupNames(AddressOf PopulateGetNSEASMGSMGroupNames)
+                Invoke(d, New Object() {alBGrpNames})
             Else
                 UpdateTitlePopulatingData()
 

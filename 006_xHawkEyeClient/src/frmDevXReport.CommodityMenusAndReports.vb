@@ -348,7 +348,7 @@ Partial Public Class frmDevXReport
         Formatdt = dt
         Try
             Dim ldblSpanmgn As Double = 0
-            Dim l_str As String = ""
+            Dim l_clientcode As String = ""
             With dt
                 ' DataColumnCollection.Contains and the row indexers match names without regard to
                 ' case, so "Clientcode" and "clientcode" refer to the same column.
@@ -360,8 +360,8 @@ Partial Public Class frmDevXReport
                         ' counts that margin once. Example: rows (A,100), (A,100), (A,50), (B,50).
                         ' The second row is zeroed. The third keeps 50 because the span changed,
                         ' and the fourth keeps 50 because the client changed.
-                        If ldblSpanmgn <> Conv2Dbl(.Rows(i)("spanmgn")) OrElse l_str <> Conv2Str(.Rows(i)("clientcode")) Then
-                            l_str = Conv2Str(.Rows(i)("clientcode"))
+                        If ldblSpanmgn <> Conv2Dbl(.Rows(i)("spanmgn")) OrElse l_clientcode <> Conv2Str(.Rows(i)("clientcode")) Then
+                            l_clientcode = Conv2Str(.Rows(i)("clientcode"))
                             ldblSpanmgn = Conv2Dbl(.Rows(i)("spanmgn"))
                         Else
                             ' The previous values are not updated here. A zeroed row had the same

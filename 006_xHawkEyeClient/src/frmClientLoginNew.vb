@@ -367,9 +367,9 @@ Public Class frmClientLoginNew
         End Try
     End Sub
 
-    Public Sub LoginAction(ByVal g_OLoginRes As xHawkEyeStructures.mdlStructures.ClientLoginResponse)
+    Public Sub LoginAction(ByVal oLoginRes As xHawkEyeStructures.mdlStructures.ClientLoginResponse)
         Try
-            setGlobalVar(g_OLoginRes)
+            setGlobalVar(oLoginRes)
             If chkRememberID.Checked Then
                 g_oUserINFO.Loginid = g_sLoginId
                 g_oUserINFO.RemMe = chkRememberID.Checked
@@ -378,22 +378,22 @@ Public Class frmClientLoginNew
                 g_objMDIMain = New MDImain
             End If
             Me.Close()
-            g_objMDIMain.Text = System.Windows.Forms.Application.ProductName & " " & My.Application.Info.Version.ToString & " for " & g_sLoginId & " :: " & g_OLoginRes.AppName & " "
+            g_objMDIMain.Text = System.Windows.Forms.Application.ProductName & " " & My.Application.Info.Version.ToString & " for " & g_sLoginId & " :: " & oLoginRes.AppName & " "
             g_objMDIMain.Show()
             SaveLastLoginDt(g_sLoginId)
             g_objMDIMain.mnuMain_ReconnectToRiskPertServer.Enabled = False
 
-            If g_OLoginRes.iAction2Perform <> 0 Then
+            If oLoginRes.iAction2Perform <> 0 Then
                 ShowChangePwd()
             Else
-                LoginSuccessful(g_OLoginRes)
+                LoginSuccessful(oLoginRes)
             End If
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod)
         End Try
     End Sub
 
-    Public Sub LoginSuccessful(ByVal g_OLoginRes As xHawkEyeStructures.mdlStructures.ClientLoginResponse)
+    Public Sub LoginSuccessful(ByVal oLoginRes As xHawkEyeStructures.mdlStructures.ClientLoginResponse)
         Try
             ''Request for branch info
             If SendData2Server(MessageCodes.BRANCHINFO_REQUEST, -1) = False Then

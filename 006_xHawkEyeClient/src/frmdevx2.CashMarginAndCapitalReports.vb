@@ -55,18 +55,18 @@ Partial Public Class frmdevx2
                     stPosition = alCashDualDetailsObv(iCtr)
                     ' An empty stposData array gives an upper bound of -1, so nothing is read. A
                     ' Nothing array or ClientCode throws and is handled by the Catch below.
-                    For tick As Integer = 0 To stPosition.stposData.GetUpperBound(0)
+                    For index As Integer = 0 To stPosition.stposData.GetUpperBound(0)
 
                         ' An empty ClientCode ends this item's entries. Any entries after it are
                         ' skipped.
-                        If stPosition.stposData(tick).ClientCode.CompareTo("") <> 0 Then
+                        If stPosition.stposData(index).ClientCode.CompareTo("") <> 0 Then
 
 
-                            If stPosition.stposData(tick).ClientCode.CompareTo("") <> 0 Then
+                            If stPosition.stposData(index).ClientCode.CompareTo("") <> 0 Then
                                 Dim dr As DataRow = dt1.NewRow()
 
                                
-                                With stPosition.stposData(tick)
+                                With stPosition.stposData(index)
                                     dr("ClientCode") = .ClientCode.Trim()
                                     clientCode = .ClientCode.Trim()
                                     ' Percent fields are stored as fractions, for example 12.5
@@ -188,16 +188,16 @@ Partial Public Class frmdevx2
                 Dim stPosition As New stUserPositionResponse
                 For iCtr As Integer = 0 To alCashDualObv.Count - 1
                     stPosition = alCashDualObv(iCtr)
-                    For tick As Integer = 0 To stPosition.stposData.GetUpperBound(0)
+                    For index As Integer = 0 To stPosition.stposData.GetUpperBound(0)
 
-                        If stPosition.stposData(tick).ClientCode.CompareTo("") <> 0 Then
+                        If stPosition.stposData(index).ClientCode.CompareTo("") <> 0 Then
 
 
-                            If stPosition.stposData(tick).ClientCode.CompareTo("") <> 0 Then
+                            If stPosition.stposData(index).ClientCode.CompareTo("") <> 0 Then
                                 Dim dr As DataRow = dt.NewRow()
 
 
-                                With stPosition.stposData(tick)
+                                With stPosition.stposData(index)
                                     dr("ClientCode") = .ClientCode.Trim()
                                     dr("Symbol") = .Symbol
                                     dr("ScripCode") = .ScripCode
@@ -257,16 +257,16 @@ Partial Public Class frmdevx2
                 Dim stPosition As New stUserPositionResponse
                 For iCtr As Integer = 0 To alCashDualObv.Count - 1
                     stPosition = alCashDualObv(iCtr)
-                    For tick As Integer = 0 To stPosition.stposData.GetUpperBound(0)
+                    For index As Integer = 0 To stPosition.stposData.GetUpperBound(0)
 
-                        If stPosition.stposData(tick).ClientCode.CompareTo("") <> 0 Then
+                        If stPosition.stposData(index).ClientCode.CompareTo("") <> 0 Then
 
 
-                            If stPosition.stposData(tick).ClientCode.CompareTo("") <> 0 Then
+                            If stPosition.stposData(index).ClientCode.CompareTo("") <> 0 Then
                                 Dim dr As DataRow = dt1.NewRow()
 
 
-                                With stPosition.stposData(tick)
+                                With stPosition.stposData(index)
                                     dr("ClientCode") = .ClientCode.Trim()
                                     dr("Symbol") = .Symbol
                                     dr("ScripCode") = .ScripCode

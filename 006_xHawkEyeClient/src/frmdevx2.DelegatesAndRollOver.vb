@@ -91,16 +91,16 @@ Partial Public Class frmdevx2
     Private Delegate Sub dg_PopulateCashMarginDualReport(ByVal alCashDualObv As ArrayList)
 
     Private Delegate Sub dg_PopulateLongShortRollOverReport(ByVal dt As DataTable)
-    Private Delegate Sub dg_PopulateCombinePeakMgnReportDetails(ByVal CombinePeakMgnReportData1 As ArrayList)
+    Private Delegate Sub dg_PopulateCombinePeakMgnReportDetails(ByVal CombinePeakMgnReportDetailsData As ArrayList)
     Private Delegate Sub dg_PopulateCombinePeakMgnReport(ByVal CombinePeakMgnReportData As ArrayList)
 
-    Public Sub PopulateCombinePeakMgnReportDetails(ByVal CombinePeakMgnReportData1 As ArrayList)
+    Public Sub PopulateCombinePeakMgnReportDetails(ByVal CombinePeakMgnReportDetailsData As ArrayList)
         Try
             ' Called from a non-UI thread, this re-enters the same method on the UI thread through
             ' Invoke and waits for it to finish.
             If InvokeRequired Then
                 Dim d As New dg_PopulateCombinePeakMgnReportDetails(AddressOf PopulateCombinePeakMgnReportDetails)
-                Invoke(d, New Object() {CombinePeakMgnReportData1})
+                Invoke(d, New Object() {CombinePeakMgnReportDetailsData})
             Else
 
                 Me.Cursor = Cursors.WaitCursor
@@ -115,9 +115,9 @@ Partial Public Class frmdevx2
                 Dim stPeakMgnReportResDetails As New stPeakMgnReportResDetails
                 ' An empty list gives -1, so the loop is skipped and the grid is bound to an empty
                 ' table.
-                CombinePeakMgnReportAllArrCollCount = CombinePeakMgnReportData1.Count - 1
+                CombinePeakMgnReportAllArrCollCount = CombinePeakMgnReportDetailsData.Count - 1
                 For i As Integer = 0 To CombinePeakMgnReportAllArrCollCount
-                    stPeakMgnReportResDetails = CombinePeakMgnReportData1.Item(i)
+                    stPeakMgnReportResDetails = CombinePeakMgnReportDetailsData.Item(i)
                     ' Each item must be a stPeakMgnReportResDetails whose detail array is not
                     ' Nothing, or the cast or GetUpperBound throws and the whole refresh is
                     ' abandoned.

@@ -26,7 +26,7 @@ Partial Public Class frmClientRealTime
 
 #Region "Routines"
 
-    ''[8CA25] On 03-12-2013 to enable edit of Client Code in PosnF&O scr and Posn cash scr
+    ' Opens, or refreshes if open, the Client Position (Cash) window for the selected client code.
     Private Sub cmnuCLPosnCash_Click(sender As Object, e As EventArgs) Handles cmnuCLPosnCash.Click
         Try
 
@@ -145,7 +145,7 @@ Partial Public Class frmClientRealTime
         End Try
     End Sub
 
-    ''[8CA25] On 03-12-2013 to enable edit of Client Code in PosnF&O scr and Posn cash scr
+    ' Opens, or refreshes if open, the Client Position (FNO) window for the selected client code.
     Private Sub cmnuCLPosnFNO_Click(sender As Object, e As EventArgs) Handles cmnuCLPosnFNO.Click
         Try
 

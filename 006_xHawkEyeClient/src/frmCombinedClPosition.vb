@@ -382,7 +382,7 @@ Partial Public Class frmCombinedClPosition
                 UpdateTitlePopulatingData()
 
                 Dim stBGrpNames As New stExpiryDate
-                Dim gCollGrpName As String = ""
+                Dim sGrpName As String = ""
                 ' Only the combo box is cleared here; g_alGroupNames keeps earlier entries and new
                 ' names are appended.
                 cmbGrpName.Items.Clear()
@@ -402,10 +402,10 @@ Partial Public Class frmCombinedClPosition
                             ReDim Preserve sPoupltCmbItems(sPoupltCmbItems.GetUpperBound(0) + 1)
 
                             g_alGroupNames(g_alGroupNames.GetUpperBound(0)) = stBGrpNames.stExpData(iIndex).BSEGroupName.Trim
-                            gCollGrpName = stBGrpNames.stExpData(iIndex).BSEGroupName.Trim
+                            sGrpName = stBGrpNames.stExpData(iIndex).BSEGroupName.Trim
                             'and populate the list item
 
-                            sPoupltCmbItems(sPoupltCmbItems.GetUpperBound(0)) = gCollGrpName
+                            sPoupltCmbItems(sPoupltCmbItems.GetUpperBound(0)) = sGrpName
                         End If
 
                     Next

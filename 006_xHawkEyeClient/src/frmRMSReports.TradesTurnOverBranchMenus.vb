@@ -217,7 +217,7 @@ Partial Public Class frmRMSReports
 
     Private Sub cmnuBranchPosn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuBranchPosn.Click
         Try
-            Dim sClientCode As String = Nothing
+            Dim sBranchCode As String = Nothing
 
             If validselect() Then
                 ' Only the listed alert, status and end-of-session views carry BranchCode. Any
@@ -229,13 +229,13 @@ Partial Public Class frmRMSReports
 
                         ' Both view groups read BranchCode, and the value is passed on through the
                         ' position window's client code box.
-                        sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BranchCode")).Trim
+                        sBranchCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BranchCode")).Trim
 
 
                         ''EOS
                     Case eReportViewType.E311Report, eReportViewType.E64sRederedBranchWise, _
                          eReportViewType.E64sBranchWise, eReportViewType.EodBranchWsValueAdded
-                        sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BranchCode")).Trim
+                        sBranchCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BranchCode")).Trim
 
 
                     Case Else
@@ -246,7 +246,7 @@ Partial Public Class frmRMSReports
                 ' This window variable lives in mdlRes_ClientCommon, so a visible instance opened
                 ' from elsewhere is reused and re-pointed at this row's branch.
                 If (mdlRes_ClientCommon.oFrmNetPosition Is Nothing OrElse mdlRes_ClientCommon.oFrmNetPosition.IsDisposed = True) OrElse Not mdlRes_ClientCommon.oFrmNetPosition.Visible Then
-                    If (m_iCurrRow <> -1 Or m_iCurrRow <> 0) And sClientCode.Trim <> "" Then
+                    If (m_iCurrRow <> -1 Or m_iCurrRow <> 0) And sBranchCode.Trim <> "" Then
                         mdlRes_ClientCommon.oFrmNetPosition = New frmClientRealTime
                         mdlRes_ClientCommon.oFrmNetPosition.MdiParent = g_objMDIMain
                         mdlRes_ClientCommon.oFrmNetPosition.ReportView = eReportViewType.MGNBranchPosition
@@ -254,13 +254,13 @@ Partial Public Class frmRMSReports
 
 
                         mdlRes_ClientCommon.oFrmNetPosition.Title = "Branch Position"
-                        mdlRes_ClientCommon.oFrmNetPosition.xtbClientCode.Text = sClientCode
+                        mdlRes_ClientCommon.oFrmNetPosition.xtbClientCode.Text = sBranchCode
                         mdlRes_ClientCommon.oFrmNetPosition.Show()
                         mdlRes_ClientCommon.oFrmNetPosition.BringToFront()
                         mdlRes_ClientCommon.oFrmNetPosition.PerformRetriveData()
                     End If
                 Else
-                    mdlRes_ClientCommon.oFrmNetPosition.xtbClientCode.Text = sClientCode
+                    mdlRes_ClientCommon.oFrmNetPosition.xtbClientCode.Text = sBranchCode
                     mdlRes_ClientCommon.oFrmNetPosition.Show()
                     mdlRes_ClientCommon.oFrmNetPosition.BringToFront()
                     mdlRes_ClientCommon.oFrmNetPosition.PerformRetriveData()

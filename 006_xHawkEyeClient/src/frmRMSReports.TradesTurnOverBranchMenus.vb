@@ -279,7 +279,7 @@ Partial Public Class frmRMSReports
     ''' </summary>
     Private Sub cmnuScripWiseBCashQty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuScripWiseBCashQty.Click
         Try
-            Dim sClientCode As String = Nothing
+            Dim sScripCode As String = Nothing
             If validselect() = True Then
                 ' The column holding the code differs by report view ("BSEScripCode", "BSE
                 ' ScripCode", "ScripCodeNSE", "ScripCodeNse", "SymbolSeries"), so a new view needs
@@ -291,23 +291,23 @@ Partial Public Class frmRMSReports
                         eReportViewType.e354NewOrderBook, eReportViewType.e344DeliveryPending, eReportViewType.e243BSECashNetDeliveryNSECashDelivery, eReportViewType.e244BSECashBuyQtyNSECashBuyQty, eReportViewType.e245BSECashSellQtyNSECashSellQty, _
                         eReportViewType.e306ShareWsClient, eReportViewType.e326_71AuctionReport
 
-                        sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BSEScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BSEScripCode")).Trim
 
                     Case eReportViewType.ClientWiseBSECashTrades, eReportViewType.ClientWiseNSECashTrades, eReportViewType.OpenPositionCashBseDesc, _
                         eReportViewType.OpenPositionCashNSECO_Desc, eReportViewType.ReviewOrderPosting
-                        sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BSE ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BSE ScripCode")).Trim
 
                     Case eReportViewType.ScripWiseBSECashTO, eReportViewType.ScripWiseNSECashTO, eReportViewType.DailyTurnover
-                        sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BSE ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BSE ScripCode")).Trim
 
                     Case eReportViewType.ClWiseBSECashTrades, eReportViewType.ClWiseNSECashTrades
-                        sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BSE ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BSE ScripCode")).Trim
 
                     Case eReportViewType.Part1_Recon
                         ' For Part1_Recon, only rows whose Exchange is exactly "BSECash" proceed.
                         ' Any other exchange exits without a request.
                         If CStr(cfgReport.Rows(m_iCurrRow).Item("Exchange")).Trim = "BSECash" Then
-                            sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("ScripCodeNSE")).Trim
+                            sScripCode = CStr(cfgReport.Rows(m_iCurrRow).Item("ScripCodeNSE")).Trim
                         Else
                             Exit Sub
                         End If
@@ -318,28 +318,28 @@ Partial Public Class frmRMSReports
                         If CStr(cfgReport.Rows(m_iCurrRow).Item("Exchange")).Trim = "NSE FNO" Then
                             Exit Sub
                         End If
-                        sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow).Item("ScripCode")).Trim
 
 
                     Case eReportViewType.ClientWisePosition, eReportViewType.ClientScripWisePosition
-                        sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("ScripCodeNSE")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow).Item("ScripCodeNSE")).Trim
 
 
                     Case eReportViewType.e221_ExpenseMaster_
-                        sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("ScripCodeNse")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow).Item("ScripCodeNse")).Trim
 
                     Case eReportViewType.e107_Symbol_Scripcodes
-                        sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("SymbolSeries")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow).Item("SymbolSeries")).Trim
 
                     Case eReportViewType.e300casBalanceSheet
-                        sClientCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BSEScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow).Item("BSEScripCode")).Trim
 
                     Case Else
                         Exit Sub
                 End Select
 
                 If (ofrmCombinedCashQty Is Nothing OrElse ofrmCombinedCashQty.IsDisposed = True) OrElse Not ofrmCombinedCashQty.Visible Then
-                    If (m_iCurrRow <> -1 Or m_iCurrRow <> 0) And sClientCode.Trim <> "" Then
+                    If (m_iCurrRow <> -1 Or m_iCurrRow <> 0) And sScripCode.Trim <> "" Then
                         ofrmCombinedCashQty = New frmCombinedClPosition
 
                         ofrmCombinedCashQty.MdiParent = g_objMDIMain
@@ -347,8 +347,8 @@ Partial Public Class frmRMSReports
                         ofrmCombinedCashQty.ReportType = eReportType.ScripWise
                         g_objMDIMain.mnuTradesData_ScripWiseData_CombinedScripWiseCashQty.Enabled = False
                         ofrmCombinedCashQty.Title = "Client Scrip Wise BSE Cash Qty"
-                        ofrmCombinedCashQty.xtbClientCode.Text = sClientCode.Trim
-                        ofrmCombinedCashQty.sClientCd = sClientCode.Trim
+                        ofrmCombinedCashQty.xtbClientCode.Text = sScripCode.Trim
+                        ofrmCombinedCashQty.sClientCd = sScripCode.Trim
                         ' The BSE radio button, sSegment "B" and the request's Segment "B" are set
                         ' together; change all three if the segment changes.
                         ofrmCombinedCashQty.radBSE.Checked = True
@@ -360,22 +360,22 @@ Partial Public Class frmRMSReports
                         ofrmCombinedCashQty.BringToFront()
                         ' The position request is sent on both the new-window path and the reuse
                         ' path, so every click sends one RequestCashPosition for the chosen code.
-                        SendData2Server(New ClientPosnRequest() With {.ClientCode = sClientCode.Trim, .LoginID = GetLoginIDForDataReq.Trim, .Segment = "B"}, MessageCodes.RequestCashPosition, -1)
-                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise Bse Cash Position Request :: " & sClientCode.Trim, False, False)
+                        SendData2Server(New ClientPosnRequest() With {.ClientCode = sScripCode.Trim, .LoginID = GetLoginIDForDataReq.Trim, .Segment = "B"}, MessageCodes.RequestCashPosition, -1)
+                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise Bse Cash Position Request :: " & sScripCode.Trim, False, False)
                     End If
                 Else
                     With ofrmCombinedCashQty
 
-                        .xtbClientCode.Text = sClientCode
-                        .sClientCd = sClientCode.Trim
+                        .xtbClientCode.Text = sScripCode
+                        .sClientCd = sScripCode.Trim
                         .radBSE.Checked = True
                         .sSegment = "B"
                         .Show()
                         ofrmCombinedCashQty.BringToFront()
                         ofrmCombinedCashQty.SendReportRequest()
                     End With
-                    SendData2Server(New ClientPosnRequest() With {.ClientCode = sClientCode.Trim, .LoginID = GetLoginIDForDataReq.Trim, .Segment = "B"}, MessageCodes.RequestCashPosition, -1)
-                    ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise Bse Cash Position Request :: " & sClientCode.Trim, False, False)
+                    SendData2Server(New ClientPosnRequest() With {.ClientCode = sScripCode.Trim, .LoginID = GetLoginIDForDataReq.Trim, .Segment = "B"}, MessageCodes.RequestCashPosition, -1)
+                    ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise Bse Cash Position Request :: " & sScripCode.Trim, False, False)
                 End If
             End If
 

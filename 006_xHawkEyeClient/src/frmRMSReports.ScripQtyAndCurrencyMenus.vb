@@ -25,54 +25,54 @@ Partial Public Class frmRMSReports
 
     ''' <summary>
     ''' Opens or refreshes the scrip-wise NSE cash quantity window for the selected report row.
-    ''' Despite its name, sClientCd holds a scrip code or symbol. Which column supplies it depends
-    ''' on m_ReportView, and any view not listed leaves without doing anything.
+    ''' sScripCode holds a scrip code or symbol. Which column supplies it depends on m_ReportView,
+    ''' and any view not listed leaves without doing anything.
     ''' </summary>
     Private Sub cmnuScripWiseNCashQty_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuScripWiseNCashQty.Click
         Try
-            Dim sClientCd As String = Nothing
+            Dim sScripCode As String = Nothing
             ' Nothing runs unless validselect() accepts the current selection. m_iCurrRow is used
             ' as the grid row index for every column read below.
             If validselect() Then
                 Select Case m_ReportView
                     Case eReportViewType.RMSCMCreditLimitReport, eReportViewType.RMSNSEFNOReport, eReportViewType.RMSRMSCashReport, _
                          eReportViewType.RMSInapatatraderNSE, eReportViewType.ClientwiseHoldingsEquity, eReportViewType.RMSMarginShortfall, eReportViewType.RMSNSEFNOREportNegative, eReportViewType.RMSLEProvMarginRegulated, eReportViewType.RMSNSEFNOREportNegativeOpening, eReportViewType.RMSNSEFNOReport_Credit_Detailed, eReportViewType.RMSNSEFNOREport_GreekReport, eReportViewType.RMSNSEFNOREportNegativeEODPos, eReportViewType.RMSNSEFNOREportNegativeOpeningEODPos, eReportViewType.RMSNSEFNOREportNegativeOpeningEODPosLS, eReportViewType.FOClientwiseUnderlyingMark, eReportViewType.RMSCOFnOCreditLimitReport, eReportViewType.RMSCOEquityCreditLimitReportNSE, eReportViewType.ClientMarginContribution, eReportViewType.PositiveMTM
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("NSEScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("NSEScripCode")).Trim
 
                     Case eReportViewType.RMSNSEPositionDisclosure
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("Symbol")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("Symbol")).Trim
                     Case eReportViewType.RMSEXERCISEDASSIGNED, eReportViewType.RMSNSECrtdCreditdPosnAbsExp, eReportViewType.RMSNSECrtdCreditdPosnExp_PhysicalAbsExmpt, eReportViewType.FODailyTurnoverDetailed, eReportViewType.PendingGiveUpConfReport
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
                     Case eReportViewType.RMSNSECrtdCreditdPosnExpWithHoli, eReportViewType.RMSNSECrtdCreditdPosnExpWithHoli_Under, eReportViewType.RMSNSEFNOREPort_M2MComplete
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
                     Case eReportViewType.RMSNSEFNOReport_LossCalc_BetaCash, eReportViewType.ASMasterScripImport, eReportViewType.ASMasterScripImport_Changes
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
                     Case eReportViewType.ClientwiseExposure, eReportViewType.ClientwiseSpacedExposure, eReportViewType.OptionWiseExeAssign
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
                     Case eReportViewType.FOClientScripWiseTurnOverMarOnly
                         ' Rows in this view can belong to either segment. NSE FNO rows are left to
                         ' the FNO handler, so only non-FNO rows reach the cash window.
                         If (CStr(cfgReport.Rows(m_iCurrRow)("Exchange")).Trim() = "NSE FNO") Then
                             Exit Sub
                         Else
-                            sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("ScripName")).Trim
+                            sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("ScripName")).Trim
                         End If
                     Case eReportViewType.TMEquityComboOSPosn, eReportViewType.TMEquityOSPosn
-                        sClientCd = (CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim)
+                        sScripCode = (CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim)
                     Case eReportViewType.NSEEquityEXCER
-                        sClientCd = (CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim)
+                        sScripCode = (CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim)
 
                     Case eReportViewType.RMSScripMaster
-                        sClientCd = (CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim)
+                        sScripCode = (CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim)
 
                     Case eReportViewType.RMSScripMastFuture
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNse")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNse")).Trim
 
                     Case eReportViewType.TMEquityCreditedPosn
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
 
                     Case eReportViewType.PANDetailsReport
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("NSEScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("NSEScripCode")).Trim
 
                     Case Else
                         Exit Sub
@@ -81,8 +81,8 @@ Partial Public Class frmRMSReports
                 ' opened a second time. A hidden or disposed window falls through to the branch
                 ' that builds a new one.
                 If Not (ofrmCombinedCashQty Is Nothing) AndAlso Not (ofrmCombinedCashQty.IsDisposed) AndAlso ofrmCombinedCashQty.Visible Then
-                    ofrmCombinedCashQty.xtbClientCode.Text = sClientCd.Trim
-                    ofrmCombinedCashQty.sClientCd = sClientCd.Trim
+                    ofrmCombinedCashQty.xtbClientCode.Text = sScripCode.Trim
+                    ofrmCombinedCashQty.sClientCd = sScripCode.Trim
                     ' The NSE option and segment "N" are set before SendReportRequest, so a reused
                     ' window always re-queries NSE cash, whatever segment it showed before.
                     ofrmCombinedCashQty.radNSE.Checked = True
@@ -94,13 +94,13 @@ Partial Public Class frmRMSReports
                     ' as a normal position request for segment "N". The log line that follows
                     ' records the request time.
                     Dim objClientReq As New ClientPosnRequest
-                    objClientReq.ClientCode = sClientCd.Trim
+                    objClientReq.ClientCode = sScripCode.Trim
                     objClientReq.LoginID = GetLoginIDForDataReq().Trim()
                     objClientReq.Segment = "N"
                     SendData2Server(objClientReq, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST, -1)
-                    ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE Cash Position Request :: " + sClientCd.Trim, False, False)
+                    ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE Cash Position Request :: " + sScripCode.Trim, False, False)
                 Else
-                    If ((m_iCurrRow <> -1) Or (m_iCurrRow <> 0)) And sClientCd.Trim <> "" Then
+                    If ((m_iCurrRow <> -1) Or (m_iCurrRow <> 0)) And sScripCode.Trim <> "" Then
                         ofrmCombinedCashQty = New frmCombinedClPosition()
                         ofrmCombinedCashQty.MdiParent = g_objMDIMain
                         ofrmCombinedCashQty.ReportType = eReportType.ScripWiseReportNCash
@@ -108,19 +108,19 @@ Partial Public Class frmRMSReports
                         ' window is created from here.
                         g_objMDIMain.mnuTradesData_ScripWiseData_CombinedScripWiseCashQty.Enabled = False
                         ofrmCombinedCashQty.Title = "Client Scrip Wise NSE Cash Qty"
-                        ofrmCombinedCashQty.xtbClientCode.Text = sClientCd.Trim
-                        ofrmCombinedCashQty.sClientCd = sClientCd.Trim
+                        ofrmCombinedCashQty.xtbClientCode.Text = sScripCode.Trim
+                        ofrmCombinedCashQty.sClientCd = sScripCode.Trim
                         ofrmCombinedCashQty.radNSE.Checked = True
                         ofrmCombinedCashQty.sSegment = "N"
                         ofrmCombinedCashQty.SendReportRequest()
                         ofrmCombinedCashQty.Show()
                         ofrmCombinedCashQty.BringToFront()
                         Dim objClientReq As New ClientPosnRequest
-                        objClientReq.ClientCode = sClientCd.Trim
+                        objClientReq.ClientCode = sScripCode.Trim
                         objClientReq.LoginID = GetLoginIDForDataReq().Trim()
                         objClientReq.Segment = "N"
                         SendData2Server(objClientReq, xCommonStruct.mdlStructures1.MessageCodes.NORMAL_POSIITON_REQUEST, -1)
-                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE Cash Position Request :: " + sClientCd.Trim, False, False)
+                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE Cash Position Request :: " + sScripCode.Trim, False, False)
                     End If
                 End If
             End If

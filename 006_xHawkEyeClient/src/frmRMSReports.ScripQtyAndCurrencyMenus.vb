@@ -132,56 +132,56 @@ Partial Public Class frmRMSReports
         End Try
     End Sub
     ''' <summary>
-    ''' Opens or refreshes the all-clients scrip-wise FNO quantity window. sClientCd takes the scrip
+    ''' Opens or refreshes the all-clients scrip-wise FNO quantity window. sScripCode takes the scrip
     ''' code or symbol for the window. sSeries takes a second column (SymbolSeries, Symbol or
     ''' Series) that feeds the scrip-wise server request. Views that set sSeries to "" get the
     ''' window without that request. Views not listed do nothing.
     ''' </summary>
     Private Sub cmnuScripWiseFNOQty_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuScripWiseFNOQty.Click
         Try
-            Dim sClientCd As String = Nothing, sSeries As String = Nothing
+            Dim sScripCode As String = Nothing, sSeries As String = Nothing
             If validselect() Then
                 Select Case m_ReportView
                     Case eReportViewType.RMSEquityReport, eReportViewType.RMSCMCreditLimitReport, eReportViewType.RMSMarginReport, _
                          eReportViewType.RMSRecFNOReport, eReportViewType.RMSInapatatraderNSE, eReportViewType.RMSInapatatraderNSEFNO, _
                          eReportViewType.ClientwiseHoldingsEquity, eReportViewType.ClientwiseHoldingsFNO, eReportViewType.RMSMarginShortfall, eReportViewType.RMSNSEFNOREportNegative, eReportViewType.RMSLEProvMarginRegulated, eReportViewType.RMSNSEFNOREportNegativeOpening, eReportViewType.RMSNSEFNOReport_Credit_Detailed, eReportViewType.RMSNSEFNOREport_GreekReport, eReportViewType.RMSNSEFNOREportNegativeEODPos, eReportViewType.RMSNSEFNOREportNegativeOpeningEODPos, eReportViewType.RMSNSEFNOREportNegativeOpeningEODPosLS, eReportViewType.FOClientwiseUnderlyingMark, eReportViewType.RMSCOFnOCreditLimitReport, eReportViewType.RMSCOEquityCreditLimitReportNSE, eReportViewType.ClientMarginContribution, eReportViewType.PositiveMTM
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("NSEScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("NSEScripCode")).Trim
                         ' For these views, the FNO window is keyed on the NSE scrip code, while
                         ' the server request is keyed on SymbolSeries.
                         sSeries = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                     Case eReportViewType.RMSNSEPositionDisclosure
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("Symbol")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("Symbol")).Trim
                         sSeries = ""
                     Case eReportViewType.RMSBSEPositionDisclosure
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("Symbol")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("Symbol")).Trim
                         sSeries = ""
                     Case eReportViewType.RMSMCXPositionDisclosure
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("ScripCode")).Trim
                         sSeries = ""
 
                     Case eReportViewType.RMSMCDSEPositionDisclosure
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("ScripCode")).Trim
                         sSeries = ""
 
                     Case eReportViewType.RMSNSECrtdCreditdPosnExp_Physical, eReportViewType.RMSNSECrtdCreditdPosnExp_PhysicalAbsExmpt, eReportViewType.RMSCrtdCreditdPosnExp_Phys_AbsExp
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
                         sSeries = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                     Case eReportViewType.RMsScripMasterNseFO, eReportViewType.TMEquityComboOSPosn, eReportViewType.TMEquityOSPosn
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                         sSeries = ""
                     Case eReportViewType.RMSNSEFNOReport_LossCalc_BetaCash, eReportViewType.ASMasterScripImport, eReportViewType.ASMasterScripImport_Changes
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
                         ' In these views the Symbol column plays the series role, so it is the
                         ' value sent in the scrip-wise request.
                         sSeries = CStr(cfgReport.Rows(m_iCurrRow)("Symbol")).Trim
                     Case eReportViewType.BSECLOSINGReport
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("BSE ScripCode")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("BSE ScripCode")).Trim
                         ' The BSE closing report supplies its own BSE scrip code and Series
                         ' column. The request is still sent under the same FNO scrip-wise message
                         ' code.
                         sSeries = CStr(cfgReport.Rows(m_iCurrRow)("Series")).Trim
                     Case eReportViewType.ClientwiseSpacedExposure
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
                         sSeries = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                     Case eReportViewType.FOClientScripWiseTurnOverMarOnly
                         ' This mirrors the cash handler: NSE CASH rows are skipped here and served
@@ -189,35 +189,35 @@ Partial Public Class frmRMSReports
                         If (CStr(cfgReport.Rows(m_iCurrRow)("Exchange")).Trim() = "NSE CASH") Then
                             Exit Sub
                         Else
-                            sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("ScripName")).Trim
+                            sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("ScripName")).Trim
                             sSeries = ""
 
                         End If
                     Case eReportViewType.NSEEquityEXCER
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                         sSeries = ""
                     Case eReportViewType.OptionWiseExeAssign
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
                         sSeries = ""
                     Case eReportViewType.RMSScripMaster
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                         sSeries = ""
                     Case eReportViewType.TMEquityCreditedPosn
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                         sSeries = ""
                     Case eReportViewType.RMSScripMasterInValue
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNse")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNse")).Trim
                         sSeries = ""
                     Case eReportViewType.PanNonApprove
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
                         sSeries = ""
                     Case eReportViewType.NSEEquityDividendDetails
-                        sClientCd = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
+                        sScripCode = CStr(cfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                         ' Here SymbolSeries holds the symbol and series separated by a space, and
                         ' only the text before the first space is kept. For example, "ABC EQ"
                         ' becomes "ABC". A value without a space is kept whole.
-                        Dim arrSymbol() As String = Split(sClientCd, " ")
-                        sClientCd = arrSymbol(0)
+                        Dim arrSymbol() As String = Split(sScripCode, " ")
+                        sScripCode = arrSymbol(0)
                         sSeries = ""
 
                     Case Else
@@ -226,8 +226,8 @@ Partial Public Class frmRMSReports
                 ' Unlike the cash handler, a reused window gets no segment reset. It is shown
                 ' first, and then SendClientRequest reloads it for the new code.
                 If Not (ofrmCombinedFNOQty Is Nothing) AndAlso Not (ofrmCombinedFNOQty.IsDisposed) AndAlso ofrmCombinedFNOQty.Visible Then
-                    ofrmCombinedFNOQty.xtbClientCode.Text = sClientCd.Trim
-                    ofrmCombinedFNOQty.sClientCd = sClientCd.Trim
+                    ofrmCombinedFNOQty.xtbClientCode.Text = sScripCode.Trim
+                    ofrmCombinedFNOQty.sClientCd = sScripCode.Trim
                     ofrmCombinedFNOQty.Show()
                     ofrmCombinedFNOQty.BringToFront()
                     ofrmCombinedFNOQty.SendClientRequest()
@@ -235,7 +235,7 @@ Partial Public Class frmRMSReports
                     ' blank series still refreshes the window but sends nothing to the server.
                     If (sSeries.Trim <> "" AndAlso Not IsNothing(sSeries)) Then
                         Dim objClientReq As New ClientPosnRequest
-                        ' The series value, not sClientCd, goes into the request's ClientCode
+                        ' The series value, not sScripCode, goes into the request's ClientCode
                         ' field, and the message code is the FNO scrip-wise position request. No
                         ' Segment is set on this request.
                         objClientReq.ClientCode = sSeries.Trim
@@ -247,14 +247,14 @@ Partial Public Class frmRMSReports
                 Else
                     ' When both the scrip code and the series are present, a new window is opened
                     ' and the scrip-wise server request is sent.
-                    If ((m_iCurrRow <> -1) Or (m_iCurrRow <> 0)) And (sClientCd.Trim <> "" And sSeries.Trim <> "") Then
+                    If ((m_iCurrRow <> -1) Or (m_iCurrRow <> 0)) And (sScripCode.Trim <> "" And sSeries.Trim <> "") Then
                         ofrmCombinedFNOQty = New frmCombinedClPosition()
                         ofrmCombinedFNOQty.MdiParent = g_objMDIMain
                         ofrmCombinedFNOQty.ReportType = eReportType.ScripWiseReportNFNO
                         g_objMDIMain.mnuTradesData_ScripWiseData_CombinedScripWiseNFNOQty.Enabled = False
                         ofrmCombinedFNOQty.Title = "All Clients Scrip Wise FNO Qty"
-                        ofrmCombinedFNOQty.xtbClientCode.Text = sClientCd.Trim
-                        ofrmCombinedFNOQty.sClientCd = sClientCd.Trim
+                        ofrmCombinedFNOQty.xtbClientCode.Text = sScripCode.Trim
+                        ofrmCombinedFNOQty.sClientCd = sScripCode.Trim
                         ofrmCombinedFNOQty.Show()
                         ofrmCombinedFNOQty.BringToFront()
                         ofrmCombinedFNOQty.SendClientRequest()
@@ -268,14 +268,14 @@ Partial Public Class frmRMSReports
                     Else
                         ' When only the scrip code is present, the window is opened and loaded
                         ' without the server request. When both values are empty, nothing happens.
-                        If ((m_iCurrRow <> -1) Or (m_iCurrRow <> 0)) And (sClientCd.Trim <> "") Then
+                        If ((m_iCurrRow <> -1) Or (m_iCurrRow <> 0)) And (sScripCode.Trim <> "") Then
                             ofrmCombinedFNOQty = New frmCombinedClPosition()
                             ofrmCombinedFNOQty.MdiParent = g_objMDIMain
                             ofrmCombinedFNOQty.ReportType = eReportType.ScripWiseReportNFNO
                             g_objMDIMain.mnuTradesData_ScripWiseData_CombinedScripWiseNFNOQty.Enabled = False
                             ofrmCombinedFNOQty.Title = "All Clients Scrip Wise FNO Qty"
-                            ofrmCombinedFNOQty.xtbClientCode.Text = sClientCd.Trim
-                            ofrmCombinedFNOQty.sClientCd = sClientCd.Trim
+                            ofrmCombinedFNOQty.xtbClientCode.Text = sScripCode.Trim
+                            ofrmCombinedFNOQty.sClientCd = sScripCode.Trim
                             ofrmCombinedFNOQty.Show()
                             ofrmCombinedFNOQty.BringToFront()
                             ofrmCombinedFNOQty.SendClientRequest()

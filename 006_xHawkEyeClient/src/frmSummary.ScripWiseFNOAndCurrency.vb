@@ -17,69 +17,68 @@ Partial Public Class frmSummary
     Private Sub cmnuScripWiseFNOQty_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuScripWiseFNOQty.Click
         Try
             Dim sSymbolSeries As String = Nothing
-            Dim sClientCode As String = Nothing
+            Dim sScripCode As String = Nothing
 
             If validselect() = True Then
                 Select Case m_ReportView
                     ' Each report layout names its columns differently, for example "NSEScripCode"
                     ' here and "NSE ScripCode" below. The column name must match the grid of that
-                    ' view. The scrip code is carried in sClientCode because it goes into the
-                    ' client-code box of the target window.
+                    ' view. The scrip code goes into the client-code box of the target window.
                     Case eReportViewType.ScripWiseOpenInterest_NSEFNO, eReportViewType.ScripWiseOpenInterest_NSEFNO_UptoCombination, eReportViewType.ScripWiseOpenInterest_NSEFNO_WithCombination, eReportViewType.ScripWiseOpenInterest_NSEFNO_WithCombination1, eReportViewType.ScripWiseOpenInterest_NSEFNO_WithCombination2, eReportViewType.ScriptWiseOpenInt_NSEFNO_WithCombDiffExp, eReportViewType.ScripWiseInterestSumm_NSEFNO, eReportViewType.ScripWiseInterestSumm_NSEFNO_UptoCombination, eReportViewType.ScripWiseInterestSumm_NSEFNO_WithCombination, eReportViewType.ScripWiseNetPosition_NSEFNO_Current, eReportViewType.ScripWiseNetPos_NSEFNO_NonZeroQty_Cur, eReportViewType.ScripWiseNetPos_NSEFNO_NonZeroColl_Cur, eReportViewType.ScripWiseNetPosition_NSEFNO_NonZeroQty, eReportViewType.ScripWiseNetPosition_NSEFNO_NonZeroCollat, eReportViewType.ScripWiseNetPosition_NSEFNO_DayEnd, eReportViewType.ScripWiseProfitLoss_NSEFNO, eReportViewType.ScripWiseProfitLoss_NSEFNO_WithCash, eReportViewType.ScripWiseSquareOff_NSEFNO, eReportViewType.OptionContractIntraDay_NSEFNO, eReportViewType.OptionContractIntraDay_NSEFNO_WithCash, eReportViewType.OptionContractSquareOff, eReportViewType.ScriptWiseBODPosition_NSE_FNO
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("NSEScripCode")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("NSEScripCode")).Trim
                         sSymbolSeries = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                     Case eReportViewType.ScripWiseOpenInterest_NSECurrFutures
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("Symbol")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("Symbol")).Trim
                         sSymbolSeries = ""
                     Case eReportViewType.ScripWiseOpenInterest_BSE, eReportViewType.ScripWiseInterestSumm_BSE, eReportViewType.ScripWisePositionSummary
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
                         sSymbolSeries = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                     Case eReportViewType.ScripWiseOpenInterest_NSECurr, eReportViewType.ScripWiseOpenInterest_NSECurr1, eReportViewType.ScripWiseOpenInt_NSECurr_WithCombination1
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                         sSymbolSeries = ""
                     Case eReportViewType.ScripWiseOpeninterest_NSECurr_Previous, eReportViewType.ScripWiseOpeninterest_NSECurr_WithBrokerCode, eReportViewType.ScripWiseOpeninterest_NSECurr_PreviousBrkCode
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("NSE ScripCode")).Trim
                         sSymbolSeries = CStr(CfgReport.Rows(m_iCurrRow)("Symbol")).Trim
                     Case eReportViewType.ScripWiseOpenInterest_MCX
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("BSE ScripCode")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("BSE ScripCode")).Trim
                         sSymbolSeries = CStr(CfgReport.Rows(m_iCurrRow)("Series")).Trim
                     Case eReportViewType.ScripWisePositionSummary_KDMCurrency
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
                         sSymbolSeries = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                     Case eReportViewType.ScripWiseOpenInterest_MCXSX
                         ' For NSE CASH rows neither value is read from the row.
                         If CStr(CfgReport.Rows(m_iCurrRow)("Exchange")).Trim = "NSE CASH" Then
                             Exit Sub
                         Else
-                            sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("ScripName")).Trim
+                            sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("ScripName")).Trim
                             sSymbolSeries = ""
                         End If
                     Case eReportViewType.PriceWiseOutPosition_NSECurrOpt_PuttCall
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                         sSymbolSeries = ""
                     Case eReportViewType.ScripWiseOpenInterest_NSE_CurrencyFutures
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
                         sSymbolSeries = ""
                     Case eReportViewType.PriceWisePosition_NSECOMDTYOptions
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                         sSymbolSeries = ""
                     Case eReportViewType.ClientRealTime_Common
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                         sSymbolSeries = ""
 
                     Case eReportViewType.ClientWiseDelTrdPosition_ScripWise
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("ScripCodeNse")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("ScripCodeNse")).Trim
                         sSymbolSeries = ""
                     Case eReportViewType.ScripWisePosition_NSECurr_WithComb
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("ScripCodeNSE")).Trim
                         sSymbolSeries = ""
                     Case eReportViewType.PriceWisePosition_NSE_FNO_Puttcall
-                        sClientCode = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
+                        sScripCode = CStr(CfgReport.Rows(m_iCurrRow)("SymbolSeries")).Trim
                         Dim arrSymbol() As String
                         ' Only the first space-separated token is kept, so "ABC 100 CE" gives
                         ' "ABC".
-                        arrSymbol = Split(sClientCode, " ")
-                        sClientCode = arrSymbol(0)
+                        arrSymbol = Split(sScripCode, " ")
+                        sScripCode = arrSymbol(0)
                         sSymbolSeries = ""
                     ' Any other report view has no scrip-wise F&O target, so the click does
                     ' nothing.
@@ -90,8 +89,8 @@ Partial Public Class frmSummary
                 ' A window is reused only while its reference exists, is not disposed and is
                 ' visible. Otherwise a new one is built below and replaces the old reference.
                 If IsNothing(ofrmCombinedFNOQty) = False AndAlso ofrmCombinedFNOQty.IsDisposed = False AndAlso ofrmCombinedFNOQty.Visible = True Then
-                    ofrmCombinedFNOQty.xtbClientCode.Text = sClientCode.Trim
-                    ofrmCombinedFNOQty.sClientCd = sClientCode.Trim
+                    ofrmCombinedFNOQty.xtbClientCode.Text = sScripCode.Trim
+                    ofrmCombinedFNOQty.sClientCd = sScripCode.Trim
                     ofrmCombinedFNOQty.Show()
                     ofrmCombinedFNOQty.BringToFront()
                     ofrmCombinedFNOQty.SendClientRequest()
@@ -105,11 +104,11 @@ Partial Public Class frmSummary
                         SendData2Server(objRequest, MessageCodes.ClientRequest_ScripWiseNseFno, -1)
                         ' The activity log line shows the scrip code, while the request itself
                         ' carries the symbol/series.
-                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE FNO Position Request :: " & sClientCode, False, False)
+                        ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE FNO Position Request :: " & sScripCode, False, False)
                     End If
                 Else
                     '010 - Pass the sSymbolSeries also
-                    If (m_iCurrRow <> -1 Or m_iCurrRow <> 0) And sClientCode.Trim <> "" And sSymbolSeries.Trim <> "" Then
+                    If (m_iCurrRow <> -1 Or m_iCurrRow <> 0) And sScripCode.Trim <> "" And sSymbolSeries.Trim <> "" Then
                         ' This branch runs when both a scrip code and a symbol/series were found.
                         ' It opens the window and also sends the scrip-wise NSE F&O request.
                         ofrmCombinedFNOQty = New frmCombinedClPosition()
@@ -120,8 +119,8 @@ Partial Public Class frmSummary
                         g_objMDIMain.mnuTradesData_ScripWiseData_CombinedScripWiseNFNOQty.Enabled = False
                         ofrmCombinedFNOQty.Title = "All Clients Scrip Wise FNO Qty"
 
-                        ofrmCombinedFNOQty.xtbClientCode.Text = sClientCode.Trim
-                        ofrmCombinedFNOQty.sClientCd = sClientCode.Trim
+                        ofrmCombinedFNOQty.xtbClientCode.Text = sScripCode.Trim
+                        ofrmCombinedFNOQty.sClientCd = sScripCode.Trim
                         ofrmCombinedFNOQty.Show()
                         ofrmCombinedFNOQty.BringToFront()
                         ofrmCombinedFNOQty.SendClientRequest()
@@ -131,9 +130,9 @@ Partial Public Class frmSummary
                             objRequest.ClientCode = sSymbolSeries.Trim
                             objRequest.LoginID = GetLoginIDForDataReq().Trim
                             SendData2Server(objRequest, MessageCodes.ClientRequest_ScripWiseNseFno, -1)
-                            ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE FNO Position Request :: " & sClientCode, False, False)
+                            ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE FNO Position Request :: " & sScripCode, False, False)
                         End If
-                    ElseIf (m_iCurrRow <> -1 Or m_iCurrRow <> 0) And sClientCode.Trim <> "" Then
+                    ElseIf (m_iCurrRow <> -1 Or m_iCurrRow <> 0) And sScripCode.Trim <> "" Then
                         ' Only a scrip code was found, so the window is opened without the extra
                         ' scrip-wise request.
                         ofrmCombinedFNOQty = New frmCombinedClPosition()
@@ -142,8 +141,8 @@ Partial Public Class frmSummary
                         g_objMDIMain.mnuTradesData_ScripWiseData_CombinedScripWiseNFNOQty.Enabled = False
                         ofrmCombinedFNOQty.Title = "All Clients Scrip Wise FNO Qty"
 
-                        ofrmCombinedFNOQty.xtbClientCode.Text = sClientCode.Trim
-                        ofrmCombinedFNOQty.sClientCd = sClientCode.Trim
+                        ofrmCombinedFNOQty.xtbClientCode.Text = sScripCode.Trim
+                        ofrmCombinedFNOQty.sClientCd = sScripCode.Trim
                         ofrmCombinedFNOQty.Show()
                         ofrmCombinedFNOQty.BringToFront()
                         ofrmCombinedFNOQty.SendClientRequest()

@@ -107,7 +107,7 @@ Partial Public Class frmSummary
                         ShowActivity(Now.TimeOfDay.ToString & ": Scrip Wise NSE FNO Position Request :: " & sScripCode, False, False)
                     End If
                 Else
-                    '010 - Pass the sSymbolSeries also
+                    ' Pass the sSymbolSeries also
                     If (m_iCurrRow <> -1 Or m_iCurrRow <> 0) And sScripCode.Trim <> "" And sSymbolSeries.Trim <> "" Then
                         ' This branch runs when both a scrip code and a symbol/series were found.
                         ' It opens the window and also sends the scrip-wise NSE F&O request.

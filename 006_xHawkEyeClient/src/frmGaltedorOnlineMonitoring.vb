@@ -99,7 +99,6 @@ Public Class frmGaltedorOnlineMonitoring
 
     Private Sub btnRetrieve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetrieve.Click
 
-        Dim l_ClientPosnRequestDt As ClientPosnRequest
         Try
             ' The wait cursor set here stays until one of the Populate methods calls
             ' UpdateTitlePopulateDone.

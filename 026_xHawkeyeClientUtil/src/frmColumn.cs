@@ -185,25 +185,25 @@ namespace xHawkeyeClientUtil
 
 		private void cmbDataType_SelectedIndexChanged(object sender, System.EventArgs e)
 		{
-            bool b = false;
-            bool b1 = false;
+            bool bShowAmtType = false;
+            bool bShowDecimalPlaces = false;
             clsValDescPair _obj = (clsValDescPair)cmbDataType.SelectedItem;
             // Numeric and Decimal show scaling and decimal places, Int32 shows decimal places
             // only, and String hides both.
             if (_obj.Description.ToString() == "Numeric"  || 
                 _obj.Description.ToString() == "Decimal")
             {
-                b = true;
-                b1 = true;
+                bShowAmtType = true;
+                bShowDecimalPlaces = true;
             }
             else if (_obj.Description.ToString() == "Int32")
             {
-                b1 = true;
+                bShowDecimalPlaces = true;
             }
-            this.lblAmtType.Visible = b;
-            this.cmbAmtType.Visible = b;
-            this.lblDecimalPlaces.Visible = b1;
-            this.xtbDecimalPlaces.Visible = b1;
+            this.lblAmtType.Visible = bShowAmtType;
+            this.cmbAmtType.Visible = bShowAmtType;
+            this.lblDecimalPlaces.Visible = bShowDecimalPlaces;
+            this.xtbDecimalPlaces.Visible = bShowDecimalPlaces;
 		}
 
         private void btnAdd_Click(object sender, System.EventArgs e)

@@ -190,13 +190,13 @@ namespace xHawkeyeClientUtil
             clsValDescPair _obj = (clsValDescPair)cmbDataType.SelectedItem;
             // Numeric and Decimal show scaling and decimal places, Int32 shows decimal places
             // only, and String hides both.
-            if (_obj.Description.ToString() == "Numeric"  || 
-                _obj.Description.ToString() == "Decimal")
+            if (_obj.Description == "Numeric"  || 
+                _obj.Description == "Decimal")
             {
                 bShowAmtType = true;
                 bShowDecimalPlaces = true;
             }
-            else if (_obj.Description.ToString() == "Int32")
+            else if (_obj.Description == "Int32")
             {
                 bShowDecimalPlaces = true;
             }

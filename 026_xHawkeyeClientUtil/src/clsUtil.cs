@@ -77,10 +77,10 @@ namespace xHawkeyeClientUtil
                     // <<TYPE|Name|Caption|Enabled|Visible|Value|Options>>, and every part after
                     // the name is optional. Stripping the brackets and splitting on '|' gives the
                     // positions listed in eControlPosninStr.
-                    string[] d = scontrolStr.ToString().Replace("<<", "").Replace(">>", "").Split('|');
+                    string[] d = scontrolStr.Replace("<<", "").Replace(">>", "").Split('|');
                     if (d != null && d.Length > 0)
                     {
-                        x.ControlType = d[(int)eControlPosninStr.ControlType].ToString().ToUpper();
+                        x.ControlType = d[(int)eControlPosninStr.ControlType].ToUpper();
 
                         if (x.ControlType == "TEXTBOX")
                             ctlName = "txt";
@@ -98,19 +98,19 @@ namespace xHawkeyeClientUtil
                             ctlName = "lbl";
 
 
-                        x.FieldName = d[(int)eControlPosninStr.ControlName].ToString().ToUpper();
+                        x.FieldName = d[(int)eControlPosninStr.ControlName].ToUpper();
                         // The three-letter prefix matters: getQry and setQry strip exactly three
                         // characters from the name to get the field back. For example, "txtCustNo"
                         // gives "CustNo".
-                        x.ControlName = ctlName + d[(int)eControlPosninStr.ControlName].ToString();
-                        x.ControlCaption = d[(int)eControlPosninStr.ControlCaption].ToString();
+                        x.ControlName = ctlName + d[(int)eControlPosninStr.ControlName];
+                        x.ControlCaption = d[(int)eControlPosninStr.ControlCaption];
                         x.ControlAutoSize = true;
                         x.ControlEnabled = true;
                         x.ControlVisible = true;
 
                         if (d.Length > 5)
                         {
-                            string ctlData = d[(int)eControlPosninStr.ControlValue].ToString();
+                            string ctlData = d[(int)eControlPosninStr.ControlValue];
 
                             // A value containing both '[' and ']' is kept as FieldValue instead of
                             // ControlValue. The label branch then shows it and stores it in Tag,
@@ -139,11 +139,11 @@ namespace xHawkeyeClientUtil
                         // An empty Enabled or Visible flag keeps the default of true. Any text
                         // other than "Y" turns it off.
                         if (d.Length > 3)
-                            if (d[(int)eControlPosninStr.ControlEnabled].ToString() != "")
-                                x.ControlEnabled = (d[(int)eControlPosninStr.ControlEnabled].ToString() == "Y") ? true : false;
+                            if (d[(int)eControlPosninStr.ControlEnabled] != "")
+                                x.ControlEnabled = (d[(int)eControlPosninStr.ControlEnabled] == "Y") ? true : false;
                         if (d.Length > 4)
-                            if (d[(int)eControlPosninStr.ControlVisible].ToString() != "")
-                                x.ControlVisible = (d[(int)eControlPosninStr.ControlVisible].ToString() == "Y") ? true : false;
+                            if (d[(int)eControlPosninStr.ControlVisible] != "")
+                                x.ControlVisible = (d[(int)eControlPosninStr.ControlVisible] == "Y") ? true : false;
 
                         if (d.Length > 6)
                         {
@@ -151,7 +151,7 @@ namespace xHawkeyeClientUtil
                             // "Description^Value". For example, "Open^O,Closed^C" gives two
                             // value/description pairs. An option without '^' is used as both text
                             // and value.
-                            string[] ss = d[(int)eControlPosninStr.LST].ToString().Split(',');
+                            string[] ss = d[(int)eControlPosninStr.LST].Split(',');
                             object[] lst = new object[ss.Length];
                             // Every option is listed; an empty ControlValue matches none, so
                             // selectedIndex stays 0.
@@ -430,11 +430,11 @@ namespace xHawkeyeClientUtil
             {
                 foreach (Control ctl in pnl.Controls)
                 {
-                    if (ctl.Visible && ctl.GetType().Name.ToString().ToUpper() == "TEXTBOX")
+                    if (ctl.Visible && ctl.GetType().Name.ToUpper() == "TEXTBOX")
                     {
                         qry += ctl.Name.Substring(3) + "|" + ctl.Text + "~";
                     }
-                    else if (ctl.Visible && ctl.GetType().Name.ToString().ToUpper() == "COMBOBOX")
+                    else if (ctl.Visible && ctl.GetType().Name.ToUpper() == "COMBOBOX")
                     {
                         ComboBox cb = (ComboBox)ctl;
                         if (cb.SelectedItem is clsValDescPair)
@@ -446,7 +446,7 @@ namespace xHawkeyeClientUtil
                         else
                             qry += ctl.Name.Substring(3) + "|" + ctl.Text + "~";
                     }
-                    else if (ctl.Visible && ctl.GetType().Name.ToString().ToUpper() == "RADIOBUTTON")
+                    else if (ctl.Visible && ctl.GetType().Name.ToUpper() == "RADIOBUTTON")
                     {
                         RadioButton rb = (RadioButton)ctl;
                         if (rb.Checked)
@@ -457,7 +457,7 @@ namespace xHawkeyeClientUtil
                                 qry += ctl.Name.Substring(3) + "|" + ctl.Text + "~";
                         }
                     }
-                    else if (ctl.Visible && ctl.GetType().Name.ToString().ToUpper() == "CHECKBOX")
+                    else if (ctl.Visible && ctl.GetType().Name.ToUpper() == "CHECKBOX")
                     {
                         string sval = "Y";
                         CheckBox cb = (CheckBox)ctl;
@@ -466,7 +466,7 @@ namespace xHawkeyeClientUtil
 
                         qry += ctl.Name.Substring(3) + "|" + sval + "~";
                     }
-                    else if (ctl.Visible && ctl.GetType().Name.ToString().ToUpper() == "LABEL")
+                    else if (ctl.Visible && ctl.GetType().Name.ToUpper() == "LABEL")
                     {
                         Label lb = (Label)ctl;
                         if (mdlCommon.Conv2Str(lb.Tag) != "")
@@ -542,11 +542,11 @@ namespace xHawkeyeClientUtil
                 {
                     if (ctl.Name.Substring(3, ctl.Name.Length - 3).ToUpper() == dt.TableName.ToUpper())
                     {
-                        if (ctl.Visible && ctl.GetType().Name.ToString().ToUpper() == "TEXTBOX")
+                        if (ctl.Visible && ctl.GetType().Name.ToUpper() == "TEXTBOX")
                         {
                             ctl.Text = mdlCommon.Conv2Str(dt.Rows[0]["Msg"]);
                         }
-                        else if (ctl.Visible && ctl.GetType().Name.ToString().ToUpper() == "COMBOBOX")
+                        else if (ctl.Visible && ctl.GetType().Name.ToUpper() == "COMBOBOX")
                         {
                             ComboBox cb = (ComboBox)ctl;
                             for (int i = 0; i < dt.Rows.Count; i++)
@@ -554,7 +554,7 @@ namespace xHawkeyeClientUtil
                                 cb.Items.Add(new clsValDescPair(dt.Rows[i][1], mdlCommon.Conv2Str(dt.Rows[i][2])));
                             }
                         }
-                        else if (ctl.Visible && ctl.GetType().Name.ToString().ToUpper() == "LABEL")
+                        else if (ctl.Visible && ctl.GetType().Name.ToUpper() == "LABEL")
                         {
                             Label lb = (Label)ctl;
                             ctl.Text = mdlCommon.Conv2Str(dt.Rows[0]["Msg"]);

@@ -1259,11 +1259,11 @@ namespace xHawkeyeClientUtil
                                             // Compares the runtime type name, so only the plain
                                             // TextBox and Label types match; subclasses or
                                             // DevExpress editors are skipped.
-                                            if (ctl.Visible && ctl.GetType().Name.ToString().ToUpper() == "TEXTBOX")
+                                            if (ctl.Visible && ctl.GetType().Name.ToUpper() == "TEXTBOX")
                                             {
                                                 ctl.Text = ClassLibrary.mdlCommon.Conv2Str(dt.Rows[0]["Msg"]);
                                             }
-                                            else if (ctl.Visible && ctl.GetType().Name.ToString().ToUpper() == "LABEL")
+                                            else if (ctl.Visible && ctl.GetType().Name.ToUpper() == "LABEL")
                                             {
                                                 Label lbl = (Label)ctl;
                                                 String sMsg = ClassLibrary.mdlCommon.Conv2Str(dt.Rows[0]["Msg"]);

@@ -1479,11 +1479,11 @@ namespace xHawkeyeClientUtil
                                         {
                                             // Only visible text boxes and labels are filled. Other
                                             // control types whose name matches stay as they are.
-                                            if (ctl.Visible == true && ctl.GetType().Name.ToString().ToUpper() == "TEXTBOX")
+                                            if (ctl.Visible == true && ctl.GetType().Name.ToUpper() == "TEXTBOX")
                                             {
                                                 ctl.Text = mdlCommon.Conv2Str(dtTemp.Rows[0]["Msg"]);
                                             }
-                                            else if (ctl.Visible == true && ctl.GetType().Name.ToString().ToUpper() == "LABEL")
+                                            else if (ctl.Visible == true && ctl.GetType().Name.ToUpper() == "LABEL")
                                             {
                                                 Label lbl = (Label)ctl;
 

@@ -72,7 +72,7 @@ namespace xHawkeyeClientUtil
             {
                 if (scontrolStr.StartsWith("<<"))
                 {
-                    string ctlName = "";
+                    string sNamePrefix = "";
                     // The description has the form
                     // <<TYPE|Name|Caption|Enabled|Visible|Value|Options>>, and every part after
                     // the name is optional. Stripping the brackets and splitting on '|' gives the
@@ -83,26 +83,26 @@ namespace xHawkeyeClientUtil
                         x.ControlType = d[(int)eControlPosninStr.ControlType].ToUpper();
 
                         if (x.ControlType == "TEXTBOX")
-                            ctlName = "txt";
+                            sNamePrefix = "txt";
                         else if (x.ControlType == "CHECKBOX")
-                            ctlName = "chk";
+                            sNamePrefix = "chk";
                         else if (x.ControlType == "COMBOBOX")
-                            ctlName = "cbo";
+                            sNamePrefix = "cbo";
                         else if (x.ControlType == "RADIO")
-                            ctlName = "rad";
+                            sNamePrefix = "rad";
                         else if (x.ControlType == "BUTTON")
-                            ctlName = "btn";
+                            sNamePrefix = "btn";
                         else if (x.ControlType == "LABEL")
-                            ctlName = "lbl";
+                            sNamePrefix = "lbl";
                         else
-                            ctlName = "lbl";
+                            sNamePrefix = "lbl";
 
 
                         x.FieldName = d[(int)eControlPosninStr.ControlName].ToUpper();
                         // The three-letter prefix matters: getQry and setQry strip exactly three
                         // characters from the name to get the field back. For example, "txtCustNo"
                         // gives "CustNo".
-                        x.ControlName = ctlName + d[(int)eControlPosninStr.ControlName];
+                        x.ControlName = sNamePrefix + d[(int)eControlPosninStr.ControlName];
                         x.ControlCaption = d[(int)eControlPosninStr.ControlCaption];
                         x.ControlAutoSize = true;
                         x.ControlEnabled = true;

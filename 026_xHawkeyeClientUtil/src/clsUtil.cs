@@ -156,7 +156,7 @@ namespace xHawkeyeClientUtil
                             // Every option is listed; an empty ControlValue matches none, so
                             // selectedIndex stays 0.
                             {
-                                string options;
+                                string sOptionValue;
                                 int j = 0;
                                 for (j = 0; j <= ss.GetUpperBound(0); j++)
                                 {
@@ -164,17 +164,17 @@ namespace xHawkeyeClientUtil
                                     if (sss.GetUpperBound(0) >= 1)
                                     {
                                         lst[j] = new clsValDescPair(sss[1], sss[0]);
-                                        options = sss[1];
+                                        sOptionValue = sss[1];
                                     }
                                     else
                                     {
                                         lst[j] = ss[j];
-                                        options = ss[j];
+                                        sOptionValue = ss[j];
                                     }
 
                                     // Options are matched on the value part, not the description.
                                     // If several options match, the last one wins.
-                                    if (x.ControlValue != "" && options == x.ControlValue)
+                                    if (x.ControlValue != "" && sOptionValue == x.ControlValue)
                                     {
                                         x.selectedIndex = j;
                                     }

@@ -1066,29 +1066,29 @@ namespace xHawkeyeClientUtil
                         Array.Sort(strGrd);
                         Array.Sort(dtStr);
 
-                        bool b = false;
+                        bool bColumnFound = false;
 
                         // One-way check: every table column must have a grid column with the same
                         // field name. Extra grid columns, such as unbound columns added by the
                         // user, never trigger the prompt.
                         for (int i = 0; i <= dtStr.GetUpperBound(0); i++)
                         {
-                            b = false;
+                            bColumnFound = false;
                             for (int j = 0; j <= strGrd.GetUpperBound(0); j++)
                             {
                                 if (dtStr[i].ToString() == strGrd[j].ToString())
                                 {
-                                    b = true;
+                                    bColumnFound = true;
                                     break;
                                 }
                             }
-                            if (!b)
+                            if (!bColumnFound)
                                 break;
                         }
                         // Yes clears the columns so binding regenerates them from the new table.
                         // No keeps the current columns, and table fields without a matching column
                         // are not shown.
-                        if (!b)
+                        if (!bColumnFound)
                         {
                             if (MessageBox.Show("Report Changed. Do you wish to load new report ", "", MessageBoxButtons.YesNo) == DialogResult.Yes)
                             {
@@ -1228,23 +1228,23 @@ namespace xHawkeyeClientUtil
                         Array.Sort(strGrd);
                         Array.Sort(dtStr);
 
-                        bool b = false;
+                        bool bColumnFound = false;
 
                         for (int i = 0; i <= dtStr.GetUpperBound(0); i++)
                         {
-                            b = false;
+                            bColumnFound = false;
                             for (int j = 0; j <= strGrd.GetUpperBound(0); j++)
                             {
                                 if (dtStr[i].ToString() == strGrd[j].ToString())
                                 {
-                                    b = true;
+                                    bColumnFound = true;
                                     break;
                                 }
                             }
-                            if (!b)
+                            if (!bColumnFound)
                                 break;
                         }
-                        if (!b)
+                        if (!bColumnFound)
                         {
                             if (MessageBox.Show("Report Changed. Do you wish to load new report ", "", MessageBoxButtons.YesNo) == DialogResult.Yes)
                             {

@@ -1346,7 +1346,7 @@ namespace xHawkeyeClientUtil
 
                             // When the expiry combo is hidden, the request goes out with expiry
                             // -1.
-                            bool b = false;
+                            bool bSendRequest = false;
                             long lExpiry = -1;
                             if (this.cboExpiry.Visible)
                             {
@@ -1355,14 +1355,14 @@ namespace xHawkeyeClientUtil
                                     lExpiry = mdlCommon.Conv2Lng(m_scNCDEXExpiries[this.cboExpiry.SelectedIndex]);
                                     if (lExpiry != -1)
                                     {
-                                        b = true;
+                                        bSendRequest = true;
                                     }
                                 }
                             }
                             else
-                                b = true;
+                                bSendRequest = true;
 
-                            if (b)
+                            if (bSendRequest)
                             {
                                 ClientDataNEW st = new ClientDataNEW();
                                 st.Expiry = lExpiry;

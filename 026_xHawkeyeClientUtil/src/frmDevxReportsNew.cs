@@ -1414,13 +1414,13 @@ namespace xHawkeyeClientUtil
 
         private string getProcName()
         {
-            string s = "";
+            string sProcName = "";
             try
             {
                 DataRow[] drArr = m_menuDt.Select("reportcode=" + this.m_iReportCode);
                 if (drArr != null && drArr.Length != 0)
                 {
-                    s = drArr[0]["ProcName"].ToString();
+                    sProcName = drArr[0]["ProcName"].ToString();
                 }
             }
             catch (Exception ex)
@@ -1429,7 +1429,7 @@ namespace xHawkeyeClientUtil
                 MethodBase mybase = MethodBase.GetCurrentMethod();
                 mdlLog.ErrorLog_Common(ex, mybase);
             }
-            return s;
+            return sProcName;
         }
         #endregion "REQDATA"
 

@@ -322,7 +322,7 @@ namespace xHawkeyeClientUtil
                     if ((dt != null) || (dt.Rows.Count > 0))
                     {
 
-                        bool flg = true;
+                        bool bFillClientFields = true;
 
                         // A visible browse dialog means this table answers the browse request sent
                         // with the Select flag, so it goes to the list and the client fields stay
@@ -332,14 +332,14 @@ namespace xHawkeyeClientUtil
                             if (m_ofrmBrowse.Visible)
                             {
                                 m_ofrmBrowse.PopulateData(dt);
-                                flg = false;
+                                bFillClientFields = false;
                             }
                         }
 
                         // Here the table answers an Edit request, from leaving the client code box
                         // or from picking a row in the browse list, and holds that client's stored
                         // record.
-                        if (flg)
+                        if (bFillClientFields)
                         {
                             // Each column is copied only when present, so the host may return any
                             // subset of columns; fields whose column is missing keep their current

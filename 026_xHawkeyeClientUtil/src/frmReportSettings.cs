@@ -334,8 +334,7 @@ namespace xHawkeyeClientUtil
         {
             try
             {
-                Color oDialogColor = Color.FromArgb(255, oldColor.R, oldColor.G, oldColor.B);
-                return oDialogColor;
+                return Color.FromArgb(255, oldColor.R, oldColor.G, oldColor.B);
             }
             catch (Exception ex)
             {

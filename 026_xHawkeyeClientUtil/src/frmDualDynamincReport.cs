@@ -234,8 +234,8 @@ namespace xHawkeyeClientUtil
         {
             try
             {
-                ToolStripMenuItem m = (ToolStripMenuItem)sender;
-                string Tag = m.Tag.ToString();
+                ToolStripMenuItem mnuItem = (ToolStripMenuItem)sender;
+                string Tag = mnuItem.Tag.ToString();
                 string[] str = Tag.Split('~');
                 // The Tag parts are picked by the positions given in eDynamicData, so the order
                 // built in CreateMenus must match those positions.
@@ -244,13 +244,13 @@ namespace xHawkeyeClientUtil
                 frmDynamincReport frm = new frmDynamincReport(m_sLoginID, eReportViewType.DisplayReportfromMenu, MessageCodes.ReqTrdBookDetails, Seg, reportNo);
                 
                 frm.MdiParent = this.MdiParent;
-                frm.ParentMenu = m;
+                frm.ParentMenu = mnuItem;
                 frm.menuDt = menuDt;
                 // The menu item stays disabled while its report is open, and the child re-enables
                 // it when it closes. This keeps one child open per item.
-                m.Enabled = false;
+                mnuItem.Enabled = false;
                 frm.ReqOnLoad = true;
-                frm.Title = m.Text;
+                frm.Title = mnuItem.Text;
                 // The child receives the focused master row, so its filter controls can start with
                 // that row's values.
                 frm.SelectedRow = gvUpperGrid.GetDataRow(gvUpperGrid.FocusedRowHandle);

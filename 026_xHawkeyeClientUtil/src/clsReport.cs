@@ -710,24 +710,24 @@ namespace xHawkeyeClientUtil
                                 StringBuilder sb = new StringBuilder();
                                 int cc = dt1.Columns.Count;
                                 string spr = sColSeparator;
-                                int L1 = cc - 1;
+                                int iLastCol = cc - 1;
                                 // The header row goes into the same line as the first data row, so
                                 // a table with no rows produces no file content and no message.
                                 if (i == 0)
                                 {
-                                    for (int ci = 0; ci <= L1; ci++)
+                                    for (int ci = 0; ci <= iLastCol; ci++)
                                     {
                                         sb.Append(dt1.Columns[ci].ColumnName);
-                                        if (ci != L1)
+                                        if (ci != iLastCol)
                                             sb.Append(spr);
                                     }
                                     sb.AppendLine();
                                 }
 
-                                for (int j = 0; j <= L1; j++)
+                                for (int j = 0; j <= iLastCol; j++)
                                 {
                                     sb.Append(dt1.Rows[i][j].ToString());
-                                    if (j != L1)
+                                    if (j != iLastCol)
                                         sb.Append(spr);
                                 }
 
@@ -867,22 +867,22 @@ namespace xHawkeyeClientUtil
                                     StringBuilder sb = new StringBuilder();
                                     int cc = dt1.Columns.Count;
                                     string spr = sColSeparator;
-                                    int L1 = cc-1;
+                                    int iLastCol = cc-1;
                                     if (i == 0)
                                     {
-                                        for (int ci = 0; ci <= L1; ci++)
+                                        for (int ci = 0; ci <= iLastCol; ci++)
                                         {
                                             sb.Append(dt1.Columns[ci].ColumnName);
-                                            if (ci != L1)
+                                            if (ci != iLastCol)
                                                 sb.Append(spr);
                                         }
                                         sb.AppendLine();
                                     }
 
-                                    for (int j = 0; j <= L1; j++)
+                                    for (int j = 0; j <= iLastCol; j++)
                                     {
                                         sb.Append(dt1.Rows[i][j].ToString());
-                                        if (j != L1)
+                                        if (j != iLastCol)
                                             sb.Append(spr);
                                     }
 
@@ -937,22 +937,22 @@ namespace xHawkeyeClientUtil
                                     StringBuilder sb = new StringBuilder();
                                     int cc = dt1.Columns.Count;
                                     string spr = sColSeparator;
-                                    int L1 = cc -1;
+                                    int iLastCol = cc -1;
                                     if (i == 0)
                                     {
-                                        for (int ci = 0; ci <= L1; ci++)
+                                        for (int ci = 0; ci <= iLastCol; ci++)
                                         {
                                             sb.Append(dt1.Columns[ci].ColumnName);
-                                            if (ci != L1)
+                                            if (ci != iLastCol)
                                                 sb.Append(spr);
                                         }
                                         sb.AppendLine();
                                     }
 
-                                    for (int j = 0; j <= L1; j++)
+                                    for (int j = 0; j <= iLastCol; j++)
                                     {
                                         sb.Append(dt1.Rows[i][j].ToString());
-                                        if (j != L1)
+                                        if (j != iLastCol)
                                             sb.Append(spr);
                                     }
 

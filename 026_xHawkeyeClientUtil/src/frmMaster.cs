@@ -114,7 +114,7 @@ namespace xHawkeyeClientUtil
 		{
 			try
 			{
-				int Height = 10;
+				int iPanelBottom = 10;
 				MasterRequest request;
 				switch (MasterData)
 				{
@@ -124,7 +124,7 @@ namespace xHawkeyeClientUtil
 						cmbExchMemberSeg.Properties.Items.AddRange(xCommonStruct.Custom.GetAllSegmentsAllowed(gblvar));
 						foreach (eClientStatus evalue in Enum.GetValues(typeof(eClientStatus)))
 							cmbExchMemberStatus.Properties.Items.Add(new ClassLibrary.clsValDescPair(evalue, evalue.ToString()));
-						Height = pnlMember.Height + pnlMember.Top;
+						iPanelBottom = pnlMember.Height + pnlMember.Top;
 						break;
 					case eMasterData.Holiday:
 						pnlHoliday.Top = 10;
@@ -139,7 +139,7 @@ namespace xHawkeyeClientUtil
 						cmbHolidaySeg.Properties.Items.AddRange(xCommonStruct.Custom.GetAllSegmentsAllowed(gblvar));
 						foreach (eHolidayStatus evalue in Enum.GetValues(typeof(eHolidayStatus)))
 							cboHolidayStatus.Properties.Items.Add(new ClassLibrary.clsValDescPair((int)evalue, evalue.ToString()));
-						Height = pnlHoliday.Height + pnlHoliday.Top;
+						iPanelBottom = pnlHoliday.Height + pnlHoliday.Top;
 						break;
 					case eMasterData.Tender:
 						pnlTender.Top = 10;
@@ -149,14 +149,14 @@ namespace xHawkeyeClientUtil
 							cmbTenderStatus.Properties.Items.Add(new ClassLibrary.clsValDescPair(evalue, evalue.ToString()));
 						foreach (eTenderType evalue in Enum.GetValues(typeof(eTenderType)))
 							cmbTenderType.Items.Add(new ClassLibrary.clsValDescPair(evalue, evalue.ToString()));
-						Height = pnlTender.Height + pnlTender.Top;
+						iPanelBottom = pnlTender.Height + pnlTender.Top;
 						break;
 				}
 
 				// The button panel sits 15 pixels below the visible record panel; for a member
 				// panel 86 high at Top 10, the buttons go to 111 and the form height becomes 111 +
 				// 44 + 50 = 205.
-				pnlBtn.Top = Height + 15;
+				pnlBtn.Top = iPanelBottom + 15;
 				base.Height = pnlBtn.Top + pnlBtn.Height + 50;
 				Refresh();
 			}

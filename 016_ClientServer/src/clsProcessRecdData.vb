@@ -75,8 +75,8 @@ Public Class clsProcessRecdData
                     ReDim BytesActual(MsgHdr.MsgLen - iSizeOfMsgHdr - 1)
                     Array.Copy(Bytes2Process, iSizeOfMsgHdr, BytesActual, 0, BytesActual.Length)
 
-                    Dim oTmp As New clsProcessPacket
-                    With oTmp
+                    Dim oPacket As New clsProcessPacket
+                    With oPacket
                         AddHandler .ProcessDataPacket, AddressOf ProcessPacket
                         .Bytes2Process = BytesActual
                         .MsgCd = MsgHdr.MsgCd

@@ -149,15 +149,15 @@ Public Module mdlCommon
     Public Function CompressData(ByVal Bytes2Send As Byte(), Optional oCurrOSBit As eOSBit = eOSBit.Bit32) As Byte()
         Dim stResults As New zLibResult
         Try
-            Dim clsComp1 As clsZLib
-            Dim clsComp2 As clsZLib64
+            Dim oz32 As clsZLib
+            Dim oz64 As clsZLib64
 
             If oCurrOSBit = eOSBit.Bit32 Then
-                clsComp1 = New clsZLib
-                stResults = clsComp1.CompByteArray(Bytes2Send)
+                oz32 = New clsZLib
+                stResults = oz32.CompByteArray(Bytes2Send)
             ElseIf oCurrOSBit = eOSBit.Bit64 Then
-                clsComp2 = New clsZLib64
-                stResults = clsComp2.CompByteArray(Bytes2Send)
+                oz64 = New clsZLib64
+                stResults = oz64.CompByteArray(Bytes2Send)
             End If
 
             If stResults.iResult = enumzLibResult.Z_OK Then
@@ -280,15 +280,15 @@ Public Module mdlCommon
             End If
 
             Dim stResults As New zLibResult
-            Dim clsComp1 As clsZLib
-            Dim clsComp2 As clsZLib64
+            Dim oz32 As clsZLib
+            Dim oz64 As clsZLib64
 
             If oCurrOSBit = eOSBit.Bit32 Then
-                clsComp1 = New clsZLib
-                stResults = clsComp1.DecompByteArray(CompressedBytes, iMsgLen)
+                oz32 = New clsZLib
+                stResults = oz32.DecompByteArray(CompressedBytes, iMsgLen)
             ElseIf oCurrOSBit = eOSBit.Bit64 Then
-                clsComp2 = New clsZLib64
-                stResults = clsComp2.DecompByteArray(CompressedBytes, iMsgLen)
+                oz64 = New clsZLib64
+                stResults = oz64.DecompByteArray(CompressedBytes, iMsgLen)
             End If
 
             If stResults.iResult = enumzLibResult.Z_OK Then

@@ -221,12 +221,12 @@ Public Class clsClient
     End Sub
     Public Sub OnDataReceived(ByVal ar As IAsyncResult)
         Try
-            Dim theSockId As clsSocketPacket = ar.AsyncState
-            Dim iBytesReceived As Integer = theSockId.thisSocket.EndReceive(ar)
+            Dim theSocPkt As clsSocketPacket = ar.AsyncState
+            Dim iBytesReceived As Integer = theSocPkt.thisSocket.EndReceive(ar)
             If iBytesReceived > 0 Then
                 Dim bytesRecd(iBytesReceived - 1) As Byte
-                Array.Copy(theSockId.dataBuffer, 0, bytesRecd, 0, iBytesReceived)
-                theSockId.dataBuffer = Nothing
+                Array.Copy(theSocPkt.dataBuffer, 0, bytesRecd, 0, iBytesReceived)
+                theSocPkt.dataBuffer = Nothing
 
                 Dim sLog$
                 If m_IdleTimer IsNot Nothing Then
@@ -411,8 +411,8 @@ Public Class clsClient
     End Sub
     Private Sub onSendComplete(ByVal ar As IAsyncResult)
         Try
-            Dim theSockId As clsSocketPacket = ar.AsyncState
-            Dim thisSocket As Socket = theSockId.thisSocket
+            Dim theSocPkt As clsSocketPacket = ar.AsyncState
+            Dim thisSocket As Socket = theSocPkt.thisSocket
             Dim iBytesSent As Integer = thisSocket.EndSend(ar)
             If m_HtBtTimer IsNot Nothing Then
                 m_HtBtTimer.Change(-1, -1)
@@ -422,9 +422,9 @@ Public Class clsClient
                 RaiseEvent evtWriteLog(sLog)
             End If
             If m_bComprUsedByServer Then
-                RaiseEvent DataSent(mdlCommon.UncompressData(theSockId.dataBuffer, m_oeOSBit))
+                RaiseEvent DataSent(mdlCommon.UncompressData(theSocPkt.dataBuffer, m_oeOSBit))
             Else
-                RaiseEvent DataSent(theSockId.dataBuffer)
+                RaiseEvent DataSent(theSocPkt.dataBuffer)
             End If
             DeQueueSendPkts()
         Catch ex As ObjectDisposedException

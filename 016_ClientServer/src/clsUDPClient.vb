@@ -129,20 +129,20 @@ Public Class clsUDPClient
     Public Sub OnDataReceived(ByVal ar As IAsyncResult)
         Dim iBytesRcvd As Integer
         Dim BytesRecd() As Byte
-        Dim theSockId As clsUDPSocketPacket
+        Dim theSocPkt As clsUDPSocketPacket
 
         Try
-            theSockId = ar.AsyncState
-            iBytesRcvd = theSockId.thisSocket.EndReceiveFrom(ar, theSockId.RemoteEndPoint)
+            theSocPkt = ar.AsyncState
+            iBytesRcvd = theSocPkt.thisSocket.EndReceiveFrom(ar, theSocPkt.RemoteEndPoint)
 
             If iBytesRcvd > 0 Then
                 ' The copy is trimmed to the bytes actually received, so handlers never see
                 ' leftover buffer contents.
                 ReDim BytesRecd(iBytesRcvd - 1)
-                Array.Copy(theSockId.dataBuffer, 0, BytesRecd, 0, iBytesRcvd)
+                Array.Copy(theSocPkt.dataBuffer, 0, BytesRecd, 0, iBytesRcvd)
                 ' The next receive is armed before processing, so datagrams keep arriving while
                 ' event handlers run.
-                WaitForData(theSockId.thisSocket)
+                WaitForData(theSocPkt.thisSocket)
 
                 If m_bXtremServer AndAlso m_bComprUsedByServer Then
                     ' Bytes from an unfinished frame are returned and kept here, then prefixed to
@@ -155,7 +155,7 @@ Public Class clsUDPClient
                     RaiseEvent SocketDataArrival(BytesRecd)
                 End If
             Else
-                WaitForData(theSockId.thisSocket)
+                WaitForData(theSocPkt.thisSocket)
             End If
 
         Catch ex As ObjectDisposedException

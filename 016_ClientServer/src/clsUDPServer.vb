@@ -130,11 +130,11 @@ Public Class clsUDPServer
 
     Public Sub OnDataReceived(ByVal ar As IAsyncResult)
         Try
-            Dim theSockId As clsUDPSocketPacket = CType(ar.AsyncState, clsUDPSocketPacket)
-            Dim iRx As Integer = theSockId.thisSocket.EndReceiveFrom(ar, theSockId.RemoteEndPoint)
+            Dim theSocPkt As clsUDPSocketPacket = CType(ar.AsyncState, clsUDPSocketPacket)
+            Dim iRx As Integer = theSocPkt.thisSocket.EndReceiveFrom(ar, theSocPkt.RemoteEndPoint)
 
             Dim BytesRecd(iRx - 1) As Byte
-            Array.Copy(theSockId.dataBuffer, BytesRecd, iRx)
+            Array.Copy(theSocPkt.dataBuffer, BytesRecd, iRx)
             RaiseEvent SocketDataArrival(BytesRecd)
             ' Re-arm the receive after each packet so listening continues; once the socket is
             ' disposed the chain ends through ObjectDisposedException.
@@ -178,8 +178,8 @@ Public Class clsUDPServer
 
     Private Sub onSendComplete(ByVal ar As IAsyncResult)
         Try
-            Dim theSockId As clsSocketPacket = CType(ar.AsyncState, clsSocketPacket)
-            Dim LocalSock As Socket = theSockId.thisSocket
+            Dim theSocPkt As clsSocketPacket = CType(ar.AsyncState, clsSocketPacket)
+            Dim LocalSock As Socket = theSocPkt.thisSocket
 
             ' If the socket is no longer connected, EndSendTo, the backlog and DataSent are all
             ' skipped.
@@ -187,7 +187,7 @@ Public Class clsUDPServer
                 Dim iBytesSent As Integer = LocalSock.EndSendTo(ar)
                 ' The queue is asked for its backlog only after a send has completed.
                 m_objSendQueue.SendBackLog()
-                RaiseEvent DataSent(theSockId.dataBuffer)
+                RaiseEvent DataSent(theSocPkt.dataBuffer)
             End If
         Catch ex As Exception
             RaiseEvent OnError(ex)

@@ -162,14 +162,14 @@ Public Class clsWorkerSockets
 
     Private Sub OnDataReceived(ByVal ar As IAsyncResult)
         Try
-            Dim theSockId As clsSocketPacket = ar.AsyncState
-            Dim iBytesReceived As Integer = theSockId.thisSocket.EndReceive(ar)
+            Dim theSocPkt As clsSocketPacket = ar.AsyncState
+            Dim iBytesReceived As Integer = theSocPkt.thisSocket.EndReceive(ar)
             If iBytesReceived = 0 Then
                 Close("Zero BytesRecd in OnDataReceived method")
                 Return
             End If
             Dim bytesRecd(iBytesReceived - 1) As Byte
-            Array.Copy(theSockId.dataBuffer, 0, bytesRecd, 0, iBytesReceived)
+            Array.Copy(theSocPkt.dataBuffer, 0, bytesRecd, 0, iBytesReceived)
             Log("BytesRecd=" & iBytesReceived)
 
             If IsHtBtPkt(bytesRecd) Then
@@ -264,9 +264,9 @@ Public Class clsWorkerSockets
 
     Private Sub onSendComplete(ByVal ar As IAsyncResult)
         Try
-            Dim theSockId As clsSocketPacket = ar.AsyncState
-            theSockId.thisSocket.EndSend(ar)
-            RaiseEvent socketDataSent(m_iSocketID, theSockId.dataBuffer, m_objSendQueue.PktsInQ)
+            Dim theSocPkt As clsSocketPacket = ar.AsyncState
+            theSocPkt.thisSocket.EndSend(ar)
+            RaiseEvent socketDataSent(m_iSocketID, theSocPkt.dataBuffer, m_objSendQueue.PktsInQ)
             m_objSendQueue.SendBackLog()
         Catch ex As ObjectDisposedException
             Close("onSendComplete: socket disposed")

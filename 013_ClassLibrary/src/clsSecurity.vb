@@ -42,8 +42,8 @@ Public Class clsSecurity
                     iPlaceHolder(iList) += 1
                 Loop Until iPlaceHolder(iList) <= iEach OrElse Not bComplex
                 '//we want each element from cList 
-                Dim i10 As Integer = SecureRnd(rng) * iMaxPos
-                sPwd &= CType(cList(iList), Char())(i10)
+                Dim iCharPos As Integer = SecureRnd(rng) * iMaxPos
+                sPwd &= CType(cList(iList), Char())(iCharPos)
             Next
         Catch ex As Exception
             ErrorLog(ex)

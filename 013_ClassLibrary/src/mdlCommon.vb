@@ -203,21 +203,21 @@ Public Module mdlCommon
     ''' 07/01/09 created                2.0
     ''' </history>
     Public Function WriteToEventLog(ByVal sErrMsg As String, ByVal sAppName As String, ByVal eventType As System.Diagnostics.EventLogEntryType, ByVal sLogName As String) As Boolean
-        Dim EventLog1 As New System.Diagnostics.EventLog()
+        Dim objEventLog As New System.Diagnostics.EventLog()
         Try
             ' A source is only created when missing; an existing source keeps writing to whatever
             ' log it is already registered with.
             If System.Diagnostics.EventLog.SourceExists(sAppName) = False Then
                 System.Diagnostics.EventLog.CreateEventSource(sAppName, sLogName)
             End If
-            EventLog1.Source = sAppName
-            EventLog1.WriteEntry(sErrMsg, eventType)
+            objEventLog.Source = sAppName
+            objEventLog.WriteEntry(sErrMsg, eventType)
             WriteToEventLog = True
         Catch ex As Exception
             ' Any failure is reported only through the False result and is never rethrown.
             WriteToEventLog = False
         Finally
-            EventLog1.Dispose()
+            objEventLog.Dispose()
         End Try
     End Function
 

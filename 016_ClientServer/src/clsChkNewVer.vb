@@ -149,15 +149,15 @@ Public Class clsChkNewVer
     'and Returns the set of Objects to the Calling Function
     Public Function ReadBinaryFile(ByVal sFile As String) As ArrayList
         Dim FsStream As FileStream = Nothing
-        Dim DtTm As DateTime
-        Dim DtTm2 As DateTime
+        Dim DtTmStart As DateTime
+        Dim DtTmNow As DateTime
         Dim deSer As BinaryFormatter
         Try
             If File.Exists(sFile) = False Then
                 Return Nothing
             End If
 
-            DtTm = Now
+            DtTmStart = Now
             While True
                 Try
                     ' The file is opened for reading while sharing read only, so it cannot be
@@ -166,8 +166,8 @@ Public Class clsChkNewVer
                     FsStream = New FileStream(sFile, FileMode.Open, FileAccess.Read, FileShare.Read)
                     Exit While
                 Catch Err As Exception
-                    DtTm2 = Now
-                    If DtTm2.Subtract(DtTm).TotalSeconds > 10 Then
+                    DtTmNow = Now
+                    If DtTmNow.Subtract(DtTmStart).TotalSeconds > 10 Then
                         Exit While
                     End If
                 End Try

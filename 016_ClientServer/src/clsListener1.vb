@@ -32,7 +32,7 @@ Public Class clsListener1
     Private m_bSingleThread As Boolean = True
 
     Private m_oLog As clsWriteLog
-    Private m_oLog1 As clsWriteLog
+    Private m_oListenLog As clsWriteLog
     Private m_bWriteLog As Boolean
 
     ''' <summary>
@@ -166,7 +166,7 @@ Public Class clsListener1
             ' The date is fixed when the object is built, giving one file per start day. Later
             ' writes keep going to that file.
             m_oLog = New clsWriteLog(Application.StartupPath & "\logs\WorkerSocket" & Now.ToString("yyyyMMdd") & ".txt")
-            m_oLog1 = New clsWriteLog(Application.StartupPath & "\logs\WSocListen" & Now.ToString("yyyyMMdd") & ".txt")
+            m_oListenLog = New clsWriteLog(Application.StartupPath & "\logs\WSocListen" & Now.ToString("yyyyMMdd") & ".txt")
         Catch ex As Exception
             RaiseEvent OnError(ex, "Method:NEW")
         End Try
@@ -362,7 +362,7 @@ Public Class clsListener1
     End Sub
     Private Sub m_objListener_WriteLog(ByVal sLog As String) Handles m_objListener.WriteLog
         Try
-            m_oLog1.Add(Now.ToString("HH:mm:ss.ffff") & " - " & sLog)
+            m_oListenLog.Add(Now.ToString("HH:mm:ss.ffff") & " - " & sLog)
         Catch ex As Exception
             ErrorLog(ex)
         End Try

@@ -209,21 +209,21 @@ Public Module mdlCommon
     Public Function PrefixWithCompHdr(ByVal OrgBytes() As Byte, ByVal ComprBytes() As Byte) As Byte()
         Try
             Dim stHdr As New mdlStructureServer.ComprMsgHdr
-            Dim aB1() As Byte, aB2() As Byte
+            Dim aHdrBytes() As Byte, aB2() As Byte
 
             stHdr.MsgLen = OrgBytes.Length      ' Original Length
 
             If OrgBytes.Length > ComprBytes.Length Then
 
                 stHdr.MsgCompLen = ComprBytes.Length ' Compressed Length
-                aB1 = Struct2Bytes(stHdr)
-                Return AddUp(aB1, ComprBytes)
+                aHdrBytes = Struct2Bytes(stHdr)
+                Return AddUp(aHdrBytes, ComprBytes)
 
             Else
 
                 stHdr.MsgCompLen = stHdr.MsgLen
-                aB1 = Struct2Bytes(stHdr)
-                Return AddUp(aB1, OrgBytes)
+                aHdrBytes = Struct2Bytes(stHdr)
+                Return AddUp(aHdrBytes, OrgBytes)
 
             End If
         Catch exc As Exception

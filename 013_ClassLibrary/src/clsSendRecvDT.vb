@@ -234,13 +234,13 @@ Public Class clsSendRecvDT
             Dim iCnt As Integer = 0
             Dim TmpByteData As New ByteData
             TmpByteData.TotalSize = ArraySize
-            Dim NoOfArrays As Integer = (ArraySize \ 8000) + 1
+            Dim NoOfArrays As Integer = (ArraySize \ mdlCommon.ByteData.cLEN) + 1
             ReDim ByteData(NoOfArrays - 1)
             TmpByteData.ID = New Random(Now.Millisecond).Next(0, 9999)
             While iCnt < NoOfArrays
                 Dim tmpArr() As Byte = New Byte(7999) {}
-                TmpByteData.NoOfBytes = Math.Min(tmpArr.Length, ArraySize - (iCnt * 8000))
-                System.Array.Copy(Bytes2Send, iCnt * 8000, tmpArr, 0, TmpByteData.NoOfBytes)
+                TmpByteData.NoOfBytes = Math.Min(tmpArr.Length, ArraySize - (iCnt * mdlCommon.ByteData.cLEN))
+                System.Array.Copy(Bytes2Send, iCnt * mdlCommon.ByteData.cLEN, tmpArr, 0, TmpByteData.NoOfBytes)
                 TmpByteData.SeqNo = iCnt
                 iCnt += 1
                 TmpByteData.Name = sName

@@ -144,7 +144,7 @@ Public Module mdlCustom
         ''' <summary>
         ''' The content array always fills 8,000 bytes on the wire, even for a shorter last chunk.
         ''' </summary>
-        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=8000)> Public FileContent() As Byte
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=BytesToRead)> Public FileContent() As Byte
         Public SeqNo As Int32
         Public FileSize As Int32
         Public NoOfBytes As Int16

@@ -302,8 +302,7 @@ Partial Public Class clsFileIO
             Dim fs As New IO.FileStream(sFileName, IO.FileMode.Open)
             Try
                 Dim bFormatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                Dim obj As Object = bFormatter.Deserialize(fs)
-                Return obj
+                Return bFormatter.Deserialize(fs)
             Finally
                 fs.Close()
             End Try

@@ -26,7 +26,7 @@ Public Class clsSecurity
             Dim iMaxPos As Integer = CType(cList(0), Char()).Length - 1
             iLen = System.Math.Min(System.Math.Max(iLen, 8), 12)
             Dim iEach As Integer = System.Math.Ceiling(iLen / cList.Count)
-            Dim iPlaceHolder(cList.Count - 1) As Integer
+            Dim iPicked(cList.Count - 1) As Integer
             For i As Integer = 1 To iLen
                 Dim iList As Integer
                 'Pick a list again while the chosen one has already supplied its share of characters.
@@ -39,8 +39,8 @@ Public Class clsSecurity
                         iList = 0
                     End If
 
-                    iPlaceHolder(iList) += 1
-                Loop Until iPlaceHolder(iList) <= iEach OrElse Not bComplex
+                    iPicked(iList) += 1
+                Loop Until iPicked(iList) <= iEach OrElse Not bComplex
                 '//we want each element from cList 
                 Dim iCharPos As Integer = SecureRnd(rng) * iMaxPos
                 sPwd &= CType(cList(iList), Char())(iCharPos)

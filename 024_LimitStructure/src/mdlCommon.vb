@@ -25,11 +25,11 @@ Public Module mdlCommon
 
     Public Function Bytes2Struct(ByVal Buff() As Byte, ByVal MyType As Type) As Object
         Try
-            Dim iPtr As GCHandle = GCHandle.Alloc(Buff, GCHandleType.Pinned)
+            Dim handle As GCHandle = GCHandle.Alloc(Buff, GCHandleType.Pinned)
             Dim objRead As Object
 
-            objRead = Marshal.PtrToStructure(iPtr.AddrOfPinnedObject(), MyType)
-            iPtr.Free()
+            objRead = Marshal.PtrToStructure(handle.AddrOfPinnedObject(), MyType)
+            handle.Free()
 
             Return objRead
         Catch exc As Exception

@@ -162,11 +162,11 @@ Public Class clsFormSettings
                 sFileName = GetSettingsFileName()
             End If
             If File.Exists(sFileName) = True Then
-                Dim a1 As ArrayList = ReadBinaryFile(sFileName)
-                If IsNothing(a1) = False Then
+                Dim aFile As ArrayList = ReadBinaryFile(sFileName)
+                If IsNothing(aFile) = False Then
                     ' The file holds a list whose item 0 is a Hashtable keyed by form name, with
                     ' one record list per form.
-                    Dim ht As Hashtable = a1(0) ' hashtable holds records for all forms
+                    Dim ht As Hashtable = aFile(0) ' hashtable holds records for all forms
                     If IsNothing(m_sFormName) = False Then
                         If (ht.Contains(m_sFormName) = True) Then
                             Dim recValues As ArrayList = CType(ht(m_sFormName), ArrayList) ' single record for the requested form
@@ -196,7 +196,7 @@ Public Class clsFormSettings
     Public Overloads Overrides Function WriteSettings(Optional sSettingsFileName As String = "") As Boolean
         MyBase.WriteSettings(sSettingsFileName)
         Try
-            Dim new_a1 As ArrayList = New ArrayList
+            Dim aFile As ArrayList = New ArrayList
             ' read the current values from the form
             Me.GetSettingsFromUI()
             Dim st_recValues As ArrayList = New ArrayList
@@ -209,22 +209,22 @@ Public Class clsFormSettings
                 sFileName = GetSettingsFileName()
             End If
             If File.Exists(sFileName) = True Then
-                new_a1 = ReadBinaryFile(sFileName)
-                If IsNothing(new_a1) = False Then
-                    Dim ht As Hashtable = new_a1(0) ' hashtable holds records for all forms
+                aFile = ReadBinaryFile(sFileName)
+                If IsNothing(aFile) = False Then
+                    Dim ht As Hashtable = aFile(0) ' hashtable holds records for all forms
                     If (ht.Contains(m_sFormName) = True) Then
                         ht(m_sFormName) = st_recValues ' single record for a single form
                     Else
                         ht.Add(m_sFormName, st_recValues)
                     End If
-                    new_a1(0) = ht
+                    aFile(0) = ht
                 Else
                     ' An unreadable file is replaced by one holding only this form's record, so
                     ' records for other forms are lost.
-                    new_a1 = New ArrayList
+                    aFile = New ArrayList
                     Dim ht As Hashtable = New Hashtable
                     ht.Add(m_sFormName, st_recValues)
-                    new_a1.Add(ht)
+                    aFile.Add(ht)
                 End If
             Else
                 ' The folder is the part before the last backslash; a name with none has no
@@ -235,12 +235,12 @@ Public Class clsFormSettings
                 End If
                 Dim ht As Hashtable = New Hashtable
                 ht.Add(m_sFormName, st_recValues)
-                new_a1.Add(ht)
+                aFile.Add(ht)
             End If
             Dim f As clsFileIO = New clsFileIO
             ' The whole list is rewritten, so other forms' records are kept only because they were
             ' read back above.
-            Call f.Serialize2File(new_a1, sFileName)
+            Call f.Serialize2File(aFile, sFileName)
             Return True
         Catch ex As Exception
             MdlCommon.ErrorLog(ex)
@@ -254,15 +254,15 @@ Public Class clsFormSettings
                 sFileName = GetSettingsFileName()
             End If
             If File.Exists(sFileName) = True Then
-                Dim a1 As ArrayList = ReadBinaryFile(sFileName)
-                If IsNothing(a1) = False Then
-                    Dim ht As Hashtable = a1(0) ' hashtable holds records for all forms
+                Dim aFile As ArrayList = ReadBinaryFile(sFileName)
+                If IsNothing(aFile) = False Then
+                    Dim ht As Hashtable = aFile(0) ' hashtable holds records for all forms
                     If (ht.Contains(m_sFormName) = True) Then
                         ' found the requested form
                         ht.Remove(m_sFormName) ' delete this record from hashtable
                         'write the changed file
                         Dim f As clsFileIO = New clsFileIO
-                        Call f.Serialize2File(a1, sFileName)
+                        Call f.Serialize2File(aFile, sFileName)
                         ' True only when a record was found and removed; the file is not touched
                         ' otherwise.
                         Return True

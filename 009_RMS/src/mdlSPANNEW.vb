@@ -349,7 +349,7 @@ Partial Public Module mdlSPANNEW
             Dim SellVal, BuyVal As Integer
             Dim objSOM As ContractDetails
             Dim objRA As RAD
-            Dim sTProber As String
+            Dim sSOMContract As String
             sContract = ""
             For Index As Integer = 0 To dt.Rows.Count - 1
                 iQty = dt.Rows(Index)("Qty")
@@ -453,13 +453,13 @@ Partial Public Module mdlSPANNEW
                 dblIMSpread = 0
             End If
 
-            sTProber = sContract
-            If sTProber = "MINIFTY" Or sTProber = "DEFTY" Then sTProber = "NIFTY"
+            sSOMContract = sContract
+            If sSOMContract = "MINIFTY" Or sSOMContract = "DEFTY" Then sSOMContract = "NIFTY"
             ' Short options set a floor of SOM per unit sold, looked up under the underlying with
             ' MINIFTY and DEFTY read as NIFTY. For example, SellVal -50 with SOM 10 gives 500.
             If SellFlag = True Then
-                If htContractDetails.ContainsKey(sTProber) Then
-                    objSOM = htContractDetails(sTProber)
+                If htContractDetails.ContainsKey(sSOMContract) Then
+                    objSOM = htContractDetails(sSOMContract)
                     dblExp = objSOM.SOM * SellVal * -1
                 End If
             End If

@@ -173,12 +173,12 @@ Partial Public Module mdlSPAN
                 d1 = -1 * dANOV
                 d2 = 0
             End If
-            Dim gf As String = srcKey1
+            Dim sSOMContract As String = srcKey1
             ' MINIFTY and DEFTY take their SOM rate from NIFTY's contract details.
-            If gf = "MINIFTY" OrElse gf = "DEFTY" Then gf = "NIFTY"
+            If sSOMContract = "MINIFTY" OrElse sSOMContract = "DEFTY" Then sSOMContract = "NIFTY"
 
-            If bLongInDeepOTM AndAlso g_htContractDetails.ContainsKey(gf) Then
-                Dim CD As ContractDetails = g_htContractDetails(gf)
+            If bLongInDeepOTM AndAlso g_htContractDetails.ContainsKey(sSOMContract) Then
+                Dim CD As ContractDetails = g_htContractDetails(sSOMContract)
                 ' iSOMShort is a negative total of short lots, so it is negated. For example, SOM
                 ' 200 with iSOMShort -3 gives dSOM = 600.
                 dSOM = CD.SOM * iSOMShort * -1
@@ -304,11 +304,11 @@ Partial Public Module mdlSPAN
                 d1 = -1 * dANOV
                 d2 = 0
             End If
-            Dim gf As String = srcKey1
-            If gf = "MINIFTY" OrElse gf = "DEFTY" Then gf = "NIFTY"
+            Dim sSOMContract As String = srcKey1
+            If sSOMContract = "MINIFTY" OrElse sSOMContract = "DEFTY" Then sSOMContract = "NIFTY"
 
-            If bLongInDeepOTM AndAlso g_htContractDetails.ContainsKey(gf) Then
-                Dim CD As ContractDetails = g_htContractDetails(gf)
+            If bLongInDeepOTM AndAlso g_htContractDetails.ContainsKey(sSOMContract) Then
+                Dim CD As ContractDetails = g_htContractDetails(sSOMContract)
                 dSOM = CD.SOM * iSOMShort * -1
             End If
             m_sbLog.Append(d1 & "," & d2 & "," & dANOV & "," & dSOM & ",")

@@ -1324,11 +1324,11 @@ Public Module mdlFNORMS
     ''' <remarks></remarks>
     Public Function CalcSPANMCX(ByVal dt As DataTable, Optional ByVal bHedge As Boolean = False) As SPANItems
         Dim SPANInt As New SPANItems
-        Dim para1 As Integer = 0
+        Dim iLine As Integer = 0
         Dim seg As ExchSegment = ExchSegment.MCX
         Dim iRow As Integer
         Try
-            para1 = 1
+            iLine = 1
             Dim dicAN_ov As New SortedDictionary(Of String, Double)
             Dim sContractName As String = ""                    'VariableContractName -> sContractName
             Dim IDetails(15) As Double
@@ -1356,18 +1356,18 @@ Public Module mdlFNORMS
 
             For iRow = 0 To dt.Rows.Count - 1
                 iQty = CInt(dt.Rows(iRow).Item("Qty"))
-                para1 = 2
+                iLine = 2
                 If seg = ExchSegment.NCDEX Then
                     iQty = Math.Abs(iQty)
                     iTotQty = iTotQty + iQty
                 End If
                 If Not iQty = 0 Then
                     sContractName = dt.Rows(iRow).Item("Contract").ToString.Trim
-                    para1 = 3
+                    iLine = 3
                     sOptVar = dt.Rows(iRow).Item("OptType").ToString
-                    para1 = 4
+                    iLine = 4
                     sExpiry = dt.Rows(iRow).Item("Expiry").ToString
-                    para1 = 5
+                    iLine = 5
                     If IsDate(dt.Rows(iRow).Item("Expiry")) Then
                         Dim date1 As DateTime
                         date1 = dt.Rows(iRow).Item("Expiry")
@@ -1383,22 +1383,22 @@ Public Module mdlFNORMS
                     End If
                     ' A zero strike for an option renders as ".00" and is not normalised here,
                     ' unlike in CalcSPAN.
-                    If sOptstrprice = "" Then sOptstrprice = "0" : para1 = 6
+                    If sOptstrprice = "" Then sOptstrprice = "0" : iLine = 6
                     If sContractName <> "" AndAlso sOptVar <> "" _
                     AndAlso sExpiry <> "" AndAlso iQty <> 0 Then
 
                         sWrkSymName = sContractName & sExpiry & sOptVar & sOptstrprice
                         RMArr = m_htRiskArrays(sWrkSymName)
-                        para1 = 8
+                        iLine = 8
 
                         If Not RMArr.RA Is Nothing Then
                             Dim sngRA() As Single = RMArr.RA
-                            para1 = 9
+                            iLine = 9
                             For k As Integer = 0 To sngRA.Length - 1
                                 '-----Storing rounded values to ensure that the premiums are equal to the sum of the PMs.
                                 IDetails(k) += iQty * Math.Round(sngRA(k), 2)
                             Next k
-                            para1 = 10
+                            iLine = 10
                             dDelta = iQty * RMArr.Delta
                             If seg = ExchSegment.MCX AndAlso (sOptVar = "C" OrElse sOptVar = "P") Then
                                 sExpiry = GetUndExp(sContractName, sExpiry)
@@ -1411,7 +1411,7 @@ Public Module mdlFNORMS
                                 dicAN_ov.Add(sExpiry, dDelta)
                             End If
 
-                            para1 = 11
+                            iLine = 11
                             If sOptVar = "C" Or sOptVar = "P" Then
                                 dTotalSOM = dTotalSOM + (Math.Round(RMArr.ANOV, 2) * iQty * -1)
                                 If iQty < 0 AndAlso Not bLongIsHigher Then bLongIsHigher = True
@@ -1423,7 +1423,7 @@ Public Module mdlFNORMS
                             Else
                                 bAllHedgeFlag = False
                             End If
-                            para1 = 12
+                            iLine = 12
                             If iNetShortTotal < 0 And iNetLongTotal > 0 Then bAllHedgeFlag = False
                         End If
                     End If
@@ -1431,7 +1431,7 @@ Public Module mdlFNORMS
             Next
             '	Compute the MgnPoint Delta based on Net Exposure
             dAllCtrSpanTot = Math.Round(GetMax(IDetails) + 0.001, 0)
-            para1 = 13
+            iLine = 13
             If bHedge Then dAllCtrSpanTot = 0
             If seg = ExchSegment.NCDEX Then
                 If dt.Rows.Count > 1 Then dInterMonSpan = Math.Round(CalcIMSpreadNCDEX(dt, Divide(dAllCtrSpanTot, iTotQty)) + 0.001, 0)
@@ -1441,13 +1441,13 @@ Public Module mdlFNORMS
                 dInterMonSpan = Math.Round(CalcInterMonSpread(sContractName, dicAN_ov) + 0.001, 0)
             End If
 
-            para1 = 14
+            iLine = 14
             If bAllHedgeFlag AndAlso dAllCtrSpanTot + dInterMonSpan > -1 * dTotalSOM AndAlso dTotalSOM < 0 Then
                 dAllCtrSpanTot = -1 * dTotalSOM
                 dInterMonSpan = 0
             End If
 
-            para1 = 15
+            iLine = 15
             sFinalExpiry = sContractName
             If sFinalExpiry = "MINIFTY" OrElse sFinalExpiry = "DEFTY" Then sFinalExpiry = "NIFTY"
             If bLongIsHigher AndAlso m_htContractDetails.ContainsKey(sFinalExpiry) Then
@@ -1455,7 +1455,7 @@ Public Module mdlFNORMS
                 dSOM = SysContDetails.SOM * iNetShortTotal * -1
             End If
 
-            para1 = 16
+            iLine = 16
             If dAllCtrSpanTot + dInterMonSpan < dSOM Then
                 dAllCtrSpanTot = dSOM
                 dInterMonSpan = 0
@@ -1470,7 +1470,7 @@ Public Module mdlFNORMS
             Else
                 dTotSPANMgn = dAllCtrSpanTot + dInterMonSpan
             End If
-            para1 = 17
+            iLine = 17
             SPANInt.SPAN = dTotSPANMgn
             SPANInt.ANOV = dTotalSOM
 
@@ -1492,7 +1492,7 @@ Public Module mdlFNORMS
                     End If
                     sb.AppendLine()
                 Next
-                sb.Append("iLine at this time is ").Append(para1).Append("; iRow at this time is ").Append(iRow)
+                sb.Append("iLine at this time is ").Append(iLine).Append("; iRow at this time is ").Append(iRow)
                 m_OOMLog.Add(sb.ToString())
             End If
         End Try

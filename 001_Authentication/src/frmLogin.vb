@@ -100,15 +100,15 @@ Public Class frmLogin
                 If m_UserType = eUserType.Server Then
                     .AddParameterToSQLCommand(SqlDbType.Int, "@ServerType", sServerType, ParameterDirection.Input)
                 End If
-                Dim DBLOader As DataTable = .GetDataTableFromSP(g_sAuthConn)
-                If IsNothing(DBLOader) = False Then
-                    If DBLOader.Rows.Count >= 1 Then
+                Dim dtAuth As DataTable = .GetDataTableFromSP(g_sAuthConn)
+                If IsNothing(dtAuth) = False Then
+                    If dtAuth.Rows.Count >= 1 Then
                         Dim oLoginAuth As New LoginAuth
-                        oLoginAuth.LoginStatus = CInt(DBLOader.Rows(0)("StatusCd"))
-                        oLoginAuth.LoginResult = CInt(DBLOader.Rows(0)("Action2Perform"))
+                        oLoginAuth.LoginStatus = CInt(dtAuth.Rows(0)("StatusCd"))
+                        oLoginAuth.LoginResult = CInt(dtAuth.Rows(0)("Action2Perform"))
                         oRetVal.oRetObject = oLoginAuth
                         oRetVal.bStatus = oLoginAuth.LoginResult <> eLoginResult.Failure
-                        If oLoginAuth.LoginStatus <> eLoginStatus.AllowLogin Then oRetVal.Msg = DBLOader.Rows(0)("remarks").ToString
+                        If oLoginAuth.LoginStatus <> eLoginStatus.AllowLogin Then oRetVal.Msg = dtAuth.Rows(0)("remarks").ToString
                     Else
                         oRetVal.Msg = ""
                         oRetVal.bStatus = False

@@ -90,7 +90,7 @@ Public Class frmLogin
             Call ErrorLog(ex)
         End Try
     End Sub
-    Private Function AuthenticateUser(ByVal sUserID As String, ByVal sPwd As String, ByVal sServerType As Integer) As FuncResponse
+    Private Function AuthenticateUser(ByVal sUserID As String, ByVal sPwd As String, ByVal iServerType As Integer) As FuncResponse
         Dim oRetVal As New FuncResponse
         Try
             With New clsADO
@@ -98,7 +98,7 @@ Public Class frmLogin
                 .AddParameterToSQLCommand(SqlDbType.VarChar, "@LoginId", sUserID, ParameterDirection.Input)
                 .AddParameterToSQLCommand(SqlDbType.VarChar, "@Password", sPwd, ParameterDirection.Input)
                 If m_UserType = eUserType.Server Then
-                    .AddParameterToSQLCommand(SqlDbType.Int, "@ServerType", sServerType, ParameterDirection.Input)
+                    .AddParameterToSQLCommand(SqlDbType.Int, "@ServerType", iServerType, ParameterDirection.Input)
                 End If
                 Dim dtAuth As DataTable = .GetDataTableFromSP(g_sAuthConn)
                 If IsNothing(dtAuth) = False Then

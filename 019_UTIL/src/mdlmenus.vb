@@ -38,14 +38,14 @@ Public Module mdlmenus
             'SrNo, FormNo, Menu, FormName, ParentID, Mandatory, ActiveFlag, isAdminMenu, AppID
 
             If oMenu.GetType Is GetType(ToolStripMenuItem) Then
-                Dim temp As ToolStripMenuItem = CType(oMenu, ToolStripMenuItem)
+                Dim oMenuItem As ToolStripMenuItem = CType(oMenu, ToolStripMenuItem)
                 Dim FormNo As String = "-1"
                 ' A Tag holding a DataRow gives FormNo -1. Any other Tag is written as its string
                 ' form.
-                If Not TypeOf temp.Tag Is DataRow Then
-                    FormNo = CStr(temp.Tag)
+                If Not TypeOf oMenuItem.Tag Is DataRow Then
+                    FormNo = CStr(oMenuItem.Tag)
                 End If
-                Dim oOwnerItem As ToolStripItem = temp.OwnerItem
+                Dim oOwnerItem As ToolStripItem = oMenuItem.OwnerItem
                 Dim iParentID As Integer = 0
                 Dim sOwnenItemName As String = ""
                 If Not IsNothing(oOwnerItem) Then
@@ -56,11 +56,11 @@ Public Module mdlmenus
                     sOwnenItemName = oOwnerItem.Name
                 End If
 
-                Dim sContent As String = iSrNo & "," & FormNo & "," & temp.Name & "," & temp.Text & "," & iParentID & "," & 0 & "," & 1 & "," & 0 & "," & iAppID & "," & 0
+                Dim sContent As String = iSrNo & "," & FormNo & "," & oMenuItem.Name & "," & oMenuItem.Text & "," & iParentID & "," & 0 & "," & 1 & "," & 0 & "," & iAppID & "," & 0
 
-                sContent = "{" & temp.Name & ", """ & temp.Name & """, " & FormNo & ", " & iParentID & "," & sOwnenItemName & "}"
+                sContent = "{" & oMenuItem.Name & ", """ & oMenuItem.Name & """, " & FormNo & ", " & iParentID & "," & sOwnenItemName & "}"
                 oClsFormMasterExcel.Add(sContent, 1)
-                sContent = "insert into formmaster(SrNo, FormNo, Menu, FormName, ParentID, Mandatory, ActiveFlag, isAdminMenu, AppID, Segment) values(" & iSrNo & "," & FormNo & ",'" & Replace(temp.Name, "'", "''") & "','" & Replace(temp.Text, "'", "''") & "'," & iParentID & "," & 0 & "," & 1 & "," & 0 & "," & iAppID & "," & 0 & ")"
+                sContent = "insert into formmaster(SrNo, FormNo, Menu, FormName, ParentID, Mandatory, ActiveFlag, isAdminMenu, AppID, Segment) values(" & iSrNo & "," & FormNo & ",'" & Replace(oMenuItem.Name, "'", "''") & "','" & Replace(oMenuItem.Text, "'", "''") & "'," & iParentID & "," & 0 & "," & 1 & "," & 0 & "," & iAppID & "," & 0 & ")"
                 oClsFormMasterExcel1.Add(sContent, 1)
 
                 iLevel = iLevel + 1
@@ -68,11 +68,11 @@ Public Module mdlmenus
                 ' is bumped before recursing, which numbers a parent ahead of its children, e.g.
                 ' File=1, File>Open=2, Edit=3.
                 iSrNo = iSrNo + 1
-                For i As Integer = 0 To temp.DropDownItems.Count - 1
+                For i As Integer = 0 To oMenuItem.DropDownItems.Count - 1
                     ' Only exact ToolStripMenuItem children are walked. Separators, other item
                     ' types and subclasses are skipped.
-                    If temp.DropDownItems(i).GetType Is GetType(ToolStripMenuItem) Then
-                        GetSubMenus1(temp.DropDownItems(i), iAppID, iLevel)
+                    If oMenuItem.DropDownItems(i).GetType Is GetType(ToolStripMenuItem) Then
+                        GetSubMenus1(oMenuItem.DropDownItems(i), iAppID, iLevel)
                     End If
                 Next
             End If

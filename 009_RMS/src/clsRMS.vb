@@ -407,7 +407,7 @@ Public Class clsRMS
 
     Public Function GetMktLot(ByVal sCont As String, ByVal sExch As String, ByVal sExchType As String) As Integer
         Try
-            Dim iTemp As Integer = 1
+            Dim iMktLot As Integer = 1
             ' The key is exchange, exchange type and contract joined by underscores, e.g. "N", "C"
             ' and "ABC" give "N_C_ABC".
             Dim sFullCont As String = sExch & "_" & sExchType & "_" & sCont
@@ -416,9 +416,9 @@ Public Class clsRMS
             ' A contract not in the table gets a lot size of 1. On an exception the function
             ' returns 0.
             If htScripDetails.Contains(sFullCont) = True Then
-                iTemp = Conv2Int(htScripDetails(sFullCont))
+                iMktLot = Conv2Int(htScripDetails(sFullCont))
             End If
-            Return iTemp
+            Return iMktLot
         Catch ex As Exception
             ErrorLog(ex)
         End Try

@@ -606,7 +606,6 @@ Public Class clsRMS
     Public Function IsOrderAllwd(ByVal iScripCode As UInteger, ByVal sClientCode As String, ByVal bSqOffOrd As Boolean) As Integer
         Dim objCmd As New ClassLibrary.clsADO
         Try
-            Dim iTemp As Integer = 0
             objCmd.BuildNewSQLCommand("Proc_IsOrderAllwd")
             objCmd.AddParameterToSQLCommand(SqlDbType.Char, "@ClientCode", sClientCode, ParameterDirection.Input)
             objCmd.AddParameterToSQLCommand(SqlDbType.Int, "@ScripCode", iScripCode, ParameterDirection.Input)
@@ -617,8 +616,7 @@ Public Class clsRMS
             ' The first column of the first row is the result. When there is no row, or an
             ' exception is raised, the function returns 0.
             If Not dtTable Is Nothing AndAlso dtTable.Rows.Count > 0 Then
-                iTemp = dtTable.Rows(0).Item(0)
-                Return iTemp
+                Return dtTable.Rows(0).Item(0)
             Else
                 dtTable = Nothing
             End If

@@ -408,7 +408,7 @@ Public Class frmPriviNexNormal
                 drNew("QTY") = Math.Abs(iQty)
                 drNew("DQ") = 0
                 drNew("PRO/CLI/WHS") = 2
-                drNew("ACNO") = sClientcode.ToString.Trim
+                drNew("ACNO") = sClientcode.Trim
                 drNew("Remarks") = ""
                 drNew("Order Number") = ""
                 ' Records the client's full original requirement, not the amount still left.

@@ -354,7 +354,7 @@ Partial Public Module mdlSPAN
                 Else
                     sClCdCol = dr.Item(sClCdColB).ToString
                 End If
-                Dim sT As String = "'" & dr.Item(sScripCol).ToString & "|" & sClCdCol.ToString & "'"
+                Dim sT As String = "'" & dr.Item(sScripCol).ToString & "|" & sClCdCol & "'"
                 If Not alFNOScrips.Contains(sT) Then
                     alFNOScrips.Add(sT)
                 End If

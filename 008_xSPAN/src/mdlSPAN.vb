@@ -344,17 +344,17 @@ Partial Public Module mdlSPAN
             Dim alFNOScrips As New ArrayList
             Dim dtFNO As DataTable
             Dim StartTime As Date = Now
-            Dim sClCdCol As String = ""
+            Dim sClCd As String = ""
 
             'populating arraylist with distinct scrips from current day deals
             For Each dr As DataRow In dt.Rows
                 'if clcode is blank, fetch from the s column
                 If dr.Item(sClCdColB).ToString = "" Then
-                    sClCdCol = dr.Item(sClCdColS).ToString
+                    sClCd = dr.Item(sClCdColS).ToString
                 Else
-                    sClCdCol = dr.Item(sClCdColB).ToString
+                    sClCd = dr.Item(sClCdColB).ToString
                 End If
-                Dim sT As String = "'" & dr.Item(sScripCol).ToString & "|" & sClCdCol & "'"
+                Dim sT As String = "'" & dr.Item(sScripCol).ToString & "|" & sClCd & "'"
                 If Not alFNOScrips.Contains(sT) Then
                     alFNOScrips.Add(sT)
                 End If

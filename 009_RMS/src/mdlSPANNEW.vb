@@ -337,7 +337,7 @@ Partial Public Module mdlSPANNEW
             Dim sArrayName, sContract As String
             Dim sExpiry As String
             Dim sStrike As String
-            Dim iOption As String
+            Dim sOptType As String
             Dim iQty As Integer
             Dim ARArray(15) As Double
             Dim infRes As Boolean = True
@@ -355,7 +355,7 @@ Partial Public Module mdlSPANNEW
                 iQty = dt.Rows(Index)("Qty")
                 If iQty <> 0 Then
                     sContract = dt.Rows(Index)("Contract").ToString.Trim
-                    iOption = dt.Rows(Index)("OptType").ToString.Trim
+                    sOptType = dt.Rows(Index)("OptType").ToString.Trim
                     sExpiry = dt.Rows(Index)("Expiry").ToString.Trim
                     ' An expiry of eight or more characters loses its last two, so a yyyyMMdd
                     ' value keeps yyyyMM; shorter values are kept whole.
@@ -372,11 +372,11 @@ Partial Public Module mdlSPANNEW
                     If sStrike = "" Or sStrike = "-0.01" Or sStrike = "-.01" Then
                         sStrike = "0"
                     End If
-                    If sContract <> "" And iOption <> "" And sExpiry <> "" And iQty <> 0 Then
+                    If sContract <> "" And sOptType <> "" And sExpiry <> "" And iQty <> 0 Then
                         ' For example, a call at strike 150 is looked up as contract + trimmed
                         ' expiry + "C" + "150.00". A zero strike gives "0" and a strike of 0.5
                         ' gives ".50".
-                        sArrayName = sContract & sExpiry & iOption & sStrike
+                        sArrayName = sContract & sExpiry & sOptType & sStrike
                         objRA = htRiskArrays(sArrayName)
                         If Not objRA.RA Is Nothing Then
                             arrRA = objRA.RA
@@ -397,7 +397,7 @@ Partial Public Module mdlSPANNEW
                                 IMS.Add(sExpiry, dblDelta)
                             End If
 
-                            If iOption = "C" Or iOption = "P" Then
+                            If sOptType = "C" Or sOptType = "P" Then
                                 dblANOV = dblANOV + (Math.Round(objRA.ANOV, 2) * iQty * -1)
                                 If iQty < 0 And SellFlag = False Then
                                     SellFlag = True
@@ -490,7 +490,7 @@ Partial Public Module mdlSPANNEW
             Dim iQty As Integer
             Dim sContract, sExpiry, sStrike As String
             Dim sngStrike As Single
-            Dim iOption As String
+            Dim sOptType As String
             Dim seg As xCommonStruct.Custom.ExchSegment
             Dim OpenLongQty, OpenShortQty As Integer
             Dim HedgedExp As HedgedExp
@@ -506,7 +506,7 @@ Partial Public Module mdlSPANNEW
             dt = dt.DefaultView.ToTable
             For Index As Integer = 0 To dt.Rows.Count - 1
                 sContract = dt.Rows(Index)("Contract").ToString.Trim
-                iOption = dt.Rows(Index)("OptType").ToString.Trim
+                sOptType = dt.Rows(Index)("OptType").ToString.Trim
                 sExpiry = dt.Rows(Index)("Expiry").ToString.Trim
                 sngStrike = Conv2Sng(dt.Rows(Index)("StrikePrice"))
                 If sngStrike = 0 Then
@@ -544,7 +544,7 @@ Partial Public Module mdlSPANNEW
                     fltExpMgn = 0
                 End If
 
-                If iOption = "C" Or iOption = "P" Then
+                If sOptType = "C" Or sOptType = "P" Then
                     If iQty < 0 Then
                         objSOM = htContractDetails(sContract)
                         If bLastRate4Exp Then
@@ -670,7 +670,7 @@ Partial Public Module mdlSPANNEW
             Dim iQty As Integer
             Dim sContract, sStrike As String
             Dim sngStrike As Single
-            Dim iOption As String
+            Dim sOptType As String
             Dim OpenLongQty, OpenShortQty As Integer
             Dim HedgedExp As HedgedExp
             Dim sKey, sArrayName As String
@@ -687,7 +687,7 @@ Partial Public Module mdlSPANNEW
             dt = dt.DefaultView.ToTable
             For Index As Integer = 0 To dt.Rows.Count - 1
                 sContract = dt.Rows(Index)("Contract").ToString.Trim
-                iOption = dt.Rows(Index)("OptType").ToString.Trim
+                sOptType = dt.Rows(Index)("OptType").ToString.Trim
                 seg = xHawkEyeStructures.Custom.GetSegment(dt.Rows(Index)("Exch").ToString.Trim, dt.Rows(Index)("ExchType").ToString.Trim)
                 Select Case seg
                     Case xCommonStruct.Custom.ExchSegment.NSE_CD, xCommonStruct.Custom.ExchSegment.BSE_CD
@@ -740,7 +740,7 @@ Partial Public Module mdlSPANNEW
                     fltExpMgn = 0
                 End If
 
-                If iOption = "C" Or iOption = "P" Then
+                If sOptType = "C" Or sOptType = "P" Then
                     If iQty < 0 Then
                         objSOM = htContractDetails(sContract)
                         If bLastRate4Exp Then
@@ -797,7 +797,7 @@ Partial Public Module mdlSPANNEW
             Next
             ' Uses the segment and option type of the last row after the OptType sort. It runs
             ' before futures exposure is added, so only the option part is tripled.
-            If seg = xCommonStruct.Custom.ExchSegment.BSE_CD AndAlso (iOption = "C" OrElse iOption = "P") Then
+            If seg = xCommonStruct.Custom.ExchSegment.BSE_CD AndAlso (sOptType = "C" OrElse sOptType = "P") Then
                 dblExp = dblExp * 3
             End If
             If htHedged.Count > 0 Then

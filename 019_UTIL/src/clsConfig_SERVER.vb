@@ -110,12 +110,12 @@ Public Class clsConfig_SERVER
             ' A missing or zero port falls back to 5055. The result is written back, so reading
             ' this property also persists the default. For example, an empty value reads as 0, and
             ' 5055 is then stored and returned.
-            Dim sValue As Integer = Conv2Int(ReadValue(cWEBAPI_PORT))
-            If sValue = 0 Then sValue = 5055
+            Dim iPort As Integer = Conv2Int(ReadValue(cWEBAPI_PORT))
+            If iPort = 0 Then iPort = 5055
 
-            WriteValue(cWEBAPI_PORT, sValue.ToString)
+            WriteValue(cWEBAPI_PORT, iPort.ToString)
 
-            Return sValue
+            Return iPort
         End Get
         Set(ByVal value As Integer)
             WriteValue(cWEBAPI_PORT, value.ToString)

@@ -598,23 +598,23 @@ Public Module mdlFNORMS
         Try
 
             Dim dtDistinctContracts As DataTable = dt.DefaultView.ToTable(True, "Contract")
-            Dim MTH() As FNOMargin
-            ReDim MTH(dtDistinctContracts.Rows.Count - 1)
+            Dim arrMgn() As FNOMargin
+            ReDim arrMgn(dtDistinctContracts.Rows.Count - 1)
             For iCtr As Integer = 0 To dtDistinctContracts.Rows.Count - 1
                 Dim r() As System.Data.DataRow
 
                 r = dt.Select("Contract='" & dtDistinctContracts.Rows(iCtr).Item("Contract").ToString & "'", "OptType ASC")
-                MTH(iCtr) = CalcMCXAddSpeclTendMgn1(r, bLastRate4Exp)
+                arrMgn(iCtr) = CalcMCXAddSpeclTendMgn1(r, bLastRate4Exp)
             Next
 
-            Dim MTOP As New FNOMargin
+            Dim oMgn As New FNOMargin
 
-            For iCtr As Integer = 0 To MTH.Length - 1
-                MTOP.AddMgn += MTH(iCtr).AddMgn
-                MTOP.SpecialMgn += MTH(iCtr).SpecialMgn
-                MTOP.TenderMgn += MTH(iCtr).TenderMgn
+            For iCtr As Integer = 0 To arrMgn.Length - 1
+                oMgn.AddMgn += arrMgn(iCtr).AddMgn
+                oMgn.SpecialMgn += arrMgn(iCtr).SpecialMgn
+                oMgn.TenderMgn += arrMgn(iCtr).TenderMgn
             Next
-            Return MTOP
+            Return oMgn
         Catch ex As Exception
             ErrorLog(ex)
         End Try

@@ -81,7 +81,7 @@ Public Module mdlCommon
             Dim ScripCode As UInteger
             Dim Underlying As String
             Dim ScripName As String
-            Dim MDE As Integer
+            Dim iMultiplier As Integer
             Dim Cntr As Integer
 
             m_oclsADO.BuildNewSQLCommand("Proc_getScrip2Memory")
@@ -91,7 +91,7 @@ Public Module mdlCommon
                     ScripCode = Conv2UInt(m_objDT.Rows(Cntr).Item("ScripCode"))
                     ' Trimmed and upper-cased here, so lookups must use the same normalised form.
                     Underlying = m_objDT.Rows(Cntr).Item("Underlying").ToString.ToUpper.Trim
-                    MDE = Conv2Int(m_objDT.Rows(Cntr).Item("Multiplier"))
+                    iMultiplier = Conv2Int(m_objDT.Rows(Cntr).Item("Multiplier"))
                     ScripName = m_objDT.Rows(Cntr).Item("Name").ToString.ToUpper.Trim
 
                     ' On a duplicate scrip code the first row wins.
@@ -101,7 +101,7 @@ Public Module mdlCommon
                         htScripMasterDetails.Add(ScripCode, Underlying.Substring(0, Min(Underlying.Length, 15)))
                     End If
                     If Not htScripDetails.Contains(ScripName) Then
-                        htScripDetails.Add(ScripName, MDE)
+                        htScripDetails.Add(ScripName, iMultiplier)
                     End If
                 Next
             End If

@@ -104,9 +104,9 @@ Partial Public Module mdlSPAN
                                     iQty = Math.Abs(iQty)                      '1-28-2014
                                 End If
                             End If
-                            Dim FAS As Single() = RA.RA
+                            Dim sngRA As Single() = RA.RA
                             For k As Integer = 0 To dSCAN.Length - 1
-                                dSCAN(k) += (iQty * Math.Round(FAS(k), 2))
+                                dSCAN(k) += (iQty * Math.Round(sngRA(k), 2))
                             Next
                             Dim fImpact As Single = iQty * RA.Delta
                             ' Net delta is kept per expiry string. It is used only by
@@ -263,9 +263,9 @@ Partial Public Module mdlSPAN
                                     iQty = Math.Abs(iQty)                      '1-28-2014
                                 End If
                             End If
-                            Dim FAS As Single() = RA.RA
-                            For k As Integer = 0 To FAS.Length - 1
-                                dSCAN(k) += (iQty * Math.Round(FAS(k), 2))
+                            Dim sngRA As Single() = RA.RA
+                            For k As Integer = 0 To sngRA.Length - 1
+                                dSCAN(k) += (iQty * Math.Round(sngRA(k), 2))
                             Next
                             Dim fImpact As Single = iQty * RA.Delta
 

@@ -51,14 +51,14 @@ Public Class frmPriviNexNormal
     Public Sub CreateMaalFodoNormal(ByVal sPercent As String, ByVal sCreatedBy As String)
         Try
 
-            Dim ods As clsADO = New clsADO
+            Dim oclsADO As clsADO = New clsADO
             Dim dtViolatedClient As DataTable
             Dim oFinalPass As ArrayList
-            ods.BuildNewSQLCommand("Proc_GetClientsNetMargin4Privinex")
+            oclsADO.BuildNewSQLCommand("Proc_GetClientsNetMargin4Privinex")
             ' Empty or non-numeric percent text throws here. The error is logged at the catch
             ' below and no file is made.
-            ods.AddParameterToSQLCommand(SqlDbType.Int, "@RiskPer", CInt(sPercent), ParameterDirection.Input)
-            dtViolatedClient = ods.GetDataTableFromSP(m_sConnStr)
+            oclsADO.AddParameterToSQLCommand(SqlDbType.Int, "@RiskPer", CInt(sPercent), ParameterDirection.Input)
+            dtViolatedClient = oclsADO.GetDataTableFromSP(m_sConnStr)
 
 
             'Create Violation File

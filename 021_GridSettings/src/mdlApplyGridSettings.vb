@@ -99,11 +99,11 @@ Public Module mdlApplyGridSettings
             ErrorLog(ex)
         End Try
     End Sub
-    Private Sub SetGridStyle(ByRef grid1 As c1flexgrid, ByVal sStyle As String, ByVal cs As clsGridSettings.CellStyle)
+    Private Sub SetGridStyle(ByRef cfg As c1flexgrid, ByVal sStyle As String, ByVal cs As clsGridSettings.CellStyle)
         Try
             ' Style names the grid does not define are skipped silently.
-            If Not (grid1.Styles(sStyle) Is Nothing) Then
-                With grid1.Styles(sStyle)
+            If Not (cfg.Styles(sStyle) Is Nothing) Then
+                With cfg.Styles(sStyle)
                     .BackColor = cs.BackColor
                     .ForeColor = cs.ForeColor
                     .Border.Width = cs.Border.Width

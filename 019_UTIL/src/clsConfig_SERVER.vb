@@ -102,7 +102,7 @@ Public Class clsConfig_SERVER
     Public ReadOnly Property ShowWebAPI() As Boolean
         Get
             ' Only an exact "Y" counts as on. "y", "Yes" or an empty value read as False.
-            Return (ReadValue(CSHOWWEBAPI).ToString = "Y")
+            Return (ReadValue(CSHOWWEBAPI) = "Y")
         End Get
     End Property
     Public Property WEBAPI_PORT() As Integer
@@ -141,7 +141,7 @@ Public Class clsConfig_SERVER
 
     Public ReadOnly Property AutoStartServer() As Boolean
         Get
-            Return (ReadValue(cAUTOSTARTSERVER).ToString = "Y")
+            Return (ReadValue(cAUTOSTARTSERVER) = "Y")
         End Get
     End Property
     ''' <summary>
@@ -426,7 +426,7 @@ Public Class clsConfig_SERVER
 
     Public Property NotifierisActive() As Boolean
         Get
-            Return (ReadValue(cNOTIFIERISACTIVE).ToString = "Y")
+            Return (ReadValue(cNOTIFIERISACTIVE) = "Y")
         End Get
         Set(ByVal value As Boolean)
             WriteValue(cNOTIFIERISACTIVE, Conv2Str(IIf(value, "Y", "N")))
@@ -460,7 +460,7 @@ Public Class clsConfig_SERVER
     End Property
     Public ReadOnly Property WriteDBLog() As Boolean
         Get
-            Return (ReadValue(CWRITEDBLOG).ToString = "Y")
+            Return (ReadValue(CWRITEDBLOG) = "Y")
         End Get
     End Property
     Public ReadOnly Property DB_PROCESSDBREQUEST() As Boolean
@@ -469,7 +469,7 @@ Public Class clsConfig_SERVER
             ' Otherwise only "Y" turns them on. IIf yields either the string "true" or a Boolean,
             ' and ToString turns the Boolean into "True" or "False" before Conv2Bool. Both IIf
             ' arms are evaluated, so the key is read twice.
-            Return Conv2Bool(IIf(ReadValue(cDB_PROCESSDBREQUEST).ToString = "", "true", ReadValue(cDB_PROCESSDBREQUEST).ToString = "Y").ToString)
+            Return Conv2Bool(IIf(ReadValue(cDB_PROCESSDBREQUEST) = "", "true", ReadValue(cDB_PROCESSDBREQUEST) = "Y").ToString)
         End Get
     End Property
 

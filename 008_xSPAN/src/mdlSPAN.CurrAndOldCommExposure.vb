@@ -21,18 +21,18 @@ Partial Public Module mdlSPAN
             Dim nCall As Integer, nPut As Integer, sContract As String, sExpiry As String, sStrike As String
             Dim sOptType As String
             Dim lExp As Double = 0
-            Dim e As Integer
+            Dim iRow As Integer
             Dim nQty As Integer
             Dim lcurrMin As Single
             Dim lCurrexpmin As Single
             Dim td As ContractDetails
 
-            For e = 0 To dt.Rows.Count - 1
-                sContract = dt.Rows(e)("Contract").ToString
-                sOptType = dt.Rows(e)("OptType").ToString
-                sExpiry = dt.Rows(e)("Expiry").ToString
-                sStrike = dt.Rows(e)("StrikePrice").ToString
-                nQty = dt.Rows(e)("Qty")
+            For iRow = 0 To dt.Rows.Count - 1
+                sContract = dt.Rows(iRow)("Contract").ToString
+                sOptType = dt.Rows(iRow)("OptType").ToString
+                sExpiry = dt.Rows(iRow)("Expiry").ToString
+                sStrike = dt.Rows(iRow)("StrikePrice").ToString
+                nQty = dt.Rows(iRow)("Qty")
 
                 Dim td1 As ContractDetails
                 Dim sRiskArray() As String
@@ -79,7 +79,7 @@ Partial Public Module mdlSPAN
                     If nQty < 0 Then
                         td = g_htContractDetails.Item(sContract)
                         If bLastRate4Exp = True Then
-                            lExp = lExp + (-1 * nQty * Conv2Sng(dt.Rows(e).Item("LastRate")) * lCurrexpmin)
+                            lExp = lExp + (-1 * nQty * Conv2Sng(dt.Rows(iRow).Item("LastRate")) * lCurrexpmin)
                         Else
                             lExp = lExp + (-1 * nQty * td.Price * lCurrexpmin)
                         End If
@@ -120,7 +120,7 @@ Partial Public Module mdlSPAN
                         heQty.Qty = heQty.OrgQty
 
                         If bLastRate4Exp = True Then
-                            heQty.OrgPrice = Conv2Sng(dt.Rows(e).Item("LastRate"))
+                            heQty.OrgPrice = Conv2Sng(dt.Rows(iRow).Item("LastRate"))
                         Else
                             heQty.OrgPrice = oRad.Price
                         End If
@@ -131,7 +131,7 @@ Partial Public Module mdlSPAN
                         he.Qty = nQty
 
                         If bLastRate4Exp = True Then
-                            he.OrgPrice = Conv2Sng(dt.Rows(e).Item("LastRate"))
+                            he.OrgPrice = Conv2Sng(dt.Rows(iRow).Item("LastRate"))
                         Else
                             he.OrgPrice = oRad.Price
                         End If
@@ -233,14 +233,14 @@ Partial Public Module mdlSPAN
             Dim slHedgedOption As Collections.SortedList = New Collections.SortedList
             Dim nCall As Integer, nPut As Integer, sContract As String, sExpiry As String, sKey As String
             Dim lExp As Double = 0
-            Dim e As Integer
+            Dim iRow As Integer
             Dim nQty As Integer
             Dim nMatchedIndex As Integer
             Dim lMIN As Single, lADN As Single, lADX As Single, lPREX As Single, lRate As Single, lPCMM As Single
             Dim lPCMP As Single
 
-            For e = 0 To dt.Rows.Count - 1
-                Dim oRow As DataRow = dt.Rows(e)
+            For iRow = 0 To dt.Rows.Count - 1
+                Dim oRow As DataRow = dt.Rows(iRow)
 
                 sContract = oRow.Item("Contract").ToString
                 sExpiry = oRow.Item("Expiry").ToString

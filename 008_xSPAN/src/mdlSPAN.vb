@@ -51,9 +51,9 @@ Partial Public Module mdlSPAN
             Next
 
             sStep &= ",Step2"
-            ' With no input rows, e is -1. aF is then an empty array and sCond is an empty string.
-            Dim e As Int32 = alFNOScrips.Count - 1
-            Dim aF(e) As String
+            ' With no input rows, iLast is -1. aF is then an empty array and sCond is an empty string.
+            Dim iLast As Int32 = alFNOScrips.Count - 1
+            Dim aF(iLast) As String
             alFNOScrips.CopyTo(aF)
             Dim sCond As String = String.Join(",", aF)
             Dim sCond2 As New String("")
@@ -65,7 +65,7 @@ Partial Public Module mdlSPAN
                 sCond2 = sCond
                 '''''''''''''''''''''''''''''''''''''''''''
                 '' replace clcode for new symbols aliased in NSECM and MCXCM 
-                For i As Integer = 0 To e
+                For i As Integer = 0 To iLast
                     If g_htScripMaster.Count > 0 Then aF(i) = aF(i).ToUpper
                     For Each item As DictionaryEntry In g_htScripMaster
                         ' The key is matched with its leading quote and trailing "|", so only a whole
@@ -361,8 +361,8 @@ Partial Public Module mdlSPAN
             Next
 
             sStep &= ",Step2"
-            Dim e As Int32 = alFNOScrips.Count - 1
-            Dim aF(e) As String
+            Dim iLast As Int32 = alFNOScrips.Count - 1
+            Dim aF(iLast) As String
             alFNOScrips.CopyTo(aF)
             Dim sCond As String = String.Join(",", aF)
             Dim sCond2 As New String("")
@@ -372,7 +372,7 @@ Partial Public Module mdlSPAN
             sCond2 = sCond
             '''''''''''''''''''''''''''''''''''''''''''
             '' replace clcode for new symbols aliased in NSECM and MCXCM 
-            For i As Integer = 0 To e
+            For i As Integer = 0 To iLast
                 If g_htScripMaster.Count > 0 Then aF(i) = aF(i).ToUpper
                 For Each item As DictionaryEntry In g_htScripMaster
                     If aF(i).StartsWith("'" & item.Key.ToString.Trim & "|", StringComparison.Ordinal) Then

@@ -2365,9 +2365,9 @@ Public Module mdlFNORMS
                             Dim arrAllContDets(htContractDetails.Count - 1) As String
                             htContractDetails.Keys.CopyTo(arrAllContDets, 0)
                             If htContractDetails.ContainsKey(sSpdConfigurationKey) Then
-                                Dim s As ContractDetails = htContractDetails(sSpdConfigurationKey)
-                                N.IMSpread = N.IMSpread + Conv2Sng(s.IntraSpreads * iHedgedQty)
-                                dSpread += Conv2Sng(s.IntraSpreads * iHedgedQty)
+                                Dim CD As ContractDetails = htContractDetails(sSpdConfigurationKey)
+                                N.IMSpread = N.IMSpread + Conv2Sng(CD.IntraSpreads * iHedgedQty)
+                                dSpread += Conv2Sng(CD.IntraSpreads * iHedgedQty)
                             End If
                             'update the object properties in the sortedlist
                             slHedgedExp(slHedgedExp.GetKey(iCtr)) = N

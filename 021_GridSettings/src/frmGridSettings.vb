@@ -123,7 +123,7 @@ Public Class frmGridSettings
     ''' This is wired to the form and to each focusable control, so Escape works wherever the focus
     ''' is.
     ''' </summary>
-    Private Sub KeyPress1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress, _
+    Private Sub frm_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress, _
                             btnOk.KeyPress, btnCancel.KeyPress, btnApply.KeyPress, btnBodyBackColor.KeyPress, btnBodyForeColor.KeyPress, _
                             btnBodyFont.KeyPress, chkPreview.KeyPress, btnReset.KeyPress, cmbResizing.KeyPress, _
                             btnHeaderBackColor.KeyPress, btnHeaderForeColor.KeyPress, c1fgGrid.KeyPress, btnDnColor.KeyPress, _

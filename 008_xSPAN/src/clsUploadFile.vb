@@ -205,7 +205,7 @@ Public Class clsUploadFile
                             ' Cuts the value to the column length and drops trailing spaces.
                             ' Padding to length+1 keeps Remove in range for short values. For
                             ' length 5, "ABCDEFG" gives "ABCDE" and "AB" gives "AB".
-                            objDataRow(i) = strRow(i).ToString.PadRight(nSepPos + 1).Remove(nSepPos).TrimEnd
+                            objDataRow(i) = strRow(i).PadRight(nSepPos + 1).Remove(nSepPos).TrimEnd
                         Case "datetime"
                             objDataRow(i) = strRow(i)
                         Case "numeric"

@@ -191,7 +191,7 @@ Public Class clsUploadFile
             ' IgnoreFirstLine is set, the header line is skipped too.
             For j As Integer = IIf(m_bIgnoreFirstLine, 1, 0) To sLine.GetUpperBound(0) - 1
                 Dim strRow() As String
-                Dim nSepPos As Integer
+                Dim nColLen As Integer
                 strRow = Split(sLine(j), m_sSplitBy)
                 objDataRow = dt.NewRow
                 For i As Integer = 0 To strRow.GetUpperBound(0)
@@ -201,11 +201,11 @@ Public Class clsUploadFile
                     objRowStruct = CType(htTblStruct(dt.Columns(i).ColumnName.ToUpper()), Object())
                     Select Case objRowStruct(0).ToString()
                         Case "varchar", "char"
-                            nSepPos = CType(objRowStruct(1), Integer)
+                            nColLen = CType(objRowStruct(1), Integer)
                             ' Cuts the value to the column length and drops trailing spaces.
                             ' Padding to length+1 keeps Remove in range for short values. For
                             ' length 5, "ABCDEFG" gives "ABCDE" and "AB" gives "AB".
-                            objDataRow(i) = strRow(i).PadRight(nSepPos + 1).Remove(nSepPos).TrimEnd
+                            objDataRow(i) = strRow(i).PadRight(nColLen + 1).Remove(nColLen).TrimEnd
                         Case "datetime"
                             objDataRow(i) = strRow(i)
                         Case "numeric"

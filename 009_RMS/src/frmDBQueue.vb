@@ -63,8 +63,8 @@ Public Class frmDBQueue
             ' One-shot timer: the first query fires after 60 s, and each run re-arms it, so there
             ' is no fixed period.
             m_timer = New System.Threading.Timer(AddressOf GetTrdMismatch, Nothing, m_interval, Timeout.Infinite)
-            Dim m_oConnStr As New clsConnStr
-            m_sConnStr = m_oConnStr.GetConnectionString(System.Windows.Forms.Application.StartupPath & "\xHawkeye.udl")
+            Dim oConnStr As New clsConnStr
+            m_sConnStr = oConnStr.GetConnectionString(System.Windows.Forms.Application.StartupPath & "\xHawkeye.udl")
         Catch ex As Exception
             Call ClassLibrary.ErrorLog(ex)
         End Try
@@ -92,10 +92,10 @@ Public Class frmDBQueue
                 Try
                 m_Count += 1
                 Me.lblMismatch.Text = "Fired Query. Count = " & m_Count
-                Dim m_oADO As New clsADO
+                Dim oADO As New clsADO
                 Dim dt As DataTable
-                m_oADO.BuildNewSQLCommand("PROC_HawkEyeMismatchCount")
-                dt = m_oADO.GetDataTableFromSP(m_sConnStr)
+                oADO.BuildNewSQLCommand("PROC_HawkEyeMismatchCount")
+                dt = oADO.GetDataTableFromSP(m_sConnStr)
                 ' A null or empty result leaves the previous count on screen.
                 If Not dt Is Nothing AndAlso dt.Rows.Count > 0 Then
                     Me.lblMismatchQ.Text = Conv2Str(dt.Rows(0).Item(0))

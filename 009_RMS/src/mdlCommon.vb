@@ -23,7 +23,7 @@ Public Module mdlCommon
     Private Sub Underlying2MemoryNEw(ByVal state As Object)
         Try
             htUnderlyingDetails.Clear()
-            Dim m_oclsADO As New clsADO
+            Dim oclsADO As New clsADO
             Dim sSQL As String
 
             sSQL = "SELECT s.scripcode,rtrim(ltrim(name)) + CASE WHEN EXCH='M' AND ExchType='M' THEN '_4' ELSE CASE WHEN Exch='N' AND ExchType='M' THEN '_6' ELSE '' END END Name, " & _
@@ -35,23 +35,23 @@ Public Module mdlCommon
                     "s.Price_Numerator / s.Price_Denominator PDE,s.General_Numerator /s.General_Denominator GND  ,mktlot lot_Size from  " & _
                     "scripmasterNCDEX s with(nolock)   "
 
-            Dim m_objDT As DataTable
+            Dim objDT As DataTable
 
-            m_oclsADO.BuildNewSQLCommand("Proc_UnderlyingContracts")
-            m_objDT = m_oclsADO.GetDataTableFromSP(g_sConnStr)
+            oclsADO.BuildNewSQLCommand("Proc_UnderlyingContracts")
+            objDT = oclsADO.GetDataTableFromSP(g_sConnStr)
             ' If the procedure returns no rows, the table stays empty after the Clear above.
-            If Not m_objDT Is Nothing AndAlso m_objDT.Rows.Count > 0 Then
+            If Not objDT Is Nothing AndAlso objDT.Rows.Count > 0 Then
                 Dim iCntr As Integer
 
-                For iCntr = 0 To m_objDT.Rows.Count - 1
+                For iCntr = 0 To objDT.Rows.Count - 1
                         ' Keys are upper-cased, so the first row for a name wins in any letter
                         ' case and later duplicates are skipped.
-                        If Not (htUnderlyingDetails.Contains(m_objDT.Rows(iCntr).Item("name").ToString.ToUpper)) Then
+                        If Not (htUnderlyingDetails.Contains(objDT.Rows(iCntr).Item("name").ToString.ToUpper)) Then
                             Dim objScripDetail As New UnderlyingDetails
 
-                            objScripDetail.PDE = Conv2Sng(m_objDT.Rows(iCntr).Item("PDE"))
+                            objScripDetail.PDE = Conv2Sng(objDT.Rows(iCntr).Item("PDE"))
 
-                            objScripDetail.GND = Conv2Sng(m_objDT.Rows(iCntr).Item("GND"))
+                            objScripDetail.GND = Conv2Sng(objDT.Rows(iCntr).Item("GND"))
 
                             ' A zero PDE or GND is stored as 1, so the stored factor is never
                             ' zero.
@@ -62,7 +62,7 @@ Public Module mdlCommon
                                 objScripDetail.GND = 1
                             End If
 
-                            htUnderlyingDetails.Add(m_objDT.Rows(iCntr).Item("name").ToString.ToUpper, objScripDetail)
+                            htUnderlyingDetails.Add(objDT.Rows(iCntr).Item("name").ToString.ToUpper, objScripDetail)
 
                         End If
                 Next
@@ -76,23 +76,23 @@ Public Module mdlCommon
         Try
             htScripMasterDetails.Clear()
 
-            Dim m_oclsADO As New clsADO
-            Dim m_objDT As DataTable
+            Dim oclsADO As New clsADO
+            Dim objDT As DataTable
             Dim ScripCode As UInteger
             Dim Underlying As String
             Dim ScripName As String
             Dim iMultiplier As Integer
             Dim Cntr As Integer
 
-            m_oclsADO.BuildNewSQLCommand("Proc_getScrip2Memory")
-            m_objDT = m_oclsADO.GetDataTableFromSP(g_sConnStr)
-            If Not IsNothing(m_objDT) AndAlso m_objDT.Rows.Count > 0 Then
-                For Cntr = 0 To m_objDT.Rows.Count - 1
-                    ScripCode = Conv2UInt(m_objDT.Rows(Cntr).Item("ScripCode"))
+            oclsADO.BuildNewSQLCommand("Proc_getScrip2Memory")
+            objDT = oclsADO.GetDataTableFromSP(g_sConnStr)
+            If Not IsNothing(objDT) AndAlso objDT.Rows.Count > 0 Then
+                For Cntr = 0 To objDT.Rows.Count - 1
+                    ScripCode = Conv2UInt(objDT.Rows(Cntr).Item("ScripCode"))
                     ' Trimmed and upper-cased here, so lookups must use the same normalised form.
-                    Underlying = m_objDT.Rows(Cntr).Item("Underlying").ToString.ToUpper.Trim
-                    iMultiplier = Conv2Int(m_objDT.Rows(Cntr).Item("Multiplier"))
-                    ScripName = m_objDT.Rows(Cntr).Item("Name").ToString.ToUpper.Trim
+                    Underlying = objDT.Rows(Cntr).Item("Underlying").ToString.ToUpper.Trim
+                    iMultiplier = Conv2Int(objDT.Rows(Cntr).Item("Multiplier"))
+                    ScripName = objDT.Rows(Cntr).Item("Name").ToString.ToUpper.Trim
 
                     ' On a duplicate scrip code the first row wins.
                     If Not htScripMasterDetails.Contains(ScripCode) Then

@@ -1968,11 +1968,11 @@ Public Module mdlFNORMS
                 dMonthlySpan += kvp.Value   'Broken Spd MTHs * Spd lot
             Next
             If sContract = "MINIFTY" Then sContract = "NIFTY"
-            Dim m_dictPDE As Single = 1
+            Dim sngPDE As Single = 1
             If m_htUnderlyingDetails.Contains(sContract.ToUpper) Then
                 Dim USD As New UnderlyingDetails
                 USD = m_htUnderlyingDetails(sContract.ToUpper)
-                m_dictPDE = USD.PDE
+                sngPDE = USD.PDE
             End If
 
             Dim d As Double = 0
@@ -1983,10 +1983,10 @@ Public Module mdlFNORMS
                     m_htContractDetails.Keys.CopyTo(sContDescA, 0)
                     If m_htContractDetails.ContainsKey(sCSKey) Then
                         Dim SysCont As ContractDetails = m_htContractDetails(sCSKey)
-                        d += SysCont.IntraSpreads * m_dictPDE * kvp.Value
+                        d += SysCont.IntraSpreads * sngPDE * kvp.Value
                     ElseIf m_htContractDetails.ContainsKey(sContract) Then
                         Dim SysCont As ContractDetails = m_htContractDetails(sContract)
-                        d += SysCont.IntraSpreads * m_dictPDE * kvp.Value
+                        d += SysCont.IntraSpreads * sngPDE * kvp.Value
                     End If
                 Next
             End If

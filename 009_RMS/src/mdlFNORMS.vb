@@ -1970,9 +1970,9 @@ Public Module mdlFNORMS
             If sContract = "MINIFTY" Then sContract = "NIFTY"
             Dim sngPDE As Single = 1
             If m_htUnderlyingDetails.Contains(sContract.ToUpper) Then
-                Dim USD As New UnderlyingDetails
-                USD = m_htUnderlyingDetails(sContract.ToUpper)
-                sngPDE = USD.PDE
+                Dim objUD As New UnderlyingDetails
+                objUD = m_htUnderlyingDetails(sContract.ToUpper)
+                sngPDE = objUD.PDE
             End If
 
             Dim d As Double = 0
@@ -2257,9 +2257,9 @@ Public Module mdlFNORMS
                 '''''Underlying Factor Multiplication=====ClientPDE/Lotsize
                 Dim iMDUnd As Single = 1
                 If htUnderlyingDetails.Contains(sContract.ToUpper) Then
-                    Dim USD As New UnderlyingDetails
-                    USD = htUnderlyingDetails(sContract.ToUpper)
-                    iMDUnd = USD.PDE
+                    Dim objUD As New UnderlyingDetails
+                    objUD = htUnderlyingDetails(sContract.ToUpper)
+                    iMDUnd = objUD.PDE
                 End If
                 d *= iMDUnd
             End If
@@ -2387,9 +2387,9 @@ Public Module mdlFNORMS
                 'Underlying Factor Multiplication=====ClientPDE/Lotsize
                 Dim iMDUnd As Single = 1
                 If htUnderlyingDetails.Contains(sContract.ToUpper) Then
-                    Dim USD As New UnderlyingDetails
-                    USD = htUnderlyingDetails(sContract.ToUpper)
-                    iMDUnd = USD.PDE
+                    Dim objUD As New UnderlyingDetails
+                    objUD = htUnderlyingDetails(sContract.ToUpper)
+                    iMDUnd = objUD.PDE
                 End If
                 dSpread = dSpread * iMDUnd
             End If

@@ -92,12 +92,12 @@ Partial Public Module mdlSPAN
                         If RA.RA IsNot Nothing Then
                             ' The pre-expiry check uses the expiry's "F0" entry by default. The
                             ' listed types check their own leg key instead.
-                            Dim m_FAFOKey As String = srcKey1 + sExpiry + "F0"
+                            Dim sFAFOKey As String = srcKey1 + sExpiry + "F0"
                             If sType = "C" OrElse sType = "CTM" OrElse sType = "CDW" OrElse sType = "X" OrElse sType = "XTM" OrElse sType = "XDW" OrElse sType = "BU" OrElse sType = "F" OrElse sType = "DG" Then
-                                m_FAFOKey = sKey
+                                sFAFOKey = sKey
                             End If
-                            If g_htRiskArrays.Contains(m_FAFOKey) Then
-                                Dim RA11 As RAD = g_htRiskArrays(m_FAFOKey)
+                            If g_htRiskArrays.Contains(sFAFOKey) Then
+                                Dim RA11 As RAD = g_htRiskArrays(sFAFOKey)
                                 If RA11.AddPreExpiryMargin > 0 Then        '1-28-2014
                                     ' While the pre-expiry margin applies, a short leg is treated
                                     ' as long for every later total in this iteration.

@@ -209,7 +209,7 @@ Public Class clsLimitReqs
                     dayreq.LimitReq.iAppDateTime = stUpdatedReq.iAppDateTime
                     ' Trimmed here because GetApprovedLimitReqsUSerIDWise compares ApprovedBy with
                     ' a trimmed login id.
-                    dayreq.LimitReq.ApprovedBy = stUpdatedReq.ApproveBy.Trim.ToString
+                    dayreq.LimitReq.ApprovedBy = stUpdatedReq.ApproveBy.Trim
                     ' Both levels are written back so the edited copy replaces the stored one.
                     htTemp.Item(iClReqID) = dayreq
                     m_htLimitReqs.Item(sClientCode) = htTemp
@@ -503,8 +503,8 @@ Public Class clsLimitReqs
                     dayInitLimit = CType(deInit.Value, mdlCommon.DayReqWithChqImage)
                     InitLimit = dayInitLimit.LimitReq
                     alLimitReq.Add(InitLimit)
-                    If Not htGroup.Contains(GetBranchName(InitLimit.ClientCode.ToString)) Then
-                        htGroup.Add(GetBranchName(InitLimit.ClientCode.ToString), GetBranchName(InitLimit.ClientCode.ToString))
+                    If Not htGroup.Contains(GetBranchName(InitLimit.ClientCode)) Then
+                        htGroup.Add(GetBranchName(InitLimit.ClientCode), GetBranchName(InitLimit.ClientCode))
                     End If
                 Next
             Next
@@ -535,8 +535,8 @@ Public Class clsLimitReqs
                     dayInitLimit = CType(deInit.Value, mdlCommon.DayReqWithChqImage)
                     InitLimit = dayInitLimit.LimitReq
                     alLimitReq.Add(InitLimit)
-                    If Not htGroup.Contains(InitLimit.ClientCode.ToString) Then
-                        htGroup.Add(InitLimit.ClientCode.ToString, InitLimit.ClientCode.ToString)
+                    If Not htGroup.Contains(InitLimit.ClientCode) Then
+                        htGroup.Add(InitLimit.ClientCode, InitLimit.ClientCode)
                     End If
                 Next
             Next
@@ -665,7 +665,7 @@ Public Class clsLimitReqs
                 If htTemp.Contains(0) Then
                     Dim InitLimit As mdlStructureServer.InitLimitData
                     InitLimit = CType(htTemp.Item(0), mdlStructureServer.InitLimitData)
-                    Return InitLimit.ClientGRP.ToString
+                    Return InitLimit.ClientGRP
                 End If
             Else
                 Return String.Empty
@@ -685,7 +685,7 @@ Public Class clsLimitReqs
                 If htTemp.Contains(0) Then
                     Dim InitLimit As mdlStructureServer.InitLimitData
                     InitLimit = CType(htTemp.Item(0), mdlStructureServer.InitLimitData)
-                    Return InitLimit.ClientCategory.ToString
+                    Return InitLimit.ClientCategory
                 End If
             Else
                 Return String.Empty
@@ -745,8 +745,8 @@ Public Class clsLimitReqs
             Dim deInitLimit As DictionaryEntry
             Dim htInitLimit As Hashtable
             Dim InitLimit As New mdlStructureServer.InitLimitData
-            If m_htLimitReqs.Contains(stLimitReq.ClientCode.ToString) Then
-                htInitLimit = CType(m_htLimitReqs.Item(stLimitReq.ClientCode.ToString), Hashtable)
+            If m_htLimitReqs.Contains(stLimitReq.ClientCode) Then
+                htInitLimit = CType(m_htLimitReqs.Item(stLimitReq.ClientCode), Hashtable)
                 For Each deInitLimit In htInitLimit
                     If CInt(deInitLimit.Key) = 0 Then
                         InitLimit = CType(deInitLimit.Value, mdlStructureServer.InitLimitData)
@@ -1250,7 +1250,7 @@ Public Class clsLimitReqs
                 htTemp = CType(m_htLimitReqs.Item(sClientCode.Trim), Hashtable)
                 If htTemp.Contains(0) Then
                     InitLimit = CType(htTemp.Item(0), mdlStructureServer.InitLimitData)
-                    If InitLimit.LimitClosed.ToString = "LC" Then Return True Else Return False
+                    If InitLimit.LimitClosed = "LC" Then Return True Else Return False
                 End If
             End If
         Catch ex As Exception
@@ -1278,7 +1278,7 @@ Public Class clsLimitReqs
                     If CInt(deLimitReq.Key) = 0 Then Continue For
                     dayReqLimit = CType(deLimitReq.Value, mdlCommon.DayReqWithChqImage)
                     LimitReq = dayReqLimit.LimitReq
-                    If LimitReq.Status = mdlStructureServer.eStatus.Approved AndAlso LimitReq.RequestedBy = mdlCommon.gblVar.UserID.ToString AndAlso LimitReq.ApprovedBy = mdlCommon.gblVar.UserID.ToString Then
+                    If LimitReq.Status = mdlStructureServer.eStatus.Approved AndAlso LimitReq.RequestedBy = mdlCommon.gblVar.UserID AndAlso LimitReq.ApprovedBy = mdlCommon.gblVar.UserID Then
                         If LimitReq.Segment = "E" Then
                             ' CLng rounds the running total at each step. For example, 1000.4 then
                             ' 2000.4 give CLng(1000.4) = 1000, then CLng(3000.4) = 3000.
@@ -1318,7 +1318,7 @@ Public Class clsLimitReqs
                     If CInt(deLimitReq.Key) = 0 Then Continue For
                     dayReqLimit = CType(deLimitReq.Value, mdlCommon.DayReqWithChqImage)
                     LimitReq = dayReqLimit.LimitReq
-                    If LimitReq.Status = mdlStructureServer.eStatus.Approved AndAlso LimitReq.RequestedBy = sLoginID.Trim.ToString AndAlso LimitReq.ApprovedBy = sLoginID.Trim.ToString Then
+                    If LimitReq.Status = mdlStructureServer.eStatus.Approved AndAlso LimitReq.RequestedBy = sLoginID.Trim AndAlso LimitReq.ApprovedBy = sLoginID.Trim Then
                         lTotAmt = CLng(lTotAmt + LimitReq.ReqLimit.M2MLimitCash)
                     End If
                 Next

@@ -87,7 +87,7 @@ Public Class frmLimitStation
             ' This also runs when the dialog was cancelled. An empty path throws
             ' ArgumentNullException, which the Catch below logs. On success it also stores the
             ' bytes in xtbFilePath.Tag for btnSave_Click.
-            If Not IsNothing(ConvertImageFiletoBytes(xtbFilePath.Text.ToString)) Then
+            If Not IsNothing(ConvertImageFiletoBytes(xtbFilePath.Text)) Then
                 picImageUploaded.Image = New Bitmap(Application.StartupPath & "\tick.png")
                 objtooltip.SetToolTip(picImageUploaded, "Click on Image to Remove Cheque Image")
                 ' iFlag 1 allows picImageUploaded_Click to remove the image.
@@ -241,7 +241,7 @@ Public Class frmLimitStation
             cmbBankName.Refresh()
             lblBranch.Text = GetBranchName(cmbClientCode.Text)
             PopulateParamGrid(g_objLimitReqs.GetLimitReqs(cmbClientCode.Text))
-            lblclientname.Text = g_objLimitReqs.GetClientName(cmbClientCode.Text).ToString
+            lblclientname.Text = g_objLimitReqs.GetClientName(cmbClientCode.Text)
             ' Resets the basis to internet transfer. If this changes the index,
             ' cmbMode_SelectedIndexChanged disables the cheque fields and revalidates.
             cmbMode.SelectedIndex = 1
@@ -253,12 +253,12 @@ Public Class frmLimitStation
                 tlpDepositCash.Text = "Deposit Cash :" & g_objLimitReqs.GetCashDepositAmt(cmbClientCode.Text).ToString & " "
                 tlpDepositFNO.Text = "Margin :" & g_objLimitReqs.GetAppMargin(cmbClientCode.Text).ToString & " "
                 m_iMaxlimitAmt = g_objLimitReqs.GetMaxM2MLimitCash(cmbClientCode.Text.Trim)
-                m_Margin = g_objLimitReqs.GetAppMargin(cmbClientCode.Text.ToString.Trim)
+                m_Margin = g_objLimitReqs.GetAppMargin(cmbClientCode.Text.Trim)
             Else
                 tlpDepositCash.Text = "Deposit Cash :" & g_objLimitReqs.GetFnoDepositAmt(cmbClientCode.Text).ToString & " "
                 tlpDepositFNO.Text = "Margin :" & g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text).ToString & " "
                 m_iMaxlimitAmt = g_objLimitReqs.GetMaxM2MlimitFno(cmbClientCode.Text.Trim)
-                m_Margin = g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text.ToString.Trim)
+                m_Margin = g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text.Trim)
             End If
             ' The label shows approved margin + entered amount + current maximum. For example,
             ' 10000 + 5000 + 20000 gives 35000.
@@ -309,12 +309,12 @@ Public Class frmLimitStation
                 tlpDepositCash.Text = "Deposit Cash :" & g_objLimitReqs.GetCashDepositAmt(cmbClientCode.Text).ToString & " "
                 tlpDepositFNO.Text = "Margin :" & g_objLimitReqs.GetAppMargin(cmbClientCode.Text).ToString & " "
                 m_iMaxlimitAmt = g_objLimitReqs.GetMaxM2MLimitCash(cmbClientCode.Text.Trim)
-                m_Margin = g_objLimitReqs.GetAppMargin(cmbClientCode.Text.ToString.Trim)
+                m_Margin = g_objLimitReqs.GetAppMargin(cmbClientCode.Text.Trim)
             Else
                 tlpDepositCash.Text = "Deposit Cash :" & g_objLimitReqs.GetFnoDepositAmt(cmbClientCode.Text).ToString & " "
                 tlpDepositFNO.Text = "Margin :" & g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text).ToString & " "
                 m_iMaxlimitAmt = g_objLimitReqs.GetMaxM2MlimitFno(cmbClientCode.Text.Trim)
-                m_Margin = g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text.ToString.Trim)
+                m_Margin = g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text.Trim)
             End If
             lblMarginAmt.Text = m_Margin + Conv2Sng(xtbLimitAmount.Text) + m_iMaxlimitAmt
         Catch ex As Exception
@@ -653,7 +653,7 @@ Public Class frmLimitStation
             gr("FNOExposure") = stReqLimit.ReqLimit.FNOExposure
             gr("FNOOption") = stReqLimit.ReqLimit.FNOOption
             gr("RequestMode") = stReqLimit.RequestMode.ToString
-            gr("ClientGroup") = g_objLimitReqs.GetClientGroup(stReqLimit.ClientCode.ToString)
+            gr("ClientGroup") = g_objLimitReqs.GetClientGroup(stReqLimit.ClientCode)
             ' Only rows with a cheque image are editable. The "..." list gives each row the cell
             ' button handled by cfgParams_CellButtonClick.
             gr.AllowEditing = stReqLimit.isChqImageAdded
@@ -666,8 +666,8 @@ Public Class frmLimitStation
             gr("AppMargin") = stReqLimit.AppLimit.MarginCash
             gr("CashBuy") = stReqLimit.ReqLimit.CashBuy
             gr("CashSell") = stReqLimit.ReqLimit.CashSell
-            gr("LEDGER") = g_objLimitReqs.GetLedger(stReqLimit.ClientCode.ToString)
-            gr("Holding") = g_objLimitReqs.GetHolding(stReqLimit.ClientCode.ToString)
+            gr("LEDGER") = g_objLimitReqs.GetLedger(stReqLimit.ClientCode)
+            gr("Holding") = g_objLimitReqs.GetHolding(stReqLimit.ClientCode)
             gr("F&OMargin") = stReqLimit.FNOLiVeMargin
             cfgParams.ShowButtons = C1.Win.C1FlexGrid.ShowButtonsEnum.Always
             cfgParams.AutoSizeCols(0, cfgParams.Cols.Count - 2, 3)
@@ -701,7 +701,7 @@ Public Class frmLimitStation
             gr("ClientReqID") = stReqLimit.ClientReqID
             gr("HORemarks") = stReqLimit.HORemarks
             gr("BranchRemarks") = stReqLimit.BranchRemarks
-            gr("ClientGroup") = g_objLimitReqs.GetClientGroup(stReqLimit.ClientCode.ToString)
+            gr("ClientGroup") = g_objLimitReqs.GetClientGroup(stReqLimit.ClientCode)
             gr("RequestMode") = stReqLimit.RequestMode.ToString
             gr.AllowEditing = stReqLimit.isChqImageAdded
             gr.ComboList = "..."
@@ -715,8 +715,8 @@ Public Class frmLimitStation
             gr("CashSell") = stReqLimit.ReqLimit.CashSell
             gr("FNOExposure") = stReqLimit.ReqLimit.FNOExposure
             gr("FNOOption") = stReqLimit.ReqLimit.FNOOption
-            gr("LEDGER") = g_objLimitReqs.GetLedger(stReqLimit.ClientCode.ToString)
-            gr("Holding") = g_objLimitReqs.GetHolding(stReqLimit.ClientCode.ToString)
+            gr("LEDGER") = g_objLimitReqs.GetLedger(stReqLimit.ClientCode)
+            gr("Holding") = g_objLimitReqs.GetHolding(stReqLimit.ClientCode)
             gr("F&OMargin") = stReqLimit.FNOLiVeMargin
             cfgParams.ShowButtons = C1.Win.C1FlexGrid.ShowButtonsEnum.Always
             cfgParams.AutoSizeCols(0, cfgParams.Cols.Count - 2, 3)
@@ -918,8 +918,8 @@ Public Class frmLimitStation
                         ' Skips blank bank names and names that begin with a NUL character.
                         If BankRow.Data(iBankinfoCount).BankName.Trim <> "" AndAlso Asc(BankRow.Data(iBankinfoCount).BankName.Trim) <> 0 Then
                             With cmbBankName
-                                .Items.Add(BankRow.Data(iBankinfoCount).BankName.ToString)
-                                m_htBankCodes(BankRow.Data(iBankinfoCount).BankName.ToString) = BankRow.Data(iBankinfoCount).BankCode
+                                .Items.Add(BankRow.Data(iBankinfoCount).BankName)
+                                m_htBankCodes(BankRow.Data(iBankinfoCount).BankName) = BankRow.Data(iBankinfoCount).BankCode
                             End With
                         End If
                     Next
@@ -939,7 +939,7 @@ Public Class frmLimitStation
             Else
                 Dim irowNo As Integer = FindReqIDRow(stLimitReq.DocketNo)
                 ' The row is updated only if it is found and its client is still the one selected.
-                If irowNo <> -1 AndAlso cmbClientCode.SelectedItem.ToString = stLimitReq.ClientCode.ToString Then
+                If irowNo <> -1 AndAlso cmbClientCode.SelectedItem.ToString = stLimitReq.ClientCode Then
                     If stLimitReq.status.ToString = eStatus.APPROVED.ToString Then cfgParams.Rows(irowNo).Style = cfgParams.Styles("Approved")
                     If stLimitReq.status.ToString = eStatus.PartlyApproved.ToString Then cfgParams.Rows(irowNo).Style = cfgParams.Styles("PartlyApproved")
                     If stLimitReq.status.ToString = eStatus.REJECTED.ToString Then cfgParams.Rows(irowNo).Style = cfgParams.Styles("Rejected")
@@ -951,7 +951,7 @@ Public Class frmLimitStation
                     cfgParams.Rows(irowNo)("AppMargin") = stLimitReq.AppLimit.MarginCash
                     cfgParams.Rows(irowNo)("MarginValue") = stLimitReq.AppLimit.MarginValue
                     cfgParams.Rows(irowNo)("Status") = stLimitReq.status.ToString
-                    cfgParams.Rows(irowNo)("HORemarks") = stLimitReq.HORemarks.ToString
+                    cfgParams.Rows(irowNo)("HORemarks") = stLimitReq.HORemarks
                     cfgParams.Rows(irowNo)("LimitApproved ") = N2D(stLimitReq.iAppDateTime)
                 End If
             End If
@@ -968,12 +968,12 @@ Public Class frmLimitStation
                 tlpDepositCash.Text = "Deposit Cash :" & g_objLimitReqs.GetCashDepositAmt(cmbClientCode.Text).ToString & " "
                 tlpDepositFNO.Text = "Margin :" & g_objLimitReqs.GetAppMargin(cmbClientCode.Text).ToString & " "
                 m_iMaxlimitAmt = g_objLimitReqs.GetMaxM2MLimitCash(cmbClientCode.Text.Trim)
-                m_Margin = g_objLimitReqs.GetAppMargin(cmbClientCode.Text.ToString.Trim)
+                m_Margin = g_objLimitReqs.GetAppMargin(cmbClientCode.Text.Trim)
             Else
                 tlpDepositCash.Text = "Deposit Cash :" & g_objLimitReqs.GetFnoDepositAmt(cmbClientCode.Text).ToString & " "
                 tlpDepositFNO.Text = "Margin :" & g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text).ToString & " "
                 m_iMaxlimitAmt = g_objLimitReqs.GetMaxM2MlimitFno(cmbClientCode.Text.Trim)
-                m_Margin = g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text.ToString.Trim)
+                m_Margin = g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text.Trim)
             End If
             ' Same formula as in cmbClientCode_SelectedIndexChanged, using the segment just
             ' chosen.

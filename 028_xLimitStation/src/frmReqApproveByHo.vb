@@ -137,20 +137,20 @@ Public Class frmReqApproveByHo
         Try
 
             Me.lblBranchName.Text = GetBranchName(cmbClientCode.Text.Trim)
-            Me.lblClientName.Text = g_objLimitReqs.GetClientName(cmbClientCode.Text).ToString
+            Me.lblClientName.Text = g_objLimitReqs.GetClientName(cmbClientCode.Text)
 
 
             If (radEquity.Checked = True) Then
                 m_iMaxlimitAmt = CLng(g_objLimitReqs.GetMaxM2MLimitCash(cmbClientCode.Text.Trim))
-                m_iDeposit = CLng(g_objLimitReqs.GetCashDepositAmt(cmbClientCode.Text.Trim.ToString))
-                m_Margin = CLng(g_objLimitReqs.GetAppMargin(cmbClientCode.Text.ToString().Trim()))
+                m_iDeposit = CLng(g_objLimitReqs.GetCashDepositAmt(cmbClientCode.Text.Trim))
+                m_Margin = CLng(g_objLimitReqs.GetAppMargin(cmbClientCode.Text.Trim()))
 
             Else
                 m_iMaxlimitAmt = CLng(g_objLimitReqs.GetMaxM2MlimitFno(cmbClientCode.Text.Trim))
 
-                m_iDeposit = CLng(g_objLimitReqs.GetFnoDepositAmt(cmbClientCode.Text.Trim.ToString))
+                m_iDeposit = CLng(g_objLimitReqs.GetFnoDepositAmt(cmbClientCode.Text.Trim))
 
-                m_Margin = CLng(g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text.ToString.Trim))
+                m_Margin = CLng(g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text.Trim))
             End If
             ' The m_ fields must be set before this line, because setting the text raises
             ' xtbMargin_TextChanged, which reads them.
@@ -267,16 +267,16 @@ Public Class frmReqApproveByHo
             If (radEquity.Checked = True) Then
                 m_iMaxlimitAmt = CLng(g_objLimitReqs.GetMaxM2MLimitCash(cmbClientCode.Text.Trim))
 
-                m_iDeposit = CLng(g_objLimitReqs.GetCashDepositAmt(cmbClientCode.Text.Trim.ToString))
+                m_iDeposit = CLng(g_objLimitReqs.GetCashDepositAmt(cmbClientCode.Text.Trim))
 
-                m_Margin = CLng(g_objLimitReqs.GetAppMargin(cmbClientCode.Text.ToString.Trim))
+                m_Margin = CLng(g_objLimitReqs.GetAppMargin(cmbClientCode.Text.Trim))
 
             Else
                 m_iMaxlimitAmt = CLng(g_objLimitReqs.GetMaxM2MlimitFno(cmbClientCode.Text.Trim))
 
-                m_iDeposit = CLng(g_objLimitReqs.GetFnoDepositAmt(cmbClientCode.Text.Trim.ToString))
+                m_iDeposit = CLng(g_objLimitReqs.GetFnoDepositAmt(cmbClientCode.Text.Trim))
 
-                m_Margin = CLng(g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text.ToString.Trim))
+                m_Margin = CLng(g_objLimitReqs.GetAppMarginFNO(cmbClientCode.Text.Trim))
             End If
 
             xtbMargin.Text = m_iMaxlimitAmt.ToString

@@ -300,7 +300,7 @@ Public Class frmViewAllLimit
             gr.Item("ClientReqID") = stReqLimit.ClientReqID
             gr.Item("HORemarks") = stReqLimit.HORemarks
             gr.Item("RequestMode") = stReqLimit.RequestMode.ToString
-            gr.Item("ClientGroup") = g_objLimitReqs.GetClientGroup(stReqLimit.ClientCode.ToString)
+            gr.Item("ClientGroup") = g_objLimitReqs.GetClientGroup(stReqLimit.ClientCode)
 
             gr.Item("BranchRemarks") = stReqLimit.BranchRemarks
             gr.Item("CashBuy") = stReqLimit.ReqLimit.CashBuy
@@ -312,8 +312,8 @@ Public Class frmViewAllLimit
             gr.Item("MarginCash") = stReqLimit.ReqLimit.MarginCash
 
             gr.Item("F&OMargin") = stReqLimit.FNOLiVeMargin
-            gr.Item("LEDGER") = g_objLimitReqs.GetLedger(stReqLimit.ClientCode.ToString)
-            gr.Item("Holding") = g_objLimitReqs.GetHolding(stReqLimit.ClientCode.ToString)
+            gr.Item("LEDGER") = g_objLimitReqs.GetLedger(stReqLimit.ClientCode)
+            gr.Item("Holding") = g_objLimitReqs.GetHolding(stReqLimit.ClientCode)
             ' The "..." cell button works only on editable rows, so only rows with a cheque image
             ' can raise CellButtonClick.
             gr.AllowEditing = stReqLimit.isChqImageAdded
@@ -367,13 +367,13 @@ Public Class frmViewAllLimit
 
             gr.Item("BranchRemarks") = stReqLimit.BranchRemarks
             gr.Item("RequestMode") = stReqLimit.RequestMode.ToString
-            gr.Item("ClientGroup") = g_objLimitReqs.GetClientGroup(stReqLimit.ClientCode.ToString)
+            gr.Item("ClientGroup") = g_objLimitReqs.GetClientGroup(stReqLimit.ClientCode)
             gr.Item("CashBuy") = stReqLimit.ReqLimit.CashBuy
             gr.Item("CashSell") = stReqLimit.ReqLimit.CashSell
             gr.Item("FNOExposure") = stReqLimit.ReqLimit.FNOExposure
             gr.Item("FNOOption") = stReqLimit.ReqLimit.FNOOption
-            gr.Item("LEDGER") = g_objLimitReqs.GetLedger(stReqLimit.ClientCode.ToString)
-            gr.Item("Holding") = g_objLimitReqs.GetHolding(stReqLimit.ClientCode.ToString)
+            gr.Item("LEDGER") = g_objLimitReqs.GetLedger(stReqLimit.ClientCode)
+            gr.Item("Holding") = g_objLimitReqs.GetHolding(stReqLimit.ClientCode)
 
             gr.Item("F&OMargin") = stReqLimit.FNOLiVeMargin
             ' Unlike PopulateParamGrid, AppMargin here is taken from the requested MarginCash, not
@@ -479,7 +479,7 @@ Public Class frmViewAllLimit
                         .Rows(iIndex).Item("AppMargin") = stLimitReq.AppLimit.MarginCash
                         .Rows(iIndex).Item("MarginValue") = stLimitReq.AppLimit.MarginValue
                         .Rows(iIndex).Item("Status") = stLimitReq.status.ToString
-                        .Rows(iIndex).Item("HORemarks") = stLimitReq.HORemarks.ToString
+                        .Rows(iIndex).Item("HORemarks") = stLimitReq.HORemarks
                         .Rows(iIndex).Item("LimitApproved ") = ClassLibrary.mdlCommon.N2D(stLimitReq.iAppDateTime)
                     End With
                 End If
@@ -502,7 +502,7 @@ Public Class frmViewAllLimit
                         .Rows(iIndex1).Item("AppMargin") = stLimitReq.AppLimit.MarginCash
                         .Rows(iIndex1).Item("MarginValue") = stLimitReq.AppLimit.MarginValue
                         .Rows(iIndex1).Item("Status") = stLimitReq.status.ToString
-                        .Rows(iIndex1).Item("HORemarks") = stLimitReq.HORemarks.ToString
+                        .Rows(iIndex1).Item("HORemarks") = stLimitReq.HORemarks
                         .Rows(iIndex1).Item("LimitApproved ") = ClassLibrary.mdlCommon.N2D(stLimitReq.iAppDateTime)
                     End With
                 End If

@@ -552,12 +552,12 @@ Public Class frmLimitStation
             ' not a number makes CInt throw, and the function returns Nothing.
             xtbnames = xtbrights.Split("|"c)
             For icount As Integer = 0 To xtbnames.GetUpperBound(0)
-                If 1 = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbCashBuy.ToString)
-                If 2 = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbCashSell.ToString)
-                If 3 = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbM2M.ToString)
-                If 4 = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbFnoExposure.ToString)
-                If 5 = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbFnoOption.ToString)
-                If 6 = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbMargin.ToString)
+                If extb.xtbCashBuy = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbCashBuy.ToString)
+                If extb.xtbCashSell = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbCashSell.ToString)
+                If extb.xtbM2M = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbM2M.ToString)
+                If extb.xtbFnoExposure = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbFnoExposure.ToString)
+                If extb.xtbFnoOption = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbFnoOption.ToString)
+                If extb.xtbMargin = CInt(xtbnames(icount)) Then objarraylist.Add(extb.xtbMargin.ToString)
 
             Next
             Return objarraylist

@@ -577,9 +577,9 @@ Public Class frmLimitStation
                     .Rows.Count = .Rows.Fixed
                     .Rows.Count = .Rows.Fixed + ht.Count
                     igridrow = .Rows.Fixed
-                    Dim iCount As IDictionaryEnumerator = ht.GetEnumerator()
-                    While iCount.MoveNext()
-                        Dim entry As System.Collections.DictionaryEntry = CType(iCount.Current, System.Collections.DictionaryEntry)
+                    Dim enumEntries As IDictionaryEnumerator = ht.GetEnumerator()
+                    While enumEntries.MoveNext()
+                        Dim entry As System.Collections.DictionaryEntry = CType(enumEntries.Current, System.Collections.DictionaryEntry)
                         ' Key 0 holds the morning limit as InitLimitData; every other key holds a
                         ' DayReqWithChqImage. Rows follow Hashtable enumeration order, which is
                         ' not sorted.

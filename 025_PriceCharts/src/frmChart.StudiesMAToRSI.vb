@@ -131,7 +131,7 @@ EndLine:
                 Const Trans As Integer = 150
                 ' An alpha of 150 keeps the line partly see-through over the price bars.
                 Dim Clr As System.Drawing.Color = System.Drawing.Color.FromArgb(Trans, AliceBlue.R, AliceBlue.G, AliceBlue.B)
-                Dim Vol As System.Drawing.Pen = New System.Drawing.Pen(Clr)
+                Dim penStudy As System.Drawing.Pen = New System.Drawing.Pen(Clr)
                 Dim sngBarHt As Single = picchart.DisplayRectangle.Height - TotMgn.Bottom - TotMgn.Top
                 ' DrawLow is below DrawHigh, so this scale is negative: DrawHigh maps to
                 ' TotMgn.Top and DrawLow to the bottom margin. Example: height 200, DrawHigh 50,
@@ -157,7 +157,7 @@ EndLine:
                     ' points with no value yet. X still advances so later points stay aligned with
                     ' their bars.
                     If MA(i - 1) > 0 Then
-                        GR.DrawLine(Vol, X1, Y2, X, Y)
+                        GR.DrawLine(penStudy, X1, Y2, X, Y)
                     End If
                     X1 = X
                     Y2 = Y
@@ -166,7 +166,7 @@ EndLine:
                 picchart.Image = chartbmp
                 If oldImg IsNot Nothing Then oldImg.Dispose()
                 GR.Dispose()
-                Vol.Dispose()
+                penStudy.Dispose()
             End If
         Catch ex As Exception
             mdlCommonFunctions.ErrorLog(ex)
@@ -230,7 +230,7 @@ EndLine:
                 Dim X1 As Single = TotMgn.Left
                 Const Trans As Integer = 150
                 Dim Clr As System.Drawing.Color = System.Drawing.Color.FromArgb(Trans, White.R, White.G, White.B)
-                Dim Vol As System.Drawing.Pen = New System.Drawing.Pen(Clr)
+                Dim penStudy As System.Drawing.Pen = New System.Drawing.Pen(Clr)
                 For i As Integer = StartDataPoint + 1 To Min(EndDataPoint, BollBand.GetUpperBound(0))
                     For ii As Integer = 0 To Y2.Length - 1
                         Y1(ii) = (BollBand(i, ii) - ChartInfo.DrawHigh) * sngProp + TotMgn.Top
@@ -239,9 +239,9 @@ EndLine:
                     ' The first n points have no full band window, so drawing starts only once i
                     ' exceeds the period.
                     If i > m_Studies.BollBand.n Then
-                        GR.DrawLine(Vol, X1, Y2(0), X, Y1(0))
-                        GR.DrawLine(Vol, X1, Y2(1), X, Y1(1))
-                        GR.DrawLine(Vol, X1, Y2(2), X, Y1(2))
+                        GR.DrawLine(penStudy, X1, Y2(0), X, Y1(0))
+                        GR.DrawLine(penStudy, X1, Y2(1), X, Y1(1))
+                        GR.DrawLine(penStudy, X1, Y2(2), X, Y1(2))
                     End If
                     X1 = X
                     ' Each band's current point becomes the start of its next segment.
@@ -253,7 +253,7 @@ EndLine:
                 picchart.Image = chartbmp
                 If oldImg IsNot Nothing Then oldImg.Dispose()
                 GR.Dispose()
-                Vol.Dispose()
+                penStudy.Dispose()
             End If
         Catch ex As Exception
             mdlCommonFunctions.ErrorLog(ex)
@@ -284,20 +284,20 @@ EndLine:
                 Dim X1 As Single = TotMgn.Left
                 Const Trans As Integer = 150
                 Dim Clr As System.Drawing.Color = System.Drawing.Color.FromArgb(Trans, AliceBlue.R, AliceBlue.G, AliceBlue.B)
-                Dim Vol As System.Drawing.Pen = New System.Drawing.Pen(Clr)
+                Dim penStudy As System.Drawing.Pen = New System.Drawing.Pen(Clr)
                 ' Every panel after the first gets a line along its top edge that separates it
                 ' from the panel above.
-                If iPosn > 1 Then GR.DrawLine(Vol, TotMgn.Left, (iPosn - 1) * sngStudyHeight, sngBarWd + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
+                If iPosn > 1 Then GR.DrawLine(penStudy, TotMgn.Left, (iPosn - 1) * sngStudyHeight, sngBarWd + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
                 For i As Integer = StartDataPoint + 1 To Min(EndDataPoint, ATR.GetUpperBound(0))
                     Dim Y1 As Single = (ATR(i) - sngHigh) * sngProp + (iPosn - 1) * sngStudyHeight
                     Dim X As Single = X1 + propx
                     ' The first n points lack a full window, so no segment is drawn until i
                     ' exceeds n.
-                    If i > m_Studies.ATR.n Then GR.DrawLine(Vol, X1, Y2, X, Y1)
+                    If i > m_Studies.ATR.n Then GR.DrawLine(penStudy, X1, Y2, X, Y1)
                     X1 = X
                     Y2 = Y1
                 Next
-                Vol.Dispose()
+                penStudy.Dispose()
                 Dim iTop As Single = (iPosn - 1) * sngStudyHeight
                 Dim sTxt As String = "ATR(" & m_Studies.ATR.n & ")"
                 Call PlotStudyAxis(GR, iTop, sngStudyHeight, sTxt)
@@ -389,16 +389,16 @@ EndLine:
                 Dim X1 As Single = TotMgn.Left
                 Const Trans As Integer = 150
                 Dim Clr As System.Drawing.Color = System.Drawing.Color.FromArgb(Trans, AliceBlue.R, AliceBlue.G, AliceBlue.B)
-                Dim Vol As System.Drawing.Pen = New System.Drawing.Pen(Clr)
-                If iPosn > 1 Then GR.DrawLine(Vol, TotMgn.Left, (iPosn - 1) * sngStudyHeight, sngBarWd + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
+                Dim penStudy As System.Drawing.Pen = New System.Drawing.Pen(Clr)
+                If iPosn > 1 Then GR.DrawLine(penStudy, TotMgn.Left, (iPosn - 1) * sngStudyHeight, sngBarWd + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
                 For i As Integer = StartDataPoint + 1 To Min(EndDataPoint, WillR.GetUpperBound(0))
                     Dim Y1 As Single = (WillR(i) + 100) * sngProp + (iPosn - 1) * sngStudyHeight
                     Dim X As Single = X1 + propx
-                    If i > m_Studies.WillR.n Then GR.DrawLine(Vol, X1, Y2, X, Y1)
+                    If i > m_Studies.WillR.n Then GR.DrawLine(penStudy, X1, Y2, X, Y1)
                     X1 = X
                     Y2 = Y1
                 Next
-                Vol.Dispose()
+                penStudy.Dispose()
                 Dim iTop As Single = (iPosn - 1) * sngStudyHeight
                 Dim sTxt As String = "Williams %R(" & m_Studies.WillR.n & ")"
                 Call PlotStudyAxis(GR, iTop, sngStudyHeight, sTxt)
@@ -460,16 +460,16 @@ EndLine:
                 Dim X1 As Single = TotMgn.Left
                 Const Trans As Integer = 150
                 Dim Clr As System.Drawing.Color = System.Drawing.Color.FromArgb(Trans, AliceBlue.R, AliceBlue.G, AliceBlue.B)
-                Dim Vol As System.Drawing.Pen = New System.Drawing.Pen(Clr)
-                If iPosn > 1 Then GR.DrawLine(Vol, TotMgn.Left, (iPosn - 1) * sngStudyHeight, sngBarWd + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
+                Dim penStudy As System.Drawing.Pen = New System.Drawing.Pen(Clr)
+                If iPosn > 1 Then GR.DrawLine(penStudy, TotMgn.Left, (iPosn - 1) * sngStudyHeight, sngBarWd + TotMgn.Left, (iPosn - 1) * sngStudyHeight)
                 For i As Integer = StartDataPoint + 1 To Min(EndDataPoint, RSI.GetUpperBound(0))
                     Dim Y1 As Single = (RSI(i) - 100) * sngProp + (iPosn - 1) * sngStudyHeight
                     Dim X As Single = X1 + propx
-                    If i > m_Studies.RSI.n Then GR.DrawLine(Vol, X1, Y2, X, Y1)
+                    If i > m_Studies.RSI.n Then GR.DrawLine(penStudy, X1, Y2, X, Y1)
                     X1 = X
                     Y2 = Y1
                 Next
-                Vol.Dispose()
+                penStudy.Dispose()
                 Dim iTop As Single = (iPosn - 1) * sngStudyHeight
                 Dim sTxt As String = "RSI(" & m_Studies.RSI.n & ")"
                 Call PlotStudyAxis(GR, iTop, sngStudyHeight, sTxt)

@@ -621,12 +621,12 @@ Partial Public Class frmChart
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub ZoomIn()
-        Dim sht As Short
+        Dim shtStep As Short
         Try
             ' Only the start moves; the end stays fixed, so the newest bars stay in view. From
             ' 0..200 the start becomes 20.
-            sht = (EndDataPoint - StartDataPoint) * 0.1
-            StartDataPoint += sht
+            shtStep = (EndDataPoint - StartDataPoint) * 0.1
+            StartDataPoint += shtStep
             ReDrawChart()
         Catch ex As Exception
             ErrorLog(ex)
@@ -638,15 +638,15 @@ Partial Public Class frmChart
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub ZoomOut()
-        Dim sht As Short
+        Dim shtStep As Short
         Try
             ' 0.111111 is close to 1/9, so this restores the start after a ZoomIn. A span of 200
             ' shrinks to 180; Ceiling(180 × 0.111111) = 20 moves the start back.
-            sht = Ceiling((EndDataPoint - StartDataPoint) * 0.111111)
-            StartDataPoint = Max(StartDataPoint - sht, 0)
+            shtStep = Ceiling((EndDataPoint - StartDataPoint) * 0.111111)
+            StartDataPoint = Max(StartDataPoint - shtStep, 0)
             ' The end widens by the same amount, so it grows unless already at the last point.
             ' Both ends are clamped to the array bounds.
-            EndDataPoint = Min(EndDataPoint + sht, UBound(ChartData))
+            EndDataPoint = Min(EndDataPoint + shtStep, UBound(ChartData))
             ReDrawChart()
         Catch ex As Exception
             ErrorLog(ex)

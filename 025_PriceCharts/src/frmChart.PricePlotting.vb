@@ -464,15 +464,15 @@ Partial Public Class frmChart
                 If m_Studies.MA IsNot Nothing Then
                     For iCnt As Integer = 0 To m_Studies.MA.GetUpperBound(0)
 
-                        Dim sng As Single, snN As Single
+                        Dim sngMAPrevY As Single, sngMACurY As Single
 
                         ' Moving-average values use ChartInfo.DrawHigh, not StAdj.High, as the
                         ' reference. Each MA's Data is indexed like ChartData, so it must cover
                         ' every index plotted.
-                        sng = (m_Studies.MA(iCnt).Data(cnt - 1) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top
-                        snN = (m_Studies.MA(iCnt).Data(cnt) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top
+                        sngMAPrevY = (m_Studies.MA(iCnt).Data(cnt - 1) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top
+                        sngMACurY = (m_Studies.MA(iCnt).Data(cnt) - ChartInfo.DrawHigh) * StAdj.Prop + TotMgn.Top
                         ' Skips segments whose starting y is at or beyond sngMaxHeight.
-                        If sng < sngMaxHeight Then GR.DrawLine(penMA, sngCurX - StAdj.XAxisGap, sng, sngCurX, snN)
+                        If sngMAPrevY < sngMaxHeight Then GR.DrawLine(penMA, sngCurX - StAdj.XAxisGap, sngMAPrevY, sngCurX, sngMACurY)
                     Next
                 End If
                 ' Volume bars rise from the bottom of the volume pane by lVol * PropVol, rounded

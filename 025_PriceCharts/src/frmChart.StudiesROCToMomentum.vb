@@ -303,9 +303,9 @@ Partial Public Class frmChart
                 sngLowerLim = (iPosn - 1) * sngStudyHeight
                 pen.Dispose()
                 Pen2.Dispose()
-                Dim sabc As String = "MACD(" & m_Studies.MACD.nShort & "," & m_Studies.MACD.nLong & "," & m_Studies.MACD.SignalPeriods & ")"
+                Dim sTxt As String = "MACD(" & m_Studies.MACD.nShort & "," & m_Studies.MACD.nLong & "," & m_Studies.MACD.SignalPeriods & ")"
 
-                PlotStudyAxis(GR, sngLowerLim, sngStudyHeight, sabc)
+                PlotStudyAxis(GR, sngLowerLim, sngStudyHeight, sTxt)
 
                 PlotMACDGuideLines(GR, sngLow, sngHigh, yProp, iPosn, sngStudyHeight)
             End If

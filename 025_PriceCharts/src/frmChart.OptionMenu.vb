@@ -121,7 +121,7 @@ Partial Public Class frmChart
             ' The period is the two characters after "csmOpt_Period", which is 13 characters long.
             ' So "csmOpt_Period05" gives 5 and "csmOpt_Period00" gives 0. Renaming these items
             ' breaks the parse, and a name without two digits there throws and is only logged.
-            Period = CType(csmOpt_reportclick.Name.ToString.Substring(13, 2), Int16)
+            Period = CType(csmOpt_reportclick.Name.Substring(13, 2), Int16)
             csmOpt_reportclick.Checked = True
             Reset4Period(Period)
         Catch ex As Exception

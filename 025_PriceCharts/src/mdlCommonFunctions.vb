@@ -83,11 +83,8 @@ Module mdlCommonFunctions
 
     Public Function GetFormattedTime(ByVal pDate As Date) As String
         Try
-            Dim sDate As String = ""
-
             ' "hh" is a 12-hour clock with no AM/PM marker.
-            sDate = Format(pDate, "hh:mm")
-            Return sDate
+            Return Format(pDate, "hh:mm")
         Catch ex As Exception
             ErrorLog(ex) : Return String.Empty
         End Try

@@ -93,7 +93,7 @@ Partial Public Class frmChart
             Dim hpen As Pen
             Dim sTitle As String = "(Close)"
             Dim xCtr As Integer
-            Dim y As Integer
+            Dim iSepX As Integer
 
             If Chart = eChart.IntraDay Then
                 sTitle = "( LTP )"
@@ -114,10 +114,10 @@ Partial Public Class frmChart
             iEachPart = picStatus.DisplayRectangle.Width / 6
             iXCtr = 2
             For xCtr = 1 To 5
-                y = iXCtr + (iEachPart * xCtr) - 5
+                iSepX = iXCtr + (iEachPart * xCtr) - 5
                 hpen.Dispose()
                 hpen = New Pen(Color.FromArgb(120, Color.Gray.R, Color.Gray.G, Color.Gray.B))
-                graph.DrawLine(hpen, y, 0, y, picStatus.Height)
+                graph.DrawLine(hpen, iSepX, 0, iSepX, picStatus.Height)
             Next
             ' At tick level, open, high and low come from the day figures in m_ChartInfoDisp, and
             ' the time shows seconds.

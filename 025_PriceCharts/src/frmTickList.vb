@@ -105,10 +105,10 @@ Public Class frmTickList
                     End If
                     ' False only for intraday data with interval 0. Then columns 2 to 4 are hidden
                     ' and the window is narrowed.
-                    Dim bCondition As Boolean = Not (m_bIntraDay And m_iTimeInterval = 0)
+                    Dim bShowOHLC As Boolean = Not (m_bIntraDay And m_iTimeInterval = 0)
                     .Rows(0).Item(1) = IIf(m_bIntraDay, "Time", "Date")
 
-                    If bCondition Then
+                    If bShowOHLC Then
                         .Rows(0).Item(5) = "Price"
                         Me.Width = 489
                     Else
@@ -123,7 +123,7 @@ Public Class frmTickList
                     ' Newest first: with 3 bars, element 0 goes to row 3 and element 2 to row 1.
                     For iCntr As Integer = iNoOfRows + 1 To iNewRows
                         iRow = iNewRows - iCntr + 1
-                        If bCondition Then
+                        If bShowOHLC Then
                             .Rows(iRow).Item(1) = Format(m_ChartData(iCntr - 1).dtmDateTime, "hh:mm tt")
                             ' "#.00" drops the leading zero, so 0.5 shows as ".50".
                             .Rows(iRow).Item(2) = Format(m_ChartData(iCntr - 1).sngOpen, "#.00")

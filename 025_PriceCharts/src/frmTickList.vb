@@ -1,8 +1,7 @@
 Public Class frmTickList
 
     ''' <summary>
-    ''' Grid column indices. Row 0 is the header, and DispData writes these same numbers as
-    ''' literals.
+    ''' Grid column indices. Row 0 is the header.
     ''' </summary>
     Private Const cDATETIME As Short = 1
     Private Const cOPEN As Short = 2
@@ -106,16 +105,16 @@ Public Class frmTickList
                     ' False only for intraday data with interval 0. Then columns 2 to 4 are hidden
                     ' and the window is narrowed.
                     Dim bShowOHLC As Boolean = Not (m_bIntraDay And m_iTimeInterval = 0)
-                    .Rows(0).Item(1) = IIf(m_bIntraDay, "Time", "Date")
+                    .Rows(0).Item(cDATETIME) = IIf(m_bIntraDay, "Time", "Date")
 
                     If bShowOHLC Then
-                        .Rows(0).Item(5) = "Price"
+                        .Rows(0).Item(cCLOSE) = "Price"
                         Me.Width = 489
                     Else
-                        .Rows(0).Item(5) = "Close"
-                        .Cols(2).Visible = False
-                        .Cols(3).Visible = False
-                        .Cols(4).Visible = False
+                        .Rows(0).Item(cCLOSE) = "Close"
+                        .Cols(cOPEN).Visible = False
+                        .Cols(cHIGH).Visible = False
+                        .Cols(cLOW).Visible = False
                         Me.Width = 258
                     End If
 
@@ -124,16 +123,16 @@ Public Class frmTickList
                     For iCntr As Integer = iNoOfRows + 1 To iNewRows
                         iRow = iNewRows - iCntr + 1
                         If bShowOHLC Then
-                            .Rows(iRow).Item(1) = Format(m_ChartData(iCntr - 1).dtmDateTime, "hh:mm tt")
+                            .Rows(iRow).Item(cDATETIME) = Format(m_ChartData(iCntr - 1).dtmDateTime, "hh:mm tt")
                             ' "#.00" drops the leading zero, so 0.5 shows as ".50".
-                            .Rows(iRow).Item(2) = Format(m_ChartData(iCntr - 1).sngOpen, "#.00")
-                            .Rows(iRow).Item(3) = Format(m_ChartData(iCntr - 1).sngHigh, "#.00")
-                            .Rows(iRow).Item(4) = Format(m_ChartData(iCntr - 1).sngLow, "#.00")
+                            .Rows(iRow).Item(cOPEN) = Format(m_ChartData(iCntr - 1).sngOpen, "#.00")
+                            .Rows(iRow).Item(cHIGH) = Format(m_ChartData(iCntr - 1).sngHigh, "#.00")
+                            .Rows(iRow).Item(cLOW) = Format(m_ChartData(iCntr - 1).sngLow, "#.00")
                         Else
-                            .Rows(iRow).Item(1) = Format(m_ChartData(iCntr - 1).dtmDateTime, "hh:mm:ss tt")
+                            .Rows(iRow).Item(cDATETIME) = Format(m_ChartData(iCntr - 1).dtmDateTime, "hh:mm:ss tt")
                         End If
-                        .Rows(iRow).Item(5) = Format(m_ChartData(iCntr - 1).sngClose, "#.00")
-                        .Rows(iRow).Item(6) = Format(m_ChartData(iCntr - 1).lVol, "#0")
+                        .Rows(iRow).Item(cCLOSE) = Format(m_ChartData(iCntr - 1).sngClose, "#.00")
+                        .Rows(iRow).Item(cVOL) = Format(m_ChartData(iCntr - 1).lVol, "#0")
                     Next
                 End With
             End If

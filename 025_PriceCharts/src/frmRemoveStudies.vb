@@ -61,10 +61,10 @@ Public Class frmRemoveStudies
             For Each nStudyIndex As Integer In lstStudies.CheckedIndices
                 ' Codes of 100 and above stand for moving averages, and the code minus 100 is the
                 ' index into the MA array.
-                If CShort(alStudies(nStudyIndex)) >= 100 Then
+                If CShort(alStudies(nStudyIndex)) >= cMA Then
                     ' Only the data is cleared here. Array entries are removed after the loop, so
                     ' indices from earlier checked items stay valid.
-                    m_Studies.MA(CShort(alStudies(nStudyIndex)) - 100).Data = Nothing
+                    m_Studies.MA(CShort(alStudies(nStudyIndex)) - cMA).Data = Nothing
                 ElseIf CShort(alStudies(nStudyIndex)) = cBOLLBAND Then
                     m_Studies.BollBand.Data = Nothing
                     ' Bollinger Band is never entered in the pane map, so only its Posn is reset
@@ -173,7 +173,7 @@ Public Class frmRemoveStudies
                     For ctr = 0 To .MA.GetUpperBound(0)
                         If Not m_Studies.MA(ctr).Data Is Nothing Then
                             lstStudies.Items.Add("Moving Average (" & m_Studies.MA(ctr).Type & ", " & m_Studies.MA(ctr).n.ToString & ")", False)
-                            alStudies.Add(100 + ctr)
+                            alStudies.Add(cMA + ctr)
                         End If
                     Next
                 End With

@@ -110,16 +110,16 @@ Public Class frmStudies
     End Sub
 
     Private Sub txtBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtPeriod_A.Validating, txtLongN.Validating, txtShortN.Validating, txtPeriod_B.Validating, txtSngPer.Validating, txtParam2_B.Validating
-        Dim sBoxText As Integer
+        Dim iBoxValue As Integer
         ' These range checks run only after an OK handler on panel A or C has passed
         ' isStudiedValidate and set bValidate.
         If bValidate Then
             Dim sentBox As TextBox = CType(sender, TextBox)
-            sBoxText = ston(sentBox.Text)
+            iBoxValue = ston(sentBox.Text)
             ' A period must be above 1 and below the chosen data span. With StartDataPoint 10 and
             ' EndDataPoint 60, accepted values run from 2 to 49. Unparsable text becomes 0 through
             ' ston and fails.
-            If Not (sBoxText > 1 And sBoxText < m_iEndDataPoint - m_iStartDataPoint) Then
+            If Not (iBoxValue > 1 And iBoxValue < m_iEndDataPoint - m_iStartDataPoint) Then
                 e.Cancel = True
                 Exit Sub
             End If

@@ -107,20 +107,20 @@ Public Module mdlClientCommon
                 Dim Bytes2Process() As Byte = GetBytes2Process(BytesRecd, cmphdr, oCurrOSBit)
                 If Bytes2Process Is Nothing Then Exit Do
 
-                Dim comphdr As MSGHEADER = GetMsgHdr(Bytes2Process)
+                Dim msgHdr As MSGHEADER = GetMsgHdr(Bytes2Process)
                 Dim oBytes() As Byte
                 ' ReDim takes an upper bound, so MsgLen - 1 gives exactly MsgLen bytes. A MsgLen
                 ' of 0 gives an empty array.
-                ReDim oBytes(comphdr.MsgLen - 1)
+                ReDim oBytes(msgHdr.MsgLen - 1)
                 ' The payload starts right after the message header. The header itself is not
                 ' passed to the handlers.
                 Array.Copy(Bytes2Process, msghdrSize, oBytes, 0, oBytes.Length)
 
                 Dim ResObj As New clsServerResp
-                ResObj.MsgCd = comphdr.MsgCd
+                ResObj.MsgCd = msgHdr.MsgCd
                 ResObj.bytData = oBytes
 
-                ProcessData(comphdr.MsgCd, oBytes)
+                ProcessData(msgHdr.MsgCd, oBytes)
                 ResObj = Nothing
             Loop
         Catch ex As Exception

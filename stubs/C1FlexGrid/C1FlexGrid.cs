@@ -2,7 +2,7 @@
 // fixed (header) rows/columns, cell data, named cell styles, selection, in-cell editing, sorting by header click,
 // column resizing, data binding (DataSource) and export (SaveGrid, SaveExcel). This file: data, cells and the API;
 // C1FlexGrid.View.cs draws it and handles mouse/keys/editing; C1FlexGrid.Data.cs binds and saves.
-// Declared partial: later parts add members in their own files (e.g. C1FlexGrid.MouseRow.cs).
+// C1FlexGrid.MouseRow.cs holds MouseRow.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;

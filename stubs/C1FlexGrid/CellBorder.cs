@@ -1,5 +1,4 @@
 // Stand-in for C1.Win.C1FlexGrid.CellBorder: the grid lines of a cell style (colour, width, direction, style).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Drawing;
 
 namespace C1.Win.C1FlexGrid

@@ -1,6 +1,5 @@
 // Stand-in for C1.Win.C1FlexGrid.CellRange: a block of cells (r1,c1)-(r2,c2) of a grid; reads and writes their
 // data and style.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.Text;
 

@@ -1,6 +1,5 @@
 // Stand-in for C1.Win.C1FlexGrid.CellStyle: how cells look (colours, font, alignment, format, border). A style
 // holds only the values set on it; the rest come from the style it is based on (Normal for most styles).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.Drawing;
 

@@ -1,7 +1,6 @@
 // Stand-in for C1.Win.C1FlexGrid.CellStyleCollection: the named styles of a grid (Normal, Fixed, Highlight, Focus,
 // Alternate, Editor, ... and custom ones added by name). The string constructor reads a designer style list
 // "Name{Prop:Value;...}" separated by tabs (BackColor, ForeColor, Font, TextAlign, Format, WordWrap, Border).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;

@@ -1,6 +1,5 @@
 // Stand-in for C1.Win.C1FlexGrid.Column: one grid column (name, caption = its cell in the first fixed row, width,
 // data type, format, alignment, editing, combo list).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 namespace C1.Win.C1FlexGrid
 {
     public partial class Column : RowCol

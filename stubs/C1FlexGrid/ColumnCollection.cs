@@ -1,5 +1,4 @@
 // Stand-in for C1.Win.C1FlexGrid.ColumnCollection: the grid's columns (fixed columns first), by index or name.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.Collections;
 using System.Collections.Generic;

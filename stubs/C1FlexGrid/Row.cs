@@ -1,6 +1,5 @@
 // Stand-in for C1.Win.C1FlexGrid.Row: one grid row; row(col) reads and writes its cells (by index or column name).
 // In a bound grid the row's DataSource is the data item (e.g. a DataRowView) whose fields the cells show.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Collections.Generic;
 
 namespace C1.Win.C1FlexGrid

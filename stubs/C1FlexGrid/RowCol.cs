@@ -1,6 +1,5 @@
 // Stand-in for C1.Win.C1FlexGrid.RowCol: what rows and columns of the grid share (index, visibility, style,
 // editing, data type, format, alignment, user data).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 
 namespace C1.Win.C1FlexGrid

@@ -1,5 +1,4 @@
 // Stand-in for C1.Win.C1FlexGrid.RowCollection: the grid's rows (fixed rows first); Count and Fixed can be set.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Collections;
 using System.Collections.Generic;
 

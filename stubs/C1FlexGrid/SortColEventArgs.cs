@@ -1,5 +1,4 @@
 // Stand-in for C1.Win.C1FlexGrid.SortColEventArgs (and its handler delegate): a column sort by header click.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 
 namespace C1.Win.C1FlexGrid

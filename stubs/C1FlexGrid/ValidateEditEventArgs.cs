@@ -1,6 +1,5 @@
 // Stand-in for C1.Win.C1FlexGrid.ValidateEditEventArgs (and its handler delegate): an edit about to be committed;
 // Cancel keeps the editor open.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 
 namespace C1.Win.C1FlexGrid

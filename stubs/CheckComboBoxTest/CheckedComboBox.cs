@@ -1,6 +1,5 @@
 // Stand-in for CheckComboBoxTest.CheckedComboBox: a combo box whose drop-down is a checked list of its Items; the box
 // shows the checked items joined by ValueSeparator. CheckOnClick ticks an item with one click.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.Linq;
 using System.Windows.Forms;

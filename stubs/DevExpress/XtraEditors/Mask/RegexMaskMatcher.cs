@@ -1,8 +1,7 @@
-// Stand-in helper for DevExpress' RegEx edit mask (DevExpress.XtraEditors.Mask, MaskType.RegEx).
+// Part of the stand-in for DevExpress' RegEx edit mask (DevExpress.XtraEditors.Mask, MaskType.RegEx).
 // A small regular-expression engine (Thompson NFA) that tells whether a text can still grow into a match
 // (IsPrefix: a keystroke is accepted) or already is one (IsMatch). Syntax: literals, escapes (\d \w \s \. ...),
 // classes [..] with ranges and ^, '.', groups ( ) / (?: ), alternation |, quantifiers * + ? {n} {n,} {n,m}.
-// Declared partial: later parts may add members in their own files.
 using System;
 using System.Collections.Generic;
 

@@ -1,6 +1,5 @@
 // Stand-in for DevExpress.LookAndFeel.UserLookAndFeel: the skin settings of a DevExpress control. Skins are not
 // drawn here; the values are kept so callers can read them back.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 namespace DevExpress.LookAndFeel
 {
     public partial class UserLookAndFeel

@@ -1,6 +1,5 @@
 // Stand-in for DevExpress.Utils.AppearanceObject: colours, font and text options of a DevExpress control part.
 // Setting a value turns on its Use... option, as the callers expect; Changed tells the owner to repaint.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.Drawing;
 

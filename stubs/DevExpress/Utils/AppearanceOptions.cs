@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.Utils.AppearanceOptions: which values of an AppearanceObject are used.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 namespace DevExpress.Utils
 {
     public partial class AppearanceOptions

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.Utils.FormatInfo: how a value is turned into display text (FormatType + FormatString).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 
 namespace DevExpress.Utils

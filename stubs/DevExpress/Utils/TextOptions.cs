@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.Utils.TextOptions: alignment and wrapping of a DevExpress control part's text.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 namespace DevExpress.Utils
 {
     public partial class TextOptions

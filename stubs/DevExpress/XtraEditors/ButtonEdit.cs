@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.ButtonEdit: a TextEdit whose settings carry editor buttons.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using DevExpress.XtraEditors.Repository;
 
 namespace DevExpress.XtraEditors

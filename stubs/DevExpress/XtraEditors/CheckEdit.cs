@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.CheckEdit, built on a WinForms CheckBox; Properties.Caption is its text.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using DevExpress.XtraEditors.Repository;
 

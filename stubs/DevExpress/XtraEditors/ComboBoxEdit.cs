@@ -1,6 +1,5 @@
 // Stand-in for DevExpress.XtraEditors.ComboBoxEdit, built on a WinForms ComboBox. Properties.Items fill the
 // drop-down; TextEditStyle DisableTextEditor makes it a pick-only list.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.Drawing;
 using System.Windows.Forms;

@@ -1,6 +1,5 @@
 // Stand-in for DevExpress.XtraEditors.DateEdit, built on a WinForms DateTimePicker. EditValue is Nothing until a
 // date is set or picked; then it is that date (DateTime).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.Windows.Forms;
 using DevExpress.XtraEditors.Repository;

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.GroupControl, built on a WinForms GroupBox (caption on top, ShowCaption hides it).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.ComponentModel;
 using DevExpress.Utils;
 

@@ -1,6 +1,5 @@
 // Stand-in for DevExpress.XtraEditors.LabelControl, built on a WinForms Label; Appearance sets its font, colours
 // and alignment.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Drawing;
 using DevExpress.Utils;
 

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.MemoEdit: a multi-line TextEdit.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Windows.Forms;
 using DevExpress.XtraEditors.Repository;
 

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.PanelControl, built on a WinForms Panel.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.ComponentModel;
 using DevExpress.Utils;
 using DevExpress.XtraEditors.Controls;

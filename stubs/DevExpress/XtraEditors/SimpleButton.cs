@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.SimpleButton, built on a WinForms Button; Appearance sets font and colours.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using DevExpress.Utils;
 
 namespace DevExpress.XtraEditors

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.SpinEdit, built on a WinForms NumericUpDown; EditValue is its decimal value.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using DevExpress.XtraEditors.Repository;
 

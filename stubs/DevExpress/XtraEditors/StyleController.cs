@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.StyleController: a shared look-and-feel component of a form.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.ComponentModel;
 using DevExpress.Utils;
 

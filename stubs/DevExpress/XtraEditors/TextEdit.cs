@@ -1,7 +1,6 @@
 // Stand-in for DevExpress.XtraEditors.TextEdit, built on a WinForms TextBox. Properties (RepositoryItemTextEdit)
 // drive the box: MaxLength, PasswordChar, ReadOnly, border, appearance per state (normal / focused / read-only /
 // disabled) and the RegEx edit mask, which refuses a keystroke that can no longer lead to a match.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.Drawing;
 using System.Windows.Forms;

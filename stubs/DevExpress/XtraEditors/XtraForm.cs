@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.XtraForm, a WinForms Form; Appearance sets its colours and font.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using DevExpress.Utils;
 
 namespace DevExpress.XtraEditors

@@ -1,6 +1,5 @@
 // Stand-in for DevExpress.XtraGrid.GridControl: a control that shows its DataSource through its MainView (a
 // GridView). Built on a WinForms DataGridView (rows and columns) with a footer strip for column totals.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.ComponentModel;
 using System.Drawing;

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraGrid.GridControlNavigator: the record navigator bar of a GridControl (settings only).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Windows.Forms;
 using DevExpress.Utils;
 

@@ -1,7 +1,6 @@
 // Part of the DevExpress.XtraGrid stand-in: writes a GridView's shown rows and columns to a real file, as the
 // grid's ExportToText/ExportToCsv (delimited text), ExportToXls (Excel XML spreadsheet) and ExportToXlsx
 // (Office Open XML workbook) do. Header row = column captions; cells = display text (numbers stay numbers).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.IO;
 using System.IO.Compression;

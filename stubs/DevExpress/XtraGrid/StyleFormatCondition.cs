@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraGrid.StyleFormatCondition: paints cells (or whole rows) whose value meets a condition.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using DevExpress.Utils;
 using DevExpress.XtraGrid.Columns;

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraGrid.StyleFormatConditionCollection: a view's conditional formats.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Collections.ObjectModel;
 
 namespace DevExpress.XtraGrid

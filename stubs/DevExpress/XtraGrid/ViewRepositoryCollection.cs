@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraGrid.ViewRepositoryCollection: the views a GridControl holds.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Collections.ObjectModel;
 using DevExpress.XtraGrid.Views.Base;
 

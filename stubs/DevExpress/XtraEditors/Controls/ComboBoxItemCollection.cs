@@ -1,6 +1,5 @@
 // Stand-in for DevExpress.XtraEditors.Controls.ComboBoxItemCollection: the items of a ComboBoxEdit's drop-down.
 // Changes are passed on to the ComboBoxEdit that shows them.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.Collections.ObjectModel;
 

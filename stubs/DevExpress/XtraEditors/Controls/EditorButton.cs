@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.Controls.EditorButton: a button of a button editor (combo arrow, ellipsis ...).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 namespace DevExpress.XtraEditors.Controls
 {
     public partial class EditorButton

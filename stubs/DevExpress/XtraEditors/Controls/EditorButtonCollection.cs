@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.Controls.EditorButtonCollection: the buttons of a button editor.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Collections.ObjectModel;
 
 namespace DevExpress.XtraEditors.Controls

@@ -1,6 +1,5 @@
 // Stand-in for DevExpress.XtraEditors.Mask.MaskProperties: the edit mask of a text editor.
 // A RegEx mask is enforced by TextEdit: a keystroke that can no longer lead to a match is refused.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 namespace DevExpress.XtraEditors.Mask
 {
     public partial class MaskProperties

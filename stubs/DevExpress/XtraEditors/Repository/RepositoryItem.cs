@@ -1,6 +1,5 @@
 // Stand-in for DevExpress.XtraEditors.Repository.RepositoryItem: the settings object ("Properties") of a DevExpress
 // editor. The editor that owns it listens to Changed and applies the settings to its WinForms control.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.ComponentModel;
 using DevExpress.Utils;

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit: a text editor's settings plus its buttons.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using DevExpress.XtraEditors.Controls;
 
 namespace DevExpress.XtraEditors.Repository

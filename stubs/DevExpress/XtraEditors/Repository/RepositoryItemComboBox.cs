@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.Repository.RepositoryItemComboBox: settings and items of a ComboBoxEdit.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using DevExpress.XtraEditors.Controls;
 
 namespace DevExpress.XtraEditors.Repository

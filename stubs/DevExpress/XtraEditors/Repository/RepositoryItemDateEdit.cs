@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.Repository.RepositoryItemDateEdit: settings of a DateEdit.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 namespace DevExpress.XtraEditors.Repository
 {
     public partial class RepositoryItemDateEdit : RepositoryItemButtonEdit

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit: settings of a multi-line MemoEdit.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Windows.Forms;
 
 namespace DevExpress.XtraEditors.Repository

@@ -1,6 +1,5 @@
 // Stand-in for DevExpress.XtraEditors.Repository.RepositoryItemTextEdit: settings of a TextEdit (length, password
 // character, edit mask, formats).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Windows.Forms;
 using DevExpress.Utils;
 using DevExpress.XtraEditors.Mask;

@@ -1,7 +1,6 @@
 // Stand-in for DevExpress.XtraGrid.Columns.GridColumn: one column of a GridView (field, caption, width, order,
 // display format, footer summary). Visible and VisibleIndex are one setting, as in the original: a hidden column
 // has VisibleIndex -1.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using DevExpress.Data;
 using DevExpress.Utils;

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraGrid.Columns.GridColumnCollection: a GridView's columns, by position or field name.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.Collections.ObjectModel;
 using System.Linq;
 using DevExpress.XtraGrid.Views.Grid;

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraGrid.GridColumnSummaryItem: a column's footer total (Sum, Min, Max, Count, Average).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using DevExpress.Data;
 

@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraGrid.Columns.OptionsColumn: per-column behaviour switches.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 namespace DevExpress.XtraGrid.Columns
 {
     public partial class OptionsColumn

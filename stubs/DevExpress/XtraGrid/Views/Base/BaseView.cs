@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraGrid.Views.Base.BaseView: a view that shows a GridControl's data.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System.ComponentModel;
 
 namespace DevExpress.XtraGrid.Views.Base

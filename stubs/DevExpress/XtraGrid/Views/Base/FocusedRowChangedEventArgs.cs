@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs (and its handler delegate).
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 
 namespace DevExpress.XtraGrid.Views.Base

@@ -3,7 +3,6 @@
 // when none are defined), in VisibleIndex order with their captions, widths and display formats; a click on a
 // header sorts; a row is focused/selected by click or keys; cell values are read by row handle (the displayed row
 // index); footer totals, conditional formats and exports (text, xls, xlsx) work on the displayed rows.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using System;
 using System.Collections;
 using System.ComponentModel;

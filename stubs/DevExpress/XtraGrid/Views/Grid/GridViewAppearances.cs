@@ -1,5 +1,4 @@
 // Stand-in for DevExpress.XtraGrid.Views.Grid.GridViewAppearances: the colours and fonts of each part of a GridView.
-// Declared partial: later parts add members in their own files (e.g. <Type>.<WhatItHolds>.cs).
 using DevExpress.Utils;
 
 namespace DevExpress.XtraGrid.Views.Grid

@@ -1,4 +1,4 @@
-// Stand-in for C1.Win.C1FlexGrid.C1FlexGrid (ComponentOne FlexGrid): the member 008_xSPAN adds.
+// Part of the stand-in for C1.Win.C1FlexGrid.C1FlexGrid (ComponentOne FlexGrid): MouseRow.
 using System.Windows.Forms;
 
 namespace C1.Win.C1FlexGrid

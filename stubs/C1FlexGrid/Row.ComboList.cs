@@ -1,4 +1,4 @@
-// Stand-in for C1.Win.C1FlexGrid.Row (ComponentOne FlexGrid): the members 028_xLimitStation adds.
+// Part of the stand-in for C1.Win.C1FlexGrid.Row (ComponentOne FlexGrid): ComboList.
 namespace C1.Win.C1FlexGrid
 {
     public partial class Row

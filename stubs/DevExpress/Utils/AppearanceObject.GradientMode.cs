@@ -1,4 +1,4 @@
-// Part of the stand-in for DevExpress.Utils.AppearanceObject (added for 026_xHawkeyeClientUtil): the direction of
+// Part of the stand-in for DevExpress.Utils.AppearanceObject: the direction of
 // the BackColor to BackColor2 gradient.
 using System.Drawing.Drawing2D;
 

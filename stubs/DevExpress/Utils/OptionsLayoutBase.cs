@@ -1,5 +1,5 @@
 // Stand-in for DevExpress.Utils.OptionsLayoutBase: which parts of a view's layout are saved and restored.
-// 026 passes only FullLayout (everything the stand-in's layout holds). Added for 026_xHawkeyeClientUtil.
+// 026 passes only FullLayout (everything the stand-in's layout holds).
 namespace DevExpress.Utils
 {
     public partial class OptionsLayoutBase

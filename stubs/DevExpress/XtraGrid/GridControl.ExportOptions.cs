@@ -1,4 +1,4 @@
-// Part of the stand-in for DevExpress.XtraGrid.GridControl (added for 026_xHawkeyeClientUtil): exports that take options.
+// Part of the stand-in for DevExpress.XtraGrid.GridControl: exports that take options.
 using DevExpress.XtraGrid.Views.Grid;
 using DevExpress.XtraPrinting;
 

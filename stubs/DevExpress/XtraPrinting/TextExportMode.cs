@@ -1,4 +1,4 @@
-// Stand-in for the enum DevExpress.XtraPrinting.TextExportMode (added for 026_xHawkeyeClientUtil).
+// Stand-in for the enum DevExpress.XtraPrinting.TextExportMode.
 namespace DevExpress.XtraPrinting
 {
     public enum TextExportMode { Value, Text }

@@ -1,4 +1,4 @@
-// Stand-in for DevExpress.XtraPrinting.TextExportOptions (added for 026_xHawkeyeClientUtil): the column separator
+// Stand-in for DevExpress.XtraPrinting.TextExportOptions: the column separator
 // of a text export.
 namespace DevExpress.XtraPrinting
 {

@@ -1,4 +1,4 @@
-// Stand-in for the enum DevExpress.XtraPrinting.XlsxExportMode (added for 026_xHawkeyeClientUtil).
+// Stand-in for the enum DevExpress.XtraPrinting.XlsxExportMode.
 namespace DevExpress.XtraPrinting
 {
     public enum XlsxExportMode { SingleFile, SingleFilePageByPage, DifferentFiles }

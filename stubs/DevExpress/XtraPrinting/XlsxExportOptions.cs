@@ -1,4 +1,4 @@
-// Stand-in for DevExpress.XtraPrinting.XlsxExportOptions (added for 026_xHawkeyeClientUtil): the settings 026 gives
+// Stand-in for DevExpress.XtraPrinting.XlsxExportOptions: the settings 026 gives
 // an xlsx export. The stand-in's export writes one sheet of the shown rows whatever they say.
 namespace DevExpress.XtraPrinting
 {

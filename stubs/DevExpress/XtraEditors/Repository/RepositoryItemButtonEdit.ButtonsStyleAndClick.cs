@@ -1,4 +1,4 @@
-// Part of the stand-in for DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit (added for 026_xHawkeyeClientUtil):
+// Part of the stand-in for DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit:
 // the buttons' border style and the Click raised when the editor in a grid cell is clicked.
 using System;
 using DevExpress.XtraEditors.Controls;

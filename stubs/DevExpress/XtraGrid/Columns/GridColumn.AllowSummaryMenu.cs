@@ -1,4 +1,4 @@
-// Part of the stand-in for DevExpress.XtraGrid.Columns.GridColumn (added for 026_xHawkeyeClientUtil).
+// Part of the stand-in for DevExpress.XtraGrid.Columns.GridColumn.
 namespace DevExpress.XtraGrid.Columns
 {
     public partial class GridColumn

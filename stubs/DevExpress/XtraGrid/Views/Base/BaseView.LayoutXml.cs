@@ -1,4 +1,4 @@
-// Part of the stand-in for DevExpress.XtraGrid.Views.Base.BaseView (added for 026_xHawkeyeClientUtil):
+// Part of the stand-in for DevExpress.XtraGrid.Views.Base.BaseView:
 // a view writes its layout to an XML file and reads it back. The view kind decides what the layout holds.
 using DevExpress.Utils;
 

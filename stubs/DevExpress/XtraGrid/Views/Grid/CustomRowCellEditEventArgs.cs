@@ -1,4 +1,4 @@
-// Stand-in for DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs (added for 026_xHawkeyeClientUtil):
+// Stand-in for DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs:
 // the cell whose editor a handler may replace.
 using System;
 using DevExpress.XtraEditors.Repository;

@@ -1,4 +1,4 @@
-// Part of the stand-in for DevExpress.XtraGrid.Views.Grid.GridView (added for 026_xHawkeyeClientUtil):
+// Part of the stand-in for DevExpress.XtraGrid.Views.Grid.GridView:
 // - layout: the columns (field, caption, shown or hidden and their order on screen, width, unbound type and expression, display
 //   format) written to and read from an XML file; a column of the layout that the view lacks is added;
 // - ShowUnboundExpressionEditor: a dialog where the user types a column's expression;

@@ -1,4 +1,4 @@
-// Part of the stand-in for DevExpress.XtraGrid.Views.Grid.GridView (added for 006_xHawkEyeClient): PaintAppearance, the
+// Part of the stand-in for DevExpress.XtraGrid.Views.Grid.GridView: PaintAppearance, the
 // appearance the rows are really painted with: the view's Appearance.Row where its Use... options are on, else the grid's
 // own default colours and font.
 using System.Drawing;

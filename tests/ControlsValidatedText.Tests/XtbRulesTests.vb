@@ -33,17 +33,17 @@ Public Class XtbRulesTests
 
     <Fact>
     Public Sub NumericFieldRefusesLetters()
-        Dim x As New TypedXtb()
-        x.DataType = xtb.xtb.eDataType.Numeric
-        Assert.Equal("ab", x.Type("-12a.5b"))
-        Assert.Equal("-12.5", x.Text)
+        Dim numeric As New TypedXtb()
+        numeric.DataType = xtb.xtb.eDataType.Numeric
+        Assert.Equal("ab", numeric.Type("-12a.5b"))
+        Assert.Equal("-12.5", numeric.Text)
     End Sub
 
     <Fact>
     Public Sub LoginIdAndPanMasksLimitTheKeys()
-        Dim x As New TypedXtb()
-        x.DataType = xtb.xtb.eDataType.LoginID
-        Assert.Equal("a", x.Type("AB1a"))
+        Dim loginId As New TypedXtb()
+        loginId.DataType = xtb.xtb.eDataType.LoginID
+        Assert.Equal("a", loginId.Type("AB1a"))
         Dim pan As New TypedXtb()
         pan.DataType = xtb.xtb.eDataType.PAN
         Assert.Equal("1", pan.Type("1ABCDE1234F"))
@@ -53,63 +53,63 @@ Public Class XtbRulesTests
 
     <Fact>
     Public Sub MonthMaskTakesAThreeLetterMonth()
-        Dim m As New TypedXtb()
-        m.DataType = xtb.xtb.eDataType.CharMonth
-        Assert.Equal("", m.Type("Jul"))
-        Assert.Equal("Jul", m.Text)
+        Dim month As New TypedXtb()
+        month.DataType = xtb.xtb.eDataType.CharMonth
+        Assert.Equal("", month.Type("Jul"))
+        Assert.Equal("Jul", month.Text)
     End Sub
 
     <Fact>
     Public Sub FieldLeftEmptyShowsItsGreyLabelWithoutError()
-        Dim p As New TypedXtb()
-        p.DataType = xtb.xtb.eDataType.Port
-        p.InlineLabel = "Port"
-        p.EnterAndLeave()
-        Assert.Equal("Port", CStr(p.EditValue))
-        Assert.Equal(System.Drawing.Color.Gray, p.Properties.Appearance.ForeColor)
-        Dim w As New TypedXtb()
-        w.DataType = xtb.xtb.eDataType.PasswordType
-        w.DefaultPwdValidation = True
-        w.InlineLabel = "Password"
-        w.EnterAndLeave()
-        Assert.Equal("", w.ErrorText)
+        Dim port As New TypedXtb()
+        port.DataType = xtb.xtb.eDataType.Port
+        port.InlineLabel = "Port"
+        port.EnterAndLeave()
+        Assert.Equal("Port", CStr(port.EditValue))
+        Assert.Equal(System.Drawing.Color.Gray, port.Properties.Appearance.ForeColor)
+        Dim password As New TypedXtb()
+        password.DataType = xtb.xtb.eDataType.PasswordType
+        password.DefaultPwdValidation = True
+        password.InlineLabel = "Password"
+        password.EnterAndLeave()
+        Assert.Equal("", password.ErrorText)
     End Sub
 
     <Fact>
     Public Sub PasswordFieldEnforcesItsRule()
-        Dim x As New xtb.xtb()
-        x.DataType = xtb.xtb.eDataType.PasswordType
-        x.DefaultPwdValidation = True
-        x.Text = "abc1!"
-        Assert.Equal("Should be atleast 8 characters", x.ErrorText)
-        x.Text = "abcd1234"
-        Assert.Equal("Should have atleast one digit, alphabet and special character", x.ErrorText)
-        Assert.Equal("*"c, x.Properties.PasswordChar)
+        Dim password As New xtb.xtb()
+        password.DataType = xtb.xtb.eDataType.PasswordType
+        password.DefaultPwdValidation = True
+        password.Text = "abc1!"
+        Assert.Equal("Should be atleast 8 characters", password.ErrorText)
+        password.Text = "abcd1234"
+        Assert.Equal("Should have atleast one digit, alphabet and special character", password.ErrorText)
+        Assert.Equal("*"c, password.Properties.PasswordChar)
 
-        Dim y As New xtb.xtb()
-        y.DataType = xtb.xtb.eDataType.PwdAlpNum
-        y.DefaultPwdValidation = True
-        y.Text = "abcd1234"
-        Assert.Equal("", y.ErrorText)
+        Dim alphaNum As New xtb.xtb()
+        alphaNum.DataType = xtb.xtb.eDataType.PwdAlpNum
+        alphaNum.DefaultPwdValidation = True
+        alphaNum.Text = "abcd1234"
+        Assert.Equal("", alphaNum.ErrorText)
     End Sub
 
     <Fact>
     Public Sub PasswordBoxesHideAndTakeTheirCharacters()
         ' The login's designer writes DataType = PasswordType, then DataType1 = NumericType, then PasswordChar.
-        Dim x As New TypedXtb()
-        x.DataType = xtb.xtb.eDataType.PasswordType
-        x.DataType1 = xtb.xtb.eDataType.NumericType
-        x.PasswordChar = "*"
-        Assert.Equal("", x.Type("Ab1!"))
-        Assert.Equal("*"c, x.Properties.PasswordChar)
+        Dim loginPwd As New TypedXtb()
+        loginPwd.DataType = xtb.xtb.eDataType.PasswordType
+        loginPwd.DataType1 = xtb.xtb.eDataType.NumericType
+        loginPwd.PasswordChar = "*"
+        Assert.Equal("", loginPwd.Type("Ab1!"))
+        Assert.Equal("*"c, loginPwd.Properties.PasswordChar)
         ' The change-password boxes: free text hidden by PasswordChar alone; Clear empties them.
-        Dim y As New TypedXtb()
-        y.DataType = xtb.xtb.eDataType.xt_String
-        y.PasswordChar = "*"
-        y.Type("New pass 1")
-        Assert.Equal("*"c, y.Properties.PasswordChar)
-        y.Clear()
-        Assert.Equal("", y.Text)
+        Dim newPwd As New TypedXtb()
+        newPwd.DataType = xtb.xtb.eDataType.xt_String
+        newPwd.PasswordChar = "*"
+        newPwd.Type("New pass 1")
+        Assert.Equal("*"c, newPwd.Properties.PasswordChar)
+        newPwd.Clear()
+        Assert.Equal("", newPwd.Text)
     End Sub
 
 End Class

@@ -20,54 +20,54 @@ Public Class LimitReqsTests
 
     <Fact>
     Public Sub MaxLimitIsTheLatestApprovalElseTheMorningLimit()
-        Dim o As New clsLimitReqs
-        o.AddInitialLimit(Morning("C1", 1000, ""))
-        Assert.Equal(1000.0F, o.GetMaxM2MLimitCash("C1"))
-        o.AddLimitReq(Req("C1", 5, "E", 50000, eStatus.Approved, "u1", 100))
-        o.AddLimitReq(Req("C1", 6, "E", 20000, eStatus.Approved, "u1", 200))
+        Dim oReqs As New clsLimitReqs
+        oReqs.AddInitialLimit(Morning("C1", 1000, ""))
+        Assert.Equal(1000.0F, oReqs.GetMaxM2MLimitCash("C1"))
+        oReqs.AddLimitReq(Req("C1", 5, "E", 50000, eStatus.Approved, "u1", 100))
+        oReqs.AddLimitReq(Req("C1", 6, "E", 20000, eStatus.Approved, "u1", 200))
         ' The later approval counts, though it is the smaller one.
-        Assert.Equal(20000.0F, o.GetMaxM2MLimitCash("C1"))
+        Assert.Equal(20000.0F, oReqs.GetMaxM2MLimitCash("C1"))
     End Sub
 
     <Fact>
     Public Sub DayApprovedAmountCountsOnlyOwnApprovalsBySegment()
-        Dim o As New clsLimitReqs
-        o.AddInitialLimit(Morning("C1", 0, ""))
+        Dim oReqs As New clsLimitReqs
+        oReqs.AddInitialLimit(Morning("C1", 0, ""))
         mdlCommon.gblVar.UserID = "u1"
-        o.AddLimitReq(Req("C1", 1, "E", 1000, eStatus.Approved, "u1", 10))
-        o.AddLimitReq(Req("C1", 2, "C", 300, eStatus.Approved, "u1", 11))
-        o.AddLimitReq(Req("C1", 3, "E", 5000, eStatus.Pending, "u1", 0))
-        o.AddLimitReq(Req("C1", 4, "E", 7000, eStatus.Approved, "u2", 12))
-        Assert.Equal(1300L, o.GetDayAppAmt())
+        oReqs.AddLimitReq(Req("C1", 1, "E", 1000, eStatus.Approved, "u1", 10))
+        oReqs.AddLimitReq(Req("C1", 2, "C", 300, eStatus.Approved, "u1", 11))
+        oReqs.AddLimitReq(Req("C1", 3, "E", 5000, eStatus.Pending, "u1", 0))
+        oReqs.AddLimitReq(Req("C1", 4, "E", 7000, eStatus.Approved, "u2", 12))
+        Assert.Equal(1300L, oReqs.GetDayAppAmt())
         ' The overload for a named login adds the cash amount of every segment.
-        Assert.Equal(1000L, o.GetDayAppAmt("u1"))
+        Assert.Equal(1000L, oReqs.GetDayAppAmt("u1"))
     End Sub
 
     <Fact>
     Public Sub ImageAttachedBeforeTheRequestIsKeptAndClosedLimitIsLC()
-        Dim o As New clsLimitReqs
-        o.AddInitialLimit(Morning("C1", 0, "LC"))
-        o.AddInitialLimit(Morning("C2", 0, ""))
-        Assert.True(o.IsClCdLimitClosed("C1"))
-        Assert.False(o.IsClCdLimitClosed("C2"))
-        o.AddChequeImage("C1", 9, New Byte() {1, 2, 3}, "chq.bmp")
-        o.AddLimitReq(Req("C1", 9, "E", 10, eStatus.Pending, "u1", 0))
-        Assert.Equal(New Byte() {1, 2, 3}, o.GetChqImage("C1", 9))
-        Assert.Equal(-1, o.GetNewReqID("nobody"))
-        Dim iNew As Integer = o.GetNewReqID("C1")
-        Assert.False(o.GetLimitReqs("C1").Contains(iNew))
+        Dim oReqs As New clsLimitReqs
+        oReqs.AddInitialLimit(Morning("C1", 0, "LC"))
+        oReqs.AddInitialLimit(Morning("C2", 0, ""))
+        Assert.True(oReqs.IsClCdLimitClosed("C1"))
+        Assert.False(oReqs.IsClCdLimitClosed("C2"))
+        oReqs.AddChequeImage("C1", 9, New Byte() {1, 2, 3}, "chq.bmp")
+        oReqs.AddLimitReq(Req("C1", 9, "E", 10, eStatus.Pending, "u1", 0))
+        Assert.Equal(New Byte() {1, 2, 3}, oReqs.GetChqImage("C1", 9))
+        Assert.Equal(-1, oReqs.GetNewReqID("nobody"))
+        Dim iNew As Integer = oReqs.GetNewReqID("C1")
+        Assert.False(oReqs.GetLimitReqs("C1").Contains(iNew))
     End Sub
 
     <Fact>
     Public Sub ClientWithoutMorningLimitGetsItsImageByDocketAndNoIdZero()
-        Dim o As New clsLimitReqs
+        Dim oReqs As New clsLimitReqs
         Dim st As ReqLimitData = Req("C1", 5, "E", 10, eStatus.Pending, "u1", 0)
         st.DocketNo = 77
-        o.AddLimitReq(st)
-        o.AddChequeImage(77, New Byte() {4, 5})
-        Assert.Equal(New Byte() {4, 5}, o.GetChqImage("C1", 5))
+        oReqs.AddLimitReq(st)
+        oReqs.AddChequeImage(77, New Byte() {4, 5})
+        Assert.Equal(New Byte() {4, 5}, oReqs.GetChqImage("C1", 5))
         ' Key 0 is the morning limit's, so a new request never gets it.
-        Assert.NotEqual(0, o.GetNewReqID("C1"))
+        Assert.NotEqual(0, oReqs.GetNewReqID("C1"))
     End Sub
 
     <Fact>

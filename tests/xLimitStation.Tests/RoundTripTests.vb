@@ -68,9 +68,9 @@ Public Class RoundTripTests
     <Fact>
     Public Sub SendWithoutAConnectionReportsFailure()
         ' The station's sender sits in a module of its own assembly; it is reached by name.
-        Dim m As Reflection.MethodInfo = GetType(MDIMain).Assembly.GetType("xLimitStation.mdlRequests").GetMethod("SendData2Server")
+        Dim miSendData2Server As Reflection.MethodInfo = GetType(MDIMain).Assembly.GetType("xLimitStation.mdlRequests").GetMethod("SendData2Server")
         Assert.False(g_objclient.IsConnected)
-        Assert.False(CBool(m.Invoke(Nothing, New Object() {LimitStructure.mdlCommon.Struct2Bytes(New ViewChqImageReq), MessageCodes.ImageView})))
+        Assert.False(CBool(miSendData2Server.Invoke(Nothing, New Object() {LimitStructure.mdlCommon.Struct2Bytes(New ViewChqImageReq), MessageCodes.ImageView})))
         Assert.False(SendData(New ViewChqImageReq, MessageCodes.ImageView, g_oCurrOSBit))
     End Sub
 

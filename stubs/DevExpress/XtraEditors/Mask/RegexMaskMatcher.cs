@@ -21,14 +21,14 @@ namespace DevExpress.XtraEditors.Mask
             public State Start; public List<Action<State>> Ends;
         }
 
-        private readonly string _p;
-        private int _i;
+        private readonly string _pattern;
+        private int _pos;
         private readonly State _start;
 
         public RegexMaskMatcher(string pattern)
         {
-            _p = pattern ?? "";
-            _i = 0;
+            _pattern = pattern ?? "";
+            _pos = 0;
             var f = ParseAlt();
             var acc = new State { Accept = true };
             Patch(f, acc);
@@ -104,13 +104,13 @@ namespace DevExpress.XtraEditors.Mask
         }
 
         // --- parser -------------------------------------------------------------------
-        private bool More => _i < _p.Length;
-        private char Peek => _p[_i];
+        private bool More => _pos < _pattern.Length;
+        private char Peek => _pattern[_pos];
 
         private Frag ParseAlt()
         {
             var f = ParseSeq();
-            while (More && Peek == '|') { _i++; f = Alt(f, ParseSeq()); }
+            while (More && Peek == '|') { _pos++; f = Alt(f, ParseSeq()); }
             return f;
         }
 
@@ -119,7 +119,7 @@ namespace DevExpress.XtraEditors.Mask
             Frag? f = null;
             while (More && Peek != '|' && Peek != ')')
             {
-                int atomStart = _i;
+                int atomStart = _pos;
                 Frag a = ParseQuantified(atomStart);
                 f = f == null ? a : Concat(f.Value, a);
             }
@@ -129,12 +129,12 @@ namespace DevExpress.XtraEditors.Mask
         private Frag ParseQuantified(int atomStart)
         {
             Frag a = ParseAtom();
-            int atomEnd = _i;
+            int atomEnd = _pos;
             if (!More) return a;
             char c = Peek;
-            if (c == '*') { _i++; return Star(a); }
-            if (c == '?') { _i++; return Optional(a); }
-            if (c == '+') { _i++; return Concat(a, Star(Reparse(atomStart, atomEnd))); }
+            if (c == '*') { _pos++; return Star(a); }
+            if (c == '?') { _pos++; return Optional(a); }
+            if (c == '+') { _pos++; return Concat(a, Star(Reparse(atomStart, atomEnd))); }
             if (c == '{' && TryReadBraces(out int min, out int max))
             {
                 bool aUsed = false;
@@ -149,39 +149,39 @@ namespace DevExpress.XtraEditors.Mask
         }
 
         // A fresh copy of the atom at [from, to): fragments are wired once, so each repeat needs its own.
-        private Frag Reparse(int from, int to) => new RegexMaskMatcher(_p.Substring(from, to - from), true)._frag;
+        private Frag Reparse(int from, int to) => new RegexMaskMatcher(_pattern.Substring(from, to - from), true)._frag;
 
         private readonly Frag _frag;
         private RegexMaskMatcher(string atom, bool fragmentOnly)
         {
-            _p = atom; _i = 0;
+            _pattern = atom; _pos = 0;
             _frag = ParseAtom();
         }
 
         private bool TryReadBraces(out int min, out int max)
         {
             min = 0; max = -1;
-            int j = _p.IndexOf('}', _i);
+            int j = _pattern.IndexOf('}', _pos);
             if (j < 0) return false;
-            string body = _p.Substring(_i + 1, j - _i - 1);
+            string body = _pattern.Substring(_pos + 1, j - _pos - 1);
             string[] parts = body.Split(',');
             if (!int.TryParse(parts[0], out min)) return false;
             if (parts.Length == 1) max = min;
             else if (parts[1].Length == 0) max = -1;
             else if (!int.TryParse(parts[1], out max)) return false;
-            _i = j + 1;
+            _pos = j + 1;
             return true;
         }
 
         private Frag ParseAtom()
         {
-            char c = _p[_i++];
+            char c = _pattern[_pos++];
             switch (c)
             {
                 case '(':
-                    if (More && Peek == '?' && _i + 1 < _p.Length && _p[_i + 1] == ':') _i += 2;
+                    if (More && Peek == '?' && _pos + 1 < _pattern.Length && _pattern[_pos + 1] == ':') _pos += 2;
                     var g = ParseAlt();
-                    if (More && Peek == ')') _i++;
+                    if (More && Peek == ')') _pos++;
                     return g;
                 case '[': return Single(ParseClass());
                 case '.': return Single(ch => ch != '\n');
@@ -193,7 +193,7 @@ namespace DevExpress.XtraEditors.Mask
 
         private Func<char, bool> ParseEscape()
         {
-            char e = _p[_i++];
+            char e = _pattern[_pos++];
             switch (e)
             {
                 case 'd': return char.IsDigit;
@@ -211,7 +211,7 @@ namespace DevExpress.XtraEditors.Mask
         private Func<char, bool> ParseClass()
         {
             bool neg = false;
-            if (More && Peek == '^') { neg = true; _i++; }
+            if (More && Peek == '^') { neg = true; _pos++; }
             var tests = new List<Func<char, bool>>();
             bool first = true;
             while (More && (Peek != ']' || first))
@@ -221,24 +221,24 @@ namespace DevExpress.XtraEditors.Mask
                 char lo;
                 if (Peek == '\\')
                 {
-                    _i++;
+                    _pos++;
                     char e = Peek;
                     if ("dDwWsS".IndexOf(e) >= 0) { tests.Add(ParseEscape()); continue; }
-                    _i++; lo = e == 't' ? '\t' : e == 'n' ? '\n' : e;
+                    _pos++; lo = e == 't' ? '\t' : e == 'n' ? '\n' : e;
                 }
-                else lo = _p[_i++];
-                if (More && Peek == '-' && _i + 1 < _p.Length && _p[_i + 1] != ']')
+                else lo = _pattern[_pos++];
+                if (More && Peek == '-' && _pos + 1 < _pattern.Length && _pattern[_pos + 1] != ']')
                 {
-                    _i++;
-                    char hi = _p[_i++];
-                    if (hi == '\\') hi = _p[_i++];
+                    _pos++;
+                    char hi = _pattern[_pos++];
+                    if (hi == '\\') hi = _pattern[_pos++];
                     char l = lo, h = hi;
                     t = ch => ch >= l && ch <= h;
                 }
                 else { char l = lo; t = ch => ch == l; }
                 tests.Add(t);
             }
-            if (More) _i++; // ']'
+            if (More) _pos++; // ']'
             return ch =>
             {
                 bool any = false;

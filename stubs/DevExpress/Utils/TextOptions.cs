@@ -4,9 +4,9 @@ namespace DevExpress.Utils
     public partial class TextOptions
     {
         private readonly AppearanceObject _owner;
-        private HorzAlignment _h;
+        private HorzAlignment _hAlignment;
         internal TextOptions(AppearanceObject owner) { _owner = owner; }
-        public HorzAlignment HAlignment { get => _h; set { _h = value; _owner.Options.UseTextOptions = true; _owner.OnChanged(); } }
+        public HorzAlignment HAlignment { get => _hAlignment; set { _hAlignment = value; _owner.Options.UseTextOptions = true; _owner.OnChanged(); } }
         public VertAlignment VAlignment { get; set; }
         public WordWrap WordWrap { get; set; }
     }

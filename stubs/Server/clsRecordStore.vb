@@ -110,12 +110,12 @@ Public Class clsRecordStore
         Dim oValues As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
         If sStruct.ToLower = "table" Then
             Dim st As ByteDatanew = CType(ClientServer.mdlCommon.Bytes2Struct(abData, GetType(ByteDatanew)), ByteDatanew)
-            Dim sPieces As String = oSession.SocketID & "/" & st.ReportCode
-            If Not m_dictTables.ContainsKey(sPieces) Then m_dictTables(sPieces) = New clsSendRecv
-            m_dictTables(sPieces).Add(st.oByteData)
+            Dim sPiecesKey As String = oSession.SocketID & "/" & st.ReportCode
+            If Not m_dictTables.ContainsKey(sPiecesKey) Then m_dictTables(sPiecesKey) = New clsSendRecv
+            m_dictTables(sPiecesKey).Add(st.oByteData)
             If Not st.oByteData.SendComp Then Return Nothing
-            Dim dt As DataTable = m_dictTables(sPieces).GetDT(True)
-            m_dictTables.Remove(sPieces)
+            Dim dt As DataTable = m_dictTables(sPiecesKey).GetDT(True)
+            m_dictTables.Remove(sPiecesKey)
             If dt.Rows.Count = 0 Then Return oValues
             For Each oCol As DataColumn In dt.Columns
                 oValues(oCol.ColumnName) = Text(dt.Rows(0)(oCol))

@@ -64,7 +64,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessClientPositionDataResponseTM(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19351
+                Case MessageCodes.CmpCLPosnBODTMNEW
                     If ofrmCLPosnBODTM IsNot Nothing Then
 
                         Call ProcessCLPosnBODTMNewResponse(Bytes2Process)
@@ -117,13 +117,13 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 24
+                Case MessageCodes.ClientPositionIntraCombined
                     If ofrmClientpositionIntraCombined IsNot Nothing Then
                         Call ProcessClientPositionIntraCombined(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 25
+                Case MessageCodes.ClientPositionIntraCash
                     If ofrmClientpositionIntraCash IsNot Nothing Then
                         Call ProcessClientPositionIntraCash(Bytes2Process)
                     End If
@@ -515,7 +515,7 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 30
+                Case MessageCodes.OptionPremium
                     If ofrmOptionPremium IsNot Nothing Then
 
                         Call ProcessOptionPremiumResponse(Bytes2Process)
@@ -592,7 +592,7 @@ Partial Module mdlRes_HawkEye
 
                     g_LastKeyPressAt = Now
 
-                Case 204
+                Case MessageCodes.NetPositionBranchWise
                     If oFrmNetPosition IsNot Nothing Then
 
                         Call ProcessNetMarginBrResponse(Bytes2Process)
@@ -736,12 +736,12 @@ Partial Module mdlRes_HawkEye
                     g_LastKeyPressAt = Now
 
                 ' This branch leaves g_LastKeyPressAt unchanged.
-                Case 184
+                Case MessageCodes.ScripWiseMgn
                     If oFrmScripWiseMgn IsNot Nothing Then
                         Call ProcessScripMargin(Bytes2Process)
                     End If
 
-                Case 183
+                Case MessageCodes.ScripClientWiseMgn
                     If oFrmScripClMgn IsNot Nothing Then
 
                         Call ProcessScripClientMargin(Bytes2Process)
@@ -878,7 +878,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessTradesNSECashRes(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19272
+                Case MessageCodes.SLBM_Trades
                     If oFrmSLBMTrades IsNot Nothing Then
 
                         Call ProcessTradesSLBMRes(Bytes2Process)
@@ -1085,7 +1085,7 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 915
+                Case MessageCodes.rptRT_CLBSEFNO_Current
                     If ofrmCustBDTrades IsNot Nothing Then
 
                         Call ProcessCustBDResponse(Bytes2Process)
@@ -1147,7 +1147,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessCLWiseTOverNSEFNO(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 234
+                Case MessageCodes.CLwiseTOverOCash
                     If oFrmClwiseTOverCash IsNot Nothing Then
 
                         Call ProcessCLWiseTOverOCash(Bytes2Process)
@@ -1518,7 +1518,7 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 401
+                Case MessageCodes.LongShort
                     If oFrmLongShort IsNot Nothing Then
 
                         Call ProcessLongShortResponse(Bytes2Process)
@@ -2715,7 +2715,7 @@ Partial Module mdlRes_HawkEye
                 ' Both calls run only while the window is open: the collateral handler first, then
                 ' ProcessDTNew. ProcessDTNew also receives iMsgCode, the only handler in this
                 ' branch that does.
-                Case 759
+                Case MessageCodes.FNOCollateralReportNew
                     If oFrmFNOCollateralReportNEW IsNot Nothing Then
                         Call ProcessFNOCollateralNewDataResponse(Bytes2Process)
                         Call ProcessDTNew(Bytes2Process, iMsgCode)
@@ -2780,7 +2780,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessAllSegmentM2MReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19527
+                Case MessageCodes.ABODLiveMrgLimit
                     If oFrmAllSegBODLiveMarginLimit IsNot Nothing Then
                         Call ProcessAllSegBODLiveMarginLimit(Bytes2Process)
                     End If
@@ -2806,7 +2806,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessClientWiseUncoveredReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 972
+                Case MessageCodes.BranchOrZoneWiseUncoveredReport
                     If oFrmBranchORZoneWiseUncoveredReport IsNot Nothing Then
                         Call ProcessBranchOrZoneWiseUncoveredReport(Bytes2Process)
                     End If
@@ -2860,7 +2860,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessNSEBSESummaryDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 956
+                Case MessageCodes.RiskObservation
                     If ofrmRiskObservation IsNot Nothing Then
                         Call ProcessClientReportResponse(Bytes2Process)
                     End If
@@ -2901,12 +2901,12 @@ Partial Module mdlRes_HawkEye
                         Call ProcessLiveMarginResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19353
+                Case MessageCodes.MCXLiveMargins
                     If ofrmMcxLiveMargin IsNot Nothing Then
                         Call ProcessMCXLiveMarginResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19354
+                Case MessageCodes.NcdexLiveMargins
                     If ofrmNcdexLiveMargin IsNot Nothing Then
                         Call ProcessNcdexLiveMarginResponse(Bytes2Process)
                     End If
@@ -2966,9 +2966,9 @@ Partial Module mdlRes_HawkEye
                         Call ProcessMarginShortfallReplyResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                ' Codes 19251 and SaveChequeDetails leave g_LastKeyPressAt unchanged. So do 19254, 19255,
+                ' Codes ClientWiseChequeBounce and SaveChequeDetails leave g_LastKeyPressAt unchanged. So do FnoM2MSummaryVNew, 19255,
                 ' 19256, TradesDataNew, CustomerLastTrade and CustomerLastTrade1 below.
-                Case 19251
+                Case MessageCodes.ClientWiseChequeBounce
                     If oFrmChequeDetails IsNot Nothing Then
                         Call ProcessChequeDetailsResponse(Bytes2Process)
                     End If
@@ -2979,7 +2979,7 @@ Partial Module mdlRes_HawkEye
                     End If
 
 
-                Case 19254
+                Case MessageCodes.FnoM2MSummaryVNew
                     If oFrmFnom2msummaryVNew IsNot Nothing Then
                         Call ProcessM2MFnoSummaryVNew(Bytes2Process)
                     End If
@@ -2995,22 +2995,22 @@ Partial Module mdlRes_HawkEye
                     If ofrmTradesDataNew IsNot Nothing Then
                         Call ProcessTradesDataNew(Bytes2Process)
                     End If
-                Case 19277
+                Case MessageCodes.RelHoldingReport
                     If oFrmRelHoldingReport IsNot Nothing Then
                         Call ProcessRelianceHoldingReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19279
+                Case MessageCodes.RelBOReport
                     If oFrmRelBOReport IsNot Nothing Then
                         Call ProcessRelianceBOReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19278
+                Case MessageCodes.RelCOReport
                     If oFrmRelCOReport IsNot Nothing Then
                         Call ProcessReliancecoReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19280
+                Case MessageCodes.RelPositionConversionReport
                     If oFrmRelPositionConversionReport IsNot Nothing Then
                         Call ProcessReliancePositionconversionReport(Bytes2Process)
                     End If
@@ -3188,7 +3188,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessMeltelorRMSDetails(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19472
+                Case MessageCodes.UserDefinedReportNew
                     If oFrmUserDefinedReport IsNot Nothing Then
                         Call ProcessDispDT(Bytes2Process)
                     End If
@@ -3219,7 +3219,7 @@ Partial Module mdlRes_HawkEye
                     End If
                     g_LastKeyPressAt = Now
 
-                Case 19366
+                Case MessageCodes.VenClientPosition
                     If ofrmVenClientPosn IsNot Nothing Then
                         Call ProcessVenClientPosn(Bytes2Process)
                     End If
@@ -3264,7 +3264,7 @@ Partial Module mdlRes_HawkEye
                     If oFrmDealMoneyReport IsNot Nothing Then
                         Call ProcessDealMoneyReport(Bytes2Process)
                     End If
-                Case 19525
+                Case MessageCodes.BlockingUnBlockingFileGalvetro
                     If ofrmBlockingUnBlockingFileCreation IsNot Nothing Then
                         Call ProcessBlockingUnBlockingFileCreation(Bytes2Process)
                     End If
@@ -3415,7 +3415,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessCASHNONCASHDetailsReportResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19505
+                Case MessageCodes.DorlalixMarginShortFallNewReport
                     If ofrmVENMARGINSHORTFALLNEWReport IsNot Nothing Then
                         Call ProcessVenMarginShortFallNew(Bytes2Process)
                     End If
@@ -3461,7 +3461,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessRelianceClientRefNoReport(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19513
+                Case MessageCodes.ScripWisePhysicalDeliveryDetails
                     If ofrmScripWisePhysicalDeliveryReport IsNot Nothing Then
                         Call ProcessScripWisePhysicalDeliveryReportResponse(Bytes2Process)
                     End If
@@ -3471,7 +3471,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessScripWisePhysicalDeliveryReportDetailsResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19516
+                Case MessageCodes.CombinePeakMarginReport
                     If ofrmCombinePeakMgnReport IsNot Nothing Then
                         Call ProcessCombinePeakMgnReportResponse(Bytes2Process)
                     End If
@@ -3497,7 +3497,7 @@ Partial Module mdlRes_HawkEye
                         Call ProcessFileUploadStatusResponse(Bytes2Process)
                     End If
                     g_LastKeyPressAt = Now
-                Case 19522
+                Case MessageCodes.LongShortRollOverReport
                     If ofrmLongShortRollOverReport IsNot Nothing Then
                         Call ProcessLongShortRollOverReport(Bytes2Process)
                     End If

@@ -551,7 +551,7 @@ Partial Public Module mdlRes_ClientCommon
             ' Three codes, ArbitrageReport6, ArbitrageTradesData and ArbitrageTradesSummary, feed oFrmArbitrageReport6.
             Case MessageCodes.ArbitrageReport6, MessageCodes.ArbitrageTradesData, MessageCodes.ArbitrageTradesSummary
                ShowErrMsg(oFrmArbitrageReport6, oErrorMessage.ErrorMessage.Trim)
-            Case 204
+            Case MessageCodes.NetPositionBranchWise
                ShowErrMsg(oFrmNetPosition, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.NetMarginAllBranchWise
                ShowErrMsg(g_ofrmNetMarginAllBranchWise, oErrorMessage.ErrorMessage.Trim)
@@ -628,11 +628,11 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmScripWiseMgn, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.MCXSXScripWiseMrgn
                ShowErrMsg(oFrmMCXSXFNOScripWiseMgn, oErrorMessage.ErrorMessage.Trim)
-            Case 183
+            Case MessageCodes.ScripClientWiseMgn
                ShowErrMsg(oFrmScripClMgn, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.MCXSXScripClMrgn
                ShowErrMsg(oFrmMCXSXFNOScripClMgn, oErrorMessage.ErrorMessage.Trim)
-            Case 176
+            Case MessageCodes.ClientMargin
                ShowErrMsg(oFrmClientMargin, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.ClientwiseScripwiseMargin
                ShowErrMsg(oFrmClientWiseScripMargin, oErrorMessage.ErrorMessage.Trim)
@@ -1417,7 +1417,7 @@ Partial Public Module mdlRes_ClientCommon
 
             Case MessageCodes.AllSegmentM2MReport
                ShowErrMsg(oFrmAllSegmentM2MReport, oErrorMessage.ErrorMessage.Trim)
-            Case 19527
+            Case MessageCodes.ABODLiveMrgLimit
                ShowErrMsg(oFrmAllSegBODLiveMarginLimit, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.FO_SUMMARY
                ShowErrMsg(oFrmFOSummary, oErrorMessage.ErrorMessage.Trim)
@@ -1473,13 +1473,13 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(ofrmApprovedNonapprovedposn, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.TradesDataNew
                ShowErrMsg(ofrmTradesDataNew, oErrorMessage.ErrorMessage.Trim)
-            Case 19279
+            Case MessageCodes.RelBOReport
                ShowErrMsg(oFrmRelBOReport, oErrorMessage.ErrorMessage.Trim)
-            Case 19278
+            Case MessageCodes.RelCOReport
                ShowErrMsg(oFrmRelCOReport, oErrorMessage.ErrorMessage.Trim)
-            Case 19277
+            Case MessageCodes.RelHoldingReport
                ShowErrMsg(oFrmRelHoldingReport, oErrorMessage.ErrorMessage.Trim)
-            Case 19280
+            Case MessageCodes.RelPositionConversionReport
                ShowErrMsg(oFrmRelPositionConversionReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.CustomerLastTrade
                ShowErrMsg(ofrmCustomerLastTrade, oErrorMessage.ErrorMessage.Trim)
@@ -1509,7 +1509,7 @@ Partial Public Module mdlRes_ClientCommon
                ShowErrMsg(oFrmMTFLiveReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.TradingWithoutMoney
                ShowErrMsg(oFrmTradingWithoutMoney, oErrorMessage.ErrorMessage.Trim)
-            Case 19302
+            Case MessageCodes.TwoThreeLegReport
                ShowErrMsg(oFrm23LegReport, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.CombineMarginReport
                ShowErrMsg(oFrmCombineMarginReport, oErrorMessage.ErrorMessage.Trim)

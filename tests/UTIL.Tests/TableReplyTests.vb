@@ -41,7 +41,7 @@ Public Class TableReplyTests
         Assert.True(recs.Count > 1)
         Dim ret As stRetDataDt
         For i As Integer = 0 To recs.Count - 1
-            ret = ProcessDtData(recs(i), eRetType.DataTable, MessageCodes.DynamicReport)
+            ret = ProcessDtData(recs(i), eRetType.DataTable, CType(19472, MessageCodes))
             Assert.Equal(i = recs.Count - 1, ret.SendComp)
         Next
         Assert.Equal(17, ret.ReportCode)
@@ -54,9 +54,9 @@ Public Class TableReplyTests
         Dim recs As New List(Of Byte())
         recs.AddRange(Records(MakeTable("Second", 2), 5, 2, 2))
         recs.AddRange(Records(MakeTable("First", 1), 5, 2, 1))
-        Dim ret As stRetDataDt = ProcessDtData(recs(0), eRetType.DataTable, MessageCodes.DynamicReport)
+        Dim ret As stRetDataDt = ProcessDtData(recs(0), eRetType.DataTable, CType(19472, MessageCodes))
         Assert.False(ret.SendComp)
-        ret = ProcessDtData(recs(1), eRetType.DataTable, MessageCodes.DynamicReport)
+        ret = ProcessDtData(recs(1), eRetType.DataTable, CType(19472, MessageCodes))
         Assert.True(ret.SendComp)
         Assert.Null(ret.dt)
         Assert.Equal({"First", "Second"}, ret.ds.Tables.Cast(Of DataTable).Select(Function(t) t.TableName).ToArray())

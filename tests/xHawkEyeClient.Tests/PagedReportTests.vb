@@ -20,7 +20,7 @@ Public Class PagedReportTests
     Public Sub LongShortReportShowsItsRowsAndAReportWithoutDataShowsTheServersMessage()
         m_oUi.Run(
             Sub()
-                FreshStart()
+                StartTests.NewClient()
                 m_oUi.StartLogin("ho1")
                 Assert.Equal("Do you want to keep this machine as your Main machine?Y/N", m_oUi.NextMessage())
                 m_oUi.WaitFor(Function() g_objMDIMain.Visible)
@@ -36,19 +36,11 @@ Public Class PagedReportTests
                 ofrmClientWiseScripWiseLongShort.Close()
                 m_oUi.WaitFor(Function() oLongShort.Enabled)
 
-                Dim sDataDir As String = CStr(GetType(Server.clsServerData).GetField("m_sDir", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Server.mdlMain.g_oData))
+                Dim sDataDir As String = StartTests.ServerDataDir()
                 File.Delete(Path.Combine(sDataDir, "reports", "ScripWisePhysicalDelivery.txt"))
                 Item("mnuMoreReports_ScripWisePhysicalDeliveryReport").PerformClick()
                 Assert.StartsWith("No data held for ", m_oUi.NextMessage())
-                FreshStart()
+                StartTests.NewClient()
             End Sub)
-    End Sub
-
-    ''' <summary>The client as it starts, whatever a test before left: no connection, a new login and main window.</summary>
-    Private Shared Sub FreshStart()
-        g_objclient.Disconnect("test over")
-        g_objMDIMain.Dispose()
-        g_objMDIMain = New MDImain
-        objfrmLogin = New frmClientLoginNew
     End Sub
 End Class

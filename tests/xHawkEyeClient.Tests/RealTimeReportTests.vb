@@ -33,7 +33,7 @@ Public Class RealTimeReportTests
                 ofrmBulkDeal.Close()
                 m_oUi.WaitFor(Function() oItem.Enabled)
 
-                Dim sDataDir As String = CStr(GetType(Server.clsServerData).GetField("m_sDir", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Server.mdlMain.g_oData))
+                Dim sDataDir As String = StartTests.ServerDataDir()
                 File.Delete(Path.Combine(sDataDir, "reports", "BulkDeal.txt"))
                 oItem.PerformClick()
                 Dim sMsg As String = m_oUi.NextMessage()

@@ -19,10 +19,10 @@ Public Class ReportModuleTests
     Public Sub ServerMessageForClientWiseScripWiseVarMgnReachesItsWindow()
         m_oUi.Run(
             Sub()
-                FreshStart()
+                StartTests.NewClient()
                 m_oUi.StartLogin("ho1")
                 m_oUi.WaitFor(Function() g_objMDIMain.Visible)
-                Dim sDataDir As String = CStr(GetType(Server.clsServerData).GetField("m_sDir", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Server.mdlMain.g_oData))
+                Dim sDataDir As String = StartTests.ServerDataDir()
                 Dim sFile As String = Path.Combine(sDataDir, "reports", "ClientWiseScripWiseVarMgn.txt")
                 Dim sKept As String = File.ReadAllText(sFile)
                 Try
@@ -37,16 +37,8 @@ Public Class ReportModuleTests
                     oFrmClientWiseScripWiseVarMgn.Close()
                 Finally
                     File.WriteAllText(sFile, sKept)
-                    FreshStart()
+                    StartTests.NewClient()
                 End Try
             End Sub)
-    End Sub
-
-    ''' <summary>The client as it starts, whatever a test before left: no connection, a new login and main window.</summary>
-    Private Shared Sub FreshStart()
-        g_objclient.Disconnect("test over")
-        g_objMDIMain.Dispose()
-        g_objMDIMain = New MDImain
-        objfrmLogin = New frmClientLoginNew
     End Sub
 End Class

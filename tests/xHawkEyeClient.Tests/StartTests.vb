@@ -157,12 +157,17 @@ Public Class StartTests
     End Sub
 
     ''' <summary>The client as it starts, whatever a test before left: no connection, a new login and main window.</summary>
-    Private Shared Sub NewClient()
+    Friend Shared Sub NewClient()
         g_objclient.Disconnect("test over")
         g_objMDIMain.Dispose()
         g_objMDIMain = New MDImain
         objfrmLogin = New frmClientLoginNew
     End Sub
+
+    ''' <summary>The folder the server stand-in of this run reads its data files from.</summary>
+    Friend Shared Function ServerDataDir() As String
+        Return CStr(GetType(Server.clsServerData).GetField("m_sDir", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Server.mdlMain.g_oData))
+    End Function
 
     Private Shared Sub SetText(ByVal oForm As Form, ByVal sControl As String, ByVal sText As String)
         oForm.Controls.Find(sControl, True)(0).Text = sText

@@ -193,7 +193,7 @@ Public Class clsSendRecvDT
                     Dim ms As New MemoryStream(TmpByte)
                     ms.Seek(0, SeekOrigin.Begin)
                     dt.RemotingFormat = SerializationFormat.Binary
-                    Dim bf As BinaryFormatter = New BinaryFormatter
+                    Dim bf As BinaryFormatter = New BinaryFormatter With {.Binder = New TableDeserializationBinder}
                     If ms.Length > 0 Then dt = DirectCast(bf.Deserialize(ms, Nothing), DataTable)
                 End If
             Else
@@ -201,7 +201,7 @@ Public Class clsSendRecvDT
                     Dim ms As New MemoryStream(bytes)
                     ms.Seek(0, SeekOrigin.Begin)
                     dt.RemotingFormat = SerializationFormat.Binary
-                    Dim bf As BinaryFormatter = New BinaryFormatter
+                    Dim bf As BinaryFormatter = New BinaryFormatter With {.Binder = New TableDeserializationBinder}
                     If ms.Length > 0 Then dt = DirectCast(bf.Deserialize(ms, Nothing), DataTable)
                 End If
             End If
@@ -326,7 +326,7 @@ Public Class clsSendRecvDT
                 Dim ms As New MemoryStream(TmpByte)
                 ms.Seek(0, SeekOrigin.Begin)
                 ds.RemotingFormat = SerializationFormat.Binary
-                Dim bf As BinaryFormatter = New BinaryFormatter
+                Dim bf As BinaryFormatter = New BinaryFormatter With {.Binder = New TableDeserializationBinder}
                 If ms.Length > 0 Then ds = DirectCast(bf.Deserialize(ms, Nothing), DataSet)
             End If
         Catch ex As Exception
@@ -431,7 +431,7 @@ Public Class clsSendRecvDT
             Else
                 If Not IsNothing(bytes) Then
                     Dim ms As MemoryStream = New MemoryStream
-                    Dim bf As BinaryFormatter = New BinaryFormatter
+                    Dim bf As BinaryFormatter = New BinaryFormatter With {.Binder = New TableDeserializationBinder}
 
                     ms.Write(bytes, 0, bytes.Length)
                     ms.Position = 0

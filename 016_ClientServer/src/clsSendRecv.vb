@@ -139,7 +139,7 @@ Public Class clsSendRecv
 					MemStreamC.Seek(0, SeekOrigin.Begin)
 	
 	        		dt.RemotingFormat = SerializationFormat.Binary
-					Dim serializer As New BinaryFormatter
+					Dim serializer As New BinaryFormatter With {.Binder = New TableDeserializationBinder}
 	
 					If MemStreamC.Length > 0 Then dt = CType(serializer.Deserialize(MemStreamC, Nothing), System.Data.DataTable)
 				End If
@@ -150,7 +150,7 @@ Public Class clsSendRecv
 					ms.Seek(0, SeekOrigin.Begin)
 	
 	        		dt.RemotingFormat = SerializationFormat.Binary
-					Dim serializer As New BinaryFormatter
+					Dim serializer As New BinaryFormatter With {.Binder = New TableDeserializationBinder}
 	
 					If ms.Length > 0 Then dt = CType(serializer.Deserialize(ms, Nothing), System.Data.DataTable)
 				End If
@@ -288,7 +288,7 @@ Public Class clsSendRecv
 				MemStreamC.Seek(0, SeekOrigin.Begin)
 	
 				ds.RemotingFormat = SerializationFormat.Binary
-				Dim serializer As New BinaryFormatter
+				Dim serializer As New BinaryFormatter With {.Binder = New TableDeserializationBinder}
 	
 				If MemStreamC.Length > 0 Then ds = CType(serializer.Deserialize(MemStreamC, Nothing), System.Data.DataSet)
 			End If

@@ -1,4 +1,7 @@
 Imports System.Data
+Imports System.IO
+Imports System.Runtime.Serialization
+Imports System.Runtime.Serialization.Formatters.Binary
 
 Public Class SendRecvTests
 
@@ -31,6 +34,24 @@ Public Class SendRecvTests
         For i As Integer = 0 To dt.Rows.Count - 1
             Assert.Equal(dt.Rows(i).ItemArray, dtBack.Rows(i).ItemArray)
         Next
+    End Sub
+
+    <Serializable>
+    Public Class NotATable
+        Public Shared Built As Integer
+        <OnDeserialized>
+        Private Sub Done(ByVal ctx As StreamingContext)
+            Built += 1
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub ReceivedBytesOfAnotherTypeAreNotBuilt()
+        Dim ms As New MemoryStream
+        Call New BinaryFormatter().Serialize(ms, New NotATable)
+        Assert.ThrowsAny(Of Exception)(Function() New clsSendRecv().bytes2dt(ms.ToArray, False))
+        Assert.Equal(0, New clsSendRecvDT().bytes2dt(ms.ToArray, False).Columns.Count)
+        Assert.Equal(0, NotATable.Built)
     End Sub
 
 End Class

@@ -427,6 +427,13 @@ Friend NotInheritable Class MyDeserializationBinder
             ' this method can be changed to return a particular Type just by
             ' ignoring the sAssemblyName passed to this method.
             typeToDeserialize = Type.[GetType](String.Format("{0}, {1}", sTypeName, sAssemblyName))
+            ' Only the types that settings are saved with are bound; any other type stops the read.
+            If typeToDeserialize Is Nothing OrElse (typeToDeserialize.Assembly IsNot Reflection.Assembly.GetExecutingAssembly() _
+                AndAlso TableDeserializationBinder.IsPermittedType(typeToDeserialize, New Type() {GetType(Object), GetType(String), _
+                    GetType(DateTime), GetType(Decimal), GetType(ArrayList), GetType(Hashtable), GetType(Rectangle), GetType(Point), _
+                    GetType(Size), GetType(Color), GetType(Font)}) = False) Then
+                Throw New Runtime.Serialization.SerializationException("Type is not permitted in settings files: " & sTypeName)
+            End If
 
             sLog &= vbCrLf
             If bChanged Then

@@ -119,4 +119,28 @@ Public Class GridSettingsTests
         Assert.True(aCols(1).Visible And aCols(2).Visible)
     End Sub
 
+    <Serializable>
+    Public Class NotASetting
+        Public Shared Built As Integer
+        <Runtime.Serialization.OnDeserialized>
+        Private Sub Done(ByVal ctx As Runtime.Serialization.StreamingContext)
+            Built += 1
+        End Sub
+    End Class
+
+    ''' <summary>A settings file holding a type that settings are not saved with is not read.</summary>
+    <Fact>
+    Public Sub SettingsFileWithAnotherTypeIsNotBuilt()
+        Dim sFile As String = Path.Combine(Path.GetTempPath(), "gs_" & Guid.NewGuid().ToString("N") & ".gst")
+        Try
+            Using fs As New FileStream(sFile, FileMode.Create)
+                Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(fs, New ArrayList From {New NotASetting})
+            End Using
+            Assert.Null(New clsSettings().ReadBinaryFile(sFile))
+            Assert.Equal(0, NotASetting.Built)
+        Finally
+            File.Delete(sFile)
+        End Try
+    End Sub
+
 End Class

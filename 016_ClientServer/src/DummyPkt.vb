@@ -18,9 +18,7 @@ Public Structure DummyPkt
             _Msg = System.Text.Encoding.ASCII.GetBytes(value.PadRight(41).Remove(40))
         End Set
     End Property
-    Public ReadOnly Property ToString() As String
-        Get
-            Return PktNo.ToString & " - " & Msg
-        End Get
-    End Property
+    Public Overrides Function ToString() As String
+        Return PktNo.ToString & " - " & Msg
+    End Function
 End Structure

@@ -108,4 +108,10 @@ Public Class FramingTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub DummyPacketShowsItsNumberAndMessage()
+        Dim st As New DummyPkt With {.PktNo = 7, .Msg = "Server busy"}
+        Assert.Equal("7 - Server busy", String.Format("{0}", mdlCommon.Bytes2Struct(mdlCommon.Struct2Bytes(st), GetType(DummyPkt))))
+    End Sub
+
 End Class

@@ -157,7 +157,7 @@ Public Class frmConfigEditor
                         oRow = cfgConfig.Rows.Item(iIndex)
                         ' Rows with no Item name are never written.
                         If CBool(oRow(cDIRTY)) AndAlso (oRow(cITEM) IsNot Nothing) Then
-                            m_objPV.WriteValue(oRow(cITEM).ToString, oRow(cVALUE).ToString)
+                            m_objPV.WriteValue(oRow(cITEM).ToString, Convert.ToString(oRow(cVALUE)))
                             oRow(cDIRTY) = False
                         End If
                     Next

@@ -164,10 +164,14 @@ Partial Public Module mdlSPAN
                             ' example, with Jan +10 at 100 and Feb -4 at 105, both legs get
                             ' HedgedQty 4 and Jan's price becomes 0, so only 4 x 105 x rate / 100
                             ' is charged. A zeroed price stays zero for the rest of that leg's
-                            ' pairings and for the charge. An earlier month that already carries
+                            ' pairings and for the charge. A lower-priced leg that already carries
                             ' offsets keeps its price and leaves this offset out of its HedgedQty.
                             If (HedgedExp.OrgPrice > objHedgedExp2_1.OrgPrice) Then
-                                objHedgedExp2_1.OrgPrice = 0
+                                If objHedgedExp2_1.HedgedQty > hedgeQty Then
+                                    objHedgedExp2_1.HedgedQty = objHedgedExp2_1.HedgedQty - hedgeQty
+                                Else
+                                    objHedgedExp2_1.OrgPrice = 0
+                                End If
                             Else
                                 If HedgedExp.HedgedQty > hedgeQty Then
                                     HedgedExp.HedgedQty = HedgedExp.HedgedQty - hedgeQty

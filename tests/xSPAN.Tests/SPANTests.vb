@@ -68,6 +68,33 @@ Public Class SPANTests
     End Sub
 
     <Fact>
+    Public Sub OldNCDEXSpreadChargesEveryOffsetOnceAtTheHigherPrice()
+        Dim calc As Reflection.MethodInfo = GetType(xSPAN.mdlSPAN).GetMethod("CalcIMSpreadNCDEXOLD", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Dim cd As New ContractDetails
+        cd.IMSpread = 1
+        g_htContractDetails("GUAR") = cd
+        Dim spread = Function(prices() As Single, qty() As Integer) As Double
+                         For m As Integer = 0 To 2
+                             Dim rad As New RAD(16)
+                             rad.Price = prices(m)
+                             g_htRiskArrays("GUAR20250" & (m + 1) & "F0") = rad
+                         Next
+                         Dim dt As DataTable = Futures(New Object() {"GUAR", #1/20/2025#, "F", 0, qty(0)},
+                                                       New Object() {"GUAR", #2/20/2025#, "F", 0, qty(1)},
+                                                       New Object() {"GUAR", #3/20/2025#, "F", 0, qty(2)})
+                         Return CDbl(calc.Invoke(Nothing, New Object() {dt, False}))
+                     End Function
+
+        ' Jan +10 at 110 offsets Feb -4 at 100, charged at 110, then Mar -3 at 120, charged at 120:
+        ' (4 x 110 + 3 x 120) x 1% = 8.
+        Assert.Equal(8.0, spread(New Single() {110, 100, 120}, New Integer() {10, -4, -3}))
+
+        ' Mar +4 at 100 offsets Jan -2 at 90, charged at 100, then Feb -2 at 130, charged at 130:
+        ' (2 x 100 + 2 x 130) x 1% = 4.6.
+        Assert.Equal(4.6, spread(New Single() {90, 130, 100}, New Integer() {-2, -2, 4}))
+    End Sub
+
+    <Fact>
     Public Sub AFailedCalculationIsNotAZeroMargin()
         RiskArray("NIFTY20250327F0", 10)
         Dim dt As DataTable = Futures(New Object() {"NIFTY", #3/27/2025#, "F", 0, DBNull.Value})

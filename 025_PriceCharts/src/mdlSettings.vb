@@ -10,7 +10,7 @@ Public Module mdlSettings
         Dim Volume, Studies, RightAxis, LeftAxis, HLines, VLines, OAPLines, Best5Lines, CrossHair As Boolean
     End Structure
     Public Structure stMA
-        Dim Type As String
+        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=12)> Dim Type As String
         Dim n, Posn As Short
     End Structure
     Public Structure stBollBand
@@ -208,7 +208,7 @@ Public Module mdlSettings
             'Get the pointer based on the structure size
             Dim hPtr As IntPtr = Marshal.AllocHGlobal(iSize)
             ' Cleared first: Mono leaves padding and the empty MA slot as they were, and a stray
-            ' value there is read back as a string pointer at the next start.
+            ' value there would be saved with the settings.
             Marshal.Copy(New Byte(iSize - 1) {}, 0, hPtr, iSize)
 
             'Copy to memory, pointed by our buffer, our struct

@@ -34,8 +34,7 @@ Public Class SettingsTests
         Assert.Equal(2S, mdlSettings.Studies.Stoc.Posn)
         Assert.Equal(Color.FromArgb(200, 1, 205, 2).ToArgb(), mdlSettings.ChartColor.TickUp.ToArgb())
         Assert.Equal(Color.Black.ToArgb(), mdlSettings.ChartColor.Background.ToArgb())
-        ' The empty moving-average slot is saved as zeros: anything else is read back as a string
-        ' pointer at the next start.
+        ' The empty moving-average slot is saved as zeros.
         Dim iMA As Integer = CInt(Marshal.OffsetOf(GetType(mdlSettings.stSettings), "Studies")) + CInt(Marshal.OffsetOf(GetType(mdlSettings.stStudies), "MA"))
         Assert.All(saved.Skip(iMA).Take(IntPtr.Size), Sub(b) Assert.Equal(0, b))
     End Sub
@@ -48,6 +47,22 @@ Public Class SettingsTests
         mdlSettings.GetValues(saved)
 
         Assert.True(mdlSettings.DispJapCandleSticks)
+    End Sub
+
+    <Fact>
+    Public Sub MovingAverageSlot_KeepsItsTypeInTheSavedBytes()
+        Dim studies As New mdlSettings.stStudies
+        studies.MA = New mdlSettings.stMA() {New mdlSettings.stMA With {.Type = "E", .n = 20, .Posn = 1}}
+        mdlSettings.Studies = studies
+        Dim saved() As Byte = mdlSettings.SetValues()
+        Dim iMA As Integer = CInt(Marshal.OffsetOf(GetType(mdlSettings.stSettings), "Studies")) + CInt(Marshal.OffsetOf(GetType(mdlSettings.stStudies), "MA"))
+        ' the type's text itself, not the address of a string freed once the bytes are made
+        Assert.Equal(CByte(AscW("E"c)), saved(iMA))
+        mdlSettings.Studies = New mdlSettings.stStudies
+        mdlSettings.GetValues(saved)
+
+        Assert.Equal("E", mdlSettings.Studies.MA(0).Type)
+        Assert.Equal(20S, mdlSettings.Studies.MA(0).n)
     End Sub
 
 End Class

@@ -80,9 +80,10 @@ Partial Public Class frmChart
                 ' A flat series (high equal to low) divides by zero here. Single division gives
                 ' infinity rather than an exception, so the computed points are not finite.
                 yProp = sngStudyHeight / (sngHigh - sngLow)
+                ' GetHighLow returns the high first, so sngLow holds the high and sngHigh the low.
                 ' The band for panel iPosn runs from (iPosn - 1) * height to iPosn * height, with
-                ' the low on the first edge and the high on the second. Example: height 80, iPosn
-                ' 3, range -4..4 and value 2 give yProp 10, so y = 6 * 10 + 160 = 220.
+                ' the high on the first edge and the low on the second. Example: height 80, iPosn
+                ' 3, range -4..4 and value 2 give yProp -10, so y = -2 * -10 + 160 = 180.
                 yCurr = ((ROC(StartDataPoint)) - sngLow) * yProp + (iPosn - 1) * sngStudyHeight
                 totWidth = picchart.DisplayRectangle.Width - TotMgn.Left - TotMgn.Right
                 ' Each visible bar gets an equal slot. Example: a width of 800 with 50 px margins
@@ -123,9 +124,9 @@ Partial Public Class frmChart
         End Try
     End Sub
     ''' <summary>
-    ''' The caller passes the data low first, so in this routine sngHigh holds the low and sngLow
-    ''' the high. The y formula below relies on that order to put each level where the series plots
-    ''' it.
+    ''' The caller's sngLow holds the data high (GetHighLow returns the high first), so in this
+    ''' routine sngHigh holds the high and sngLow the low. The y formula below maps each level as
+    ''' the series maps its points.
     ''' </summary>
     Private Sub PlotROCGuideLines(ByRef GR As Graphics, ByVal sngHigh As Single, ByVal sngLow As Single, ByVal sngProp As Single, _
                                 ByVal iPosn As Int16, ByVal sngStudyHeight As Single)
@@ -142,9 +143,8 @@ Partial Public Class frmChart
                 DrawGuideLine(GR, Format(iLoop, "#0"), Font, AxisBrushText, VLine, sngGuideLine - 8, Pen, sngGuideLine, _
                         sngLowerLim, sngUpperLim, False)
             Next iLoop
-            ' This line is drawn at the y where a value of 0 plots, because sngHigh holds the data
-            ' low. It is not clamped, so when 0 lies outside the data range it lands outside this
-            ' panel's band.
+            ' This line is drawn at the y where a value of 0 plots. It is not clamped, so when 0
+            ' lies outside the data range it lands outside this panel's band.
             sngGuideLine = ((-sngHigh) * sngProp) + ((iPosn - 1) * sngStudyHeight)
             GR.DrawLine(Pen, TotMgn.Left, sngGuideLine, VLine, sngGuideLine)
             Pen.Dispose()
@@ -314,7 +314,7 @@ Partial Public Class frmChart
         End Try
     End Sub
     ''' <summary>
-    ''' This routine takes the same argument order as PlotROCGuideLines, with the data low passed
+    ''' This routine takes the same argument order as PlotROCGuideLines, with the data high passed
     ''' first into sngHigh. PlotMACD and PlotMomentum both call it that way.
     ''' </summary>
     Private Sub PlotMACDGuideLines(ByRef GR As Graphics, ByVal sngHigh As Single, ByVal sngLow As Single, ByVal sngProp As Single, _

@@ -1143,7 +1143,7 @@ Partial Public Module mdlRes_ClientCommon
                mdlCommon.ShowErrMsg(oFrmKNAM2MSummReportNew, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.RISKMONITORING_NEW
                mdlCommon.ShowErrMsg(oFrmKNARMSSnapShotNew, oErrorMessage.ErrorMessage.Trim)
-            Case MessageCodes.RISKMONITORING
+            Case MessageCodes.CommRMSSnapShot
                mdlCommon.ShowErrMsg(oFrmCommRMSSnapShot, oErrorMessage.ErrorMessage.Trim)
             Case MessageCodes.BPTFNOREPORT_NEW
                mdlCommon.ShowErrMsg(oFrmBPTFNOReportNew, oErrorMessage.ErrorMessage.Trim)

@@ -41,4 +41,31 @@ Public Class ReportModuleTests
                 End Try
             End Sub)
     End Sub
+
+    ''' <summary>RiskMonitoring's message goes to the Risk Monitoring window, not to Commodity RMS Snap Shot.</summary>
+    <Fact>
+    Public Sub ServerMessageForRiskMonitoringReachesItsWindow()
+        m_oUi.Run(
+            Sub()
+                StartTests.NewClient()
+                m_oUi.StartLogin("ho1")
+                m_oUi.WaitFor(Function() g_objMDIMain.Visible)
+                Dim sFile As String = Path.Combine(StartTests.ServerDataDir(), "reports", "RiskMonitoring.txt")
+                Dim sKept As String = File.ReadAllText(sFile)
+                Try
+                    File.Delete(sFile)
+                    Dim oItem As ToolStripItem = GetType(MDImain).GetProperty("mnuMyReports_RiskMonitoring", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(g_objMDIMain)
+                    oItem.PerformClick()
+                    Dim sMsg As String = m_oUi.NextMessage()
+                    If sMsg.StartsWith("Do you want to keep this machine") Then sMsg = m_oUi.NextMessage()
+                    Assert.StartsWith("No data held for ", sMsg)
+                    Dim oStatus As StatusStrip = oFrmRiskMonitoring.Controls.Find("stsReports", True)(0)
+                    Assert.Equal(sMsg, oStatus.Items("stlActivity").Text)
+                    oFrmRiskMonitoring.Close()
+                Finally
+                    File.WriteAllText(sFile, sKept)
+                    StartTests.NewClient()
+                End Try
+            End Sub)
+    End Sub
 End Class

@@ -403,6 +403,11 @@ End Class
 Friend NotInheritable Class MyDeserializationBinder
     Inherits System.Runtime.Serialization.SerializationBinder
 
+    ' Besides this assembly's own types, the types that settings are saved with.
+    Private Shared ReadOnly m_aSettingTypes As Type() = {GetType(Object), GetType(String), GetType(DateTime), GetType(Decimal), _
+                                                         GetType(ArrayList), GetType(Hashtable), GetType(Rectangle), GetType(Point), _
+                                                         GetType(Size), GetType(Color), GetType(Font)}
+
     Public Overrides Function BindToType(ByVal sAssemblyName As String, ByVal sTypeName As String) As Type
 
         Dim typeToDeserialize As Type = Nothing
@@ -429,9 +434,7 @@ Friend NotInheritable Class MyDeserializationBinder
             typeToDeserialize = Type.[GetType](String.Format("{0}, {1}", sTypeName, sAssemblyName))
             ' Only the types that settings are saved with are bound; any other type stops the read.
             If typeToDeserialize Is Nothing OrElse (typeToDeserialize.Assembly IsNot Reflection.Assembly.GetExecutingAssembly() _
-                AndAlso TableDeserializationBinder.IsPermittedType(typeToDeserialize, New Type() {GetType(Object), GetType(String), _
-                    GetType(DateTime), GetType(Decimal), GetType(ArrayList), GetType(Hashtable), GetType(Rectangle), GetType(Point), _
-                    GetType(Size), GetType(Color), GetType(Font)}) = False) Then
+                AndAlso TableDeserializationBinder.IsPermittedType(typeToDeserialize, m_aSettingTypes) = False) Then
                 Throw New Runtime.Serialization.SerializationException("Type is not permitted in settings files: " & sTypeName)
             End If
 

@@ -68,7 +68,7 @@ Partial Public Module mdlRes_ClientCommon
 
     Public Function SendMsg2SERVER(ByVal Bytes2Send As Byte(), ByVal MsgCd As Integer) As Boolean
         Try
-            If g_objclient Is Nothing OrElse Not g_objclient.IsConnected Then Return False
+            If g_objclient Is Nothing OrElse Not g_bServerConnected Then Return False
             Return ClientServer.mdlCommon.SendMsg2Server(g_objclient, Bytes2Send, CUShort(MsgCd))
         Catch ex As Exception
             ErrorLog_Common(ex, System.Reflection.MethodBase.GetCurrentMethod())

@@ -100,9 +100,10 @@ Public Class StartTests
                 m_oUi.WaitFor(Function() oReconnect.Enabled)
                 Assert.True(Server.mdlMain.StartServer(m_oUi.Port, sData))
                 Server.mdlMain.g_oData.SetUserValue("ho1", "LastLogin", "")
+                g_dtServerDtTm = Date.MinValue
                 oReconnect.PerformClick()
                 Assert.False(oReconnect.Enabled)
-                m_oUi.WaitFor(Function() Server.mdlMain.g_oData.GetUser("ho1")("LastLogin") <> "")
+                m_oUi.WaitFor(Function() Server.mdlMain.g_oData.GetUser("ho1")("LastLogin") <> "" AndAlso g_dtServerDtTm <> Date.MinValue)
                 Assert.Equal("ho1", g_sLoginId)
                 Assert.False(oReconnect.Enabled)
 

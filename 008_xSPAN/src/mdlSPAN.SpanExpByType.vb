@@ -496,6 +496,8 @@ Partial Public Module mdlSPAN
                 SaveThruXML(dtSPANExpMgn, "Proc_UpdateSPANExpMgnNCDEXDWXML", "@SPANExpMgnDW")
             ElseIf (Type = "XDW") Then
                 SaveThruXML(dtSPANExpMgn, "Proc_UpdateSPANExpMgnMCXCurrDWXML", "@SPANExpMgnDW")
+            ElseIf (Type = "MGU") Then
+                SaveThruXML(dtSPANExpMgn, "Proc_UpdateSPANExpMgnMCXguXML", "@SPANExpMgn")
             ElseIf (Type = "MECO") Then
                 SaveThruXML(dtSPANExpMgn, "Proc_UpdateSPANExpMgnMCXECOXML", "@SPANExpMgn")
             ElseIf (Type = "NG") Then

@@ -48,8 +48,8 @@ Public Class clsUploadFile
     End Sub
 
     ''' <summary>
-    ''' This overload sets no post-procedure. Because VB treats Nothing as equal to "", FileToTable
-    ''' then skips that step.
+    ''' This overload sets no pre- or post-procedure. Because VB treats Nothing as equal to "", FileToTable
+    ''' then skips those steps.
     ''' </summary>
     Sub New(ByVal sFields As String, ByVal sTableName As String, ByVal sMsg As String, ByVal sFileName As String, _
             ByVal sConn As String, Optional ByVal sSplitBy As String = ",", Optional ByVal bIgnoreFirstline As Boolean = False)
@@ -97,6 +97,14 @@ Public Class clsUploadFile
                     Return False
                 End If
                 RaiseEvent UpdateStatus(m_sMsg & " - Populated DataTable in " & Now.Subtract(dTm).TotalSeconds & " secs")
+
+                ' The pre-procedure runs once the file has loaded, just before the bulk copy.
+                If m_sPreSP <> "" Then
+                    dTm = Now
+                    objADO.BuildNewSQLCommand(m_sPreSP)
+                    objADO.ExecuteStoredProcedure(m_sConn, Nothing)
+                    RaiseEvent UpdateStatus(m_sMsg & " - QueryExec in " & Now.Subtract(dTm).TotalSeconds & " secs")
+                End If
 
                 dTm = Now
                 objADO.BulkCopy(dt, m_sTableName, m_sConn, 300, 500)

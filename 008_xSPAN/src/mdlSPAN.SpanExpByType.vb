@@ -267,7 +267,7 @@ Partial Public Module mdlSPAN
                             ' These types get their SPAN, tender, additional, special and ELM
                             ' figures from one CalcMCXSPANNew call. Only columns present in the
                             ' output table receive the optional components.
-                            If (Type = "MTM") OrElse (Type = "M") OrElse (Type = "MDW") OrElse (Type = "MECO") OrElse (Type = "NG") OrElse (Type = "BM") Then
+                            If (Type = "MTM") OrElse (Type = "M") OrElse (Type = "MDW") OrElse (Type = "MECO") OrElse (Type = "MGU") OrElse (Type = "NG") OrElse (Type = "BM") Then
                                 Dim mcxMgn As FNOMargin = New FNOMargin()
                                 mcxMgn = CalcMCXSPANNew(dtTmp, Type)
                                 drSPANExpMgn("SpanMgn") = mcxMgn.SPANMgn
@@ -333,7 +333,7 @@ Partial Public Module mdlSPAN
                         Else
                             ' The MCX-style types store exposure as 0. They write "0,0" to m_sbLog
                             ' so the group's log line is still closed.
-                            If (Type = "MTM") OrElse (Type = "MDW") OrElse (Type = "M") OrElse (Type = "MECO") OrElse (Type = "NG") OrElse (Type = "BM") Then
+                            If (Type = "MTM") OrElse (Type = "MDW") OrElse (Type = "M") OrElse (Type = "MECO") OrElse (Type = "MGU") OrElse (Type = "NG") OrElse (Type = "BM") Then
                                 drSPANExpMgn("ExposureMgn") = 0
                                 m_sbLog.Append("0,0" & vbCrLf)
                             Else
@@ -379,7 +379,7 @@ Partial Public Module mdlSPAN
                     drSPANExpMgn("DealerCode") = sDealerCode
                 End If
                 If bCalcSPAN Then
-                    If (Type = "MTM") OrElse (Type = "M") OrElse (Type = "MDW") OrElse (Type = "MECO") _
+                    If (Type = "MTM") OrElse (Type = "M") OrElse (Type = "MDW") OrElse (Type = "MECO") OrElse (Type = "MGU") _
         OrElse (Type = "NG") OrElse (Type = "BM") Then
                         Dim mcxMgn As FNOMargin = New FNOMargin()
                         mcxMgn = CalcMCXSPANNew(dtTmp, Type)
@@ -438,7 +438,7 @@ Partial Public Module mdlSPAN
                 ElseIf (Type = "CTM") OrElse (Type = "XTM") OrElse (Type = "C") OrElse (Type = "X") OrElse (Type = "CDW") OrElse (Type = "XDW") OrElse (Type = "BU") Then
                     drSPANExpMgn("ExposureMgn") = CalcExpCurr(dtTmp, bLastRate4Exp, Type)
                 Else
-                    If (Type = "MTM") OrElse (Type = "MDW") OrElse (Type = "M") OrElse (Type = "MECO") OrElse (Type = "NG") OrElse (Type = "BM") Then
+                    If (Type = "MTM") OrElse (Type = "MDW") OrElse (Type = "M") OrElse (Type = "MECO") OrElse (Type = "MGU") OrElse (Type = "NG") OrElse (Type = "BM") Then
                         drSPANExpMgn("ExposureMgn") = 0
                         m_sbLog.Append("0,0" & vbCrLf)
                     Else

@@ -273,7 +273,7 @@ Partial Public Module mdlSPAN
                     heQty.Qty = heQty.OrgQty
 
                     If bLastRate4Exp = True Then
-                        heQty.OrgPrice = oRow.Item("LastRate")
+                        heQty.OrgPrice = Conv2Sng(oRow.Item("LastRate"))
                     Else
                         heQty.OrgPrice = lRate
                     End If
@@ -284,7 +284,7 @@ Partial Public Module mdlSPAN
                     he.Qty = nQty
 
                     If bLastRate4Exp = True Then
-                        he.OrgPrice = oRow.Item("LastRate")
+                        he.OrgPrice = Conv2Sng(oRow.Item("LastRate"))
                     Else
                         he.OrgPrice = lRate
                     End If

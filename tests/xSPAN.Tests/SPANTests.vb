@@ -100,4 +100,23 @@ Public Class SPANTests
         Dim dt As DataTable = Futures(New Object() {"NIFTY", #3/27/2025#, "F", 0, DBNull.Value})
         Assert.ThrowsAny(Of Exception)(Function() xSPAN.mdlSPAN.CalcSPANNEW(dt, ExchSegment.NSE_FO, False, "F"))
     End Sub
+
+    Private Function Calc(ByVal sName As String, ByVal ParamArray args() As Object) As Object
+        Return GetType(xSPAN.mdlSPAN).GetMethod(sName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, args)
+    End Function
+
+    <Fact>
+    Public Sub AnEmptyLastRateAddsNothingToTheOldCommodityMarginInsteadOfFailingIt()
+        For Each sExpiry As String In {"20250205", "20250305"}
+            Dim rad As New RAD
+            rad.NCDEXExpMgn = 0.04
+            g_htRiskArrays("GUAR" & sExpiry & "F0") = rad
+        Next
+        Dim dt As New DataTable
+        dt.Columns.Add("Contract") : dt.Columns.Add("Expiry") : dt.Columns.Add("OptType")
+        dt.Columns.Add("Qty", GetType(Integer)) : dt.Columns.Add("LastRate", GetType(Single))
+        dt.Rows.Add("GUAR", "20250205", "F", 10, 100) : dt.Rows.Add("GUAR", "20250305", "F", 5, DBNull.Value)
+        ' 10 at 100 x 0.04; the month without a last rate is priced 0.
+        Assert.Equal(40.0, Calc("CalcExpCommOld", dt, "F", True))
+    End Sub
 End Class

@@ -334,7 +334,9 @@ Partial Public Module mdlSPAN
                 End If
 
                 sCurrKey = sContract & sExpiry & sOptType & sStrikePrice
-                radFinal = DirectCast(g_htRiskArrays.Item(sCurrKey), RAD)
+                ' A row without its own risk array reads an empty one (price 0), so it is priced at
+                ' its LastRate below.
+                radFinal = CType(g_htRiskArrays.Item(sCurrKey), RAD)
                 If slSrtExp.ContainsKey(sExpiry & sOptType) Then 'this is being added to fix lot wise lines gettng added to unconv again in FonTime, 
                     hedgeFinal = DirectCast(slSrtExp.Item(sExpiry & sOptType), HedgedExp)
                     If sOptType = "MC" Then

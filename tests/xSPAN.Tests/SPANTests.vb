@@ -119,4 +119,18 @@ Public Class SPANTests
         ' 10 at 100 x 0.04; the month without a last rate is priced 0.
         Assert.Equal(40.0, Calc("CalcExpCommOld", dt, "F", True))
     End Sub
+
+    <Fact>
+    Public Sub ARowWithoutItsOwnRiskArrayIsPricedAtItsLastRate()
+        ' The MC risk array gives the rates (additional 5% long, 2% short); the F row has no risk array.
+        Dim rad As New RAD
+        rad.Price = 100 : rad.AddLong = 0.05 : rad.AddShort = 0.02
+        g_htRiskArrays("GOLD20250205MC0") = rad
+        Dim dt As New DataTable
+        dt.Columns.Add("Contract") : dt.Columns.Add("Expiry") : dt.Columns.Add("OptType") : dt.Columns.Add("StrikePrice", GetType(Single))
+        dt.Columns.Add("Qty", GetType(Integer)) : dt.Columns.Add("LastRate", GetType(Single))
+        dt.Rows.Add("GOLD", "20250205", "MC", 0, 10, 100) : dt.Rows.Add("GOLD", "20250205", "F", 0, -4, 100)
+        ' F -4 offsets 4 of MC +10; the open 6 at 100 pay 5%.
+        Assert.Equal(30.0, DirectCast(Calc("CalcMCXAddSpeclTendMgn", dt, False), FNOMargin).AddMgn)
+    End Sub
 End Class

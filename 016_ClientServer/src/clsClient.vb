@@ -421,7 +421,7 @@ Public Class clsClient
                 If m_bWriteLog Then m_oLog.Add(sLog)
                 RaiseEvent evtWriteLog(sLog)
             End If
-            If m_bComprUsedByServer Then
+            If m_bXtremServer AndAlso m_bSendComprPktToServer Then
                 RaiseEvent DataSent(mdlCommon.UncompressData(theSocPkt.dataBuffer, m_oeOSBit))
             Else
                 RaiseEvent DataSent(theSocPkt.dataBuffer)

@@ -109,6 +109,32 @@ Public Class FramingTests
     End Sub
 
     <Fact>
+    Public Sub UncompressedSendIsReportedAsSent()
+        ' As 028 connects: no XtremServer, so the frame goes out as it is.
+        Dim server As New TcpListener(IPAddress.Loopback, 0)
+        server.Start()
+        Dim client As New clsClient
+        Dim connected As New ManualResetEvent(False), sent As New ManualResetEvent(False)
+        Dim aSent As Byte() = Nothing
+        AddHandler client.SocketConnected, Sub() connected.Set()
+        AddHandler client.DataSent, Sub(b)
+                                        aSent = b
+                                        sent.Set()
+                                    End Sub
+        Try
+            client.Connect("127.0.0.1", CType(server.LocalEndpoint, IPEndPoint).Port, False)
+            Assert.True(connected.WaitOne(10000), "not connected")
+            Dim aFrame As Byte() = {9, 0, &H89, &H13, 1, 2, 3, 4, 5}
+            Assert.True(client.SendFromQueue(aFrame))
+            Assert.True(sent.WaitOne(10000), "no DataSent")
+            Assert.Equal(aFrame, aSent)
+        Finally
+            client.Disconnect("test over")
+            server.Stop()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DummyPacketShowsItsNumberAndMessage()
         Dim st As New DummyPkt With {.PktNo = 7, .Msg = "Server busy"}
         Assert.Equal("7 - Server busy", String.Format("{0}", mdlCommon.Bytes2Struct(mdlCommon.Struct2Bytes(st), GetType(DummyPkt))))

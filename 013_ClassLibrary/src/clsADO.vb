@@ -310,6 +310,9 @@ Public Class clsADO
     Public Function Open(ByVal sConnectionString As String) As Short
         Try
             m_ConnectionString = sConnectionString
+            ' A connection that already exists takes the new string too, else Open would reopen it
+            ' on the old one.
+            If m_Connection IsNot Nothing Then m_Connection.Close() : m_Connection.ConnectionString = sConnectionString
             Return Open()
         Catch ex As Exception
             Throw (New Exception(ex.Message, ex.InnerException))
@@ -319,9 +322,8 @@ Public Class clsADO
     Public Function Open(ByVal sDataSource As String, ByVal sInitCatalog As String, _
                          ByVal sUserID As String, ByVal sPwd As String) As Short
         Try
-            m_ConnectionString = GenerateConnectionString(sDataSource, sInitCatalog, _
-                                                          sUserID, sPwd)
-            Return Open()
+            Return Open(GenerateConnectionString(sDataSource, sInitCatalog, _
+                                                 sUserID, sPwd))
         Catch ex As Exception
             Throw (New Exception(ex.Message, ex.InnerException))
         End Try

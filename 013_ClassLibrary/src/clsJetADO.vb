@@ -194,6 +194,9 @@ Public Class clsJetADO
     Public Overloads Function Open(ByVal sConnectionString As String) As Short
         Try
             m_ConnectionString = sConnectionString
+            ' A connection that already exists takes the new string too, else Open would reopen it
+            ' on the old one.
+            If m_Connection IsNot Nothing Then m_Connection.Close() : m_Connection.ConnectionString = sConnectionString
             Return Open()
         Catch ex As Exception
             Throw New Exception(ex.Message, ex.InnerException)
@@ -209,8 +212,7 @@ Public Class clsJetADO
     ''' <param name="sPwd">Optional: Password for database</param>
     Public Overloads Function Open(ByVal sPath As String, ByVal sFileName As String, ByVal sUserID As String, ByVal sPwd As String) As Short
         Try
-            m_ConnectionString = GenerateConnectionString(sPath, sFileName, sUserID, sPwd)
-            Return Open()
+            Return Open(GenerateConnectionString(sPath, sFileName, sUserID, sPwd))
         Catch ex As Exception
             Throw New Exception(ex.Message, ex.InnerException)
         End Try

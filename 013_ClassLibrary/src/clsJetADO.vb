@@ -720,7 +720,8 @@ Public Class clsJetADO
         ' Single quotes are doubled so the name stays inside the literal; for example,
         ' "Customer's" becomes 'Customer''s'. The other Exists functions do the same.
         TmpSQL = "SELECT name FROM sysobjects WHERE type = 'U' AND name='" & Replace(sTableName, "'", "''") & "'"
-        Return GetDataReader(TmpSQL, sConnectionString).HasRows
+        ' GetRecordCount reads and closes the reader; a query that fails counts -1, so False.
+        Return GetRecordCount(TmpSQL, sConnectionString) > 0
     End Function
 
     ''' <summary>
@@ -734,7 +735,7 @@ Public Class clsJetADO
 
         Dim TmpSQL As String
         TmpSQL = "SELECT name FROM sysobjects WHERE type = 'V' AND name='" & Replace(sViewName, "'", "''") & "'"
-        Return GetDataReader(TmpSQL, sConnectionString).HasRows
+        Return GetRecordCount(TmpSQL, sConnectionString) > 0
     End Function
 
     ''' <summary>
@@ -748,7 +749,7 @@ Public Class clsJetADO
 
         Dim TmpSQL As String
         TmpSQL = "SELECT name FROM sysobjects WHERE type = 'P' AND name='" & Replace(sStoredProcedureName, "'", "''") & "'"
-        Return GetDataReader(TmpSQL, sConnectionString).HasRows
+        Return GetRecordCount(TmpSQL, sConnectionString) > 0
     End Function
 
     ''' <summary>
@@ -762,7 +763,7 @@ Public Class clsJetADO
 
         Dim TmpSQL As String
         TmpSQL = "SELECT name FROM sysobjects WHERE type = 'TR' AND name='" & Replace(sTriggerName, "'", "''") & "'"
-        Return GetDataReader(TmpSQL, sConnectionString).HasRows
+        Return GetRecordCount(TmpSQL, sConnectionString) > 0
     End Function
 
     ''' <summary>

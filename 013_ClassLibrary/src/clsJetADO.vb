@@ -779,8 +779,9 @@ Public Class clsJetADO
 
         Dim TmpSQL As String
         ' Both names are escaped the same way as in TableExists.
+        ' COALESCE turns a missing column's NULL length into 0, so the one row's value decides.
         TmpSQL = "SELECT COALESCE(COL_LENGTH('" & Replace(sTableName, "'", "''") & "', '" & Replace(sColumnName, "'", "''") & "'),0)"
-        Return GetDataReader(TmpSQL, sConnectionString).HasRows
+        Return CLng(ExecuteScalarQuery(TmpSQL, sConnectionString)) > 0
     End Function
 #End Region
 

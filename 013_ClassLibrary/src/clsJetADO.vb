@@ -133,10 +133,10 @@ Public Class clsJetADO
     Public Function GenerateConnectionString(ByVal sPath As String, ByVal sFileName As String, ByVal sUserID As String, ByVal sPwd As String) As String
         Try
             ' sPath and sFileName are joined without a separator, so sPath needs its trailing
-            ' backslash. For example, "C:\Data\" and "Sales.mdb" give "Data
-            ' Source=C:\Data\Sales.mdb;".
+            ' backslash. For example, "C:\Data\" and "Sales.mdb" give
+            ' "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Data\Sales.mdb;".
             Dim sConnectionString As String = _
-                "Data Source=" & sPath & sFileName & ";"
+                "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & sPath & sFileName & ";"
             ' An empty user ID or password leaves that key out of the string entirely.
             If sUserID <> "" Then
                 sConnectionString = sConnectionString & "User Id=" & sUserID & ";"

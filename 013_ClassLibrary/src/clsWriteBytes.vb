@@ -1,6 +1,6 @@
 ''' <summary>
-''' Queues byte records and appends them in batches, at 250 records or every 3 seconds, rolling over
-''' to numbered files past 99 MB.
+''' Queues byte records and appends them in batches, at 250 records, every 3 seconds or at Close,
+''' rolling over to numbered files past 99 MB.
 ''' </summary>
 Public Class clsWriteBytes
 
@@ -135,6 +135,22 @@ Public Class clsWriteBytes
             End If
             End SyncLock
         Catch ex As Exception : ErrorLog(ex) : m_bLockUpd = False : m_timer.Enabled = True : End Try
+    End Sub
+    ''' <summary>
+    ''' For an owner that is done with the writer: stops the timer and writes the records still
+    ''' queued, which would otherwise wait for a tick or be lost when the process ends.
+    ''' </summary>
+    Public Sub Close()
+        Try
+            SyncLock m_oLock
+            m_timer.Enabled = False
+            If m_alBytes.Count > 0 Then
+                Dim alNewBytes As New ArrayList(m_alBytes)
+                m_alBytes.Clear()
+                Write2File(alNewBytes)
+            End If
+            End SyncLock
+        Catch ex As Exception : ErrorLog(ex) : End Try
     End Sub
     Private Sub Write2File(ByVal al As ArrayList)
         Try

@@ -18,4 +18,17 @@ Public Class FileIOTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ClosedByteWriterHasWrittenWhatItQueued()
+        Dim sFile As String = Path.GetTempFileName()
+        Try
+            Dim writer As New clsWriteBytes(sFile)
+            writer.Add(New Byte() {1, 2, 3})
+            writer.Close()
+            Assert.Equal(New Byte() {1, 2, 3, 88, 116, 114, 101, 109}, File.ReadAllBytes(sFile))   ' record and "Xtrem"
+        Finally
+            File.Delete(sFile)
+        End Try
+    End Sub
+
 End Class

@@ -609,8 +609,8 @@ Public Class clsJetADO
             ' name left from an earlier command.
             m_OutputParameterName = ""
 
-            ' The command object is reused across procedures, and parameters added earlier remain
-            ' in its Parameters collection.
+            ' The command object is reused across procedures; the parameters added for an earlier
+            ' one are cleared so that they are not passed to this one.
             If m_OleDbCommand Is Nothing Then
                 m_OleDbCommand = New OleDb.OleDbCommand
             Else
@@ -620,6 +620,7 @@ Public Class clsJetADO
             With m_OleDbCommand
                 .CommandText = StoredProcedureName
                 .CommandType = CommandType.StoredProcedure
+                .Parameters.Clear()
 
                 If sConnectionString <> "" Then
                     Open(sConnectionString)

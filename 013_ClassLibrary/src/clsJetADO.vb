@@ -133,10 +133,10 @@ Public Class clsJetADO
     Public Function GenerateConnectionString(ByVal sPath As String, ByVal sFileName As String, ByVal sUserID As String, ByVal sPwd As String) As String
         Try
             ' sPath and sFileName are joined without a separator, so sPath needs its trailing
-            ' backslash. For example, "C:\Data\" and "Sales.mdb" give "Data
-            ' Source=C:\Data\Sales.mdb;".
+            ' backslash. For example, "C:\Data\" and "Sales.mdb" give
+            ' "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Data\Sales.mdb;".
             Dim sConnectionString As String = _
-                "Data Source=" & sPath & sFileName & ";"
+                "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & sPath & sFileName & ";"
             ' An empty user ID or password leaves that key out of the string entirely.
             If sUserID <> "" Then
                 sConnectionString = sConnectionString & "User Id=" & sUserID & ";"
@@ -194,6 +194,9 @@ Public Class clsJetADO
     Public Overloads Function Open(ByVal sConnectionString As String) As Short
         Try
             m_ConnectionString = sConnectionString
+            ' A connection that already exists takes the new string too, else Open would reopen it
+            ' on the old one.
+            If m_Connection IsNot Nothing Then m_Connection.Close() : m_Connection.ConnectionString = sConnectionString
             Return Open()
         Catch ex As Exception
             Throw New Exception(ex.Message, ex.InnerException)
@@ -209,8 +212,7 @@ Public Class clsJetADO
     ''' <param name="sPwd">Optional: Password for database</param>
     Public Overloads Function Open(ByVal sPath As String, ByVal sFileName As String, ByVal sUserID As String, ByVal sPwd As String) As Short
         Try
-            m_ConnectionString = GenerateConnectionString(sPath, sFileName, sUserID, sPwd)
-            Return Open()
+            Return Open(GenerateConnectionString(sPath, sFileName, sUserID, sPwd))
         Catch ex As Exception
             Throw New Exception(ex.Message, ex.InnerException)
         End Try
@@ -607,8 +609,8 @@ Public Class clsJetADO
             ' name left from an earlier command.
             m_OutputParameterName = ""
 
-            ' The command object is reused across procedures, and parameters added earlier remain
-            ' in its Parameters collection.
+            ' The command object is reused across procedures; the parameters added for an earlier
+            ' one are cleared so that they are not passed to this one.
             If m_OleDbCommand Is Nothing Then
                 m_OleDbCommand = New OleDb.OleDbCommand
             Else
@@ -618,6 +620,7 @@ Public Class clsJetADO
             With m_OleDbCommand
                 .CommandText = StoredProcedureName
                 .CommandType = CommandType.StoredProcedure
+                .Parameters.Clear()
 
                 If sConnectionString <> "" Then
                     Open(sConnectionString)
@@ -718,7 +721,8 @@ Public Class clsJetADO
         ' Single quotes are doubled so the name stays inside the literal; for example,
         ' "Customer's" becomes 'Customer''s'. The other Exists functions do the same.
         TmpSQL = "SELECT name FROM sysobjects WHERE type = 'U' AND name='" & Replace(sTableName, "'", "''") & "'"
-        Return GetDataReader(TmpSQL, sConnectionString).HasRows
+        ' GetRecordCount reads and closes the reader; a query that fails counts -1, so False.
+        Return GetRecordCount(TmpSQL, sConnectionString) > 0
     End Function
 
     ''' <summary>
@@ -732,7 +736,7 @@ Public Class clsJetADO
 
         Dim TmpSQL As String
         TmpSQL = "SELECT name FROM sysobjects WHERE type = 'V' AND name='" & Replace(sViewName, "'", "''") & "'"
-        Return GetDataReader(TmpSQL, sConnectionString).HasRows
+        Return GetRecordCount(TmpSQL, sConnectionString) > 0
     End Function
 
     ''' <summary>
@@ -746,7 +750,7 @@ Public Class clsJetADO
 
         Dim TmpSQL As String
         TmpSQL = "SELECT name FROM sysobjects WHERE type = 'P' AND name='" & Replace(sStoredProcedureName, "'", "''") & "'"
-        Return GetDataReader(TmpSQL, sConnectionString).HasRows
+        Return GetRecordCount(TmpSQL, sConnectionString) > 0
     End Function
 
     ''' <summary>
@@ -760,7 +764,7 @@ Public Class clsJetADO
 
         Dim TmpSQL As String
         TmpSQL = "SELECT name FROM sysobjects WHERE type = 'TR' AND name='" & Replace(sTriggerName, "'", "''") & "'"
-        Return GetDataReader(TmpSQL, sConnectionString).HasRows
+        Return GetRecordCount(TmpSQL, sConnectionString) > 0
     End Function
 
     ''' <summary>
@@ -776,8 +780,9 @@ Public Class clsJetADO
 
         Dim TmpSQL As String
         ' Both names are escaped the same way as in TableExists.
+        ' COALESCE turns a missing column's NULL length into 0, so the one row's value decides.
         TmpSQL = "SELECT COALESCE(COL_LENGTH('" & Replace(sTableName, "'", "''") & "', '" & Replace(sColumnName, "'", "''") & "'),0)"
-        Return GetDataReader(TmpSQL, sConnectionString).HasRows
+        Return CLng(ExecuteScalarQuery(TmpSQL, sConnectionString)) > 0
     End Function
 #End Region
 

@@ -37,6 +37,7 @@ Public Class clsWriteBytesMult
             Dim sFileName As String = m_sFolder & m_sOnlyFileNamewithoutExt & "_" & ("00000" & m_iCnt).Substring(Len(m_iCnt.ToString)) & "." & m_sOnlyFileExt
             Dim objWriteBytes As New clsWriteBytes(sFileName, m_bUseSep, m_bLenAsHdr)
             objWriteBytes.Add(Bytes2Process)
+            objWriteBytes.Close()
             objWriteBytes = Nothing
             ' Reached only if the write did not throw, so a failed batch reuses its number.
             m_iCnt += 1

@@ -71,8 +71,8 @@ Public Class frmConfigEditor
                 ' The grid row is removed whether or not Remove succeeds. Only a successful Remove
                 ' triggers a save to the file.
                 If MsgBox("Delete item " & oRow(cITEM).ToString, m_MsgQues) = MsgBoxResult.Yes Then
-                    ' Remove from Data Set
-                    If m_objPV.Remove(oRow(cITEM).ToString) Then
+                    ' Remove from Data Set; a renamed row's entry is still under its old name.
+                    If m_objPV.Remove(If(oRow.UserData, oRow(cITEM)).ToString) Then
                         m_objPV.SaveToFile(False)
                     End If
 
@@ -124,6 +124,12 @@ Public Class frmConfigEditor
                             Return
                         End If
                     Else
+                        ' A rename onto another row's name is refused in the same way.
+                        If GetRow(sNewVal) <> -1 AndAlso GetRow(sNewVal) <> e.Row Then
+                            MsgBox("Item Name already exists in Config file")
+                            e.Cancel = True
+                            Return
+                        End If
                         ' Renaming an existing item needs confirmation. Answering No restores the
                         ' old text in the editor.
                         If MsgBox("Change Name of Config Item '" & sOldVal & "' to '" & sNewVal & "' ?", m_MsgQues) = MsgBoxResult.No Then
@@ -131,6 +137,8 @@ Public Class frmConfigEditor
                             e.Cancel = True
                             Return
                         End If
+                        ' The row keeps the name it was loaded with, so that entry goes on close.
+                        If cfgConfig.Rows(e.Row).UserData Is Nothing Then cfgConfig.Rows(e.Row).UserData = sOldVal
                     End If
                 End If
 
@@ -157,6 +165,8 @@ Public Class frmConfigEditor
                         oRow = cfgConfig.Rows.Item(iIndex)
                         ' Rows with no Item name are never written.
                         If CBool(oRow(cDIRTY)) AndAlso (oRow(cITEM) IsNot Nothing) Then
+                            ' A renamed row's old entry goes, unless another row now carries that name.
+                            If oRow.UserData IsNot Nothing AndAlso GetRow(oRow.UserData.ToString) = -1 Then m_objPV.Remove(oRow.UserData.ToString)
                             m_objPV.WriteValue(oRow(cITEM).ToString, Convert.ToString(oRow(cVALUE)))
                             oRow(cDIRTY) = False
                         End If

@@ -1,12 +1,13 @@
 Imports System.IO
 Imports System.Reflection
 Imports ClassLibrary
+Imports C1.Win.C1FlexGrid
 Imports ConfigEditor
 Imports Xunit
 
 ''' <summary>
 ''' The editor's list view (the one it shows when the grid assemblies are not beside the runner): a config
-''' file's items are listed, a changed value and a new item are saved to the file.
+''' file's items are listed, a changed value and a new item are saved to the file. In the grid view a renamed item is saved under its new name alone.
 ''' </summary>
 Public Class ConfigEditorTests
 
@@ -48,6 +49,51 @@ Public Class ConfigEditorTests
             Assert.Equal("N", pv.ReadValue("BROADCAST"))
             Assert.Equal("127.0.0.1", pv.ReadValue("IP"))
         Finally
+            frm.Dispose()
+            File.Delete(sFile)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ARenamedGridItemReplacesItsOldEntryButNotAnotherItem()
+        Dim sFile As String = Path.Combine(Path.GetTempPath(), "ce_" & Guid.NewGuid().ToString("N") & ".cfg")
+        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(ConfigEditorTests).Assembly.Location), "Sample.cfg"), sFile)
+        Dim frm As New frmConfigEditor()
+        ' Answers Yes to every message: the rename's confirmation and "Save changes?".
+        Dim oTimer As New Timer With {.Interval = 100}
+        AddHandler oTimer.Tick, Sub()
+                                    For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If oForm.GetType.Name = "MessageBoxForm" AndAlso oForm.Visible Then oForm.DialogResult = DialogResult.Yes
+                                    Next
+                                End Sub
+        Try
+            frm.LoadGrid()
+            Dim grid As C1FlexGrid = CType(frm.Controls.Find("C1FlexGrid1", True)(0), C1FlexGrid)
+            grid.Cols.Count = 4
+            grid.Cols(1).Name = "Item"
+            grid.Cols(2).Name = "Value"
+            grid.Cols(3).Name = "Dirty"
+            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+            GetType(frmConfigEditor).GetField("m_objPV", flags).SetValue(frm, New clsPersistValues(sFile))
+            GetType(frmConfigEditor).GetMethod("PopulateGrid", flags).Invoke(frm, Nothing)
+            frm.Show()
+            oTimer.Start()
+
+            For Each aRename In {New Object() {3, "PORTX"}, New Object() {4, "IP"}} ' PORT, then LOGINID onto IP
+                grid.Select(CInt(aRename(0)), 1)
+                grid.StartEditing()
+                grid.Editor.Text = CStr(aRename(1))
+                grid.FinishEditing()
+            Next
+            frm.Close()
+
+            Dim pv As New clsPersistValues(sFile)
+            Assert.Equal("14000", pv.ReadValue("PORTX"))
+            Assert.False(pv.VariableExists("PORT"))
+            Assert.Equal("127.0.0.1", pv.ReadValue("IP"))
+            Assert.Equal("DEALER1", pv.ReadValue("LOGINID"))
+        Finally
+            oTimer.Dispose()
             frm.Dispose()
             File.Delete(sFile)
         End Try

@@ -190,7 +190,7 @@ Public Class frmConfigEditor
     End Sub
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
-            ' A name not yet in the file makes a new entry. Otherwise the selected list entry is
+            ' A name not yet in the file makes a new entry. Otherwise the list entry of that name is
             ' updated in place.
             Dim bNew As Boolean = Not m_objPV.VariableExists(Me.txtItem.Text)
             If m_objPV.WriteValue(Me.txtItem.Text, Me.txtValue.Text) AndAlso bNew Then
@@ -198,8 +198,8 @@ Public Class frmConfigEditor
                 lstItems.Items.Insert(lstItems.Items.Count - 1, New clsValDescPair(Me.txtValue.Text, Me.txtItem.Text))
                 lstItems.Refresh()
             Else
-                CType(Me.lstItems.SelectedItem, clsValDescPair).Description = Me.txtItem.Text
-                CType(Me.lstItems.SelectedItem, clsValDescPair).Value = Me.txtValue.Text
+                CType(Me.lstItems.Items(IndexOf(Me.txtItem.Text)), clsValDescPair).Description = Me.txtItem.Text
+                CType(Me.lstItems.Items(IndexOf(Me.txtItem.Text)), clsValDescPair).Value = Me.txtValue.Text
             End If
             ' Clearing the selection also empties both text boxes through SelectedIndexChanged.
             lstItems.SelectedIndex = -1

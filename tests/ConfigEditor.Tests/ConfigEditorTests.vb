@@ -55,6 +55,42 @@ Public Class ConfigEditorTests
     End Sub
 
     <Fact>
+    Public Sub AnItemNameTypedInTheBoxUpdatesThatItem()
+        Dim sFile As String = Path.Combine(Path.GetTempPath(), "ce_" & Guid.NewGuid().ToString("N") & ".cfg")
+        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(ConfigEditorTests).Assembly.Location), "Sample.cfg"), sFile)
+        Dim frm As New frmConfigEditor()
+        Try
+            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+            GetType(frmConfigEditor).GetField("m_objPV", flags).SetValue(frm, New clsPersistValues(sFile))
+            GetType(frmConfigEditor).GetMethod("PopulateControls", flags).Invoke(frm, Nothing)
+            frm.Show()
+
+            Dim lst As ListBox = CType(frm.Controls.Find("lstItems", True)(0), ListBox)
+            Dim txtItem As TextBox = CType(frm.Controls.Find("txtItem", True)(0), TextBox)
+            Dim txtValue As TextBox = CType(frm.Controls.Find("txtValue", True)(0), TextBox)
+            Dim btnSave As Button = CType(frm.Controls.Find("btnSave", True)(0), Button)
+
+            ' nothing selected
+            txtItem.Text = "PORT"
+            txtValue.Text = "14001"
+            btnSave.PerformClick()
+            Assert.Equal("14001", New clsPersistValues(sFile).ReadValue("PORT"))
+            Assert.Equal("14001", CType(lst.Items(2), clsValDescPair).Value)
+
+            lst.SelectedIndex = 5 ' <<New>>
+            txtItem.Text = "IP"
+            txtValue.Text = "10.0.0.1"
+            btnSave.PerformClick()
+            Assert.Equal(6, lst.Items.Count)
+            Assert.Equal("10.0.0.1", CType(lst.Items(1), clsValDescPair).Value)
+            Assert.Equal("<<New>>", CType(lst.Items(5), clsValDescPair).Description)
+        Finally
+            frm.Dispose()
+            File.Delete(sFile)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ARenamedGridItemReplacesItsOldEntryButNotAnotherItem()
         Dim sFile As String = Path.Combine(Path.GetTempPath(), "ce_" & Guid.NewGuid().ToString("N") & ".cfg")
         File.Copy(Path.Combine(Path.GetDirectoryName(GetType(ConfigEditorTests).Assembly.Location), "Sample.cfg"), sFile)

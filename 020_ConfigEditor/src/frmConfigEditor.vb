@@ -194,8 +194,9 @@ Public Class frmConfigEditor
             ' updated in place.
             Dim bNew As Boolean = Not m_objPV.VariableExists(Me.txtItem.Text)
             If m_objPV.WriteValue(Me.txtItem.Text, Me.txtValue.Text) AndAlso bNew Then
-                ' Inserting at Count - 1 keeps the <<New>> placeholder as the last entry.
-                lstItems.Items.Insert(lstItems.Items.Count - 1, New clsValDescPair(Me.txtValue.Text, Me.txtItem.Text))
+                ' Inserting at Count - 1 keeps the <<New>> placeholder as the last entry. An empty
+                ' file's list has no placeholder, so its first item goes in at 0.
+                lstItems.Items.Insert(Math.Max(lstItems.Items.Count - 1, 0), New clsValDescPair(Me.txtValue.Text, Me.txtItem.Text))
                 lstItems.Refresh()
             Else
                 CType(Me.lstItems.Items(IndexOf(Me.txtItem.Text)), clsValDescPair).Description = Me.txtItem.Text

@@ -91,6 +91,26 @@ Public Class ConfigEditorTests
     End Sub
 
     <Fact>
+    Public Sub AnItemSavedIntoANewFileIsWritten()
+        Dim sFile As String = Path.Combine(Path.GetTempPath(), "ce_" & Guid.NewGuid().ToString("N") & ".cfg")
+        Dim frm As New frmConfigEditor()
+        Try
+            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+            GetType(frmConfigEditor).GetField("m_objPV", flags).SetValue(frm, New clsPersistValues(sFile))
+            GetType(frmConfigEditor).GetMethod("PopulateControls", flags).Invoke(frm, Nothing)
+            frm.Show()
+
+            frm.Controls.Find("txtItem", True)(0).Text = "PORT"
+            frm.Controls.Find("txtValue", True)(0).Text = "14000"
+            CType(frm.Controls.Find("btnSave", True)(0), Button).PerformClick()
+            Assert.Equal("14000", New clsPersistValues(sFile).ReadValue("PORT"))
+        Finally
+            frm.Dispose()
+            File.Delete(sFile)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ARenamedGridItemReplacesItsOldEntryButNotAnotherItem()
         Dim sFile As String = Path.Combine(Path.GetTempPath(), "ce_" & Guid.NewGuid().ToString("N") & ".cfg")
         File.Copy(Path.Combine(Path.GetDirectoryName(GetType(ConfigEditorTests).Assembly.Location), "Sample.cfg"), sFile)

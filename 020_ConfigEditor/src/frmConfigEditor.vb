@@ -71,8 +71,8 @@ Public Class frmConfigEditor
                 ' The grid row is removed whether or not Remove succeeds. Only a successful Remove
                 ' triggers a save to the file.
                 If MsgBox("Delete item " & oRow(cITEM).ToString, m_MsgQues) = MsgBoxResult.Yes Then
-                    ' Remove from Data Set
-                    If m_objPV.Remove(oRow(cITEM).ToString) Then
+                    ' Remove from Data Set; a renamed row's entry is still under its old name.
+                    If m_objPV.Remove(If(oRow.UserData, oRow(cITEM)).ToString) Then
                         m_objPV.SaveToFile(False)
                     End If
 
@@ -124,6 +124,12 @@ Public Class frmConfigEditor
                             Return
                         End If
                     Else
+                        ' A rename onto another row's name is refused in the same way.
+                        If GetRow(sNewVal) <> -1 AndAlso GetRow(sNewVal) <> e.Row Then
+                            MsgBox("Item Name already exists in Config file")
+                            e.Cancel = True
+                            Return
+                        End If
                         ' Renaming an existing item needs confirmation. Answering No restores the
                         ' old text in the editor.
                         If MsgBox("Change Name of Config Item '" & sOldVal & "' to '" & sNewVal & "' ?", m_MsgQues) = MsgBoxResult.No Then
@@ -131,6 +137,8 @@ Public Class frmConfigEditor
                             e.Cancel = True
                             Return
                         End If
+                        ' The row keeps the name it was loaded with, so that entry goes on close.
+                        If cfgConfig.Rows(e.Row).UserData Is Nothing Then cfgConfig.Rows(e.Row).UserData = sOldVal
                     End If
                 End If
 
@@ -157,6 +165,8 @@ Public Class frmConfigEditor
                         oRow = cfgConfig.Rows.Item(iIndex)
                         ' Rows with no Item name are never written.
                         If CBool(oRow(cDIRTY)) AndAlso (oRow(cITEM) IsNot Nothing) Then
+                            ' A renamed row's old entry goes, unless another row now carries that name.
+                            If oRow.UserData IsNot Nothing AndAlso GetRow(oRow.UserData.ToString) = -1 Then m_objPV.Remove(oRow.UserData.ToString)
                             m_objPV.WriteValue(oRow(cITEM).ToString, Convert.ToString(oRow(cVALUE)))
                             oRow(cDIRTY) = False
                         End If
@@ -180,16 +190,17 @@ Public Class frmConfigEditor
     End Sub
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
-            ' A name not yet in the file makes a new entry. Otherwise the selected list entry is
+            ' A name not yet in the file makes a new entry. Otherwise the list entry of that name is
             ' updated in place.
             Dim bNew As Boolean = Not m_objPV.VariableExists(Me.txtItem.Text)
             If m_objPV.WriteValue(Me.txtItem.Text, Me.txtValue.Text) AndAlso bNew Then
-                ' Inserting at Count - 1 keeps the <<New>> placeholder as the last entry.
-                lstItems.Items.Insert(lstItems.Items.Count - 1, New clsValDescPair(Me.txtValue.Text, Me.txtItem.Text))
+                ' Inserting at Count - 1 keeps the <<New>> placeholder as the last entry. An empty
+                ' file's list has no placeholder, so its first item goes in at 0.
+                lstItems.Items.Insert(Math.Max(lstItems.Items.Count - 1, 0), New clsValDescPair(Me.txtValue.Text, Me.txtItem.Text))
                 lstItems.Refresh()
             Else
-                CType(Me.lstItems.SelectedItem, clsValDescPair).Description = Me.txtItem.Text
-                CType(Me.lstItems.SelectedItem, clsValDescPair).Value = Me.txtValue.Text
+                CType(Me.lstItems.Items(IndexOf(Me.txtItem.Text)), clsValDescPair).Description = Me.txtItem.Text
+                CType(Me.lstItems.Items(IndexOf(Me.txtItem.Text)), clsValDescPair).Value = Me.txtValue.Text
             End If
             ' Clearing the selection also empties both text boxes through SelectedIndexChanged.
             lstItems.SelectedIndex = -1

@@ -172,6 +172,7 @@ namespace xHawkeyeClientUtil
 
                 this.m_oclsReport.m_oReportSettings.Content_BackColor = this.txtBodyBackColor.BackColor;
                 this.m_oclsReport.m_oReportSettings.Content_ForeColor = this.txtBodyForeColor.BackColor;
+                this.m_oclsReport.m_oReportSettings.Content_Font = this.txtBodyFont.Font;
                 this.m_oclsReport.m_oReportSettings.AlterNate_BackColor = this.txtBodyBackColor_Alt.BackColor;
                 this.m_oclsReport.m_oReportSettings.Content_Border_Color = this.txtLineColor.BackColor;
 
@@ -307,6 +308,7 @@ namespace xHawkeyeClientUtil
 
                 this.txtBodyBackColor.BackColor = m_oclsReport.m_oReportSettings.Content_BackColor;
                 this.txtBodyForeColor.BackColor = m_oclsReport.m_oReportSettings.Content_ForeColor;
+                this.txtBodyFont.Font = m_oclsReport.m_oReportSettings.Content_Font;
                 this.txtBodyFont.Text = this.txtBodyFont.Font.Name;
                 this.txtBodyBackColor_Alt.BackColor = m_oclsReport.m_oReportSettings.AlterNate_BackColor;
                 this.txtLineColor.BackColor = WithoutOpacity(m_oclsReport.m_oReportSettings.Content_Border_Color);
@@ -567,7 +569,7 @@ namespace xHawkeyeClientUtil
 
         /// <summary>
         /// Shared handler for both font buttons. The chosen font is kept on the display text box's
-        /// Font, which is what Save reads for the header.
+        /// Font, which is what Save reads for both.
         /// </summary>
         private void ApplyFontSettings(object sender, System.EventArgs e)
         {

@@ -6,7 +6,7 @@ Imports eReportViewType = xHawkEyeStructures.mdlStructures.eReportViewType
 
 ''' <summary>
 ''' The report windows show what the host hands them: the dual report's upper grid the reply's MAIN table, the
-''' settings dialog the name of the report's font.
+''' settings dialog the report's header and body fonts, and it saves the body font picked there.
 ''' </summary>
 Public Class ReportWindowTests
     Private ReadOnly m_sLogin As String = "t026_" & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -46,6 +46,24 @@ Public Class ReportWindowTests
             frm.Show()
             Dim txt As TextBox = DirectCast(frm.Controls.Find("txtHeaderFont", True)(0), TextBox)
             Assert.Equal(txt.Font.Name, txt.Text)
+        Finally
+            frm.Dispose()
+            If Directory.Exists(Path.Combine(Application.StartupPath, m_sLogin)) Then Directory.Delete(Path.Combine(Application.StartupPath, m_sLogin), True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SettingsDialogShowsAndSavesTheBodyFont()
+        Dim oReport As New clsReport(m_sLogin, 0, eReportViewType.Dynamic)
+        oReport.m_oReportSettings.Content_Font = New Font("Courier New", 10)
+        Dim frm As New frmReportSettings(oReport, False)
+        Try
+            frm.Show()
+            Dim txt As TextBox = DirectCast(frm.Controls.Find("txtBodyFont", True)(0), TextBox)
+            Assert.Equal(10.0F, txt.Font.Size)
+            txt.Font = New Font("Courier New", 12)
+            DirectCast(frm.Controls.Find("btnSave", True)(0), Button).PerformClick()
+            Assert.Equal(12.0F, frm.m_oclsReport.m_oReportSettings.Content_Font.Size)
         Finally
             frm.Dispose()
             If Directory.Exists(Path.Combine(Application.StartupPath, m_sLogin)) Then Directory.Delete(Path.Combine(Application.StartupPath, m_sLogin), True)

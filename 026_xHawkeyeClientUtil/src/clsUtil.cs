@@ -280,10 +280,11 @@ namespace xHawkeyeClientUtil
                                     ctl.Text = x.ControlValue;
                                     ctl.Visible = x.ControlVisible;
                                     ctl.Enabled = x.ControlEnabled;
-                                    ctl.Items.AddRange(x.lstData);
+                                    if (x.lstData != null) ctl.Items.AddRange(x.lstData);
                                     // This must run after AddRange: setting SelectedIndex on an
-                                    // empty list throws for any index except -1.
-                                    ctl.SelectedIndex = x.selectedIndex;
+                                    // empty list throws for any index except -1. A combo without
+                                    // options keeps the typed value as its text.
+                                    if (x.lstData != null) ctl.SelectedIndex = x.selectedIndex;
                                     pnl.Controls.Add(ctl);
                                     ctl.Left = iLeft;
                                     ctl.Top = iTop;
@@ -313,7 +314,7 @@ namespace xHawkeyeClientUtil
                                     // Each option gets its own RadioButton, and they all share one
                                     // name. Because they sit in the same container, only one can
                                     // be checked, and getQry adds only the checked one.
-                                    for (int i = 0; i <= x.lstData.GetUpperBound(0); i++)
+                                    for (int i = 0; x.lstData != null && i <= x.lstData.GetUpperBound(0); i++)
                                     {
                                         RadioButton ctl = new RadioButton();
                                         if (x.lstData[i] is clsValDescPair)

@@ -58,6 +58,17 @@ Public Class FilterControlsTests
     End Sub
 
     <Fact>
+    Public Sub ComboAndRadioWithoutOptionsLetLaterControlsFollow()
+        Dim pnl As Panel = Build("<<COMBOBOX|Seg|Segment|||F>><<RADIO|Side|Side>><<TEXTBOX|Client|Client>>")
+        Try
+            Assert.Equal("F", pnl.Controls("cboSeg").Text)
+            Assert.NotNull(pnl.Controls("txtClient"))
+        Finally
+            pnl.FindForm().Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub GeneratedButtonRaisesButtonClick()
         Dim frm As New Form()
         Dim pnl As New Panel()

@@ -516,7 +516,7 @@ namespace xHawkeyeClientUtil
             string qry = "";
             try
             {
-                for (int i = 0; i < dr.Table.Columns.Count - 1; i++)
+                for (int i = 0; i < dr.Table.Columns.Count; i++)
                 {
                     qry += dr.Table.Columns[i].ColumnName + "|" + mdlCommon.Conv2Str(dr[i]) + "~";
                 }

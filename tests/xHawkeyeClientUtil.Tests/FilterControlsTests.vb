@@ -69,6 +69,14 @@ Public Class FilterControlsTests
     End Sub
 
     <Fact>
+    Public Sub RowQueryNamesEveryColumn()
+        Dim dt As New DataTable()
+        dt.Columns.Add("Client")
+        dt.Columns.Add("Qty", GetType(Integer))
+        Assert.Equal("Client|C1~Qty|10~", New clsUtil().getQry(dt.Rows.Add("C1", 10)))
+    End Sub
+
+    <Fact>
     Public Sub GeneratedButtonRaisesButtonClick()
         Dim frm As New Form()
         Dim pnl As New Panel()

@@ -128,12 +128,13 @@ namespace xHawkeyeClientUtil
                         }
 
                         // A row column named exactly like the control, prefix included, overrides
-                        // the value from the description. This happens before the options below
-                        // are matched.
+                        // the value from the description, and a check box's tick with it. This
+                        // happens before the options below are matched.
                         if (dr != null)
                             if (dr.Table.Columns.Contains(x.ControlName))
                             {
                                 x.ControlValue = dr[x.ControlName].ToString();
+                                x.ControlCHECKED = (x.ControlValue == "Y");
                             }
 
                         // An empty Enabled or Visible flag keeps the default of true. Any text

@@ -7,11 +7,11 @@ Imports xHawkeyeClientUtil
 ''' </summary>
 Public Class FilterControlsTests
 
-    Private Shared Function Build(ByVal sFilter As String) As Panel
+    Private Shared Function Build(ByVal sFilter As String, Optional ByVal dr As DataRow = Nothing) As Panel
         Dim frm As New Form()
         Dim pnl As New Panel With {.Dock = DockStyle.Fill}
         frm.Controls.Add(pnl)
-        Call New clsUtil().CreateControls(pnl, sFilter, 5, Nothing)
+        Call New clsUtil().CreateControls(pnl, sFilter, 5, dr)
         frm.Show()
         Return pnl
     End Function
@@ -63,6 +63,18 @@ Public Class FilterControlsTests
         Try
             Assert.Equal("F", pnl.Controls("cboSeg").Text)
             Assert.NotNull(pnl.Controls("txtClient"))
+        Finally
+            pnl.FindForm().Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CheckBoxTakesItsTickFromTheRow()
+        Dim dt As New DataTable()
+        dt.Columns.Add("chkAll")
+        Dim pnl As Panel = Build("<<CHECKBOX|All|All Clients>>", dt.Rows.Add("Y"))
+        Try
+            Assert.True(DirectCast(pnl.Controls("chkAll"), CheckBox).Checked)
         Finally
             pnl.FindForm().Close()
         End Try

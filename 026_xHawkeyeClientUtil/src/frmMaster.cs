@@ -431,14 +431,15 @@ namespace xHawkeyeClientUtil
 		{
 			try
 			{
-				// The flag is set before the request and is cleared only when the reply is filled
-				// in or an error is shown, so later date edits send nothing until then.
+				// The flag is set before the request and is cleared when the reply is filled in,
+				// an error is shown or the request fails here, so later date edits send nothing
+				// while a request is outstanding.
 				if (m_DataPopulating == false)
 				{
 					m_DataPopulating = true;
 					MasterRequest request = new MasterRequest();
 					// Needs a segment selected; with none, SelectedItem is null and the cast
-					// throws, and the exception is only logged.
+					// throws, the exception is logged and the flag cleared.
 					request.Seg = (xCommonStruct.Custom.ExchSegment)(((ClassLibrary.clsValDescPair)(cmbHolidaySeg.SelectedItem)).Value);
 					request.iDate = (int)mdlCommon.D2N(deHolidayDate.DateTime);
 					request.AMDFlag = eAMDFlag.BrowseAndFill;
@@ -447,6 +448,7 @@ namespace xHawkeyeClientUtil
 			}
 			catch (Exception ex)
 			{
+				m_DataPopulating = false;
 				mdlCommon.ErrorLog(ex);
 			}
 		}

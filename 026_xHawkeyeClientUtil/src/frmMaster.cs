@@ -284,6 +284,8 @@ namespace xHawkeyeClientUtil
 				}
 				else
 				{
+					// A reply ends the date request that set the flag, one without rows too.
+					m_DataPopulating = false;
 					// Rows go to the browse dialog whenever one has been created, even a closed
 					// one; the editor fields are filled only when no dialog exists or the reply
 					// holds exactly one row.
@@ -431,7 +433,7 @@ namespace xHawkeyeClientUtil
 		{
 			try
 			{
-				// The flag is set before the request and is cleared when the reply is filled in,
+				// The flag is set before the request and is cleared when the reply comes,
 				// an error is shown or the request fails here, so later date edits send nothing
 				// while a request is outstanding.
 				if (m_DataPopulating == false)

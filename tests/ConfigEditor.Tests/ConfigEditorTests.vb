@@ -11,17 +11,26 @@ Imports Xunit
 ''' </summary>
 Public Class ConfigEditorTests
 
-    <Fact>
-    Public Sub ChangedAndNewItemsAreSavedToTheFile()
+    Private Shared Function CopyOfSample() As String
         Dim sFile As String = Path.Combine(Path.GetTempPath(), "ce_" & Guid.NewGuid().ToString("N") & ".cfg")
         File.Copy(Path.Combine(Path.GetDirectoryName(GetType(ConfigEditorTests).Assembly.Location), "Sample.cfg"), sFile)
+        Return sFile
+    End Function
+
+    ' The runner's command line names no config file, so the file is handed in as LoadFile does.
+    Private Shared Sub ShowListView(ByVal frm As frmConfigEditor, ByVal sFile As String)
+        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+        GetType(frmConfigEditor).GetField("m_objPV", flags).SetValue(frm, New clsPersistValues(sFile))
+        GetType(frmConfigEditor).GetMethod("PopulateControls", flags).Invoke(frm, Nothing)
+        frm.Show()
+    End Sub
+
+    <Fact>
+    Public Sub ChangedAndNewItemsAreSavedToTheFile()
+        Dim sFile As String = CopyOfSample()
         Dim frm As New frmConfigEditor()
         Try
-            ' The runner's command line names no config file, so the file is handed in as LoadFile does.
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
-            GetType(frmConfigEditor).GetField("m_objPV", flags).SetValue(frm, New clsPersistValues(sFile))
-            GetType(frmConfigEditor).GetMethod("PopulateControls", flags).Invoke(frm, Nothing)
-            frm.Show()
+            ShowListView(frm, sFile)
 
             Dim lst As ListBox = CType(frm.Controls.Find("lstItems", True)(0), ListBox)
             Dim txtItem As TextBox = CType(frm.Controls.Find("txtItem", True)(0), TextBox)
@@ -56,14 +65,10 @@ Public Class ConfigEditorTests
 
     <Fact>
     Public Sub AnItemNameTypedInTheBoxUpdatesThatItem()
-        Dim sFile As String = Path.Combine(Path.GetTempPath(), "ce_" & Guid.NewGuid().ToString("N") & ".cfg")
-        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(ConfigEditorTests).Assembly.Location), "Sample.cfg"), sFile)
+        Dim sFile As String = CopyOfSample()
         Dim frm As New frmConfigEditor()
         Try
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
-            GetType(frmConfigEditor).GetField("m_objPV", flags).SetValue(frm, New clsPersistValues(sFile))
-            GetType(frmConfigEditor).GetMethod("PopulateControls", flags).Invoke(frm, Nothing)
-            frm.Show()
+            ShowListView(frm, sFile)
 
             Dim lst As ListBox = CType(frm.Controls.Find("lstItems", True)(0), ListBox)
             Dim txtItem As TextBox = CType(frm.Controls.Find("txtItem", True)(0), TextBox)
@@ -95,10 +100,7 @@ Public Class ConfigEditorTests
         Dim sFile As String = Path.Combine(Path.GetTempPath(), "ce_" & Guid.NewGuid().ToString("N") & ".cfg")
         Dim frm As New frmConfigEditor()
         Try
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
-            GetType(frmConfigEditor).GetField("m_objPV", flags).SetValue(frm, New clsPersistValues(sFile))
-            GetType(frmConfigEditor).GetMethod("PopulateControls", flags).Invoke(frm, Nothing)
-            frm.Show()
+            ShowListView(frm, sFile)
 
             frm.Controls.Find("txtItem", True)(0).Text = "PORT"
             frm.Controls.Find("txtValue", True)(0).Text = "14000"
@@ -112,8 +114,7 @@ Public Class ConfigEditorTests
 
     <Fact>
     Public Sub ARenamedGridItemReplacesItsOldEntryButNotAnotherItem()
-        Dim sFile As String = Path.Combine(Path.GetTempPath(), "ce_" & Guid.NewGuid().ToString("N") & ".cfg")
-        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(ConfigEditorTests).Assembly.Location), "Sample.cfg"), sFile)
+        Dim sFile As String = CopyOfSample()
         Dim frm As New frmConfigEditor()
         ' Answers Yes to every message: the rename's confirmation and "Save changes?".
         Dim oTimer As New Timer With {.Interval = 100}

@@ -313,8 +313,9 @@ namespace xHawkeyeClientUtil
                                 else if (x.ControlType == "RADIO")
                                 {
                                     // Each option gets its own RadioButton, and they all share one
-                                    // name. Because they sit in the same container, only one can
-                                    // be checked, and getQry adds only the checked one.
+                                    // name. A click checks only among the buttons of that name, so
+                                    // other radio fields on the panel keep their choice, and getQry
+                                    // adds only the checked one of each.
                                     for (int i = 0; x.lstData != null && i <= x.lstData.GetUpperBound(0); i++)
                                     {
                                         RadioButton ctl = new RadioButton();
@@ -335,6 +336,8 @@ namespace xHawkeyeClientUtil
                                         }
                                         ctl.Visible = x.ControlVisible;
                                         ctl.Enabled = x.ControlEnabled;
+                                        ctl.AutoCheck = false;
+                                        ctl.Click += new EventHandler(radioClick);
                                         if (i == x.selectedIndex)
                                             ctl.Checked = true;
                                         pnl.Controls.Add(ctl);
@@ -380,6 +383,14 @@ namespace xHawkeyeClientUtil
         {
             // This raises an exception if nobody has subscribed to ButtonClick.
             ButtonClick(sender, e);
+        }
+
+        private void radioClick(object sender, EventArgs e)
+        {
+            RadioButton rb = (RadioButton)sender;
+            foreach (Control ctl in rb.Parent.Controls)
+                if (ctl is RadioButton && ctl.Name == rb.Name)
+                    ((RadioButton)ctl).Checked = ctl == rb;
         }
 
         /// <summary>

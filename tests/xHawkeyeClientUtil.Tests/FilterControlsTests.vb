@@ -69,6 +69,18 @@ Public Class FilterControlsTests
     End Sub
 
     <Fact>
+    Public Sub TwoRadioFieldsOnOnePanelEachKeepTheirChoice()
+        Dim pnl As Panel = Build("<<RADIO|Side|Side|||S|Buy^B,Sell^S>><<RADIO|Type|Type|||L|Limit^L,Market^M>>")
+        Try
+            Assert.Equal("Side|S~Type|L", New clsUtil().getQry(pnl))
+            pnl.Controls.OfType(Of RadioButton)().First(Function(r) r.Text = "Buy").PerformClick()
+            Assert.Equal("Side|B~Type|L", New clsUtil().getQry(pnl))
+        Finally
+            pnl.FindForm().Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CheckBoxTakesItsTickFromTheRow()
         Dim dt As New DataTable()
         dt.Columns.Add("chkAll")

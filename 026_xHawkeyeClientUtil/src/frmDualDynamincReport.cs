@@ -257,6 +257,7 @@ namespace xHawkeyeClientUtil
                 frm.FormClosed += DynamicMenusFormClosed;
                 frm.ReportReq += DynamicMenusFormReportReq;
                 frm.ShowActivity += DynamicMenusFormShowActivity;
+                frm.ReportDtReq += DynamicMenusFormReportDtReq;
                 frm.Show();
             }
             catch (Exception ex)
@@ -305,6 +306,10 @@ namespace xHawkeyeClientUtil
         private void DynamicMenusFormShowActivity(string Msg)
         {
             ShowActivity(Msg);
+        }
+        private void DynamicMenusFormReportDtReq(DataTable dt, MessageCodes MsgCode)
+        {
+            ReportDtReq(dt, MsgCode);
         }
         #endregion 
         private void OnTimedEvent(object source, ElapsedEventArgs e)

@@ -256,11 +256,13 @@ namespace xHawkeyeClientUtil
                 // without a source row.
                 oFrmMenus.SelectedRow = gvJobs.GetDataRow(gvJobs.FocusedRowHandle);
                 oFrmMenus.FormClosed += new FormClosedEventHandler(DynamicMenusFormClosed);
-                // Only ReportReq and ShowActivity are relayed from the child. Its ReportDtReq,
-                // buttonClick and ReqReportData2PerformAction have no handler here, so raising
-                // them in the child throws and the child logs the error.
+                // The child's requests, activity, buttons and actions are relayed to this
+                // window's own events.
                 oFrmMenus.ReportReq += new DgReportReq(DynamicMenusFormReportReq);
                 oFrmMenus.ShowActivity += new DgShowActivity(DynamicMenusFormShowActivity);
+                oFrmMenus.ReportDtReq += new DgReportdtReq(DynamicMenusFormReportDtReq);
+                oFrmMenus.buttonClick += new dgButtonClick1(DynamicMenusFormButtonClick);
+                oFrmMenus.ReqReportData2PerformAction += new DgReqReportData2PerformAction(DynamicMenusFormReqReportData2PerformAction);
                 oFrmMenus.Show();             
             }
             catch (Exception ex)
@@ -302,6 +304,18 @@ namespace xHawkeyeClientUtil
         private void DynamicMenusFormShowActivity(string Msg)
         {
             ShowActivity.Invoke(Msg);
+        }
+        private void DynamicMenusFormReportDtReq(System.Data.DataTable dt, xCommonStruct.mdlStructures1.MessageCodes MsgCode)
+        {
+            ReportDtReq(dt, MsgCode);
+        }
+        private void DynamicMenusFormButtonClick(System.Data.DataTable dt, xCommonStruct.mdlStructures1.MessageCodes MsgCode, int iReportCode, string ctrlName)
+        {
+            buttonClick(dt, MsgCode, iReportCode, ctrlName);
+        }
+        private void DynamicMenusFormReqReportData2PerformAction(System.Data.DataTable dt, xHawkEyeStructures.mdlStructures.ClientDataNEW ReqStru, xCommonStruct.mdlStructures1.MessageCodes MsgCode)
+        {
+            ReqReportData2PerformAction(dt, ReqStru, MsgCode);
         }
 
         private void OnTimedEvent(object source, System.Timers.ElapsedEventArgs e)

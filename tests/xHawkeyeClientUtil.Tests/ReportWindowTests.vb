@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Linq
 Imports DevExpress.XtraGrid
 Imports Xunit
 Imports xHawkeyeClientUtil
@@ -6,7 +7,8 @@ Imports eReportViewType = xHawkEyeStructures.mdlStructures.eReportViewType
 
 ''' <summary>
 ''' The report windows show what the host hands them: the dual report's upper grid the reply's MAIN table, the
-''' settings dialog the report's header and body fonts, and it saves the body font picked there.
+''' settings dialog the report's header and body fonts, and it saves the body font picked there. A drill-down
+''' child's button reaches its parent's buttonClick.
 ''' </summary>
 Public Class ReportWindowTests
     Private ReadOnly m_sLogin As String = "t026_" & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -31,6 +33,34 @@ Public Class ReportWindowTests
             Dim dtShown As DataTable = DirectCast(grd.DataSource, DataTable)
             Assert.Equal(2, dtShown.Rows.Count)
             Assert.Equal("C2", dtShown.Rows(1)("ClientCode"))
+        Finally
+            frm.Dispose()
+            If Directory.Exists(Path.Combine(Application.StartupPath, m_sLogin)) Then Directory.Delete(Path.Combine(Application.StartupPath, m_sLogin), True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DrillDownChildButtonReachesTheParentsButtonClick()
+        Dim dtMenu As New DataTable()
+        For Each sCol As String In {"menutype", "reportcode", "ReportDesc", "Reportparam", "parentid", "displayTitle", "displayName", "Seg", "ProcName"}
+            dtMenu.Columns.Add(sCol)
+        Next
+        dtMenu.Rows.Add(1, 10, "Positions", "", 0, "Positions", "mnuPositions", "0", "usp_Posn")
+        dtMenu.Rows.Add(1, 11, "Client Positions", "<<BUTTON|Square|Square Off>>", 10, "Client Positions", "mnuClientPositions", "0", "usp_ClientPosn")
+        Dim frm As New frmDynamincReport(m_sLogin, eReportViewType.DYNAMIC_REPORT, xCommonStruct.mdlStructures1.MessageCodes.MESS_DYNMAIC_DATA, xCommonStruct.Custom.ExchSegment.ALL, 10)
+        frm.menuDt = dtMenu
+        Dim sClicked As String = Nothing
+        AddHandler frm.ReportReq, Sub(r, m, t) Return
+        AddHandler frm.ShowActivity, Sub(m) Return
+        AddHandler frm.buttonClick, Sub(dt, m, iCode, sCtrl) sClicked = iCode & ":" & sCtrl
+        Try
+            frm.Show()
+            Dim cmnu As ContextMenuStrip = DirectCast(frm.GetType().GetField("cmnuDevXReport", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), ContextMenuStrip)
+            cmnu.Items("mnuClientPositions").PerformClick()
+            Dim child As Form = Application.OpenForms.OfType(Of frmDynamincReport)().First(Function(f) f IsNot frm)
+            DirectCast(child.Controls.Find("btnSquare", True)(0), Button).PerformClick()
+            child.Dispose()
+            Assert.Equal("11:btnSquare", sClicked)
         Finally
             frm.Dispose()
             If Directory.Exists(Path.Combine(Application.StartupPath, m_sLogin)) Then Directory.Delete(Path.Combine(Application.StartupPath, m_sLogin), True)

@@ -55,8 +55,7 @@ Public Class ReportWindowTests
         AddHandler frm.buttonClick, Sub(dt, m, iCode, sCtrl) sClicked = iCode & ":" & sCtrl
         Try
             frm.Show()
-            Dim cmnu As ContextMenuStrip = DirectCast(frm.GetType().GetField("cmnuDevXReport", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), ContextMenuStrip)
-            cmnu.Items("mnuClientPositions").PerformClick()
+            frm.Controls.Find("grdJobs", True)(0).ContextMenuStrip.Items("mnuClientPositions").PerformClick()
             Dim child As Form = Application.OpenForms.OfType(Of frmDynamincReport)().First(Function(f) f IsNot frm)
             DirectCast(child.Controls.Find("btnSquare", True)(0), Button).PerformClick()
             child.Dispose()
